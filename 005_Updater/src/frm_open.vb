@@ -1,0 +1,34 @@
+Public Class frm_open
+
+    Private Sub frm_open_Load(sender As Object, e As EventArgs) Handles Me.Load
+        gstr_lng = "EN"
+        gstr_lng = My.Application.CommandLineArgs.Item(0)
+        gstr_path = My.Application.CommandLineArgs.Item(1)
+        sub_lng_init(gstr_lng)
+        sub_txt_open()
+    End Sub
+
+    Private Sub frm_open_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+
+    End Sub
+
+    Private Sub bt_ok_Click(sender As Object, e As EventArgs) Handles bt_ok.Click
+        Dim a_prcss As System.Diagnostics.Process
+        For Each a_prcss In Process.GetProcessesByName("Bralenix")
+            a_prcss.Kill()
+        Next
+
+
+        Dim a_c_frm As New Form
+        a_c_frm = frm_updt
+        a_c_frm.MdiParent = frm_mdi
+        a_c_frm.Dock = DockStyle.Fill
+        a_c_frm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub bt_cancel_Click(sender As Object, e As EventArgs) Handles bt_cancel.Click
+        Application.Exit()
+    End Sub
+
+End Class

@@ -1,0 +1,74 @@
+Imports Shell32
+Imports System.IO
+Imports System.Net
+
+
+Public Class frm_updt
+
+    Private Sub frm_updt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        My.Computer.FileSystem.DeleteFile(gstr_path + "\update.zip")
+        Process.Start("Bralenix.exe")
+    End Sub
+
+    Private Sub frm_updt_Load(sender As Object, e As EventArgs) Handles Me.Load
+        sub_txt_updt()
+        Me.Opacity = 0
+        bt_ok.Visible = False
+        pbar.BackColor = Me.BackColor
+        pbar.ForeColor = Color.LightSteelBlue
+    End Sub
+
+    Private Sub frm_updt_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Me.Opacity = 1
+        Try
+            ' downloads file
+            downloadFile(gstr_link + "update.zip", gstr_path + "\update.zip")
+        Catch ex As Exception
+            MsgBox(Err.Description)
+            Application.Exit()
+            Process.Start("Bralenix.exe")
+        End Try
+
+    End Sub
+
+    Private Sub bt_ok_Click(sender As Object, e As EventArgs) Handles bt_ok.Click
+        Me.Close()
+        Application.Exit()
+    End Sub
+
+    Private Sub downloadFile(srcPath As String, destPath As String)
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
+        Dim wb As New WebClient()
+        AddHandler wb.DownloadProgressChanged, AddressOf downloadFile_ProgressChanged
+        wb.DownloadFileAsync(New Uri(srcPath), destPath)
+    End Sub
+
+    Private Sub downloadFile_ProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
+        pbar.Maximum = CInt(e.TotalBytesToReceive())
+        pbar.Value = CInt(e.BytesReceived)
+
+        Application.DoEvents()
+        If e.ProgressPercentage = 100 Then
+            sub_unzipp()
+        End If
+    End Sub
+
+    Private Sub sub_unzipp()
+        ' unzip
+        Try
+            Dim sc As New Shell32.Shell
+            Dim folderdst As Shell32.Folder
+            Dim folderzip As Shell32.Folder
+
+            folderdst = sc.NameSpace(gstr_path + "\")
+            folderzip = sc.NameSpace(gstr_path + "\update.zip")
+            folderdst.CopyHere(folderzip.Items, 16)
+
+            lbl_txt_3.Text = gstr_updt_succes
+            bt_ok.Visible = True
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ds_lst
+End Class

@@ -1,0 +1,617 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ds_sts
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tbl_sts_lng_s_glbDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tbl_sts_lng_s_glbRow)
+        
+        Private columnlng_total As Global.System.Data.DataColumn
+        
+        Private columnlng_en As Global.System.Data.DataColumn
+        
+        Private columnlng_fr As Global.System.Data.DataColumn
+        
+        Private columnlng_cs As Global.System.Data.DataColumn
+        
+        Private columnlng_sk As Global.System.Data.DataColumn
+        
+        Private columnlng_pl As Global.System.Data.DataColumn
+        
+        Private columnlng_hu As Global.System.Data.DataColumn
+        
+        Private columnlng_de As Global.System.Data.DataColumn
+        
+        Private columnlng_nl As Global.System.Data.DataColumn
+        
+        Private columnlng_da As Global.System.Data.DataColumn
+        
+        Private columnlng_fi As Global.System.Data.DataColumn
+        
+        Private columnlng_no As Global.System.Data.DataColumn
+        
+        Private columnlng_sv As Global.System.Data.DataColumn
+        
+        Private columnlng_es As Global.System.Data.DataColumn
+        
+        Private columnlng_pt As Global.System.Data.DataColumn
+        
+        Private columnlng_it As Global.System.Data.DataColumn
+        
+        Private columnlng_ro As Global.System.Data.DataColumn
+        
+        Private columnlng_sl As Global.System.Data.DataColumn
+        
+        Private columnlng_sr As Global.System.Data.DataColumn
+        
+        Private columnlng_hr As Global.System.Data.DataColumn
+        
+        Private columnlng_lt As Global.System.Data.DataColumn
+        
+        Private columnlng_lv As Global.System.Data.DataColumn
+        
+        Private columnlng_et As Global.System.Data.DataColumn
+        
+        Private columnlng_ru As Global.System.Data.DataColumn
+        
+        Private columnlng_ua As Global.System.Data.DataColumn
+        
+        Private columnlng_bg As Global.System.Data.DataColumn
+        
+        Private columnlng_el As Global.System.Data.DataColumn
+        
+        Private columnlng_tr As Global.System.Data.DataColumn
+        
+        Private columnid_lng_s As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbl_sts_lng_s_glb"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_totalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_enColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_en
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_frColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_fr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_csColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_cs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_skColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_sk
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_plColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_pl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_huColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_hu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_deColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_de
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_nlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_nl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_daColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_da
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_fiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_fi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_svColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_sv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_esColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_es
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_ptColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_pt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_itColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_it
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_roColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_ro
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_slColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_sl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_srColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_sr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_hrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_hr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_ltColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_lt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_lvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_lv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_etColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_et
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_ruColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_ru
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_uaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_ua
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_bgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_bg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_elColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_el
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property lng_trColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlng_tr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property id_lng_sColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_lng_s
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tbl_sts_lng_s_glbRow
+            Get
+                Return CType(Me.Rows(index),tbl_sts_lng_s_glbRow)
+            End Get
+        End Property
+        
+        Public Event tbl_sts_lng_s_glbRowChanging As tbl_sts_lng_s_glbRowChangeEventHandler
+        
+        Public Event tbl_sts_lng_s_glbRowChanged As tbl_sts_lng_s_glbRowChangeEventHandler
+        
+        Public Event tbl_sts_lng_s_glbRowDeleting As tbl_sts_lng_s_glbRowChangeEventHandler
+        
+        Public Event tbl_sts_lng_s_glbRowDeleted As tbl_sts_lng_s_glbRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addtbl_sts_lng_s_glbRow(ByVal row As tbl_sts_lng_s_glbRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Addtbl_sts_lng_s_glbRow( _
+                    ByVal lng_total As Decimal,  _
+                    ByVal lng_en As String,  _
+                    ByVal lng_fr As String,  _
+                    ByVal lng_cs As String,  _
+                    ByVal lng_sk As String,  _
+                    ByVal lng_pl As String,  _
+                    ByVal lng_hu As String,  _
+                    ByVal lng_de As String,  _
+                    ByVal lng_nl As String,  _
+                    ByVal lng_da As String,  _
+                    ByVal lng_fi As String,  _
+                    ByVal lng_no As String,  _
+                    ByVal lng_sv As String,  _
+                    ByVal lng_es As String,  _
+                    ByVal lng_pt As String,  _
+                    ByVal lng_it As String,  _
+                    ByVal lng_ro As String,  _
+                    ByVal lng_sl As String,  _
+                    ByVal lng_sr As String,  _
+                    ByVal lng_hr As String,  _
+                    ByVal lng_lt As String,  _
+                    ByVal lng_lv As String,  _
+                    ByVal lng_et As String,  _
+                    ByVal lng_ru As String,  _
+                    ByVal lng_ua As String,  _
+                    ByVal lng_bg As String,  _
+                    ByVal lng_el As String,  _
+                    ByVal lng_tr As String,  _
+                    ByVal id_lng_s As Integer) As tbl_sts_lng_s_glbRow
+            Dim rowtbl_sts_lng_s_glbRow As tbl_sts_lng_s_glbRow = CType(Me.NewRow,tbl_sts_lng_s_glbRow)
+            Dim columnValuesArray() As Object = New Object() {lng_total, lng_en, lng_fr, lng_cs, lng_sk, lng_pl, lng_hu, lng_de, lng_nl, lng_da, lng_fi, lng_no, lng_sv, lng_es, lng_pt, lng_it, lng_ro, lng_sl, lng_sr, lng_hr, lng_lt, lng_lv, lng_et, lng_ru, lng_ua, lng_bg, lng_el, lng_tr, id_lng_s}
+            rowtbl_sts_lng_s_glbRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtbl_sts_lng_s_glbRow)
+            Return rowtbl_sts_lng_s_glbRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tbl_sts_lng_s_glbDataTable = CType(MyBase.Clone,tbl_sts_lng_s_glbDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tbl_sts_lng_s_glbDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnlng_total = MyBase.Columns("lng_total")
+            Me.columnlng_en = MyBase.Columns("lng_en")
+            Me.columnlng_fr = MyBase.Columns("lng_fr")
+            Me.columnlng_cs = MyBase.Columns("lng_cs")
+            Me.columnlng_sk = MyBase.Columns("lng_sk")
+            Me.columnlng_pl = MyBase.Columns("lng_pl")
+            Me.columnlng_hu = MyBase.Columns("lng_hu")
+            Me.columnlng_de = MyBase.Columns("lng_de")
+            Me.columnlng_nl = MyBase.Columns("lng_nl")
+            Me.columnlng_da = MyBase.Columns("lng_da")
+            Me.columnlng_fi = MyBase.Columns("lng_fi")
+            Me.columnlng_no = MyBase.Columns("lng_no")
+            Me.columnlng_sv = MyBase.Columns("lng_sv")
+            Me.columnlng_es = MyBase.Columns("lng_es")
+            Me.columnlng_pt = MyBase.Columns("lng_pt")
+            Me.columnlng_it = MyBase.Columns("lng_it")
+            Me.columnlng_ro = MyBase.Columns("lng_ro")
+            Me.columnlng_sl = MyBase.Columns("lng_sl")
+            Me.columnlng_sr = MyBase.Columns("lng_sr")
+            Me.columnlng_hr = MyBase.Columns("lng_hr")
+            Me.columnlng_lt = MyBase.Columns("lng_lt")
+            Me.columnlng_lv = MyBase.Columns("lng_lv")
+            Me.columnlng_et = MyBase.Columns("lng_et")
+            Me.columnlng_ru = MyBase.Columns("lng_ru")
+            Me.columnlng_ua = MyBase.Columns("lng_ua")
+            Me.columnlng_bg = MyBase.Columns("lng_bg")
+            Me.columnlng_el = MyBase.Columns("lng_el")
+            Me.columnlng_tr = MyBase.Columns("lng_tr")
+            Me.columnid_lng_s = MyBase.Columns("id_lng_s")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnlng_total = New Global.System.Data.DataColumn("lng_total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_total)
+            Me.columnlng_en = New Global.System.Data.DataColumn("lng_en", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_en)
+            Me.columnlng_fr = New Global.System.Data.DataColumn("lng_fr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_fr)
+            Me.columnlng_cs = New Global.System.Data.DataColumn("lng_cs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_cs)
+            Me.columnlng_sk = New Global.System.Data.DataColumn("lng_sk", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_sk)
+            Me.columnlng_pl = New Global.System.Data.DataColumn("lng_pl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_pl)
+            Me.columnlng_hu = New Global.System.Data.DataColumn("lng_hu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_hu)
+            Me.columnlng_de = New Global.System.Data.DataColumn("lng_de", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_de)
+            Me.columnlng_nl = New Global.System.Data.DataColumn("lng_nl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_nl)
+            Me.columnlng_da = New Global.System.Data.DataColumn("lng_da", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_da)
+            Me.columnlng_fi = New Global.System.Data.DataColumn("lng_fi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_fi)
+            Me.columnlng_no = New Global.System.Data.DataColumn("lng_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_no)
+            Me.columnlng_sv = New Global.System.Data.DataColumn("lng_sv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_sv)
+            Me.columnlng_es = New Global.System.Data.DataColumn("lng_es", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_es)
+            Me.columnlng_pt = New Global.System.Data.DataColumn("lng_pt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_pt)
+            Me.columnlng_it = New Global.System.Data.DataColumn("lng_it", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_it)
+            Me.columnlng_ro = New Global.System.Data.DataColumn("lng_ro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_ro)
+            Me.columnlng_sl = New Global.System.Data.DataColumn("lng_sl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_sl)
+            Me.columnlng_sr = New Global.System.Data.DataColumn("lng_sr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_sr)
+            Me.columnlng_hr = New Global.System.Data.DataColumn("lng_hr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_hr)
+            Me.columnlng_lt = New Global.System.Data.DataColumn("lng_lt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_lt)
+            Me.columnlng_lv = New Global.System.Data.DataColumn("lng_lv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_lv)
+            Me.columnlng_et = New Global.System.Data.DataColumn("lng_et", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_et)
+            Me.columnlng_ru = New Global.System.Data.DataColumn("lng_ru", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_ru)
+            Me.columnlng_ua = New Global.System.Data.DataColumn("lng_ua", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_ua)
+            Me.columnlng_bg = New Global.System.Data.DataColumn("lng_bg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_bg)
+            Me.columnlng_el = New Global.System.Data.DataColumn("lng_el", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_el)
+            Me.columnlng_tr = New Global.System.Data.DataColumn("lng_tr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlng_tr)
+            Me.columnid_lng_s = New Global.System.Data.DataColumn("id_lng_s", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_lng_s)
+            Me.columnlng_total.ReadOnly = true
+            Me.columnlng_total.DefaultValue = CType(0,Decimal)
+            Me.columnlng_en.ReadOnly = true
+            Me.columnlng_en.DefaultValue = CType("",String)
+            Me.columnlng_en.MaxLength = 30
+            Me.columnlng_fr.ReadOnly = true
+            Me.columnlng_fr.DefaultValue = CType("",String)
+            Me.columnlng_fr.MaxLength = 30
+            Me.columnlng_cs.ReadOnly = true
+            Me.columnlng_cs.DefaultValue = CType("",String)
+            Me.columnlng_cs.MaxLength = 30
+            Me.columnlng_sk.ReadOnly = true
+            Me.columnlng_sk.DefaultValue = CType("",String)
+            Me.columnlng_sk.MaxLength = 30
+            Me.columnlng_pl.ReadOnly = true
+            Me.columnlng_pl.DefaultValue = CType("",String)
+            Me.columnlng_pl.MaxLength = 30
+            Me.columnlng_hu.ReadOnly = true
+            Me.columnlng_hu.DefaultValue = CType("",String)
+            Me.columnlng_hu.MaxLength = 30
+            Me.columnlng_de.ReadOnly = true
+            Me.columnlng_de.DefaultValue = CType("",String)
+            Me.columnlng_de.MaxLength = 30
+            Me.columnlng_nl.ReadOnly = true
+            Me.columnlng_nl.DefaultValue = CType("",String)
+            Me.columnlng_nl.MaxLength = 30
+            Me.columnlng_da.ReadOnly = true
+            Me.columnlng_da.DefaultValue = CType("",String)
+            Me.columnlng_da.MaxLength = 30
+            Me.columnlng_fi.ReadOnly = true
+            Me.columnlng_fi.DefaultValue = CType("",String)
+            Me.columnlng_fi.MaxLength = 30
+            Me.columnlng_no.ReadOnly = true
+            Me.columnlng_no.DefaultValue = CType("",String)
+            Me.columnlng_no.MaxLength = 30
+            Me.columnlng_sv.ReadOnly = true
+            Me.columnlng_sv.DefaultValue = CType("",String)
+            Me.columnlng_sv.MaxLength = 30
+            Me.columnlng_es.ReadOnly = true
+            Me.columnlng_es.DefaultValue = CType("",String)
+            Me.columnlng_es.MaxLength = 30
+            Me.columnlng_pt.ReadOnly = true
+            Me.columnlng_pt.DefaultValue = CType("",String)
+            Me.columnlng_pt.MaxLength = 30
+            Me.columnlng_it.ReadOnly = true
+            Me.columnlng_it.DefaultValue = CType("",String)
+            Me.columnlng_it.MaxLength = 30
+            Me.columnlng_ro.ReadOnly = true
+            Me.columnlng_ro.DefaultValue = CType("",String)
+            Me.columnlng_ro.MaxLength = 30
+            Me.columnlng_sl.ReadOnly = true
+            Me.columnlng_sl.DefaultValue = CType("",String)
+            Me.columnlng_sl.MaxLength = 30
+            Me.columnlng_sr.ReadOnly = true
+            Me.columnlng_sr.DefaultValue = CType("",String)
+            Me.columnlng_sr.MaxLength = 30
+            Me.columnlng_hr.ReadOnly = true
+            Me.columnlng_hr.DefaultValue = CType("",String)
+            Me.columnlng_hr.MaxLength = 30
+            Me.columnlng_lt.ReadOnly = true
+            Me.columnlng_lt.DefaultValue = CType("",String)
+            Me.columnlng_lt.MaxLength = 30
+            Me.columnlng_lv.ReadOnly = true
+            Me.columnlng_lv.DefaultValue = CType("",String)
+            Me.columnlng_lv.MaxLength = 30
+            Me.columnlng_et.ReadOnly = true
+            Me.columnlng_et.DefaultValue = CType("",String)
+            Me.columnlng_et.MaxLength = 30
+            Me.columnlng_ru.ReadOnly = true
+            Me.columnlng_ru.DefaultValue = CType("",String)
+            Me.columnlng_ru.MaxLength = 30
+            Me.columnlng_ua.ReadOnly = true
+            Me.columnlng_ua.DefaultValue = CType("",String)
+            Me.columnlng_ua.MaxLength = 30
+            Me.columnlng_bg.ReadOnly = true
+            Me.columnlng_bg.DefaultValue = CType("",String)
+            Me.columnlng_bg.MaxLength = 30
+            Me.columnlng_el.ReadOnly = true
+            Me.columnlng_el.DefaultValue = CType("",String)
+            Me.columnlng_el.MaxLength = 30
+            Me.columnlng_tr.ReadOnly = true
+            Me.columnlng_tr.DefaultValue = CType("",String)
+            Me.columnlng_tr.MaxLength = 30
+            Me.columnid_lng_s.ReadOnly = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newtbl_sts_lng_s_glbRow() As tbl_sts_lng_s_glbRow
+            Return CType(Me.NewRow,tbl_sts_lng_s_glbRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbl_sts_lng_s_glbRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbl_sts_lng_s_glbRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tbl_sts_lng_s_glbRowChangedEvent) Is Nothing) Then
+                RaiseEvent tbl_sts_lng_s_glbRowChanged(Me, New tbl_sts_lng_s_glbRowChangeEvent(CType(e.Row,tbl_sts_lng_s_glbRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tbl_sts_lng_s_glbRowChangingEvent) Is Nothing) Then
+                RaiseEvent tbl_sts_lng_s_glbRowChanging(Me, New tbl_sts_lng_s_glbRowChangeEvent(CType(e.Row,tbl_sts_lng_s_glbRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tbl_sts_lng_s_glbRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tbl_sts_lng_s_glbRowDeleted(Me, New tbl_sts_lng_s_glbRowChangeEvent(CType(e.Row,tbl_sts_lng_s_glbRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tbl_sts_lng_s_glbRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tbl_sts_lng_s_glbRowDeleting(Me, New tbl_sts_lng_s_glbRowChangeEvent(CType(e.Row,tbl_sts_lng_s_glbRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removetbl_sts_lng_s_glbRow(ByVal row As tbl_sts_lng_s_glbRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,635 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ds_sts
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tbl_sts_lng_cmb_glbRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_pt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ptColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_pt' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ptColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_it() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_itColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_it' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_itColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_ro() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_roColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_ro' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_roColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_sl() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_slColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_sl' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_slColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_sr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_srColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_sr' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_srColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_hr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_hrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_hr' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_hrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_lt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ltColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_lt' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ltColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_lv() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_lvColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_lv' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_lvColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_et() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_etColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_et' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_etColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_ru() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ruColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_ru' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_ruColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_ua() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_uaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_ua' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_uaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_bg() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_bgColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_bg' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_bgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_tr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_trColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_tr' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_trColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_t_el() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_elColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_t_el' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_elColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property id_lng_s() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.id_lng_sColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'id_lng_s' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.id_lng_sColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property id_lng_t() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_cmb_glb.id_lng_tColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'id_lng_t' in table 'tbl_sts_lng_cmb_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_cmb_glb.id_lng_tColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_totalNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_totalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_totalNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_totalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_enNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_enColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_enNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_enColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_frNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_frColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_frNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_frColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_csNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_csColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_csNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_csColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_skNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_skColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_skNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_skColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_plNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_plColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_plNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_plColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_huNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_huColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_huNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_huColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_deNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_deColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_deNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_deColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_nlNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_nlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_nlNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_nlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_daNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_daColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_daNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_daColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_fiNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_fiColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_fiNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_fiColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_noNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_noColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_noNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_noColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_svNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_svColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_svNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_svColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_esNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_esColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_esNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_esColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ptNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_ptColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ptNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_ptColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_itNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_itColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_itNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_itColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_roNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_roColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_roNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_roColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_slNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_slColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_slNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_slColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_srNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_srColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_srNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_srColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_hrNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_hrColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_hrNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_hrColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ltNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_ltColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ltNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_ltColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_lvNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_lvColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_lvNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_lvColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_etNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_etColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_etNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_etColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ruNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_ruColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ruNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_ruColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_uaNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_uaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_uaNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_uaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_bgNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_bgColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_bgNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_bgColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_elNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_elColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_elNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_elColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_trNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_trColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_trNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_trColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_enNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_enColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_enNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_enColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_frNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_frColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_frNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_frColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_csNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_csColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_csNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_csColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_skNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_skColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_skNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_skColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_plNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_plColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_plNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_plColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_huNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_huColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_huNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_huColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_deNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_deColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_deNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_deColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_nlNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_nlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_nlNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_nlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_daNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_daColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_daNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_daColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_fiNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_fiColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_fiNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_fiColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_noNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_noColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_noNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_noColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_t_svNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_cmb_glb.lng_t_svColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_t_svNull()
+            Me(Me.tabletbl_sts_lng_cmb_glb.lng_t_svColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+End Class

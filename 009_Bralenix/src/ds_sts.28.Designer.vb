@@ -1,0 +1,637 @@
+Partial Public Class ds_sts
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tbl_sts_lng_t_glbRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_fr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_frColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_fr' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_frColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_cs() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_csColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_cs' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_csColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_sk() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_skColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_sk' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_skColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_pl() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_plColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_pl' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_plColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_hu() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_huColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_hu' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_huColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_de() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_deColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_de' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_deColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_nl() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_nlColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_nl' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_nlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_da() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_daColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_da' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_daColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_fi() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_fiColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_fi' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_fiColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_no() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_noColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_no' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_sv() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_svColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_sv' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_svColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_es() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_esColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_es' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_esColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_pt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_ptColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_pt' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_ptColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_it() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_itColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_it' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_itColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_ro() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_roColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_ro' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_roColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_sl() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_slColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_sl' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_slColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_sr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_srColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_sr' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_srColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_hr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_hrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_hr' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_hrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_lt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_ltColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_lt' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_ltColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_lv() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_lvColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_lv' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_lvColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_et() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_etColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_et' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_etColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_ru() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_ruColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_ru' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_ruColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_ua() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_uaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_ua' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_uaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_bg() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_bgColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_bg' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_bgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_el() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_elColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_el' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_elColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property lng_tr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.lng_trColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lng_tr' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.lng_trColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property id_lng_t() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_sts_lng_t_glb.id_lng_tColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'id_lng_t' in table 'tbl_sts_lng_t_glb' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_sts_lng_t_glb.id_lng_tColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_totalNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_totalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_totalNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_totalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_enNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_enColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_enNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_enColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_frNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_frColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_frNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_frColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_csNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_csColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_csNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_csColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_skNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_skColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_skNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_skColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_plNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_plColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_plNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_plColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_huNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_huColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_huNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_huColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_deNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_deColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_deNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_deColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_nlNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_nlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_nlNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_nlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_daNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_daColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_daNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_daColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_fiNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_fiColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_fiNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_fiColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_noNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_noColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_noNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_noColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_svNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_svColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_svNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_svColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_esNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_esColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_esNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_esColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ptNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_ptColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ptNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_ptColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_itNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_itColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_itNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_itColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_roNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_roColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_roNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_roColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_slNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_slColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_slNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_slColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_srNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_srColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_srNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_srColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_hrNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_hrColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_hrNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_hrColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ltNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_ltColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ltNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_ltColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_lvNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_lvColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_lvNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_lvColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_etNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_etColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_etNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_etColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_ruNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_ruColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_ruNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_ruColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Islng_uaNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_sts_lng_t_glb.lng_uaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setlng_uaNull()
+            Me(Me.tabletbl_sts_lng_t_glb.lng_uaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class

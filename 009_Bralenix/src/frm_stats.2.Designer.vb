@@ -1,0 +1,49 @@
+Partial Class frm_stats
+    Inherits Bralenix.frm_01_frm
+
+    Friend WithEvents dgv_ord_m As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_ord_month As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_adv As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_q As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_year As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_glb As System.Windows.Forms.Label
+    Friend WithEvents dgv_ord_adv As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_ord_q As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_ord_glb As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_ord_year_1 As System.Windows.Forms.Label
+    Friend WithEvents dgv_ord_q_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_ord_adv_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_ord_m_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_ord_adv_1_m As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_1_nb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_1_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_1_costs As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_1_margin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_1_prct As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lbl_ord_1_q As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_1_adv As System.Windows.Forms.Label
+    Friend WithEvents lbl_ord_1_m As System.Windows.Forms.Label
+    Friend WithEvents dgv_ord_adv_m As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_nb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_costs As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_margin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_adv_prct As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lbl_cust_glb As System.Windows.Forms.Label
+    Friend WithEvents lbl_cust_1 As System.Windows.Forms.Label
+    Friend WithEvents dgv_cust As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_cust_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_cust_name_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_total_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_costs_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_margin_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_prct_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_costs As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_margin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_prct As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_glb As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_cust_name_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_total_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm_stats
+    Inherits frm_01_frm
+
+    Friend WithEvents dgv_cust_costs_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_margin_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cust_prct_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents gbx_cust As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_cust_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_cust_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents dgv_lng As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_lng_glb As System.Windows.Forms.Label
+    Friend WithEvents lbl_lng As System.Windows.Forms.Label
+    Friend WithEvents lbl_lng_1 As System.Windows.Forms.Label
+    Friend WithEvents gbx_lng As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_lng_t As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_lng_s As System.Windows.Forms.RadioButton
+    Friend WithEvents dgv_lng_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_lng_glb As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_cust As System.Windows.Forms.Label
+    Friend WithEvents dgv_cat As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_cat_glb As System.Windows.Forms.Label
+    Friend WithEvents lbl_cat As System.Windows.Forms.Label
+    Friend WithEvents lbl_cat_1 As System.Windows.Forms.Label
+    Friend WithEvents dgv_cat_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_cat_glb As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_lng_lng As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_lng_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_total_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_lng_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_total_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_cat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_cat_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_total_1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_cat_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_cat_total_glb As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_lng_cmb_glb As System.Windows.Forms.Label
+    Friend WithEvents lbl_lng_cmb As System.Windows.Forms.Label
+    Friend WithEvents lbl_lng_cmb_1 As System.Windows.Forms.Label
+    Friend WithEvents dgv_lng_cmb_lng_s As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_lng_t As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_lng_cmb_1_lng_s As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_1_lng_t As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_1_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_glb As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_lng_cmb_glb_lng_s As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_glb_lng_t As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_lng_cmb_glb_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents rpv As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dgv_ord_m_m As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgv_ord_m_nb As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,558 @@
+Partial Public Class frm_suppliers_mdf
+    Inherits frm_01_mod
+
+    Private Sub bt_dlt_leg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_dlt_leg.Click
+
+        ' A grid holding exactly one row is left untouched, so that row is never deleted here. An
+        ' empty grid still goes through the count check below.
+        If dgv_leg.Rows.Count = 1 Then
+        Else
+            Dim int_count As Integer = 0
+
+            For Each dgr As DataGridViewRow In dgv_leg.Rows
+                If dgr.Cells("col_leg_sel").Value = 1 Then
+                    int_count = int_count + 1
+                End If
+            Next
+            ' With nothing checked, only a message is shown and no row is touched.
+            If int_count < 1 Then
+                msg.sub_msg_012(gstr_appli)
+            Else
+                Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
+
+                ' Only a return of 7 cancels. Every other value goes on to delete.
+                If int_valid = 7 Then
+                    ' On cancel, every check mark is cleared so no row stays marked for a later
+                    ' click.
+                    For Each dgr As DataGridViewRow In dgv_leg.Rows
+                        dgr.Cells("col_leg_sel").Value = 0
+                    Next
+                Else
+
+
+                    Try
+                        For Each dgvr As DataGridViewRow In dgv_leg.Rows
+                            If dgvr.Cells("col_leg_sel").Value = 1 Then
+                                dgvr.Selected = True
+                            End If
+                        Next
+                        ' Rows cannot be removed while enumerating dgv_leg.Rows, so checked rows
+                        ' are first marked as selected and removed in this second pass.
+                        ' SelectedRows is built as its own collection when read, so removing grid
+                        ' rows does not disturb this loop.
+                        For Each dgr As DataGridViewRow In dgv_leg.SelectedRows
+                            dgv_leg.Rows.Remove(dgr)
+                        Next
+
+                    Catch ex As Exception
+                        msg.sub_msg_000("frm_suppliers_mdf / bt_delete - legal", Err.Description, gstr_appli)
+                    End Try
+
+
+                End If
+            End If
+        End If
+
+    End Sub
+
+    Private Sub bt_dlt_bnk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_dlt_bnk.Click
+        If dgv_bnk.Rows.Count = 1 Then
+        Else
+            Dim int_count As Integer = 0
+            For Each dgr As DataGridViewRow In dgv_bnk.Rows
+                If dgr.Cells("col_bnk_sel").Value = 1 Then
+                    int_count = int_count + 1
+                End If
+            Next
+            If int_count < 1 Then
+                msg.sub_msg_012(gstr_appli)
+            Else
+                Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
+
+                If int_valid = 7 Then
+                    For Each dgr As DataGridViewRow In dgv_bnk.Rows
+                        dgr.Cells("col_bnk_sel").Value = 0
+                    Next
+                Else
+                    Try
+                        For Each dgvr As DataGridViewRow In dgv_bnk.Rows
+                            If dgvr.Cells("col_bnk_sel").Value = 1 Then
+                                dgvr.Selected = True
+                            End If
+                        Next
+
+                        ' Two passes for the same reason as the legal grid: mark checked rows,
+                        ' then remove from the SelectedRows collection.
+                        For Each dgr As DataGridViewRow In dgv_bnk.SelectedRows
+                            dgv_bnk.Rows.Remove(dgr)
+                        Next
+
+                    Catch ex As Exception
+                        msg.sub_msg_000("frm_suppliers_mdf / bt_delete - bank", Err.Description, gstr_appli)
+                    End Try
+                End If
+
+
+
+            End If
+
+        End If
+    End Sub
+
+
+    Private Sub bt_dlt_srv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_dlt_srv.Click
+        If dgv_services.Rows.Count = 1 Then
+        Else
+            Dim int_count As Integer = 0
+
+            For Each dgr As DataGridViewRow In dgv_services.Rows
+                If dgr.Cells("col_services_sel").Value = 1 Then
+                    int_count = int_count + 1
+                End If
+            Next
+
+            If int_count < 1 Then
+                msg.sub_msg_012(gstr_appli)
+            Else
+                Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
+
+                If int_valid = 7 Then
+                    For Each dgr As DataGridViewRow In dgv_services.Rows
+                        dgr.Cells("col_services_sel").Value = 0
+                    Next
+                Else
+                    Try
+                        For Each dgvr As DataGridViewRow In dgv_services.Rows
+                            If dgvr.Cells("col_services_sel").Value = 1 Then
+                                dgvr.Selected = True
+                            End If
+                        Next
+
+                        ' Two passes for the same reason as the legal grid: mark checked rows,
+                        ' then remove from the SelectedRows collection.
+                        For Each dgr As DataGridViewRow In dgv_services.SelectedRows
+                            dgv_services.Rows.Remove(dgr)
+                        Next
+
+                    Catch ex As Exception
+                        msg.sub_msg_000("frm_suppliers_mdf / bt_delete - services", Err.Description, gstr_appli)
+                    End Try
+
+                End If
+            End If
+        End If
+    End Sub
+
+#Region " Validate / Cancel "
+    ' =====================================================================
+    Private Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
+        sub_cancel()
+
+    End Sub
+    ' =====================================================================
+    Private Sub bt_validate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_validate.Click
+        ' A blank name stops the save. The first tab is brought forward so the focused box is
+        ' visible.
+        If Trim(txt_1.Text) = String.Empty Or IsNothing(txt_1.Text) Then
+            msg.sub_msg_011(gstr_appli)
+            tbc_1.SelectTab(0)
+            txt_1.Focus()
+            Exit Sub
+        End If
+        ' A record without an id takes str_id_supp. The UserAddedRow handlers run CInt on this
+        ' label, so it must hold an integer before rows are added.
+        If h_lbl_id.Text = "" Then
+            h_lbl_id.Text = str_id_supp
+        End If
+
+        ' ================================================================
+        ' Close for update
+        frm_suppliers.lst_listing.Visible = False
+        ' ================================================================
+        Try
+
+            ' Pending edits in controls bound to bnds_supp are pushed into the data source so
+            ' sub_supp_updt saves them.
+            bnds_supp.EndEdit()
+
+            sub_supp_updt()
+
+            ' ============================================================
+            '  refresh position =
+
+            bnds_addr.Sort = "id_addr DESC"
+            bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
+            bnds_leg.Sort = "id_leg DESC"
+            bnds_bnk.Sort = "id_bnk DESC"
+
+            ' The position labels are read only after the sorts above, so they match the new
+            ' order. The descending id sorts put the highest ids first.
+            frm_suppliers.lbl_addr_nb.Text = fnc.f_position(bnds_addr)
+            frm_suppliers.lbl_legal_nb.Text = fnc.f_position(bnds_leg)
+            frm_suppliers.lbl_bank_nb.Text = fnc.f_position(bnds_bnk)
+            ' ============================================================
+
+            ' ================================================================
+            ' Open 
+            frm_suppliers.lst_listing.Visible = True
+            ' ================================================================
+
+            Me.Close()
+
+        Catch ex As Exception
+            msg.sub_msg_000("frm_suppliers_mdf / bt_validate", Err.Description, gstr_appli)
+            ' Any failure while saving, sorting or setting labels is reported with
+            ' Err.Description, and sub_cancel runs instead of Me.Close.
+            sub_cancel()
+
+        End Try
+
+        ' ========================================================================
+    End Sub
+#End Region
+#Region " DataGridView Events "
+    ' ========================================================================
+    Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
+        ' After every bind, the stored language ids are copied into the two pick columns so the
+        ' pickers show the saved choice. CellEndEdit copies them back the other way.
+        For Each dgvr As DataGridViewRow In dgv_services.Rows
+            ' Only ids of 0 or more are copied, so a negative id leaves the pick cell as it was.
+            If dgvr.Cells("dgv_services_col_id_slng").Value >= 0 Then
+                dgvr.Cells("dgv_services_col_1").Value = dgvr.Cells("dgv_services_col_id_slng").Value
+            End If
+            If dgvr.Cells("dgv_services_col_id_tlng").Value >= 0 Then
+                dgvr.Cells("dgv_services_col_2").Value = dgvr.Cells("dgv_services_col_id_tlng").Value
+            End If
+        Next
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_addr_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellClick
+        ' Only clicks in column 0 are checked. Other columns are ignored.
+        Select Case dgv_addr.CurrentCell.ColumnIndex
+            Case 0
+                ' This local str_id_supp hides the form-level field of the same name within this
+                ' block.
+                Dim str_id_supp As String = dgv_addr.CurrentRow.Cells("addr_id_supp").Value.ToString
+
+                ' ----------------------------------------------------------------
+                ' check if prchse/co existing
+
+                bnds_prch.Filter = "[id_supp] = '" & str_id_supp & "'"
+
+                ' The filter stays on bnds_prch after this handler ends. When matching records
+                ' exist, the selection cell of this row is made read-only and the count is passed
+                ' to the message.
+                Dim int = bnds_prch.Count
+                If int > 0 Then
+                    msg.sub_msg_320("", "", int, "", gstr_appli)
+                    dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = True
+                Else
+                    dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = False
+                End If
+
+        End Select
+
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_addr_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEnter
+        Dim cur As String = dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "addr_id", "addr_id_cust", "addr_id_supp"
+                ' Id columns are skipped on entry by sending TAB, because their values come from
+                ' code or the store, never from typing. A renamed column must be renamed here too,
+                ' or entry will stop on it.
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_fax_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_fax.CellEnter
+
+        Dim cur As String = dgv_fax.Columns(dgv_fax.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_fax_col_id_cust", "dgv_fax_col_id_supp", "dgv_fax_col_id"
+                SendKeys.Send("{TAB}")
+        End Select
+
+
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_mail_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_mail.CellEnter
+        Dim cur As String = dgv_mail.Columns(dgv_mail.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_mail_col_id_cust", "dgv_mail_col_id_supp", "dgv_mail_col_id"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_mobil_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_mobil.CellEnter
+        Dim cur As String = dgv_mobil.Columns(dgv_mobil.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_mobil_col_id_cust", "dgv_mobil_col_id_supp", "dgv_mobil_col_id"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_phone_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_phone.CellEnter
+        Dim cur As String = dgv_phone.Columns(dgv_phone.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_phone_col_id_cust", "dgv_phone_col_id_supp", "dgv_phone_col_id"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_contacts_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellEnter
+        Dim cur As String = dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_contacts_col_id", "dgv_contacts_col_id_cust", "dgv_contacts_col_id_supp"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    ' ========================================================================
+    Private Sub dgv_leg_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_leg.CellEnter
+        Dim cur As String = dgv_leg.Columns(dgv_leg.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "leg_id_leg", "leg_id_cust", "leg_id_supp"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_bnk_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_bnk.CellEnter
+        Dim cur As String = dgv_bnk.Columns(dgv_bnk.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "bnk_id", "bnk_id_cust", "bnk_id_supp"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_services_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_services.CellEnter
+        Dim cur As String = dgv_services.Columns(dgv_services.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            ' The language id columns are skipped as well, because CellEndEdit fills them from the
+            ' two pick columns.
+            Case "dgv_services_col_id", "dgv_services_col_id_supp", "dgv_services_col_id_slng", "dgv_services_col_id_tlng"
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_services_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_services.CellEndEdit
+        Dim idx_str_ref As Integer = dgv_services.Columns("dgv_services_col_1").Index
+        Dim idx_str_trans As Integer = dgv_services.Columns("dgv_services_col_2").Index
+        ' -------------------------------------------------------------------------
+        If dgv_services.CurrentCell.ColumnIndex = idx_str_ref Then
+
+            If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_1").Value) Then
+                ' An empty source language pick stores 0 as the id. It is not left holding the
+                ' previous id.
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
+            Else
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+            End If
+        End If
+        ' -------------------------------------------------------------------------
+        If dgv_services.CurrentCell.ColumnIndex = idx_str_trans Then
+
+            ' An empty target language pick stores 0 as the id, the same as the source language.
+            If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_2").Value) Then
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = 0
+            Else
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+
+            End If
+        End If
+
+    End Sub
+
+    ' ========================================================================
+    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
+        Dim cur As String = dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "addr_city"
+                If dgv_addr.CurrentCell.Value IsNot Nothing Then
+                    ' The city is upper-cased after validation, so the stored value is in
+                    ' capitals. An empty cell is left as is.
+                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString().ToUpper()
+                Else
+                    Exit Sub
+                End If
+
+        End Select
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_contacts_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
+        Dim cur As String = dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_contacts_col_1"
+                If dgv_contacts.CurrentCell.Value IsNot Nothing Then
+                    ' The contact name in dgv_contacts_col_1 is upper-cased the same way. An empty
+                    ' cell is left as is.
+                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString().ToUpper()
+                Else
+                    Exit Sub
+                End If
+        End Select
+    End Sub
+
+    ' ========================================================================
+
+    Private Sub dgv_addr_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_addr.EditingControlShowing
+        ' The editing control gets the form's cntm_mod menu in place of its default context menu.
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_bnk_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_bnk.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_contacts_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_contacts.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_fax_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_fax.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_leg_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_leg.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_mail_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_mail.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_mobil_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_mobil.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    Private Sub dgv_phone_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_phone.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+    End Sub
+
+    ' ========================================================================
+
+    Private Sub dgv_services_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_services.EditingControlShowing
+        e.Control.ContextMenuStrip = cntm_mod
+
+        Dim cur As String = dgv_services.Columns(dgv_services.CurrentCell.ColumnIndex).Name
+
+        Select Case cur
+            Case "dgv_services_col_1"
+
+                ' The cast assumes the column hosts a ComboBox editor; any other editing control
+                ' makes CType throw here.
+                Dim dgvc_cbx_product As ComboBox = CType(e.Control, ComboBox)
+
+                ' The editing control is reused from cell to cell, so the handler is detached
+                ' before it is attached again. Without the RemoveHandler, every edit would add one
+                ' more subscription and a single commit would fire
+                ' cbx_srv_SelectionChangeCommitted several times.
+                RemoveHandler dgvc_cbx_product.SelectionChangeCommitted, AddressOf cbx_srv_SelectionChangeCommitted
+
+                AddHandler dgvc_cbx_product.SelectionChangeCommitted, AddressOf cbx_srv_SelectionChangeCommitted
+
+                If dgvc_cbx_product.Items.Count > 0 Then
+
+                    If dgv_services.CurrentRow.IsNewRow Then
+                        ' A new row always opens on the first list item, so a language is picked
+                        ' even if the user never opens the list.
+                        dgvc_cbx_product.SelectedIndex = 0
+                    Else
+                        If dgv_services.CurrentRow.Cells("dgv_services_col_1").Value Is Nothing Then
+                            ' An existing row with no stored pick is shown with value 0 rather
+                            ' than keeping whatever the reused control last held.
+                            dgvc_cbx_product.SelectedValue = 0
+                        Else
+                            dgvc_cbx_product.SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+                        End If
+                    End If
+                End If
+
+
+            Case "dgv_services_col_2"
+
+                Dim dgvc_cbx_product As ComboBox = CType(e.Control, ComboBox)
+
+                ' Same detach-then-attach as for the source language pick, for the same reason.
+                RemoveHandler dgvc_cbx_product.SelectionChangeCommitted, AddressOf cbx_srv_SelectionChangeCommitted
+
+                AddHandler dgvc_cbx_product.SelectionChangeCommitted, AddressOf cbx_srv_SelectionChangeCommitted
+
+                If dgvc_cbx_product.Items.Count > 0 Then
+
+                    If dgv_services.CurrentRow.IsNewRow Then
+                        dgvc_cbx_product.SelectedIndex = 0
+                    Else
+                        If dgv_services.CurrentRow.Cells("dgv_services_col_2").Value Is Nothing Then
+                            dgvc_cbx_product.SelectedValue = 0
+                        Else
+                            dgvc_cbx_product.SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+                        End If
+                    End If
+                End If
+
+
+        End Select
+
+
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_addr_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow
+        ' A new row gets the supplier id from h_lbl_id. CInt throws if that label is empty or not
+        ' numeric.
+        dgv_addr.CurrentRow.Cells("addr_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_fax_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_fax.UserAddedRow
+        dgv_fax.CurrentRow.Cells("dgv_fax_col_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_mail_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_mail.UserAddedRow
+        dgv_mail.CurrentRow.Cells("dgv_mail_col_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_mobil_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_mobil.UserAddedRow
+        dgv_mobil.CurrentRow.Cells("dgv_mobil_col_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_phone_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_phone.UserAddedRow
+        dgv_phone.CurrentRow.Cells("dgv_phone_col_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_contacts_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_contacts.UserAddedRow
+        dgv_contacts.CurrentRow.Cells("dgv_contacts_col_id_supp").Value = CInt(h_lbl_id.Text)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_leg_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_leg.UserAddedRow
+
+        dgv_leg.CurrentRow.Cells("leg_id_supp").Value = CInt(h_lbl_id.Text)
+
+    End Sub
+    ' ========================================================================
+#End Region
+
+End Class

@@ -1,0 +1,136 @@
+Partial Module m_bnd
+
+  ''' <summary>
+  ''' One instance of each dataset serves the whole application. Every screen binds to these same
+  ''' objects, so filling, clearing or rejecting changes on a table in one form changes what every
+  ''' other open form shows. A DataTable is safe only for concurrent reads, so fills and edits
+  ''' should stay on one thread.
+  ''' </summary>
+  Friend ds As ds_frm = New ds_frm, ds_list As ds_lst = New ds_lst, ds_stats As ds_sts = New ds_sts
+  ''' <summary>
+  ''' These sources are separate objects from bnds_cat and bnds_lng. Each BindingSource keeps its
+  ''' own current position and filter, so moving the category or language pickers of a detail line
+  ''' does not move the main lists.
+  ''' </summary>
+  Friend bnds_dtl_cat As BindingSource = New BindingSource, bnds_dtl_slng As BindingSource = New BindingSource, bnds_dtl_tlng As BindingSource = New BindingSource
+  ''' <summary>
+  ''' These tables are created apart from ds, so filling them adds no rows to ds and a ds.Clear
+  ''' leaves them untouched. Source and target languages get two tables of the same type, so loading
+  ''' or filtering one list does not alter the other.
+  ''' </summary>
+  Friend dt_cat As ds_frm.tbl_catDataTable = New ds_frm.tbl_catDataTable, dt_slng As ds_frm.tbl_lngDataTable = New ds_frm.tbl_lngDataTable, dt_tlng As ds_frm.tbl_lngDataTable = New ds_frm.tbl_lngDataTable
+  ''' <summary>
+  ''' Two adapter instances for one table type, both distinct from adpt_lng, so the source and
+  ''' target language tables can each be filled on their own.
+  ''' </summary>
+  Friend adpt_slng As ds_frmTableAdapters.tbl_lng_adpt = New ds_frmTableAdapters.tbl_lng_adpt, adpt_tlng As ds_frmTableAdapters.tbl_lng_adpt = New ds_frmTableAdapters.tbl_lng_adpt
+  ''' <summary>
+  ''' A cost-line table and adapter kept apart from adpt_dtl_cst and from ds, so lines gathered for
+  ''' a new purchase do not mix with cost lines already held in ds.
+  ''' </summary>
+  Friend bnds_dtl_prch_add As BindingSource = New BindingSource, dt_prch_add As ds_frm.tbl_dtl_cstDataTable = New ds_frm.tbl_dtl_cstDataTable, adpt_dtl_prch_add As ds_frmTableAdapters.tbl_dtl_cst_adpt = New ds_frmTableAdapters.tbl_dtl_cst_adpt
+  ''' <summary>
+  ''' Standalone tables outside ds_stats. The monthly pair uses two different table types, so their
+  ''' columns need not match.
+  ''' </summary>
+  Friend dt_sts_m As ds_sts.tbl_sts_ord_mDataTable = New ds_sts.tbl_sts_ord_mDataTable, dt_sts_m_1 As ds_sts.tbl_sts_ord_m_1DataTable = New ds_sts.tbl_sts_ord_m_1DataTable
+  ''' <summary>
+  ''' dt_sts_q_1 uses the same table type as dt_sts_q, so both carry identical columns.
+  ''' </summary>
+  Friend dt_sts_q As ds_sts.tbl_sts_ord_qDataTable = New ds_sts.tbl_sts_ord_qDataTable, dt_sts_q_1 As ds_sts.tbl_sts_ord_qDataTable = New ds_sts.tbl_sts_ord_qDataTable
+  Friend dt_sts_glb As ds_sts.tbl_sts_ord_glbDataTable = New ds_sts.tbl_sts_ord_glbDataTable
+  ''' <summary>
+  ''' dt_sts_cust_1 has the same table type as dt_sts_cust, so the two tables can be filled and
+  ''' compared column for column.
+  ''' </summary>
+  Friend dt_sts_cust As ds_sts.tbl_sts_custDataTable = New ds_sts.tbl_sts_custDataTable, dt_sts_cust_1 As ds_sts.tbl_sts_custDataTable = New ds_sts.tbl_sts_custDataTable
+  Friend dt_sts_cust_glb As ds_sts.tbl_sts_cust_glbDataTable = New ds_sts.tbl_sts_cust_glbDataTable
+  ''' <summary>
+  ''' Each adapter is one shared instance. Any property set on it, such as its connection or a
+  ''' command setting, applies to every screen that uses that adapter.
+  ''' </summary>
+  Friend adpt_acc As ds_frmTableAdapters.tbl_acc_adpt = New ds_frmTableAdapters.tbl_acc_adpt, adpt_addr As ds_frmTableAdapters.tbl_addr_adpt = New ds_frmTableAdapters.tbl_addr_adpt
+  Friend adpt_appli_leg As ds_frmTableAdapters.tbl_appli_leg_adpt = New ds_frmTableAdapters.tbl_appli_leg_adpt, adpt_bnk As ds_frmTableAdapters.tbl_bnk_adpt = New ds_frmTableAdapters.tbl_bnk_adpt
+  Friend adpt_cat As ds_frmTableAdapters.tbl_cat_adpt = New ds_frmTableAdapters.tbl_cat_adpt, adpt_cont As ds_frmTableAdapters.tbl_cont_adpt = New ds_frmTableAdapters.tbl_cont_adpt
+  Friend adpt_cur As ds_frmTableAdapters.tbl_cur_adpt = New ds_frmTableAdapters.tbl_cur_adpt, adpt_cust As ds_frmTableAdapters.tbl_cust_adpt = New ds_frmTableAdapters.tbl_cust_adpt
+  Friend adpt_dtl As ds_frmTableAdapters.tbl_dtl_adpt = New ds_frmTableAdapters.tbl_dtl_adpt, adpt_dtl_cst As ds_frmTableAdapters.tbl_dtl_cst_adpt = New ds_frmTableAdapters.tbl_dtl_cst_adpt
+  Friend adpt_est As ds_frmTableAdapters.tbl_est_adpt = New ds_frmTableAdapters.tbl_est_adpt, adpt_faddr As ds_frmTableAdapters.tbl_faddr_adpt = New ds_frmTableAdapters.tbl_faddr_adpt
+  Friend adpt_fax As ds_frmTableAdapters.tbl_fax_adpt = New ds_frmTableAdapters.tbl_fax_adpt, adpt_inv As ds_frmTableAdapters.tbl_inv_adpt = New ds_frmTableAdapters.tbl_inv_adpt
+  Friend adpt_leg As ds_frmTableAdapters.tbl_leg_adpt = New ds_frmTableAdapters.tbl_leg_adpt, adpt_lng As ds_frmTableAdapters.tbl_lng_adpt = New ds_frmTableAdapters.tbl_lng_adpt
+  Friend adpt_mail As ds_frmTableAdapters.tbl_mail_adpt = New ds_frmTableAdapters.tbl_mail_adpt, adpt_mobil As ds_frmTableAdapters.tbl_mobil_adpt = New ds_frmTableAdapters.tbl_mobil_adpt
+  Friend adpt_ord As ds_frmTableAdapters.tbl_ord_adpt = New ds_frmTableAdapters.tbl_ord_adpt, adpt_phone As ds_frmTableAdapters.tbl_phone_adpt = New ds_frmTableAdapters.tbl_phone_adpt
+  Friend adpt_pmfe_cust As ds_lstTableAdapters.tbl_pmfe_cust_adpt = New ds_lstTableAdapters.tbl_pmfe_cust_adpt, adpt_pmfe_supp As ds_lstTableAdapters.tbl_pmfe_supp_adpt = New ds_lstTableAdapters.tbl_pmfe_supp_adpt
+  Friend adpt_mail_cust_supp As ds_lstTableAdapters.tbl_mail_cust_supp_adpt = New ds_lstTableAdapters.tbl_mail_cust_supp_adpt
+  Friend adpt_prch As ds_frmTableAdapters.tbl_prch_adpt = New ds_frmTableAdapters.tbl_prch_adpt, adpt_prs As ds_frmTableAdapters.tbl_prs_adpt = New ds_frmTableAdapters.tbl_prs_adpt
+  Friend adpt_srv As ds_frmTableAdapters.tbl_srv_adpt = New ds_frmTableAdapters.tbl_srv_adpt, adpt_supp As ds_frmTableAdapters.tbl_supp_adpt = New ds_frmTableAdapters.tbl_supp_adpt
+  Friend adpt_terms As ds_frmTableAdapters.tbl_terms_adpt = New ds_frmTableAdapters.tbl_terms_adpt, adpt_vat As ds_frmTableAdapters.tbl_vat_adpt = New ds_frmTableAdapters.tbl_vat_adpt
+  Friend adpt_vat_except As ds_frmTableAdapters.tbl_vat_except_adpt = New ds_frmTableAdapters.tbl_vat_except_adpt
+  Friend adpt_cont_listing As ds_lstTableAdapters.tbl_cont_listing_adpt = New ds_lstTableAdapters.tbl_cont_listing_adpt, adpt_cust_listing As ds_lstTableAdapters.tbl_cust_listing_adpt = New ds_lstTableAdapters.tbl_cust_listing_adpt
+  Friend adpt_cust_lst As ds_lstTableAdapters.tbl_cust_lst_adpt = New ds_lstTableAdapters.tbl_cust_lst_adpt, adpt_est_listing As ds_lstTableAdapters.tbl_est_listing_adpt = New ds_lstTableAdapters.tbl_est_listing_adpt
+  Friend adpt_est_lst As ds_lstTableAdapters.tbl_est_lst_adpt = New ds_lstTableAdapters.tbl_est_lst_adpt, adpt_inv_frm As ds_lstTableAdapters.tbl_inv_frm_adpt = New ds_lstTableAdapters.tbl_inv_frm_adpt, adpt_inv_listing As ds_lstTableAdapters.tbl_inv_listing_adpt = New ds_lstTableAdapters.tbl_inv_listing_adpt, adpt_inv_lst As ds_lstTableAdapters.tbl_inv_lst_adpt = New ds_lstTableAdapters.tbl_inv_lst_adpt
+  Friend adpt_ord_frm As ds_lstTableAdapters.tbl_ord_frm_adpt = New ds_lstTableAdapters.tbl_ord_frm_adpt, adpt_ord_inv As ds_lstTableAdapters.tbl_ord_inv_adpt = New ds_lstTableAdapters.tbl_ord_inv_adpt, adpt_ord_listing As ds_lstTableAdapters.tbl_ord_listing_adpt = New ds_lstTableAdapters.tbl_ord_listing_adpt
+  Friend adpt_ord_lst As ds_lstTableAdapters.tbl_ord_lst_adpt = New ds_lstTableAdapters.tbl_ord_lst_adpt, adpt_prch_frm As ds_lstTableAdapters.tbl_prch_frm_adpt = New ds_lstTableAdapters.tbl_prch_frm_adpt, adpt_prch_listing As ds_lstTableAdapters.tbl_prch_listing_adpt = New ds_lstTableAdapters.tbl_prch_listing_adpt, adpt_prch_lst As ds_lstTableAdapters.tbl_prch_lst_adpt = New ds_lstTableAdapters.tbl_prch_lst_adpt
+  Friend adpt_prch_supp As ds_lstTableAdapters.tbl_prch_supp_add_adpt = New ds_lstTableAdapters.tbl_prch_supp_add_adpt, adpt_prch_ord As ds_lstTableAdapters.tbl_prch_ord_add_adpt = New ds_lstTableAdapters.tbl_prch_ord_add_adpt
+  Friend adpt_supp_listing As ds_lstTableAdapters.tbl_supp_listing_adpt = New ds_lstTableAdapters.tbl_supp_listing_adpt, adpt_supp_lst As ds_lstTableAdapters.tbl_supp_lst_adpt = New ds_lstTableAdapters.tbl_supp_lst_adpt, adpt_supp_sel As ds_lstTableAdapters.tbl_supp_sel_adpt = New ds_lstTableAdapters.tbl_supp_sel_adpt
+  Friend adpt_est_year As ds_lstTableAdapters.tbl_est_year_adpt = New ds_lstTableAdapters.tbl_est_year_adpt, adpt_inv_year As ds_lstTableAdapters.tbl_inv_year_adpt = New ds_lstTableAdapters.tbl_inv_year_adpt, adpt_ord_year As ds_lstTableAdapters.tbl_ord_year_adpt = New ds_lstTableAdapters.tbl_ord_year_adpt, adpt_prch_year As ds_lstTableAdapters.tbl_prch_year_adpt = New ds_lstTableAdapters.tbl_prch_year_adpt, adpt_vat_year As ds_lstTableAdapters.tbl_vat_year_adpt = New ds_lstTableAdapters.tbl_vat_year_adpt
+  Friend adpt_vat_dclr_m As ds_lstTableAdapters.tbl_vat_dclr_m_adpt = New ds_lstTableAdapters.tbl_vat_dclr_m_adpt, adpt_vat_dclr_q As ds_lstTableAdapters.tbl_vat_dclr_q_adpt = New ds_lstTableAdapters.tbl_vat_dclr_q_adpt
+  Friend adpt_dtl_rpt As ds_lstTableAdapters.tbl_dtl_rpt = New ds_lstTableAdapters.tbl_dtl_rpt, adpt_dtl_rpt_inv As ds_lstTableAdapters.tbl_dtl_rpt_inv_adpt = New ds_lstTableAdapters.tbl_dtl_rpt_inv_adpt, adpt_dtl_cst_rpt As ds_lstTableAdapters.tbl_dtl_cst_rpt_adpt = New ds_lstTableAdapters.tbl_dtl_cst_rpt_adpt, adpt_dtl_cst_rpt_supp As ds_lstTableAdapters.tbl_dtl_cst_rpt_supp_adpt = New ds_lstTableAdapters.tbl_dtl_cst_rpt_supp_adpt, adpt_srv_rpt As ds_lstTableAdapters.tbl_srv_rpt_adpt = New ds_lstTableAdapters.tbl_srv_rpt_adpt
+  Friend adpt_sts_ord_adv As ds_stsTableAdapters.tbl_sts_ord_adv_adpt = New ds_stsTableAdapters.tbl_sts_ord_adv_adpt, adpt_sts_ord_adv_1 As ds_stsTableAdapters.tbl_sts_ord_adv_1_adpt = New ds_stsTableAdapters.tbl_sts_ord_adv_1_adpt
+  Friend adpt_sts_ord_m As ds_stsTableAdapters.tbl_sts_ord_m_adpt = New ds_stsTableAdapters.tbl_sts_ord_m_adpt, adpt_sts_ord_m_1 As ds_stsTableAdapters.tbl_sts_ord_m_1_adpt = New ds_stsTableAdapters.tbl_sts_ord_m_1_adpt
+  Friend adpt_sts_ord_q As ds_stsTableAdapters.tbl_sts_ord_q_adpt = New ds_stsTableAdapters.tbl_sts_ord_q_adpt
+  Friend adpt_sts_ord_glb As ds_stsTableAdapters.tbl_sts_ord_glb_adpt = New ds_stsTableAdapters.tbl_sts_ord_glb_adpt
+  Friend adpt_sts_cust As ds_stsTableAdapters.tbl_sts_cust_adpt = New ds_stsTableAdapters.tbl_sts_cust_adpt
+  Friend adpt_sts_cust_glb As ds_stsTableAdapters.tbl_sts_cust_glb_adpt = New ds_stsTableAdapters.tbl_sts_cust_glb_adpt
+  Friend adpt_sts_lng_s As ds_stsTableAdapters.tbl_sts_lng_s_adpt = New ds_stsTableAdapters.tbl_sts_lng_s_adpt, adpt_sts_lng_s_glb As ds_stsTableAdapters.tbl_sts_lng_s_glb_adpt = New ds_stsTableAdapters.tbl_sts_lng_s_glb_adpt
+  Friend adpt_sts_lng_t As ds_stsTableAdapters.tbl_sts_lng_t_adpt = New ds_stsTableAdapters.tbl_sts_lng_t_adpt, adpt_sts_lng_t_glb As ds_stsTableAdapters.tbl_sts_lng_t_glb_adpt = New ds_stsTableAdapters.tbl_sts_lng_t_glb_adpt
+  Friend adpt_sts_lng_cmb As ds_stsTableAdapters.tbl_sts_lng_cmb_adpt = New ds_stsTableAdapters.tbl_sts_lng_cmb_adpt, adpt_sts_lng_cmb_glb As ds_stsTableAdapters.tbl_sts_lng_cmb_glb_adapt = New ds_stsTableAdapters.tbl_sts_lng_cmb_glb_adapt
+  Friend adpt_sts_cat As ds_stsTableAdapters.tbl_sts_cat_adpt = New ds_stsTableAdapters.tbl_sts_cat_adpt, adpt_sts_cat_glb As ds_stsTableAdapters.tbl_sts_cat_glb_adpt = New ds_stsTableAdapters.tbl_sts_cat_glb_adpt
+  ''' <summary>
+  ''' Every BindingSource here starts with no DataSource. Until one is set it exposes an empty list,
+  ''' Count is zero and Current is Nothing, so code reading Current must allow for Nothing.
+  ''' </summary>
+  Friend bnds_addr As BindingSource = New BindingSource, bnds_bnk As BindingSource = New BindingSource, bnds_cont As BindingSource = New BindingSource, bnds_cont_listing As BindingSource = New BindingSource, bnds_cust As BindingSource = New BindingSource
+  Friend bnds_cust_listing As BindingSource = New BindingSource, bnds_dtl As BindingSource = New BindingSource, bnds_dtl_cst As BindingSource = New BindingSource, bnds_est As BindingSource = New BindingSource, bnds_est_listing As BindingSource = New BindingSource
+  Friend bnds_est_year As BindingSource = New BindingSource, bnds_faddr As BindingSource = New BindingSource, bnds_fax As BindingSource = New BindingSource, bnds_inv As BindingSource = New BindingSource, bnds_inv_frm As BindingSource = New BindingSource
+  Friend bnds_inv_listing As BindingSource = New BindingSource, bnds_inv_year As BindingSource = New BindingSource, bnds_mail As BindingSource = New BindingSource, bnds_mobil As BindingSource = New BindingSource, bnds_leg As BindingSource = New BindingSource
+  Friend bnds_ord As BindingSource = New BindingSource, bnds_ord_frm As BindingSource = New BindingSource, bnds_ord_inv As BindingSource = New BindingSource, bnds_ord_listing As BindingSource = New BindingSource, bnds_ord_year As BindingSource = New BindingSource
+  Friend bnds_phone As BindingSource = New BindingSource, bnds_pmfe_cust As BindingSource = New BindingSource, bnds_pmfe_supp As BindingSource = New BindingSource, bnds_mail_cust_supp As BindingSource = New BindingSource
+  Friend bnds_prch As BindingSource = New BindingSource, bnds_prch_frm As BindingSource = New BindingSource, bnds_prch_listing As BindingSource = New BindingSource, bnds_prch_year As BindingSource = New BindingSource
+  Friend bnds_prch_ord_add As BindingSource = New BindingSource, bnds_prch_supp_add As BindingSource = New BindingSource, bnds_prs As BindingSource = New BindingSource, bnds_srv As BindingSource = New BindingSource, bnds_supp As BindingSource = New BindingSource
+  Friend bnds_supp_listing As BindingSource = New BindingSource, bnds_acc As BindingSource = New BindingSource, bnds_appli_leg As BindingSource = New BindingSource, bnds_cat As BindingSource = New BindingSource, bnds_cur As BindingSource = New BindingSource
+  Friend bnds_lng As BindingSource = New BindingSource, bnds_terms As BindingSource = New BindingSource, bnds_vat As BindingSource = New BindingSource, bnds_vat_except As BindingSource = New BindingSource, bnds_cust_lst As BindingSource = New BindingSource
+  Friend bnds_est_lst As BindingSource = New BindingSource, bnds_inv_lst As BindingSource = New BindingSource, bnds_ord_lst As BindingSource = New BindingSource, bnds_prch_lst As BindingSource = New BindingSource, bnds_supp_lst As BindingSource = New BindingSource
+  Friend bnds_supp_sel As BindingSource = New BindingSource, bnds_vat_year As BindingSource = New BindingSource, bnds_vat_dclr_m As BindingSource = New BindingSource, bnds_vat_dclr_q As BindingSource = New BindingSource, bnds_dtl_rpt As BindingSource = New BindingSource
+  Friend bnds_dtl_rpt_inv As BindingSource = New BindingSource, bnds_dtl_cst_rpt As BindingSource = New BindingSource, bnds_dtl_cst_rpt_supp As BindingSource = New BindingSource, bnds_srv_rpt As BindingSource = New BindingSource, bnds_sts_ord_adv As BindingSource = New BindingSource
+  Friend bnds_sts_ord_adv_1 As BindingSource = New BindingSource, bnds_sts_ord_m As BindingSource = New BindingSource, bnds_sts_ord_m_1 As BindingSource = New BindingSource, bnds_sts_ord_q As BindingSource = New BindingSource, bnds_sts_ord_glb As BindingSource = New BindingSource
+  Friend bnds_sts_cust As BindingSource = New BindingSource, bnds_sts_cust_glb As BindingSource = New BindingSource, bnds_sts_lng_s As BindingSource = New BindingSource, bnds_sts_lng_s_glb As BindingSource = New BindingSource, bnds_sts_lng_t As BindingSource = New BindingSource
+  Friend bnds_sts_lng_t_glb As BindingSource = New BindingSource, bnds_sts_lng_cmb As BindingSource = New BindingSource, bnds_sts_lng_cmb_glb As BindingSource = New BindingSource, bnds_sts_cat As BindingSource = New BindingSource, bnds_sts_cat_glb As BindingSource = New BindingSource
+  ''' <summary>
+  ''' These sources are distinct from the bnds_sts_* sources above. Because each BindingSource keeps
+  ''' its own position, sort and filter, two sources over the same statistics table can be sorted or
+  ''' filtered differently without affecting each other.
+  ''' </summary>
+  Friend bnds_ord_m_sts As BindingSource = New BindingSource, bnds_ord_m_1_sts As BindingSource = New BindingSource, bnds_ord_q_sts As BindingSource = New BindingSource, bnds_ord_q_1_sts As BindingSource = New BindingSource
+  ''' <summary>
+  ''' The graph sources are separate objects from the grid sources, so a chart and a grid over the
+  ''' same data keep their own current row.
+  ''' </summary>
+  Friend bnds_ord_glb_sts As BindingSource = New BindingSource, bnds_grph_ord_m As BindingSource = New BindingSource, bnds_grph_ord_year As BindingSource = New BindingSource, bnds_grph_ord_glb As BindingSource = New BindingSource
+  Friend bnds_cust_sts As BindingSource = New BindingSource, bnds_cust_sts_1 As BindingSource = New BindingSource, bnds_lng_s_sts As BindingSource = New BindingSource, bnds_lng_s_sts_1 As BindingSource = New BindingSource
+  Friend bnds_lng_s_glb_sts As BindingSource = New BindingSource, bnds_lng_t_sts As BindingSource = New BindingSource, bnds_lng_t_sts_1 As BindingSource = New BindingSource, bnds_lng_t_glb_sts As BindingSource = New BindingSource
+  Friend bnds_lng_cmb_sts As BindingSource = New BindingSource, bnds_lng_cmb_sts_1 As BindingSource = New BindingSource, bnds_lng_cmb_glb_sts As BindingSource = New BindingSource
+  Friend bnds_cat_sts As BindingSource = New BindingSource, bnds_cat_sts_1 As BindingSource = New BindingSource
+  ''' <summary>
+  ''' Each paid or delivery list pairs its own source with its own adapter, so refreshing one list
+  ''' does not refill another.
+  ''' </summary>
+  Friend bnds_inv_paid As BindingSource = New BindingSource, adpt_inv_paid As ds_lstTableAdapters.tbl_inv_paid_adpt = New ds_lstTableAdapters.tbl_inv_paid_adpt
+  ''' <summary>
+  ''' A second instance of the order adapter, not a reference to adpt_ord. It can be filled and
+  ''' configured without changing adpt_ord.
+  ''' </summary>
+  Friend bnds_ord_delivery As BindingSource = New BindingSource, adpt_ord_delivery As ds_frmTableAdapters.tbl_ord_adpt = New ds_frmTableAdapters.tbl_ord_adpt
+  Friend bnds_prch_delivery As BindingSource = New BindingSource, adpt_prch_delivery As ds_lstTableAdapters.tbl_prch_delivery_adpt = New ds_lstTableAdapters.tbl_prch_delivery_adpt
+  Friend bnds_prch_paid As BindingSource = New BindingSource, adpt_prch_paid As ds_lstTableAdapters.tbl_prch_paid_adpt = New ds_lstTableAdapters.tbl_prch_paid_adpt
+
+End Module

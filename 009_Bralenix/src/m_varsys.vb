@@ -1,0 +1,57 @@
+Module m_varsys
+    ''' <summary>
+    ''' Each default equals the DefaultSettingValue of the matching My.Settings property; change
+    ''' both together so the two sources stay in agreement.
+    ''' </summary>
+    Friend st_appli_dft As String = "Bralenix"
+    Friend st_lng_dft As String = "FR"
+    Friend st_currency_dft As String = "EUR"
+    Friend st_pwd_dft As String = "0000"
+    Friend st_pwd_yes_dft As String = "No"
+    Friend st_vat_dft As Integer = 0
+    Friend st_logo_dft As String = "No"
+    Friend st_path_logo_dft As String = ""
+    Friend st_sign_dft As String = "No"
+    Friend st_path_sign_dft As String = ""
+    Friend st_term_dft As Integer = 0
+
+    ''' <summary>
+    ''' Module fields are created once, on first use of the module, and shared application-wide.
+    ''' </summary>
+    Friend Dsgn As New jrmDsgn.Dsgn
+    Friend LNG As New jrmlng.Lng
+    Friend LNGhlp As New jrmhlp.LNGHlp
+    Friend NB_Add As New jrmNb.NB
+    Friend Fnc As New jrmfnc.fnc
+    Friend Msg As New jrmmsg.msg
+    Friend WB As New fenleVo.WB
+
+    ''' <summary>
+    ''' These start as Nothing until assigned.
+    ''' </summary>
+    Public gstr_version As String
+    Public gstr_version_web As String
+    Public gstr_appli As String
+    Public gstr_lng As String
+    Public gstr_font As String
+    Public gstr_pass_1 As String
+    Public gstr_pass_2 As String
+    Public gstr_pass_3 As String
+    Public gstr_pass_4 As String
+    Public gstr_error As String
+    Public gstr_rgst As String = ""
+    Public gstr_year As String
+    Public gstr_path_appl As String
+    Public gstr_db_path As String
+    Public gstr_path_rpts As String
+    Public gstr_path_hlp As String
+    Public gstr_path_img As String
+    Public gstr_path_logo As String
+    Public gstr_path_sgn As String
+
+    Public gstr_pub_img As String = ""
+    Public gstr_pub_img_path As String = ""
+    Public gstr_pub_text As String = ""
+    Public gstr_pub_link As String = ""
+
+End Module
