@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Drawing
 Imports System.Windows.Forms.DataVisualization.Charting
 Public Class DesignTheme
-    Public lng As New jrmlng.Translations
+    Public lng As New Localization.LocalizedText
     Public MdiWidth As Integer
     Public MdiHeight As Integer
     Public int_screen_w As Integer

@@ -1,10 +1,10 @@
-Imports Messaging
+Imports Invoicing.Messages
 Imports System.Globalization
 Imports System.Threading
 Imports System.Management
 
 Public Class FormHelpers
-    Friend msg As New MessageLog
+    Friend msg As New MessageCatalog
 
     ''' <summary>
     ''' Clears labels and text boxes on the form and inside its panels. On tab pages it also clears

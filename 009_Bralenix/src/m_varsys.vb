@@ -18,13 +18,13 @@ Module m_varsys
     ''' <summary>
     ''' Module fields are created once, on first use of the module, and shared application-wide.
     ''' </summary>
-    Friend Dsgn As New jrmDsgn.Dsgn
-    Friend LNG As New jrmlng.Lng
+    Friend Dsgn As New Design.DesignTheme
+    Friend LNG As New Localization.LocalizedText
     Friend LNGhlp As New jrmhlp.LNGHlp
-    Friend NB_Add As New jrmNb.NB
-    Friend Fnc As New jrmfnc.fnc
-    Friend Msg As New jrmmsg.msg
-    Friend WB As New fenleVo.WB
+    Friend NB_Add As New Numbering.NumberGenerator
+    Friend Fnc As New FormUtilities.FormHelpers
+    Friend Msg As New Invoicing.Messages.MessageCatalog
+    Friend WB As New Client.ServerLink
 
     ''' <summary>
     ''' These start as Nothing until assigned.
