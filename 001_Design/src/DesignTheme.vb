@@ -3,14 +3,14 @@ Imports System.Drawing
 Imports System.Windows.Forms.DataVisualization.Charting
 Public Class DesignTheme
     Public lng As New Localization.LocalizedText
-    Public MdiWidth As Integer
-    Public MdiHeight As Integer
+    Public int_mdi_w As Integer
+    Public int_mdi_h As Integer
     Public int_screen_w As Integer
     Public int_screen_h As Integer
-    Public PanelAHeight As Integer
-    Public PanelBHeight As Integer
-    Public ButtonWidth As Integer
-    Public ButtonHeight As Integer
+    Public int_pnl_a_h As Integer
+    Public int_pnl_b_h As Integer
+    Public int_bt_w As Integer
+    Public int_bt_h As Integer
     Public int_cfg_max_w As Integer
     Public int_cfg_max_h As Integer
     Public int_lbl_main_h As Integer
@@ -37,32 +37,32 @@ Public Class DesignTheme
     Public fnt_txt_9_bold As Drawing.Font
     Public fnt_txt_10_reg As Drawing.Font
     Public fnt_txt_10_bold As Drawing.Font
-    Public LabelFont As Drawing.Font
+    Public fnt_lbl As Drawing.Font
     Public PanelLabelFont As Drawing.Font
     Public fnt_lbl_main As Drawing.Font
-    Public IdLabelFont As Drawing.Font
+    Public fnt_lbl_id As Drawing.Font
     Public fnt_lbl_link As Drawing.Font
-    Public NoteLabelFont As Drawing.Font
+    Public fnt_lbl_nb As Drawing.Font
     Public fnt_lbl_counter As Drawing.Font
     Public fnt_lst_listing As Drawing.Font
     Public fnt_lst_year As Drawing.Font
-    Public TabControlFont As Drawing.Font
+    Public fnt_tbc As Drawing.Font
     Public fnt_lst_selection As Drawing.Font
     Public fnt_dgv_bold As Drawing.Font
     Public fnt_dgv_italic As Drawing.Font
     Public fnt_dgv_regular As Drawing.Font
     Public fnt_dgv_header As Drawing.Font
-    Public RadioListFont As Drawing.Font
+    Public fnt_rb_lst As Drawing.Font
     Public clr_fond As Drawing.Color
     Public clr_fond_df As Drawing.Color
-    Public PanelAColor As Drawing.Color
+    Public clr_pnl_a As Drawing.Color
     Public DefaultPanelAColor As Drawing.Color
-    Public PanelBColor As Drawing.Color
-    Public PanelCColor As Drawing.Color
+    Public clr_pnl_b As Drawing.Color
+    Public clr_pnl_c As Drawing.Color
     Public clr_title As Drawing.Color
     Public clr_subtitle As Drawing.Color
     Public clr_type As Drawing.Color
-    Public TablePanelColor As Drawing.Color
+    Public clr_tbp As Drawing.Color
     Public DefaultTablePanelColor As Drawing.Color
     Public TabControlColor As Drawing.Color
     Public clr_bt_cmd_fr As Drawing.Color
@@ -85,19 +85,19 @@ Public Class DesignTheme
     Public clr_txt_margin As Drawing.Color
     Public clr_txt_total As Drawing.Color
     Public clr_txt_ref As Drawing.Color
-    Public LabelColor As Drawing.Color
-    Public LabelBackColor As Drawing.Color
+    Public clr_lbl As Drawing.Color
+    Public clr_lbl_bg As Drawing.Color
     Public PanelLabelColor As Drawing.Color
     Public clr_lbl_main_bg As Drawing.Color
     Public clr_lbl_main_fr As Drawing.Color
-    Public IdLabelColor As Drawing.Color
+    Public clr_lbl_id As Drawing.Color
     Public clr_lbl_counter As Drawing.Color
     Public clr_lbl_link As Drawing.Color
-    Public NoteLabelColor As Drawing.Color
-    Public RadioPanelColor As Drawing.Color
-    Public RadioListColor As Drawing.Color
-    Public GroupBoxForeColor As Drawing.Color
-    Public GroupBoxBackColor As Drawing.Color
+    Public clr_lbl_nb As Drawing.Color
+    Public clr_rb_pnl As Drawing.Color
+    Public clr_rb_lst As Drawing.Color
+    Public clr_gbx_fr As Drawing.Color
+    Public clr_gbx_bg As Drawing.Color
     Public clr_lst_select As Drawing.Color
     Public ListColor As Drawing.Color
     Public clr_year_bg As Drawing.Color
@@ -130,7 +130,7 @@ Public Class DesignTheme
     Public HelpBackColor As Drawing.Color
     Public clr_hlp_title As Drawing.Color
     Public clr_hlp_panel As Drawing.Color
-    Public HelpTableColor As Drawing.Color
+    Public clr_hlp_tbl As Drawing.Color
     Public HelpLabelColor As Drawing.Color
     Public clr_hlp_txt As Drawing.Color
     Public clr_hlp_info As Drawing.Color
@@ -143,10 +143,10 @@ Public Class DesignTheme
         int_screen_h = My.Computer.Screen.WorkingArea.Height
         int_screen_w = My.Computer.Screen.WorkingArea.Width
 
-        PanelAHeight = 80
-        PanelBHeight = 35
-        ButtonWidth = 96
-        ButtonHeight = 25
+        int_pnl_a_h = 80
+        int_pnl_b_h = 35
+        int_bt_w = 96
+        int_bt_h = 25
         int_cfg_max_w = 600
         int_cfg_max_h = 800
         int_lbl_main_h = 17
@@ -268,7 +268,7 @@ Public Class DesignTheme
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -320,7 +320,7 @@ Public Class DesignTheme
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -374,7 +374,7 @@ Public Class DesignTheme
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -419,7 +419,7 @@ Public Class DesignTheme
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -464,7 +464,7 @@ Public Class DesignTheme
             .ColumnHeadersDefaultCellStyle.Font = fnt_dgv_regular
             a_col_1.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_2.DefaultCellStyle.Font = fnt_dgv_italic
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -517,7 +517,7 @@ Public Class DesignTheme
             .ColumnHeadersDefaultCellStyle.Font = fnt_dgv_regular
             a_col_1.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_2.DefaultCellStyle.Font = fnt_dgv_italic
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -567,7 +567,7 @@ Public Class DesignTheme
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_7.DefaultCellStyle.Font = fnt_dgv_italic
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -624,7 +624,7 @@ Public Class DesignTheme
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_7.DefaultCellStyle.Font = fnt_dgv_italic
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -681,7 +681,7 @@ Public Class DesignTheme
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -729,7 +729,7 @@ Public Class DesignTheme
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -778,7 +778,7 @@ Public Class DesignTheme
             a_col_2.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -818,7 +818,7 @@ Public Class DesignTheme
             a_col_2.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_3.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_4.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -859,7 +859,7 @@ Public Class DesignTheme
     Public Sub sub_dsgn_dgv_lst(ByRef a_dgv As DataGridView)
         With a_dgv
             .ColumnHeadersDefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -875,7 +875,7 @@ Public Class DesignTheme
 
     Public Sub sub_dsgn_chart(ByRef a_chart As DataVisualization.Charting.Chart)
         With a_chart
-            .BackColor = TablePanelColor
+            .BackColor = clr_tbp
             .ChartAreas(0).BackColor = .BackColor
             .Legends(0).BackColor = .BackColor
 
@@ -893,7 +893,7 @@ Public Class DesignTheme
             .ChartAreas(0).AxisY.MinorTickMark.Enabled = False
 
             .ChartAreas(0).AxisX.IsMarginVisible = True
-            .ChartAreas(0).AxisX.LabelStyle.Font = LabelFont
+            .ChartAreas(0).AxisX.LabelStyle.Font = fnt_lbl
             .ChartAreas(0).AxisX.LabelStyle.ForeColor = clr_lbl_main_bg
             .ChartAreas(0).AxisY.LabelStyle.Enabled = False
 
@@ -935,7 +935,7 @@ Public Class DesignTheme
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_7.DefaultCellStyle.Font = fnt_dgv_regular
 
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -996,7 +996,7 @@ Public Class DesignTheme
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
             a_col_7.DefaultCellStyle.Font = fnt_dgv_regular
 
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -1057,7 +1057,7 @@ Public Class DesignTheme
             a_col_4.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_5.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_6.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -1105,7 +1105,7 @@ Public Class DesignTheme
             .ColumnHeadersDefaultCellStyle.Font = fnt_dgv_regular
             a_col_1.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_2.DefaultCellStyle.Font = fnt_dgv_bold
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -1134,7 +1134,7 @@ Public Class DesignTheme
             a_col_1.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_2.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_3.DefaultCellStyle.Font = fnt_dgv_bold
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -1169,7 +1169,7 @@ Public Class DesignTheme
             a_col_3.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_4.DefaultCellStyle.Font = fnt_dgv_bold
             a_col_5.DefaultCellStyle.Font = fnt_dgv_regular
-            .BackgroundColor = TablePanelColor
+            .BackgroundColor = clr_tbp
             .ColumnHeadersDefaultCellStyle.ForeColor = clr_dgv_header_fr
             .ColumnHeadersDefaultCellStyle.BackColor = clr_dgv_header_bg
             .DefaultCellStyle.SelectionBackColor = .BackgroundColor
@@ -1229,34 +1229,34 @@ Public Class DesignTheme
         fnt_txt_9_bold = New Font(str_font_type, 9, FontStyle.Bold)
         fnt_txt_10_reg = New Font(str_font_type, 10, FontStyle.Regular)
         fnt_txt_10_bold = New Font(str_font_type, 10, FontStyle.Bold)
-        LabelFont = New Font(str_font_type, 8, FontStyle.Bold)
+        fnt_lbl = New Font(str_font_type, 8, FontStyle.Bold)
         PanelLabelFont = New Font(str_font_type, 8, FontStyle.Regular)
         fnt_lbl_main = New Font(str_font_type, 8, FontStyle.Regular)
-        IdLabelFont = New Font(str_font_type, 7, FontStyle.Regular)
+        fnt_lbl_id = New Font(str_font_type, 7, FontStyle.Regular)
         fnt_lbl_link = New Font(str_font_type, 8, FontStyle.Regular)
-        NoteLabelFont = New Font(str_font_type, 7, FontStyle.Regular)
+        fnt_lbl_nb = New Font(str_font_type, 7, FontStyle.Regular)
         fnt_lbl_counter = New Font(str_font_type, 7, FontStyle.Regular)
         fnt_lst_listing = New Font(str_font_type, 9, FontStyle.Bold)
         fnt_lst_year = New Font(str_font_type, 10, FontStyle.Bold)
-        TabControlFont = New Font(str_font_type, 8, FontStyle.Regular)
+        fnt_tbc = New Font(str_font_type, 8, FontStyle.Regular)
         fnt_lst_selection = New Font(str_font_type, 8, FontStyle.Bold)
         fnt_dgv_bold = New Font(str_font_type, 7, FontStyle.Bold)
         fnt_dgv_italic = New Font(str_font_type, 7, FontStyle.Italic)
         fnt_dgv_regular = New Font(str_font_type, 7, FontStyle.Regular)
         fnt_dgv_header = New Font(str_font_type, 8, FontStyle.Regular)
-        RadioListFont = New Font(str_font_type, 8, FontStyle.Regular)
+        fnt_rb_lst = New Font(str_font_type, 8, FontStyle.Regular)
     End Sub
     Public Sub sub_clr_init(ByVal a_clr_fond As System.Drawing.Color, ByVal a_clr_pnl As System.Drawing.Color, ByVal a_clr_tbp As System.Drawing.Color, ByVal a_clr_txt_1_fr As System.Drawing.Color, ByVal a_clr_bt_fr As System.Drawing.Color, ByVal a_clr_bt_bg As System.Drawing.Color)
         clr_fond = a_clr_fond
         clr_fond_df = Color.White
-        PanelAColor = a_clr_pnl
+        clr_pnl_a = a_clr_pnl
         DefaultPanelAColor = Color.DarkBlue
-        PanelBColor = PanelAColor
-        PanelCColor = clr_fond
+        clr_pnl_b = clr_pnl_a
+        clr_pnl_c = clr_fond
         clr_title = Color.White
         clr_subtitle = clr_title
         clr_type = Color.White
-        TablePanelColor = a_clr_tbp
+        clr_tbp = a_clr_tbp
         DefaultTablePanelColor = Color.WhiteSmoke
         TabControlColor = Color.Empty
         clr_bt_cmd_fr = a_clr_bt_fr
@@ -1266,11 +1266,11 @@ Public Class DesignTheme
         clr_bt_ms_over = Color.DarkOrange
         clr_txt_1_fr = a_clr_txt_1_fr
         clr_txt_1_fr_df = Color.DarkBlue
-        clr_txt_1_bg = TablePanelColor
+        clr_txt_1_bg = clr_tbp
         clr_txt_2_fr = clr_txt_1_fr
         clr_txt_2_bg = clr_txt_1_bg
         clr_txt_fr = Color.Black
-        clr_txt_bg = TablePanelColor
+        clr_txt_bg = clr_tbp
         clr_txt_totalht = Color.Black
         clr_txt_vat = Color.Black
         clr_txt_totalttc = Color.DarkBlue
@@ -1278,19 +1278,19 @@ Public Class DesignTheme
         clr_txt_margin = Color.DarkGreen
         clr_txt_total = Color.SlateGray
         clr_txt_ref = Color.DarkGray
-        LabelColor = Color.Black
-        LabelBackColor = Color.Transparent
+        clr_lbl = Color.Black
+        clr_lbl_bg = Color.Transparent
         PanelLabelColor = Color.SlateGray
         clr_lbl_main_bg = Color.SlateGray
         clr_lbl_main_fr = Color.White
-        IdLabelColor = Color.DarkGray
+        clr_lbl_id = Color.DarkGray
         clr_lbl_counter = Color.DarkBlue
         clr_lbl_link = Color.Black
-        NoteLabelColor = Color.Blue
-        RadioPanelColor = Color.LightGray
-        RadioListColor = Color.Gray
-        GroupBoxForeColor = Color.Gray
-        GroupBoxBackColor = Color.Empty
+        clr_lbl_nb = Color.Blue
+        clr_rb_pnl = Color.LightGray
+        clr_rb_lst = Color.Gray
+        clr_gbx_fr = Color.Gray
+        clr_gbx_bg = Color.Empty
         clr_lst_select = Color.SlateGray
         ListColor = clr_fond
         clr_year_bg = Color.LightGray
@@ -1301,7 +1301,7 @@ Public Class DesignTheme
         clr_dgv_header_bg = Color.LightGray
         clr_dgv_header_fr = Color.SlateGray
         str_clr_dgv_header_fr = "SlateGray"
-        clr_dgv_row_1 = TablePanelColor
+        clr_dgv_row_1 = clr_tbp
         clr_dgv_row_2 = Color.LightGray
         clr_select_tbl = Color.Orange
         clr_dgv_txt = Color.Black
@@ -1323,7 +1323,7 @@ Public Class DesignTheme
         HelpBackColor = Color.White
         clr_hlp_title = Color.White
         clr_hlp_panel = Color.LightSlateGray
-        HelpTableColor = HelpBackColor
+        clr_hlp_tbl = HelpBackColor
         HelpLabelColor = Color.LightSlateGray
         clr_hlp_txt = Color.Black
         clr_hlp_info = Color.Black

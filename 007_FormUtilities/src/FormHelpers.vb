@@ -176,7 +176,7 @@ Public Class FormHelpers
     ''' "2345-XYLS". With several BIOS entries the last one wins, and with none the result is empty.
     ''' A serial under 4 characters or a version under 2 characters throws, so "error" is returned.
     ''' </summary>
-    Public Function GetBiosSerialKey(ByVal a_appli As String)
+    Public Function f_rgst(ByVal a_appli As String)
         Dim sn_result As String = ""
         Dim searcher As New ManagementObjectSearcher(New SelectQuery("Win32_bios"))
         Dim mo As New ManagementObject()
@@ -490,7 +490,7 @@ Public Class FormHelpers
     ''' a_count is the row index; an index out of range throws to the caller. BeginEdit(True)
     ''' selects the cell's whole text.
     ''' </summary>
-    Public Sub sub_dgv_focus(ByRef a_dgv As DataGridView, ByVal a_col As String, ByVal a_count As Integer)
+    Public Sub sub_dgv_focus(ByRef a_dgv As DataGridView, ByVal a_col As String, Optional ByVal a_count As Integer = 0)
         ' Cette procédure sélectionne une ligne du DataGridView'''
         a_dgv.ClearSelection()
         a_dgv.CurrentCell = a_dgv.Item(a_col, a_count)

@@ -851,7 +851,7 @@ Public Class frm_01_frm
         lbl_title.ForeColor = dsgn.clr_title
         lbl_subtitle.ForeColor = dsgn.clr_subtitle
         lbl_type.ForeColor = dsgn.clr_type
-        lst_listing.BackColor = dsgn.clr_lst
+        lst_listing.BackColor = dsgn.ListColor
         lst_year.BackColor = dsgn.clr_year_bg
         lst_year.ForeColor = dsgn.clr_year_fr
         lbl_counter.ForeColor = dsgn.clr_lbl_counter

@@ -1,5 +1,3 @@
-Imports jrmdsgn.dsgn
-Imports jrmfnc.fnc
 
 Public Class frm_01_msg
 

@@ -1,4 +1,3 @@
-Imports jrmrgst
 Imports Microsoft.Reporting.WinForms
 Public Class frm_estimates
     Inherits frm_01_frm

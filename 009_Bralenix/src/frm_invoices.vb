@@ -57,7 +57,7 @@ Public Class frm_invoices
         ' When gstr_error holds "error", the flag is cleared first and frm_start is opened.
         If gstr_error = "error" Then
             gstr_error = ""
-            fnc.sub_open_frm(frm_start)
+            sub_open_frm(frm_start)
         End If
 
         If IsNumeric(h_lbl_id_prs.Text) Then lst_profil.SelectedValue = CInt(h_lbl_id_prs.Text)
@@ -238,7 +238,7 @@ Public Class frm_invoices
     Private Sub bt_info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_info.Click
         ' The customer id is passed to the modal form through gstr_pass_1.
         gstr_pass_1 = h_lbl_id_cust.Text
-        fnc.sub_open_modal(frm_customers_cst)
+        sub_open_modal(frm_customers_cst)
     End Sub
 
     Private Sub rb_language_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_language_1.Click
@@ -272,7 +272,7 @@ Public Class frm_invoices
         Cursor = Cursors.WaitCursor
         ' "inv" in gstr_pass_2 tells frm_rpt which report to show.
         gstr_pass_2 = "inv"
-        fnc.sub_open_modal(frm_rpt)
+        sub_open_modal(frm_rpt)
         Cursor = Cursors.Default
     End Sub
 

@@ -1,10 +1,3 @@
-Imports jrmdsgn.m_design, jrmdsgn.m_design.var_control, jrmlng.m_lng, jrmlng.m_lng.var_control, jrmhlp.fnc_hlp, jrmmsg.msg
-Imports jrmfnc.fnc, jrmfnc.m_functions, jrmfnc.m_functions.var_control
-
-Imports jrmnb.m_bnd
-Imports jrmnb.m_bnd.var_control
-
-Imports fenlevo.m_wb
 
 Imports Bralenix.m_varsys, Bralenix.m_varsys.var_control
 

@@ -1,6 +1,5 @@
 Imports System.Data.SqlServerCe
 Imports Microsoft.Reporting.WinForms
-Imports jrmsys
 Partial Public Class frm_orders_add
     Inherits frm_01_mod
 

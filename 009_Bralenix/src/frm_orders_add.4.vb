@@ -1,8 +1,3 @@
-Imports jrmhlp.hlp
-Imports jrmmsg.msg
-Imports jrmfnc.fnc
-Imports jrmnb.nb
-Imports jrmlng.lng
 Partial Public Class frm_orders_add
     Inherits frm_01_mod
 

@@ -1,8 +1,3 @@
-Imports jrmfnc.fnc
-Imports jrmmsg.msg
-Imports jrmlng.lng
-Imports jrmdsgn.dsgn
-Imports jrmnb.bnd
 
 Public Class frm_purchases
 

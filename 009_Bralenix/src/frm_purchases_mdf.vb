@@ -1,11 +1,5 @@
 Imports Bralenix.m_varsys
-Imports jrmrgst.rgst
-Imports jrmdsgn.dsgn
-Imports jrmfnc.fnc
-Imports jrmhlp.m_hlp
-Imports fenlevo.wb
 Imports Bralenix.m_maxlgt
-Imports jrmmsg.msg
 
 Imports System.ComponentModel
 

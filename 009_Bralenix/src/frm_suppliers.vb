@@ -3,7 +3,6 @@ Imports System.Deployment.Application
 Imports System.IO
 Imports Microsoft.VisualBasic.FileIO
 Imports Microsoft.Reporting.WinForms
-Imports Bralenix.JRM_Export_Import
 
 
 Partial Public Class frm_suppliers

@@ -1,13 +1,4 @@
 Imports System.Data.SqlClient
-Imports jrmfnc.fnc
-Imports fenlevo.web
-Imports jrmdsgn
-Imports jrmlng.lng
-Imports jrmhlp.hlp
-Imports jrmmsg.msg
-Imports jrmrgst.rgst
-Imports jrmfnc.fncnet
-Imports jrmnb.nb
 
 
 Partial Public Class frm_suppliers_mdf

@@ -1,11 +1,4 @@
 Imports System.ComponentModel
-Imports jrmfnc
-Imports jrmmsg
-Imports jrmhlp
-Imports jrmlng
-Imports jrmdsgn
-Imports fenlevo
-Imports jrmnb
 ''' <summary>
 ''' Settings form for the payment terms table. Rows are edited in the grid and written to the
 ''' database only by bt_validate_Click; bt_cancel_Click reloads from the database.

@@ -118,11 +118,11 @@ Public Class frm_ut_present
     End Sub
 
     Private Sub bt_df_pnl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_df_pnl.Click
-        Me.lst_clr_pnl.SelectedItem = m_varsys.dsgn.clr_pnl_a_df
+        Me.lst_clr_pnl.SelectedItem = m_varsys.dsgn.DefaultPanelAColor
     End Sub
 
     Private Sub bt_df_tbp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_df_tbp.Click
-        Me.lst_clr_tbp.SelectedItem = m_varsys.dsgn.clr_tbp_df
+        Me.lst_clr_tbp.SelectedItem = m_varsys.dsgn.DefaultTablePanelColor
     End Sub
 
     Private Sub bt_df_nb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_df_nb.Click

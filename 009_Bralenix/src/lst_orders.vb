@@ -1,5 +1,3 @@
-Imports JrmCls
-Imports JrmFnc
 Imports System.Data.SqlServerCe
 
 ''' <summary>

@@ -2473,7 +2473,7 @@ Module m_colors
         With frm_hlp
             ' Help screen: its own clr_hlp_ theme entries for background, panel, table and text,
             ' plus one title-bar label and one command button.
-            .BackColor = m_varsys.dsgn.clr_hlp_bg
+            .BackColor = m_varsys.dsgn.HelpBackColor
 
             .pnl_a.BackColor = m_varsys.dsgn.clr_hlp_panel
             ' Copies the form background set on the first line of this block, so it must stay
@@ -2504,7 +2504,7 @@ Module m_colors
                 ' other colour set. Both branches use the same background, so only the text colour
                 ' differs.
                 If TypeOf ctrl Is Label And ctrl.Name.Length < 7 Then
-                    ctrl.ForeColor = m_varsys.dsgn.clr_hlp_lbl
+                    ctrl.ForeColor = m_varsys.dsgn.HelpLabelColor
                     ctrl.BackColor = m_varsys.dsgn.clr_hlp_tbl
                 Else
                     ctrl.ForeColor = m_varsys.dsgn.clr_hlp_txt

@@ -1,5 +1,3 @@
-Imports jrmdsgn.clsDesign    'available in jrmdsgn.dll private library
-Imports jrmhlp.clsHelp    'available in jrmhlp.dll private library
 Partial Module m_design
 
     ''' <summary>
