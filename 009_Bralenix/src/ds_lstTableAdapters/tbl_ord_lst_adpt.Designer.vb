@@ -1,0 +1,204 @@
+Option Strict Off
+Option Explicit On
+
+Namespace ds_lstTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class tbl_ord_lst_adpt
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+        
+        Private _connection As Global.System.Data.SqlServerCe.SqlCeConnection
+        
+        Private _transaction As Global.System.Data.SqlServerCe.SqlCeTransaction
+        
+        Private _commandCollection() As Global.System.Data.SqlServerCe.SqlCeCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlServerCe.SqlCeConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Transaction() As Global.System.Data.SqlServerCe.SqlCeTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlServerCe.SqlCeCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlServerCe.SqlCeDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "tbl_ord_lst"
+            tableMapping.ColumnMappings.Add("id_ord", "id_ord")
+            tableMapping.ColumnMappings.Add("id_cust", "id_cust")
+            tableMapping.ColumnMappings.Add("ord_inv_bn", "ord_inv_bn")
+            tableMapping.ColumnMappings.Add("ord_nb", "ord_nb")
+            tableMapping.ColumnMappings.Add("ord_date", "ord_date")
+            tableMapping.ColumnMappings.Add("ord_year", "ord_year")
+            tableMapping.ColumnMappings.Add("ord_refcust", "ord_refcust")
+            tableMapping.ColumnMappings.Add("ord_due_date", "ord_due_date")
+            tableMapping.ColumnMappings.Add("ord_done_date", "ord_done_date")
+            tableMapping.ColumnMappings.Add("ord_costs", "ord_costs")
+            tableMapping.ColumnMappings.Add("ord_total", "ord_total")
+            tableMapping.ColumnMappings.Add("cust_name", "cust_name")
+            tableMapping.ColumnMappings.Add("margin", "margin")
+            tableMapping.ColumnMappings.Add("ord_flt", "ord_flt")
+            tableMapping.ColumnMappings.Add("id_inv", "id_inv")
+            tableMapping.ColumnMappings.Add("ord_diff", "ord_diff")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection()
+            Me._connection.ConnectionString = Global.Bralenix.My.MySettings.Default.BralenixDBConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT id_ord, id_cust, ord_inv_bn, ord_nb, ord_date, ord_year, ord_refcust, ord_due_date, "& _ 
+                "ord_done_date, ord_costs, ord_total, cust_name, ord_total - ord_costs AS margin, ord_flt, "& _ 
+                "id_inv, COALESCE(CAST(julianday(CASE WHEN ord_done_date = '' THEN @today ELSE "& _ 
+                "printf('%04d-%02d-%02d', CASE f.py WHEN 1 THEN b1 WHEN 2 THEN b2 ELSE b3 END, CASE f.pm "& _ 
+                "WHEN 1 THEN b1 WHEN 2 THEN b2 ELSE b3 END, CASE f.pd WHEN 1 THEN b1 WHEN 2 THEN b2 ELSE b3 "& _ 
+                "END) END) - julianday(printf('%04d-%02d-%02d', CASE f.py WHEN 1 THEN a1 WHEN 2 THEN a2 "& _ 
+                "ELSE a3 END, CASE f.pm WHEN 1 THEN a1 WHEN 2 THEN a2 ELSE a3 END, CASE f.pd WHEN 1 THEN a1 "& _ 
+                "WHEN 2 THEN a2 ELSE a3 END)) AS INTEGER), 0) AS ord_diff FROM (SELECT tbl_ord.*, "& _ 
+                "tbl_cust.cust_name, substr(ord_due_date, 1, instr(ord_due_date, @sep) - 1) AS a1, "& _ 
+                "substr(substr(ord_due_date, instr(ord_due_date, @sep) + length(@sep)), 1, "& _ 
+                "instr(substr(ord_due_date, instr(ord_due_date, @sep) + length(@sep)), @sep) - 1) AS a2, "& _ 
+                "substr(substr(ord_due_date, instr(ord_due_date, @sep) + length(@sep)), "& _ 
+                "instr(substr(ord_due_date, instr(ord_due_date, @sep) + length(@sep)), @sep) + "& _ 
+                "length(@sep)) AS a3, substr(ord_done_date, 1, instr(ord_done_date, @sep) - 1) AS b1, "& _ 
+                "substr(substr(ord_done_date, instr(ord_done_date, @sep) + length(@sep)), 1, "& _ 
+                "instr(substr(ord_done_date, instr(ord_done_date, @sep) + length(@sep)), @sep) - 1) AS b2, "& _ 
+                "substr(substr(ord_done_date, instr(ord_done_date, @sep) + length(@sep)), "& _ 
+                "instr(substr(ord_done_date, instr(ord_done_date, @sep) + length(@sep)), @sep) + "& _ 
+                "length(@sep)) AS b3 FROM tbl_ord LEFT OUTER JOIN tbl_cust ON tbl_ord.id_cust = "& _ 
+                "tbl_cust.id_cust) AS t, (SELECT 1 + (instr(@dpat, 'M') < instr(@dpat, 'd')) + "& _ 
+                "(instr(@dpat, 'y') < instr(@dpat, 'd')) AS pd, 1 + (instr(@dpat, 'd') < instr(@dpat, 'M')) "& _ 
+                "+ (instr(@dpat, 'y') < instr(@dpat, 'M')) AS pm, 1 + (instr(@dpat, 'd') < instr(@dpat, "& _ 
+                "'y')) + (instr(@dpat, 'M') < instr(@dpat, 'y')) AS py) AS f"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@dpat", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@sep", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@today", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "", Global.System.Data.DataRowVersion.Current, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As ds_lst.tbl_ord_lstDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' Dates are kept as the short date text of the current culture: the query splits them by its pattern
+            ' and separator; @today is today's date, for the days still running.
+            Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
+            Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator
+            Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DateTime.Today.ToString("yyyy-MM-dd", Global.System.Globalization.CultureInfo.InvariantCulture)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+    
+End Namespace
