@@ -154,6 +154,8 @@ Namespace ds_lstTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' a1..a3 (b1..b3) are the three fields of a date text; f gives the place of the day (pd), month (pm)
+            ' and year (py) in the culture's short date pattern.
             Me._commandCollection(0).CommandText = "SELECT id_ord, id_cust, ord_inv_bn, ord_nb, ord_date, ord_year, ord_refcust, ord_due_date, "& _ 
                 "ord_done_date, ord_costs, ord_total, cust_name, ord_total - ord_costs AS margin, ord_flt, "& _ 
                 "id_inv, COALESCE(CAST(julianday(CASE WHEN ord_done_date = '' THEN @today ELSE "& _ 
@@ -188,8 +190,8 @@ Namespace ds_lstTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As ds_lst.tbl_ord_lstDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' Dates are kept as the short date text of the current culture: the query splits them by its pattern
-            ' and separator; @today is today's date, for the days still running.
+            ' Dates are kept as the short date text of the current culture: the query splits them by its
+            ' pattern and separator; @today ends the days still running.
             Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
             Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator
             Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DateTime.Today.ToString("yyyy-MM-dd", Global.System.Globalization.CultureInfo.InvariantCulture)

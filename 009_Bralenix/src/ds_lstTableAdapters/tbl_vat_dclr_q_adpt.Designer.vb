@@ -142,6 +142,8 @@ Namespace ds_lstTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' a1..a3 (b1..b3) are the three fields of a date text; f gives the place of the day (pd), month (pm)
+            ' and year (py) in the culture's short date pattern.
             Me._commandCollection(0).CommandText = "SELECT 'Q' || ((CAST(CASE f.pm WHEN 1 THEN a1 WHEN 2 THEN a2 ELSE a3 END AS INTEGER) + 2) "& _ 
                 "/ 3) AS vat_period, SUM(inv_total) AS vat_base, inv_year AS vat_year, inv_vat AS vat_rate "& _ 
                 "FROM (SELECT inv_total, inv_year, inv_vat, substr(inv_date, 1, instr(inv_date, @sep) - 1) "& _ 
@@ -163,8 +165,8 @@ Namespace ds_lstTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As ds_lst.tbl_vat_dclr_qDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' Dates are kept as the short date text of the current culture: the query splits them by its pattern
-            ' and separator; @today is today's date, for the days still running.
+            ' Dates are kept as the short date text of the current culture: the query splits them by its
+            ' pattern and separator.
             Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
             Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator
             If (Me.ClearBeforeFill = true) Then
