@@ -1,0 +1,174 @@
+Imports System.Data.SqlServerCe
+Imports Bralenix
+Imports Xunit
+
+' The ds_lst list adapters on a fresh copy of the shipped database, holding records written as the
+' program writes them: dates as the culture's short date text, the year apart, flags 'n'/'d'/'y'/'p'.
+<Collection("database")>
+Public Class ListTests
+    Implements IDisposable
+
+    Private ReadOnly str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "lst_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly ds As New ds_lst
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(str_dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        IO.Directory.Delete(str_dir, True)
+    End Sub
+
+    Private Shared Function d(y As Integer, m As Integer, dd As Integer) As String
+        Return New Date(y, m, dd).ToShortDateString
+    End Function
+
+    ' One INSERT, its values given as @p1, @p2 ... in the order of the columns.
+    Private Sub sub_add(str_table As String, str_cols As String, ParamArray values() As Object)
+        Dim cn As New SqlCeConnection("Data Source=|DataDirectory|\BralenixDB.sdf")
+        Dim cmd As New SqlCeCommand()
+        cmd.Connection = cn
+        cmd.CommandText = "INSERT INTO " & str_table & " (" & str_cols & ") VALUES (" & _
+            String.Join(", ", Enumerable.Range(1, values.Length).Select(Function(i) "@p" & i)) & ")"
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.Add(New SqlCeParameter("@p" & (i + 1), SqlDbType.NVarChar, 0, ParameterDirection.Input, True, 0, 0, "", DataRowVersion.Current, values(i)))
+        Next
+        cn.Open()
+        cmd.ExecuteNonQuery()
+        cn.Close()
+    End Sub
+
+    Private Sub sub_inv(id As Integer, str_date As String, str_paid As String, dec_total As Decimal, dec_vat As Decimal, dec_deposit As Decimal)
+        sub_add("tbl_inv", "id_inv, id_cust, id_addr, id_faddr, id_prs, id_acc, id_terms, id_appli_leg, inv_nb, inv_date, inv_year, " & _
+                "inv_paid, inv_total, inv_vat, inv_deposit, inv_rate, inv_flt", id, 1, 0, 0, 0, 0, 0, 0, "I-" & id, str_date, _
+                CStr(Year(CDate(str_date))), str_paid, dec_total, dec_vat, dec_deposit, 1, If(str_paid = "", "n", "y"))
+    End Sub
+
+    <Fact>
+    Public Sub Invoice_list_shows_vat_total_net_of_deposit_days_to_payment_and_a_settlement_saves()
+        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 1, "y", "ACME")
+        sub_inv(1, d(2025, 3, 5), d(2025, 4, 20), 100, 20, 0)
+        sub_inv(2, Today.AddDays(-40).ToShortDateString, "", 250, 20, 50)
+        Dim adpt As New ds_lstTableAdapters.tbl_inv_lst_adpt
+        adpt.Fill(ds.tbl_inv_lst)
+        Dim r1 = ds.tbl_inv_lst.FindByid_inv(1), r2 = ds.tbl_inv_lst.FindByid_inv(2)
+        Assert.Equal({20D, 120D, 46D}, {r1.vat, r1.total_ttc, CDec(r1.difference)})
+        ' Unpaid: the days run on to today, so it shows under "> 30".
+        Assert.Equal({50D, 250D, 40D}, {r2.vat, r2.total_ttc, CDec(r2.difference)})
+        Assert.Equal("ACME", r2.cust_name)
+        ' Settlement (lst_invoices.sub_validate): the paid date and flag are saved through tbl_inv_paid.
+        Dim adpt_paid As New ds_lstTableAdapters.tbl_inv_paid_adpt
+        adpt_paid.Fill(ds.tbl_inv_paid)
+        ds.tbl_inv_paid.FindByid_inv(2).inv_paid = Today.ToShortDateString
+        ds.tbl_inv_paid.FindByid_inv(2).inv_flt = "y"
+        Assert.Equal(1, adpt_paid.Update(ds.tbl_inv_paid))
+        adpt.Fill(ds.tbl_inv_lst)
+        Assert.Equal(Today.ToShortDateString, ds.tbl_inv_lst.FindByid_inv(2).inv_paid)
+        Dim adpt_year As New ds_lstTableAdapters.tbl_inv_year_adpt
+        adpt_year.Fill(ds.tbl_inv_year)
+        Assert.Equal({CStr(Today.Year), "2025"}, ds.tbl_inv_year.Select(Function(r) r.inv_year).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Vat_declaration_sums_the_bases_per_month_and_quarter_and_rate()
+        sub_inv(1, d(2025, 1, 10), "", 100, 20, 0)
+        sub_inv(2, d(2025, 1, 25), "", 50, 20, 0)
+        sub_inv(3, d(2025, 2, 3), "", 30, 10, 0)
+        Dim adpt_m As New ds_lstTableAdapters.tbl_vat_dclr_m_adpt, adpt_q As New ds_lstTableAdapters.tbl_vat_dclr_q_adpt
+        adpt_m.Fill(ds.tbl_vat_dclr_m)
+        adpt_q.Fill(ds.tbl_vat_dclr_q)
+        Assert.Equal({"2025 1 20 150", "2025 2 10 30"}, ds.tbl_vat_dclr_m.Select(Function(r) r.vat_year & " " & r.vat_period & " " & _
+                     CInt(r.vat_rate) & " " & CInt(r.vat_base)).OrderBy(Function(s) s).ToArray())
+        Assert.Equal({"Q1 10 30", "Q1 20 150"}, ds.tbl_vat_dclr_q.Select(Function(r) r.vat_period & " " & CInt(r.vat_rate) & " " & _
+                     CInt(r.vat_base)).OrderBy(Function(s) s).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Orders_show_margin_and_delay_and_only_delivered_uninvoiced_ones_are_to_invoice()
+        sub_add("tbl_ord", "id_ord, id_cust, id_addr, id_faddr, id_inv, ord_inv_bn, ord_nb, ord_date, ord_year, ord_due_date, " & _
+                "ord_done_date, ord_costs, ord_total, ord_flt", 1, 1, 0, 0, 1, "I-1", "O-1", d(2025, 3, 2), "2025", d(2025, 3, 10), _
+                d(2025, 3, 12), 40, 100, "d")
+        sub_add("tbl_ord", "id_ord, id_cust, id_addr, id_faddr, id_inv, ord_inv_bn, ord_nb, ord_date, ord_year, ord_due_date, " & _
+                "ord_done_date, ord_costs, ord_total, ord_flt", 2, 1, 0, 0, 0, "", "O-2", d(2025, 4, 1), "2025", d(2025, 4, 10), _
+                d(2025, 4, 8), 0, 200, "d")
+        Dim adpt As New ds_lstTableAdapters.tbl_ord_lst_adpt, adpt_inv As New ds_lstTableAdapters.tbl_ord_inv_adpt
+        adpt.Fill(ds.tbl_ord_lst)
+        Assert.Equal(60D, ds.tbl_ord_lst.FindByid_ord(1).margin)
+        Assert.Equal({2, -2}, {ds.tbl_ord_lst.FindByid_ord(1).ord_diff, ds.tbl_ord_lst.FindByid_ord(2).ord_diff})
+        adpt_inv.Fill(ds.tbl_ord_inv)
+        Assert.Equal({2}, ds.tbl_ord_inv.Select(Function(r) r.id_ord).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Purchases_are_payable_once_delivered_and_list_their_supplier_by_the_listing_name()
+        sub_add("tbl_supp", "id_supp, supp_cat, supp_name, supp_compl", 1, "t", "Novak", "Jan")
+        For Each id As Integer In {1, 2}
+            sub_add("tbl_prch", "id_prch, id_supp, id_ord, id_prs, id_appli_leg, prch_nb, prch_date, prch_year, prch_due_date, " & _
+                    "prch_done_date, prch_paid, prch_total, prch_flt", id, 1, 0, 0, 0, "P-" & id, d(2025, 3, 3), "2025", _
+                    d(2025, 3, 9), If(id = 1, d(2025, 3, 7), ""), "", 40, If(id = 1, "d", "n"))
+        Next
+        Dim adpt_paid As New ds_lstTableAdapters.tbl_prch_paid_adpt, adpt_dlvr As New ds_lstTableAdapters.tbl_prch_delivery_adpt
+        adpt_paid.Fill(ds.tbl_prch_paid)
+        Assert.Equal({1}, ds.tbl_prch_paid.Select(Function(r) r.id_prch).ToArray())
+        ' Delivery (lst_purchases.sub_validate_2) makes the second one payable too.
+        adpt_dlvr.Fill(ds.tbl_prch_delivery)
+        ds.tbl_prch_delivery.FindByid_prch(2).prch_done_date = d(2025, 3, 12)
+        ds.tbl_prch_delivery.FindByid_prch(2).prch_flt = "d"
+        adpt_dlvr.Update(ds.tbl_prch_delivery)
+        adpt_paid.Fill(ds.tbl_prch_paid)
+        Assert.Equal(2, ds.tbl_prch_paid.Count)
+        Dim adpt_lst As New ds_lstTableAdapters.tbl_prch_lst_adpt, adpt_supp As New ds_lstTableAdapters.tbl_supp_listing_adpt
+        adpt_lst.Fill(ds.tbl_prch_lst)
+        adpt_supp.Fill(ds.tbl_supp_listing)
+        Assert.Equal({-2, 3}, {ds.tbl_prch_lst.FindByid_prch(1).prch_diff, ds.tbl_prch_lst.FindByid_prch(2).prch_diff})
+        Assert.Equal(ds.tbl_supp_listing(0).name_supp, ds.tbl_prch_lst.FindByid_prch(2).supplier)
+    End Sub
+
+    <Fact>
+    Public Sub Estimates_list_their_order_and_the_years_come_latest_first()
+        sub_add("tbl_ord", "id_ord, ord_nb, ord_year, id_inv", 1, "O-1", "2025", 0)
+        sub_add("tbl_est", "id_est, id_cust, id_cont, id_ord, id_prs, id_appli_leg, est_nb, est_date, est_year, est_total", _
+                1, 1, 0, 1, 0, 0, "E-1", d(2025, 3, 1), "2025", 100)
+        sub_add("tbl_est", "id_est, id_cust, id_cont, id_ord, id_prs, id_appli_leg, est_nb, est_date, est_year, est_total", _
+                2, 1, 0, 0, 0, 0, "E-2", d(2024, 5, 1), "2024", 50)
+        Dim adpt As New ds_lstTableAdapters.tbl_est_lst_adpt, adpt_year As New ds_lstTableAdapters.tbl_est_year_adpt
+        adpt.Fill(ds.tbl_est_lst)
+        ' lst_estimates: converted ones are [id_ord] Not = '0', the others [id_ord] = '0'.
+        Assert.Equal("O-1", ds.tbl_est_lst.Select("[id_ord] Not = '0'").Single()("ord_nb"))
+        Assert.Equal(2, ds.tbl_est_lst.Select("[id_ord] = '0'").Single()("id_est"))
+        adpt_year.Fill(ds.tbl_est_year)
+        Assert.Equal({"2025", "2024"}, ds.tbl_est_year.Select(Function(r) r.est_year).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Customers_list_their_phone_and_mail_through_pmfe_and_the_mail_list_names_them()
+        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 1, "y", "ACME")
+        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "n", "Beta")
+        sub_add("tbl_phone", "id_phone, id_cust, id_supp, phone", 1, 1, 0, "+33 1 23")
+        sub_add("tbl_mail", "id_mail, id_cust, id_supp, mail", 1, 1, 0, "a@acme.test")
+        sub_add("tbl_pmfe_cust", "id_cust, id_phone, id_fax, id_mobil, id_mail", 1, 1, 0, 0, 1)
+        Dim adpt As New ds_lstTableAdapters.tbl_cust_lst_adpt, adpt_mail As New ds_lstTableAdapters.tbl_mail_cust_supp_adpt
+        adpt.Fill(ds.tbl_cust_lst)
+        Assert.Equal({"+33 1 23", "a@acme.test"}, {ds.tbl_cust_lst.FindByid_cust(1).phone, ds.tbl_cust_lst.FindByid_cust(1).mail})
+        Assert.Equal("Beta", ds.tbl_cust_lst.FindByid_cust(2).cust_name)
+        adpt_mail.Fill(ds.tbl_mail_cust_supp)
+        Assert.Equal("ACME", ds.tbl_mail_cust_supp.Select("[id_cust] > 0").Single()("cust_name"))
+    End Sub
+
+    <Fact>
+    Public Sub Supplier_selection_lists_each_service_with_its_supplier()
+        sub_add("tbl_supp", "id_supp, supp_cat, supp_name, supp_compl", 1, "t", "Novak", "Jan")
+        sub_add("tbl_srv", "id_srv, id_supp, srv_word, srv_judge, srv_id_slng, srv_id_tlng", 1, 1, 0.08D, 1, 1, 2)
+        sub_add("tbl_srv", "id_srv, id_supp, srv_word, srv_judge, srv_id_slng, srv_id_tlng", 2, 1, 0.1D, 0, 2, 1)
+        Dim adpt As New ds_lstTableAdapters.tbl_supp_sel_adpt
+        adpt.Fill(ds.tbl_supp_sel)
+        ' frm_suppliers_sel filters on the languages and the sworn flag.
+        Dim rws = ds.tbl_supp_sel.Select("[srv_id_slng] = '1' And [srv_id_tlng] = '2' And [srv_judge] = 'True'")
+        Assert.Equal("Novak Jan", rws.Single()("name"))
+        Assert.Equal(0.08D, rws.Single()("srv_word"))
+    End Sub
+
+End Class
