@@ -5,7 +5,7 @@ Partial Public Class ds_frm
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tabletbl_cat = CType(MyBase.Tables("tbl_cat"),tbl_catDataTable)
         If (initTable = true) Then
             If (Not (Me.tabletbl_cat) Is Nothing) Then

@@ -55,7 +55,6 @@ Partial Public Class ds_frm
     
     Public Delegate Sub tbl_vat_exceptRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_vat_exceptRowChangeEvent)
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class tbl_appli_legRowChangeEvent
         Inherits Global.System.EventArgs
         

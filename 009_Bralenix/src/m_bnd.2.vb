@@ -1,4 +1,4 @@
-Module m_bnd
+Partial Module m_bnd
     ''' <summary>
     ''' bind datasources of all binding sources to datasets
     ''' </summary>

@@ -1,21 +1,21 @@
 Partial Module m_bnd
 
-    Friend bnds_dtl_slng As BindingSource
-    Friend bnds_dtl_tlng As BindingSource
+    'Friend bnds_dtl_slng As BindingSource
+    'Friend bnds_dtl_tlng As BindingSource
 
-    Friend bnds_cust As BindingSource
-    Friend bnds_dtl As BindingSource
-    Friend bnds_est As BindingSource
-    Friend bnds_inv As BindingSource
-    Friend bnds_inv_frm As BindingSource
-    Friend bnds_inv_year As BindingSource
-    Friend bnds_ord_listing As BindingSource
-    Friend bnds_prs As BindingSource
+    'Friend bnds_cust As BindingSource
+    'Friend bnds_dtl As BindingSource
+    'Friend bnds_est As BindingSource
+    'Friend bnds_inv As BindingSource
+    'Friend bnds_inv_frm As BindingSource
+    'Friend bnds_inv_year As BindingSource
+    'Friend bnds_ord_listing As BindingSource
+    'Friend bnds_prs As BindingSource
 
-    Friend bnds_acc As BindingSource
-    Friend bnds_vat As BindingSource
+    'Friend bnds_acc As BindingSource
+    'Friend bnds_vat As BindingSource
 
-    Friend bnds_inv_lst As BindingSource
+    'Friend bnds_inv_lst As BindingSource
 
 #Region "Bnd-Estimate"
     'sub bnd estimates add

@@ -4,32 +4,32 @@ Partial Module m_bnd
 
     'Invoices
     'Orders
-    Friend bnds_ord_year As BindingSource
-    Friend bnds_ord_frm As BindingSource
+    'Friend bnds_ord_year As BindingSource
+    'Friend bnds_ord_frm As BindingSource
 
     'Address of the customer (delivery)
     'Address of the customer (Billing)
-    Friend bnds_faddr As BindingSource
+    'Friend bnds_faddr As BindingSource
     'Customer listing for current order/invoice
     'Customer listing
     'Contacts list
-    Friend bnds_cont As BindingSource
+    'Friend bnds_cont As BindingSource
     'Contacts listing
-    Friend bnds_cont_listing As BindingSource
+    'Friend bnds_cont_listing As BindingSource
     'Detail of order/invoice
     ''' <summary>
     ''' This feeds dgv_detail_costs. Its rows are keyed by id_dtl_cst, not id_dtl.
     ''' </summary>
-    Friend bnds_dtl_cst As BindingSource
+    'Friend bnds_dtl_cst As BindingSource
     'Supplier listing for purchases
     'Accounts listing
     'Vat listing
     'Terms adapter for terms list on forms estimates/orders/invoices
     'Supplier listing adapter
     'all suppliers list for mailing purpose
-    Friend bnds_supp_lst As BindingSource
+    'Friend bnds_supp_lst As BindingSource
     'all customers and suppliers list for mailing
-    Friend bnds_mail_cust_supp As BindingSource
+    'Friend bnds_mail_cust_supp As BindingSource
     'personnal profil listing
 
 

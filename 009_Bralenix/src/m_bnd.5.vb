@@ -6,20 +6,20 @@ Partial Module m_bnd
     ''' ds_list.tbl_prch_ord_add, and both order subs call adpt_supp_listing.Fill, so they must be
     ''' set before those subs run.
     ''' </summary>
-    Friend ds_list As ds_lst
-    Friend dt_prch_add As ds_frm.tbl_dtl_cstDataTable
-    Friend adpt_dtl_prch_add As ds_frmTableAdapters.tbl_dtl_cst_adpt
+    'Friend ds_list As ds_lst
+    'Friend dt_prch_add As ds_frm.tbl_dtl_cstDataTable
+    'Friend adpt_dtl_prch_add As ds_frmTableAdapters.tbl_dtl_cst_adpt
 #End Region
 
 
 #Region "Declaration des BindingSource"
-    Friend bnds_mail As BindingSource
-    Friend bnds_ord_inv As BindingSource
-    Friend bnds_prch_frm As BindingSource
-    Friend bnds_prch_listing As BindingSource
-    Friend bnds_prch_year As BindingSource
-    Friend bnds_prch_supp_add As BindingSource
-    Friend bnds_ord_lst As BindingSource
+    'Friend bnds_mail As BindingSource
+    'Friend bnds_ord_inv As BindingSource
+    'Friend bnds_prch_frm As BindingSource
+    'Friend bnds_prch_listing As BindingSource
+    'Friend bnds_prch_year As BindingSource
+    'Friend bnds_prch_supp_add As BindingSource
+    'Friend bnds_ord_lst As BindingSource
 #End Region
 
 

@@ -5,17 +5,17 @@ Partial Module m_bnd
     ''' Sort on a field that is still Nothing throws NullReferenceException, which ends in the sub's
     ''' Catch.
     ''' </summary>
-    Friend bnds_prch As BindingSource, bnds_prch_frm As BindingSource, bnds_prs As BindingSource, _
-    bnds_supp_listing As BindingSource, bnds_prch_lst As BindingSource, bnds_prch_delivery As BindingSource, bnds_prch_paid As BindingSource, _
-    bnds_dtl_cat As BindingSource, bnds_dtl_slng As BindingSource, bnds_dtl_tlng As BindingSource
+    'Friend bnds_prch As BindingSource, bnds_prch_frm As BindingSource, bnds_prs As BindingSource, _
+    'bnds_supp_listing As BindingSource, bnds_prch_lst As BindingSource, bnds_prch_delivery As BindingSource, bnds_prch_paid As BindingSource, _
+    'bnds_dtl_cat As BindingSource, bnds_dtl_slng As BindingSource, bnds_dtl_tlng As BindingSource
     ''' <summary>
     ''' bnds_mail fills the customer mail grids and also lbx_mail on both purchase forms, so the
     ''' rows it holds show on all of them.
     ''' </summary>
-    Friend bnds_addr As BindingSource, bnds_bnk As BindingSource, bnds_cont As BindingSource, _
-    bnds_cust As BindingSource, bnds_cust_listing As BindingSource, bnds_dtl_cst As BindingSource, _
-    bnds_faddr As BindingSource, bnds_fax As BindingSource, bnds_mail As BindingSource, _
-    bnds_mobil As BindingSource, bnds_leg As BindingSource, bnds_phone As BindingSource
+    'Friend bnds_addr As BindingSource, bnds_bnk As BindingSource, bnds_cont As BindingSource, _
+    'bnds_cust As BindingSource, bnds_cust_listing As BindingSource, bnds_dtl_cst As BindingSource, _
+    'bnds_faddr As BindingSource, bnds_fax As BindingSource, bnds_mail As BindingSource, _
+    'bnds_mobil As BindingSource, bnds_leg As BindingSource, bnds_phone As BindingSource
     ''' <summary>
     ''' Datas binding the form frm_purchases_cst (Note: No binding for the listing)
     ''' </summary>

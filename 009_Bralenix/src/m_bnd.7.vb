@@ -2,46 +2,46 @@ Partial Module m_bnd
 
     '//gestion stats 
 
-    Friend bnds_bnk As BindingSource
-    Friend bnds_fax As BindingSource
-    Friend bnds_mobil As BindingSource
-    Friend bnds_leg As BindingSource
+    'Friend bnds_bnk As BindingSource
+    'Friend bnds_fax As BindingSource
+    'Friend bnds_mobil As BindingSource
+    'Friend bnds_leg As BindingSource
 
-    Friend bnds_cust_lst As BindingSource
+    'Friend bnds_cust_lst As BindingSource
 
 
     '//actions stats orders
-    Friend bnds_sts_ord_adv As BindingSource
-    Friend bnds_sts_ord_glb As BindingSource
-    Friend bnds_sts_cust_glb As BindingSource
+    'Friend bnds_sts_ord_adv As BindingSource
+    'Friend bnds_sts_ord_glb As BindingSource
+    'Friend bnds_sts_cust_glb As BindingSource
     '//actions stats langs
-    Friend bnds_sts_lng_s As BindingSource
-    Friend bnds_sts_lng_s_glb As BindingSource
+    'Friend bnds_sts_lng_s As BindingSource
+    'Friend bnds_sts_lng_s_glb As BindingSource
 
-    Friend bnds_sts_lng_t As BindingSource
+    'Friend bnds_sts_lng_t As BindingSource
 
-    Friend bnds_sts_lng_cmb As BindingSource
-    Friend bnds_sts_lng_cmb_glb As BindingSource
+    'Friend bnds_sts_lng_cmb As BindingSource
+    'Friend bnds_sts_lng_cmb_glb As BindingSource
     '//actions stats categories
-    Friend bnds_sts_cat As BindingSource
-    Friend bnds_sts_cat_glb As BindingSource
+    'Friend bnds_sts_cat As BindingSource
+    'Friend bnds_sts_cat_glb As BindingSource
     '//grpah shares
-    Friend bnds_ord_m_1_sts As BindingSource
-    Friend bnds_ord_q_sts As BindingSource
-    Friend bnds_ord_q_1_sts As BindingSource
-    Friend bnds_grph_ord_m As BindingSource
-    Friend bnds_grph_ord_glb As BindingSource
-    Friend bnds_cust_sts_1 As BindingSource
+    'Friend bnds_ord_m_1_sts As BindingSource
+    'Friend bnds_ord_q_sts As BindingSource
+    'Friend bnds_ord_q_1_sts As BindingSource
+    'Friend bnds_grph_ord_m As BindingSource
+    'Friend bnds_grph_ord_glb As BindingSource
+    'Friend bnds_cust_sts_1 As BindingSource
 
 
-    Friend bnds_lng_s_sts As BindingSource
-    Friend bnds_lng_s_sts_1 As BindingSource
-    Friend bnds_lng_t_sts As BindingSource
-    Friend bnds_lng_t_sts_1 As BindingSource
-    Friend bnds_lng_t_glb_sts As BindingSource
-    Friend bnds_lng_cmb_sts_1 As BindingSource
-    Friend bnds_lng_cmb_glb_sts As BindingSource
-    Friend bnds_cat_sts_1 As BindingSource
+    'Friend bnds_lng_s_sts As BindingSource
+    'Friend bnds_lng_s_sts_1 As BindingSource
+    'Friend bnds_lng_t_sts As BindingSource
+    'Friend bnds_lng_t_sts_1 As BindingSource
+    'Friend bnds_lng_t_glb_sts As BindingSource
+    'Friend bnds_lng_cmb_sts_1 As BindingSource
+    'Friend bnds_lng_cmb_glb_sts As BindingSource
+    'Friend bnds_cat_sts_1 As BindingSource
 
 
     Friend Sub sub_bnd_cust_mdf()

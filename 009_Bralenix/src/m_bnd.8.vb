@@ -7,8 +7,8 @@ Partial Module m_bnd
     ''' current position set through one form is what every other form bound to the same source
     ''' sees.
     ''' </summary>
-    Friend bnds_srv As BindingSource
-    Friend bnds_supp As BindingSource
+    'Friend bnds_srv As BindingSource
+    'Friend bnds_supp As BindingSource
 
 #Region "supp_property"
 
