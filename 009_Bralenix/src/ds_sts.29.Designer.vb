@@ -910,6 +910,60 @@ Partial Public Class ds_sts
         
         Private eventAction As Global.System.Data.DataRowAction
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As tbl_sts_ord_m_1Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As tbl_sts_ord_m_1Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
+    
+    Public Delegate Sub tbl_sts_catRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_catRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_cat_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_cat_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_custRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_custRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_cust_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_cust_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_cmbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_cmbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_cmb_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_cmb_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_sRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_sRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_s_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_s_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_tRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_tRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_lng_t_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_lng_t_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_advRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_advRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_adv_1RowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_adv_1RowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_glbRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_glbRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_mRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_mRowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_m_1RowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_m_1RowChangeEvent)
+    
+    Public Delegate Sub tbl_sts_ord_qRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_sts_ord_qRowChangeEvent)
+    
+    Public Delegate Sub tbl_testRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_testRowChangeEvent)
     
 End Class
