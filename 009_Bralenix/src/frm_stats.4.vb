@@ -1,14 +1,6 @@
 Partial Public Class frm_stats
     Inherits frm_01_frm
 
-    Private str_year_1 As String
-    ''' <summary>
-    ''' Totals for the selected year, taken from the hidden grid and later divided into monthly
-    ''' averages.
-    ''' </summary>
-    Private dc_nb As Decimal
-    Private dc_total As Decimal
-    Private dc_cost As Decimal
 
     Private Sub dgv_lng_1_ColumnHeaderMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgv_lng_1.ColumnHeaderMouseClick
         Dim str_clm As String
