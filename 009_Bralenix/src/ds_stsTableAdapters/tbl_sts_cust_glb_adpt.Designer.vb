@@ -1,0 +1,126 @@
+Imports System.Data.Common
+Imports System.Data.SqlServerCe
+
+Namespace ds_stsTableAdapters
+    
+    '''<summary>
+    '''Reads the orders of all years per customer.
+    '''</summary>
+    <System.ComponentModel.DataObjectAttribute(true),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.ComponentModel.ToolboxItem(true),  _
+     System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class tbl_sts_cust_glb_adpt
+        Inherits System.ComponentModel.Component
+        
+        Private WithEvents _adapter As SqlCeDataAdapter
+        
+        Private _connection As SqlCeConnection
+        
+        Private _commandCollection() As SqlCeCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Friend ReadOnly Property Adapter() As SqlCeDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As SqlCeConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),SqlCeCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As SqlCeCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New SqlCeDataAdapter()
+            Dim tableMapping As System.Data.Common.DataTableMapping = New System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "tbl_sts_cust_glb"
+            tableMapping.ColumnMappings.Add("cust_total", "cust_total")
+            tableMapping.ColumnMappings.Add("cust_costs", "cust_costs")
+            tableMapping.ColumnMappings.Add("cust_margin", "cust_margin")
+            tableMapping.ColumnMappings.Add("cust_name", "cust_name")
+            tableMapping.ColumnMappings.Add("cust_reg", "cust_reg")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New SqlCeConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.BralenixDBConnectionString
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New SqlCeCommand(0) {}
+            Me._commandCollection(0) = New SqlCeCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT " & _
+                "SUM(tbl_ord.ord_total) AS cust_total, SUM(tbl_ord.ord_costs) AS cust_costs, SUM(tbl_ord.ord_total - tbl_ord.ord_costs) AS cust_margin, tbl_cust.cust_name, tbl_cust.cust_reg " & _
+                "FROM tbl_ord INNER JOIN tbl_cust ON tbl_ord.id_cust = tbl_cust.id_cust " & _
+                "GROUP BY tbl_cust.id_cust, tbl_cust.cust_name, tbl_cust.cust_reg " & _
+                "ORDER BY cust_total DESC"
+            Me._commandCollection(0).CommandType = System.Data.CommandType.Text
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As ds_sts.tbl_sts_cust_glbDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+End Namespace
