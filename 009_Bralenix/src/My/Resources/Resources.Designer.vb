@@ -167,7 +167,7 @@ Namespace My.Resources
         '''<summary>
         '''  Recherche une ressource localisée de type System.Drawing.Bitmap.
         '''</summary>
-        Public ReadOnly Property Norroza_7() As System.Drawing.Bitmap
+        Public ReadOnly Property Jerome_7() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Norroza_7", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
