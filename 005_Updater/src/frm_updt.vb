@@ -7,7 +7,7 @@ Public Class frm_updt
 
     Private Sub frm_updt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         My.Computer.FileSystem.DeleteFile(gstr_path + "\update.zip")
-        Process.Start("Bralenix.exe")
+        Process.Start(Path.Combine(gstr_path, "Bralenix.exe"))
     End Sub
 
     Private Sub frm_updt_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -26,7 +26,7 @@ Public Class frm_updt
         Catch ex As Exception
             MsgBox(Err.Description)
             Application.Exit()
-            Process.Start("Bralenix.exe")
+            Process.Start(Path.Combine(gstr_path, "Bralenix.exe"))
         End Try
 
     End Sub
