@@ -1,7 +1,7 @@
 Public Class frm_01_frm
 
 #Region "Events"
-    Friend Sub frm_01_frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Friend Overridable Sub frm_01_frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         '——————————————————————
         ' Init
@@ -69,7 +69,7 @@ Public Class frm_01_frm
 
     End Sub ' frm_01_frm_Load
 
-    Friend Sub frm_01_frm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Friend Overridable Sub frm_01_frm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
     End Sub ' frm_01_frm_Shown
@@ -83,7 +83,7 @@ Public Class frm_01_frm
     End Sub ' frm_01_frm_KeyDown
 
     ' structure
-    Friend Sub lst_year_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_year.SelectedValueChanged
+    Friend Overridable Sub lst_year_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_year.SelectedValueChanged
 
     End Sub ' lst_year_SelectedValueChanged
 
@@ -153,14 +153,14 @@ Public Class frm_01_frm
         e.DrawFocusRectangle()
     End Sub ' lst_listing_DrawItem
 
-    Friend Sub lst_listing_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lst_listing.MouseWheel
+    Friend Overridable Sub lst_listing_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lst_listing.MouseWheel
 
     End Sub ' lst_listing_MouseWheel
 
-    Friend Sub lst_listing_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_listing.SelectedValueChanged
+    Friend Overridable Sub lst_listing_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_listing.SelectedValueChanged
     End Sub
 
-    Friend Sub lst_listing_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_listing.SelectedIndexChanged
+    Friend Overridable Sub lst_listing_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_listing.SelectedIndexChanged
 
     End Sub
 
@@ -238,11 +238,11 @@ Public Class frm_01_frm
 
     ' indicateurs de page
 
-    Friend Sub pct_left_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pct_left.Click
+    Friend Overridable Sub pct_left_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pct_left.Click
 
     End Sub 'pct_left_Click
 
-    Friend Sub pct_right_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pct_right.Click
+    Friend Overridable Sub pct_right_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pct_right.Click
 
     End Sub 'pct_right_Click
 
@@ -386,11 +386,11 @@ Public Class frm_01_frm
         Me.Cursor = Cursors.Default
     End Sub 'bt_liste_Click
 
-    Friend Sub bt_option_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_option.Click
+    Friend Overridable Sub bt_option_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_option.Click
 
     End Sub ' bt_option_Click
 
-    Friend Sub bt_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_print.Click
+    Friend Overridable Sub bt_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_print.Click
 
         'Déclarations
         Dim int_print As Integer = My.Settings.st_print
@@ -428,7 +428,7 @@ Public Class frm_01_frm
         End If
     End Sub 'bt_print_Click
 
-    Friend Sub bt_view_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_view.Click
+    Friend Overridable Sub bt_view_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_view.Click
 
         'Déclarations
         Dim int_print As Integer = My.Settings.st_print
@@ -508,7 +508,7 @@ Public Class frm_01_frm
         Me.Cursor = Cursors.Default
     End Sub 'bt_add_Click
 
-    Friend Sub bt_modify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_modify.Click
+    Friend Overridable Sub bt_modify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_modify.Click
         ' Déclarations
         Dim frm As String
 
@@ -612,7 +612,7 @@ Public Class frm_01_frm
         Me.Cursor = Cursors.Default
     End Sub 'bt_modify_Click
 
-    Friend Sub bt_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_delete.Click
+    Friend Overridable Sub bt_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_delete.Click
 
     End Sub 'bt_delete_Click
 
@@ -880,7 +880,7 @@ Public Class frm_01_frm
 
 #End Region
 
-    Friend Sub tbp_02_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbp_02.Enter
+    Friend Overridable Sub tbp_02_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbp_02.Enter
 
     End Sub
 End Class

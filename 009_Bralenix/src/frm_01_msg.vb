@@ -7,7 +7,7 @@ Public Class frm_01_msg
     ''' Fonts must be set before the layout step, because the subtitle is placed using the title
     ''' label's height, which follows its font.
     ''' </summary>
-    Friend Sub frm_01_msg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Friend Overridable Sub frm_01_msg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         sub_fonts_msg()
         sub_clr_msg()
         sub_dsgn_msg()

@@ -10,7 +10,7 @@ Public Class frm_purchases_cst
         Me.Dispose()
 
     End Sub
-    Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The base load runs first, before any of this form's own setup.
         MyBase.frm_01_mod_Load(sender, e)
 
@@ -62,7 +62,7 @@ Public Class frm_purchases_cst
         lbl_id.Text = h_lbl_id.Text.PadLeft(4, "0")
 
     End Sub
-    Friend Overrides Sub frm_01_mod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Friend Overrides Sub frm_01_mod_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.frm_01_mod_Shown(sender, e)
 
         ' -----------------------------------------------------------------------------------------
@@ -188,7 +188,7 @@ Public Class frm_purchases_cst
     End Sub
     Private Sub rb_language_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_language_2.Click
     End Sub
-    Friend Overrides Sub bt_print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_print.Click
+    Friend Overrides Sub bt_print_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.bt_print_Click(sender, e)
 
         Dim o_rpt As Microsoft.Reporting.WinForms.ReportViewer
@@ -207,7 +207,7 @@ Public Class frm_purchases_cst
         Me.Cursor = Cursors.Default
 
     End Sub
-    Friend Overrides Sub bt_view_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_view.Click
+    Friend Overrides Sub bt_view_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.bt_view_Click(sender, e)
 
         Me.Cursor = Cursors.WaitCursor
@@ -220,7 +220,7 @@ Public Class frm_purchases_cst
         Me.Cursor = Cursors.Default
 
     End Sub
-    Friend Overrides Sub bt_close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_close.Click
+    Friend Overrides Sub bt_close_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.bt_close_Click(sender, e)
 
         Me.Close()

@@ -1,4 +1,4 @@
-Module m_design
+Partial Module m_design
 
 #Region "v1.1"
 

@@ -1,4 +1,4 @@
-Module m_design
+Partial Module m_design
 
 #Region "estimates mdf form"
     ''' <summary>
