@@ -290,7 +290,7 @@ Partial Public Class frm_orders_mdf
             Dim myid As Integer
             ' A new line id is the highest id in the whole table plus one, not the highest among
             ' this order's lines only. Ids 3, 7 and 12 give 13, and an empty table gives 1.
-            myid = Me.m_bnd.ds.tbl_dtl.Compute("Max(id_dtl)", vbNullString)
+            myid = m_bnd.ds.tbl_dtl.Compute("Max(id_dtl)", vbNullString)
             myid += 1
             e.Row.Cells("col_id_dtl").Value = myid
 
@@ -305,7 +305,7 @@ Partial Public Class frm_orders_mdf
             Dim myid As Integer
             ' This follows the same rule for cost lines, read from id_dtl_cst. Ids 4 and 9 give
             ' 10.
-            myid = Me.m_bnd.ds.tbl_dtl_cst.Compute("Max(id_dtl_cst)", vbNullString)
+            myid = m_bnd.ds.tbl_dtl_cst.Compute("Max(id_dtl_cst)", vbNullString)
             myid += 1
             e.Row.Cells("col_cst_id_dtl").Value = myid
 

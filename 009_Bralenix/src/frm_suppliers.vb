@@ -47,7 +47,7 @@ Partial Public Class frm_suppliers
         End If
         ' The no-records mode depends on the supplier table row count, not on the listing item
         ' count.
-        If Me.m_bnd.ds.tbl_supp.Rows.Count < 1 Then
+        If m_bnd.ds.tbl_supp.Rows.Count < 1 Then
             Me.sub_no_records(True)
         Else
             Me.sub_no_records(False)
@@ -64,9 +64,9 @@ Partial Public Class frm_suppliers
         MyBase.frm_01_frm_Shown(sender, e)
         ' The flag is cleared before frm_start opens, so the same error is not handled again on a
         ' later Shown.
-        If Me.m_varsys.gstr_error = "error" Then
-            Me.m_varsys.gstr_error = ""
-            Me.m_functions.sub_open_frm(frm_start)
+        If m_varsys.gstr_error = "error" Then
+            m_varsys.gstr_error = ""
+            m_functions.sub_open_frm(frm_start)
         End If
         Me.WindowState = FormWindowState.Maximized
     End Sub
@@ -74,26 +74,26 @@ Partial Public Class frm_suppliers
     Private Sub frm_suppliers_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' The arrow keys move the listing binding source. At the first or last row, BindingSource
         ' keeps its position, so nothing changes.
-        If e.KeyCode = Keys.Up Then Me.m_bnd.bnds_supp_listing.MovePrevious()
-        If e.KeyCode = Keys.Down Then Me.m_bnd.bnds_supp_listing.MoveNext()
+        If e.KeyCode = Keys.Up Then m_bnd.bnds_supp_listing.MovePrevious()
+        If e.KeyCode = Keys.Down Then m_bnd.bnds_supp_listing.MoveNext()
     End Sub
 
     Private Sub frm_suppliers_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
         ' A positive delta (wheel turned away from the user) moves back. Zero or negative moves
         ' forward.
         If e.Delta > 0 Then
-            Me.m_bnd.bnds_supp_listing.MovePrevious()
+            m_bnd.bnds_supp_listing.MovePrevious()
         Else
-            Me.m_bnd.bnds_supp_listing.MoveNext()
+            m_bnd.bnds_supp_listing.MoveNext()
         End If
     End Sub
 
     Friend Overrides Sub lst_listing_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.lst_listing_MouseWheel(sender, e)
         If e.Delta > 0 Then
-            Me.m_bnd.bnds_supp_listing.MovePrevious()
+            m_bnd.bnds_supp_listing.MovePrevious()
         Else
-            Me.m_bnd.bnds_supp_listing.MoveNext()
+            m_bnd.bnds_supp_listing.MoveNext()
         End If
     End Sub
 
@@ -149,10 +149,10 @@ Partial Public Class frm_suppliers
 
     Private Sub lbl_link_web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_link_web.Click
         '---VERY USEFUL TO CALL A WEB SITE!---
-        Dim f As Boolean = Me.m_varsys.wb.f_check_connexion()
+        Dim f As Boolean = m_varsys.wb.f_check_connexion()
         ' Without a connection, message 001 is shown and no process is started.
         If f = False Then  ' no connexion available'
-            Me.m_varsys.msg.sub_msg_001(Me.m_varsys.gstr_appli)
+            m_varsys.msg.sub_msg_001(m_varsys.gstr_appli)
         Else
             Dim path As String = Me.lbl_link_web.Text
             ' The label text goes as is to the shell, which opens a web address in the default
@@ -164,45 +164,45 @@ Partial Public Class frm_suppliers
     'page - 1
     Friend Overrides Sub pct_left_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.pct_left_Click(sender, e)
-        Me.m_bnd.bnds_supp_listing.MovePrevious()
+        m_bnd.bnds_supp_listing.MovePrevious()
     End Sub
 
     Friend Overrides Sub pct_right_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.pct_right_Click(sender, e)
-        Me.m_bnd.bnds_supp_listing.MoveNext()
+        m_bnd.bnds_supp_listing.MoveNext()
     End Sub
 
     Private Sub pct_addr_left_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_addr_left.Click
-        Me.m_bnd.bnds_addr.MovePrevious()
+        m_bnd.bnds_addr.MovePrevious()
         ' The counter is refreshed after every click, so it stays correct even when the move does
         ' nothing at either end.
-        Me.lbl_addr_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_addr)
+        Me.lbl_addr_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_addr)
     End Sub
 
     Private Sub pct_addr_right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_addr_right.Click
-        Me.m_bnd.bnds_addr.MoveNext()
-        Me.lbl_addr_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_addr)
+        m_bnd.bnds_addr.MoveNext()
+        Me.lbl_addr_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_addr)
     End Sub
 
     Private Sub pct_legal_left_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_legal_left.Click
-        Me.m_bnd.bnds_leg.MovePrevious()
-        Me.lbl_legal_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_leg)
+        m_bnd.bnds_leg.MovePrevious()
+        Me.lbl_legal_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_leg)
 
     End Sub
 
     Private Sub pct_legal_right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_legal_right.Click
-        Me.m_bnd.bnds_leg.MoveNext()
-        Me.lbl_legal_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_leg)
+        m_bnd.bnds_leg.MoveNext()
+        Me.lbl_legal_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_leg)
     End Sub
 
     Private Sub pct_bank_left_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_bank_left.Click
-        Me.m_bnd.bnds_bnk.MovePrevious()
-        Me.lbl_bank_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_bnk)
+        m_bnd.bnds_bnk.MovePrevious()
+        Me.lbl_bank_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_bnk)
     End Sub
 
     Private Sub pct_bank_right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_bank_right.Click
-        Me.m_bnd.bnds_bnk.MoveNext()
-        Me.lbl_bank_nb.Text = Me.m_varsys.fnc.f_position(Me.m_bnd.bnds_bnk)
+        m_bnd.bnds_bnk.MoveNext()
+        Me.lbl_bank_nb.Text = m_varsys.fnc.f_position(m_bnd.bnds_bnk)
     End Sub
     '
     '  MENU CONTEXTUEL
@@ -210,7 +210,7 @@ Partial Public Class frm_suppliers
     Friend Overrides Sub bt_option_Click(ByVal sender As System.Object, ByVal e As EventArgs)
         MyBase.bt_option_Click(sender, e)
         ' The selection form opens modally, so this form waits until it closes.
-        Me.m_functions.sub_open_modal(frm_suppliers_sel)
+        m_functions.sub_open_modal(frm_suppliers_sel)
     End Sub
 
 End Class
