@@ -5,6 +5,9 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             'install
             My.Settings.Upgrade()
+            ' Mono writes a setting never assigned in this run as an empty value on Save (a host fault):
+            ' each setting is assigned to itself once, before any Save, so its default survives.
+            For Each p As System.Configuration.SettingsProperty In My.Settings.Properties : My.Settings(p.Name) = My.Settings(p.Name) : Next
             gstr_appli = My.Settings.st_appli
             gstr_font = My.Settings.st_font
             gstr_path_appl = My.Application.Info.DirectoryPath
