@@ -1,0 +1,58 @@
+' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
+#If BRALENIX Then
+Imports Xunit
+Imports Bralenix
+
+' Statistics by year (job 50): frm_stats, opened as the start screen opens it, on orders saved
+' through the program's own tables and m_records.
+<Collection("database")>
+Public Class StatsTests
+
+    <Fact>
+    Public Sub A_month_quarter_and_customer_of_the_year_stand_beside_the_year_before()
+        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "sts_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(str_dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        gstr_lng = "EN" : gstr_appli = "Bralenix"
+        fnc.f_culture_info(gstr_lng)
+        Dim st = Bralenix.My.MySettings.Default
+        dsgn.sub_fonts_init(st.st_font)
+        dsgn.sub_clr_init(st.st_clr_fond, st.st_clr_pnl, st.st_clr_tbp, st.st_clr_txt_1, st.st_clr_bt_fr, st.st_clr_bt_bg)
+        dsgn.sub_dsgn_init()
+        lng.sub_txt_init(gstr_lng)
+        msg.sub_msg_init(gstr_lng)
+        m_bnd.sub_bnds_open()
+
+        Dim int_y As Integer = Year(Today)
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("cust_name") = "Acme" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        For Each ord In {({int_y, 15, 100, 40}), ({int_y, 20, 50, 10}), ({int_y - 1, 2, 70, 20})}
+            Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+            row_ord("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust")
+            row_ord("ord_date") = DateSerial(ord(0), 3, ord(1)).ToShortDateString()
+            row_ord("ord_year") = CStr(ord(0))
+            row_ord("ord_total") = ord(2) : row_ord("ord_costs") = ord(3)
+            m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        Next
+        m_records.sub_ord_updt()
+        m_records.sub_sts_updt()
+
+        TestSupport.AnswerDialogs()
+        Dim frm As frm_stats = Bralenix.My.MyProject.Forms.frm_stats
+        frm.Show()
+        Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal(CStr(int_y), frm.lst_year.Text)
+        ' March: 150 this year against 70 the year before; the first quarter and the customer 150.
+        Assert.Equal({"03", "150"}, {frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_m").Value, CStr(frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_total").Value)})
+        Assert.Equal({"03", "70"}, {frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_m").Value, CStr(frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_total").Value)})
+        Assert.Equal(150D, frm.dgv_ord_q.Rows(0).Cells("dgv_ord_q_total").Value)
+        Assert.Equal(150D, frm.dgv_cust.Rows(0).Cells("dgv_cust_total").Value)
+        frm.Close()
+    End Sub
+
+End Class
+#End If
