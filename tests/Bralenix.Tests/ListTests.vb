@@ -1,5 +1,4 @@
 ' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
-#If BRALENIX Then
 Imports System.Data.SqlServerCe
 Imports Bralenix
 Imports Xunit
@@ -174,4 +173,3 @@ Public Class ListTests
     End Sub
 
 End Class
-#End If

@@ -1,5 +1,4 @@
 ' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
-#If BRALENIX Then
 Imports Xunit
 Imports Bralenix
 
@@ -55,4 +54,3 @@ Public Class StatsTests
     End Sub
 
 End Class
-#End If
