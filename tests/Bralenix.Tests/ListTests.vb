@@ -1,4 +1,3 @@
-' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
 Imports System.Data.SqlServerCe
 Imports Bralenix
 Imports Xunit

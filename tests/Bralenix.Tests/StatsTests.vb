@@ -1,4 +1,3 @@
-' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
 Imports Xunit
 Imports Bralenix
 
@@ -9,19 +8,7 @@ Public Class StatsTests
 
     <Fact>
     Public Sub A_month_quarter_and_customer_of_the_year_stand_beside_the_year_before()
-        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "sts_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(str_dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
-        gstr_lng = "EN" : gstr_appli = "Bralenix"
-        fnc.f_culture_info(gstr_lng)
-        Dim st = Bralenix.My.MySettings.Default
-        dsgn.sub_fonts_init(st.st_font)
-        dsgn.sub_clr_init(st.st_clr_fond, st.st_clr_pnl, st.st_clr_tbp, st.st_clr_txt_1, st.st_clr_bt_fr, st.st_clr_bt_bg)
-        dsgn.sub_dsgn_init()
-        lng.sub_txt_init(gstr_lng)
-        msg.sub_msg_init(gstr_lng)
-        m_bnd.sub_bnds_open()
+        TestSupport.OpenData()
 
         Dim int_y As Integer = Year(Today)
         Dim row_cust = m_bnd.ds.tbl_cust.NewRow()

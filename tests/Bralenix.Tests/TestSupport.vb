@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Bralenix
 
 ' Shared test helpers: message boxes are modal, so a test that reaches one answers it here.
 Public Module TestSupport
@@ -19,6 +20,28 @@ Public Module TestSupport
         If tmr Is Nothing Then tmr = New Timer With {.Interval = 50}
         tmr.Start()
     End Sub
+
+    ''' <summary>
+    ''' A fresh copy of the shipped database as |DataDirectory|, and the program's helpers set up
+    ''' in English as frm_start_open sets them, then m_bnd.sub_bnds_open. Answers message boxes.
+    ''' </summary>
+    Public Function OpenData() As String
+        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(str_dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        gstr_lng = "EN" : gstr_appli = "Bralenix" : gstr_year = CStr(Year(Now))
+        fnc.f_culture_info(gstr_lng)
+        Dim st = Bralenix.My.MySettings.Default
+        dsgn.sub_fonts_init(st.st_font)
+        dsgn.sub_clr_init(st.st_clr_fond, st.st_clr_pnl, st.st_clr_tbp, st.st_clr_txt_1, st.st_clr_bt_fr, st.st_clr_bt_bg)
+        dsgn.sub_dsgn_init()
+        lng.sub_txt_init(gstr_lng)
+        msg.sub_msg_init(gstr_lng)
+        AnswerDialogs()
+        m_bnd.sub_bnds_open()
+        Return str_dir
+    End Function
 
     Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
