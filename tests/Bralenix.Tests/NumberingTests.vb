@@ -3,7 +3,7 @@ Imports Xunit
 ' 003's NumberGenerator as the program calls it through m_varsys.NB_Add.
 Public Class NumberingTests
 
-    Private ReadOnly nb As New Numbering.NumberGenerator
+    Private ReadOnly nb As Numbering.NumberGenerator = Bralenix.m_varsys.NB_Add
     Private ReadOnly yy As String = Year(Now).ToString().Substring(2)
 
     <Fact>

@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports Bralenix
 
+' One test at a time: the program's forms, settings and database are process-wide.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Shared test helpers: message boxes are modal, so a test that reaches one answers it here.
 Public Module TestSupport
 
