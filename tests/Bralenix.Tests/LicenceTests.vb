@@ -47,17 +47,17 @@ Public Class LicenceTests
             WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & int_port)
             m_varsys.gstr_appli = "Bralenix"
             m_varsys.LNG.sub_txt_init("EN")
-            My.Settings.st_appli_status = "notactivated"
+            Bralenix.My.MySettings.Default.st_appli_status = "notactivated"
 
             AnswerDialogs()
-            Dim frm As frm_rgst = My.Forms.frm_rgst
+            Dim frm As frm_rgst = Bralenix.My.MyProject.Forms.frm_rgst
             frm.Show()
             frm.txt_user.Text = "ACME"
             frm.txt_licence.Text = str_key
             frm.bt_ok.PerformClick()
             Assert.Equal({m_varsys.LNG.str_rgst_cust_error}, Shown)
-            Assert.Equal("notactivated", My.Settings.st_appli_status)
-            Assert.Equal("", My.Settings.st_rgst_cust)
+            Assert.Equal("notactivated", Bralenix.My.MySettings.Default.st_appli_status)
+            Assert.Equal("", Bralenix.My.MySettings.Default.st_rgst_cust)
             frm.Close()
         Finally
             WebRequest.DefaultWebProxy = prx
