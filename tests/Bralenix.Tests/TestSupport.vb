@@ -36,6 +36,8 @@ Public Module TestSupport
         gstr_lng = "EN" : gstr_appli = "Bralenix" : gstr_year = CStr(Year(Now))
         fnc.f_culture_info(gstr_lng)
         Dim st = Bralenix.My.MySettings.Default
+        ' as the program does at its start: Mono saves settings never assigned as empty values
+        For Each p As Configuration.SettingsProperty In st.Properties : st(p.Name) = st(p.Name) : Next
         dsgn.sub_fonts_init(st.st_font)
         dsgn.sub_clr_init(st.st_clr_fond, st.st_clr_pnl, st.st_clr_tbp, st.st_clr_txt_1, st.st_clr_bt_fr, st.st_clr_bt_bg)
         dsgn.sub_dsgn_init()
