@@ -235,6 +235,7 @@ Partial Class frm_01_cfg
         '
         'dgv_list
         '
+        Me.dgv_list.AllowUserToAddRows = False ' the forms allow it in their add mode; Mono fails on an unbound grid's new row at its first show
         Me.dgv_list.AllowUserToResizeColumns = False
         Me.dgv_list.AllowUserToResizeRows = False
         Me.dgv_list.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.None

@@ -1,4 +1,6 @@
 Partial Public Class frm_01_cfg
+    ' Set while a derived form's CellValidating commits the edit (see there)
+    Friend bol_commit As Boolean
     ''' <summary>
     ''' Opacity is zeroed so the window stays invisible while it is sized and styled. Nothing in
     ''' this class raises it again, so a derived form must restore it, for example in Shown, or the
@@ -286,7 +288,7 @@ Partial Public Class frm_01_cfg
 
 
                 If m_varsys.gstr_lng = "EN" Then
-                    dgv_list_col_1.Width = 0
+                    dgv_list_col_1.Width = dgv_list_col_1.MinimumWidth ' Windows clamps 0 to it, Mono throws
                     dgv_list_col_2.Width = dgv_list.Width
 
                     dgv_list_col_1.Visible = False

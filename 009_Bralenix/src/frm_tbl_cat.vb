@@ -563,7 +563,8 @@ Public Class frm_tbl_cat
         '----------------------------------------
         MyBase.dgv_list_CellValidating(sender, e)
 
-        dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If bol_commit OrElse dgv_list.ReadOnly Then Exit Sub ' Mono raises CellValidating on each EndEdit, a read-only grid's too, and again inside CommitEdit (host differences)
+        bol_commit = True : dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit) : bol_commit = False
 
         If gstr_lng = "EN" Then
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then

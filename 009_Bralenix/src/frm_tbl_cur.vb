@@ -276,7 +276,8 @@ Public Class frm_tbl_cur
     Friend Overrides Sub dgv_list_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
         MyBase.dgv_list_CellValidating(sender, e)
         ' The edit is committed first so Value holds the typed text before the compulsory check.
-        dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If bol_commit OrElse dgv_list.ReadOnly Then Exit Sub ' Mono raises CellValidating on each EndEdit, a read-only grid's too, and again inside CommitEdit (host differences)
+        bol_commit = True : dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit) : bol_commit = False
         If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then ' compulsory entry
             ' The empty-entry check is skipped while Cancel has focus, so the user can leave an
             ' empty cell by cancelling.

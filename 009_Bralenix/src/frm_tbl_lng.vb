@@ -352,7 +352,8 @@ Public Class frm_tbl_lng
         MyBase.dgv_list_CellValidating(sender, e)                                               ' specifics to this form
         ' Pushes the typed text into the cell value before the checks below, because Value still
         ' holds the old content until the edit is committed.
-        Me.dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If bol_commit OrElse dgv_list.ReadOnly Then Exit Sub ' Mono raises CellValidating on each EndEdit, a read-only grid's too, and again inside CommitEdit (host differences)
+        bol_commit = True : Me.dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit) : bol_commit = False
 
         '-------------------------------------------------------------------------------------------------------------------------------------------------------------
         Dim int_rpl As Integer

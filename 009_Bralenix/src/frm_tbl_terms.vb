@@ -391,7 +391,8 @@ Public Class frm_tbl_terms
         MyBase.dgv_list_CellValidating(sender, e)
 
         ' --- Stop datagridview validation
-        dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If bol_commit OrElse dgv_list.ReadOnly Then Exit Sub ' Mono raises CellValidating on each EndEdit, a read-only grid's too, and again inside CommitEdit (host differences)
+        bol_commit = True : dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit) : bol_commit = False
 
         ' ----- Checks -----
 

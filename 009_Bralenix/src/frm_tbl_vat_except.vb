@@ -250,7 +250,8 @@ Public Class frm_tbl_vat_except
     Friend Overrides Sub dgv_list_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
         MyBase.dgv_list_CellValidating(sender, e)
         'Vide le cache
-        dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If bol_commit OrElse dgv_list.ReadOnly Then Exit Sub ' Mono raises CellValidating on each EndEdit, a read-only grid's too, and again inside CommitEdit (host differences)
+        bol_commit = True : dgv_list.CommitEdit(DataGridViewDataErrorContexts.Commit) : bol_commit = False
         If gstr_lng = "EN" Then
             ' In English an empty dgv_list_col_2 is refused. It is let through only when Cancel
             ' has the focus, so the user can still leave.
