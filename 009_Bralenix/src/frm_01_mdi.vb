@@ -19,6 +19,11 @@ Public Class frm_01_mdi
         startup.MdiParent = Me
         Me.Text = gstr_appli
         startup.Text = ""
+        ' Mono (a host fault): an AutoSize form lays its MdiClient out at 1x1 instead of filling it,
+        ' and with no window manager Maximized leaves the window as it is: it takes the screen itself.
+        Me.AutoSize = False
+        Me.WindowState = FormWindowState.Normal
+        Me.Bounds = Screen.PrimaryScreen.WorkingArea
         Me.WindowState = FormWindowState.Maximized
         startup.Show()
 
