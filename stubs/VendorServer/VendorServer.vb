@@ -73,10 +73,13 @@ Module VendorServer
         End Try
     End Sub
 
+    ' A zip (the update) goes with its length, which the Updater's progress bar needs; texts run
+    ' to the close of the connection, so that Mono frees it even where the caller never closes the stream.
     Private Sub sub_reply(ByVal stm As NetworkStream, ByVal a_status As String, ByVal a_body As Byte())
-        Dim str_head As String = "HTTP/1.1 " & a_status & vbCrLf & "Content-Type: " & _
-            If(a_body.Length > 1 AndAlso a_body(0) = 80 AndAlso a_body(1) = 75, "application/zip", "text/plain") & vbCrLf & _
-            "Content-Length: " & a_body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+        Dim bln_zip As Boolean = a_body.Length > 1 AndAlso a_body(0) = 80 AndAlso a_body(1) = 75
+        Dim str_head As String = "HTTP/1.1 " & a_status & vbCrLf & _
+            If(bln_zip, "Content-Type: application/zip" & vbCrLf & "Content-Length: " & a_body.Length, "Content-Type: text/plain") & vbCrLf & _
+            "Connection: close" & vbCrLf & vbCrLf
         sub_write(stm, Encoding.ASCII.GetBytes(str_head))
         sub_write(stm, a_body)
     End Sub
