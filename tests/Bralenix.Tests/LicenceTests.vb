@@ -1,5 +1,3 @@
-' Kept out of the build until the test project references 009 (define BRALENIX then, or drop this guard).
-#If BRALENIX Then
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -66,4 +64,3 @@ Public Class LicenceTests
     End Sub
 
 End Class
-#End If
