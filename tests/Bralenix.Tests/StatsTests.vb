@@ -1,0 +1,43 @@
+Imports Xunit
+Imports Bralenix
+
+' Statistics by year (job 50): frm_stats, opened as the start screen opens it, on orders saved
+' through the program's own tables and m_records.
+<Collection("database")>
+Public Class StatsTests
+
+    <Fact>
+    Public Sub A_month_quarter_and_customer_of_the_year_stand_beside_the_year_before()
+        TestSupport.OpenData()
+
+        Dim int_y As Integer = Year(Today)
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("cust_name") = "Acme" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        For Each ord In {({int_y, 15, 100, 40}), ({int_y, 20, 50, 10}), ({int_y - 1, 2, 70, 20})}
+            Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+            row_ord("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust")
+            row_ord("ord_date") = DateSerial(ord(0), 3, ord(1)).ToShortDateString()
+            row_ord("ord_year") = CStr(ord(0))
+            row_ord("ord_total") = ord(2) : row_ord("ord_costs") = ord(3)
+            m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        Next
+        m_records.sub_ord_updt()
+        m_records.sub_sts_updt()
+
+        TestSupport.AnswerDialogs()
+        Dim frm As frm_stats = Bralenix.My.MyProject.Forms.frm_stats
+        frm.Show()
+        Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal(CStr(int_y), frm.lst_year.Text)
+        ' March: 150 this year against 70 the year before; the first quarter and the customer 150.
+        Assert.Equal({"03", "150"}, {frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_m").Value, CStr(frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_total").Value)})
+        Assert.Equal({"03", "70"}, {frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_m").Value, CStr(frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_total").Value)})
+        Assert.Equal(150D, frm.dgv_ord_q.Rows(0).Cells("dgv_ord_q_total").Value)
+        Assert.Equal(150D, frm.dgv_cust.Rows(0).Cells("dgv_cust_total").Value)
+        frm.Close()
+    End Sub
+
+End Class
