@@ -1,0 +1,51 @@
+Imports System.Reflection
+Imports Bralenix
+Imports Xunit
+
+Public Class FormsTests
+
+    ' The program's start: MyApplication_Startup, then frm_start_open (licence check, data, folders),
+    ' whose closing shows frm_01_mdi with frm_start inside. The reminder and frm_msg_db are closed
+    ' as they come.
+    <Fact>
+    Public Sub Start_path_shows_the_start_screen_in_the_main_window()
+        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(str_dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        Bralenix.My.MySettings.Default.st_lng = "EN" : Bralenix.My.MySettings.Default.Save()
+        Dim frms = Bralenix.My.MyProject.Forms
+        Dim lst_closed As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In {frms.frm_rgst_msg, frms.frm_rgst_msg_pay, frms.frm_msg_db}
+                                     If f.Visible Then lst_closed.Add(f.Name) : f.Close()
+                                 Next
+                             End Sub
+        AnswerDialogs()
+        tmr.Start()
+        Dim app = Bralenix.My.MyProject.Application
+        app.GetType().GetMethod("MyApplication_Startup", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, New Object() {Nothing, Nothing})
+        frms.frm_start_open.Show()
+        Dim dt_end As Date = Now.AddSeconds(90)
+        Do Until (frms.frm_01_mdi.Visible AndAlso frms.frm_start.Visible AndAlso lst_closed.Contains("frm_msg_db")) OrElse Now > dt_end
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        tmr.Stop()
+        Try
+            Assert.Same(frms.frm_01_mdi, frms.frm_start.MdiParent)
+            Assert.Equal("no", gstr_rgst)
+            Assert.Contains("frm_rgst_msg", lst_closed)
+            Assert.Contains("frm_msg_db", lst_closed)
+            Assert.Equal("&Estimates", frms.frm_start.bt_cmd_1.Text)
+            ' the start screen fills the main window (Mono laid an AutoSize form's MdiClient out at 1x1)
+            Assert.True(frms.frm_start.Width > 600, "frm_start width " & frms.frm_start.Width)
+            Assert.True(frms.frm_start.bt_cmd_8.Right < frms.frm_start.Width, "bt_cmd_8 outside")
+            Assert.Equal("Arial", Bralenix.My.MySettings.Default.st_font)
+        Finally
+            frms.frm_01_mdi.Close()
+        End Try
+    End Sub
+
+End Class
