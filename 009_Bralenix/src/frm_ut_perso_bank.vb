@@ -16,7 +16,7 @@ Public Class frm_ut_perso_bank
         lbl_type.Font = dsgn.fnt_lbl_type
 
         ' design job
-        ' m_design.sub_dsgn_ut_perso_bank() was never written: the cfg base lays the form out, as for its twin frm_tbl_acc
+        m_design.sub_dsgn_ut_perso_bank()
 
         ' subs to be ran
         sub_start()

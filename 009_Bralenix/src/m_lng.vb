@@ -2029,21 +2029,6 @@ Module m_lng
 
     End Sub
 
-    ' frm_tbl_appli_leg (never opened) edits the same table as frm_tbl_leg and takes its texts.
-    Friend Sub sub_txt_tbl_appli_leg()
-
-        Dim frm As frm_tbl_appli_leg = frm_tbl_appli_leg
-
-        frm.lbl_title.Text = lng.str_legal_info
-        frm.lbl_type.Text = lng.str_warning_tbl
-        frm.lbl_info.Text = lng.str_lbl_info_max & " 50"
-        frm.dgv_list_col_1.HeaderText = lng.str_siret
-        frm.dgv_list_col_2.HeaderText = lng.str_vat_nb
-
-        frm = Nothing
-
-    End Sub
-
     Friend Sub sub_txt_tbl_cat()
 
         Dim frm As frm_tbl_cat = frm_tbl_cat
@@ -2349,23 +2334,6 @@ Module m_lng
     Friend Sub sub_txt_tbl_acc()
 
         Dim frm As frm_tbl_acc = frm_tbl_acc
-
-        frm.lbl_title.Text = lng.str_bank_details
-        frm.lbl_type.Text = lng.str_warning_tbl
-
-        frm.dgv_list_col_1.HeaderText = lng.str_ut_denomination
-        frm.dgv_list_col_2.HeaderText = lng.str_bank_name
-        frm.dgv_list_col_3.HeaderText = lng.str_iban
-        frm.dgv_list_col_4.HeaderText = lng.str_bic
-
-        frm = Nothing
-
-    End Sub
-
-    ' frm_ut_perso_bank (never opened) edits the same table as frm_tbl_acc and takes its texts.
-    Friend Sub sub_txt_ut_perso_bank()
-
-        Dim frm As frm_ut_perso_bank = frm_ut_perso_bank
 
         frm.lbl_title.Text = lng.str_bank_details
         frm.lbl_type.Text = lng.str_warning_tbl

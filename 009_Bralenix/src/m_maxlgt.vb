@@ -23,13 +23,6 @@ Module m_maxlgt
         End With
     End Sub
 
-    Friend Sub sub_maxlgt_appli_leg()
-        With frm_tbl_appli_leg
-            .dgv_list_col_1.MaxInputLength = 50
-            .dgv_list_col_2.MaxInputLength = 50
-        End With
-    End Sub
-
     Friend Sub sub_maxlgt_cat()
         With frm_tbl_cat
             .dgv_list_col_1.MaxInputLength = 30
