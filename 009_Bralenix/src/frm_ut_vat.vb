@@ -31,6 +31,9 @@ Public Class frm_ut_vat
         ' Both lists are filtered, so switching between month and quarter keeps the chosen year.
         m_bnd.bnds_vat_dclr_q.Filter = "vat_year LIKE '" & lst_year.Text & "'"
         m_bnd.bnds_vat_dclr_m.Filter = "vat_year LIKE '" & lst_year.Text & "'"
+        ' Mono (a host fault): a filter change rebuilds the grid rows without DataBindingComplete,
+        ' so the tax column is computed here.
+        dgv_list_DataBindingComplete(dgv_list, Nothing)
         lbl_title.Visible = True
         lbl_subtitle.Visible = True
         dgv_list.Visible = True
@@ -53,6 +56,7 @@ Public Class frm_ut_vat
     Private Sub lst_year_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_year.SelectionChangeCommitted
         m_bnd.bnds_vat_dclr_q.Filter = "vat_year LIKE '" & lst_year.Text & "'"
         m_bnd.bnds_vat_dclr_m.Filter = "vat_year LIKE '" & lst_year.Text & "'"
+        dgv_list_DataBindingComplete(dgv_list, Nothing)
     End Sub
 
     Private Sub rb_month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_month.Click

@@ -535,6 +535,7 @@ Module m_records
             m_bnd.adpt_inv_year.Fill(m_bnd.ds_list.tbl_inv_year)
             m_bnd.adpt_vat_dclr_m.Fill(m_bnd.ds_list.tbl_vat_dclr_m)
             m_bnd.adpt_vat_dclr_q.Fill(m_bnd.ds_list.tbl_vat_dclr_q)
+            m_bnd.adpt_vat_year.Fill(m_bnd.ds_list.tbl_vat_year)
             m_bnd.adpt_dtl_rpt.Fill(m_bnd.ds_list.tbl_dtl_rpt)
             m_bnd.adpt_dtl_rpt_inv.Fill(m_bnd.ds_list.tbl_dtl_rpt_inv)
         Catch ex As Exception
