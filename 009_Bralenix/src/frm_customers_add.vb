@@ -155,7 +155,7 @@ Public Class frm_customers_add
 
             ' This is set after the regular/occasional switch, so the new customer is picked in
             ' the list as it stands once that handler has run.
-            frm_customers.lst_listing.SelectedValue = str_id_cust
+            frm_customers.lst_listing.SelectedValue = CInt(str_id_cust)
             frm_customers.tbc_1.SelectTab(0)
             frm_customers.sub_no_records(False)
             ' Clears the customer choice on the order form before its customer list is refreshed.

@@ -99,7 +99,7 @@ Partial Public Class frm_suppliers_add
 
             '/ Affichage de la fiche
             '/ -------------------------------------------------------------
-            frm_suppliers.lst_listing.SelectedValue = str_id_supp
+            frm_suppliers.lst_listing.SelectedValue = CInt(str_id_supp)
             '/ -------------------------------------------------------------
 
             '/ Affichage du premier volet

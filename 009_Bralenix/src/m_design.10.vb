@@ -146,7 +146,7 @@ Partial Module m_design
             .dgv_list_col_3.Width = .dgv_list.Width * 0.15
             .dgv_list_col_4.Width = .dgv_list.Width * 0.15
             .dgv_list_col_5.Width = .dgv_list.Width * 0.3
-            .dgv_list_col_6.Width = 0
+            .dgv_list_col_6.Visible = False ' a Width of 0 is below MinimumWidth and throws
 
             m_varsys.dsgn.sub_dsgn_dgv_lst(.dgv_list)
 
@@ -244,7 +244,7 @@ Partial Module m_design
             .dgv_list_col_3.Width = .dgv_list.Width * 0.15
             .dgv_list_col_4.Width = .dgv_list.Width * 0.15
             .dgv_list_col_5.Width = .dgv_list.Width * 0.3
-            .dgv_list_col_6.Width = 0
+            .dgv_list_col_6.Visible = False ' a Width of 0 is below MinimumWidth and throws
 
             m_varsys.dsgn.sub_dsgn_dgv_lst(.dgv_list)
 

@@ -21,6 +21,7 @@ Module m_records
             ' tbl_cust unchanged.
             row = objdataTable.NewRow()
             With frm_customers_add
+                row.Item("id_cust") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 row.Item("cust_rdate") = Trim(.txt_rdate.Text)
                 row.Item("cust_reg") = .h_lbl_reg.Text
                 row.Item("cust_direct") = .h_lbl_direct.Text
@@ -164,6 +165,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_supp
             row = objdataTable.NewRow()
             With frm_suppliers_add
+                row.Item("id_supp") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 row.Item("supp_rdate") = Trim(.txt_rdate.Text)
                 row.Item("supp_cat") = .h_lbl_cat.Text
                 row.Item("supp_name") = .txt_1.Text

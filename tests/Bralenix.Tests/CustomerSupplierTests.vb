@@ -1,0 +1,65 @@
+Imports Xunit
+Imports Bralenix
+
+' Customers and suppliers (jobs 37-49): the program's own forms, opened as the start screen opens
+' them, on records entered through the add forms. Grid rows go in as rows of the grids' tables
+' (Mono's DataGridView cancels its own new row on a bound, filtered grid: a host fault).
+<Collection("database")>
+Public Class CustomerSupplierTests
+
+    ' Another run's Save may have left the shared test settings empty (DESIGN: Mono's empty settings).
+    Public Sub New()
+        Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    ' Adds a customer through frm_customers_add with one row in each address, phone and mail grid.
+    Private Shared Function AddCustomer(str_name As String, str_web As String, str_mail As String) As frm_customers
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        If Not frm_c.Visible Then frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = str_name
+        frm.txt_link_web.Text = str_web
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        For Each grid In {({m_bnd.ds.tbl_addr, "addr_1", "1 Main Street"}), ({m_bnd.ds.tbl_faddr, "faddr_1", "PO Box 9"}),
+                          ({m_bnd.ds.tbl_phone, "phone", "0102030405"}), ({m_bnd.ds.tbl_mail, "mail", str_mail}),
+                          ({m_bnd.ds.tbl_bnk, "bnk_iban", "FR76 0000"})}
+            Dim row As DataRow = CType(grid(0), DataTable).NewRow()
+            row(CStr(grid(1))) = grid(2) : row("id_cust") = int_id
+            CType(grid(0), DataTable).Rows.Add(row)
+        Next
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick()
+        Application.DoEvents()
+        Return frm_c
+    End Function
+
+    <Fact>
+    Public Sub A_customer_added_is_browsed_with_its_address_web_site_and_bank_and_listed()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "http://acme.example", "info@acme.example")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Assert.Equal("Acme", frm_c.txt_1.Text)
+        Assert.Equal("1 Main Street", frm_c.txt_addr_1.Text)
+        Assert.Equal("http://acme.example", frm_c.lbl_link_web.Text)
+        Assert.Equal("info@acme.example", frm_c.dgv_mail.Rows(0).Cells("dgv_mail_col_1").Value)
+        Assert.Equal("FR76 0000", frm_c.txt_bank_iban.Text)
+
+        ' The customers list rebuilds its contact directory on opening.
+        Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
+        lst.Show() : Application.DoEvents()
+        Assert.Equal({"Acme", "0102030405", "info@acme.example"}, {lst.dgv_list.Rows(0).Cells("dgv_list_col_1").Value,
+                     lst.dgv_list.Rows(0).Cells("dgv_list_col_2").Value, lst.dgv_list.Rows(0).Cells("dgv_list_col_5").Value})
+        lst.Close() : frm_c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_without_a_name_is_refused_with_the_programs_message()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("", "", "x@y.z")
+        Assert.Equal({"Mandatory data!"}, TestSupport.Shown)
+        Assert.Equal(0, m_bnd.ds.tbl_cust.Rows.Count)
+        Bralenix.My.MyProject.Forms.frm_customers_add.Close() : frm_c.Close()
+    End Sub
+
+End Class
