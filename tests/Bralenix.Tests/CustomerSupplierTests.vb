@@ -62,4 +62,36 @@ Public Class CustomerSupplierTests
         Bralenix.My.MyProject.Forms.frm_customers_add.Close() : frm_c.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_customer_is_modified_printed_and_deleted()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim int_id As Integer = CInt(frm_c.h_lbl_id.Text)
+
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.txt_1.Text = "Acme Ltd" : frm_m.txt_1.DataBindings("Text").WriteValue() ' as leaving the box does
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Equal("Acme Ltd", m_bnd.adpt_cust.GetData().FindByid_cust(int_id).cust_name)
+
+        ' Print: the customer sheet goes through the report viewer to the printer.
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        frm_c.bt_print.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Assert.Contains("rpt_cust.rdlc", out.ToString()) ' the viewer stand-in's print summary
+
+        ' Delete, confirmed: the customer and its rows leave the database.
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_c.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Null(m_bnd.adpt_cust.GetData().FindByid_cust(int_id))
+        Assert.Equal(0, m_bnd.ds.tbl_mail.Select("id_cust = " & int_id).Length)
+        frm_c.Close()
+    End Sub
+
 End Class
