@@ -17,7 +17,9 @@ Module m_functions
             lfrm_open.Text = ""
             ' Needs an active child. With none, this throws and the catch opens frm_start.
             frm_01_mdi.ActiveMdiChild.Close()
-            lfrm_open.WindowState = FormWindowState.Minimized
+            ' Mono (a host fault): a minimized MDI child is parked off screen and stays there once its Shown
+            ' maximizes it, so it opens in its normal state here.
+            If Type.GetType("Mono.Runtime") Is Nothing Then lfrm_open.WindowState = FormWindowState.Minimized
             lfrm_open.Show()
 
         Catch ex As Exception
