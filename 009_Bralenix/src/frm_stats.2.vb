@@ -54,7 +54,17 @@ Partial Public Class frm_stats
         If lst_year.Items.Count > 0 Then
             lst_year.SelectedIndex = 0
         End If
+        Call sub_prct()
         Me.WindowState = FormWindowState.Maximized
+    End Sub
+    ''' <summary>
+    ''' Mono (a host fault): a grid whose binding source is refilled or filtered again raises no
+    ''' DataBindingComplete, so the percentages are computed again here after such a change.
+    ''' </summary>
+    Private Sub sub_prct()
+        dgv_ord_adv_1_DataBindingComplete(Nothing, Nothing) : dgv_ord_m_DataBindingComplete(Nothing, Nothing) : dgv_ord_m_1_DataBindingComplete(Nothing, Nothing)
+        dgv_ord_q_DataBindingComplete(Nothing, Nothing) : dgv_ord_q_1_DataBindingComplete(Nothing, Nothing) : dgv_ord_glb_DataBindingComplete(Nothing, Nothing)
+        dgv_cust_DataBindingComplete(Nothing, Nothing) : dgv_cust_1_DataBindingComplete(Nothing, Nothing) : dgv_cust_glb_DataBindingComplete(Nothing, Nothing)
     End Sub
     Private Sub rpv_RenderingComplete(ByVal sender As System.Object, ByVal e As Microsoft.Reporting.WinForms.RenderingCompleteEventArgs) Handles rpv.RenderingComplete
         ' Printing starts only after the report has finished rendering. The viewer is then cleared
@@ -160,10 +170,12 @@ Partial Public Class frm_stats
         ' year and str_year_1 are filtered side by side.
         bnds_cust_sts.Filter = "[ord_year] = '" & str_year & "' AND [cust_reg] = 'y'"
         bnds_cust_sts_1.Filter = "[ord_year] = '" & str_year_1 & "' AND [cust_reg] = 'y'"
+        Call sub_prct()
     End Sub
     Private Sub rb_cust_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_cust_2.Click
         bnds_cust_sts.Filter = "[ord_year] = '" & str_year & "' AND [cust_reg] = 'n'"
         bnds_cust_sts_1.Filter = "[ord_year] = '" & str_year_1 & "' AND [cust_reg] = 'n'"
+        Call sub_prct()
     End Sub
     Private Sub rb_lng_s_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_lng_s.Click
         dgv_lng.DataSource = bnds_lng_s_sts

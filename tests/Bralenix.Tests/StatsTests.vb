@@ -40,4 +40,43 @@ Public Class StatsTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub The_preview_of_the_results_tab_reaches_its_report_on_the_figures_of_the_year()
+        TestSupport.OpenData()
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        Dim int_y As Integer = Year(Today)
+        For Each ord In {({int_y, 100, 40}), ({int_y - 1, 70, 20})}
+            Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+            row_ord("ord_date") = DateSerial(ord(0), 3, 1).ToShortDateString()
+            row_ord("ord_year") = CStr(ord(0))
+            row_ord("ord_total") = ord(1) : row_ord("ord_costs") = ord(2)
+            m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        Next
+        m_records.sub_ord_updt()
+        m_records.sub_sts_updt()
+
+        TestSupport.AnswerDialogs()
+        Dim frm As frm_stats = Bralenix.My.MyProject.Forms.frm_stats
+        frm.Show()
+        Application.DoEvents()
+        ' Margin over total in March: 60 of 100 this year, 50 of 70 the year before.
+        Assert.Equal({0.6, 50 / 70}, {CDbl(frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_prct").Value), CDbl(frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_prct").Value)})
+        Dim str_rpt As String = ""
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 tmr.Stop()
+                                 Dim rpv = Bralenix.My.MyProject.Forms.frm_rpt_lst.rpv
+                                 str_rpt = IO.Path.GetFileName(rpv.LocalReport.ReportPath)
+                                 For Each src In rpv.LocalReport.DataSources
+                                     str_rpt &= " " & src.Name & ":" & CType(src.Value, BindingSource).Count
+                                 Next
+                                 Bralenix.My.MyProject.Forms.frm_rpt_lst.Close()
+                             End Sub
+        tmr.Start()
+        frm.tbc_1.SelectedTab = frm.tbp_01
+        frm.bt_view_Click(Nothing, Nothing)
+        Assert.Equal("rpt_sts_rslt.rdlc tbl_sts_ord_m:1 tbl_sts_ord_q:1 tbl_sts_ord_glb:2 tbl_sts_ord_adv:1", str_rpt)
+        frm.Close()
+    End Sub
+
 End Class
