@@ -225,6 +225,8 @@ Public Class frm_rpt
     ''' with a size of 1152 x 1026.
     ''' </summary>
     Private Sub sub_dsgn_rpt()
+        ' Mono (a host fault): an AutoSize form whose only child fills it lays itself out at 1x1.
+        Me.AutoSize = False
         Me.Location = New System.Drawing.Point(CInt(dsgn.int_screen_w * 0.2), _
                                                     CInt(dsgn.int_screen_h * 0.03))
         Me.Width = CInt(dsgn.int_screen_w * 0.6)
