@@ -5,7 +5,7 @@ Public Class frm_estimates_add
     ''' </summary>
     Private Sub frm_estimates_add_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
-        frm_estimates.lst_listing.SetSelected(0, True)
+        If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SetSelected(0, True) ' none before the first estimate
         frm_estimates.sub_flt()
     End Sub
     ''' <summary>

@@ -274,6 +274,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_est
             row = objdataTable.NewRow()
             With frm_estimates_add
+                row.Item("id_est") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 ' Optional links: each id is set only when its hidden label holds a number.
                 ' Otherwise the column keeps the default it got from NewRow.
                 If IsNumeric(.h_lbl_id_cust.Text) Then
