@@ -69,7 +69,7 @@ Public Class frm_estimates_add
     Private Sub lst_customers_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.SelectionChangeCommitted
         If Not IsNumeric(str_id_est) Or str_id_est = "" Then h_lbl_id.Text = "0" : Exit Sub
     End Sub
-    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged
+    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged, lst_customers.SelectedValueChanged ' Mono's drop-down list raises no TextChanged on a choice
         ' Blank text in registered mode hides the fields again and resets the customer and contact
         ' ids. Any other text enables Validate.
         If IsNothing(Me.lst_customers.SelectedValue) Then Exit Sub

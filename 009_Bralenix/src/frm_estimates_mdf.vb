@@ -192,7 +192,7 @@ Public Class frm_estimates_mdf
         If IsNumeric(str_id_est) = False Or str_id_est = String.Empty Then h_lbl_id.Text = "0" : Exit Sub
     End Sub
 
-    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged
+    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged, lst_customers.SelectedValueChanged ' Mono's drop-down list raises no TextChanged on a choice
 
         If IsNothing(Me.lst_customers.SelectedValue) = True Then Exit Sub
 

@@ -106,7 +106,7 @@ Partial Public Class frm_orders_add
         h_lbl_id_faddr.Text = h_id_faddr.Text
     End Sub
     'Catching the deletion 
-    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged
+    Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged, lst_customers.SelectedValueChanged ' Mono's drop-down list raises no TextChanged on a choice
         ' Deleting the customer text does not change the selected value, so the text change is
         ' watched as well.
         sub_customers_ok()

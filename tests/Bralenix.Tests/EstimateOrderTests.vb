@@ -1,0 +1,76 @@
+Imports System.Reflection
+Imports Xunit
+Imports Bralenix
+
+' Estimates and orders (jobs 5-19) through the program's own forms and modules. Grid lines go in
+' as rows of the grid's table, then the grid's own end-of-edit handler totals them (Mono's
+' DataGridView cancels its own new row on a bound, filtered grid: a host fault).
+<Collection("database")>
+Public Class EstimateOrderTests
+
+    Public Sub New()
+        Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    ' A profile set as default and one registered customer, as the admin center and the customer
+    ' screens leave them; the estimates screen open as the start screen opens it.
+    Private Shared Function f_open_est() As frm_estimates
+        TestSupport.OpenData()
+        Dim row_prs = m_bnd.ds.tbl_prs.NewRow()
+        row_prs("id_prs") = 1 : row_prs("prs_profil") = "MAIN"
+        m_bnd.ds.tbl_prs.Rows.Add(row_prs)
+        m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs)
+        Bralenix.My.MySettings.Default.st_prs = 1
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("id_cust") = 1 : row_cust("cust_name") = "ACME" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        Dim frm As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        frm.Show() : Application.DoEvents()
+        Return frm
+    End Function
+
+    ' A detail line typed into a grid: the row in the grid's table, then the grid's end-of-edit.
+    Private Shared Sub sub_line(frm As Form, dgv As DataGridView, str_id As String, str_col_id As String, dec_rate As Decimal, dec_qty As Decimal)
+        Dim int_id = If(m_bnd.ds.tbl_dtl.Rows.Count = 0, 1, m_bnd.ds.tbl_dtl.Compute("Max(id_dtl)", Nothing) + 1)
+        dgv.AllowUserToAddRows = False ' no new row of its own (see above)
+        Dim row = m_bnd.ds.tbl_dtl.NewRow()
+        row("id_dtl") = int_id
+        row(str_col_id) = CInt(str_id) : row("id_cat") = 1 : row("id_lng_s") = 1 : row("id_lng_t") = 2
+        row("dtl_rate") = dec_rate : row("dtl_qty") = dec_qty
+        m_bnd.ds.tbl_dtl.Rows.Add(row)
+        Application.DoEvents()
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_id_dtl").Value = int_id).Cells("col_qty")
+        frm.GetType().GetMethod("dgv_detail_CellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {dgv, Nothing})
+    End Sub
+
+    Private Shared Function f_add_est(str_object As String) As String
+        Dim add As frm_estimates_add = Bralenix.My.MyProject.Forms.frm_estimates_add
+        add.Show() : Application.DoEvents()
+        add.rb_registred.Checked = True : add.rb_registred.PerformClick()
+        add.lst_customers.SelectedValue = 1
+        add.txt_object.Text = str_object
+        add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+        sub_line(add, add.dgv_detail, add.h_lbl_id.Text, "id_est", 0.12D, 1000)
+        sub_line(add, add.dgv_detail, add.h_lbl_id.Text, "id_est", 30, 2)
+        Dim str_nb = add.txt_1.Text
+        TestSupport.AnswerDialogs()
+        add.ActiveControl = add.bt_validate ' the click takes the focus first
+        add.bt_validate.PerformClick() : Application.DoEvents()
+        Return str_nb
+    End Function
+
+    <Fact>
+    Public Sub An_estimate_is_created_with_its_lines_and_browsed_by_year()
+        Dim frm = f_open_est()
+        Dim str_nb = f_add_est("Manual")
+        ' (Mono's Form.Close validates every box, so the number's check runs once more after the save.)
+        Assert.Equal("A new record was added successfully under No.: " & str_nb, TestSupport.Shown.Last())
+        Dim row_est = m_bnd.adpt_est.GetData().Rows(0)
+        Assert.Equal({"ACME", "Manual", "180"}, {row_est("est_cust"), row_est("est_object"), CStr(row_est("est_total"))})
+        Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_est = " & row_est("id_est")).Length)
+        Assert.Equal({str_nb, "180.00", "2"}, {frm.txt_1.Text, frm.lbl_detail_total.Text, CStr(frm.dgv_detail.Rows.Count)})
+        frm.Close()
+    End Sub
+
+End Class
