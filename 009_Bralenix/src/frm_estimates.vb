@@ -220,6 +220,7 @@ Public Class frm_estimates
                 Dim tbl_ord As New DataTable
                 tbl_ord = m_bnd.ds.tbl_ord
                 Dim row_ord As DataRow = tbl_ord.NewRow()
+                row_ord("id_ord") = If(tbl_ord.Rows.Count < 1, 1, tbl_ord.Compute("Max(id_ord)", Nothing) + 1) ' the highest, as read below
                 row_ord("id_cust") = _id_cust
                 row_ord("id_est") = _id_est
                 row_ord("ord_nb") = _nb

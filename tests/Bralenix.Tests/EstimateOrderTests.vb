@@ -73,4 +73,47 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
+        Dim frm = f_open_est()
+        Dim str_nb = f_add_est("Manual")
+        Dim int_id = CInt(frm.h_lbl_id.Text)
+
+        ' Modify (frm_01_frm.bt_modify passes the id as gstr_pass_1).
+        gstr_pass_1 = frm.h_lbl_id.Text
+        Dim mdf As frm_estimates_mdf = Bralenix.My.MyProject.Forms.frm_estimates_mdf
+        mdf.Show() : Application.DoEvents()
+        mdf.txt_object.Text = "Handbook" : mdf.txt_object.DataBindings("Text").WriteValue()
+        TestSupport.AnswerDialogs()
+        mdf.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Equal("Handbook", m_bnd.adpt_est.GetData().FindByid_est(int_id).est_object)
+        frm.sub_flt() : Application.DoEvents() ' as choosing it in the listing does
+
+        ' => Order: a new order with the estimate's lines and total; the estimate shows its number.
+        TestSupport.AnswerDialogs()
+        frm.bt_option.PerformClick() : Application.DoEvents()
+        Dim row_ord = m_bnd.adpt_ord.GetData().Rows(0)
+        Assert.Equal({"A new record was added successfully under No.: " & row_ord("ord_nb")}, TestSupport.Shown)
+        Assert.Equal({int_id, row_ord("id_ord")}, {row_ord("id_est"), m_bnd.adpt_est.GetData().FindByid_est(int_id).id_ord})
+        Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord")).Length)
+        Assert.Equal(row_ord("ord_nb"), frm.txt_order_nb.Text)
+        ' Converting it again is refused with the program's message.
+        TestSupport.AnswerDialogs()
+        frm.bt_option.PerformClick() : Application.DoEvents()
+        Assert.Equal(1, TestSupport.Shown.Count) : Assert.Contains(CStr(row_ord("ord_nb")), TestSupport.Shown(0))
+        Assert.Equal(1, m_bnd.adpt_ord.GetData().Rows.Count)
+
+        ' Print: the estimate goes through the report viewer to the printer.
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        frm.bt_print.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Assert.Contains("rpt_est.rdlc", out.ToString())
+
+        frm.Close()
+    End Sub
+
 End Class
