@@ -269,8 +269,8 @@ Public Class FormHelpers
     ''' <summary>
     ''' Takes the program path from the command of the default HTTP handler, lowercased and with
     ''' quotes removed. Any arguments after ".exe" are cut off, so `"c:\apps\browser.exe" -- "%1"`
-    ''' becomes `c:\apps\browser.exe`. If the key is absent, the exception passes the Finally and
-    ''' reaches the caller.
+    ''' becomes `c:\apps\browser.exe`. If the key is absent, the desktop's opener xdg-open stands for
+    ''' the browser.
     ''' </summary>
     Public Function f_dft_browser() As String
         Dim bp As String = String.Empty
@@ -278,6 +278,8 @@ Public Class FormHelpers
 
         Try
             bk = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("HTTP\shell\open\command", False)
+            ' Mono on Linux (a host fault) has no such key: the desktop's opener starts the host's browser.
+            If bk Is Nothing Then Return "xdg-open"
             bp = bk.GetValue(Nothing).ToString.ToLower.Replace("""", "")
             If Not bp.EndsWith("exe") Then
                 bp = bp.Substring(0, bp.LastIndexOf(".exe") + 4)
@@ -364,7 +366,7 @@ Public Class FormHelpers
         End Try
     End Function
     ''' <summary>
-    ''' Whatever .sdf file the user picks is copied over a_target\StockDB.sdf, replacing the current
+    ''' Whatever .sdf file the user picks is copied over a_target\BralenixDB.sdf, replacing the current
     ''' database. The a_target folder is not created here, so a missing folder returns the error
     ''' text.
     ''' </summary>
@@ -394,7 +396,7 @@ Public Class FormHelpers
             name_file = dlg_open.SafeFileName
             ' The picked file name is discarded so that the restored copy always carries the name
             ' the program opens.
-            name_file = "StockDB.sdf"
+            name_file = "BralenixDB.sdf"
             path_file_source = dlg_open.FileName
             path_file_target = a_target & "\" & name_file
 
@@ -407,7 +409,7 @@ Public Class FormHelpers
     End Function
 
     ''' <summary>
-    ''' Copies a_source\StockDB.sdf to StockDB-yy-MM-dd.sdf in the folder the user picks. A save on
+    ''' Copies a_source\BralenixDB.sdf to StockDB-yy-MM-dd.sdf in the folder the user picks. A save on
     ''' 7 March 2024 gives StockDB-24-03-07.sdf, and a second save on the same day overwrites it.
     ''' Returns "exit" on Cancel, "ok" on success, or the error text.
     ''' </summary>
@@ -451,7 +453,7 @@ Public Class FormHelpers
             day_v = Date.Now.ToString("dd")
 
             ' Création du path souce et du path target --'
-            path_src_v = a_source & "\StockDB.sdf"
+            path_src_v = a_source & "\BralenixDB.sdf"
             path_tgt_v = path_v & "\StockDB-" & year_v & "-" & month_v & "-" & day_v & ".sdf"
 
             ' ---- Copie du fichier ----- '
