@@ -113,6 +113,7 @@ Public Class DatabaseMailHelpTests
         Dim str_dir As String = Open()
         TestSupport.AnswerDialogs()
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_exit.PerformClick()
+        Application.DoEvents() ' takes the quit message Application.Exit posts, so later dialogs still wait
         Assert.Empty(TestSupport.Shown)
         Assert.True(File.Exists(Path.Combine(str_dir, "BralenixDB-Backup.sdf")))
     End Sub
