@@ -1,32 +1,34 @@
 Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Reflection
 Imports Bralenix
 Imports Xunit
 
-' The Database menu (backup, restore, clear), exit, mail and help (jobs 4, 71-74, 77) through the
-' main window's menus and forms as the program joins them. Folder and file dialogs and frm_pwd are
-' answered here; what the program hands to Process.Start is caught by a recording script, so no
-' viewer or mail program of the host starts.
+' The Database menu (backup, restore, clear), exit, mail, help and the vendor links (jobs 4, 71-74,
+' 77, 79-81) through the main window's menus and forms as the program joins them. Folder and file
+' dialogs and frm_pwd are answered here; what the program hands to Process.Start is caught by a
+' recording script, so no viewer, browser or mail program of the host starts.
 <Collection("database")>
 Public Class DatabaseMailHelpTests
 
-    Private str_pick As String
+    Private str_pick As String, bol_pick As Boolean
     Private WithEvents tmr_dlg As New Timer With {.Interval = 50}
 
-    ' The fresh database copy is the program's folder, as frm_start_open sets it.
+    ' The fresh database copy is the program's folder, as frm_start_open sets it; one customer.
     Private Function Open() As String
         Dim str_dir As String = TestSupport.OpenData()
         gstr_path_appl = str_dir : gstr_db_path = str_dir
         Dim row_c = m_bnd.ds.tbl_cust.NewRow()
-        row_c("cust_name") = "Acme" : row_c("cust_reg") = "y"
+        row_c("id_cust") = 1 : row_c("cust_name") = "Acme" : row_c("cust_reg") = "y"
         m_bnd.ds.tbl_cust.Rows.Add(row_c)
         m_records.sub_cust_updt()
         Return str_dir
     End Function
 
-    ' The main window with its start screen, without the setup guide.
+    ' The main window with its start screen, without the setup guide (the reminder is closed).
     Private Function Mdi() As frm_01_mdi
-        gstr_pass_1 = "no_msg"
+        gstr_pass_1 = "no_msg" : tmr_dlg.Start()
         Dim frm As frm_01_mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
         frm.Show()
         Application.DoEvents()
@@ -35,7 +37,7 @@ Public Class DatabaseMailHelpTests
 
     ' The next folder dialog, file dialog (given str) or frm_pwd (its own password) is answered OK.
     Private Sub Pick(Optional str As String = "")
-        str_pick = str : tmr_dlg.Start()
+        str_pick = str : bol_pick = True : tmr_dlg.Start()
     End Sub
 
     Private Sub tmr_dlg_Tick(sender As Object, e As EventArgs) Handles tmr_dlg.Tick
@@ -43,14 +45,17 @@ Public Class DatabaseMailHelpTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim fld = f.GetType().GetField("owner", bf)
             Dim dlg As Object = If(fld Is Nothing, Nothing, fld.GetValue(f))
-            If TypeOf f Is frm_pwd AndAlso f.Visible Then
-                tmr_dlg.Stop()
+            If (TypeOf f Is frm_rgst_msg OrElse TypeOf f Is frm_rgst_msg_pay) AndAlso f.Visible Then
+                f.Close()
+            ElseIf Not bol_pick Then
+            ElseIf TypeOf f Is frm_pwd AndAlso f.Visible Then
+                bol_pick = False
                 DirectCast(f, frm_pwd).txt_pwd.Text = DirectCast(f, frm_pwd).h_lbl_pwd.Text
                 DirectCast(f, frm_pwd).bt_ok.PerformClick()
             ElseIf TypeOf dlg Is FolderBrowserDialog Then
-                tmr_dlg.Stop() : f.DialogResult = DialogResult.OK
+                bol_pick = False : f.DialogResult = DialogResult.OK
             ElseIf TypeOf dlg Is OpenFileDialog Then
-                tmr_dlg.Stop()
+                bol_pick = False
                 DirectCast(GetType(FileDialog).GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = str_pick
                 DirectCast(GetType(FileDialog).GetField("openSaveButton", bf).GetValue(dlg), Button).PerformClick()
             End If
@@ -70,8 +75,32 @@ Public Class DatabaseMailHelpTests
         Do While New FileInfo(str_log).Length = 0 AndAlso Now < t_end
             Threading.Thread.Sleep(50)
         Loop
-        Return File.ReadAllText(str_log).Trim()
+        Recorded = File.ReadAllText(str_log).Trim()
+        File.WriteAllText(str_log, "")
     End Function
+
+    ' Runs a with str_bin first on PATH and the vendor-server stand-in reached as vendor.example.
+    Private Sub Online(str_bin As String, a As Action)
+        Dim lst As New TcpListener(IPAddress.Loopback, 0)
+        lst.Start() : Dim int_port As Integer = CType(lst.LocalEndpoint, IPEndPoint).Port : lst.Stop()
+        Dim str_srv As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
+            "../../../../../stubs/VendorServer/bin/Debug/net48/VendorServer.exe"))
+        Dim srv As Process = Process.Start(New ProcessStartInfo("mono", """" & str_srv & """ " & int_port) With {.UseShellExecute = False})
+        Dim prx As IWebProxy = WebRequest.DefaultWebProxy, str_path As String = Environment.GetEnvironmentVariable("PATH")
+        Try
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & int_port)
+            Dim t_end As Date = Now.AddSeconds(10)
+            Do Until m_varsys.WB.f_check_connexion() OrElse Now > t_end
+                Threading.Thread.Sleep(100)
+            Loop
+            Environment.SetEnvironmentVariable("PATH", str_bin & ":" & str_path)
+            a()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", str_path)
+            WebRequest.DefaultWebProxy = prx
+            srv.Kill()
+        End Try
+    End Sub
 
     <Fact>
     Public Sub A_backup_restored_brings_back_a_customer_deleted_since()
@@ -119,6 +148,40 @@ Public Class DatabaseMailHelpTests
     End Sub
 
     <Fact>
+    Public Sub Mail_lists_customer_or_supplier_addresses_and_sends_the_chosen_one_as_a_mailto_link()
+        Dim str_dir As String = Open()
+        Dim row_s = m_bnd.ds.tbl_supp.NewRow()
+        row_s("id_supp") = 1 : row_s("supp_name") = "Lingo"
+        m_bnd.ds.tbl_supp.Rows.Add(row_s)
+        m_records.sub_supp_updt()
+        For Each m In {({1, 0, "acme@example.com"}), ({0, 1, "lingo@example.com"})}
+            Dim row_m = m_bnd.ds.tbl_mail.NewRow()
+            row_m("id_cust") = m(0) : row_m("id_supp") = m(1) : row_m("mail") = m(2)
+            m_bnd.ds.tbl_mail.Rows.Add(row_m)
+        Next
+        m_records.sub_cust_updt()
+        m_bnd.sub_bnds_open()
+
+        Dim frm As frm_mail = Bralenix.My.MyProject.Forms.frm_mail
+        Dim addresses = Function() frm.dgv_list.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("dgv_list_col_2").Value)).ToArray()
+        frm.Show()
+        Application.DoEvents()
+        Assert.Equal({"acme@example.com"}, addresses())
+        frm.rb_supp.PerformClick()
+        Assert.Equal({"lingo@example.com"}, addresses())
+        frm.dgv_list.CurrentCell = frm.dgv_list(0, 0)
+        GetType(frm_mail).GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+        frm.txt_subject.Text = "Order 12"
+        Dim str_link As String = Path.Combine(str_dir, "mailto:lingo@example.com?subject=Order" & ChrW(160) & "12")
+        Dim str_log As String = Recorder(str_link)
+        TestSupport.AnswerDialogs()
+        Online(str_dir, Sub() frm.bt_ok.PerformClick())
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal(str_link, Recorded(str_log))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub Help_opens_the_English_manual_after_its_message_and_says_when_there_is_none()
         Dim str_dir As String = Open()
         gstr_path_hlp = str_dir : gstr_lng = "DE"
@@ -133,6 +196,23 @@ Public Class DatabaseMailHelpTests
         Assert.StartsWith("The help file for the selected language has not been found.", TestSupport.Shown.Single())
         Assert.Equal(Path.Combine(str_dir, "hlp_en.pdf"), Recorded(str_log))
         gstr_lng = "EN"
+    End Sub
+
+    <Fact>
+    Public Sub The_vendor_site_my_account_and_the_about_contact_open_in_the_host_browser()
+        Dim str_dir As String = Open()
+        Dim str_log As String = Recorder(Path.Combine(str_dir, "xdg-open"))
+        Dim str_open As String = Path.Combine(str_dir, "xdg-open") & " http://vendor.example/"
+        TestSupport.AnswerDialogs()
+        Online(str_dir, Sub()
+                            Bralenix.My.MyProject.Forms.frm_01_mdi.HlpMenu_web.PerformClick()
+                            Assert.Equal(str_open, Recorded(str_log))
+                            Bralenix.My.MyProject.Forms.frm_customers.bt_account_Click(Nothing, EventArgs.Empty)
+                            Assert.Equal(str_open & "account.php", Recorded(str_log))
+                            GetType(frm_about).GetMethod("lbl_mail_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Bralenix.My.MyProject.Forms.frm_about, {Nothing, EventArgs.Empty})
+                            Assert.Equal(str_open & "contact.php", Recorded(str_log))
+                        End Sub)
+        Assert.Empty(TestSupport.Shown)
     End Sub
 
 End Class
