@@ -386,6 +386,8 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnfaddr_country)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_faddr}, true))
             Me.columnid_faddr.AutoIncrement = true
+            ' 0 means no profile / no billing address to the code (st_prs < 1, id_faddr = 0): ids start at 1.
+            Me.columnid_faddr.AutoIncrementSeed = 1
             Me.columnid_faddr.AllowDBNull = false
             Me.columnid_faddr.Unique = true
             Me.columnid_cust.AllowDBNull = false

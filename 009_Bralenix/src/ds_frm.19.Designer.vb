@@ -370,6 +370,8 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnprs_profil)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_prs}, true))
             Me.columnid_prs.AutoIncrement = true
+            ' 0 means no profile / no billing address to the code (st_prs < 1, id_faddr = 0): ids start at 1.
+            Me.columnid_prs.AutoIncrementSeed = 1
             Me.columnid_prs.AllowDBNull = false
             Me.columnid_prs.Unique = true
             Me.columnprs_denom.DefaultValue = CType("",String)

@@ -1,0 +1,106 @@
+Imports Xunit
+Imports Bralenix
+
+' Invoicing and invoices (jobs 29-36, 58): from the start screen, on orders saved and delivered
+' as the order screens save them (m_bnd tables, m_records.sub_ord_updt).
+<Collection("database")>
+Public Class InvoiceTests
+    Implements IDisposable
+
+    Private ReadOnly Property Frm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+
+    ' Modal forms: the action runs once a form of that name is shown (a timer of its own, as a
+    ' running tick of one timer holds back its next ticks).
+    Private Sub OnShown(str_frm As String, act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                               If f Is Nothing Then Exit Sub
+                               t.Stop() : act(f)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Frm.frm_01_mdi.Close()
+    End Sub
+
+    ' One row saved and read back through its adapter, as the table editors save it.
+    Private Sub sub_row(tbl As DataTable, adpt As Object, str_col As String, val As Object)
+        Dim row = tbl.NewRow() : row(str_col) = val : tbl.Rows.Add(row)
+        adpt.Update(tbl) : adpt.Fill(tbl)
+    End Sub
+
+    ' A profile, VAT rates 20 and 0, a term, a customer with an address and two delivered orders
+    ' of 100 and 50 with their lines; then the main window with the start screen.
+    Private Sub sub_data()
+        TestSupport.OpenData()
+        Dim st = Bralenix.My.MySettings.Default
+        sub_row(m_bnd.ds.tbl_prs, m_bnd.adpt_prs, "prs_profil", "Main")
+        sub_row(m_bnd.ds.tbl_vat, m_bnd.adpt_vat, "vat", 20)
+        sub_row(m_bnd.ds.tbl_terms, m_bnd.adpt_terms, "terms_en", "30 days")
+        st.st_prs = m_bnd.ds.tbl_prs.Rows(0)("id_prs")
+        st.st_vat = m_bnd.ds.tbl_vat.Select("vat = 20")(0)("id_vat")
+        st.st_term = m_bnd.ds.tbl_terms.Rows(0)("id_terms")
+        st.st_currency = "EUR"
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("cust_name") = "Acme" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        Dim int_cust As Integer = m_bnd.ds.tbl_cust.Rows(0)("id_cust")
+        Dim row_addr = m_bnd.ds.tbl_addr.NewRow()
+        row_addr("id_cust") = int_cust : row_addr("id_supp") = 0 : row_addr("addr_1") = "1 Main St" : row_addr("addr_city") = "Town"
+        m_bnd.ds.tbl_addr.Rows.Add(row_addr)
+        m_records.sub_cust_updt()
+        For Each dec_total In {100D, 50D}
+            Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+            row_ord("id_cust") = int_cust : row_ord("id_addr") = m_bnd.ds.tbl_addr.Rows(0)("id_addr") : row_ord("id_faddr") = 0
+            row_ord("ord_nb") = "O-" & dec_total : row_ord("ord_project") = "P" & dec_total
+            row_ord("ord_date") = Today.ToShortDateString : row_ord("ord_year") = CStr(Year(Today))
+            row_ord("ord_total") = dec_total : row_ord("ord_costs") = 0 : row_ord("ord_curr") = "EUR"
+            m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        Next
+        m_records.sub_ord_updt()
+        For Each row_ord As DataRow In m_bnd.ds.tbl_ord.Rows
+            Dim row_dtl = m_bnd.ds.tbl_dtl.NewRow()
+            row_dtl("id_ord") = row_ord("id_ord") : row_dtl("dtl_qty") = 1 : row_dtl("dtl_rate") = row_ord("ord_total") : row_dtl("dtl_total") = row_ord("ord_total")
+            m_bnd.ds.tbl_dtl.Rows.Add(row_dtl)
+            ' Delivered (job 16): a done date and the flag "d".
+            row_ord("ord_done_date") = Today.ToShortDateString : row_ord("ord_flt") = "d"
+        Next
+        m_records.sub_ord_updt()
+        gstr_pass_1 = "lng"
+        Frm.frm_01_mdi.Show()
+        Application.DoEvents()
+    End Sub
+
+    ' Start screen › Invoicing, tick the orders, then Separate or Global, then Validate.
+    Private Sub sub_invoicing(str_bt As String, int_validate As Integer)
+        OnShown("frm_invoicing", Sub(f)
+                                     Dim frm As frm_invoicing = f
+                                     For Each row As DataGridViewRow In frm.dgv_list.Rows : row.Cells("dgv_col_1").Value = True : Next
+                                     CType(frm.Controls.Find(str_bt, True)(0), Button).PerformClick()
+                                     frm.Close()
+                                 End Sub)
+        ' Separate: one Validate per order, the form proposing the next order after each.
+        OnShown("frm_invoices_add", Sub(f)
+                                        For i = 1 To int_validate : CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing) : Next
+                                    End Sub)
+        Frm.frm_start.bt_cmd_8.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Delivered_orders_are_invoiced_one_per_order()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        Dim str_y As String = Format(Today, "yy")
+        Assert.Equal({"A new record was added successfully under No.: INV-" & str_y & "-001", "A new record was added successfully under No.: INV-" & str_y & "-002"}, TestSupport.Shown)
+        Assert.Equal({"100|20|INV-" & str_y & "-001", "50|20|INV-" & str_y & "-002"}, m_bnd.adpt_inv.GetData().Select(Function(r) r.inv_total & "|" & r.inv_vat & "|" & r.inv_nb).ToArray())
+        ' Each order and its line carry their invoice; nothing is left to invoice.
+        Assert.Equal({"1|INV-" & str_y & "-001|d", "2|INV-" & str_y & "-002|d"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.id_inv & "|" & r.ord_inv_bn & "|" & r.ord_flt).ToArray())
+        Assert.Equal({1, 2}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.id_inv).ToArray())
+        Assert.Empty(m_bnd.ds_list.tbl_ord_inv)
+    End Sub
+
+End Class
