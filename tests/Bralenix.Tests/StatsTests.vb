@@ -79,4 +79,20 @@ Public Class StatsTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Printing_a_tab_whose_report_file_is_missing_says_so_and_prints_nothing()
+        TestSupport.OpenData()
+        gstr_path_rpts = IO.Path.GetTempPath() ' a folder without report files
+        TestSupport.AnswerDialogs()
+        Dim frm As frm_stats = Bralenix.My.MyProject.Forms.frm_stats
+        frm.Show()
+        Application.DoEvents()
+        frm.tbc_1.SelectedTab = frm.tbp_05
+        frm.bt_print_Click(Nothing, Nothing)
+        Application.DoEvents()
+        Assert.Contains(TestSupport.Shown, Function(str) str.StartsWith("The rdlc file cannot be found in the Rpts folder."))
+        Assert.Null(frm.rpv.LocalReport.ReportPath)
+        frm.Close()
+    End Sub
+
 End Class
