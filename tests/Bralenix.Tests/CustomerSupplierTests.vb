@@ -94,4 +94,82 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Adds a supplier through frm_suppliers_add with an address and one service (English to English).
+    Private Shared Function AddSupplier(str_name As String) As frm_suppliers
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        If Not frm_s.Visible Then frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = str_name
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        Dim row As DataRow = m_bnd.ds.tbl_addr.NewRow()
+        row("addr_1") = "2 Quay" : row("id_supp") = int_id : row("id_addr") = 1
+        m_bnd.ds.tbl_addr.Rows.Add(row)
+        row = m_bnd.ds.tbl_srv.NewRow()
+        row("id_srv") = 1 : row("id_supp") = int_id : row("srv_id_slng") = 1 : row("srv_id_tlng") = 1 : row("srv_word") = 0.12
+        row("srv_judge") = True : row("srv_cons") = False : row("srv_sim") = False
+        m_bnd.ds.tbl_srv.Rows.Add(row)
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick()
+        Application.DoEvents()
+        Return frm_s
+    End Function
+
+    <Fact>
+    Public Sub A_supplier_added_with_a_service_is_browsed_listed_and_found_by_language_pair()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Assert.Equal("Lingua", frm_s.txt_1.Text)
+        Assert.Equal(1, frm_s.dgv_services.Rows.Count)
+
+        ' The web link checks the connection first: offline, the program's message and no browser.
+        TestSupport.AnswerDialogs()
+        GetType(frm_suppliers).GetMethod("lbl_link_web_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm_s, {Nothing, Nothing})
+        Assert.Equal(1, TestSupport.Shown.Count)
+
+        Dim lst As lst_suppliers = Bralenix.My.MyProject.Forms.lst_suppliers
+        lst.Show() : Application.DoEvents()
+        Assert.StartsWith("Lingua", CStr(lst.dgv_list.Rows(0).Cells("dgv_list_col_1").Value)) ' name and complement
+        lst.Close()
+
+        Dim sel As frm_suppliers_sel = Bralenix.My.MyProject.Forms.frm_suppliers_sel
+        sel.Show() : Application.DoEvents()
+        sel.lst_l_source.SelectedValue = 1 : sel.lst_l_target.SelectedValue = 1 : Application.DoEvents()
+        Assert.Equal(1, m_bnd.bnds_supp_sel.Count)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sel.chb_con, {EventArgs.Empty}) ' ticked by a click: consecutive only
+        Assert.Equal(0, m_bnd.bnds_supp_sel.Count)
+        sel.Close() : frm_s.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_supplier_is_modified_printed_and_deleted()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim int_id As Integer = CInt(frm_s.h_lbl_id.Text)
+
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.txt_1.Text = "Lingua Ltd" : frm_m.txt_1.DataBindings("Text").WriteValue()
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Equal("Lingua Ltd", m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_name)
+
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        frm_s.bt_print.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Assert.Contains("tbl_srv_rpt: 1 rows", out.ToString())
+
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_s.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Null(m_bnd.adpt_supp.GetData().FindByid_supp(int_id))
+        Assert.Equal(0, m_bnd.ds.tbl_srv.Select("id_supp = " & int_id).Length)
+        frm_s.Close()
+    End Sub
+
 End Class
