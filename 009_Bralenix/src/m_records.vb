@@ -274,6 +274,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_est
             row = objdataTable.NewRow()
             With frm_estimates_add
+                row.Item("id_est") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 ' Optional links: each id is set only when its hidden label holds a number.
                 ' Otherwise the column keeps the default it got from NewRow.
                 If IsNumeric(.h_lbl_id_cust.Text) Then
@@ -537,6 +538,7 @@ Module m_records
             m_bnd.adpt_inv_year.Fill(m_bnd.ds_list.tbl_inv_year)
             m_bnd.adpt_vat_dclr_m.Fill(m_bnd.ds_list.tbl_vat_dclr_m)
             m_bnd.adpt_vat_dclr_q.Fill(m_bnd.ds_list.tbl_vat_dclr_q)
+            m_bnd.adpt_vat_year.Fill(m_bnd.ds_list.tbl_vat_year)
             m_bnd.adpt_dtl_rpt.Fill(m_bnd.ds_list.tbl_dtl_rpt)
             m_bnd.adpt_dtl_rpt_inv.Fill(m_bnd.ds_list.tbl_dtl_rpt_inv)
         Catch ex As Exception
