@@ -14,6 +14,7 @@ Public Class FormsTests
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
         AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
         Bralenix.My.MySettings.Default.st_lng = "EN" : Bralenix.My.MySettings.Default.Save()
+        gstr_pass_1 = Nothing ' as in a new process (other tests leave it set)
         Dim frms = Bralenix.My.MyProject.Forms
         Dim lst_closed As New List(Of String)
         Dim tmr As New Timer With {.Interval = 100}
