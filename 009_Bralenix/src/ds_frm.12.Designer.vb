@@ -173,6 +173,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnsupp_note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_supp}, true))
             Me.columnid_supp.AutoIncrement = true
+            Me.columnid_supp.AutoIncrementSeed = 1 ' 0 means no supplier to the code (id_supp > 0 on cost lines): ids start at 1
             Me.columnid_supp.AllowDBNull = false
             Me.columnid_supp.Unique = true
             Me.columnsupp_rdate.MaxLength = 15

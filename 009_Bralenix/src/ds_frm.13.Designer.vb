@@ -557,6 +557,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnid_est)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_ord}, true))
             Me.columnid_ord.AutoIncrement = true
+            Me.columnid_ord.AutoIncrementSeed = 1 ' 0 means no order to the code (frm_purchases_add, id_ord = 0): ids start at 1
             Me.columnid_ord.AllowDBNull = false
             Me.columnid_ord.Unique = true
             Me.columnid_cust.DefaultValue = CType(0,Integer)

@@ -450,6 +450,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnid_appli_leg)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_prch}, true))
             Me.columnid_prch.AutoIncrement = true
+            Me.columnid_prch.AutoIncrementSeed = 1 ' 0 means no purchase to the code (id_prch = 0 on open cost lines): ids start at 1
             Me.columnid_prch.AllowDBNull = false
             Me.columnid_prch.Unique = true
             Me.columnid_supp.AllowDBNull = false

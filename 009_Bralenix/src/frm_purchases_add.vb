@@ -442,7 +442,7 @@ Public Class frm_purchases_add
             Case "ok"
                 ' The year follows the entered date. When the check returns "exit", the current
                 ' year is used instead.
-                h_lbl_year.Text = Year(txt_date.Text)
+                If IsDate(txt_date.Text) Then h_lbl_year.Text = Year(txt_date.Text) ' an empty date passes the check too
 
             Case "exit"
                 msg.sub_msg_010(gstr_appli)
@@ -555,7 +555,7 @@ Public Class frm_purchases_add
                 bnds_dtl_cst.Filter = "[id_ord] = '" & str_w & "'"
             End If
             '---------------------------------------------------------------------------------------------
-            Me.Close()
+            Me.Enabled = True : Me.Close() ' Mono ignores Close on a disabled form
             '---------------------------------------------------------------------------------------------
             msg.sub_msg_311(str_purchase, gstr_appli)
             '-------------------------------------------------------------------------------------------------------
