@@ -125,6 +125,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnterms_tr)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_terms}, true))
             Me.columnid_terms.AutoIncrement = true
+            Me.columnid_terms.AutoIncrementSeed = 1
             Me.columnid_terms.AllowDBNull = false
             Me.columnid_terms.Unique = true
             Me.columnterms_en.DefaultValue = CType("", String)

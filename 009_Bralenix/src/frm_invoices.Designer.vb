@@ -967,7 +967,8 @@ Partial Class frm_invoices
         Me.lbx_order_nb.Location = New System.Drawing.Point(178, 77)
         Me.lbx_order_nb.Margin = New System.Windows.Forms.Padding(0)
         Me.lbx_order_nb.Name = "lbx_order_nb"
-        Me.lbx_order_nb.SelectionMode = System.Windows.Forms.SelectionMode.None
+        ' One, not None: Mono's ListBox throws when its bound list moves with SelectionMode.None.
+        Me.lbx_order_nb.SelectionMode = System.Windows.Forms.SelectionMode.One
         Me.lbx_order_nb.Size = New System.Drawing.Size(77, 13)
         Me.lbx_order_nb.TabIndex = 58
         Me.lbx_order_nb.TabStop = False

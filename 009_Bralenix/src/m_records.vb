@@ -461,7 +461,9 @@ Module m_records
 
     Friend Function f_inv_mdf()
         Try
-            Dim tbl As ds_frm.tbl_invDataTable = m_bnd.adpt_inv.GetData
+            ' The row of m_bnd.ds itself, which sub_inv_updt saves (Mono's EndEdit does not pull
+            ' the form's values into it as .NET's does).
+            Dim tbl As ds_frm.tbl_invDataTable = m_bnd.ds.tbl_inv
             Dim row As ds_frm.tbl_invRow = tbl.FindByid_inv(CInt(frm_invoices_mdf.h_lbl_id.Text))
 
             With frm_invoices_mdf
@@ -507,7 +509,7 @@ Module m_records
                 End If
                 ' On modification, the terms always come from the free-text box.
                 row.inv_terms = .txt_term.Text
-                row.inv_cur_issued = .h_lbl_cur.Text
+                row.inv_cur_issued = .lbl_cur.Text
                 If IsNumeric(.h_lbl_rate.Text) Then
                     row.inv_rate = CDec(.h_lbl_rate.Text)
                 End If

@@ -7,7 +7,9 @@ Imports Bralenix
 Public Class InvoiceTests
     Implements IDisposable
 
-    Private ReadOnly Property Frm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+    Private ReadOnly Property Fm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+
+    Private err As Exception
 
     ' Modal forms: the action runs once a form of that name is shown (a timer of its own, as a
     ' running tick of one timer holds back its next ticks).
@@ -16,13 +18,15 @@ Public Class InvoiceTests
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
                                If f Is Nothing Then Exit Sub
-                               t.Stop() : act(f)
+                               t.Stop()
+                               Try : act(f) : Catch ex As Exception : err = ex : f.Close() : End Try
                            End Sub
         t.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Frm.frm_01_mdi.Close()
+        Fm.frm_01_mdi.Close()
+        If err IsNot Nothing Then Throw err
     End Sub
 
     ' One row saved and read back through its adapter, as the table editors save it.
@@ -39,6 +43,7 @@ Public Class InvoiceTests
         sub_row(m_bnd.ds.tbl_prs, m_bnd.adpt_prs, "prs_profil", "Main")
         sub_row(m_bnd.ds.tbl_vat, m_bnd.adpt_vat, "vat", 20)
         sub_row(m_bnd.ds.tbl_terms, m_bnd.adpt_terms, "terms_en", "30 days")
+        sub_row(m_bnd.ds.tbl_cur, m_bnd.adpt_cur, "cur", "USD")
         st.st_prs = m_bnd.ds.tbl_prs.Rows(0)("id_prs")
         st.st_vat = m_bnd.ds.tbl_vat.Select("vat = 20")(0)("id_vat")
         st.st_term = m_bnd.ds.tbl_terms.Rows(0)("id_terms")
@@ -70,7 +75,7 @@ Public Class InvoiceTests
         Next
         m_records.sub_ord_updt()
         gstr_pass_1 = "lng"
-        Frm.frm_01_mdi.Show()
+        Fm.frm_01_mdi.Show()
         Application.DoEvents()
     End Sub
 
@@ -86,7 +91,7 @@ Public Class InvoiceTests
         OnShown("frm_invoices_add", Sub(f)
                                         For i = 1 To int_validate : CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing) : Next
                                     End Sub)
-        Frm.frm_start.bt_cmd_8.PerformClick()
+        Fm.frm_start.bt_cmd_8.PerformClick()
     End Sub
 
     <Fact>
@@ -101,6 +106,41 @@ Public Class InvoiceTests
         Assert.Equal({"1|INV-" & str_y & "-001|d", "2|INV-" & str_y & "-002|d"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.id_inv & "|" & r.ord_inv_bn & "|" & r.ord_flt).ToArray())
         Assert.Equal({1, 2}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.id_inv).ToArray())
         Assert.Empty(m_bnd.ds_list.tbl_ord_inv)
+    End Sub
+
+    <Fact>
+    Public Sub A_global_invoice_is_browsed_and_modified_with_totals_at_its_vat_rate()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_global", 1)
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim str_nb As String = "INV-" & Format(Today, "yy") & "-001"
+        Assert.Equal({str_nb, str_nb, "150.00", "30.00", "180.00"}, {frm.lst_listing.Text, frm.txt_1.Text, frm.txt_totalht.Text, frm.txt_vat.Text, frm.txt_totalttc.Text})
+        Assert.Equal({"O-100", "O-50"}, frm.lbx_order_nb.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("ord_nb"))).OrderBy(Function(x) x).ToArray())
+
+        ' Modify: a deposit, the exempt rate 0, then 1.5 USD to the euro through frm_cur.
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        Dim mdf As frm_invoices_mdf = f
+                                        mdf.txt_deposit.Text = "10"
+                                        mdf.lst_vat.Text = "0"
+                                        Assert.Equal({"0.00", "140.00"}, {mdf.txt_vat.Text, mdf.txt_totalttc.Text})
+                                        mdf.bt_cur.PerformClick()
+                                        mdf.bt_validate.PerformClick()
+                                    End Sub)
+        OnShown("frm_cur", Sub(f)
+                               Dim cur As frm_cur = f
+                               cur.lst_cur.Text = "USD" : cur.txt_rate.Text = "1.5"
+                               cur.bt_ok.PerformClick()
+                               Assert.Equal("225.00", cur.lbl_txt_ttl_new.Text)
+                               cur.bt_validate.PerformClick()
+                           End Sub)
+        frm.bt_modify.PerformClick()
+        Dim row = m_bnd.adpt_inv.GetData()(0)
+        Assert.Equal({"0", "10", "USD", "1.5"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate)})
+        Assert.Equal({"0.00", "140.00", "210.00"}, {frm.txt_vat.Text, frm.txt_totalttc.Text, frm.txt_totalttc_cur.Text})
+        Assert.Empty(TestSupport.Shown.Skip(1))
     End Sub
 
 End Class
