@@ -46,8 +46,9 @@ Public Class frm_hlp
 
     Friend Overridable Sub bt_close_Click(sender As Object, e As EventArgs) Handles bt_close.Click
 
-        Me.Dispose()
+        ' Mono (a host fault): a modal form disposed before it closes leaves its owner disabled.
         Me.Close()
+        Me.Dispose()
 
     End Sub
 

@@ -6,7 +6,7 @@ Imports Bralenix
 Imports Xunit
 
 ' The Database menu (backup, restore, clear), exit, mail, help and the vendor links (jobs 4, 71-74,
-' 77, 79-81) through the main window's menus and forms as the program joins them. Folder and file
+' 77-81) through the main window's menus and forms as the program joins them. Folder and file
 ' dialogs and frm_pwd are answered here; what the program hands to Process.Start is caught by a
 ' recording script, so no viewer, browser or mail program of the host starts.
 <Collection("database")>
@@ -35,7 +35,8 @@ Public Class DatabaseMailHelpTests
         Return frm
     End Function
 
-    ' The next folder dialog, file dialog (given str) or frm_pwd (its own password) is answered OK.
+    ' The next folder dialog, file dialog (given str) or frm_pwd (its own password) is answered OK;
+    ' frm_hlp is closed, its text kept in str_pick.
     Private Sub Pick(Optional str As String = "")
         str_pick = str : bol_pick = True : tmr_dlg.Start()
     End Sub
@@ -48,6 +49,9 @@ Public Class DatabaseMailHelpTests
             If (TypeOf f Is frm_rgst_msg OrElse TypeOf f Is frm_rgst_msg_pay) AndAlso f.Visible Then
                 f.Close()
             ElseIf Not bol_pick Then
+            ElseIf TypeOf f Is frm_hlp AndAlso f.Visible Then
+                bol_pick = False : str_pick = DirectCast(f, frm_hlp).lbl_txt_1.Text
+                DirectCast(f, frm_hlp).bt_close.PerformClick()
             ElseIf TypeOf f Is frm_pwd AndAlso f.Visible Then
                 bol_pick = False
                 DirectCast(f, frm_pwd).txt_pwd.Text = DirectCast(f, frm_pwd).h_lbl_pwd.Text
@@ -169,6 +173,10 @@ Public Class DatabaseMailHelpTests
         Assert.Equal({"acme@example.com"}, addresses())
         frm.rb_supp.PerformClick()
         Assert.Equal({"lingo@example.com"}, addresses())
+        Pick()
+        GetType(frm_mail).GetMethod("pct_help_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+        Assert.StartsWith("This is not a separate e-mail application.", str_pick)
+        Assert.True(frm.Enabled, "frm_mail is left disabled after its help")
         frm.dgv_list.CurrentCell = frm.dgv_list(0, 0)
         GetType(frm_mail).GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
         frm.txt_subject.Text = "Order 12"
