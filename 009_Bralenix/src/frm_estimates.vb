@@ -344,9 +344,10 @@ Public Class frm_estimates
         Try
             ' the rows from the detail commande, stay in 
             ' the database and will be ready to be used by 
-            For Each _row As DataGridViewRow In dgv_detail.Rows
+            For _i = dgv_detail.Rows.Count - 1 To 0 Step -1 ' from the end: a line set free leaves the filtered grid
+                Dim _row As DataGridViewRow = dgv_detail.Rows(_i)
                 If _row.Cells("col_id_ord").Value > 0 Then
-                    _row.Cells("col_id_est").Value = 0
+                    CType(_row.DataBoundItem, DataRowView).Row("id_est") = 0 ' in the table at once (Mono's grid left all but one in edit)
                 End If
             Next
             ' select the rows from the detail command

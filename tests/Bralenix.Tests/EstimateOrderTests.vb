@@ -113,6 +113,14 @@ Public Class EstimateOrderTests
         Console.SetOut(std)
         Assert.Contains("rpt_est.rdlc", out.ToString())
 
+        ' Delete: the order is noticed, then confirmed; the order and its lines stay, unlinked.
+        TestSupport.AnswerDialogs(DialogResult.OK, DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal(3, TestSupport.Shown.Count) : Assert.Contains("DANGER", TestSupport.Shown(1)) ' the last: no records left
+        Assert.Equal(0, m_bnd.adpt_est.GetData().Rows.Count)
+        Assert.Equal(0, m_bnd.adpt_ord.GetData().Rows(0)("id_est"))
+        Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord") & " And id_est = 0").Length)
+
         frm.Close()
     End Sub
 
