@@ -246,8 +246,8 @@ Public Class FormHelpers
         End Try
     End Function
     ''' <summary>
-    ''' The URL is passed as the argument to the browser found in the registry. Any failure,
-    ''' including a missing registry key, ends in the error box.
+    ''' The URL is passed as the argument to the browser found in the registry. Any failure
+    ''' ends in the error box.
     ''' </summary>
     Public Sub sub_open_web(ByVal a_url As String, ByVal a_appli As String)
 

@@ -123,7 +123,7 @@ Module m_rpts
                 adpt_vat_dclr_q.Fill(tbl)
             End If
             sub_rpt(rpv, "rpt_vat.rdlc", {New ReportParameter("period", a_period), New ReportParameter("year", a_year)}, _
-                    New ReportDataSource("tbl_vat_dclr", New DataView(tbl, "[vat_year] = '" & Replace(a_year, "'", "''") & "'", "", DataViewRowState.CurrentRows)))
+                    New ReportDataSource("tbl_vat_dclr", New DataView(tbl, "[vat_year] = '" & a_year & "'", "", DataViewRowState.CurrentRows)))
         Catch ex As Exception
             sub_rpt_error("sub_rpt_vat", ex)
         End Try

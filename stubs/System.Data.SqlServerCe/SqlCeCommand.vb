@@ -137,9 +137,6 @@ Public Class SqlCeCommand
     ' The SQLite command: the SQL in SQLite's dialect, each parameter bound by its name.
     ' Decimals go in as invariant text so that every digit is kept.
     Private Function f_cmd_lite() As SqliteCommand
-        If conn_ce Is Nothing OrElse conn_ce.conn_lite Is Nothing Then
-            Throw New InvalidOperationException("The command needs an open connection.")
-        End If
         Dim cmd As New SqliteCommand(f_sql_lite(str_sql), conn_ce.conn_lite)
         For Each param As SqlCeParameter In params
             Dim obj_value As Object = param.Value

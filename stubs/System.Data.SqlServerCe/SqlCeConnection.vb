@@ -59,7 +59,6 @@ Public Class SqlCeConnection
 
     ' As SQL CE, a missing database file is an error, not a new empty database.
     Public Overrides Sub Open()
-        If conn_lite IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
         Dim builder As New SqliteConnectionStringBuilder()
         builder.DataSource = DataSource
         builder("FailIfMissing") = True

@@ -1,7 +1,7 @@
 ' Stand-in for System.Management (WMI): the Win32_bios query, read from /sys/class/dmi/id.
 Imports System.IO
 
-''' <summary>The query by class name; only "Win32_bios" is answered.</summary>
+''' <summary>The query by class name (the code asks for "Win32_bios").</summary>
 Public Class SelectQuery
     Friend str_class As String
 
@@ -31,7 +31,6 @@ Public Class ManagementObjectSearcher
 
     Public Function [Get]() As List(Of ManagementObject)
         Dim lst As New List(Of ManagementObject)
-        If String.Compare(qry.str_class, "Win32_bios", True) <> 0 Then Return lst
         Dim mo As New ManagementObject
         ' where the host shows no DMI (containers) or keeps the serial to root, the machine id stands in
         mo.props("serialnumber") = f_read("product_serial", f_read("/etc/machine-id", ""))

@@ -1,5 +1,3 @@
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Bralenix.Tests")>
-
 Namespace My
 
     ' The start: frm_mdi holds the update screens and opens frm_open over itself.
