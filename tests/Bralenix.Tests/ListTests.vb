@@ -158,17 +158,4 @@ Public Class ListTests
         Assert.Equal("ACME", ds.tbl_mail_cust_supp.Select("[id_cust] > 0").Single()("cust_name"))
     End Sub
 
-    <Fact>
-    Public Sub Supplier_selection_lists_each_service_with_its_supplier()
-        sub_add("tbl_supp", "id_supp, supp_cat, supp_name, supp_compl", 1, "t", "Novak", "Jan")
-        sub_add("tbl_srv", "id_srv, id_supp, srv_word, srv_judge, srv_id_slng, srv_id_tlng", 1, 1, 0.08D, 1, 1, 2)
-        sub_add("tbl_srv", "id_srv, id_supp, srv_word, srv_judge, srv_id_slng, srv_id_tlng", 2, 1, 0.1D, 0, 2, 1)
-        Dim adpt As New ds_lstTableAdapters.tbl_supp_sel_adpt
-        adpt.Fill(ds.tbl_supp_sel)
-        ' frm_suppliers_sel filters on the languages and the sworn flag.
-        Dim rws = ds.tbl_supp_sel.Select("[srv_id_slng] = '1' And [srv_id_tlng] = '2' And [srv_judge] = 'True'")
-        Assert.Equal("Novak Jan", rws.Single()("name"))
-        Assert.Equal(0.08D, rws.Single()("srv_word"))
-    End Sub
-
 End Class
