@@ -220,6 +220,7 @@ Public Class frm_estimates
                 Dim tbl_ord As New DataTable
                 tbl_ord = m_bnd.ds.tbl_ord
                 Dim row_ord As DataRow = tbl_ord.NewRow()
+                row_ord("id_ord") = If(tbl_ord.Rows.Count < 1, 1, tbl_ord.Compute("Max(id_ord)", Nothing) + 1) ' the highest, as read below
                 row_ord("id_cust") = _id_cust
                 row_ord("id_est") = _id_est
                 row_ord("ord_nb") = _nb
@@ -343,9 +344,10 @@ Public Class frm_estimates
         Try
             ' the rows from the detail commande, stay in 
             ' the database and will be ready to be used by 
-            For Each _row As DataGridViewRow In dgv_detail.Rows
+            For _i = dgv_detail.Rows.Count - 1 To 0 Step -1 ' from the end: a line set free leaves the filtered grid
+                Dim _row As DataGridViewRow = dgv_detail.Rows(_i)
                 If _row.Cells("col_id_ord").Value > 0 Then
-                    _row.Cells("col_id_est").Value = 0
+                    CType(_row.DataBoundItem, DataRowView).Row("id_est") = 0 ' in the table at once (Mono's grid left all but one in edit)
                 End If
             Next
             ' select the rows from the detail command

@@ -21,6 +21,7 @@ Module m_records
             ' tbl_cust unchanged.
             row = objdataTable.NewRow()
             With frm_customers_add
+                row.Item("id_cust") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 row.Item("cust_rdate") = Trim(.txt_rdate.Text)
                 row.Item("cust_reg") = .h_lbl_reg.Text
                 row.Item("cust_direct") = .h_lbl_direct.Text
@@ -164,6 +165,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_supp
             row = objdataTable.NewRow()
             With frm_suppliers_add
+                row.Item("id_supp") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 row.Item("supp_rdate") = Trim(.txt_rdate.Text)
                 row.Item("supp_cat") = .h_lbl_cat.Text
                 row.Item("supp_name") = .txt_1.Text
@@ -272,6 +274,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_est
             row = objdataTable.NewRow()
             With frm_estimates_add
+                row.Item("id_est") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 ' Optional links: each id is set only when its hidden label holds a number.
                 ' Otherwise the column keeps the default it got from NewRow.
                 If IsNumeric(.h_lbl_id_cust.Text) Then
@@ -461,7 +464,9 @@ Module m_records
 
     Friend Function f_inv_mdf()
         Try
-            Dim tbl As ds_frm.tbl_invDataTable = m_bnd.adpt_inv.GetData
+            ' The row of m_bnd.ds itself, which sub_inv_updt saves (Mono's EndEdit does not pull
+            ' the form's values into it as .NET's does).
+            Dim tbl As ds_frm.tbl_invDataTable = m_bnd.ds.tbl_inv
             Dim row As ds_frm.tbl_invRow = tbl.FindByid_inv(CInt(frm_invoices_mdf.h_lbl_id.Text))
 
             With frm_invoices_mdf
@@ -507,7 +512,7 @@ Module m_records
                 End If
                 ' On modification, the terms always come from the free-text box.
                 row.inv_terms = .txt_term.Text
-                row.inv_cur_issued = .h_lbl_cur.Text
+                row.inv_cur_issued = .lbl_cur.Text
                 If IsNumeric(.h_lbl_rate.Text) Then
                     row.inv_rate = CDec(.h_lbl_rate.Text)
                 End If
@@ -535,6 +540,7 @@ Module m_records
             m_bnd.adpt_inv_year.Fill(m_bnd.ds_list.tbl_inv_year)
             m_bnd.adpt_vat_dclr_m.Fill(m_bnd.ds_list.tbl_vat_dclr_m)
             m_bnd.adpt_vat_dclr_q.Fill(m_bnd.ds_list.tbl_vat_dclr_q)
+            m_bnd.adpt_vat_year.Fill(m_bnd.ds_list.tbl_vat_year)
             m_bnd.adpt_dtl_rpt.Fill(m_bnd.ds_list.tbl_dtl_rpt)
             m_bnd.adpt_dtl_rpt_inv.Fill(m_bnd.ds_list.tbl_dtl_rpt_inv)
         Catch ex As Exception

@@ -1,0 +1,175 @@
+Imports Xunit
+Imports Bralenix
+
+' Customers and suppliers (jobs 37-49): the program's own forms, opened as the start screen opens
+' them, on records entered through the add forms. Grid rows go in as rows of the grids' tables
+' (Mono's DataGridView cancels its own new row on a bound, filtered grid: a host fault).
+<Collection("database")>
+Public Class CustomerSupplierTests
+
+    ' Another run's Save may have left the shared test settings empty (DESIGN: Mono's empty settings).
+    Public Sub New()
+        Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    ' Adds a customer through frm_customers_add with one row in each address, phone and mail grid.
+    Private Shared Function AddCustomer(str_name As String, str_web As String, str_mail As String) As frm_customers
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        If Not frm_c.Visible Then frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = str_name
+        frm.txt_link_web.Text = str_web
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        For Each grid In {({m_bnd.ds.tbl_addr, "addr_1", "1 Main Street"}), ({m_bnd.ds.tbl_faddr, "faddr_1", "PO Box 9"}),
+                          ({m_bnd.ds.tbl_phone, "phone", "0102030405"}), ({m_bnd.ds.tbl_mail, "mail", str_mail}),
+                          ({m_bnd.ds.tbl_bnk, "bnk_iban", "FR76 0000"})}
+            Dim row As DataRow = CType(grid(0), DataTable).NewRow()
+            row(CStr(grid(1))) = grid(2) : row("id_cust") = int_id
+            CType(grid(0), DataTable).Rows.Add(row)
+        Next
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick()
+        Application.DoEvents()
+        Return frm_c
+    End Function
+
+    <Fact>
+    Public Sub A_customer_added_is_browsed_with_its_address_web_site_and_bank_and_listed()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "http://acme.example", "info@acme.example")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Assert.Equal("Acme", frm_c.txt_1.Text)
+        Assert.Equal("1 Main Street", frm_c.txt_addr_1.Text)
+        Assert.Equal("http://acme.example", frm_c.lbl_link_web.Text)
+        Assert.Equal("info@acme.example", frm_c.dgv_mail.Rows(0).Cells("dgv_mail_col_1").Value)
+        Assert.Equal("FR76 0000", frm_c.txt_bank_iban.Text)
+
+        ' The customers list rebuilds its contact directory on opening.
+        Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
+        lst.Show() : Application.DoEvents()
+        Assert.Equal({"Acme", "0102030405", "info@acme.example"}, {lst.dgv_list.Rows(0).Cells("dgv_list_col_1").Value,
+                     lst.dgv_list.Rows(0).Cells("dgv_list_col_2").Value, lst.dgv_list.Rows(0).Cells("dgv_list_col_5").Value})
+        lst.Close() : frm_c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_without_a_name_is_refused_with_the_programs_message()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("", "", "x@y.z")
+        Assert.Equal({"Mandatory data!"}, TestSupport.Shown)
+        Assert.Equal(0, m_bnd.ds.tbl_cust.Rows.Count)
+        Bralenix.My.MyProject.Forms.frm_customers_add.Close() : frm_c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_is_modified_printed_and_deleted()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim int_id As Integer = CInt(frm_c.h_lbl_id.Text)
+
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.txt_1.Text = "Acme Ltd" : frm_m.txt_1.DataBindings("Text").WriteValue() ' as leaving the box does
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Equal("Acme Ltd", m_bnd.adpt_cust.GetData().FindByid_cust(int_id).cust_name)
+
+        ' Print: the customer sheet goes through the report viewer to the printer.
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        frm_c.bt_print.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Assert.Contains("rpt_cust.rdlc", out.ToString()) ' the viewer stand-in's print summary
+
+        ' Delete, confirmed: the customer and its rows leave the database.
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_c.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Null(m_bnd.adpt_cust.GetData().FindByid_cust(int_id))
+        Assert.Equal(0, m_bnd.ds.tbl_mail.Select("id_cust = " & int_id).Length)
+        frm_c.Close()
+    End Sub
+
+    ' Adds a supplier through frm_suppliers_add with an address and one service (English to English).
+    Private Shared Function AddSupplier(str_name As String) As frm_suppliers
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        If Not frm_s.Visible Then frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = str_name
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        Dim row As DataRow = m_bnd.ds.tbl_addr.NewRow()
+        row("addr_1") = "2 Quay" : row("id_supp") = int_id : row("id_addr") = 1
+        m_bnd.ds.tbl_addr.Rows.Add(row)
+        row = m_bnd.ds.tbl_srv.NewRow()
+        row("id_srv") = 1 : row("id_supp") = int_id : row("srv_id_slng") = 1 : row("srv_id_tlng") = 1 : row("srv_word") = 0.12
+        row("srv_judge") = True : row("srv_cons") = False : row("srv_sim") = False
+        m_bnd.ds.tbl_srv.Rows.Add(row)
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick()
+        Application.DoEvents()
+        Return frm_s
+    End Function
+
+    <Fact>
+    Public Sub A_supplier_added_with_a_service_is_browsed_listed_and_found_by_language_pair()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Assert.Equal("Lingua", frm_s.txt_1.Text)
+        Assert.Equal(1, frm_s.dgv_services.Rows.Count)
+
+        ' The web link checks the connection first: offline, the program's message and no browser.
+        TestSupport.AnswerDialogs()
+        GetType(frm_suppliers).GetMethod("lbl_link_web_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm_s, {Nothing, Nothing})
+        Assert.Equal(1, TestSupport.Shown.Count)
+
+        Dim lst As lst_suppliers = Bralenix.My.MyProject.Forms.lst_suppliers
+        lst.Show() : Application.DoEvents()
+        Assert.StartsWith("Lingua", CStr(lst.dgv_list.Rows(0).Cells("dgv_list_col_1").Value)) ' name and complement
+        lst.Close()
+
+        Dim sel As frm_suppliers_sel = Bralenix.My.MyProject.Forms.frm_suppliers_sel
+        sel.Show() : Application.DoEvents()
+        sel.lst_l_source.SelectedValue = 1 : sel.lst_l_target.SelectedValue = 1 : Application.DoEvents()
+        Assert.Equal(1, m_bnd.bnds_supp_sel.Count)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sel.chb_con, {EventArgs.Empty}) ' ticked by a click: consecutive only
+        Assert.Equal(0, m_bnd.bnds_supp_sel.Count)
+        sel.Close() : frm_s.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_supplier_is_modified_printed_and_deleted()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim int_id As Integer = CInt(frm_s.h_lbl_id.Text)
+
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.txt_1.Text = "Lingua Ltd" : frm_m.txt_1.DataBindings("Text").WriteValue()
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Equal("Lingua Ltd", m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_name)
+
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        frm_s.bt_print.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Assert.Contains("tbl_srv_rpt: 1 rows", out.ToString())
+
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_s.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Null(m_bnd.adpt_supp.GetData().FindByid_supp(int_id))
+        Assert.Equal(0, m_bnd.ds.tbl_srv.Select("id_supp = " & int_id).Length)
+        frm_s.Close()
+    End Sub
+
+End Class
