@@ -1,0 +1,159 @@
+Imports Xunit
+Imports Bralenix
+
+' Tables and the Administration Center (jobs 2, 52-57, 59-70): the editors and dialogs opened as
+' the program opens them (sub_open_modal), over the main window with its start screen.
+' Settings changed here are given back their earlier values at the end of each test.
+<Collection("database")>
+Public Class SettingsTests
+    Implements IDisposable
+
+    Private ReadOnly Property Fm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+    Private ReadOnly Property St As Bralenix.My.MySettings = Bralenix.My.MySettings.Default
+    Private err As Exception
+
+    ' Modal forms: the action runs once a form of that name is shown (and created: its Load is over),
+    ' then the form is closed.
+    Private Sub OnShown(str_frm As String, act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible AndAlso x.Created)
+                               If f Is Nothing Then Exit Sub
+                               t.Stop()
+                               Try : act(f) : Catch ex As Exception : err = If(err, ex) : End Try
+                               If f.Visible Then f.Close()
+                           End Sub
+        t.Start()
+    End Sub
+
+    Public Sub New()
+        TestSupport.OpenData()
+    End Sub
+
+    ' The main window with its start screen (the reminder closed, no setup guide).
+    Private Sub Mdi()
+        gstr_pass_1 = "no_msg"
+        OnShown("frm_rgst_msg", Sub(f)
+                                End Sub)
+        Fm.frm_01_mdi.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Fm.frm_01_mdi.Visible Then Fm.frm_01_mdi.Close()
+        If err IsNot Nothing Then Throw err
+    End Sub
+
+    ' Job 52 (as 53-57): Modify renames a category and Validate saves it; Delete with no row
+    ' chosen gives the program's message.
+    <Fact>
+    Public Sub Category_renamed_is_saved_and_delete_without_a_row_is_refused()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   frm.dgv_list.EditingControl.Text = "INTERPRETING"
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                                   frm.dgv_list.ClearSelection()
+                                   TestSupport.AnswerDialogs()
+                                   frm.bt_delete_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim adpt As New ds_frmTableAdapters.tbl_cat_adpt, tbl As New ds_frm.tbl_catDataTable
+        adpt.Fill(tbl)
+        Assert.Equal({"INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
+    End Sub
+
+    ' Job 63: the language chosen in Application settings is saved and the menus show it.
+    <Fact>
+    Public Sub Language_changed_to_french_renames_the_menus_and_is_kept()
+        Dim str_lng As String = St.st_lng
+        Mdi()
+        Try
+            OnShown("frm_ut_appli", Sub(f)
+                                        Dim frm = DirectCast(f, frm_ut_appli)
+                                        frm.bt_modify_Click(Nothing, Nothing)
+                                        frm.lst_version.Text = "FR"
+                                        frm.bt_validate_Click(Nothing, Nothing)
+                                    End Sub)
+            m_functions.sub_open_modal(Fm.frm_ut_appli)
+            Assert.Equal("FR", St.st_lng)
+            Assert.Equal("Centre d'administration", Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim())
+        Finally
+            St.st_lng = str_lng : St.Save()
+            gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
+        End Try
+    End Sub
+
+    ' Jobs 64 and 2: a password of 3 characters is refused; one of 4 is saved; at the start a
+    ' wrong entry gives the program's message and the new one opens.
+    <Fact>
+    Public Sub Password_of_four_characters_is_saved_and_a_wrong_one_is_refused_at_start()
+        Dim str_pwd As String = St.st_pwd
+        Try
+            Dim lst_msg As New List(Of String)
+            OnShown("frm_ut_pwd", Sub(f)
+                                      Dim frm = DirectCast(f, frm_ut_pwd)
+                                      frm.txt_pwd.Text = str_pwd
+                                      frm.bt_ok.PerformClick()
+                                      frm.txt_pwd_new.Text = "abc" : frm.txt_pwd_conf.Text = "abc"
+                                      frm.bt_validate_Click(Nothing, Nothing)
+                                      lst_msg.AddRange(TestSupport.Shown)
+                                      frm.txt_pwd_new.Text = "abcd" : frm.txt_pwd_conf.Text = "abcd"
+                                      frm.bt_validate_Click(Nothing, Nothing)
+                                  End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_pwd)
+            Assert.Equal("abcd", St.st_pwd)
+            Assert.Single(lst_msg)
+            OnShown("frm_pwd", Sub(f)
+                                   Dim frm = DirectCast(f, frm_pwd)
+                                   TestSupport.AnswerDialogs()
+                                   frm.txt_pwd.Text = "0000"
+                                   frm.bt_ok.PerformClick()
+                                   lst_msg.Clear() : lst_msg.AddRange(TestSupport.Shown)
+                                   frm.txt_pwd.Text = "abcd"
+                                   frm.bt_ok.PerformClick()
+                               End Sub)
+            m_functions.sub_open_modal(Fm.frm_pwd)
+            Assert.Equal({msg_text("sub_msg_030")}, lst_msg)
+        Finally
+            St.st_pwd = str_pwd : St.Save()
+        End Try
+    End Sub
+
+    ' Job 70: a font and a background colour chosen in Presentation are saved and read back
+    ' after a restart (settings reloaded from the file).
+    <Fact>
+    Public Sub Presentation_font_and_colour_are_kept_after_a_restart()
+        Dim str_font As String = St.st_font, clr_fond As Color = St.st_clr_fond
+        Mdi()
+        Try
+            OnShown("frm_ut_present", Sub(f)
+                                          Dim frm = DirectCast(f, frm_ut_present)
+                                          frm.bt_modify_Click(Nothing, Nothing)
+                                          frm.lst_font.SelectedItem = "Tahoma"
+                                          frm.lst_clr_fond.SelectedItem = Color.LightYellow
+                                          frm.bt_validate_Click(Nothing, Nothing)
+                                      End Sub)
+            m_functions.sub_open_modal(Fm.frm_ut_present)
+            St.Reload()
+            Assert.Equal({"Tahoma", "LightYellow"}, {St.st_font, St.st_clr_fond.Name})
+            Assert.Equal(Color.LightYellow.ToArgb, dsgn.clr_fond.ToArgb)
+        Finally
+            St.st_font = str_font : St.st_clr_fond = clr_fond : St.Save()
+        End Try
+    End Sub
+
+    ' The text a msg routine shows, as the program shows it.
+    Private Shared Function msg_text(str_sub As String) As String
+        TestSupport.AnswerDialogs()
+        CallByName(msg, str_sub, CallType.Method, gstr_appli)
+        Dim dt_end = Now.AddSeconds(5)
+        Do Until TestSupport.Shown.Count > 0 OrElse Now > dt_end : Application.DoEvents() : Loop
+        Return TestSupport.Shown.FirstOrDefault()
+    End Function
+
+End Class
