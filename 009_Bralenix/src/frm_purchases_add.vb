@@ -24,7 +24,7 @@ Public Class frm_purchases_add
         ' lst_orders_SelectedValueChanged.
         gstr_pass_1 = ""
 
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 
     End Sub
     ''' <summary>

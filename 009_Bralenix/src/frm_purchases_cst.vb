@@ -7,7 +7,7 @@ Public Class frm_purchases_cst
         ' -----------------------------------------------------------------------------------------
         ' On libère la mémoire de la form !
         ' -----------------------------------------------------------------------------------------
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 
     End Sub
     Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -17,7 +17,7 @@ Public Class frm_rpt
             frm_purchases_cst.lst_lng_print.SelectedItem = gstr_lng
         End If
         ' The form is disposed as soon as it closes, so a new frm_rpt is needed for each preview.
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
 
     Private Sub frm_rpt_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout

@@ -33,7 +33,7 @@ Public Class frm_rpt_lst
 
         End If
 
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 
     End Sub
 

@@ -717,7 +717,8 @@ Module m_records
 
     Friend Function f_prch_mdf()
         Try
-            Dim tbl As ds_frm.tbl_prchDataTable = m_bnd.adpt_prch.GetData
+            ' The row of m_bnd.ds itself, which sub_prch_updt saves (a GetData copy was never saved).
+            Dim tbl As ds_frm.tbl_prchDataTable = m_bnd.ds.tbl_prch
             Dim row As ds_frm.tbl_prchRow = tbl.FindByid_prch(CInt(frm_purchases_mdf.h_lbl_id.Text))
 
             With frm_purchases_mdf

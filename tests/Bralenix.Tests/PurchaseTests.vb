@@ -1,0 +1,123 @@
+Imports System.Reflection
+Imports Xunit
+Imports Bralenix
+
+' Purchases (jobs 20-28): from the start screen and the menus, on an order with supplier cost lines
+' saved as the order screens save it (m_bnd tables, m_records.sub_ord_updt).
+<Collection("database")>
+Public Class PurchaseTests
+    Implements IDisposable
+
+    Private ReadOnly Property Frm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+    Private ReadOnly str_today As String = Today.ToShortDateString
+
+    Public Sub New()
+        Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Frm.frm_01_mdi.Close()
+    End Sub
+
+    ' A modal form: the action runs once the form of that name is shown (a timer of its own, so
+    ' that forms opened from the action are reached too).
+    Private Shared Sub OnShown(str_frm As String, act As Action(Of Form))
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                                 If f Is Nothing Then Exit Sub
+                                 tmr.Stop()
+                                 act(f)
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    ' A handler of the form, private ones included, as its control raises it.
+    Private Shared Sub sub_raise(obj As Object, str_sub As String)
+        obj.GetType().GetMethod(str_sub, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(obj, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' What the report viewer sent to the printer while a ran.
+    Private Shared Function f_printed(a As Action) As String
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        a()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Return out.ToString()
+    End Function
+
+    Private Shared Function f_prch() As ds_frm.tbl_prchRow
+        Return m_bnd.adpt_prch.GetData().Rows(0)
+    End Function
+
+    ' A default profile, the supplier Delta with a mail address, a customer and the order O-1 with
+    ' two Delta cost lines (30 + 20); then the main window, Start › Purchases.
+    Private Function f_data() As frm_purchases
+        TestSupport.OpenData()
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        Dim row_prs = m_bnd.ds.tbl_prs.NewRow() : row_prs("id_prs") = 1 : row_prs("prs_profil") = "Main"
+        m_bnd.ds.tbl_prs.Rows.Add(row_prs)
+        m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs) : m_bnd.adpt_prs.Fill(m_bnd.ds.tbl_prs)
+        Bralenix.My.MySettings.Default.st_prs = 1
+        Dim row_supp = m_bnd.ds.tbl_supp.NewRow() : row_supp("supp_name") = "Delta" : row_supp("supp_compl") = ""
+        m_bnd.ds.tbl_supp.Rows.Add(row_supp)
+        m_records.sub_supp_updt()
+        Dim int_supp As Integer = m_bnd.ds.tbl_supp.Rows(0)("id_supp")
+        Dim row_mail = m_bnd.ds.tbl_mail.NewRow() : row_mail("id_cust") = 0 : row_mail("id_supp") = int_supp : row_mail("mail") = "orders@delta.example"
+        m_bnd.ds.tbl_mail.Rows.Add(row_mail)
+        m_records.sub_supp_updt()
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow() : row_cust("cust_name") = "Acme" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+        row_ord("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust") : row_ord("ord_nb") = "O-1" : row_ord("ord_curr") = "EUR"
+        row_ord("ord_date") = str_today : row_ord("ord_year") = CStr(Year(Today)) : row_ord("ord_total") = 100 : row_ord("ord_costs") = 50
+        m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        m_records.sub_ord_updt()
+        For Each dec_total In {30D, 20D}
+            Dim row_cst = m_bnd.ds.tbl_dtl_cst.NewRow()
+            row_cst("id_ord") = m_bnd.ds.tbl_ord.Rows(0)("id_ord") : row_cst("id_prch") = 0 : row_cst("id_supp") = int_supp
+            row_cst("id_cat") = 1 : row_cst("id_lng_s") = 1 : row_cst("id_lng_t") = 1
+            row_cst("dtl_rate") = dec_total : row_cst("dtl_qty") = 1 : row_cst("dtl_total") = dec_total
+            m_bnd.ds.tbl_dtl_cst.Rows.Add(row_cst)
+        Next
+        m_records.sub_ord_updt()
+        gstr_pass_1 = "lng"
+        Frm.frm_01_mdi.Show()
+        Application.DoEvents()
+        sub_raise(Frm.frm_start, "bt_cmd_3_Click")
+        Application.DoEvents()
+        Return Frm.frm_purchases
+    End Function
+
+    ' Add: the order O-1, then the supplier Delta picked in its list, Validate.
+    Private Sub sub_add(frm As frm_purchases)
+        OnShown("frm_purchases_add", Sub(f)
+                                         Dim add As frm_purchases_add = f
+                                         add.lst_orders.SelectedIndex = 0
+                                         add.lst_suppliers.SelectedIndex = -1 : add.lst_suppliers.SelectedIndex = 0
+                                         sub_raise(add, "lst_suppliers_SelectionChangeCommitted")
+                                         add.bt_validate_Click(Nothing, Nothing)
+                                     End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_add_Click(Nothing, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub A_purchase_is_recorded_from_an_order_and_browsed_with_its_supplier_mail()
+        Dim frm = f_data()
+        sub_add(frm)
+        Assert.Equal("A new record was added successfully under No.: O-1_Del", TestSupport.Shown.Last())
+        Dim row = f_prch()
+        Assert.Equal({"O-1_Del", "50", CStr(m_bnd.ds.tbl_supp.Rows(0)("id_supp")), CStr(m_bnd.ds.tbl_ord.Rows(0)("id_ord"))},
+                     {row.prch_nb, CStr(row.prch_total), CStr(row.id_supp), CStr(row.id_ord)})
+        Assert.Equal(2, m_bnd.adpt_dtl_cst.GetData().Select("id_prch = " & row.id_prch).Length)
+        ' The purchases screen shows it with the supplier's address; offline, the mail is refused.
+        Assert.Equal({"O-1_Del", "orders@delta.example"}, {frm.txt_1.Text, frm.lbx_mail.Text})
+        TestSupport.AnswerDialogs()
+        sub_raise(frm, "lbx_mail_DoubleClick")
+        Assert.Equal({"You are not connected to Internet." & vbLf & "Connect now or check your connection."}, TestSupport.Shown)
+    End Sub
+
+End Class
