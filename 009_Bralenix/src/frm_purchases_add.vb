@@ -23,6 +23,7 @@ Public Class frm_purchases_add
         ' Cleared so the next opening of this form does not take the "id_ord" branch in
         ' lst_orders_SelectedValueChanged.
         gstr_pass_1 = ""
+        bnds_prch.CancelEdit() ' Mono writes the cleared boxes back into the current purchase row
 
         If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 

@@ -258,7 +258,7 @@ Public Class frm_purchases_mdf
 
                 ' The purchase year follows the date. An invalid date falls back to the current
                 ' year.
-                h_lbl_prch_year.Text = Year(CDate(txt_date.Text))
+                If IsDate(txt_date.Text) Then h_lbl_prch_year.Text = Year(CDate(txt_date.Text)) ' an empty date passes the check too
             Case "exit"
 
                 msg.sub_msg_010(gstr_appli)
@@ -528,7 +528,7 @@ Public Class frm_purchases_mdf
 
             bnds_prch.Filter = "[id_prch] = '" & CInt(str_id_prch) & "'"
 
-            lst_suppliers.SelectedValue = str_id_supp
+            lst_suppliers.SelectedValue = CInt(str_id_supp) ' the list holds numbers (Mono matches no text)
 
         Catch ex As Exception
             msg.sub_msg_000("frm_purchases_mdf / sub_dft_values", Err.Description, gstr_appli)

@@ -9,7 +9,11 @@ Public Class PurchaseTests
     Implements IDisposable
 
     Private ReadOnly Property Frm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
-    Private ReadOnly str_today As String = Today.ToShortDateString
+    Private Shared ReadOnly Property str_today As String
+        Get
+            Return Today.ToShortDateString ' in the program's culture, once set
+        End Get
+    End Property
 
     Public Sub New()
         Bralenix.My.MySettings.Default.Reset()
@@ -118,6 +122,40 @@ Public Class PurchaseTests
         TestSupport.AnswerDialogs()
         sub_raise(frm, "lbx_mail_DoubleClick")
         Assert.Equal({"You are not connected to Internet." & vbLf & "Connect now or check your connection."}, TestSupport.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub A_purchase_is_modified_deleted_then_marked_delivered_and_paid()
+        Dim frm = f_data()
+        sub_add(frm)
+        ' Modify: a new subject.
+        OnShown("frm_purchases_mdf", Sub(f)
+                                         Dim mdf As frm_purchases_mdf = f
+                                         mdf.txt_object.Text = "Rush"
+                                         mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
+                                         mdf.bt_validate.PerformClick()
+                                     End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_modify_Click(Nothing, Nothing)
+        Assert.Equal({"Rush", "O-1_Del", CStr(m_bnd.ds.tbl_supp.Rows(0)("id_supp"))}, {f_prch().prch_object, f_prch().prch_nb, CStr(f_prch().id_supp)})
+        ' Delete, confirmed: its cost lines are free again, so it can be recorded once more.
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete_Click(Nothing, Nothing)
+        Assert.Equal(0, m_bnd.adpt_prch.GetData().Rows.Count)
+        Assert.Equal(2, m_bnd.adpt_dtl_cst.GetData().Select("id_prch = 0").Length)
+        sub_add(frm)
+        ' Paid before delivered is refused; delivered, then paid; a paid purchase is not deleted.
+        TestSupport.AnswerDialogs()
+        sub_raise(frm, "bt_cntm_2_Click")
+        Assert.Equal({"This item cannot be labelled as paid because it is not labelled as delivered."}, TestSupport.Shown)
+        sub_raise(frm, "bt_cntm_1_Click")
+        Assert.Equal({str_today, "d"}, {f_prch().prch_done_date, f_prch().prch_flt})
+        sub_raise(frm, "bt_cntm_2_Click")
+        Assert.Equal({str_today, "p"}, {f_prch().prch_paid, f_prch().prch_flt})
+        TestSupport.AnswerDialogs()
+        frm.bt_delete_Click(Nothing, Nothing)
+        Assert.Equal({"DELETING IS IMPOSSIBLE!" & vbLf & vbLf & "The record is labelled as paid."}, TestSupport.Shown)
+        Assert.Equal(1, m_bnd.adpt_prch.GetData().Rows.Count)
     End Sub
 
 End Class
