@@ -482,7 +482,8 @@ Partial Class frm_purchases_cst
         Me.lbx_mail.Location = New System.Drawing.Point(1198, 148)
         Me.lbx_mail.Margin = New System.Windows.Forms.Padding(0)
         Me.lbx_mail.Name = "lbx_mail"
-        Me.lbx_mail.SelectionMode = System.Windows.Forms.SelectionMode.None
+        ' One, not None: Mono's ListBox throws when its bound list moves with SelectionMode.None.
+        Me.lbx_mail.SelectionMode = System.Windows.Forms.SelectionMode.One
         Me.lbx_mail.Size = New System.Drawing.Size(120, 26)
         Me.lbx_mail.TabIndex = 74
         '

@@ -527,6 +527,7 @@ Public Class lst_purchases
 
             ' Update writes the ticks and dates to the database. Fill then reloads the table so
             ' that rows whose flag changed are filtered out of the grid.
+            For Each dtr As DataRow In m_bnd.ds_list.tbl_prch_delivery.Rows : dtr.EndEdit() : Next ' Mono's grid leaves its row edits open
             m_bnd.adpt_prch_delivery.Update(m_bnd.ds_list.tbl_prch_delivery)
             m_bnd.adpt_prch_delivery.Fill(m_bnd.ds_list.tbl_prch_delivery)
             sub_prch_updt()
@@ -564,6 +565,7 @@ Public Class lst_purchases
                 End If
             Next
 
+            For Each dtr As DataRow In m_bnd.ds_list.tbl_prch_paid.Rows : dtr.EndEdit() : Next ' Mono's grid leaves its row edits open
             m_bnd.adpt_prch_paid.Update(m_bnd.ds_list.tbl_prch_paid)
             m_bnd.adpt_prch_paid.Fill(m_bnd.ds_list.tbl_prch_paid)
             sub_prch_updt()

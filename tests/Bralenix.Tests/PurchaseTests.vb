@@ -158,4 +158,67 @@ Public Class PurchaseTests
         Assert.Equal(1, m_bnd.adpt_prch.GetData().Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub A_purchase_order_and_the_purchases_list_print_preview_filter_and_open_the_card()
+        Dim frm = f_data()
+        sub_add(frm)
+        Assert.Contains("rpt_prch.rdlc", f_printed(Sub() frm.bt_print_Click(Nothing, Nothing)))
+        Dim lst_views As New List(Of String)
+        Dim sub_view = Sub(f As Form)
+                           lst_views.Add(IO.Path.GetFileName(CType(f, frm_rpt).rpv.LocalReport.ReportPath))
+                           f.Close()
+                       End Sub
+        OnShown("frm_rpt", sub_view)
+        frm.bt_view_Click(Nothing, Nothing)
+        ' The list (List button): not delivered 1, delivered 0; its print; the card of a row, which
+        ' prints, previews and closes once each.
+        Dim int_counts(1) As Integer, str_list As String = "", str_card As String = ""
+        OnShown("lst_purchases", Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     lst.rb_list_3_Click(Nothing, Nothing) : int_counts(0) = lst.dgv_list.Rows.Count
+                                     lst.rb_list_2_Click(Nothing, Nothing) : int_counts(1) = lst.dgv_list.Rows.Count
+                                     lst.rb_list_1_Click(Nothing, Nothing)
+                                     str_list = f_printed(Sub() lst.bt_print_Click(Nothing, Nothing))
+                                     OnShown("frm_purchases_cst", Sub(c)
+                                                                      Dim cst As frm_purchases_cst = c
+                                                                      str_card = cst.txt_1.Text & f_printed(Sub() cst.bt_print_Click(Nothing, Nothing))
+                                                                      OnShown("frm_rpt", sub_view)
+                                                                      cst.bt_view_Click(Nothing, Nothing)
+                                                                      cst.bt_close_Click(Nothing, Nothing)
+                                                                  End Sub)
+                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_1")
+                                     sub_raise(lst, "dgv_list_DoubleClick")
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_liste_Click(Nothing, Nothing)
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal({1, 0}, int_counts)
+        Assert.Contains("rpt_prch_lst.rdlc", str_list)
+        Assert.StartsWith("O-1_Del", str_card)
+        Assert.Single(Text.RegularExpressions.Regex.Matches(str_card, "rpt_prch\.rdlc"))
+        Assert.Equal({"rpt_prch.rdlc", "rpt_prch.rdlc"}, lst_views)
+    End Sub
+
+    <Fact>
+    Public Sub Purchases_are_delivered_then_settled_in_bulk_from_the_menus()
+        sub_add(f_data())
+        For Each mnu In {Frm.frm_01_mdi.AppMenu_dlvr_prch, Frm.frm_01_mdi.AppMenu_settl_prch}
+            OnShown("lst_purchases", Sub(f)
+                                         Dim lst As lst_purchases = f
+                                         Dim str_n As String = If(mnu Is Frm.frm_01_mdi.AppMenu_dlvr_prch, "2", "3")
+                                         Dim dgv As DataGridView = If(str_n = "2", lst.dgv_list_2, lst.dgv_list_3)
+                                         Assert.Equal({1, 1}, {dgv.Rows.Count, lst.tbc_1.TabPages.Count})
+                                         dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_1").Value = True
+                                         dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_2").Value = str_today
+                                         sub_raise(lst, "bt_validate_" & str_n & "_Click")
+                                         lst.bt_close_Click(Nothing, Nothing)
+                                     End Sub)
+            TestSupport.AnswerDialogs()
+            mnu.PerformClick()
+        Next
+        Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
+        Assert.Empty(TestSupport.Shown)
+    End Sub
+
 End Class
