@@ -161,7 +161,8 @@ Public Class frm_01_frm
     End Sub
 
     Friend Overridable Sub lst_listing_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_listing.SelectedIndexChanged
-
+        ' Mono (a host fault) raises SelectedIndexChanged before SelectedValueChanged: the screen's id first.
+        lst_listing_SelectedValueChanged(sender, e)
     End Sub
 
     '—————————————————————————————————————————

@@ -68,12 +68,14 @@ Public Class InvoiceTests
         m_records.sub_ord_updt()
         For Each row_ord As DataRow In m_bnd.ds.tbl_ord.Rows
             Dim row_dtl = m_bnd.ds.tbl_dtl.NewRow()
+            row_dtl("id_cat") = m_bnd.ds.tbl_cat.Rows(0)("id_cat") : row_dtl("id_lng_s") = m_bnd.ds.tbl_lng.Rows(0)("id_lng") : row_dtl("id_lng_t") = m_bnd.ds.tbl_lng.Rows(0)("id_lng")
             row_dtl("id_ord") = row_ord("id_ord") : row_dtl("dtl_qty") = 1 : row_dtl("dtl_rate") = row_ord("ord_total") : row_dtl("dtl_total") = row_ord("ord_total")
             m_bnd.ds.tbl_dtl.Rows.Add(row_dtl)
             ' Delivered (job 16): a done date and the flag "d".
             row_ord("ord_done_date") = Today.ToShortDateString : row_ord("ord_flt") = "d"
         Next
         m_records.sub_ord_updt()
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
         gstr_pass_1 = "lng"
         Fm.frm_01_mdi.Show()
         Application.DoEvents()
@@ -141,6 +143,60 @@ Public Class InvoiceTests
         Assert.Equal({"0", "10", "USD", "1.5"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate)})
         Assert.Equal({"0.00", "140.00", "210.00"}, {frm.txt_vat.Text, frm.txt_totalttc.Text, frm.txt_totalttc_cur.Text})
         Assert.Empty(TestSupport.Shown.Skip(1))
+    End Sub
+
+    <Fact>
+    Public Sub An_invoice_is_settled_printed_previewed_and_a_paid_one_is_kept_from_deletion()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim str_y As String = Format(Today, "yy")
+        Assert.Equal("INV-" & str_y & "-002", frm.txt_1.Text)
+
+        ' Settled (context menu): today's date and the flag "y".
+        frm.cntm_frm.Items("cntm_frm_paid").PerformClick()
+        Dim row = m_bnd.adpt_inv.GetData().FindByid_inv(2)
+        Assert.Equal({Today.ToShortDateString, "y"}, {row.inv_paid, row.inv_flt})
+        Assert.Equal(Today.ToShortDateString, frm.txt_paid.Text)
+
+        ' A paid invoice is not deleted: the program's message 325.
+        TestSupport.AnswerDialogs()
+        frm.bt_delete.PerformClick()
+        Assert.Equal(1, TestSupport.Shown.Count)
+        Assert.Equal(2, m_bnd.adpt_inv.GetData().Count)
+
+        ' Print and preview the other one, look at its customer, then delete it.
+        frm.lst_listing.SelectedIndex = 1
+        Assert.Equal("INV-" & str_y & "-001", frm.txt_1.Text)
+        Dim out As New IO.StringWriter, std = Console.Out
+        Console.SetOut(out)
+        frm.bt_print.PerformClick()
+        Application.DoEvents()
+        Console.SetOut(std)
+        Assert.Contains("Report rpt_inv.rdlc" & vbLf & "tbl_inv_frm: 1 rows" & vbLf & "tbl_dtl_rpt_inv: 1 rows" & vbLf & "tbl_prs: 1 rows", out.ToString().Replace(vbCr, ""))
+        Dim str_preview As String = ""
+        OnShown("frm_rpt", Sub(f)
+                               Dim lr = CType(f, frm_rpt).rpv.LocalReport
+                               str_preview = lr.ReportPath.Replace("\", "/").Split("/"c).Last() & ": " & String.Join(", ", lr.DataSources.Select(Function(d) d.Name & " " & CType(d.Value, DataView).Count))
+                               f.Close()
+                           End Sub)
+        frm.bt_view.PerformClick()
+        Assert.StartsWith("rpt_inv.rdlc: tbl_inv_frm 1, tbl_dtl_rpt_inv 1, tbl_prs 1", str_preview)
+        Dim str_cust As String = ""
+        OnShown("frm_customers_cst", Sub(f)
+                                         str_cust = CType(f, frm_customers_cst).txt_1.Text
+                                         f.Close()
+                                     End Sub)
+        frm.bt_info.PerformClick()
+        Assert.Equal("Acme", str_cust)
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick()
+        Assert.Equal({2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_inv).ToArray())
+        Dim row_ord = m_bnd.adpt_ord.GetData().First(Function(r) r.ord_nb = "O-100")
+        Assert.Equal({"0", ""}, {CStr(row_ord.id_inv), row_ord.ord_inv_bn})
     End Sub
 
 End Class
