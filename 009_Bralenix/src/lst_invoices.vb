@@ -41,6 +41,8 @@ Public Class lst_invoices
 
         sub_flt()
         lst_selection.Text = ""
+        ' Mono (a host fault) keeps the first customer selected behind the empty text: choosing it would change nothing.
+        lst_selection.SelectedIndex = -1
         lbl_counter.Text = m_varsys.fnc.f_dgv_rows_nb(dgv_list)
 
         ' sub_validate relies on rb_checked, so it must be set before any save can run.
@@ -88,7 +90,7 @@ Public Class lst_invoices
 
     ' event handlers components
 
-    Friend Overrides Sub lst_selection_TextChanged(sender As System.Object, e As EventArgs)
+    Friend Overrides Sub lst_selection_TextChanged(sender As System.Object, e As EventArgs) Handles lst_selection.SelectedValueChanged ' Mono raises no TextChanged on the first choice
         MyBase.lst_selection_TextChanged(sender, e)
 
         If lst_selection.Text = "" Then

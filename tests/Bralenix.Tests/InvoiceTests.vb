@@ -82,7 +82,7 @@ Public Class InvoiceTests
     End Sub
 
     ' Start screen › Invoicing, tick the orders, then Separate or Global, then Validate.
-    Private Sub sub_invoicing(str_bt As String, int_validate As Integer)
+    Private Sub sub_invoicing(str_bt As String, int_validate As Integer, Optional str_date As String = "")
         OnShown("frm_invoicing", Sub(f)
                                      Dim frm As frm_invoicing = f
                                      For Each row As DataGridViewRow In frm.dgv_list.Rows : row.Cells("dgv_col_1").Value = True : Next
@@ -91,7 +91,10 @@ Public Class InvoiceTests
                                  End Sub)
         ' Separate: one Validate per order, the form proposing the next order after each.
         OnShown("frm_invoices_add", Sub(f)
-                                        For i = 1 To int_validate : CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing) : Next
+                                        For i = 1 To int_validate
+                                            If i = 1 AndAlso str_date <> "" Then CType(f, frm_invoices_add).txt_date.Text = str_date
+                                            CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing)
+                                        Next
                                     End Sub)
         Fm.frm_start.bt_cmd_8.PerformClick()
     End Sub
@@ -197,6 +200,44 @@ Public Class InvoiceTests
         Assert.Equal({2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_inv).ToArray())
         Dim row_ord = m_bnd.adpt_ord.GetData().First(Function(r) r.ord_nb = "O-100")
         Assert.Equal({"0", ""}, {CStr(row_ord.id_inv), row_ord.ord_inv_bn})
+    End Sub
+
+    <Fact>
+    Public Sub The_invoice_list_filters_paid_unpaid_overdue_and_a_customer_prints_and_opens_the_card()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2, Today.AddDays(-40).ToShortDateString)
+        m_bnd.adpt_inv_lst.Fill(m_bnd.ds_list.tbl_inv_lst)
+        Dim str_y As String = Format(Today, "yy")
+
+        ' Lists › Invoices: all, unpaid, over 30 days, a customer; print the list; open the card.
+        Dim lst_rows As New List(Of String)
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    For Each rb In {lst.rb_list_1, lst.rb_list_2, lst.rb_list_3, lst.rb_list_4}
+                                        rb.PerformClick()
+                                        lst_rows.Add(lst.lbl_counter.Text & " " & lst.lbl_totalttc_txt.Text)
+                                    Next
+                                    lst.lst_selection.SelectedIndex = 0
+                                    lst_rows.Add(lst.lbl_counter.Text)
+                                    lst.bt_print.PerformClick()
+                                    Application.DoEvents()
+                                    lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
+                                    lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+                                    lst.Close()
+                                End Sub)
+        OnShown("frm_invoices_cst", Sub(f)
+                                        lst_rows.Add(CType(f, frm_invoices_cst).txt_1.Text)
+                                        f.Close()
+                                    End Sub)
+        Dim out As New IO.StringWriter, std = Console.Out
+        Console.SetOut(out)
+        Fm.frm_01_mdi.AppMenu_inv.PerformClick()
+        Console.SetOut(std)
+        Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "INV-" & str_y & "-001"}, lst_rows)
+        Assert.Contains("Report rpt_inv_lst.rdlc", out.ToString())
+
+        Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Error"))
     End Sub
 
 End Class
