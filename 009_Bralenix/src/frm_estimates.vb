@@ -111,6 +111,7 @@ Public Class frm_estimates
         If lst_listing.SelectedIndex >= 0 _
         Or Not IsNothing(lst_listing.SelectedIndex) Then
             ' sub_flt forces h_lbl_id_prs to numeric text, so the CInt below gets a number.
+            lst_listing_SelectedValueChanged(sender, e) ' Mono raises SelectedValueChanged only after this: the id first
             Call sub_flt()
             If Not h_lbl_id_prs.Text = "" Then
                 lst_profil.SelectedValue = CInt(h_lbl_id_prs.Text)

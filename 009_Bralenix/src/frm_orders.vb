@@ -114,6 +114,7 @@ Partial Public Class frm_orders
     Friend Overrides Sub lst_listing_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.lst_listing_SelectedIndexChanged(sender, e)
         If Not lst_listing.SelectedIndex < 0 Or Not IsNothing(lst_listing.SelectedIndex) Then
+            lst_listing_SelectedValueChanged(sender, e) ' Mono raises SelectedValueChanged only after this: the id first
             sub_flt()
         End If
     End Sub

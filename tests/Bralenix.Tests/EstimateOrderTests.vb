@@ -7,9 +7,14 @@ Imports Bralenix
 ' DataGridView cancels its own new row on a bound, filtered grid: a host fault).
 <Collection("database")>
 Public Class EstimateOrderTests
+    Implements IDisposable
 
     Public Sub New()
         Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
     End Sub
 
     ' A profile set as default and one registered customer, as the admin center and the customer
@@ -25,9 +30,10 @@ Public Class EstimateOrderTests
         row_cust("id_cust") = 1 : row_cust("cust_name") = "ACME" : row_cust("cust_reg") = "y"
         m_bnd.ds.tbl_cust.Rows.Add(row_cust)
         m_records.sub_cust_updt()
-        Dim frm As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
-        frm.Show() : Application.DoEvents()
-        Return frm
+        gstr_pass_1 = "no_msg" ' (no setup guide)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Return Bralenix.My.MyProject.Forms.frm_estimates
     End Function
 
     ' A detail line typed into a grid: the row in the grid's table, then the grid's end-of-edit.
@@ -42,6 +48,17 @@ Public Class EstimateOrderTests
         Application.DoEvents()
         dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_id_dtl").Value = int_id).Cells("col_qty")
         frm.GetType().GetMethod("dgv_detail_CellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {dgv, Nothing})
+    End Sub
+
+    ' A modal form: the action runs once a form of that name is shown.
+    Private Shared Sub sub_on_shown(str_frm As String, act As Action(Of Object))
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                                 If f Is Nothing Then Exit Sub
+                                 tmr.Stop() : act(f)
+                             End Sub
+        tmr.Start()
     End Sub
 
     Private Shared Function f_add_est(str_object As String) As String
@@ -70,6 +87,23 @@ Public Class EstimateOrderTests
         Assert.Equal({"ACME", "Manual", "180"}, {row_est("est_cust"), row_est("est_object"), CStr(row_est("est_total"))})
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_est = " & row_est("id_est")).Length)
         Assert.Equal({str_nb, "180.00", "2"}, {frm.txt_1.Text, frm.lbl_detail_total.Text, CStr(frm.dgv_detail.Rows.Count)})
+        ' Preview: frm_rpt shows rpt_est with the estimate and its two lines.
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        Dim str_rpt As String = ""
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 tmr.Stop()
+                                 Dim rpv = Bralenix.My.MyProject.Forms.frm_rpt.rpv
+                                 str_rpt = IO.Path.GetFileName(rpv.LocalReport.ReportPath)
+                                 For Each src In rpv.LocalReport.DataSources
+                                     str_rpt &= " " & src.Name & ":" & src.Value.Count
+                                 Next
+                                 Bralenix.My.MyProject.Forms.frm_rpt.Close()
+                             End Sub
+        tmr.Start()
+        TestSupport.AnswerDialogs()
+        frm.bt_view.PerformClick()
+        Assert.Equal("rpt_est.rdlc tbl_est:1 tbl_dtl_rpt:2 tbl_prs:1", str_rpt)
         frm.Close()
     End Sub
 
@@ -103,6 +137,27 @@ Public Class EstimateOrderTests
         Assert.Equal(1, TestSupport.Shown.Count) : Assert.Contains(CStr(row_ord("ord_nb")), TestSupport.Shown(0))
         Assert.Equal(1, m_bnd.adpt_ord.GetData().Rows.Count)
 
+        ' Lists › Estimates: all, converted, not converted, with their totals; a double-click opens the card.
+        f_add_est("Other")
+        Dim lst_rslt As New List(Of String)
+        sub_on_shown("lst_estimates", Sub(f As lst_estimates)
+                                          For Each rb In {f.rb_list_1, f.rb_list_2, f.rb_list_3}
+                                              rb.PerformClick()
+                                              lst_rslt.Add(f.lbl_counter.Text & " " & f.lbl_total_txt.Text)
+                                          Next
+                                          lst_rslt.Add("id")
+                                          sub_on_shown("frm_estimates_cst", Sub(c As frm_estimates_cst)
+                                                                                lst_rslt(3) = lst_rslt(3).Replace(c.h_lbl_id.Text, "id") : c.Close()
+                                                                            End Sub)
+                                          f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
+                                          lst_rslt(3) = lst_rslt(3).Replace("id", f.dgv_list.Rows(0).Cells("dgv_list_col_id").Value) ' the card of that row
+                                          f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                          f.Close()
+                                      End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_est.PerformClick()
+        Assert.Equal({"2 360.00", "1 180.00", "1 180.00", "id"}, lst_rslt)
+        frm.lst_listing.SelectedValue = int_id : Application.DoEvents() ' back to the converted one
+
         ' Print: the estimate goes through the report viewer to the printer.
         gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
         TestSupport.AnswerDialogs()
@@ -116,8 +171,8 @@ Public Class EstimateOrderTests
         ' Delete: the order is noticed, then confirmed; the order and its lines stay, unlinked.
         TestSupport.AnswerDialogs(DialogResult.OK, DialogResult.Yes)
         frm.bt_delete.PerformClick() : Application.DoEvents()
-        Assert.Equal(3, TestSupport.Shown.Count) : Assert.Contains("DANGER", TestSupport.Shown(1)) ' the last: no records left
-        Assert.Equal(0, m_bnd.adpt_est.GetData().Rows.Count)
+        Assert.Equal(2, TestSupport.Shown.Count) : Assert.Contains("DANGER", TestSupport.Shown(1))
+        Assert.Null(m_bnd.adpt_est.GetData().FindByid_est(int_id))
         Assert.Equal(0, m_bnd.adpt_ord.GetData().Rows(0)("id_est"))
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord") & " And id_est = 0").Length)
 
