@@ -1,0 +1,40 @@
+Imports Xunit
+Imports Bralenix
+
+' Rows typed into the new row of a bound, filtered grid (bnds_mono: a Mono host fault).
+<Collection("database")>
+Public Class GridTests
+
+    ' Another run's Save may have left the shared test settings empty (DESIGN: Mono's empty settings).
+    Public Sub New()
+        Bralenix.My.MySettings.Default.Reset()
+    End Sub
+
+    <Fact>
+    Public Sub An_address_typed_into_the_new_row_is_saved_with_its_customer()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Acme"
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+
+        ' As the user does it: click into the new row, type, Tab, type, then save (leaving the grid).
+        Dim dgv As DataGridView = frm.dgv_addr
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("addr_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "1 Main Street" : dgv.EndEdit()
+        dgv.CurrentCell = dgv.CurrentRow.Cells("addr_2") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "Building B" : dgv.EndEdit()
+        TestSupport.AnswerDialogs()
+        frm.ActiveControl = frm.bt_validate ' the click takes the focus first
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Dim rows = m_bnd.adpt_addr.GetData().Select("id_cust = " & int_id)
+        Assert.Equal({"1 Main Street", "Building B"}, {rows.Single()("addr_1"), rows.Single()("addr_2")})
+        frm_c.Close()
+    End Sub
+
+End Class
