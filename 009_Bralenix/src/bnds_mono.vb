@@ -5,7 +5,7 @@
 ''' its parent, and ending a cell there (Tab, leaving the grid) cancels the record being typed and
 ''' crashes in Mono's CancelEdit. So the grid may add rows only until it has handled the record it
 ''' added (the rest of that message); that record is then an ordinary row until it is saved or
-''' cancelled, after which the grid's rows are rebuilt with a new row at the end.
+''' cancelled; once it is saved the grid's rows are rebuilt, with a new row at the end.
 ''' </summary>
 Friend Class bnds_mono
     Inherits BindingSource
@@ -22,7 +22,7 @@ Friend Class bnds_mono
     Private Sub sub_added(ByVal sender As Object, ByVal e As EventArgs)
         RemoveHandler CurrencyManager.PositionChanged, AddressOf sub_added
         bln_added = True
-        Threading.SynchronizationContext.Current.Post(Sub(o) bln_added = False, Nothing)
+        Call New WindowsFormsSynchronizationContext().Post(Sub(o) bln_added = False, Nothing)
     End Sub
 
     Public Overrides Property AllowNew As Boolean
@@ -36,11 +36,10 @@ Friend Class bnds_mono
     End Property
 
     Protected Overrides Sub OnListChanged(ByVal e As ComponentModel.ListChangedEventArgs)
-        ' Saved or cancelled: the grid would show a saved record twice, so its rows are rebuilt.
+        ' Once saved, the grid would show the record twice: its rows are rebuilt instead.
         If drv_new IsNot Nothing AndAlso Not drv_new.IsNew Then
+            If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted Then e = New ComponentModel.ListChangedEventArgs(ComponentModel.ListChangedType.Reset, -1)
             drv_new = Nothing
-            Threading.SynchronizationContext.Current.Post(Sub(o) ResetBindings(False), Nothing)
-            If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted Then Exit Sub
         End If
         ' Rebuilding, the grid keeps its last row when it counts it as the new row.
         bln_reset = e.ListChangedType = ComponentModel.ListChangedType.Reset OrElse e.ListChangedType = ComponentModel.ListChangedType.ItemMoved
