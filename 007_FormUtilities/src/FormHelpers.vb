@@ -563,11 +563,6 @@ Public Class FormHelpers
                 a_dgv.AllowUserToAddRows = False
                 a_dgv.AllowUserToDeleteRows = False
             Case True
-                ' Mono (a host fault) keeps the read-only flag its designer code gave each column of
-                ' a read-only grid; .NET ignores it there, so the columns open for typing here.
-                If a_dgv.ReadOnly Then
-                    For Each col As DataGridViewColumn In a_dgv.Columns : col.ReadOnly = False : Next
-                End If
                 a_dgv.ReadOnly = False
                 a_dgv.AllowUserToAddRows = True
                 a_dgv.AllowUserToDeleteRows = True
