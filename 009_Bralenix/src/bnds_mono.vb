@@ -4,8 +4,9 @@
 ''' added: entering it adds a second record, which ends the first before UserAddedRow ties it to
 ''' its parent, and ending a cell there (Tab, leaving the grid) cancels the record being typed and
 ''' crashes in Mono's CancelEdit. So the grid may add rows only until it has handled the record it
-''' added (the rest of that message); that record is then an ordinary row until it is saved or
-''' cancelled; once it is saved the grid's rows are rebuilt, with a new row at the end.
+''' added (the rest of that message); that record is then an ordinary row until it is saved (the
+''' program's EndEdit, or choosing another row) or cancelled; once saved, the grid's rows are
+''' rebuilt with a new row at the end.
 ''' </summary>
 Friend Class bnds_mono
     Inherits BindingSource
