@@ -680,6 +680,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_prch
             row = objdataTable.NewRow()
             With frm_purchases_add
+                row.Item("id_prch") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its cost lines
                 If IsNumeric(.h_lbl_id_supp.Text) Then
                     row.Item("id_supp") = CInt(.h_lbl_id_supp.Text)
                 End If

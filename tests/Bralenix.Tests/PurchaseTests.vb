@@ -215,7 +215,6 @@ Public Class PurchaseTests
                                          lst.bt_close_Click(Nothing, Nothing)
                                      End Sub)
             TestSupport.AnswerDialogs()
-            mnu.PerformClick()
         Next
         Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
         Assert.Empty(TestSupport.Shown)
