@@ -23,12 +23,12 @@ Public Class PurchaseTests
         Frm.frm_01_mdi.Close()
     End Sub
 
-    ' A modal form: the action runs once the form of that name is shown (a timer of its own, so
-    ' that forms opened from the action are reached too).
+    ' A modal form: the action runs once the form of that name is shown, its Shown handler done (it
+    ' ends opaque); a timer of its own, so that forms opened from the action are reached too.
     Private Shared Sub OnShown(str_frm As String, act As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
-                                 Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                                 Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible AndAlso x.Opacity > 0)
                                  If f Is Nothing Then Exit Sub
                                  tmr.Stop()
                                  act(f)
