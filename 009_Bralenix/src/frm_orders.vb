@@ -55,8 +55,10 @@ Partial Public Class frm_orders
             sub_open_frm(frm_start)
         End If
         ' go to start if error
+        If lst_listing.Items.Count > 0 Then ' no order yet: the screen opens empty, as frm_estimates does
         lst_listing.SelectedIndex = 0
         Me.h_lbl_id.Text = lst_listing.SelectedValue.ToString
+        End If
         sub_flt()
         Me.WindowState = FormWindowState.Maximized
         ' Do not delete this. It was added when creating the form - end

@@ -17,9 +17,10 @@ Public Class EstimateOrderTests
         Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
     End Sub
 
-    ' A profile set as default and one registered customer, as the admin center and the customer
-    ' screens leave them; the estimates screen open as the start screen opens it.
-    Private Shared Function f_open_est() As frm_estimates
+    ' A profile set as default, one registered customer with an address and one supplier, as the
+    ' admin center and the customer/supplier screens leave them; then the screen of the start
+    ' screen's button int_bt (1 estimates, 2 orders) open as the start screen opens it.
+    Private Shared Function f_open(int_bt As Integer) As Form
         TestSupport.OpenData()
         Dim row_prs = m_bnd.ds.tbl_prs.NewRow()
         row_prs("id_prs") = 1 : row_prs("prs_profil") = "MAIN"
@@ -29,25 +30,38 @@ Public Class EstimateOrderTests
         Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
         row_cust("id_cust") = 1 : row_cust("cust_name") = "ACME" : row_cust("cust_reg") = "y"
         m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        Dim row_addr = m_bnd.ds.tbl_addr.NewRow()
+        row_addr("id_addr") = 1 : row_addr("id_cust") = 1 : row_addr("id_supp") = 0 : row_addr("addr_city") = "Lyon"
+        m_bnd.ds.tbl_addr.Rows.Add(row_addr)
+        m_bnd.adpt_addr.Update(m_bnd.ds.tbl_addr)
         m_records.sub_cust_updt()
+        Dim row_supp = m_bnd.ds.tbl_supp.NewRow()
+        row_supp("id_supp") = 1 : row_supp("supp_name") = "PRINTCO"
+        m_bnd.ds.tbl_supp.Rows.Add(row_supp)
+        m_records.sub_supp_updt()
         gstr_pass_1 = "no_msg" ' (no setup guide)
         Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
-        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_1.PerformClick() : Application.DoEvents()
-        Return Bralenix.My.MyProject.Forms.frm_estimates
+        CType(Bralenix.My.MyProject.Forms.frm_start.Controls.Find("bt_cmd_" & int_bt, True)(0), Button).PerformClick()
+        Application.DoEvents()
+        System.Console.WriteLine("OPEN: " & Bralenix.My.MyProject.Forms.frm_01_mdi.ActiveMdiChild.Name & " " & String.Join(" | ", TestSupport.Shown))
+        Return Bralenix.My.MyProject.Forms.frm_01_mdi.ActiveMdiChild
     End Function
 
-    ' A detail line typed into a grid: the row in the grid's table, then the grid's end-of-edit.
-    Private Shared Sub sub_line(frm As Form, dgv As DataGridView, str_id As String, str_col_id As String, dec_rate As Decimal, dec_qty As Decimal)
-        Dim int_id = If(m_bnd.ds.tbl_dtl.Rows.Count = 0, 1, m_bnd.ds.tbl_dtl.Compute("Max(id_dtl)", Nothing) + 1)
+    ' A line typed into a grid (sales or costs): the row in the grid's table, then the grid's
+    ' end-of-edit on its quantity.
+    Private Shared Sub sub_line(frm As Form, dgv As DataGridView, tbl As DataTable, str_col_id As String, str_id As String, dec_rate As Decimal, dec_qty As Decimal)
+        Dim str_key = tbl.Columns(0).ColumnName, str_pfx = If(tbl.Columns.Contains("id_supp"), "col_cst_", "col_")
+        Dim int_id = If(tbl.Rows.Count = 0, 1, tbl.Compute("Max(" & str_key & ")", Nothing) + 1)
         dgv.AllowUserToAddRows = False ' no new row of its own (see above)
-        Dim row = m_bnd.ds.tbl_dtl.NewRow()
-        row("id_dtl") = int_id
-        row(str_col_id) = CInt(str_id) : row("id_cat") = 1 : row("id_lng_s") = 1 : row("id_lng_t") = 2
+        Dim row = tbl.NewRow()
+        row(str_key) = int_id
+        row(str_col_id) = CInt(str_id) : row("id_cat") = 1 : row("id_lng_s") = 1 : row("id_lng_t") = 1
         row("dtl_rate") = dec_rate : row("dtl_qty") = dec_qty
-        m_bnd.ds.tbl_dtl.Rows.Add(row)
+        If str_pfx = "col_cst_" Then row("id_supp") = 1
+        tbl.Rows.Add(row)
         Application.DoEvents()
-        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_id_dtl").Value = int_id).Cells("col_qty")
-        frm.GetType().GetMethod("dgv_detail_CellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {dgv, Nothing})
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(str_pfx & "id_dtl").Value = int_id).Cells(str_pfx & "qty")
+        frm.GetType().GetMethod(dgv.Name & "_CellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {dgv, Nothing})
     End Sub
 
     ' A modal form: the action runs once a form of that name is shown.
@@ -61,6 +75,22 @@ Public Class EstimateOrderTests
         tmr.Start()
     End Sub
 
+    ' Preview: the report file frm_rpt shows and the rows of each of its sources.
+    Private Shared Function f_preview(bt As Button) As String
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        Dim str_rpt As String = ""
+        sub_on_shown("frm_rpt", Sub(f As frm_rpt)
+                                    str_rpt = IO.Path.GetFileName(f.rpv.LocalReport.ReportPath)
+                                    For Each src In f.rpv.LocalReport.DataSources
+                                        str_rpt &= " " & src.Name & ":" & src.Value.Count
+                                    Next
+                                    f.Close()
+                                End Sub)
+        TestSupport.AnswerDialogs()
+        bt.PerformClick()
+        Return str_rpt
+    End Function
+
     Private Shared Function f_add_est(str_object As String) As String
         Dim add As frm_estimates_add = Bralenix.My.MyProject.Forms.frm_estimates_add
         add.Show() : Application.DoEvents()
@@ -68,8 +98,8 @@ Public Class EstimateOrderTests
         add.lst_customers.SelectedValue = 1
         add.txt_object.Text = str_object
         add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
-        sub_line(add, add.dgv_detail, add.h_lbl_id.Text, "id_est", 0.12D, 1000)
-        sub_line(add, add.dgv_detail, add.h_lbl_id.Text, "id_est", 30, 2)
+        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 0.12D, 1000)
+        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 30, 2)
         Dim str_nb = add.txt_1.Text
         TestSupport.AnswerDialogs()
         add.ActiveControl = add.bt_validate ' the click takes the focus first
@@ -79,7 +109,7 @@ Public Class EstimateOrderTests
 
     <Fact>
     Public Sub An_estimate_is_created_with_its_lines_and_browsed_by_year()
-        Dim frm = f_open_est()
+        Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
         ' (Mono's Form.Close validates every box, so the number's check runs once more after the save.)
         Assert.Equal("A new record was added successfully under No.: " & str_nb, TestSupport.Shown.Last())
@@ -88,28 +118,14 @@ Public Class EstimateOrderTests
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_est = " & row_est("id_est")).Length)
         Assert.Equal({str_nb, "180.00", "2"}, {frm.txt_1.Text, frm.lbl_detail_total.Text, CStr(frm.dgv_detail.Rows.Count)})
         ' Preview: frm_rpt shows rpt_est with the estimate and its two lines.
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
-        Dim str_rpt As String = ""
-        Dim tmr As New Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 tmr.Stop()
-                                 Dim rpv = Bralenix.My.MyProject.Forms.frm_rpt.rpv
-                                 str_rpt = IO.Path.GetFileName(rpv.LocalReport.ReportPath)
-                                 For Each src In rpv.LocalReport.DataSources
-                                     str_rpt &= " " & src.Name & ":" & src.Value.Count
-                                 Next
-                                 Bralenix.My.MyProject.Forms.frm_rpt.Close()
-                             End Sub
-        tmr.Start()
-        TestSupport.AnswerDialogs()
-        frm.bt_view.PerformClick()
+        Dim str_rpt = f_preview(frm.bt_view)
         Assert.Equal("rpt_est.rdlc tbl_est:1 tbl_dtl_rpt:2 tbl_prs:1", str_rpt)
         frm.Close()
     End Sub
 
     <Fact>
     Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
-        Dim frm = f_open_est()
+        Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
         Dim int_id = CInt(frm.h_lbl_id.Text)
 
@@ -176,6 +192,68 @@ Public Class EstimateOrderTests
         Assert.Equal(0, m_bnd.adpt_ord.GetData().Rows(0)("id_est"))
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord") & " And id_est = 0").Length)
 
+        frm.Close()
+    End Sub
+
+    ' An order for ACME at its address, a line of 100 and a cost of 40 from PRINTCO.
+    Private Shared Function f_add_ord(str_object As String) As frm_orders_add
+        Dim add As frm_orders_add = Bralenix.My.MyProject.Forms.frm_orders_add
+        add.Show() : Application.DoEvents()
+        add.lst_customers.SelectedValue = 1
+        add.GetType().GetMethod("lst_customers_SelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {add.lst_customers, EventArgs.Empty})
+        add.txt_object.Text = str_object
+        add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_ord", add.h_lbl_id.Text, 1, 100)
+        sub_line(add, add.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", add.h_lbl_id.Text, 0.4D, 100)
+        Return add
+    End Function
+
+    Private Shared Sub sub_validate(add As Form)
+        Dim bt As Button = add.Controls.Find("bt_validate", True)(0)
+        TestSupport.AnswerDialogs()
+        add.ActiveControl = bt ' the click takes the focus first
+        bt.PerformClick() : Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub An_order_is_created_browsed_previewed_and_listed()
+        Dim frm As frm_orders = f_open(2)
+        Dim add = f_add_ord("Website")
+        Assert.Equal({"100.00", "40.00", "60.00"}, {add.txt_totalht.Text, add.txt_costs.Text, add.txt_margin.Text})
+        ' A number too short is refused with the program's message, and the proposed one comes back.
+        Dim str_nb = add.txt_1.Text, int_id = CInt(add.h_lbl_id.Text)
+        TestSupport.AnswerDialogs()
+        add.txt_1.Text = "12" : add.txt_1_Validated(Nothing, Nothing)
+        Assert.Equal({str_nb, "1"}, {add.txt_1.Text, CStr(TestSupport.Shown.Count)})
+        sub_validate(add)
+        Assert.Equal("A new record was added successfully under No.: " & str_nb, TestSupport.Shown.Last())
+        Dim row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id) ' under the id its lines got
+        Assert.Equal({"1", "1", "100", "40"}, {CStr(row_ord.id_cust), CStr(row_ord.id_addr), CStr(row_ord.ord_total), CStr(row_ord.ord_costs)})
+
+        ' Browse: the order with its line, its cost and the margin.
+        frm.tbc_1.SelectedTab = frm.tbp_02 : Application.DoEvents()
+        Assert.Equal({str_nb, "60.00", "1", "1"}, {frm.txt_1.Text, frm.txt_margin.Text, CStr(frm.dgv_detail.Rows.Count), CStr(frm.dgv_detail_costs.Rows.Count)})
+
+        ' Preview: frm_rpt shows rpt_ord with the order, its line and its cost.
+        Assert.Equal("rpt_ord.rdlc tbl_ord_frm:1 tbl_dtl_rpt:1 tbl_dtl_cst_rpt:1 tbl_leg:0", f_preview(frm.bt_view))
+
+        ' Lists › Orders: all, delivered, not delivered, with totals; a double-click opens the card.
+        Dim lst_rslt As New List(Of String)
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       For Each rb In {f.rb_list_1, f.rb_list_2, f.rb_list_3}
+                                           rb.PerformClick()
+                                           lst_rslt.Add(f.lbl_counter.Text & " " & f.lbl_total_txt.Text & " " & f.lbl_costs_txt.Text & " " & f.lbl_margin_txt.Text)
+                                       Next
+                                       sub_on_shown("frm_orders_cst", Sub(c As frm_orders_cst)
+                                                                          lst_rslt.Add(c.txt_1.Text) : c.Close()
+                                                                      End Sub)
+                                       f.rb_list_1.PerformClick()
+                                       f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
+                                       f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                       f.Close()
+                                   End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_ord.PerformClick()
+        Assert.Equal({"1 100.00 40.00 60.00", "0 0.00 0.00 0.00", "1 100.00 40.00 60.00", str_nb}, lst_rslt)
         frm.Close()
     End Sub
 
