@@ -479,7 +479,8 @@ Public Class lst_orders
 
     Private Sub sub_validate()
         Try
-            For Each dgv_row As DataGridViewRow In dgv_list_2.Rows
+            For _i = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' from the end: a delivered order leaves the filtered grid
+                Dim dgv_row As DataGridViewRow = dgv_list_2.Rows(_i)
                 ' The flag follows the date alone: "d" for any parseable date, "n" otherwise. The
                 ' whole grid is saved in one call.
                 If IsDate(dgv_row.Cells("dgv_list_2_col_2").Value) = True Then

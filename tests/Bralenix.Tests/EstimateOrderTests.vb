@@ -257,4 +257,50 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub An_order_is_modified_delivered_and_deleted()
+        Dim frm As frm_orders = f_open(2)
+        sub_validate(f_add_ord("Website"))
+        sub_validate(f_add_ord("Brochure"))
+        Dim int_id_1 = m_bnd.adpt_ord.GetData().Rows(0)("id_ord"), int_id_2 = m_bnd.adpt_ord.GetData().Rows(1)("id_ord")
+
+        ' Modify (frm_01_frm.bt_modify passes the id as gstr_pass_1).
+        frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
+        gstr_pass_1 = frm.h_lbl_id.Text
+        Dim mdf As frm_orders_mdf = Bralenix.My.MyProject.Forms.frm_orders_mdf
+        mdf.Show() : Application.DoEvents()
+        mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
+        sub_validate(mdf)
+        Assert.Equal("Web site", m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_object)
+
+        ' Delivered (the context item): today's date and the flag "d".
+        frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm.GetType().GetMethod("bt_cntm_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+        Dim row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1)
+        Assert.Equal({Today.ToShortDateString, "d"}, {row_ord.ord_done_date, row_ord.ord_flt})
+
+        ' Lists › Deliveries › Orders: only the other order waits; a date typed in ticks it, Validate saves.
+        Dim int_rows As Integer
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       int_rows = f.dgv_list_2.Rows.Count
+                                       f.dgv_list_2.CurrentCell = f.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2")
+                                       f.dgv_list_2.BeginEdit(True) : f.dgv_list_2.EditingControl.Text = Today.ToShortDateString
+                                       f.GetType().GetMethod("dgv_list_2_CurrentCellDirtyStateChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list_2, EventArgs.Empty})
+                                       f.bt_validate.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_dlvr_ord.PerformClick()
+        row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id_2)
+        Assert.Equal({"1", Today.ToShortDateString, "d"}, {CStr(int_rows), row_ord.ord_done_date, row_ord.ord_flt})
+
+        ' Delete, confirmed: the order goes (its lines stay under Mono: see the report).
+        frm.lst_listing.SelectedValue = int_id_2 : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Contains("DANGER", Assert.Single(TestSupport.Shown))
+        Assert.Null(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_2))
+        frm.Close()
+    End Sub
+
 End Class
