@@ -43,7 +43,6 @@ Public Class EstimateOrderTests
         Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
         CType(Bralenix.My.MyProject.Forms.frm_start.Controls.Find("bt_cmd_" & int_bt, True)(0), Button).PerformClick()
         Application.DoEvents()
-        System.Console.WriteLine("OPEN: " & Bralenix.My.MyProject.Forms.frm_01_mdi.ActiveMdiChild.Name & " " & String.Join(" | ", TestSupport.Shown))
         Return Bralenix.My.MyProject.Forms.frm_01_mdi.ActiveMdiChild
     End Function
 
