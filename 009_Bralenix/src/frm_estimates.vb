@@ -361,7 +361,7 @@ Public Class frm_estimates
             ' delete the detail rows
             Dim _row_del As DataGridViewRow
             For Each _row_del In dgv_detail.SelectedRows
-                dgv_detail.Rows.Remove(_row_del)
+                m_bnd.bnds_dtl.Remove(_row_del.DataBoundItem) ' the bound row itself (Mono's Rows.Remove leaves it in the table)
             Next
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_estimates / bt_delete - detail", Err.Description, m_varsys.gstr_appli)

@@ -121,7 +121,7 @@ Partial Public Class frm_orders
 
             ' Deletes details from the grid
             For Each dgvr As DataGridViewRow In dgv_detail.SelectedRows
-                dgv_detail.Rows.Remove(dgvr)
+                m_bnd.bnds_dtl.Remove(dgvr.DataBoundItem) ' the bound row itself (Mono's Rows.Remove leaves it in the table)
             Next
 
         Catch ex As Exception
@@ -145,7 +145,7 @@ Partial Public Class frm_orders
 
             ' Deletes detail_costs from the grid
             For Each dgvr As DataGridViewRow In dgv_detail_costs.SelectedRows
-                dgv_detail_costs.Rows.Remove(dgvr)
+                m_bnd.bnds_dtl_cst.Remove(dgvr.DataBoundItem) ' the bound row itself (Mono's Rows.Remove leaves it in the table)
             Next
 
         Catch ex As Exception

@@ -293,12 +293,14 @@ Public Class EstimateOrderTests
         row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id_2)
         Assert.Equal({"1", Today.ToShortDateString, "d"}, {CStr(int_rows), row_ord.ord_done_date, row_ord.ord_flt})
 
-        ' Delete, confirmed: the order goes (its lines stay under Mono: see the report).
+        ' Delete, confirmed: the order goes with its line and its cost.
         frm.lst_listing.SelectedValue = int_id_2 : Application.DoEvents()
+        frm.tbc_1.SelectedTab = frm.tbp_02 : Application.DoEvents() ' (Mono: a grid not shown yet holds no rows)
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frm.bt_delete.PerformClick() : Application.DoEvents()
         Assert.Contains("DANGER", Assert.Single(TestSupport.Shown))
         Assert.Null(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_2))
+        Assert.Equal({0, 0}, {m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_2).Length, m_bnd.adpt_dtl_cst.GetData().Select("id_ord = " & int_id_2).Length})
         frm.Close()
     End Sub
 
