@@ -97,7 +97,7 @@ Public Class EstimateOrderTests
         add.lst_customers.SelectedValue = 1
         add.txt_object.Text = str_object
         add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
-        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 0.12D, 1000)
+        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 1.2D, 100)
         sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 30, 2)
         Dim str_nb = add.txt_1.Text
         TestSupport.AnswerDialogs()
@@ -107,7 +107,7 @@ Public Class EstimateOrderTests
     End Function
 
     <Fact>
-    Public Sub An_estimate_is_created_with_its_lines_and_browsed_by_year()
+    Public Sub An_estimate_is_created_with_its_lines_browsed_previewed_and_deleted()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
         ' (Mono's Form.Close validates every box, so the number's check runs once more after the save.)
@@ -119,6 +119,10 @@ Public Class EstimateOrderTests
         ' Preview: frm_rpt shows rpt_est with the estimate and its two lines.
         Dim str_rpt = f_preview(frm.bt_view)
         Assert.Equal("rpt_est.rdlc tbl_est:1 tbl_dtl_rpt:2 tbl_prs:1", str_rpt)
+        ' Delete, confirmed: with no order, its lines go with it.
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal({0, 0}, {m_bnd.adpt_est.GetData().Rows.Count, m_bnd.adpt_dtl.GetData().Rows.Count})
         frm.Close()
     End Sub
 
