@@ -555,6 +555,7 @@ Module m_records
             objdataTable = m_bnd.ds.tbl_ord
             row = objdataTable.NewRow()
             With frm_orders_add
+                row.Item("id_ord") = CInt(.h_lbl_id.Text) ' the number the form shows and gives its grid rows
                 If IsNumeric(.h_lbl_id_cust.Text) Then
                     row.Item("id_cust") = CInt(.h_lbl_id_cust.Text)
                 End If
