@@ -15,6 +15,9 @@ Public Class FormsTests
         AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
         Bralenix.My.MySettings.Default.st_lng = "EN" : Bralenix.My.MySettings.Default.Save()
         gstr_pass_1 = Nothing ' as in a new process (other tests leave it set)
+        With Bralenix.My.MySettings.Default ' the registration of a fresh install (other tests change it)
+            .st_rgst_cust = "" : .st_rgst_lcnc = "" : .st_rgst_payed = 0 : .st_appli_status = "notregistered"
+        End With
         Dim frms = Bralenix.My.MyProject.Forms
         Dim lst_closed As New List(Of String)
         Dim tmr As New Timer With {.Interval = 100}
