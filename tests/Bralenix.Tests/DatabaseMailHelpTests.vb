@@ -12,8 +12,14 @@ Imports Xunit
 <Collection("database")>
 Public Class DatabaseMailHelpTests
 
+    Implements IDisposable
     Private str_pick As String, bol_pick As Boolean
     Private WithEvents tmr_dlg As New Timer With {.Interval = 50}
+
+    ' the next test class's dialogs are its own
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr_dlg.Dispose()
+    End Sub
 
     ' The fresh database copy is the program's folder, as frm_start_open sets it; one customer.
     Private Function Open() As String

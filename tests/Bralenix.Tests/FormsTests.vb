@@ -13,10 +13,11 @@ Public Class FormsTests
         IO.Directory.CreateDirectory(str_dir)
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
         AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
-        Bralenix.My.MySettings.Default.st_lng = "EN" : Bralenix.My.MySettings.Default.Save()
         gstr_pass_1 = Nothing ' as in a new process (other tests leave it set)
-        With Bralenix.My.MySettings.Default ' the registration of a fresh install (other tests change it)
-            .st_rgst_cust = "" : .st_rgst_lcnc = "" : .st_rgst_payed = 0 : .st_appli_status = "notregistered"
+        With Bralenix.My.MySettings.Default ' English and the registration of a fresh install (other tests change it)
+            ' saved, as Startup's Upgrade reloads them; Mono saves settings never assigned as empty values
+            For Each p As Configuration.SettingsProperty In .Properties : .Item(p.Name) = .Item(p.Name) : Next
+            .st_lng = "EN" : .st_rgst_cust = "" : .st_rgst_lcnc = "" : .st_rgst_payed = 0 : .st_appli_status = "notregistered" : .Save()
         End With
         Dim frms = Bralenix.My.MyProject.Forms
         Dim lst_closed As New List(Of String)
