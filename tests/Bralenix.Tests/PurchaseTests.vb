@@ -8,7 +8,7 @@ Imports Bralenix
 Public Class PurchaseTests
     Implements IDisposable
 
-    Private ReadOnly Property Frm As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
+    Private Shared ReadOnly Property prj As Bralenix.My.MyProject.MyForms = Bralenix.My.MyProject.Forms
     Private Shared ReadOnly Property str_today As String
         Get
             Return Today.ToShortDateString ' in the program's culture, once set
@@ -20,20 +20,18 @@ Public Class PurchaseTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Frm.frm_01_mdi.Close()
+        prj.frm_01_mdi.Close()
     End Sub
 
-    ' A modal form: the action runs once the form of that name is shown, its Shown handler done (it
-    ' ends opaque); a timer of its own, so that forms opened from the action are reached too.
-    Private Shared Sub OnShown(str_frm As String, act As Action(Of Form))
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible AndAlso x.Opacity > 0)
-                                 If f Is Nothing Then Exit Sub
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        tmr.Start()
+    ' A modal form (the instance the program will show): the action runs once its Shown handlers
+    ' are done, from its own message loop.
+    Private Shared Sub OnShown(frm As Form, act As Action(Of Form))
+        Dim h As EventHandler = Nothing
+        h = Sub()
+                RemoveHandler frm.Shown, h
+                frm.BeginInvoke(act, frm)
+            End Sub
+        AddHandler frm.Shown, h
     End Sub
 
     ' A handler of the form, private ones included, as its control raises it.
@@ -88,16 +86,16 @@ Public Class PurchaseTests
         Next
         m_records.sub_ord_updt()
         gstr_pass_1 = "lng"
-        Frm.frm_01_mdi.Show()
+        prj.frm_01_mdi.Show()
         Application.DoEvents()
-        sub_raise(Frm.frm_start, "bt_cmd_3_Click")
+        sub_raise(prj.frm_start, "bt_cmd_3_Click")
         Application.DoEvents()
-        Return Frm.frm_purchases
+        Return prj.frm_purchases
     End Function
 
     ' Add: the order O-1, then the supplier Delta picked in its list, Validate.
     Private Sub sub_add(frm As frm_purchases)
-        OnShown("frm_purchases_add", Sub(f)
+        OnShown(prj.frm_purchases_add, Sub(f)
                                          Dim add As frm_purchases_add = f
                                          add.lst_orders.SelectedIndex = 0
                                          add.lst_suppliers.SelectedIndex = -1 : add.lst_suppliers.SelectedIndex = 0
@@ -129,7 +127,7 @@ Public Class PurchaseTests
         Dim frm = f_data()
         sub_add(frm)
         ' Modify: a new subject.
-        OnShown("frm_purchases_mdf", Sub(f)
+        OnShown(prj.frm_purchases_mdf, Sub(f)
                                          Dim mdf As frm_purchases_mdf = f
                                          mdf.txt_object.Text = "Rush"
                                          mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
@@ -168,21 +166,21 @@ Public Class PurchaseTests
                            lst_views.Add(IO.Path.GetFileName(CType(f, frm_rpt).rpv.LocalReport.ReportPath))
                            f.Close()
                        End Sub
-        OnShown("frm_rpt", sub_view)
+        OnShown(prj.frm_rpt, sub_view)
         frm.bt_view_Click(Nothing, Nothing)
         ' The list (List button): not delivered 1, delivered 0; its print; the card of a row, which
         ' prints, previews and closes once each.
         Dim int_counts(1) As Integer, str_list As String = "", str_card As String = ""
-        OnShown("lst_purchases", Sub(f)
+        OnShown(prj.lst_purchases, Sub(f)
                                      Dim lst As lst_purchases = f
                                      lst.rb_list_3_Click(Nothing, Nothing) : int_counts(0) = lst.dgv_list.Rows.Count
                                      lst.rb_list_2_Click(Nothing, Nothing) : int_counts(1) = lst.dgv_list.Rows.Count
                                      lst.rb_list_1_Click(Nothing, Nothing)
                                      str_list = f_printed(Sub() lst.bt_print_Click(Nothing, Nothing))
-                                     OnShown("frm_purchases_cst", Sub(c)
+                                     OnShown(prj.frm_purchases_cst, Sub(c)
                                                                       Dim cst As frm_purchases_cst = c
                                                                       str_card = cst.txt_1.Text & f_printed(Sub() cst.bt_print_Click(Nothing, Nothing))
-                                                                      OnShown("frm_rpt", sub_view)
+                                                                      OnShown(prj.frm_rpt, sub_view)
                                                                       cst.bt_view_Click(Nothing, Nothing)
                                                                       cst.bt_close_Click(Nothing, Nothing)
                                                                   End Sub)
@@ -203,10 +201,10 @@ Public Class PurchaseTests
     <Fact>
     Public Sub Purchases_are_delivered_then_settled_in_bulk_from_the_menus()
         sub_add(f_data())
-        For Each mnu In {Frm.frm_01_mdi.AppMenu_dlvr_prch, Frm.frm_01_mdi.AppMenu_settl_prch}
-            OnShown("lst_purchases", Sub(f)
+        For Each mnu In {prj.frm_01_mdi.AppMenu_dlvr_prch, prj.frm_01_mdi.AppMenu_settl_prch}
+            OnShown(prj.lst_purchases, Sub(f)
                                          Dim lst As lst_purchases = f
-                                         Dim str_n As String = If(mnu Is Frm.frm_01_mdi.AppMenu_dlvr_prch, "2", "3")
+                                         Dim str_n As String = If(mnu Is prj.frm_01_mdi.AppMenu_dlvr_prch, "2", "3")
                                          Dim dgv As DataGridView = If(str_n = "2", lst.dgv_list_2, lst.dgv_list_3)
                                          Assert.Equal({1, 1}, {dgv.Rows.Count, lst.tbc_1.TabPages.Count})
                                          dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_1").Value = True
