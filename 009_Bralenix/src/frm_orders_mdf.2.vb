@@ -9,6 +9,8 @@ Partial Public Class frm_orders_mdf
 
     Private Sub frm_orders_mdf_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' form disposal
+        ' Mono (a host fault): a disposed list box still follows its binding source, whose later changes ran sub_flt here.
+        lst_customers.DataSource = Nothing
         Me.Dispose()
     End Sub
 

@@ -45,6 +45,8 @@ Public Class frm_start
         My.Settings.Save()
 
         ' The form is maximized only here, after Load and any password dialog have finished.
+        ' Mono (a host fault): a maximized AutoSize MDI child lays itself out again on every resize, endlessly.
+        Me.AutoSize = False
         Me.WindowState = FormWindowState.Maximized
 
         If gstr_rgst = "no" Then

@@ -134,7 +134,7 @@ Public Class DatabaseMailHelpTests
         frm.Close()
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with its start screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Clearing_after_its_question_and_password_keeps_a_copy_and_only_the_starter_rows()
         Dim str_dir As String = Open()
         Dim frm As frm_01_mdi = Mdi(True)

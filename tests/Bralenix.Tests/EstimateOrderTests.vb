@@ -39,7 +39,7 @@ Public Class EstimateOrderTests
         row_supp("id_supp") = 1 : row_supp("supp_name") = "PRINTCO"
         m_bnd.ds.tbl_supp.Rows.Add(row_supp)
         m_records.sub_supp_updt()
-        gstr_pass_1 = "no_msg" ' (no setup guide)
+        gstr_pass_1 = "lng" ' (no registration reminder: the starter tables give no setup guide)
         Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
         CType(Bralenix.My.MyProject.Forms.frm_start.Controls.Find("bt_cmd_" & int_bt, True)(0), Button).PerformClick()
         Application.DoEvents()
@@ -65,7 +65,7 @@ Public Class EstimateOrderTests
 
     ' A modal form: the action runs once a form of that name is shown.
     Private Shared Sub sub_on_shown(str_frm As String, act As Action(Of Object))
-        Dim tmr As New Timer With {.Interval = 100}
+        Dim tmr As New Timer With {.Interval = 100} : TestSupport.Waits.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
                                  If f Is Nothing Then Exit Sub
@@ -106,7 +106,7 @@ Public Class EstimateOrderTests
         Return str_nb
     End Function
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub An_estimate_is_created_with_its_lines_browsed_previewed_and_deleted()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
@@ -126,7 +126,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
@@ -218,7 +218,7 @@ Public Class EstimateOrderTests
         bt.PerformClick() : Application.DoEvents()
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub An_order_is_created_browsed_previewed_and_listed()
         Dim frm As frm_orders = f_open(2)
         Dim add = f_add_ord("Website")
@@ -260,7 +260,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub An_order_is_modified_delivered_and_deleted()
         Dim frm As frm_orders = f_open(2)
         sub_validate(f_add_ord("Website"))

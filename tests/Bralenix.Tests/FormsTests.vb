@@ -9,6 +9,7 @@ Public Class FormsTests
     ' as they come.
     <Fact>
     Public Sub Start_path_shows_the_start_screen_in_the_main_window()
+        TestSupport.StopWaits()
         Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(str_dir)
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
@@ -21,7 +22,7 @@ Public Class FormsTests
         End With
         Dim frms = Bralenix.My.MyProject.Forms
         Dim lst_closed As New List(Of String)
-        Dim tmr As New Timer With {.Interval = 100}
+        Dim tmr As New Timer With {.Interval = 100} : TestSupport.Waits.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In {frms.frm_rgst_msg, frms.frm_rgst_msg_pay, frms.frm_msg_db}
                                      If f.Visible Then lst_closed.Add(f.Name) : f.Close()

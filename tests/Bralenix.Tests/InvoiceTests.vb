@@ -14,7 +14,7 @@ Public Class InvoiceTests
     ' Modal forms: the action runs once a form of that name is shown (a timer of its own, as a
     ' running tick of one timer holds back its next ticks).
     Private Sub OnShown(str_frm As String, act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
+        Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
                                If f Is Nothing Then Exit Sub
@@ -99,7 +99,7 @@ Public Class InvoiceTests
         Fm.frm_start.bt_cmd_8.PerformClick()
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Delivered_orders_are_invoiced_one_per_order()
         sub_data()
         TestSupport.AnswerDialogs()
@@ -113,7 +113,7 @@ Public Class InvoiceTests
         Assert.Empty(m_bnd.ds_list.tbl_ord_inv)
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub A_global_invoice_is_browsed_and_modified_with_totals_at_its_vat_rate()
         sub_data()
         TestSupport.AnswerDialogs()
@@ -148,7 +148,7 @@ Public Class InvoiceTests
         Assert.Empty(TestSupport.Shown.Skip(1))
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub An_invoice_is_settled_printed_previewed_and_a_paid_one_is_kept_from_deletion()
         sub_data()
         TestSupport.AnswerDialogs()
@@ -202,7 +202,7 @@ Public Class InvoiceTests
         Assert.Equal({"0", ""}, {CStr(row_ord.id_inv), row_ord.ord_inv_bn})
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub The_invoice_list_filters_paid_unpaid_overdue_and_a_customer_prints_and_opens_the_card()
         sub_data()
         TestSupport.AnswerDialogs()

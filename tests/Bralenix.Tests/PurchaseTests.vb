@@ -106,7 +106,7 @@ Public Class PurchaseTests
         frm.bt_add_Click(Nothing, Nothing)
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub A_purchase_is_recorded_from_an_order_and_browsed_with_its_supplier_mail()
         Dim frm = f_data()
         sub_add(frm)
@@ -122,7 +122,7 @@ Public Class PurchaseTests
         Assert.Equal({"You are not connected to Internet." & vbLf & "Connect now or check your connection."}, TestSupport.Shown)
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub A_purchase_is_modified_deleted_then_marked_delivered_and_paid()
         Dim frm = f_data()
         sub_add(frm)
@@ -156,7 +156,7 @@ Public Class PurchaseTests
         Assert.Equal(1, m_bnd.adpt_prch.GetData().Rows.Count)
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub A_purchase_order_and_the_purchases_list_print_preview_filter_and_open_the_card()
         Dim frm = f_data()
         sub_add(frm)
@@ -190,7 +190,8 @@ Public Class PurchaseTests
                                  End Sub)
         TestSupport.AnswerDialogs()
         frm.bt_liste_Click(Nothing, Nothing)
-        Assert.Empty(TestSupport.Shown)
+        ' unregistered: each print and preview of the list and the card spends one of the prints left
+        Assert.Equal({"Remaining printings: 18", "Remaining printings: 17", "Remaining printings: 16"}, TestSupport.Shown)
         Assert.Equal({1, 0}, int_counts)
         Assert.Contains("rpt_prch_lst.rdlc", str_list)
         Assert.StartsWith("O-1_Del", str_card)
@@ -198,7 +199,7 @@ Public Class PurchaseTests
         Assert.Equal({"rpt_prch.rdlc", "rpt_prch.rdlc"}, lst_views)
     End Sub
 
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Purchases_are_delivered_then_settled_in_bulk_from_the_menus()
         sub_add(f_data())
         For Each mnu In {prj.frm_01_mdi.AppMenu_dlvr_prch, prj.frm_01_mdi.AppMenu_settl_prch}
@@ -213,6 +214,7 @@ Public Class PurchaseTests
                                          lst.bt_close_Click(Nothing, Nothing)
                                      End Sub)
             TestSupport.AnswerDialogs()
+            mnu.PerformClick()
         Next
         Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
         Assert.Empty(TestSupport.Shown)

@@ -15,7 +15,7 @@ Public Class SettingsTests
     ' Modal forms: the action runs once a form of that name is shown (and created: its Load is over),
     ' then the form is closed.
     Private Sub OnShown(str_frm As String, act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
+        Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible AndAlso x.Created)
                                If f Is Nothing Then Exit Sub
@@ -46,7 +46,7 @@ Public Class SettingsTests
 
     ' Job 52 (as 53-57): Modify renames a category and Validate saves it; Delete with no row
     ' chosen gives the program's message.
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Category_renamed_is_saved_and_delete_without_a_row_is_refused()
         Mdi()
         OnShown("frm_tbl_cat", Sub(f)
@@ -67,7 +67,7 @@ Public Class SettingsTests
     End Sub
 
     ' Job 63: the language chosen in Application settings is saved and the menus show it.
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Language_changed_to_french_renames_the_menus_and_is_kept()
         Dim str_lng As String = St.st_lng
         Mdi()
@@ -89,7 +89,7 @@ Public Class SettingsTests
 
     ' Jobs 64 and 2: a password of 3 characters is refused; one of 4 is saved; at the start a
     ' wrong entry gives the program's message and the new one opens.
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Password_of_four_characters_is_saved_and_a_wrong_one_is_refused_at_start()
         Dim str_pwd As String = St.st_pwd
         Try
@@ -126,7 +126,7 @@ Public Class SettingsTests
 
     ' Job 70: a font and a background colour chosen in Presentation are saved and read back
     ' after a restart (settings reloaded from the file).
-    <Fact(Skip:="Mono host fault: the main window shown with a record screen can loop on its MDI layout under Xvfb")>
+    <Fact>
     Public Sub Presentation_font_and_colour_are_kept_after_a_restart()
         Dim str_font As String = St.st_font, clr_fond As Color = St.st_clr_fond
         Mdi()

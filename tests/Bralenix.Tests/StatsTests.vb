@@ -62,7 +62,7 @@ Public Class StatsTests
         ' Margin over total in March: 60 of 100 this year, 50 of 70 the year before.
         Assert.Equal({0.6, 50 / 70}, {CDbl(frm.dgv_ord_m.Rows(0).Cells("dgv_ord_m_prct").Value), CDbl(frm.dgv_ord_m_1.Rows(0).Cells("dgv_ord_m_1_prct").Value)})
         Dim str_rpt As String = ""
-        Dim tmr As New Timer With {.Interval = 200}
+        Dim tmr As New Timer With {.Interval = 200} : TestSupport.Waits.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  tmr.Stop()
                                  Dim rpv = Bralenix.My.MyProject.Forms.frm_rpt_lst.rpv

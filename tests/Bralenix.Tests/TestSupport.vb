@@ -11,6 +11,13 @@ Public Module TestSupport
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private WithEvents tmr As Timer
+    ''' <summary>The tests' timers that wait on a form: each test begins with none of them left running.</summary>
+    Public ReadOnly Waits As New List(Of Timer)
+
+    Public Sub StopWaits()
+        For Each t In Waits : t.Dispose() : Next
+        Waits.Clear()
+    End Sub
 
     ''' <summary>
     ''' From now on every message box that opens on this thread is recorded in Shown and answered
@@ -29,11 +36,14 @@ Public Module TestSupport
     ''' in English as frm_start_open sets them, then m_bnd.sub_bnds_open. Answers message boxes.
     ''' </summary>
     Public Function OpenData() As String
+        StopWaits()
         Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(str_dir)
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
         AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
         gstr_lng = "EN" : gstr_appli = "Bralenix" : gstr_year = CStr(Year(Now))
+        ' unregistered, as the licence check leaves this install, with the 20 prints of each start
+        gstr_rgst = "no" : Bralenix.My.MySettings.Default.st_print = 20
         fnc.f_culture_info(gstr_lng)
         Dim st = Bralenix.My.MySettings.Default
         ' as the program does at its start: Mono saves settings never assigned as empty values

@@ -24,14 +24,14 @@ Public Class VatTests
         Dim frm As frm_ut_vat = Bralenix.My.MyProject.Forms.frm_ut_vat
         Dim lst_vat As New List(Of String)
         Dim str_rpt As String = ""
-        Dim tmr As New Timer With {.Interval = 200}
+        Dim tmr As New Timer With {.Interval = 200} : TestSupport.Waits.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  tmr.Stop()
                                  For Each dgv_row As DataGridViewRow In frm.dgv_list.Rows
                                      lst_vat.Add(dgv_row.Cells("dgv_list_col_1").Value & " " & dgv_row.Cells("dgv_list_col_2").Value & " " & dgv_row.Cells("dgv_list_col_4").Value)
                                  Next
                                  ' Preview: frm_rpt shows rpt_vat for the quarters of the year chosen.
-                                 Dim tmr_rpt As New Timer With {.Interval = 200}
+                                 Dim tmr_rpt As New Timer With {.Interval = 200} : TestSupport.Waits.Add(tmr_rpt)
                                  AddHandler tmr_rpt.Tick, Sub()
                                                               tmr_rpt.Stop()
                                                               Dim rpv = Bralenix.My.MyProject.Forms.frm_rpt.rpv
