@@ -4,7 +4,8 @@ Public Class frm_estimates_add
     ''' Closing always refreshes the estimates listing, whether the quote was saved or cancelled.
     ''' </summary>
     Private Sub frm_estimates_add_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
+        m_bnd.bnds_est.CancelEdit() ' Mono (a host fault): its Close validates every box, which writes this form's boxes into the current estimate
         If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SetSelected(0, True) ' none before the first estimate
         frm_estimates.sub_flt()
     End Sub
@@ -328,6 +329,7 @@ Public Class frm_estimates_add
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
             Case Is = "col_cat_lst"
                 Dim cbx_dtl As ComboBox = DirectCast(e.Control, ComboBox)
@@ -385,6 +387,7 @@ Public Class frm_estimates_add
     ''' Otherwise the message is shown and the cell stays in edit.
     ''' </summary>
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
+        If Not dgv_detail.IsCurrentCellDirty Then dgv_detail.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
         If bt_cancel.Focused Then m_bnd.bnds_dtl.CancelEdit() : Exit Sub
         msg.sub_msg_015(gstr_appli)
         e.Cancel = True
@@ -401,9 +404,11 @@ Public Class frm_estimates_add
         txt_totalht.Text = d.ToString("N2")
 
         fnc.sub_dgv_allow(Me.dgv_detail, True)
+        For Each col As DataGridViewColumn In dgv_detail.Columns : col.ReadOnly = False : Next ' Mono (a host fault): keeps the designer's column ReadOnly, which .NET ignores on a read-only grid
         ' col_total is set read-only again after sub_dgv_allow so it stays calculated. The totals
         ' start at 0 formatted with two decimals.
         col_total.ReadOnly = True
+        txt_totalht.CausesValidation = False ' Mono (a host fault): its Close validates every box, and its decimal parser refuses a total of 1,000.00 or more, so the form stays open
         m_bnd.sub_bnd_est_add()
     End Sub
     ''' <summary>

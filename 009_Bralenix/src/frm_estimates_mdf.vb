@@ -105,7 +105,7 @@ Public Class frm_estimates_mdf
     Private Sub frm_estimates_mdf_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         'pour eviter que les evenements soit effectif apres fermeture de la fenetre
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 
     End Sub
 
@@ -491,6 +491,7 @@ Public Class frm_estimates_mdf
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
 
         e.Control.ContextMenuStrip = cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
 
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
             Case "col_cat_lst"

@@ -9,7 +9,7 @@ Partial Public Class frm_orders_add
     Public WithEvents dgv_detail As System.Windows.Forms.DataGridView
 
     Private Sub frm_orders_add_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
     'Form Events
     'Initialize form

@@ -489,6 +489,7 @@ Partial Public Class frm_orders_add
 
         ' The form's context menu is attached to every editing control, including text cells.
         e.Control.ContextMenuStrip = Me.cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
 
         Select Case Me.dgv_detail.Columns(Me.dgv_detail.CurrentCell.ColumnIndex).Name
             Case "col_cat_lst"

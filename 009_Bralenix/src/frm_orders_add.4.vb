@@ -7,6 +7,7 @@ Partial Public Class frm_orders_add
     ''' </summary>
     Private Sub dgv_detail_costs_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail_costs.EditingControlShowing
         e.Control.ContextMenuStrip = cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
         Dim header_text As String = dgv_detail_costs.Columns(dgv_detail_costs.CurrentCell.ColumnIndex).Name
         Select Case header_text
             Case "col_cst_supp_lst"

@@ -11,7 +11,7 @@ Partial Public Class frm_orders_mdf
         ' form disposal
         ' Mono (a host fault): a disposed list box still follows its binding source, whose later changes ran sub_flt here.
         lst_customers.DataSource = Nothing
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
 
 #End Region

@@ -126,6 +126,7 @@ Partial Public Class frm_orders_mdf
         ' cntm_mod is attached to the editing control as well, so the same menu shows while a cell
         ' is being edited.
         e.Control.ContextMenuStrip = cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
 
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
 
@@ -194,6 +195,7 @@ Partial Public Class frm_orders_mdf
     Private Sub dgv_detail_costs_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail_costs.EditingControlShowing
 
         e.Control.ContextMenuStrip = cntm_mod
+        If TypeOf e.Control Is TextBox Then e.Control.Text = sender.CurrentCell.Value & "" ' Mono (a host fault): it reads a cell left unchanged back from its shown text (1 000.00), as no number
 
         Select Case dgv_detail_costs.Columns(dgv_detail_costs.CurrentCell.ColumnIndex).Name
             Case "col_cst_supp_lst"

@@ -74,35 +74,51 @@ Public Class EstimateOrderTests
         tmr.Start()
     End Sub
 
-    ' Preview: the report file frm_rpt shows and the rows of each of its sources.
-    Private Shared Function f_preview(bt As Button) As String
+    ' Preview: the report file frm_rpt (or frm_rpt_lst) shows and the rows of each of its sources.
+    Private Shared Function f_preview(bt As Button, Optional str_frm As String = "frm_rpt") As String
         gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
         Dim str_rpt As String = ""
-        sub_on_shown("frm_rpt", Sub(f As frm_rpt)
-                                    str_rpt = IO.Path.GetFileName(f.rpv.LocalReport.ReportPath)
-                                    For Each src In f.rpv.LocalReport.DataSources
-                                        str_rpt &= " " & src.Name & ":" & src.Value.Count
-                                    Next
-                                    f.Close()
-                                End Sub)
+        sub_on_shown(str_frm, Sub(f)
+                                  Dim rpv = If(TypeOf f Is frm_rpt, DirectCast(f, frm_rpt).rpv, DirectCast(f, frm_rpt_lst).rpv)
+                                  str_rpt = IO.Path.GetFileName(rpv.LocalReport.ReportPath)
+                                  For Each src In rpv.LocalReport.DataSources
+                                      str_rpt &= " " & src.Name & ":" & src.Value.Count
+                                  Next
+                                  f.Close()
+                              End Sub)
         TestSupport.AnswerDialogs()
         bt.PerformClick()
         Return str_rpt
     End Function
 
-    Private Shared Function f_add_est(str_object As String) As String
-        Dim add As frm_estimates_add = Bralenix.My.MyProject.Forms.frm_estimates_add
-        add.Show() : Application.DoEvents()
-        add.rb_registred.Checked = True : add.rb_registred.PerformClick()
-        add.lst_customers.SelectedValue = 1
-        add.txt_object.Text = str_object
-        add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
-        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 1.2D, 100)
-        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 30, 2)
-        Dim str_nb = add.txt_1.Text
+    ' Print: what the report viewer sends to the printer (its summary on the console).
+    Private Shared Function f_print(bt As Button) As String
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
         TestSupport.AnswerDialogs()
-        add.ActiveControl = add.bt_validate ' the click takes the focus first
-        add.bt_validate.PerformClick() : Application.DoEvents()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        bt.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Return out.ToString()
+    End Function
+
+    ' Add on the estimates screen opens frm_estimates_add modally, as the program does.
+    Private Shared Function f_add_est(str_object As String) As String
+        Dim str_nb As String = ""
+        sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                              add.rb_registred.Checked = True : add.rb_registred.PerformClick()
+                                              add.lst_customers.SelectedValue = 1
+                                              add.txt_object.Text = str_object
+                                              add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+                                              sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 0.12D, 1000)
+                                              sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 30, 2)
+                                              str_nb = add.txt_1.Text
+                                              TestSupport.AnswerDialogs()
+                                              add.ActiveControl = add.bt_validate ' the click takes the focus first
+                                              add.bt_validate.PerformClick()
+                                          End Sub)
+        Bralenix.My.MyProject.Forms.frm_estimates.bt_add.PerformClick() : Application.DoEvents()
         Return str_nb
     End Function
 
@@ -132,13 +148,21 @@ Public Class EstimateOrderTests
         Dim str_nb = f_add_est("Manual")
         Dim int_id = CInt(frm.h_lbl_id.Text)
 
-        ' Modify (frm_01_frm.bt_modify passes the id as gstr_pass_1).
-        gstr_pass_1 = frm.h_lbl_id.Text
-        Dim mdf As frm_estimates_mdf = Bralenix.My.MyProject.Forms.frm_estimates_mdf
-        mdf.Show() : Application.DoEvents()
-        mdf.txt_object.Text = "Handbook" : mdf.txt_object.DataBindings("Text").WriteValue()
-        TestSupport.AnswerDialogs()
-        mdf.bt_validate.PerformClick() : Application.DoEvents()
+        ' Modify (modal): a quantity that is no number gets the program's message; the new subject is saved.
+        Dim lst_shown As New List(Of String)
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              TestSupport.AnswerDialogs()
+                                              mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_qty")
+                                              mdf.dgv_detail.EditingControl.Text = "ten" : mdf.dgv_detail.NotifyCurrentCellDirty(True)
+                                              mdf.dgv_detail.EndEdit()
+                                              lst_shown.AddRange(TestSupport.Shown)
+                                              mdf.dgv_detail.CancelEdit() : mdf.tbc_1.SelectedTab = mdf.tbp_01
+                                              mdf.txt_object.Text = "Handbook" : mdf.txt_object.DataBindings("Text").WriteValue()
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Enter a numerical value."}, lst_shown)
         Assert.Equal("Handbook", m_bnd.adpt_est.GetData().FindByid_est(int_id).est_object)
         frm.sub_flt() : Application.DoEvents() ' as choosing it in the listing does
 
@@ -171,21 +195,16 @@ Public Class EstimateOrderTests
                                           f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
                                           lst_rslt(3) = lst_rslt(3).Replace("id", f.dgv_list.Rows(0).Cells("dgv_list_col_id").Value) ' the card of that row
                                           f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                          f.rb_list_1.PerformClick()
+                                          lst_rslt.Add(f_preview(f.bt_view, "frm_rpt_lst"))
                                           f.Close()
                                       End Sub)
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_est.PerformClick()
-        Assert.Equal({"2 360.00", "1 180.00", "1 180.00", "id"}, lst_rslt)
+        Assert.Equal({"2 360.00", "1 180.00", "1 180.00", "id", "rpt_est_lst.rdlc tbl_est_lst:2"}, lst_rslt)
         frm.lst_listing.SelectedValue = int_id : Application.DoEvents() ' back to the converted one
 
         ' Print: the estimate goes through the report viewer to the printer.
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
-        TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        frm.bt_print.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Assert.Contains("rpt_est.rdlc", out.ToString())
+        Assert.Contains("rpt_est.rdlc", f_print(frm.bt_print))
 
         ' Delete: the order is noticed, then confirmed; the order and its lines stay, unlinked.
         TestSupport.AnswerDialogs(DialogResult.OK, DialogResult.Yes)
@@ -198,18 +217,21 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' An order for ACME at its address, a line of 100 and a cost of 40 from PRINTCO.
-    Private Shared Function f_add_ord(str_object As String) As frm_orders_add
-        Dim add As frm_orders_add = Bralenix.My.MyProject.Forms.frm_orders_add
-        add.Show() : Application.DoEvents()
-        add.lst_customers.SelectedValue = 1
-        add.GetType().GetMethod("lst_customers_SelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {add.lst_customers, EventArgs.Empty})
-        add.txt_object.Text = str_object
-        add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
-        sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_ord", add.h_lbl_id.Text, 1, 100)
-        sub_line(add, add.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", add.h_lbl_id.Text, 0.4D, 100)
-        Return add
-    End Function
+    ' Add on the orders screen opens frm_orders_add modally: an order for ACME at its address, a line
+    ' of 100 and a cost of 40 from PRINTCO (quantities of 1000); act runs on the form before Validate.
+    Private Shared Sub sub_add_ord(str_object As String, Optional act As Action(Of frm_orders_add) = Nothing)
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add)
+                                           add.lst_customers.SelectedValue = 1
+                                           add.GetType().GetMethod("lst_customers_SelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {add.lst_customers, EventArgs.Empty})
+                                           add.txt_object.Text = str_object
+                                           add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+                                           sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_ord", add.h_lbl_id.Text, 0.1D, 1000)
+                                           sub_line(add, add.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", add.h_lbl_id.Text, 0.04D, 1000)
+                                           If act IsNot Nothing Then act(add)
+                                           sub_validate(add)
+                                       End Sub)
+        Bralenix.My.MyProject.Forms.frm_orders.bt_add.PerformClick() : Application.DoEvents()
+    End Sub
 
     Private Shared Sub sub_validate(add As Form)
         Dim bt As Button = add.Controls.Find("bt_validate", True)(0)
@@ -221,14 +243,16 @@ Public Class EstimateOrderTests
     <Fact>
     Public Sub An_order_is_created_browsed_previewed_and_listed()
         Dim frm As frm_orders = f_open(2)
-        Dim add = f_add_ord("Website")
-        Assert.Equal({"100.00", "40.00", "60.00"}, {add.txt_totalht.Text, add.txt_costs.Text, add.txt_margin.Text})
-        ' A number too short is refused with the program's message, and the proposed one comes back.
-        Dim str_nb = add.txt_1.Text, int_id = CInt(add.h_lbl_id.Text)
-        TestSupport.AnswerDialogs()
-        add.txt_1.Text = "12" : add.txt_1_Validated(Nothing, Nothing)
-        Assert.Equal({str_nb, "1"}, {add.txt_1.Text, CStr(TestSupport.Shown.Count)})
-        sub_validate(add)
+        Dim lst_add As New List(Of String), str_nb As String = "", int_id As Integer
+        sub_add_ord("Website", Sub(add)
+                                   lst_add.AddRange({add.txt_totalht.Text, add.txt_costs.Text, add.txt_margin.Text})
+                                   ' A number too short is refused with the program's message, and the proposed one comes back.
+                                   str_nb = add.txt_1.Text : int_id = CInt(add.h_lbl_id.Text)
+                                   TestSupport.AnswerDialogs()
+                                   add.txt_1.Text = "12" : add.txt_1_Validated(Nothing, Nothing)
+                                   lst_add.AddRange({add.txt_1.Text, CStr(TestSupport.Shown.Count)})
+                               End Sub)
+        Assert.Equal({"100.00", "40.00", "60.00", str_nb, "1"}, lst_add)
         Assert.Equal("A new record was added successfully under No.: " & str_nb, TestSupport.Shown.Last())
         Dim row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id) ' under the id its lines got
         Assert.Equal({"1", "1", "100", "40"}, {CStr(row_ord.id_cust), CStr(row_ord.id_addr), CStr(row_ord.ord_total), CStr(row_ord.ord_costs)})
@@ -239,6 +263,8 @@ Public Class EstimateOrderTests
 
         ' Preview: frm_rpt shows rpt_ord with the order, its line and its cost.
         Assert.Equal("rpt_ord.rdlc tbl_ord_frm:1 tbl_dtl_rpt:1 tbl_dtl_cst_rpt:1 tbl_leg:0", f_preview(frm.bt_view))
+        ' Print: the order goes through the report viewer to the printer.
+        Assert.Contains("rpt_ord.rdlc", f_print(frm.bt_print))
 
         ' Lists › Orders: all, delivered, not delivered, with totals; a double-click opens the card.
         Dim lst_rslt As New List(Of String)
@@ -253,27 +279,27 @@ Public Class EstimateOrderTests
                                        f.rb_list_1.PerformClick()
                                        f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
                                        f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                       lst_rslt.Add(f_print(f.bt_print).Contains("rpt_ord_lst.rdlc"))
                                        f.Close()
                                    End Sub)
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_ord.PerformClick()
-        Assert.Equal({"1 100.00 40.00 60.00", "0 0.00 0.00 0.00", "1 100.00 40.00 60.00", str_nb}, lst_rslt)
+        Assert.Equal({"1 100.00 40.00 60.00", "0 0.00 0.00 0.00", "1 100.00 40.00 60.00", str_nb, "True"}, lst_rslt)
         frm.Close()
     End Sub
 
     <Fact>
     Public Sub An_order_is_modified_delivered_and_deleted()
         Dim frm As frm_orders = f_open(2)
-        sub_validate(f_add_ord("Website"))
-        sub_validate(f_add_ord("Brochure"))
+        sub_add_ord("Website") : sub_add_ord("Brochure")
         Dim int_id_1 = m_bnd.adpt_ord.GetData().Rows(0)("id_ord"), int_id_2 = m_bnd.adpt_ord.GetData().Rows(1)("id_ord")
 
-        ' Modify (frm_01_frm.bt_modify passes the id as gstr_pass_1).
+        ' Modify (modal).
         frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
-        gstr_pass_1 = frm.h_lbl_id.Text
-        Dim mdf As frm_orders_mdf = Bralenix.My.MyProject.Forms.frm_orders_mdf
-        mdf.Show() : Application.DoEvents()
-        mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
-        sub_validate(mdf)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
         Assert.Equal("Web site", m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_object)
 
         ' Delivered (the context item): today's date and the flag "d".
