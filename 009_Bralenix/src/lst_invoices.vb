@@ -483,7 +483,7 @@ Public Class lst_invoices
 
         Try
             ' affecte flt à 'y' dans la table des factures impayées
-            For Each r As DataGridViewRow In dgv_list_2.Rows
+            For Each r As DataGridViewRow In dgv_list_2.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row leaves the filter during the loop
                 ' Rows with a payment date get flag 'y' and all others 'n', so every row is
                 ' written again on each save.
                 If IsDate(r.Cells("dgv_list_2_col_2").Value) = True Then
@@ -494,6 +494,7 @@ Public Class lst_invoices
             Next
             ' enregistre la base de données pour mise à jour flt 
             ' et date payement dans tbl_inv_paid
+            For Each dtr As DataRow In m_bnd.ds_list.tbl_inv_paid.Rows : dtr.EndEdit() : Next ' Mono's grid leaves its row edits open
             m_bnd.adpt_inv_paid.Update(m_bnd.ds_list.tbl_inv_paid)
             m_bnd.adpt_inv_paid.Fill(m_bnd.ds_list.tbl_inv_paid)
             ' enregistre la base de données pour mise à jour flt dans tbl_inv

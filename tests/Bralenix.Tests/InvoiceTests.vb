@@ -240,4 +240,25 @@ Public Class InvoiceTests
         Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Error"))
     End Sub
 
+    <Fact>
+    Public Sub Invoices_are_settled_in_bulk_from_the_menu()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        ' Lists › Settlements › Invoices: tick the first unpaid invoice, enter a date on the second.
+        Dim str_date As String = Today.AddDays(-3).ToShortDateString
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    Assert.Equal({2, 1}, {lst.dgv_list_2.Rows.Count, lst.tbc_1.TabPages.Count})
+                                    lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1").Value = True
+                                    lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2").Value = Today.ToShortDateString
+                                    lst.dgv_list_2.Rows(1).Cells("dgv_list_2_col_2").Value = str_date
+                                    lst.bt_validate.PerformClick()
+                                    lst.bt_close_Click(Nothing, Nothing)
+                                End Sub)
+        Fm.frm_01_mdi.AppMenu_settl_inv.PerformClick()
+        Assert.Equal({Today.ToShortDateString & "|y", str_date & "|y"}, m_bnd.adpt_inv.GetData().OrderBy(Function(r) r.id_inv).Select(Function(r) r.inv_paid & "|" & r.inv_flt).ToArray())
+        Assert.Empty(TestSupport.Shown.Skip(2))
+    End Sub
+
 End Class
