@@ -7,13 +7,7 @@ Imports Bralenix
 Public Class DataTests
     Implements IDisposable
 
-    Private ReadOnly str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "bralenix_" & Guid.NewGuid().ToString("N"))
-
-    Public Sub New()
-        IO.Directory.CreateDirectory(str_dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
-    End Sub
+    Private ReadOnly str_dir As String = TestSupport.FreshData()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)

@@ -10,10 +10,7 @@ Public Class FormsTests
     <Fact>
     Public Sub Start_path_shows_the_start_screen_in_the_main_window()
         TestSupport.StopWaits()
-        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(str_dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        TestSupport.FreshData()
         gstr_pass_1 = Nothing ' as in a new process (other tests leave it set)
         With Bralenix.My.MySettings.Default ' English and the registration of a fresh install (other tests change it)
             ' saved, as Startup's Upgrade reloads them; Mono saves settings never assigned as empty values

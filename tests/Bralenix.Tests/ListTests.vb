@@ -8,14 +8,8 @@ Imports Xunit
 Public Class ListTests
     Implements IDisposable
 
-    Private ReadOnly str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "lst_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly str_dir As String = TestSupport.FreshData()
     Private ReadOnly ds As New ds_lst
-
-    Public Sub New()
-        IO.Directory.CreateDirectory(str_dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)

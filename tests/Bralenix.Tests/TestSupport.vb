@@ -31,16 +31,22 @@ Public Module TestSupport
         tmr.Start()
     End Sub
 
+    ''' <summary>A fresh copy of the shipped database in a folder of its own, made |DataDirectory|.</summary>
+    Public Function FreshData() As String
+        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(str_dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        Return str_dir
+    End Function
+
     ''' <summary>
     ''' A fresh copy of the shipped database as |DataDirectory|, and the program's helpers set up
     ''' in English as frm_start_open sets them, then m_bnd.sub_bnds_open. Answers message boxes.
     ''' </summary>
     Public Function OpenData() As String
         StopWaits()
-        Dim str_dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brx_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(str_dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BralenixDB.sdf"), IO.Path.Combine(str_dir, "BralenixDB.sdf"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", str_dir)
+        Dim str_dir As String = FreshData()
         gstr_lng = "EN" : gstr_appli = "Bralenix" : gstr_year = CStr(Year(Now))
         ' unregistered, as the licence check leaves this install, with the 20 prints of each start
         gstr_rgst = "no" : Bralenix.My.MySettings.Default.st_print = 20
