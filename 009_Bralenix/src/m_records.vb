@@ -510,8 +510,8 @@ Module m_records
                 If IsNumeric(.txt_deposit.Text) Then
                     row.inv_deposit = CDec(.txt_deposit.Text)
                 End If
-                ' On modification, the terms always come from the free-text box.
-                row.inv_terms = .txt_term.Text
+                ' On modification, the terms come from h_terms: the list's text, or the free text.
+                row.inv_terms = .h_terms.Text
                 row.inv_cur_issued = .lbl_cur.Text
                 If IsNumeric(.h_lbl_rate.Text) Then
                     row.inv_rate = CDec(.h_lbl_rate.Text)

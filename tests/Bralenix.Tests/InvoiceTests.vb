@@ -143,7 +143,7 @@ Public Class InvoiceTests
                            End Sub)
         frm.bt_modify.PerformClick()
         Dim row = m_bnd.adpt_inv.GetData()(0)
-        Assert.Equal({"0", "10", "USD", "1.5"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate)})
+        Assert.Equal({"0", "10", "USD", "1.5", "30 days"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate), row.inv_terms})
         Assert.Equal({"0.00", "140.00", "210.00"}, {frm.txt_vat.Text, frm.txt_totalttc.Text, frm.txt_totalttc_cur.Text})
         Assert.Empty(TestSupport.Shown.Skip(1))
     End Sub
