@@ -380,7 +380,7 @@ Public Class lst_invoices
         End Select
     End Sub
 
-    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged
+    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
 
         Dim str_col As String = dgv_list_2.Columns(dgv_list_2.CurrentCell.ColumnIndex).Name
         Dim bln_flag As Boolean

@@ -245,13 +245,15 @@ Public Class InvoiceTests
         sub_data()
         TestSupport.AnswerDialogs()
         sub_invoicing("bt_separate", 2)
-        ' Lists › Settlements › Invoices: tick the first unpaid invoice, enter a date on the second.
+        ' Lists › Settlements › Invoices: tick the first unpaid invoice (Mono's click toggles and
+        ' commits the box in its content click), enter a date on the second.
         Dim str_date As String = Today.AddDays(-3).ToShortDateString
         OnShown("lst_invoices", Sub(f)
                                     Dim lst As lst_invoices = f
                                     Assert.Equal({2, 1}, {lst.dgv_list_2.Rows.Count, lst.tbc_1.TabPages.Count})
-                                    lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1").Value = True
-                                    lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2").Value = Today.ToShortDateString
+                                    lst.dgv_list_2.CurrentCell = lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1")
+                                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst.dgv_list_2, {New DataGridViewCellEventArgs(0, 0)})
+                                    Assert.Equal(Today.ToShortDateString, lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2").Value)
                                     lst.dgv_list_2.Rows(1).Cells("dgv_list_2_col_2").Value = str_date
                                     lst.bt_validate.PerformClick()
                                     lst.bt_close_Click(Nothing, Nothing)
