@@ -222,6 +222,11 @@ Public Class InvoiceTests
                                     lst_rows.Add(lst.lbl_counter.Text)
                                     lst.bt_print.PerformClick()
                                     Application.DoEvents()
+                                    OnShown("frm_rpt_lst", Sub(r)
+                                                               lst_rows.Add(CType(r, frm_rpt_lst).rpv.LocalReport.DataSources(0).Name)
+                                                               r.Close()
+                                                           End Sub)
+                                    lst.bt_view.PerformClick()
                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
                                     lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
                                     lst.Close()
@@ -234,8 +239,9 @@ Public Class InvoiceTests
         Console.SetOut(out)
         Fm.frm_01_mdi.AppMenu_inv.PerformClick()
         Console.SetOut(std)
-        Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "INV-" & str_y & "-001"}, lst_rows)
+        Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "tbl_inv_lst", "INV-" & str_y & "-001"}, lst_rows)
         Assert.Contains("Report rpt_inv_lst.rdlc", out.ToString())
+        Assert.Equal({"Remaining printings: 20", "Remaining printings: 19"}, TestSupport.Shown.Where(Function(m) m.StartsWith("Remaining")))
 
         Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Error"))
     End Sub
