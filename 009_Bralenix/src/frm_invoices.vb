@@ -313,6 +313,7 @@ Public Class frm_invoices
             ' Orders are saved and reloaded before the detail lines are processed.
             adpt_ord.Update(ds.tbl_ord)
             adpt_ord.Fill(ds.tbl_ord)
+            adpt_ord_inv.Fill(ds_list.tbl_ord_inv) ' its orders can be invoiced again
 
             'tbl_dtl (to avoid foreign key orphan)
             For Each row As DataRow In ds.tbl_dtl.Rows

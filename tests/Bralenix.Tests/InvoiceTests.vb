@@ -200,6 +200,7 @@ Public Class InvoiceTests
         Assert.Equal({2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_inv).ToArray())
         Dim row_ord = m_bnd.adpt_ord.GetData().First(Function(r) r.ord_nb = "O-100")
         Assert.Equal({"0", ""}, {CStr(row_ord.id_inv), row_ord.ord_inv_bn})
+        Assert.Equal({"O-100"}, m_bnd.ds_list.tbl_ord_inv.Select(Function(r) r.ord_nb)) ' to invoice again
     End Sub
 
     <Fact>
