@@ -41,7 +41,7 @@ Public Class frm_ut_perso_add
     Friend Overrides Sub pct_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         MyBase.pct_help_Click(sender, e)
-        m_varsys.gstr_pass_1 = "3"
+        m_varsys.gstr_pass_1 = "4"
         m_functions.sub_open_modal(frm_hlp)
 
     End Sub

@@ -5,8 +5,8 @@ Imports System.Reflection
 Imports Bralenix
 Imports Xunit
 
-' The Database menu (backup, restore, clear), exit, mail, help and the vendor links (jobs 4, 71-74,
-' 77-81) through the main window's menus and forms as the program joins them. Folder and file
+' The Database menu (backup, restore, clear), exit, moving between modules, mail, help and the vendor
+' links (jobs 3, 4, 71-74, 77-82) through the main window's menus and forms as the program joins them. Folder and file
 ' dialogs and frm_pwd are answered here; what the program hands to Process.Start is caught by a
 ' recording script, so no viewer, browser or mail program of the host starts.
 <Collection("database")>
@@ -21,7 +21,7 @@ Public Class DatabaseMailHelpTests
         tmr_dlg.Dispose()
     End Sub
 
-    ' The fresh database copy is the program's folder, as frm_start_open sets it; one customer.
+    ' The fresh database copy is the program's folder, as frm_start_open sets it; one customer, one supplier.
     Private Function Open() As String
         Dim str_dir As String = TestSupport.OpenData()
         gstr_path_appl = str_dir : gstr_db_path = str_dir
@@ -29,8 +29,19 @@ Public Class DatabaseMailHelpTests
         row_c("id_cust") = 1 : row_c("cust_name") = "Acme" : row_c("cust_reg") = "y"
         m_bnd.ds.tbl_cust.Rows.Add(row_c)
         m_records.sub_cust_updt()
+        Dim row_s = m_bnd.ds.tbl_supp.NewRow()
+        row_s("id_supp") = 1 : row_s("supp_name") = "Lingo"
+        m_bnd.ds.tbl_supp.Rows.Add(row_s)
+        m_records.sub_supp_updt()
         Return str_dir
     End Function
+
+    ' A form's own handler (or its base form's), as its control raises it.
+    Private Sub Raise(frm As Object, str_handler As String)
+        Dim t As Type = frm.GetType()
+        Do While t.GetMethod(str_handler, BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing : t = t.BaseType : Loop
+        t.GetMethod(str_handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+    End Sub
 
     ' The main window with its start screen, without the setup guide (the reminder is closed).
     Private Function Mdi(Optional bln_show As Boolean = False) As frm_01_mdi
@@ -43,7 +54,7 @@ Public Class DatabaseMailHelpTests
     End Function
 
     ' The next folder dialog, file dialog (given str) or frm_pwd (its own password) is answered OK;
-    ' frm_hlp is closed, its text kept in str_pick.
+    ' frm_hlp, frm_rpt or frm_about is closed, its texts (report file, name and version) kept in str_pick.
     Private Sub Pick(Optional str As String = "")
         str_pick = str : bol_pick = True : tmr_dlg.Start()
     End Sub
@@ -57,8 +68,12 @@ Public Class DatabaseMailHelpTests
                 f.Close()
             ElseIf Not bol_pick Then
             ElseIf TypeOf f Is frm_hlp AndAlso f.Visible Then
-                bol_pick = False : str_pick = DirectCast(f, frm_hlp).lbl_txt_1.Text
+                bol_pick = False : str_pick = String.Join(vbLf, DirectCast(f, frm_hlp).tbl_help.Controls.Cast(Of Control).Select(Function(c) c.Text))
                 DirectCast(f, frm_hlp).bt_close.PerformClick()
+            ElseIf TypeOf f Is frm_rpt AndAlso f.Visible Then
+                bol_pick = False : str_pick = Path.GetFileName(DirectCast(f, frm_rpt).rpv.LocalReport.ReportPath) : f.Close()
+            ElseIf TypeOf f Is frm_about AndAlso f.Visible Then
+                bol_pick = False : str_pick = DirectCast(f, frm_about).lbl_application.Text & " " & DirectCast(f, frm_about).lbl_version.Text : f.Close()
             ElseIf TypeOf f Is frm_pwd AndAlso f.Visible Then
                 bol_pick = False
                 DirectCast(f, frm_pwd).txt_pwd.Text = DirectCast(f, frm_pwd).h_lbl_pwd.Text
@@ -149,22 +164,51 @@ Public Class DatabaseMailHelpTests
     End Sub
 
     <Fact>
-    Public Sub Exit_copies_the_database_beside_the_program()
+    Public Sub Exit_by_the_menu_the_quit_picture_or_Alt_X_copies_the_database_where_the_backup_setting_says()
         Dim str_dir As String = Open()
         TestSupport.AnswerDialogs()
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_exit.PerformClick()
         Application.DoEvents() ' takes the quit message Application.Exit posts, so later dialogs still wait
-        Assert.Empty(TestSupport.Shown)
         Assert.True(File.Exists(Path.Combine(str_dir, "BralenixDB-Backup.sdf")))
+
+        ' the automatic backup on: the copy goes to its folder
+        Dim st = Bralenix.My.MySettings.Default
+        st.st_db_auto = Directory.CreateDirectory(Path.Combine(str_dir, "Auto")).FullName : st.st_db_bkp_pc = "Yes"
+        Dim str_copy As String = Path.Combine(st.st_db_auto, "BralenixDB-Backup.sdf")
+        Raise(Bralenix.My.MyProject.Forms.frm_start, "pct_quit_Click")
+        Application.DoEvents()
+        Assert.True(File.Exists(str_copy)) : File.Delete(str_copy)
+        Bralenix.My.MyProject.Forms.frm_customers.frm_01_frm_KeyDown(Nothing, New KeyEventArgs(Keys.Alt Or Keys.X))
+        Application.DoEvents()
+        Assert.True(File.Exists(str_copy))
+        Assert.Empty(TestSupport.Shown)
+        st.st_db_auto = "" : st.st_db_bkp_pc = "No"
+    End Sub
+
+    <Fact>
+    Public Sub The_start_screen_menu_and_the_command_bar_open_modules_and_Print_Preview_act_on_the_active_one()
+        Open()
+        gstr_path_rpts = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
+        Dim frm As frm_01_mdi = Mdi(True), frms = Bralenix.My.MyProject.Forms
+        frms.frm_start.cntm_start_cust.PerformClick()
+        Assert.Same(frms.frm_customers, frm.ActiveMdiChild)
+        TestSupport.AnswerDialogs() : Pick()
+        frm.AppMenu_preview.PerformClick()
+        Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
+        Assert.Equal("rpt_cust.rdlc", str_pick)
+
+        frms.frm_customers.bt_cmd_6.PerformClick()
+        Assert.Same(frms.frm_suppliers, frm.ActiveMdiChild)
+        TestSupport.AnswerDialogs()
+        frm.AppMenu_print.PerformClick()
+        Assert.Equal({"Remaining printings: 19"}, TestSupport.Shown)
+        Assert.Equal("rpt_supp.rdlc", Path.GetFileName(frms.frm_suppliers.rpv.LocalReport.ReportPath))
+        frm.Close()
     End Sub
 
     <Fact>
     Public Sub Mail_lists_customer_or_supplier_addresses_and_sends_the_chosen_one_as_a_mailto_link()
         Dim str_dir As String = Open()
-        Dim row_s = m_bnd.ds.tbl_supp.NewRow()
-        row_s("id_supp") = 1 : row_s("supp_name") = "Lingo"
-        m_bnd.ds.tbl_supp.Rows.Add(row_s)
-        m_records.sub_supp_updt()
         For Each m In {({1, 0, "acme@example.com"}), ({0, 1, "lingo@example.com"})}
             Dim row_m = m_bnd.ds.tbl_mail.NewRow()
             row_m("id_cust") = m(0) : row_m("id_supp") = m(1) : row_m("mail") = m(2)
@@ -180,12 +224,11 @@ Public Class DatabaseMailHelpTests
         Assert.Equal({"acme@example.com"}, addresses())
         frm.rb_supp.PerformClick()
         Assert.Equal({"lingo@example.com"}, addresses())
-        Pick()
-        GetType(frm_mail).GetMethod("pct_help_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
-        Assert.StartsWith("This is not a separate e-mail application.", str_pick)
+        Pick() : Raise(frm, "pct_help_Click")
+        Assert.Contains("This is not a separate e-mail application.", str_pick)
         Assert.True(frm.Enabled, "frm_mail is left disabled after its help")
         frm.dgv_list.CurrentCell = frm.dgv_list(0, 0)
-        GetType(frm_mail).GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+        Raise(frm, "dgv_list_DoubleClick")
         frm.txt_subject.Text = "Order 12"
         Dim str_link As String = Path.Combine(str_dir, "mailto:lingo@example.com?subject=Order" & ChrW(160) & "12")
         Dim str_log As String = Recorder(str_link)
@@ -214,7 +257,7 @@ Public Class DatabaseMailHelpTests
     End Sub
 
     <Fact>
-    Public Sub The_vendor_site_my_account_and_the_about_contact_open_in_the_host_browser()
+    Public Sub The_vendor_site_my_account_the_banner_and_the_about_contact_open_in_the_host_browser()
         Dim str_dir As String = Open()
         Dim str_log As String = Recorder(Path.Combine(str_dir, "xdg-open"))
         Dim str_open As String = Path.Combine(str_dir, "xdg-open") & " http://vendor.example/"
@@ -224,10 +267,28 @@ Public Class DatabaseMailHelpTests
                             Assert.Equal(str_open, Recorded(str_log))
                             Bralenix.My.MyProject.Forms.frm_customers.bt_account_Click(Nothing, EventArgs.Empty)
                             Assert.Equal(str_open & "account.php", Recorded(str_log))
-                            GetType(frm_about).GetMethod("lbl_mail_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Bralenix.My.MyProject.Forms.frm_about, {Nothing, EventArgs.Empty})
+                            gstr_pub_link = "http://vendor.example/promo.php" ' the banner's link, as the start reads it from the server
+                            Raise(Bralenix.My.MyProject.Forms.frm_customers, "pct_pub_Click")
+                            Assert.Equal(Path.Combine(str_dir, "xdg-open") & " " & gstr_pub_link, Recorded(str_log))
+                            Pick() : Bralenix.My.MyProject.Forms.frm_01_mdi.HelpMenu_about.PerformClick()
+                            Assert.Equal("Bralenix Version 1.0.0", str_pick)
+                            Raise(Bralenix.My.MyProject.Forms.frm_about, "lbl_mail_DoubleClick")
                             Assert.Equal(str_open & "contact.php", Recorded(str_log))
                         End Sub)
         Assert.Empty(TestSupport.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub The_help_icon_of_each_settings_dialog_shows_its_own_topic()
+        Open()
+        Dim frms = Bralenix.My.MyProject.Forms
+        For Each t In {({frms.frm_ut_appli, "You can customize the application"}), ({frms.frm_ut_appli_cfg, "Company identification number."}),
+                       ({frms.frm_ut_db, "Copy the database file to the selected location."}), ({frms.frm_ut_perso, "Profile name."}),
+                       ({frms.frm_ut_perso_add, "Profile name."}), ({frms.frm_tbl_vat_except, "The lawful justification of the VAT exemption."}),
+                       ({frms.frm_tbl_acc, "Bank accounts which"}), ({frms.frm_rgst_main, "The licence for using the application"})}
+            Pick() : Raise(t(0), "pct_help_Click")
+            Assert.Contains(t(1), str_pick)
+        Next
     End Sub
 
 End Class
