@@ -58,6 +58,8 @@ Public Class FormHelpers
 
         Try
             'ouvre le client mail par défaut pour l'envoi d'un mail
+            ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's mail program.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & "mailto:" & a_address & "?subject=" & a_subject & Chr(34)) : Exit Sub
             Process.Start("mailto:" & a_address & "?subject=" & a_subject)
         Catch ex As Exception
             msg.sub_msg_050(a_appli)

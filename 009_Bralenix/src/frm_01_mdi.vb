@@ -455,7 +455,8 @@ Public Class frm_01_mdi
                 Call msg.sub_msg_061(gstr_appli)
                 Try
                     ' Opening a .pdf relies on the file association of the shell.
-                    Process.Start(str_file_en)
+                    ' Mono (a host fault) opens no file by its association: the desktop's opener starts the host's reader (its path with /).
+                    If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_file_en.Replace("\", "/") & Chr(34)) Else Process.Start(str_file_en)
                 Catch ex As Exception
                     If product_name = "acrobat" Then
                         Call msg.sub_msg_000("Help open", Err.Description, gstr_appli)
@@ -467,7 +468,7 @@ Public Class frm_01_mdi
             End If
         End If
         Try
-            Process.Start(str_file)
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_file.Replace("\", "/") & Chr(34)) Else Process.Start(str_file)
 
         Catch ex As Exception
             If product_name = "acrobat" Then

@@ -105,6 +105,17 @@ Public Class DatabaseMailHelpTests
         File.WriteAllText(str_log, "")
     End Function
 
+    ' Runs a with str_bin (the recording desktop opener xdg-open) first on PATH.
+    Private Sub OnPath(str_bin As String, a As Action)
+        Dim str_path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", str_bin & ":" & str_path)
+        Try
+            a()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", str_path)
+        End Try
+    End Sub
+
     ' Runs a with str_bin first on PATH and the vendor-server stand-in reached as vendor.example.
     Private Sub Online(str_bin As String, a As Action)
         Dim lst As New TcpListener(IPAddress.Loopback, 0)
@@ -112,17 +123,15 @@ Public Class DatabaseMailHelpTests
         Dim str_srv As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
             "../../../../../stubs/VendorServer/bin/Debug/net48/VendorServer.exe"))
         Dim srv As Process = Process.Start(New ProcessStartInfo("mono", """" & str_srv & """ " & int_port) With {.UseShellExecute = False})
-        Dim prx As IWebProxy = WebRequest.DefaultWebProxy, str_path As String = Environment.GetEnvironmentVariable("PATH")
+        Dim prx As IWebProxy = WebRequest.DefaultWebProxy
         Try
             WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & int_port)
             Dim t_end As Date = Now.AddSeconds(10)
             Do Until m_varsys.WB.f_check_connexion() OrElse Now > t_end
                 Threading.Thread.Sleep(100)
             Loop
-            Environment.SetEnvironmentVariable("PATH", str_bin & ":" & str_path)
-            a()
+            OnPath(str_bin, a)
         Finally
-            Environment.SetEnvironmentVariable("PATH", str_path)
             WebRequest.DefaultWebProxy = prx
             srv.Kill()
         End Try
@@ -230,12 +239,11 @@ Public Class DatabaseMailHelpTests
         frm.dgv_list.CurrentCell = frm.dgv_list(0, 0)
         Raise(frm, "dgv_list_DoubleClick")
         frm.txt_subject.Text = "Order 12"
-        Dim str_link As String = Path.Combine(str_dir, "mailto:lingo@example.com?subject=Order" & ChrW(160) & "12")
-        Dim str_log As String = Recorder(str_link)
+        Dim str_log As String = Recorder(Path.Combine(str_dir, "xdg-open"))
         TestSupport.AnswerDialogs()
         Online(str_dir, Sub() frm.bt_ok.PerformClick())
         Assert.Empty(TestSupport.Shown)
-        Assert.Equal(str_link, Recorded(str_log))
+        Assert.Equal(Path.Combine(str_dir, "xdg-open") & " mailto:lingo@example.com?subject=Order" & ChrW(160) & "12", Recorded(str_log))
         frm.Close()
     End Sub
 
@@ -248,11 +256,12 @@ Public Class DatabaseMailHelpTests
         frm.HelpMenu_help.PerformClick()
         Assert.Equal({"No help file has been found."}, TestSupport.Shown)
 
-        Dim str_log As String = Recorder(Path.Combine(str_dir, "hlp_en.pdf"))
+        File.WriteAllText(Path.Combine(str_dir, "hlp_en.pdf"), "%PDF-1.4")
+        Dim str_log As String = Recorder(Path.Combine(str_dir, "xdg-open"))
         TestSupport.AnswerDialogs()
-        frm.HelpMenu_help.PerformClick()
+        OnPath(str_dir, Sub() frm.HelpMenu_help.PerformClick())
         Assert.StartsWith("The help file for the selected language has not been found.", TestSupport.Shown.Single())
-        Assert.Equal(Path.Combine(str_dir, "hlp_en.pdf"), Recorded(str_log))
+        Assert.Equal(Path.Combine(str_dir, "xdg-open") & " " & Path.Combine(str_dir, "hlp_en.pdf"), Recorded(str_log))
         gstr_lng = "EN"
     End Sub
 
