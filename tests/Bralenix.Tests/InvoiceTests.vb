@@ -143,7 +143,7 @@ Public Class InvoiceTests
                            End Sub)
         frm.bt_modify.PerformClick()
         Dim row = m_bnd.adpt_inv.GetData()(0)
-        Assert.Equal({"0", "10", "USD", "1.5"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate)})
+        Assert.Equal({"0", "10", "USD", "1.5", "30 days"}, {CStr(row.inv_vat), CStr(row.inv_deposit), row.inv_cur_issued, CStr(row.inv_rate), row.inv_terms})
         Assert.Equal({"0.00", "140.00", "210.00"}, {frm.txt_vat.Text, frm.txt_totalttc.Text, frm.txt_totalttc_cur.Text})
         Assert.Empty(TestSupport.Shown.Skip(1))
     End Sub
@@ -200,6 +200,7 @@ Public Class InvoiceTests
         Assert.Equal({2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_inv).ToArray())
         Dim row_ord = m_bnd.adpt_ord.GetData().First(Function(r) r.ord_nb = "O-100")
         Assert.Equal({"0", ""}, {CStr(row_ord.id_inv), row_ord.ord_inv_bn})
+        Assert.Equal({"O-100"}, m_bnd.ds_list.tbl_ord_inv.Select(Function(r) r.ord_nb)) ' to invoice again
     End Sub
 
     <Fact>
@@ -222,6 +223,11 @@ Public Class InvoiceTests
                                     lst_rows.Add(lst.lbl_counter.Text)
                                     lst.bt_print.PerformClick()
                                     Application.DoEvents()
+                                    OnShown("frm_rpt_lst", Sub(r)
+                                                               lst_rows.Add(CType(r, frm_rpt_lst).rpv.LocalReport.DataSources(0).Name)
+                                                               r.Close()
+                                                           End Sub)
+                                    lst.bt_view.PerformClick()
                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
                                     lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
                                     lst.Close()
@@ -234,10 +240,34 @@ Public Class InvoiceTests
         Console.SetOut(out)
         Fm.frm_01_mdi.AppMenu_inv.PerformClick()
         Console.SetOut(std)
-        Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "INV-" & str_y & "-001"}, lst_rows)
+        Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "tbl_inv_lst", "INV-" & str_y & "-001"}, lst_rows)
         Assert.Contains("Report rpt_inv_lst.rdlc", out.ToString())
+        Assert.Equal({"Remaining printings: 20", "Remaining printings: 19"}, TestSupport.Shown.Where(Function(m) m.StartsWith("Remaining")))
 
         Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Error"))
+    End Sub
+
+    <Fact>
+    Public Sub Invoices_are_settled_in_bulk_from_the_menu()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        ' Lists › Settlements › Invoices: tick the first unpaid invoice (Mono's click toggles and
+        ' commits the box in its content click), enter a date on the second.
+        Dim str_date As String = Today.AddDays(-3).ToShortDateString
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    Assert.Equal({2, 1}, {lst.dgv_list_2.Rows.Count, lst.tbc_1.TabPages.Count})
+                                    lst.dgv_list_2.CurrentCell = lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1")
+                                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst.dgv_list_2, {New DataGridViewCellEventArgs(0, 0)})
+                                    Assert.Equal(Today.ToShortDateString, lst.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2").Value)
+                                    lst.dgv_list_2.Rows(1).Cells("dgv_list_2_col_2").Value = str_date
+                                    lst.bt_validate.PerformClick()
+                                    lst.bt_close_Click(Nothing, Nothing)
+                                End Sub)
+        Fm.frm_01_mdi.AppMenu_settl_inv.PerformClick()
+        Assert.Equal({Today.ToShortDateString & "|y", str_date & "|y"}, m_bnd.adpt_inv.GetData().OrderBy(Function(r) r.id_inv).Select(Function(r) r.inv_paid & "|" & r.inv_flt).ToArray())
+        Assert.Empty(TestSupport.Shown.Skip(2))
     End Sub
 
 End Class
