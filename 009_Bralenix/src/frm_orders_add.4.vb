@@ -112,6 +112,7 @@ Partial Public Class frm_orders_add
     End Sub
 
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
+        If Not sender.IsCurrentCellDirty Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
         ' When the cancel button has focus, the bad edit is dropped silently so the form can
         ' close. Otherwise the message is shown and e.Cancel keeps the cell in edit until the
         ' value is valid.
@@ -124,6 +125,7 @@ Partial Public Class frm_orders_add
     End Sub
 
     Private Sub dgv_detail_costs_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail_costs.DataError
+        If Not sender.IsCurrentCellDirty Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
         ' Same rule as the detail grid, applied to the cost lines.
         If bt_cancel.Focused = True Then
             m_bnd.bnds_dtl_cst.CancelEdit()
@@ -149,6 +151,7 @@ Partial Public Class frm_orders_add
         txt_margin.Text = det_total.ToString("N2")
         m_varsys.fnc.sub_dgv_allow(Me.dgv_detail, True)
         m_varsys.fnc.sub_dgv_allow(Me.dgv_detail_costs, True)
+        txt_totalht.CausesValidation = False : txt_costs.CausesValidation = False ' Mono (a host fault): its Close validates every box, and its decimal parser refuses an amount of 1,000.00 or more, so the form stays open
         With Me
             ' The total columns are filled by the form, not typed by the user.
             .col_total.ReadOnly = True
