@@ -186,6 +186,7 @@ Public Class frm_tbl_acc
         MyBase.bt_validate_Click(sender, e)
 
         Try
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             m_bnd.bnds_acc.EndEdit()
             m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
             m_bnd.adpt_acc.Fill(m_bnd.ds.tbl_acc)

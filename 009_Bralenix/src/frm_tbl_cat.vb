@@ -405,6 +405,7 @@ Public Class frm_tbl_cat
         MyBase.bt_validate_Click(sender, e)
 
         Try
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_cat.EndEdit()
             adpt_cat.Update(ds.tbl_cat)
             adpt_cat.Fill(ds.tbl_cat)

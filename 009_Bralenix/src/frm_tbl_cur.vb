@@ -194,6 +194,7 @@ Public Class frm_tbl_cur
         Try
             ' The first save writes the user's edits and reloads, so the blank-row pass below sees
             ' the stored state.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_cur.EndEdit()
             adpt_cur.Update(ds.tbl_cur)
             adpt_cur.Fill(ds.tbl_cur) ' reload date sources

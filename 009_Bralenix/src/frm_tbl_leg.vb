@@ -267,6 +267,7 @@ Public Class frm_tbl_leg
 
             ' EndEdit pushes the edit still open in the grid into the table. Without it, Update
             ' would miss the change to the current row.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_appli_leg.EndEdit()
             adpt_appli_leg.Update(ds.tbl_appli_leg)
             adpt_appli_leg.Fill(ds.tbl_appli_leg)

@@ -247,6 +247,7 @@ Public Class frm_tbl_lng
         Try
             ' EndEdit commits the pending grid edit to ds.tbl_lng, Update writes it, and Fill
             ' reloads so the table matches the database.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_lng.EndEdit()                                                                  ' update values in database and in memory
             adpt_lng.Update(ds.tbl_lng)
             adpt_lng.Fill(ds.tbl_lng)

@@ -270,6 +270,7 @@ Public Class frm_tbl_terms
         Try
 
             ' --- Update dataset
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_terms.EndEdit()
             ' EndEdit must come first, or the row being edited would not be in the table that
             ' Update writes. The first Update and Fill save the edits and reload them before empty

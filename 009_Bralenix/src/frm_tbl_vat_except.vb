@@ -174,6 +174,7 @@ Public Class frm_tbl_vat_except
         MyBase.bt_validate_Click(sender, E)
         Try
             ' The edits are committed, written and reloaded before the blank rows are checked.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             m_bnd.bnds_vat_except.EndEdit()
             m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
             m_bnd.adpt_vat_except.Fill(m_bnd.ds.tbl_vat_except)

@@ -212,6 +212,7 @@ Public Class frm_tbl_vat_rate
         Try
             ' EndEdit pushes the pending cell edit into the data row. Without it, Update would not
             ' see the last edit.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             m_bnd.bnds_vat.EndEdit()
             m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
             m_bnd.adpt_vat.Fill(m_bnd.ds.tbl_vat)
