@@ -66,6 +66,29 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
     End Sub
 
+    ' Job 52 (as 53-57): a category typed into the new row is saved; after that save and refill
+    ' a second one is added the same way.
+    <Fact>
+    Public Sub Categories_added_one_after_another_are_saved()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
+                                   For Each str_cat In {"PROOFREADING", "INTERPRETING"}
+                                       frm.bt_add_Click(Nothing, Nothing)
+                                       frm.dgv_list.BeginEdit(True)
+                                       frm.dgv_list.EditingControl.Text = str_cat : Application.DoEvents()
+                                       frm.bt_validate.Focus() : Application.DoEvents()
+                                       frm.bt_validate_Click(Nothing, Nothing)
+                                   Next
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim adpt As New ds_frmTableAdapters.tbl_cat_adpt, tbl As New ds_frm.tbl_catDataTable
+        adpt.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "PROOFREADING", "INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
+        Assert.Empty(TestSupport.Shown)
+    End Sub
+
     ' Job 63: the language chosen in Application settings is saved and the menus show it.
     <Fact>
     Public Sub Language_changed_to_french_renames_the_menus_and_is_kept()
