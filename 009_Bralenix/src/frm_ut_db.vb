@@ -259,6 +259,7 @@ Public Class frm_ut_db
         Else
             SV.SelectedPath = SV.SelectedPath
             My.Settings.st_db_auto = SV.SelectedPath
+            My.Settings.st_db_bkp_pc = "Yes" ' the box is ticked below: the copy on exit goes here
 
             My.Settings.Save()
             cbx_db_activated_pc.Checked = True
@@ -285,6 +286,7 @@ Public Class frm_ut_db
         Else
             SV.SelectedPath = SV.SelectedPath
             My.Settings.st_db_cloud = SV.SelectedPath
+            My.Settings.st_db_bkp_cloud = "Yes"
 
             My.Settings.Save()
             cbx_db_activated_cloud.Checked = True
