@@ -66,20 +66,23 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
     End Sub
 
+    ' As a user adds a row in a table editor: Add, type into the cell it gives, Validate.
+    Private Shared Sub AddRow(frm As frm_01_cfg, str As String)
+        frm.bt_add_Click(Nothing, Nothing)
+        frm.dgv_list.BeginEdit(True)
+        frm.dgv_list.EditingControl.Text = str : Application.DoEvents()
+        frm.bt_validate.Focus() : Application.DoEvents()
+        frm.bt_validate_Click(Nothing, Nothing)
+    End Sub
+
     ' Job 52 (as 53-57): a category typed into the new row is saved; after that save and refill
     ' a second one is added the same way.
     <Fact>
     Public Sub Categories_added_one_after_another_are_saved()
         Mdi()
         OnShown("frm_tbl_cat", Sub(f)
-                                   Dim frm = DirectCast(f, frm_tbl_cat)
-                                   For Each str_cat In {"PROOFREADING", "INTERPRETING"}
-                                       frm.bt_add_Click(Nothing, Nothing)
-                                       frm.dgv_list.BeginEdit(True)
-                                       frm.dgv_list.EditingControl.Text = str_cat : Application.DoEvents()
-                                       frm.bt_validate.Focus() : Application.DoEvents()
-                                       frm.bt_validate_Click(Nothing, Nothing)
-                                   Next
+                                   AddRow(f, "PROOFREADING")
+                                   AddRow(f, "INTERPRETING")
                                End Sub)
         TestSupport.AnswerDialogs()
         Fm.frm_01_mdi.AppMenu_cat.PerformClick()
@@ -87,6 +90,76 @@ Public Class SettingsTests
         adpt.Fill(tbl)
         Assert.Equal({"TRANSLATION", "PROOFREADING", "INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
         Assert.Empty(TestSupport.Shown)
+    End Sub
+
+    ' Jobs 59 and 65-68: legal data, a bank account and a profile entered in the Administration
+    ' Center are offered in Settings, and the profile chosen there is kept as the documents' default.
+    <Fact>
+    Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
+        Dim int_prs As Integer = St.st_prs, lst_offered As New List(Of String)
+        Mdi()
+        Try
+            OnShown("frm_tbl_leg", Sub(f) AddRow(f, "CZ12345678"))
+            OnShown("frm_tbl_acc", Sub(f) AddRow(f, "MAIN"))
+            OnShown("frm_ut_perso_add", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_perso_add)
+                                            frm.txt_profil.Text = "Office" : frm.txt_denom.Text = "Acme Translations"
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                        End Sub)
+            OnShown("frm_ut_perso", Sub(f) DirectCast(f, frm_ut_perso).bt_add_Click(Nothing, Nothing))
+            OnShown("frm_ut_appli_cfg", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_appli_cfg)
+                                            frm.bt_modify_Click(Nothing, Nothing)
+                                            lst_offered.AddRange({frm.lst_vatnb, frm.lst_acount}.SelectMany(Function(l) l.Items.Cast(Of Object).Select(Function(o) l.GetItemText(o))))
+                                            frm.lst_profil.SelectedIndex = frm.lst_profil.FindStringExact("Office")
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                        End Sub)
+            OnShown("frm_utils_ca", Sub(f)
+                                        Dim frm = DirectCast(f, frm_utils_ca)
+                                        frm.tbc_1.SelectedIndex = 2 : Application.DoEvents()
+                                        For Each bt In {frm.bt_appli_leg, frm.bt_perso_bank, frm.bt_perso, frm.bt_config} : bt.PerformClick() : Next
+                                    End Sub)
+            TestSupport.AnswerDialogs()
+            Fm.frm_01_mdi.ToolsMenu_ca.PerformClick()
+            Assert.Empty(TestSupport.Shown)
+            Assert.Contains("CZ12345678", lst_offered) : Assert.Contains("MAIN", lst_offered)
+            St.Reload()
+            Assert.Equal("Office", m_bnd.ds.tbl_prs.FindByid_prs(St.st_prs).prs_profil)
+        Finally
+            St.st_prs = int_prs : St.Save()
+        End Try
+    End Sub
+
+    ' Job 60: ticking the copy on exit with no folder set asks for one; the folder chosen switches
+    ' that copy on, and the box is ticked again at the next opening.
+    <Fact>
+    Public Sub Backup_folder_chosen_on_ticking_switches_the_copy_on_exit_on()
+        Dim str_auto As String = St.st_db_auto, str_pc As String = St.st_db_bkp_pc, str_db As String = gstr_db_path
+        Dim bln_ticked As Boolean
+        Try
+            St.st_db_auto = "" : St.st_db_bkp_pc = "No" : gstr_db_path = IO.Path.GetTempPath().TrimEnd("/"c)
+            Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       Dim fld = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       If fld IsNot Nothing AndAlso TypeOf fld.GetValue(f) Is FolderBrowserDialog Then f.DialogResult = DialogResult.OK
+                                   Next
+                               End Sub
+            t.Start()
+            OnShown("frm_ut_db", Sub(f)
+                                     Dim cbx = DirectCast(f, frm_ut_db).cbx_db_activated_pc
+                                     GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbx, {EventArgs.Empty})
+                                 End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal({msg_text("sub_msg_104")}, TestSupport.Shown.Take(1))
+            OnShown("frm_ut_db", Sub(f) bln_ticked = DirectCast(f, frm_ut_db).cbx_db_activated_pc.Checked)
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal({gstr_db_path, "Yes"}, {St.st_db_auto, St.st_db_bkp_pc})
+            Assert.True(bln_ticked)
+        Finally
+            St.st_db_auto = str_auto : St.st_db_bkp_pc = str_pc : St.Save() : gstr_db_path = str_db
+        End Try
     End Sub
 
     ' Job 63: the language chosen in Application settings is saved and the menus show it.
