@@ -66,6 +66,28 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
     End Sub
 
+    ' The program's folder or file dialogs are answered OK (a file dialog with str_file).
+    Private Sub OnFileDialog(str_file As String)
+        Const bf = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   Dim fld = f.GetType().GetField("owner", bf), dlg As Object = If(fld Is Nothing, Nothing, fld.GetValue(f))
+                                   If TypeOf dlg Is FolderBrowserDialog Then f.DialogResult = DialogResult.OK
+                                   If TypeOf dlg Is OpenFileDialog AndAlso f.Visible Then
+                                       DirectCast(GetType(FileDialog).GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = str_file
+                                       DirectCast(GetType(FileDialog).GetField("openSaveButton", bf).GetValue(dlg), Button).PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' A click on a check box, as the user's.
+    Private Shared Sub Tick(cbx As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbx, {EventArgs.Empty})
+    End Sub
+
     ' As a user adds a row in a table editor: Add, type into the cell it gives, Validate.
     Private Shared Sub AddRow(frm As frm_01_cfg, str As String)
         frm.bt_add_Click(Nothing, Nothing)
@@ -138,17 +160,9 @@ Public Class SettingsTests
         Dim bln_ticked As Boolean
         Try
             St.st_db_auto = "" : St.st_db_bkp_pc = "No" : gstr_db_path = IO.Path.GetTempPath().TrimEnd("/"c)
-            Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim fld = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                       If fld IsNot Nothing AndAlso TypeOf fld.GetValue(f) Is FolderBrowserDialog Then f.DialogResult = DialogResult.OK
-                                   Next
-                               End Sub
-            t.Start()
+            OnFileDialog("")
             OnShown("frm_ut_db", Sub(f)
-                                     Dim cbx = DirectCast(f, frm_ut_db).cbx_db_activated_pc
-                                     GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbx, {EventArgs.Empty})
+                                     Tick(DirectCast(f, frm_ut_db).cbx_db_activated_pc)
                                  End Sub)
             TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_db)
@@ -162,23 +176,36 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Job 63: the language chosen in Application settings is saved and the menus show it.
+    ' Jobs 62 and 63: in Application settings a new name, the start password, a logo, a counter reset
+    ' and French are saved, and the main window and its menus show them.
     <Fact>
-    Public Sub Language_changed_to_french_renames_the_menus_and_is_kept()
-        Dim str_lng As String = St.st_lng
+    Public Sub Application_settings_and_french_are_saved_and_shown()
+        Dim str_lng As String = St.st_lng, str_pwd As String = St.st_pwd_yes, str_logo As String = St.st_logo
+        Dim str_path As String = St.st_path_logo, int_counter As Integer = St.st_counter
+        Dim str_img As String = gstr_path_img, str_file As String = IO.Path.GetTempFileName() & ".png"
+        Call New Bitmap(8, 8).Save(str_file, Imaging.ImageFormat.Png)
+        gstr_path_img = IO.Path.Combine(IO.Path.GetTempPath(), "brx_img_" & Guid.NewGuid().ToString("N"))
         Mdi()
         Try
+            OnFileDialog(str_file)
             OnShown("frm_ut_appli", Sub(f)
                                         Dim frm = DirectCast(f, frm_ut_appli)
                                         frm.bt_modify_Click(Nothing, Nothing)
+                                        frm.txt_appli.Text = "MyOffice"
+                                        Tick(frm.cbx_open_pw) : Tick(frm.cbx_logo) : frm.bt_reset.PerformClick()
                                         frm.lst_version.Text = "FR"
                                         frm.bt_validate_Click(Nothing, Nothing)
                                     End Sub)
+            TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_appli)
-            Assert.Equal("FR", St.st_lng)
-            Assert.Equal("Centre d'administration", Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim())
+            St.Reload()
+            Assert.Equal({"MyOffice", "FR", "Yes", "Yes", "0"}, {St.st_appli, St.st_lng, St.st_pwd_yes, St.st_logo, CStr(St.st_counter)})
+            Assert.True(IO.File.Exists(St.st_path_logo.Replace("\", "/")))
+            Assert.Equal({"MyOffice", "Centre d'administration"}, {Fm.frm_01_mdi.Text, Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim()})
         Finally
-            St.st_lng = str_lng : St.Save()
+            St.st_lng = str_lng : St.st_pwd_yes = str_pwd : St.st_logo = str_logo : St.st_path_logo = str_path
+            St.st_counter = int_counter : St.st_appli = "Bralenix" : St.Save()
+            gstr_appli = "Bralenix" : gstr_path_img = str_img : gstr_path_logo = ""
             gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
         End Try
     End Sub
