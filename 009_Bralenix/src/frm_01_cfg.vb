@@ -155,6 +155,10 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub dgv_list_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.DefaultValuesNeeded
 
     End Sub
+    ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the row the user adds gets its defaults here.
+    Private Sub dgv_list_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.UserAddedRow
+        dgv_list_DefaultValuesNeeded(sender, e)
+    End Sub
     Friend Overridable Sub dgv_list_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_list.DataError
 
 

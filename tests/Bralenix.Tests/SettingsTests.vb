@@ -114,8 +114,9 @@ Public Class SettingsTests
         Assert.Empty(TestSupport.Shown)
     End Sub
 
-    ' Jobs 59 and 65-68: legal data, a bank account and a profile entered in the Administration
-    ' Center are offered in Settings, and the profile chosen there is kept as the documents' default.
+    ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile entered in the
+    ' Administration Center are offered in Settings, and the profile chosen there is kept as the
+    ' documents' default.
     <Fact>
     Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
         Dim int_prs As Integer = St.st_prs, lst_offered As New List(Of String)
@@ -145,6 +146,7 @@ Public Class SettingsTests
             Fm.frm_01_mdi.ToolsMenu_ca.PerformClick()
             Assert.Empty(TestSupport.Shown)
             Assert.Contains("CZ12345678", lst_offered) : Assert.Contains("MAIN", lst_offered)
+            Assert.Equal({1, 1}, {m_bnd.ds.tbl_appli_leg(0).id_appli_leg, m_bnd.ds.tbl_acc(0).id_acc})
             St.Reload()
             Assert.Equal("Office", m_bnd.ds.tbl_prs.FindByid_prs(St.st_prs).prs_profil)
         Finally
