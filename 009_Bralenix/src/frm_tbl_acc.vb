@@ -145,7 +145,7 @@ Public Class frm_tbl_acc
 
             Try
                 For Each row As DataGridViewRow In dgv_list.SelectedRows
-                    dgv_list.Rows.Remove(row)
+                    row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
 
                 If dgv_list.Rows.Count < 1 Then

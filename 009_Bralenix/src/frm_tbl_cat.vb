@@ -328,7 +328,7 @@ Public Class frm_tbl_cat
 
             Try
                 For Each dgr_a As DataGridViewRow In dgv_list.SelectedRows
-                    dgv_list.Rows.Remove(dgr_a)
+                    dgr_a.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
                 ' When the last row is gone the buttons switch to norow. str_bt becomes "open", so
                 ' a cancel will not reopen delete mode.

@@ -150,7 +150,7 @@ Public Class frm_tbl_cur
             ' Rows removed here leave the database unchanged until Validate saves them; Cancel
             ' reloads them.
             For Each x As DataGridViewRow In dgv_list.SelectedRows
-                dgv_list.Rows.Remove(x)
+                x.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
             ' Once the last row is gone, the form switches to the no-row layout.
             If dgv_list.Rows.Count < 1 Then

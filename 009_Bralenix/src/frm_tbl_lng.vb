@@ -195,7 +195,7 @@ Public Class frm_tbl_lng
                 ' Rows leave the grid and the bound table only; they reach the database on
                 ' validate through adpt_lng.Update, and cancel brings them back by refilling.
                 For Each row In Me.dgv_list.SelectedRows
-                    Me.dgv_list.Rows.Remove(row)
+                    row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
 
                 ' When the last row is removed the form switches to the no-row state.

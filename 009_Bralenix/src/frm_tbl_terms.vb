@@ -210,7 +210,7 @@ Public Class frm_tbl_terms
             For Each row In dgv_list.SelectedRows
                 ' Removal affects only the bound data. Nothing reaches the database until
                 ' Validate.
-                dgv_list.Rows.Remove(row)
+                row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
 
             ' --- If no rows in dgv, then nothing to save : reopen the form

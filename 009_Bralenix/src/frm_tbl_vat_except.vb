@@ -139,7 +139,7 @@ Public Class frm_tbl_vat_except
             If int_id_vat_except = int_st_vat_ex Then My.Settings.st_vat_ex = 0
             'Boucle de suppression des lignes surlignées
             For Each int_row As DataGridViewRow In dgv_list.SelectedRows
-                dgv_list.Rows.Remove(int_row)
+                int_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
             'si la datagrid ne contient plus aucune ligne...
             If dgv_list.Rows.Count < 1 Then

@@ -168,7 +168,7 @@ Public Class frm_tbl_vat_rate
                 ' Removing a grid row removes the bound data row. The change reaches the database
                 ' only when validate runs Update.
                 For Each r In dgv_list.SelectedRows
-                    dgv_list.Rows.Remove(r)
+                    r.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
                 ' After the last row is deleted, the form goes to the empty state.
                 If dgv_list.Rows.Count < 1 Then

@@ -98,20 +98,27 @@ Public Class SettingsTests
     End Sub
 
     ' Job 52 (as 53-57): a category typed into the new row is saved; after that save and refill
-    ' a second one is added the same way.
+    ' a second one is added the same way; one chosen and deleted is gone once validated.
     <Fact>
-    Public Sub Categories_added_one_after_another_are_saved()
+    Public Sub Categories_added_one_after_another_and_one_deleted_are_saved()
         Mdi()
         OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
                                    AddRow(f, "PROOFREADING")
                                    AddRow(f, "INTERPRETING")
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   frm.dgv_list.ClearSelection()
+                                   frm.dgv_list.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("dgv_list_col_2").Value) = "PROOFREADING").Selected = True
+                                   frm.bt_delete_Click(Nothing, Nothing)
+                                   frm.bt_validate_Click(Nothing, Nothing)
                                End Sub)
         TestSupport.AnswerDialogs()
         Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim lst_msg = TestSupport.Shown.ToList()
         Dim adpt As New ds_frmTableAdapters.tbl_cat_adpt, tbl As New ds_frm.tbl_catDataTable
         adpt.Fill(tbl)
-        Assert.Equal({"TRANSLATION", "PROOFREADING", "INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
-        Assert.Empty(TestSupport.Shown)
+        Assert.Equal({"TRANSLATION", "INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile entered in the
