@@ -435,6 +435,7 @@ Public Class frm_ut_perso
                 cntm_cfg_close.Visible = True
 
                 bt_duplicate.Visible = True
+                bt_modify.Enabled = True : bt_delete.Enabled = True : cntm_cfg_modify.Enabled = True : cntm_cfg_delete.Enabled = True ' as "norow" left them
 
                 Call sub_enabled_perso(False)
 
@@ -461,8 +462,8 @@ Public Class frm_ut_perso
                 ' case no row
             Case "norow"
                 bt_add.Visible = True
-                ' With no rows, modify and delete are disabled rather than hidden. The other cases
-                ' only set Visible, never Enabled.
+                ' With no rows, modify and delete are disabled rather than hidden; "open" enables
+                ' them again.
                 bt_modify.Enabled = False
                 bt_delete.Enabled = False
                 bt_cancel.Visible = False

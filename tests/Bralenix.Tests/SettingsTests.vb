@@ -121,8 +121,8 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile entered in the
-    ' Administration Center are offered in Settings, and the profile chosen there is kept as the
+    ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
+    ' modified, in the Administration Center are offered in Settings, and the profile chosen there is kept as the
     ' documents' default.
     <Fact>
     Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
@@ -136,7 +136,12 @@ Public Class SettingsTests
                                             frm.txt_profil.Text = "Office" : frm.txt_denom.Text = "Acme Translations"
                                             frm.bt_validate_Click(Nothing, Nothing)
                                         End Sub)
-            OnShown("frm_ut_perso", Sub(f) DirectCast(f, frm_ut_perso).bt_add_Click(Nothing, Nothing))
+            OnShown("frm_ut_perso", Sub(f)
+                                        Dim frm = DirectCast(f, frm_ut_perso)
+                                        frm.bt_add_Click(Nothing, Nothing)
+                                        frm.bt_modify.PerformClick() : frm.txt_place.Text = "Prague"
+                                        frm.ValidateChildren() : frm.bt_validate.PerformClick()
+                                    End Sub)
             OnShown("frm_ut_appli_cfg", Sub(f)
                                             Dim frm = DirectCast(f, frm_ut_appli_cfg)
                                             frm.bt_modify_Click(Nothing, Nothing)
@@ -155,7 +160,8 @@ Public Class SettingsTests
             Assert.Contains("CZ12345678", lst_offered) : Assert.Contains("MAIN", lst_offered)
             Assert.Equal({1, 1}, {m_bnd.ds.tbl_appli_leg(0).id_appli_leg, m_bnd.ds.tbl_acc(0).id_acc})
             St.Reload()
-            Assert.Equal("Office", m_bnd.ds.tbl_prs.FindByid_prs(St.st_prs).prs_profil)
+            Dim row_prs = m_bnd.adpt_prs.GetData().FindByid_prs(St.st_prs)
+            Assert.Equal({"Office", "Prague"}, {row_prs.prs_profil, row_prs.prs_place})
         Finally
             St.st_prs = int_prs : St.Save()
         End Try
