@@ -122,8 +122,8 @@ Public Class SettingsTests
     End Sub
 
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
-    ' modified, in the Administration Center are offered in Settings, and the profile chosen there is kept as the
-    ' documents' default.
+    ' modified, in the Administration Center are offered in Settings, and the profile chosen there
+    ' is kept as the documents' default.
     <Fact>
     Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
         Dim int_prs As Integer = St.st_prs, lst_offered As New List(Of String)
