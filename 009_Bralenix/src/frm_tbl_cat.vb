@@ -328,7 +328,7 @@ Public Class frm_tbl_cat
 
             Try
                 For Each dgr_a As DataGridViewRow In dgv_list.SelectedRows
-                    dgv_list.Rows.Remove(dgr_a)
+                    dgr_a.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
                 ' When the last row is gone the buttons switch to norow. str_bt becomes "open", so
                 ' a cancel will not reopen delete mode.
@@ -405,6 +405,7 @@ Public Class frm_tbl_cat
         MyBase.bt_validate_Click(sender, e)
 
         Try
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_cat.EndEdit()
             adpt_cat.Update(ds.tbl_cat)
             adpt_cat.Fill(ds.tbl_cat)

@@ -150,7 +150,7 @@ Public Class frm_tbl_cur
             ' Rows removed here leave the database unchanged until Validate saves them; Cancel
             ' reloads them.
             For Each x As DataGridViewRow In dgv_list.SelectedRows
-                dgv_list.Rows.Remove(x)
+                x.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
             ' Once the last row is gone, the form switches to the no-row layout.
             If dgv_list.Rows.Count < 1 Then
@@ -194,6 +194,7 @@ Public Class frm_tbl_cur
         Try
             ' The first save writes the user's edits and reloads, so the blank-row pass below sees
             ' the stored state.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_cur.EndEdit()
             adpt_cur.Update(ds.tbl_cur)
             adpt_cur.Fill(ds.tbl_cur) ' reload date sources

@@ -195,7 +195,7 @@ Public Class frm_tbl_lng
                 ' Rows leave the grid and the bound table only; they reach the database on
                 ' validate through adpt_lng.Update, and cancel brings them back by refilling.
                 For Each row In Me.dgv_list.SelectedRows
-                    Me.dgv_list.Rows.Remove(row)
+                    row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
 
                 ' When the last row is removed the form switches to the no-row state.
@@ -247,6 +247,7 @@ Public Class frm_tbl_lng
         Try
             ' EndEdit commits the pending grid edit to ds.tbl_lng, Update writes it, and Fill
             ' reloads so the table matches the database.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_lng.EndEdit()                                                                  ' update values in database and in memory
             adpt_lng.Update(ds.tbl_lng)
             adpt_lng.Fill(ds.tbl_lng)

@@ -139,7 +139,7 @@ Public Class frm_tbl_vat_except
             If int_id_vat_except = int_st_vat_ex Then My.Settings.st_vat_ex = 0
             'Boucle de suppression des lignes surlignées
             For Each int_row As DataGridViewRow In dgv_list.SelectedRows
-                dgv_list.Rows.Remove(int_row)
+                int_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
             'si la datagrid ne contient plus aucune ligne...
             If dgv_list.Rows.Count < 1 Then
@@ -174,6 +174,7 @@ Public Class frm_tbl_vat_except
         MyBase.bt_validate_Click(sender, E)
         Try
             ' The edits are committed, written and reloaded before the blank rows are checked.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             m_bnd.bnds_vat_except.EndEdit()
             m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
             m_bnd.adpt_vat_except.Fill(m_bnd.ds.tbl_vat_except)

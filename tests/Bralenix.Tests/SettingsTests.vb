@@ -66,23 +66,161 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
     End Sub
 
-    ' Job 63: the language chosen in Application settings is saved and the menus show it.
+    ' The program's folder or file dialogs are answered OK (a file dialog with str_file).
+    Private Sub OnFileDialog(str_file As String)
+        Const bf = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   Dim fld = f.GetType().GetField("owner", bf), dlg As Object = If(fld Is Nothing, Nothing, fld.GetValue(f))
+                                   If TypeOf dlg Is FolderBrowserDialog Then f.DialogResult = DialogResult.OK
+                                   If TypeOf dlg Is OpenFileDialog AndAlso f.Visible Then
+                                       DirectCast(GetType(FileDialog).GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = str_file
+                                       DirectCast(GetType(FileDialog).GetField("openSaveButton", bf).GetValue(dlg), Button).PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' A click on a check box, as the user's.
+    Private Shared Sub Tick(cbx As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbx, {EventArgs.Empty})
+    End Sub
+
+    ' As a user adds a row in a table editor: Add, type into the cell it gives, Validate.
+    Private Shared Sub AddRow(frm As frm_01_cfg, str As String)
+        frm.bt_add_Click(Nothing, Nothing)
+        frm.dgv_list.BeginEdit(True)
+        frm.dgv_list.EditingControl.Text = str : Application.DoEvents()
+        frm.bt_validate.Focus() : Application.DoEvents()
+        frm.bt_validate_Click(Nothing, Nothing)
+    End Sub
+
+    ' Job 52 (as 53-57): a category typed into the new row is saved; after that save and refill
+    ' a second one is added the same way; one chosen and deleted is gone once validated.
     <Fact>
-    Public Sub Language_changed_to_french_renames_the_menus_and_is_kept()
-        Dim str_lng As String = St.st_lng
+    Public Sub Categories_added_one_after_another_and_one_deleted_are_saved()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
+                                   AddRow(f, "PROOFREADING")
+                                   AddRow(f, "INTERPRETING")
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   frm.dgv_list.ClearSelection()
+                                   frm.dgv_list.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("dgv_list_col_2").Value) = "PROOFREADING").Selected = True
+                                   frm.bt_delete_Click(Nothing, Nothing)
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim lst_msg = TestSupport.Shown.ToList()
+        Dim adpt As New ds_frmTableAdapters.tbl_cat_adpt, tbl As New ds_frm.tbl_catDataTable
+        adpt.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "INTERPRETING"}, tbl.Select().Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
+    End Sub
+
+    ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
+    ' modified, in the Administration Center are offered in Settings, and the profile chosen there
+    ' is kept as the documents' default.
+    <Fact>
+    Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
+        Dim int_prs As Integer = St.st_prs, lst_offered As New List(Of String)
         Mdi()
         Try
+            OnShown("frm_tbl_leg", Sub(f) AddRow(f, "CZ12345678"))
+            OnShown("frm_tbl_acc", Sub(f) AddRow(f, "MAIN"))
+            OnShown("frm_ut_perso_add", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_perso_add)
+                                            frm.txt_profil.Text = "Office" : frm.txt_denom.Text = "Acme Translations"
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                        End Sub)
+            OnShown("frm_ut_perso", Sub(f)
+                                        Dim frm = DirectCast(f, frm_ut_perso)
+                                        frm.bt_add_Click(Nothing, Nothing)
+                                        frm.bt_modify.PerformClick() : frm.txt_place.Text = "Prague"
+                                        frm.ValidateChildren() : frm.bt_validate.PerformClick()
+                                    End Sub)
+            OnShown("frm_ut_appli_cfg", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_appli_cfg)
+                                            frm.bt_modify_Click(Nothing, Nothing)
+                                            lst_offered.AddRange({frm.lst_vatnb, frm.lst_acount}.SelectMany(Function(l) l.Items.Cast(Of Object).Select(Function(o) l.GetItemText(o))))
+                                            frm.lst_profil.SelectedIndex = frm.lst_profil.FindStringExact("Office")
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                        End Sub)
+            OnShown("frm_utils_ca", Sub(f)
+                                        Dim frm = DirectCast(f, frm_utils_ca)
+                                        frm.tbc_1.SelectedIndex = 2 : Application.DoEvents()
+                                        For Each bt In {frm.bt_appli_leg, frm.bt_perso_bank, frm.bt_perso, frm.bt_config} : bt.PerformClick() : Next
+                                    End Sub)
+            TestSupport.AnswerDialogs()
+            Fm.frm_01_mdi.ToolsMenu_ca.PerformClick()
+            Assert.Empty(TestSupport.Shown)
+            Assert.Contains("CZ12345678", lst_offered) : Assert.Contains("MAIN", lst_offered)
+            Assert.Equal({1, 1}, {m_bnd.ds.tbl_appli_leg(0).id_appli_leg, m_bnd.ds.tbl_acc(0).id_acc})
+            St.Reload()
+            Dim row_prs = m_bnd.adpt_prs.GetData().FindByid_prs(St.st_prs)
+            Assert.Equal({"Office", "Prague"}, {row_prs.prs_profil, row_prs.prs_place})
+        Finally
+            St.st_prs = int_prs : St.Save()
+        End Try
+    End Sub
+
+    ' Job 60: ticking the copy on exit with no folder set asks for one; the folder chosen switches
+    ' that copy on, and the box is ticked again at the next opening.
+    <Fact>
+    Public Sub Backup_folder_chosen_on_ticking_switches_the_copy_on_exit_on()
+        Dim str_auto As String = St.st_db_auto, str_pc As String = St.st_db_bkp_pc, str_db As String = gstr_db_path
+        Dim bln_ticked As Boolean
+        Try
+            St.st_db_auto = "" : St.st_db_bkp_pc = "No" : gstr_db_path = IO.Path.GetTempPath().TrimEnd("/"c)
+            OnFileDialog("")
+            OnShown("frm_ut_db", Sub(f)
+                                     Tick(DirectCast(f, frm_ut_db).cbx_db_activated_pc)
+                                 End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal({msg_text("sub_msg_104")}, TestSupport.Shown.Take(1))
+            OnShown("frm_ut_db", Sub(f) bln_ticked = DirectCast(f, frm_ut_db).cbx_db_activated_pc.Checked)
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal({gstr_db_path, "Yes"}, {St.st_db_auto, St.st_db_bkp_pc})
+            Assert.True(bln_ticked)
+        Finally
+            St.st_db_auto = str_auto : St.st_db_bkp_pc = str_pc : St.Save() : gstr_db_path = str_db
+        End Try
+    End Sub
+
+    ' Jobs 62 and 63: in Application settings a new name, the start password, a logo, a counter reset
+    ' and French are saved, and the main window and its menus show them.
+    <Fact>
+    Public Sub Application_settings_and_french_are_saved_and_shown()
+        Dim str_lng As String = St.st_lng, str_pwd As String = St.st_pwd_yes, str_logo As String = St.st_logo
+        Dim str_path As String = St.st_path_logo, int_counter As Integer = St.st_counter
+        Dim str_img As String = gstr_path_img, str_file As String = IO.Path.GetTempFileName() & ".png"
+        Call New Bitmap(8, 8).Save(str_file, Imaging.ImageFormat.Png)
+        gstr_path_img = IO.Path.Combine(IO.Path.GetTempPath(), "brx_img_" & Guid.NewGuid().ToString("N"))
+        Mdi()
+        Try
+            OnFileDialog(str_file)
             OnShown("frm_ut_appli", Sub(f)
                                         Dim frm = DirectCast(f, frm_ut_appli)
                                         frm.bt_modify_Click(Nothing, Nothing)
+                                        frm.txt_appli.Text = "MyOffice"
+                                        Tick(frm.cbx_open_pw) : Tick(frm.cbx_logo) : frm.bt_reset.PerformClick()
                                         frm.lst_version.Text = "FR"
                                         frm.bt_validate_Click(Nothing, Nothing)
                                     End Sub)
+            TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_appli)
-            Assert.Equal("FR", St.st_lng)
-            Assert.Equal("Centre d'administration", Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim())
+            St.Reload()
+            Assert.Equal({"MyOffice", "FR", "Yes", "Yes", "0"}, {St.st_appli, St.st_lng, St.st_pwd_yes, St.st_logo, CStr(St.st_counter)})
+            Assert.True(IO.File.Exists(St.st_path_logo.Replace("\", "/")))
+            Assert.Equal({"MyOffice", "Centre d'administration"}, {Fm.frm_01_mdi.Text, Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim()})
         Finally
-            St.st_lng = str_lng : St.Save()
+            St.st_lng = str_lng : St.st_pwd_yes = str_pwd : St.st_logo = str_logo : St.st_path_logo = str_path
+            St.st_counter = int_counter : St.st_appli = "Bralenix" : St.Save()
+            gstr_appli = "Bralenix" : gstr_path_img = str_img : gstr_path_logo = ""
             gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
         End Try
     End Sub
