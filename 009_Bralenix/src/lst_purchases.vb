@@ -367,7 +367,7 @@ Public Class lst_purchases
         dgv_list_2.ClearSelection()
     End Sub
 
-    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged
+    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Select Case dgv_list_2.Columns(dgv_list_2.CurrentCell.ColumnIndex).Name
             Case "dgv_list_2_col_1"
                 ' This event fires when the tick changes but before it is committed. EndEdit
@@ -418,7 +418,7 @@ Public Class lst_purchases
         dgv_list_3.ClearSelection()
     End Sub
 
-    Private Sub dgv_list_3_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_3.CurrentCellDirtyStateChanged
+    Private Sub dgv_list_3_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_3.CurrentCellDirtyStateChanged, dgv_list_3.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Select Case dgv_list_3.Columns(dgv_list_3.CurrentCell.ColumnIndex).Name
             Case "dgv_list_3_col_1"
                 ' Commits the tick first, as in dgv_list_2, so the value read below is the new

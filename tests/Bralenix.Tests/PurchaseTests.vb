@@ -208,8 +208,9 @@ Public Class PurchaseTests
                                          Dim str_n As String = If(mnu Is prj.frm_01_mdi.AppMenu_dlvr_prch, "2", "3")
                                          Dim dgv As DataGridView = If(str_n = "2", lst.dgv_list_2, lst.dgv_list_3)
                                          Assert.Equal({1, 1}, {dgv.Rows.Count, lst.tbc_1.TabPages.Count})
-                                         dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_1").Value = True
-                                         dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_2").Value = str_today
+                                         ' a tick (Mono's click toggles and commits the box in its content click) dates the row today
+                                         dgv.CurrentCell = dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_1")
+                                         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, 0)})
                                          sub_raise(lst, "bt_validate_" & str_n & "_Click")
                                          lst.bt_close_Click(Nothing, Nothing)
                                      End Sub)
