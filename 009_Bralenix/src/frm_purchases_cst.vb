@@ -32,6 +32,7 @@ Public Class frm_purchases_cst
         ' tout est "inmodifiable" par défaut !
         ' -----------------------------------------------------------------------------------------
         sub_start()
+        txt_totalht.CausesValidation = False : txt_totalht_cur.CausesValidation = False ' Mono (a host fault): its Close validates every box, and its decimal parser refuses an amount of 1,000.00 or more, so the card stays open
 
         ' -----------------------------------------------------------------------------------------
         ' si une erreur et qu'il n'y a pas de données à afficher.

@@ -54,7 +54,7 @@ Public Class PurchaseTests
     End Function
 
     ' A default profile, the supplier Delta with a mail address, a customer and the order O-1 with
-    ' two Delta cost lines (30 + 20); then the main window, Start › Purchases.
+    ' two Delta cost lines (1030 + 20); then the main window, Start › Purchases.
     Private Function f_data() As frm_purchases
         TestSupport.OpenData()
         gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
@@ -74,10 +74,10 @@ Public Class PurchaseTests
         m_records.sub_cust_updt()
         Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
         row_ord("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust") : row_ord("ord_nb") = "O-1" : row_ord("ord_curr") = "EUR"
-        row_ord("ord_date") = str_today : row_ord("ord_year") = CStr(Year(Today)) : row_ord("ord_total") = 100 : row_ord("ord_costs") = 50
+        row_ord("ord_date") = str_today : row_ord("ord_year") = CStr(Year(Today)) : row_ord("ord_total") = 100 : row_ord("ord_costs") = 1050
         m_bnd.ds.tbl_ord.Rows.Add(row_ord)
         m_records.sub_ord_updt()
-        For Each dec_total In {30D, 20D}
+        For Each dec_total In {1030D, 20D}
             Dim row_cst = m_bnd.ds.tbl_dtl_cst.NewRow()
             row_cst("id_ord") = m_bnd.ds.tbl_ord.Rows(0)("id_ord") : row_cst("id_prch") = 0 : row_cst("id_supp") = int_supp
             row_cst("id_cat") = 1 : row_cst("id_lng_s") = 1 : row_cst("id_lng_t") = 1
@@ -112,7 +112,7 @@ Public Class PurchaseTests
         sub_add(frm)
         Assert.Equal("A new record was added successfully under No.: O-1_Del", TestSupport.Shown.Last())
         Dim row = f_prch()
-        Assert.Equal({"O-1_Del", "50", CStr(m_bnd.ds.tbl_supp.Rows(0)("id_supp")), CStr(m_bnd.ds.tbl_ord.Rows(0)("id_ord"))},
+        Assert.Equal({"O-1_Del", "1050", CStr(m_bnd.ds.tbl_supp.Rows(0)("id_supp")), CStr(m_bnd.ds.tbl_ord.Rows(0)("id_ord"))},
                      {row.prch_nb, CStr(row.prch_total), CStr(row.id_supp), CStr(row.id_ord)})
         Assert.Equal(2, m_bnd.adpt_dtl_cst.GetData().Select("id_prch = " & row.id_prch).Length)
         ' The purchases screen shows it with the supplier's address; offline, the mail is refused.
