@@ -550,6 +550,8 @@ Partial Public Class frm_orders_mdf
                 Exit Sub
             End If
 
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
+            dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False
             ' deleting uneeded lines - for details
             m_bnd.bnds_dtl.EndEdit()
             m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
