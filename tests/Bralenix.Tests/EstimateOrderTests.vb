@@ -305,6 +305,7 @@ Public Class EstimateOrderTests
         frm.bt_modify.PerformClick() : Application.DoEvents()
         Assert.Equal("Web site", m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_object)
         Assert.Equal("2000", CStr(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_qty")))
+        Assert.Equal(CDec(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_total")), m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_total)
         Assert.Null(m_bnd.ds.tbl_dtl.GetChanges()) ' no empty line added by the grid while the save rebuilt it
 
         ' Delivered (the context item): today's date and the flag "d".
