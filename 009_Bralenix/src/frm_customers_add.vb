@@ -7,7 +7,7 @@ Public Class frm_customers_add
 
     Private Sub frm_customers_add_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The form is disposed on close.
-        Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
     Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.frm_01_mod_Load(sender, e)
@@ -28,6 +28,7 @@ Public Class frm_customers_add
         m_colors.sub_clr_customers_add()
         m_design.sub_dsgn_customers_add()
 
+        sub_flt("-1") ' Mono (a host fault): a grid bound to the rows of the record browsed keeps a dead current cell once filtered to the new one
         Call sub_start()
 
         ' The shared error flag is cleared before closing, so it does not affect the next form

@@ -3,7 +3,7 @@ Partial Public Class frm_customers_mdf
 
     Private Sub frm_customers_mdf_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
 
     End Sub
 

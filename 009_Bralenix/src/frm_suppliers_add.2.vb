@@ -13,7 +13,7 @@ Partial Public Class frm_suppliers_add
 
     Private Sub frm_suppliers_add_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Disposing on close makes My.Forms give a new instance the next time this form is opened.
-        Me.Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
 
     Friend Overrides Sub frm_01_mod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -32,6 +32,7 @@ Partial Public Class frm_suppliers_add
         m_colors.sub_clr_suppliers_add()
         m_design.sub_dsgn_suppliers_add()
         '
+        sub_flt("-1") ' Mono (a host fault): a grid bound to the rows of the record browsed keeps a dead current cell once filtered to the new one
         sub_start()
         ' --
         If gstr_error = "error" Then

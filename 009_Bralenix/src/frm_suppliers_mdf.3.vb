@@ -3,7 +3,7 @@ Partial Public Class frm_suppliers_mdf
 
     Private Sub frm_suppliers_mdf_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Disposing on close releases the form and its controls once the user is done with it.
-        Dispose()
+        If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
     End Sub
 
     Friend Overrides Sub frm_01_mod_Load(sender As Object, e As EventArgs)
