@@ -168,7 +168,7 @@ Public Class frm_tbl_vat_rate
                 ' Removing a grid row removes the bound data row. The change reaches the database
                 ' only when validate runs Update.
                 For Each r In dgv_list.SelectedRows
-                    dgv_list.Rows.Remove(r)
+                    r.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
                 ' After the last row is deleted, the form goes to the empty state.
                 If dgv_list.Rows.Count < 1 Then
@@ -212,6 +212,7 @@ Public Class frm_tbl_vat_rate
         Try
             ' EndEdit pushes the pending cell edit into the data row. Without it, Update would not
             ' see the last edit.
+            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             m_bnd.bnds_vat.EndEdit()
             m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
             m_bnd.adpt_vat.Fill(m_bnd.ds.tbl_vat)
