@@ -172,4 +172,45 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
+    ' Start screen › Customers › Add (modal, as the program opens it): the name and one address typed
+    ' into the grid's new row, then Validate.
+    Private Shared Sub sub_add_modal(str_name As String, str_addr As String)
+        Dim frm_add As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        Dim h As EventHandler = Nothing
+        h = Sub()
+                RemoveHandler frm_add.Shown, h
+                frm_add.BeginInvoke(Sub()
+                                        frm_add.txt_1.Text = str_name
+                                        Dim dgv As DataGridView = frm_add.dgv_addr
+                                        dgv.Focus()
+                                        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("addr_1") : Application.DoEvents()
+                                        dgv.BeginEdit(True) : dgv.EditingControl.Text = str_addr : dgv.EndEdit()
+                                        frm_add.ActiveControl = frm_add.bt_validate ' the click takes the focus first
+                                        frm_add.bt_validate.PerformClick()
+                                    End Sub)
+            End Sub
+        AddHandler frm_add.Shown, h
+        TestSupport.AnswerDialogs()
+        Bralenix.My.MyProject.Forms.frm_customers.bt_add_Click(Nothing, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Customers_are_added_one_after_another_from_the_start_screen()
+        TestSupport.OpenData()
+        Dim row_prs = m_bnd.ds.tbl_prs.NewRow() : row_prs("id_prs") = 1 : row_prs("prs_profil") = "MAIN"
+        m_bnd.ds.tbl_prs.Rows.Add(row_prs)
+        m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs) ' (no setup guide)
+        gstr_pass_1 = "lng"
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
+        CType(Bralenix.My.MyProject.Forms.frm_start.Controls.Find("bt_cmd_5", True)(0), Button).PerformClick()
+        Application.DoEvents()
+        sub_add_modal("Acme", "1 Main Street")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        ' the second one opens while the first one's address is shown
+        sub_add_modal("Beta", "9 Road")
+        Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
+        Assert.Equal({"1 1 Main Street", "2 9 Road"}, m_bnd.adpt_addr.GetData().Select("", "id_addr").Select(Function(r) r("id_cust") & " " & r("addr_1")))
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
+    End Sub
+
 End Class
