@@ -28,7 +28,7 @@ Public Class frm_customers_add
         m_colors.sub_clr_customers_add()
         m_design.sub_dsgn_customers_add()
 
-        sub_flt("-1") ' Mono (a host fault): a grid bound to the rows of the record browsed keeps a dead current cell once filtered to the new one
+        m_bnd.bnds_cust.Filter = "[id_cust] = '-1'" : sub_flt("-1") ' Mono (a host fault): boxes and grids bound to the record browsed keep it (grids a dead current cell) once filtered to the new one
         Call sub_start()
 
         ' The shared error flag is cleared before closing, so it does not affect the next form

@@ -32,7 +32,7 @@ Partial Public Class frm_suppliers_add
         m_colors.sub_clr_suppliers_add()
         m_design.sub_dsgn_suppliers_add()
         '
-        sub_flt("-1") ' Mono (a host fault): a grid bound to the rows of the record browsed keeps a dead current cell once filtered to the new one
+        m_bnd.bnds_supp.Filter = "[id_supp] = '-1'" : sub_flt("-1") ' Mono (a host fault): boxes and grids bound to the record browsed keep it (grids a dead current cell) once filtered to the new one
         sub_start()
         ' --
         If gstr_error = "error" Then
