@@ -137,6 +137,8 @@ Public Class CustomerSupplierTests
         sel.Show() : Application.DoEvents()
         sel.lst_l_source.SelectedValue = 1 : sel.lst_l_target.SelectedValue = 1 : Application.DoEvents()
         Assert.Equal(1, m_bnd.bnds_supp_sel.Count)
+        Assert.Contains("rpt_supp_sel.rdlc", f_print(sel.bt_print)) ' the selection printed
+        Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
         GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sel.chb_con, {EventArgs.Empty}) ' ticked by a click: consecutive only
         Assert.Equal(0, m_bnd.bnds_supp_sel.Count)
         sel.Close() : frm_s.Close()
@@ -211,6 +213,45 @@ Public Class CustomerSupplierTests
         Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
         Assert.Equal({"1 1 Main Street", "2 9 Road"}, m_bnd.adpt_addr.GetData().Select("", "id_addr").Select(Function(r) r("id_cust") & " " & r("addr_1")))
         Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
+    End Sub
+
+    ' Print through a form's bt_print: the count message and the viewer stand-in's print summary.
+    Private Shared Function f_print(bt As Button) As String
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
+        TestSupport.AnswerDialogs()
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        bt.PerformClick()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Return out.ToString()
+    End Function
+
+    <Fact>
+    Public Sub The_customers_list_is_printed_and_a_row_opens_the_customer_card()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
+        lst.Show() : Application.DoEvents()
+        Assert.Contains("rpt_cust_lst.rdlc", f_print(lst.bt_print))
+        Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
+
+        ' A double click on a row opens the customer's card (modal) on that customer.
+        Dim str_card As String = Nothing
+        Dim h As EventHandler = Nothing
+        h = Sub(o, e)
+                RemoveHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+                Dim frm = DirectCast(o, frm_customers_cst)
+                frm.BeginInvoke(Sub()
+                                    str_card = frm.lbl_id.Text & " " & frm.txt_1.Text
+                                    frm.Close()
+                                End Sub)
+            End Sub
+        AddHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+        lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_1")
+        GetType(lst_customers).GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+        Assert.Equal("0001 Acme", str_card)
+        lst.Close() : frm_c.Close()
     End Sub
 
 End Class
