@@ -77,14 +77,7 @@ Public Class CustomerSupplierTests
         Assert.Equal("Acme Ltd", m_bnd.adpt_cust.GetData().FindByid_cust(int_id).cust_name)
 
         ' Print: the customer sheet goes through the report viewer to the printer.
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
-        TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        frm_c.bt_print.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Assert.Contains("rpt_cust.rdlc", out.ToString()) ' the viewer stand-in's print summary
+        Assert.Contains("rpt_cust.rdlc", TestSupport.PrintedBy(frm_c.bt_print)) ' the viewer stand-in's print summary
 
         ' Delete, confirmed: the customer and its rows leave the database.
         TestSupport.AnswerDialogs(DialogResult.Yes)
@@ -137,7 +130,7 @@ Public Class CustomerSupplierTests
         sel.Show() : Application.DoEvents()
         sel.lst_l_source.SelectedValue = 1 : sel.lst_l_target.SelectedValue = 1 : Application.DoEvents()
         Assert.Equal(1, m_bnd.bnds_supp_sel.Count)
-        Assert.Contains("rpt_supp_sel.rdlc", f_print(sel.bt_print)) ' the selection printed
+        Assert.Contains("rpt_supp_sel.rdlc", TestSupport.PrintedBy(sel.bt_print)) ' the selection printed
         Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
         GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sel.chb_con, {EventArgs.Empty}) ' ticked by a click: consecutive only
         Assert.Equal(0, m_bnd.bnds_supp_sel.Count)
@@ -158,14 +151,7 @@ Public Class CustomerSupplierTests
         frm_m.bt_validate.PerformClick() : Application.DoEvents()
         Assert.Equal("Lingua Ltd", m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_name)
 
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
-        TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        frm_s.bt_print.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Assert.Contains("tbl_srv_rpt: 1 rows", out.ToString())
+        Assert.Contains("tbl_srv_rpt: 1 rows", TestSupport.PrintedBy(frm_s.bt_print))
 
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frm_s.bt_delete.PerformClick() : Application.DoEvents()
@@ -215,25 +201,13 @@ Public Class CustomerSupplierTests
         Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
     End Sub
 
-    ' Print through a form's bt_print: the count message and the viewer stand-in's print summary.
-    Private Shared Function f_print(bt As Button) As String
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
-        TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        bt.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Return out.ToString()
-    End Function
-
     <Fact>
     Public Sub The_customers_list_is_printed_and_a_row_opens_the_customer_card()
         TestSupport.OpenData()
         Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
         Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
         lst.Show() : Application.DoEvents()
-        Assert.Contains("rpt_cust_lst.rdlc", f_print(lst.bt_print))
+        Assert.Contains("rpt_cust_lst.rdlc", TestSupport.PrintedBy(lst.bt_print))
         Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
 
         ' A double click on a row opens the customer's card (modal) on that customer.

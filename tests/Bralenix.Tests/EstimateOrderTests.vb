@@ -91,18 +91,6 @@ Public Class EstimateOrderTests
         Return str_rpt
     End Function
 
-    ' Print: what the report viewer sends to the printer (its summary on the console).
-    Private Shared Function f_print(bt As Button) As String
-        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts")
-        TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        bt.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Return out.ToString()
-    End Function
-
     ' Add on the estimates screen opens frm_estimates_add modally, as the program does.
     Private Shared Function f_add_est(str_object As String) As String
         Dim str_nb As String = ""
@@ -204,7 +192,7 @@ Public Class EstimateOrderTests
         frm.lst_listing.SelectedValue = int_id : Application.DoEvents() ' back to the converted one
 
         ' Print: the estimate goes through the report viewer to the printer.
-        Assert.Contains("rpt_est.rdlc", f_print(frm.bt_print))
+        Assert.Contains("rpt_est.rdlc", TestSupport.PrintedBy(frm.bt_print))
 
         ' Delete: the order is noticed, then confirmed; the order and its lines stay, unlinked.
         TestSupport.AnswerDialogs(DialogResult.OK, DialogResult.Yes)
@@ -264,7 +252,7 @@ Public Class EstimateOrderTests
         ' Preview: frm_rpt shows rpt_ord with the order, its line and its cost.
         Assert.Equal("rpt_ord.rdlc tbl_ord_frm:1 tbl_dtl_rpt:1 tbl_dtl_cst_rpt:1 tbl_leg:0", f_preview(frm.bt_view))
         ' Print: the order goes through the report viewer to the printer.
-        Assert.Contains("rpt_ord.rdlc", f_print(frm.bt_print))
+        Assert.Contains("rpt_ord.rdlc", TestSupport.PrintedBy(frm.bt_print))
 
         ' Lists › Orders: all, delivered, not delivered, with totals; a double-click opens the card.
         Dim lst_rslt As New List(Of String)
@@ -279,7 +267,7 @@ Public Class EstimateOrderTests
                                        f.rb_list_1.PerformClick()
                                        f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
                                        f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
-                                       lst_rslt.Add(f_print(f.bt_print).Contains("rpt_ord_lst.rdlc"))
+                                       lst_rslt.Add(TestSupport.PrintedBy(f.bt_print).Contains("rpt_ord_lst.rdlc"))
                                        f.Close()
                                    End Sub)
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_ord.PerformClick()

@@ -174,12 +174,7 @@ Public Class InvoiceTests
         ' Print and preview the other one, look at its customer, then delete it.
         frm.lst_listing.SelectedIndex = 1
         Assert.Equal("INV-" & str_y & "-001", frm.txt_1.Text)
-        Dim out As New IO.StringWriter, std = Console.Out
-        Console.SetOut(out)
-        frm.bt_print.PerformClick()
-        Application.DoEvents()
-        Console.SetOut(std)
-        Assert.Contains("Report rpt_inv.rdlc" & vbLf & "tbl_inv_frm: 1 rows" & vbLf & "tbl_dtl_rpt_inv: 1 rows" & vbLf & "tbl_prs: 1 rows", out.ToString().Replace(vbCr, ""))
+        Assert.Contains("Report rpt_inv.rdlc" & vbLf & "tbl_inv_frm: 1 rows" & vbLf & "tbl_dtl_rpt_inv: 1 rows" & vbLf & "tbl_prs: 1 rows", TestSupport.Printed(AddressOf frm.bt_print.PerformClick).Replace(vbCr, ""))
         Dim str_preview As String = ""
         OnShown("frm_rpt", Sub(f)
                                Dim lr = CType(f, frm_rpt).rpv.LocalReport
@@ -236,12 +231,9 @@ Public Class InvoiceTests
                                         lst_rows.Add(CType(f, frm_invoices_cst).txt_1.Text)
                                         f.Close()
                                     End Sub)
-        Dim out As New IO.StringWriter, std = Console.Out
-        Console.SetOut(out)
-        Fm.frm_01_mdi.AppMenu_inv.PerformClick()
-        Console.SetOut(std)
+        Dim str_out As String = TestSupport.Printed(AddressOf Fm.frm_01_mdi.AppMenu_inv.PerformClick)
         Assert.Equal({"2 180.00", "0 0.00", "2 180.00", "1 120.00", "2", "tbl_inv_lst", "INV-" & str_y & "-001"}, lst_rows)
-        Assert.Contains("Report rpt_inv_lst.rdlc", out.ToString())
+        Assert.Contains("Report rpt_inv_lst.rdlc", str_out)
         Assert.Equal({"Remaining printings: 20", "Remaining printings: 19"}, TestSupport.Shown.Where(Function(m) m.StartsWith("Remaining")))
 
         Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Error"))

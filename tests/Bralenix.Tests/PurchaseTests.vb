@@ -39,16 +39,6 @@ Public Class PurchaseTests
         obj.GetType().GetMethod(str_sub, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(obj, {Nothing, EventArgs.Empty})
     End Sub
 
-    ' What the report viewer sent to the printer while a ran.
-    Private Shared Function f_printed(a As Action) As String
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        a()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
-        Return out.ToString()
-    End Function
-
     Private Shared Function f_prch() As ds_frm.tbl_prchRow
         Return m_bnd.adpt_prch.GetData().Rows(0)
     End Function
@@ -160,7 +150,7 @@ Public Class PurchaseTests
     Public Sub A_purchase_order_and_the_purchases_list_print_preview_filter_and_open_the_card()
         Dim frm = f_data()
         sub_add(frm)
-        Assert.Contains("rpt_prch.rdlc", f_printed(Sub() frm.bt_print_Click(Nothing, Nothing)))
+        Assert.Contains("rpt_prch.rdlc", TestSupport.Printed(Sub() frm.bt_print_Click(Nothing, Nothing)))
         Dim lst_views As New List(Of String)
         Dim sub_view = Sub(f As Form)
                            lst_views.Add(IO.Path.GetFileName(CType(f, frm_rpt).rpv.LocalReport.ReportPath))
@@ -176,10 +166,10 @@ Public Class PurchaseTests
                                      lst.rb_list_3_Click(Nothing, Nothing) : int_counts(0) = lst.dgv_list.Rows.Count
                                      lst.rb_list_2_Click(Nothing, Nothing) : int_counts(1) = lst.dgv_list.Rows.Count
                                      lst.rb_list_1_Click(Nothing, Nothing)
-                                     str_list = f_printed(Sub() lst.bt_print_Click(Nothing, Nothing))
+                                     str_list = TestSupport.Printed(Sub() lst.bt_print_Click(Nothing, Nothing))
                                      OnShown(prj.frm_purchases_cst, Sub(c)
                                                                       Dim cst As frm_purchases_cst = c
-                                                                      str_card = cst.txt_1.Text & f_printed(Sub() cst.bt_print_Click(Nothing, Nothing))
+                                                                      str_card = cst.txt_1.Text & TestSupport.Printed(Sub() cst.bt_print_Click(Nothing, Nothing))
                                                                       OnShown(prj.frm_rpt, sub_view)
                                                                       cst.bt_view_Click(Nothing, Nothing)
                                                                       cst.bt_close_Click(Nothing, Nothing)

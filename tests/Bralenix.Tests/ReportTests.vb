@@ -28,15 +28,11 @@ Public Class ReportTests
         frm.Show() : Application.DoEvents()
         frm.h_lbl_id.Text = "1" : frm.h_lbl_id_prs.Text = "1"
         TestSupport.AnswerDialogs()
-        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
-        Console.SetOut(out)
-        frm.bt_print.PerformClick()
-        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-        Console.SetOut(std)
+        Dim str_out As String = TestSupport.Printed(AddressOf frm.bt_print.PerformClick)
         frm.Close()
         ' The viewer stand-in's print summary: the report file, then each data source's rows.
         Assert.Equal({"Report rpt_est.rdlc", "tbl_est: 1 rows", "tbl_dtl_rpt: 2 rows", "tbl_prs: 1 rows"},
-                     out.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
+                     str_out.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
     End Sub
 
 End Class

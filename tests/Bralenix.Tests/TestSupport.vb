@@ -14,6 +14,23 @@ Public Module TestSupport
     ''' <summary>The tests' timers that wait on a form: each test begins with none of them left running.</summary>
     Public ReadOnly Waits As New List(Of Timer)
 
+    ''' <summary>What the report viewer stand-in sends to the printer (its summary on the console) while a runs.</summary>
+    Public Function Printed(a As Action) As String
+        Dim out As New IO.StringWriter, std As IO.TextWriter = Console.Out
+        Console.SetOut(out)
+        a()
+        For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Console.SetOut(std)
+        Return out.ToString()
+    End Function
+
+    ''' <summary>Print through a form's print button, its messages answered: what went to the printer.</summary>
+    Public Function PrintedBy(bt As Button) As String
+        gstr_path_rpts = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rpts") ' as frm_start_open sets it
+        AnswerDialogs()
+        Return Printed(AddressOf bt.PerformClick)
+    End Function
+
     Public Sub StopWaits()
         For Each t In Waits : t.Dispose() : Next
         Waits.Clear()
