@@ -535,6 +535,18 @@ Public Class FormHelpers
         End Try
     End Function
     ''' <summary>
+    ''' Mono (a host fault): a grid's combo cell holds the name picked from its list, not the item's
+    ''' value. This returns the value (the id) of the item named in the cell or, given a_id, the name
+    ''' of the item with that id; Nothing where the list has no such item.
+    ''' </summary>
+    Public Function f_dgv_cbx(ByVal a_cell As DataGridViewComboBoxCell, Optional ByVal a_id As Object = Nothing) As Object
+        For Each itm As Object In a_cell.Items
+            If a_id Is Nothing AndAlso itm(a_cell.DisplayMember) & "" = a_cell.Value & "" Then Return itm(a_cell.ValueMember)
+            If a_id IsNot Nothing AndAlso itm(a_cell.ValueMember) & "" = a_id & "" Then Return itm(a_cell.DisplayMember)
+        Next
+        Return Nothing
+    End Function
+    ''' <summary>
     ''' Returns the column total formatted as N2 in the current culture, for example 1234.5 becomes
     ''' "1,234.50" in en-GB. A DBNull cell makes CDbl throw, so the error text is returned instead.
     ''' </summary>

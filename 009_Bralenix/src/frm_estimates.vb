@@ -421,16 +421,16 @@ Public Class frm_estimates
 
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each _row As DataGridViewRow In dgv_detail.Rows
-            ' The combo columns show names taken from the hidden id columns; ids are copied only
-            ' when they are 0 or more.
+            ' The combo columns show the names of the ids in the hidden id columns, for ids of 0
+            ' or more.
             If _row.Cells("col_id_cat").Value >= 0 Then
-                _row.Cells("col_cat_lst").Value = _row.Cells("col_id_cat").Value
+                _row.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(_row.Cells("col_cat_lst"), _row.Cells("col_id_cat").Value)
             End If
             If _row.Cells("col_id_lng_s").Value >= 0 Then
-                _row.Cells("col_lng_s_lst").Value = _row.Cells("col_id_lng_s").Value
+                _row.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(_row.Cells("col_lng_s_lst"), _row.Cells("col_id_lng_s").Value)
             End If
             If _row.Cells("col_id_lng_t").Value >= 0 Then
-                _row.Cells("col_lng_t_lst").Value = _row.Cells("col_id_lng_t").Value
+                _row.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(_row.Cells("col_lng_t_lst"), _row.Cells("col_id_lng_t").Value)
             End If
         Next
     End Sub
@@ -493,6 +493,7 @@ Public Class frm_estimates
                 ' For id 7 the filter is "[id_est] = '7'".
                 m_bnd.bnds_est.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
                 m_bnd.bnds_dtl.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
                 m_bnd.bnds_ord.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
                 m_bnd.bnds_prs.Filter = ""
             End If

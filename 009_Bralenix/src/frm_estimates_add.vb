@@ -309,11 +309,11 @@ Public Class frm_estimates_add
         Dim myIndex_t As Integer = dgv_detail.Columns("col_lng_t_lst").Index
         If dgv_detail.CurrentCell.ColumnIndex = myIndex_s Then
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value) Then dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0 Else _
-                dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
         End If
         If dgv_detail.CurrentCell.ColumnIndex = myIndex_t Then
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) Then dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0 Else _
-                dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
         End If
 
         Dim int_qty As Integer = dgv_detail.Columns("col_qty").Index

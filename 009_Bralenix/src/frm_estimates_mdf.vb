@@ -461,10 +461,10 @@ Public Class frm_estimates_mdf
         ' Language combos write their id when the edit ends, and a cleared combo stores 0.
         ' Category ids are written only in cbx_dtl_SelectionChangeCommitted.
         If dgv_detail.CurrentCell.ColumnIndex = col_lng_s_lst Then
-            If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+            If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
         End If
         If dgv_detail.CurrentCell.ColumnIndex = col_lng_t_lst Then
-            If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+            If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
         End If
 
         Dim int_col_rate As Integer = Me.dgv_detail.Columns("col_rate").Index

@@ -267,20 +267,20 @@ Partial Public Class frm_orders
 
             ' Category
             If dgvr.Cells.Item("col_id_cat").Value >= 0 Then
-                ' The combo columns get the stored ids copied in after every rebind, so each
+                ' The combo columns get the names of the stored ids after every rebind, so each
                 ' drop-down shows the stored choice. An id below 0 leaves the combo value as it
                 ' was.
-                dgvr.Cells.Item("col_cat_lst").Value = dgvr.Cells.Item("col_id_cat").Value
+                dgvr.Cells.Item("col_cat_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_cat_lst"), dgvr.Cells.Item("col_id_cat").Value)
             End If
 
             ' Language Source
             If dgvr.Cells.Item("col_id_lng_s").Value >= 0 Then
-                dgvr.Cells.Item("col_lng_s_lst").Value = dgvr.Cells.Item("col_id_lng_s").Value
+                dgvr.Cells.Item("col_lng_s_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_lng_s_lst"), dgvr.Cells.Item("col_id_lng_s").Value)
             End If
 
             ' Language Target
             If dgvr.Cells.Item("col_id_lng_t").Value >= 0 Then
-                dgvr.Cells.Item("col_lng_t_lst").Value = dgvr.Cells.Item("col_id_lng_t").Value
+                dgvr.Cells.Item("col_lng_t_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_lng_t_lst"), dgvr.Cells.Item("col_id_lng_t").Value)
             End If
 
         Next
@@ -298,23 +298,23 @@ Partial Public Class frm_orders
 
             ' Supplier
             If dgvr.Cells.Item("col_cst_id_supp").Value >= 0 Then
-                ' Same copying as for the detail grid, with the supplier added.
-                dgvr.Cells.Item("col_cst_supp_lst").Value = dgvr.Cells.Item("col_cst_id_supp").Value
+                ' Same names as for the detail grid, with the supplier added.
+                dgvr.Cells.Item("col_cst_supp_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_cst_supp_lst"), dgvr.Cells.Item("col_cst_id_supp").Value)
             End If
 
             ' Category
             If dgvr.Cells.Item("col_cst_id_cat").Value >= 0 Then
-                dgvr.Cells.Item("col_cst_cat_lst").Value = dgvr.Cells.Item("col_cst_id_cat").Value
+                dgvr.Cells.Item("col_cst_cat_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_cst_cat_lst"), dgvr.Cells.Item("col_cst_id_cat").Value)
             End If
 
             ' Language Source
             If dgvr.Cells.Item("col_cst_id_lng_s").Value >= 0 Then
-                dgvr.Cells.Item("col_cst_lng_s_lst").Value = dgvr.Cells.Item("col_cst_id_lng_s").Value
+                dgvr.Cells.Item("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_cst_lng_s_lst"), dgvr.Cells.Item("col_cst_id_lng_s").Value)
             End If
 
             ' Language Target
             If dgvr.Cells.Item("col_cst_id_lng_t").Value >= 0 Then
-                dgvr.Cells.Item("col_cst_lng_t_lst").Value = dgvr.Cells.Item("col_cst_id_lng_t").Value
+                dgvr.Cells.Item("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(dgvr.Cells.Item("col_cst_lng_t_lst"), dgvr.Cells.Item("col_cst_id_lng_t").Value)
             End If
 
         Next
@@ -438,6 +438,7 @@ Partial Public Class frm_orders
                 ' they show for this order.
                 m_bnd.bnds_dtl.Filter = "[id_ord] = '" & CInt(str_txt) & "'"
                 m_bnd.bnds_dtl_cst.Filter = "[id_ord] = '" & CInt(str_txt) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
 
             End If
 

@@ -395,7 +395,7 @@ Partial Public Class frm_orders_add
                 Me.dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0
             Else
                 Me.dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = _
-                  Me.dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                  fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
             End If
         End If
 
@@ -406,7 +406,7 @@ Partial Public Class frm_orders_add
                 Me.dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0
             Else
                 Me.dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = _
-                  Me.dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                  fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
             End If
         End If
 
@@ -445,7 +445,7 @@ Partial Public Class frm_orders_add
                 Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_s").Value = 0
             Else
                 Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_s").Value = _
-                  Me.dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value
+                  fnc.f_dgv_cbx(Me.dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst"))
             End If
         End If
 
@@ -456,7 +456,7 @@ Partial Public Class frm_orders_add
                 Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = 0
             Else
                 Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = _
-                  Me.dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value
+                  fnc.f_dgv_cbx(Me.dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
             End If
         End If
 

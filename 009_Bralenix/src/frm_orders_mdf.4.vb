@@ -46,7 +46,7 @@ Partial Public Class frm_orders_mdf
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value) = True Then
                 dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0
             Else
-                dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
             End If
         End If
 
@@ -54,7 +54,7 @@ Partial Public Class frm_orders_mdf
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) = True Then
                 dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0
             Else
-                dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
             End If
         End If
 
@@ -89,7 +89,7 @@ Partial Public Class frm_orders_mdf
             If IsNothing(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value) = True Then
                 dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_s").Value = 0
             Else
-                dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_s").Value = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value
+                dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_s").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst"))
             End If
         End If
 
@@ -97,7 +97,7 @@ Partial Public Class frm_orders_mdf
             If IsNothing(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value) = True Then
                 dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = 0
             Else
-                dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value
+                dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
             End If
         End If
 

@@ -666,16 +666,16 @@ Public Class frm_purchases
 
         Dim drow As DataGridViewRow
         For Each drow In Me.dgv_detail.Rows
-            ' Copying the id into the combo column makes the grid show the matching name. Negative
-            ' ids are skipped.
+            ' The name of the id goes into the combo column, so the grid shows it. Negative ids are
+            ' skipped.
             If drow.Cells.Item("col_cst_id_cat").Value >= 0 Then
-                drow.Cells.Item("col_cst_cat_lst").Value = drow.Cells.Item("col_cst_id_cat").Value
+                drow.Cells.Item("col_cst_cat_lst").Value = fnc.f_dgv_cbx(drow.Cells.Item("col_cst_cat_lst"), drow.Cells.Item("col_cst_id_cat").Value)
             End If
             If drow.Cells.Item("col_cst_id_lng_s").Value >= 0 Then
-                drow.Cells.Item("col_cst_lng_s_lst").Value = drow.Cells.Item("col_cst_id_lng_s").Value
+                drow.Cells.Item("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(drow.Cells.Item("col_cst_lng_s_lst"), drow.Cells.Item("col_cst_id_lng_s").Value)
             End If
             If drow.Cells.Item("col_cst_id_lng_t").Value >= 0 Then
-                drow.Cells.Item("col_cst_lng_t_lst").Value = drow.Cells.Item("col_cst_id_lng_t").Value
+                drow.Cells.Item("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(drow.Cells.Item("col_cst_lng_t_lst"), drow.Cells.Item("col_cst_id_lng_t").Value)
             End If
         Next
 
@@ -761,6 +761,7 @@ Handles dgv_detail.Paint
                 ' and its cost lines.
                 m_bnd.bnds_prch_frm.Filter = "[id_prch] = '" & int_id_prch & "'"
                 m_bnd.bnds_dtl_cst.Filter = "[id_prch] = '" & int_id_prch & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
                 m_bnd.bnds_prs.Filter = ""
             End If
 

@@ -245,11 +245,11 @@ Partial Public Class frm_suppliers
             ' combo languages list
 
             If row.Cells("dgv_services_col_id_slng").Value >= 0 Then
-                row.Cells("dgv_services_col_1").Value = row.Cells("dgv_services_col_id_slng").Value
+                row.Cells("dgv_services_col_1").Value = fnc.f_dgv_cbx(row.Cells("dgv_services_col_1"), row.Cells("dgv_services_col_id_slng").Value)
             End If
 
             If row.Cells("dgv_services_col_id_tlng").Value >= 0 Then
-                row.Cells("dgv_services_col_2").Value = row.Cells("dgv_services_col_id_tlng").Value
+                row.Cells("dgv_services_col_2").Value = fnc.f_dgv_cbx(row.Cells("dgv_services_col_2"), row.Cells("dgv_services_col_id_tlng").Value)
             End If
 
             ' records import checkbox
@@ -441,6 +441,7 @@ Partial Public Class frm_suppliers
                 bnds_leg.Filter = "[id_supp] = '" + CStr(CInt(a_id)) + "' AND [id_cust] = '0'"
                 bnds_bnk.Filter = "[id_supp] = '" + CStr(CInt(a_id)) + "' AND [id_cust] = '0'"
                 bnds_srv.Filter = "[id_supp] = '" + CStr(CInt(a_id)) + "'"
+                dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
 
             ' legal entity labels

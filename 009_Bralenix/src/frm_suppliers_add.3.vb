@@ -383,7 +383,7 @@ Partial Public Class frm_suppliers_add
 #Region " DATAGRIDVIEW - CELL END EDIT "
 
     ''' <summary>
-    ''' The two combo columns hold the user's choice. Ending an edit copies it into the matching id
+    ''' The two combo columns hold the user's choice. Ending an edit stores its id in the matching id
     ''' column: dgv_services_col_1 into dgv_services_col_id_slng, and dgv_services_col_2 into
     ''' dgv_services_col_id_tlng. An empty choice stores 0.
     ''' </summary>
@@ -398,12 +398,12 @@ Partial Public Class frm_suppliers_add
         '/ dgv_services_col_1
         '/ --------------------------------------------------------------------------------------------
         If dgv_services.CurrentCell.ColumnIndex = index_1 Then
-            ' Only Nothing counts as empty here. A DBNull value is not Nothing and is copied
-            ' across unchanged.
+            ' Only Nothing counts as empty here. A DBNull value is not Nothing and gets the id of
+            ' the list's empty item.
             If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_1").Value) Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
             Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
             End If
         End If
         '/ --------------------------------------------------------------------------------------------
@@ -412,11 +412,11 @@ Partial Public Class frm_suppliers_add
         '/ --------------------------------------------------------------------------------------------
         If dgv_services.CurrentCell.ColumnIndex = index_2 Then
             ' Same rule as for the first combo column: Nothing stores 0, and any other value,
-            ' DBNull included, is copied as is.
+            ' DBNull included, stores the id of its item.
             If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_2").Value) Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = 0
             Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
             End If
         End If
         '/ --------------------------------------------------------------------------------------------

@@ -369,7 +369,7 @@ Partial Public Class frm_suppliers_mdf
                 ' previous id.
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
             Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
             End If
         End If
         ' -------------------------------------------------------------------------
@@ -379,7 +379,7 @@ Partial Public Class frm_suppliers_mdf
             If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_2").Value) Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = 0
             Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
 
             End If
         End If

@@ -37,4 +37,25 @@ Public Class GridTests
         frm_c.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_language_picked_in_a_service_line_is_stored_as_its_id()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+
+        ' As the user does it: the combo cell of the new row, ENGLISH (id 1) picked, the edit ended;
+        ' Mono's cell then holds the name picked, a String.
+        Dim dgv As DataGridView = frm.dgv_services
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_services_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : CType(dgv.EditingControl, ComboBox).Text = "ENGLISH" : dgv.NotifyCurrentCellDirty(True)
+        dgv.EndEdit()
+
+        Assert.Equal("ENGLISH", dgv.CurrentRow.Cells("dgv_services_col_1").Value)
+        Assert.Equal(1, dgv.CurrentRow.Cells("dgv_services_col_id_slng").Value)
+        frm.Close() : frm_s.Close()
+    End Sub
+
 End Class
