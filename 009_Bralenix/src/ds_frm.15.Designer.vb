@@ -236,6 +236,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnphone_inf)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_phone}, true))
             Me.columnid_phone.AutoIncrement = true
+            Me.columnid_phone.AutoIncrementSeed = 1 ' 0 means none to the code (sub_pmfe): ids start at 1, as SQL Server Compact's identity
             Me.columnid_phone.AllowDBNull = false
             Me.columnid_phone.Unique = true
             Me.columnid_cust.AllowDBNull = false
@@ -521,6 +522,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnfax_inf)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_fax}, true))
             Me.columnid_fax.AutoIncrement = true
+            Me.columnid_fax.AutoIncrementSeed = 1 ' 0 means none to the code (sub_pmfe): ids start at 1, as SQL Server Compact's identity
             Me.columnid_fax.AllowDBNull = false
             Me.columnid_fax.Unique = true
             Me.columnid_cust.AllowDBNull = false

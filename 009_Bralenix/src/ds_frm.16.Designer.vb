@@ -274,6 +274,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnmobil_inf)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_mobil}, True))
             Me.columnid_mobil.AutoIncrement = True
+            Me.columnid_mobil.AutoIncrementSeed = 1 ' 0 means none to the code (sub_pmfe): ids start at 1, as SQL Server Compact's identity
             Me.columnid_mobil.AllowDBNull = False
             Me.columnid_mobil.Unique = True
             Me.columnid_cust.AllowDBNull = False

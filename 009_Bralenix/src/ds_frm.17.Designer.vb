@@ -53,6 +53,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnmail_inf)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_mail}, true))
             Me.columnid_mail.AutoIncrement = true
+            Me.columnid_mail.AutoIncrementSeed = 1 ' 0 means none to the code (sub_pmfe): ids start at 1, as SQL Server Compact's identity
             Me.columnid_mail.AllowDBNull = false
             Me.columnid_mail.Unique = true
             Me.columnid_cust.AllowDBNull = false

@@ -121,6 +121,10 @@ Partial Public Class frm_customers
                 bnds_leg.Filter = "[id_cust] = '" & CType(a_id, Integer) & "' AND [id_supp] = '0'"
                 bnds_bnk.Filter = "[id_cust] = '" & CType(a_id, Integer) & "' AND [id_supp] = '0'"
             End If
+            ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous customer's text.
+            For Each bnds As BindingSource In {bnds_addr, bnds_faddr, bnds_leg, bnds_bnk}
+                If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
+            Next
 
 
             lbl_addr_nb.Text = fnc.f_position(bnds_addr)

@@ -126,6 +126,8 @@ Public Class frm_customers_add
                 Exit Sub
             End If
 
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.AllowUserToAddRows = False : Next
             ' The sort orders below are applied after the update, so the new address, billing
             ' address, legal and bank rows, which have the highest ids, come first.
             m_records.sub_cust_updt()

@@ -299,7 +299,7 @@ Partial Module m_bnd
                 .txt_1.DataBindings.Add("Text", bnds_supp, "supp_name")
                 .txt_2.DataBindings.Add("Text", bnds_supp, "supp_compl")
                 .lbl_txt_status.DataBindings.Add("Text", bnds_supp, "supp_status")
-                .lbl_link_web.DataBindings.Add("Text", bnds_supp, "supp_web")
+                .txt_link_web.DataBindings.Add("Text", bnds_supp, "supp_web")
                 .txt_note.DataBindings.Add("Text", bnds_supp, "supp_note")
                 ds.tbl_supp.DefaultView.Sort = "supp_name ASC, supp_compl ASC"
                 'addr
