@@ -28,6 +28,7 @@ Partial Public Class frm_orders_add
         m_colors.sub_clr_orders_add()
         m_design.sub_dsgn_orders_add()
         'Start Form
+        m_bnd.bnds_ord.Filter = "[id_ord] = '-1'" ' Mono (a host fault): boxes bound to the order browsed keep it (its note) once filtered to the new one
         Call sub_start()
         ' The error flag is shared across forms, so it is cleared before closing. This keeps the
         ' next form from reading a stale error.

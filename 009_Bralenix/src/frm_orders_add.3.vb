@@ -219,6 +219,8 @@ Partial Public Class frm_orders_add
             End If
 
             ' updt tbl_dtl
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
+            dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False
             ' commit the changes in dtl table + refresh
             m_bnd.bnds_dtl.EndEdit()
             ' EndEdit pushes the pending grid edit into the table first, or the last edited cell
@@ -305,6 +307,7 @@ Partial Public Class frm_orders_add
         frm_orders.lst_listing.Visible = True
 
         ' close
+        Me.txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and the number's check would find the order just saved
         Me.Close()
         ' The confirmation uses the number captured before saving.
         m_varsys.msg.sub_msg_311(str_nb, m_varsys.gstr_appli)

@@ -381,7 +381,7 @@ Public Class lst_orders
         dgv_list_2.ClearSelection()
     End Sub
 
-    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged
+    Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Dim bool As Boolean
 
         Select Case dgv_list_2.Columns(dgv_list_2.CurrentCell.ColumnIndex).Name
