@@ -604,8 +604,7 @@ Module m_records
 
     Friend Function f_ord_mdf()
         Try
-            ' The row of m_bnd.ds itself, which sub_ord_updt saves (a GetData copy was never saved).
-            Dim tbl As ds_frm.tbl_ordDataTable = m_bnd.ds.tbl_ord
+            Dim tbl As ds_frm.tbl_ordDataTable = m_bnd.adpt_ord.GetData
             Dim row As ds_frm.tbl_ordRow = tbl.FindByid_ord(CInt(frm_orders_mdf.h_lbl_id.Text))
 
             With frm_orders_mdf
