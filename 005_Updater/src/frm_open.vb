@@ -17,6 +17,13 @@ Public Class frm_open
         For Each a_prcss In Process.GetProcessesByName("Bralenix")
             a_prcss.Kill()
         Next
+        ' Mono host fault: there the program runs as a mono process whose command line names Bralenix.exe
+        For Each a_prcss In Process.GetProcesses()
+            If a_prcss.ProcessName.StartsWith("mono") AndAlso IO.File.ReadAllText("/proc/" & a_prcss.Id & "/cmdline") _
+                .Split(ChrW(0)).Any(Function(a_arg) IO.Path.GetFileName(a_arg) = "Bralenix.exe") Then
+                a_prcss.Kill()
+            End If
+        Next
 
 
         Dim a_c_frm As New Form
