@@ -494,6 +494,7 @@ Public Class frm_estimates
                 m_bnd.bnds_est.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
                 m_bnd.bnds_dtl.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
                 m_bnd.bnds_ord.Filter = "[id_est] = '" & CInt(_str_id_est) & "'"
+                If m_bnd.bnds_ord.Count < 1 Then txt_order_nb.Text = "" ' Mono (a host fault): a box bound to a list filtered empty keeps its last text
                 m_bnd.bnds_prs.Filter = ""
             End If
             ' update detail total

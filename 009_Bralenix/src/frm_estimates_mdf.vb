@@ -336,9 +336,9 @@ Public Class frm_estimates_mdf
         'on initialise dabord une variable qui va compter le nombre de coche est marquee dans la grille
         Dim int_tot_est_sel_chk_box As Integer = 0
         For Each r As DataGridViewRow In dgv_detail.Rows
-            ' TrueValue of col_est_sel is "1", so a checked cell compares equal to 1 once
-            ' converted.
-            If r.Cells("col_est_sel").Value = 1 Then int_tot_est_sel_chk_box += 1
+            ' TrueValue of col_est_sel is "1", so a checked cell converts to True (Mono, a host
+            ' fault: its ticked cell holds True itself).
+            If r.Cells("col_est_sel").Value = True Then int_tot_est_sel_chk_box += 1
         Next
 
         'si le nombre de coches est à 0 alors on sort du programme'
@@ -361,7 +361,7 @@ Public Class frm_estimates_mdf
                 ' only affects tbl_dtl in memory; the database changes when bt_validate runs
                 ' adpt_dtl.Update.
                 For Each r1 As DataGridViewRow In dgv_detail.Rows
-                    If r1.Cells("col_est_sel").Value = 1 Then r1.Selected = True
+                    If r1.Cells("col_est_sel").Value = True Then r1.Selected = True
                 Next
                 For Each r2 As DataGridViewRow In dgv_detail.SelectedRows
                     dgv_detail.Rows.Remove(r2)

@@ -511,8 +511,8 @@ Partial Module m_bnd
                 .txt_note.DataBindings.Add("Text", bnds_est, "est_note")
                 .txt_customer.DataBindings.Add("Text", bnds_est, "est_cust")
                 .txt_contact.DataBindings.Add("Text", bnds_est, "est_cont")
-                ' This box follows the current row of bnds_ord, not the estimate's id_ord. Moving
-                ' through estimates leaves it unchanged unless something else positions bnds_ord.
+                ' This box follows the current row of bnds_ord, not the estimate's id_ord.
+                ' frm_estimates.sub_flt filters bnds_ord to the estimate browsed.
                 .txt_order_nb.DataBindings.Add("Text", bnds_ord, "ord_nb")
 
                 .lst_listing.DisplayMember = "est_nb"

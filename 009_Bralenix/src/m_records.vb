@@ -325,7 +325,7 @@ Module m_records
 
     Friend Function f_est_mdf()
         Try
-            Dim tbl As ds_frm.tbl_estDataTable = m_bnd.adpt_est.GetData
+            Dim tbl As ds_frm.tbl_estDataTable = m_bnd.ds.tbl_est ' the table sub_est_updt saves
             Dim row As ds_frm.tbl_estRow = tbl.FindByid_est(CInt(frm_estimates_mdf.h_lbl_id.Text))
 
             With frm_estimates_mdf

@@ -145,13 +145,16 @@ Public Class EstimateOrderTests
                                               mdf.dgv_detail.EditingControl.Text = "ten" : mdf.dgv_detail.NotifyCurrentCellDirty(True)
                                               mdf.dgv_detail.EndEdit()
                                               lst_shown.AddRange(TestSupport.Shown)
-                                              mdf.dgv_detail.CancelEdit() : mdf.tbc_1.SelectedTab = mdf.tbp_01
+                                              mdf.dgv_detail.CancelEdit()
+                                              mdf.dgv_detail.BeginEdit(True) : mdf.dgv_detail.EditingControl.Text = "2000" : mdf.dgv_detail.NotifyCurrentCellDirty(True) ' 0.12 x 2000
+                                              mdf.dgv_detail.EndEdit() : mdf.tbc_1.SelectedTab = mdf.tbp_01
                                               mdf.txt_object.Text = "Handbook" : mdf.txt_object.DataBindings("Text").WriteValue()
                                               sub_validate(mdf)
                                           End Sub)
         frm.bt_modify.PerformClick() : Application.DoEvents()
         Assert.Equal({"Enter a numerical value."}, lst_shown)
         Assert.Equal("Handbook", m_bnd.adpt_est.GetData().FindByid_est(int_id).est_object)
+        Assert.Equal(300D, m_bnd.adpt_est.GetData().FindByid_est(int_id).est_total) ' the new sum of its lines
         frm.sub_flt() : Application.DoEvents() ' as choosing it in the listing does
 
         ' => Order: a new order with the estimate's lines and total; the estimate shows its number.
@@ -169,7 +172,7 @@ Public Class EstimateOrderTests
         Assert.Equal(1, m_bnd.adpt_ord.GetData().Rows.Count)
 
         ' Lists › Estimates: all, converted, not converted, with their totals; a double-click opens the card.
-        f_add_est("Other")
+        f_add_est("Other") : Dim int_id_2 = CInt(frm.h_lbl_id.Text)
         Dim lst_rslt As New List(Of String)
         sub_on_shown("lst_estimates", Sub(f As lst_estimates)
                                           For Each rb In {f.rb_list_1, f.rb_list_2, f.rb_list_3}
@@ -188,7 +191,12 @@ Public Class EstimateOrderTests
                                           f.Close()
                                       End Sub)
         Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_est.PerformClick()
-        Assert.Equal({"2 360.00", "1 180.00", "1 180.00", "id", "rpt_est_lst.rdlc tbl_est_lst:2"}, lst_rslt)
+        Assert.Equal({"2 480.00", "1 300.00", "1 180.00", "id", "rpt_est_lst.rdlc tbl_est_lst:2"}, lst_rslt)
+        ' The other estimate, not converted yet, becomes an order of its own.
+        frm.lst_listing.SelectedValue = int_id_2 : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm.bt_option.PerformClick() : Application.DoEvents()
+        Assert.Equal(2, m_bnd.adpt_ord.GetData().Select("id_est = " & int_id_2)(0)("id_ord"))
         frm.lst_listing.SelectedValue = int_id : Application.DoEvents() ' back to the converted one
 
         ' Print: the estimate goes through the report viewer to the printer.
