@@ -253,6 +253,7 @@ Public Class frm_estimates_add
             ' whole save.
             If str_maj_est = "Error" Then _
                 frm_estimates.lst_year.Visible = True : frm_estimates.lst_listing.Visible = True : Me.bt_cancel.PerformClick() : Exit Sub
+            dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             m_bnd.bnds_dtl.EndEdit()
             m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
             m_bnd.adpt_dtl.Fill(m_bnd.ds.tbl_dtl)
@@ -278,6 +279,7 @@ Public Class frm_estimates_add
             frm_estimates.sub_calcul()
             frm_estimates.tbc_1.SelectTab(0)
             frm_estimates.lst_year.Visible = True : frm_estimates.lst_listing.Visible = True
+            txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and the number just saved now exists
             Me.Close() : m_varsys.msg.sub_msg_311(str_est_reel, gstr_appli) : Exit Sub
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_estimates_add / bt_validate", Err.Description, gstr_appli) : Me.bt_cancel.PerformClick() : Exit Sub
@@ -326,6 +328,12 @@ Public Class frm_estimates_add
             Case Else : m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_row", str_rte, gstr_appli) : Exit Sub
         End Select
         sub_calcul()
+        ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
+        If dgv_detail.CurrentCell.ColumnIndex = int_qty Then Me.BeginInvoke(New MethodInvoker(AddressOf sub_dtl_end))
+    End Sub
+    Private Sub sub_dtl_end()
+        m_bnd.bnds_dtl.EndEdit()
+        m_bnd.bnds_dtl.ResetBindings(False) ' Mono (a host fault): its grid rebuilt while the line was typed keeps a dead row; rebuilt again, it ends on a new row
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod
@@ -372,6 +380,7 @@ Public Class frm_estimates_add
         ' The new line is tied to the estimate being created. CInt throws if str_id_est is not
         ' numeric.
         dgv_detail.CurrentRow.Cells("col_id_est").Value = CInt(str_id_est)
+        dgv_detail_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_detail.CurrentRow)) ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the line the user adds gets its id here
     End Sub
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded
         If m_bnd.ds.tbl_dtl.Rows.Count = 0 Then e.Row.Cells("col_id_dtl").Value = 1 : Exit Sub
