@@ -62,9 +62,10 @@ Public Class frm_invoices
 
         If IsNumeric(h_lbl_id_prs.Text) Then lst_profil.SelectedValue = CInt(h_lbl_id_prs.Text)
 
-        ' Requires lst_listing to hold at least one item, since its SelectedValue is read next.
+        If lst_listing.Items.Count > 0 Then ' no invoice yet: the screen opens empty, as frm_orders does
         lst_listing.SelectedIndex = 0
         h_lbl_id.Text = lst_listing.SelectedValue.ToString
+        End If
 
         sub_flt()
 

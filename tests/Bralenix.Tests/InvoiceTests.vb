@@ -149,6 +149,17 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub The_invoices_screen_opens_with_no_invoice_yet()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        gstr_pass_1 = "lng" ' (no registration reminder if it falls back to the start screen)
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Assert.Same(Fm.frm_invoices, Fm.frm_01_mdi.ActiveMdiChild)
+        Assert.Empty(TestSupport.Shown)
+    End Sub
+
+    <Fact>
     Public Sub An_invoice_is_settled_printed_previewed_and_a_paid_one_is_kept_from_deletion()
         sub_data()
         TestSupport.AnswerDialogs()
