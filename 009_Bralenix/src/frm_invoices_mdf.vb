@@ -96,6 +96,7 @@ Public Class frm_invoices_mdf
         If IsDate(txt_paid.Text) = True Then
             txt_paid.Text = CDate(txt_paid.Text).ToShortDateString
         End If
+        bnds_inv.Current.Row.BeginEdit() ' Mono (a host fault): a row not in edit puts its stored values back into every bound box at each value written into it (h_lbl_vat, f_inv_mdf)
     End Sub
 
 
@@ -476,6 +477,7 @@ Public Class frm_invoices_mdf
                 frm_invoices.tbc_1.SelectTab(0)
                 frm_invoices.lst_year.Visible = True
                 frm_invoices.lst_listing.Visible = True
+                bnds_inv.Filter = "[id_inv] = '" + str_id_inv + "'" ' Mono (a host fault): Close validates every box into the row it shows, here the year's first
                 Me.Close()
 
             Catch ex As Exception

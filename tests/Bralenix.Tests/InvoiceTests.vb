@@ -160,6 +160,32 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Invoices_modified_one_after_another_each_keep_their_own_values()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim str_y As String = Format(Today, "yy")
+        Dim lst_nb As New List(Of String)
+        For Each str_obj In {"Second", "First"}
+            OnShown("frm_invoices_mdf", Sub(f)
+                                            Dim mdf As frm_invoices_mdf = f
+                                            lst_nb.Add(mdf.txt_1.Text)
+                                            mdf.txt_object.Text = str_obj
+                                            mdf.lst_vat.Text = "0"
+                                            mdf.bt_validate.PerformClick()
+                                        End Sub)
+            frm.bt_modify.PerformClick()
+            frm.lst_listing.SelectedIndex = 1
+        Next
+        Assert.Equal({"INV-" & str_y & "-002", "INV-" & str_y & "-001"}, lst_nb)
+        Assert.Equal({"INV-" & str_y & "-001|First|0|30 days", "INV-" & str_y & "-002|Second|0|30 days"}, m_bnd.adpt_inv.GetData().Select(Function(r) r.inv_nb & "|" & r.inv_object & "|" & r.inv_vat & "|" & r.inv_terms).ToArray())
+        Assert.Empty(TestSupport.Shown.Skip(2))
+    End Sub
+
+    <Fact>
     Public Sub An_invoice_is_settled_printed_previewed_and_a_paid_one_is_kept_from_deletion()
         sub_data()
         TestSupport.AnswerDialogs()
