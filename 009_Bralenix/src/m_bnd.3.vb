@@ -537,7 +537,7 @@ Partial Module m_bnd
                 .txt_paid.DataBindings.Add("Text", bnds_inv_frm, "inv_paid")
                 .txt_project.DataBindings.Add("Text", bnds_inv_frm, "inv_project")
                 .txt_refcust.DataBindings.Add("Text", bnds_inv_frm, "inv_refcust")
-                .txt_object.DataBindings.Add("Text", bnds_inv, "inv_object")
+                .txt_object.DataBindings.Add("Text", bnds_inv_frm, "inv_object")
                 .txt_term.DataBindings.Add("Text", bnds_inv_frm, "inv_terms")
                 .txt_totalht.DataBindings.Add("Text", bnds_inv_frm, "inv_total")
                 .txt_deposit.DataBindings.Add("Text", bnds_inv_frm, "inv_deposit")
