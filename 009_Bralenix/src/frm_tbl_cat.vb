@@ -227,6 +227,7 @@ Public Class frm_tbl_cat
             sub_bt("add")
             bt_add.PerformClick()
         Else
+            bnds_cat.Sort = "id_cat" ' as in add: a row renamed keeps its place while the grid writes into it
             str_bt = "modify"
             sub_bt("modify")
             msg.sub_msg_222(gstr_appli)
@@ -410,10 +411,10 @@ Public Class frm_tbl_cat
             adpt_cat.Update(ds.tbl_cat)
             adpt_cat.Fill(ds.tbl_cat)
 
-            For Each dgr_a As DataGridViewRow In dgv_list.Rows
+            For Each dgr_a As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
                 If dgr_a.Cells("dgv_list_col_1").Value = String.Empty And _
                                    dgr_a.Cells("dgv_list_col_2").Value = String.Empty Then
-                    If Not dgr_a.IsNewRow Then dgv_list.Rows.Remove(dgr_a)
+                    If Not dgr_a.IsNewRow Then dgr_a.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 End If
             Next
 

@@ -97,6 +97,7 @@ Public Class frm_tbl_cur
             bt_add.PerformClick()
             Exit Sub
         End If
+        bnds_cur.Sort = "id_cur" ' as in add: a row renamed keeps its place while the grid writes into it
         str_bt = "modify"
         sub_bt("modify")
         msg.sub_msg_222(gstr_appli)
@@ -200,10 +201,10 @@ Public Class frm_tbl_cur
             adpt_cur.Fill(ds.tbl_cur) ' reload date sources
 
             ' clear empty rows erased by user
-            For Each r As DataGridViewRow In dgv_list.Rows
+            For Each r As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
                 If r.Cells("dgv_list_col_1").Value = String.Empty Then
                     If Not r.IsNewRow Then
-                        dgv_list.Rows.Remove(r)
+                        r.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                     End If
                 End If
             Next

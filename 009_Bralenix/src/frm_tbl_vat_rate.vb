@@ -115,6 +115,7 @@ Public Class frm_tbl_vat_rate
             bt_add.PerformClick()
         Else
             'displays message & focus on value
+            m_bnd.bnds_vat.Sort = "id_vat" ' as in add: a row renamed keeps its place while the grid writes into it
             str_bt = "modify"
             Call sub_bt("modify")
             m_varsys.msg.sub_msg_222(m_varsys.gstr_appli)
@@ -217,7 +218,7 @@ Public Class frm_tbl_vat_rate
             m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
             m_bnd.adpt_vat.Fill(m_bnd.ds.tbl_vat)
             'removes the new value if value is not numeric
-            For Each r As DataGridViewRow In dgv_list.Rows
+            For Each r As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
                 ' Rows whose value is not numeric are dropped after the first save. The first
                 ' Update and Fill put the typed values into the database and reload them, and the
                 ' second Update below saves the removals.
@@ -225,7 +226,7 @@ Public Class frm_tbl_vat_rate
                     ' The empty new-row placeholder is skipped because the grid cannot remove an
                     ' uncommitted new row.
                     If Not r.IsNewRow Then
-                        dgv_list.Rows.Remove(r)
+                        r.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                     End If
                 End If
             Next
