@@ -182,6 +182,10 @@ Public Class frm_tbl_cat
         ' str_bt holds the current mode so bt_cancel_Click can return to it after reloading.
         str_bt = "add"
         sub_bt("add")
+        If dgv_list.Rows.Count = bnds_cat.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_2", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
 
         Try
             ' Place le focus sur une cellule du DataGridView
@@ -331,6 +335,7 @@ Public Class frm_tbl_cat
                 For Each dgr_a As DataGridViewRow In dgv_list.SelectedRows
                     dgr_a.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
+                dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
                 ' When the last row is gone the buttons switch to norow. str_bt becomes "open", so
                 ' a cancel will not reopen delete mode.
                 If dgv_list.Rows.Count < 1 Then
@@ -370,8 +375,8 @@ Public Class frm_tbl_cat
         bnds_cat.CancelEdit()
         adpt_cat.Fill(ds.tbl_cat)
 
-        ' Restores the language sort, because bt_add_Click switches the sort to id_cat.
-        bnds_cat.Sort = "cat_" & gstr_lng.ToLower
+        ' Restores the language sort, which bt_add_Click and bt_modify_Click switch to id_cat, unless a mode is kept.
+        bnds_cat.Sort = If(str_bt = "add" Or str_bt = "delete" Or str_bt = "modify", "id_cat", "cat_" & gstr_lng.ToLower) ' a mode kept below stays sorted by id, as add and modify sort it: a renamed row keeps its place
 
         ' With no rows the buttons go to norow. A mode stored in str_bt still takes over just
         ' after.

@@ -72,6 +72,10 @@ Public Class frm_tbl_cur
         bnds_cur.Sort = "id_cur"
         str_bt = "add"
         sub_bt("add")
+        If dgv_list.Rows.Count = bnds_cur.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_1", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
         Try
             ' With only the new-row placeholder in the grid, focus goes to row 0 and no row is
             ' marked selected.
@@ -153,6 +157,7 @@ Public Class frm_tbl_cur
             For Each x As DataGridViewRow In dgv_list.SelectedRows
                 x.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
+            dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
             ' Once the last row is gone, the form switches to the no-row layout.
             If dgv_list.Rows.Count < 1 Then
                 str_bt = "open"
@@ -169,10 +174,10 @@ Public Class frm_tbl_cur
     Friend Overrides Sub bt_cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.bt_cancel_Click(sender, e)
         ' Cancel drops unsaved grid edits and reloads the table from the database, then restores
-        ' the sort by currency.
+        ' the sort by currency unless a mode is kept.
         bnds_cur.CancelEdit()
         adpt_cur.Fill(ds.tbl_cur)
-        bnds_cur.Sort = "cur"
+        bnds_cur.Sort = If(str_bt = "add" Or str_bt = "delete" Or str_bt = "modify", "id_cur", "cur") ' a mode kept below stays sorted by id, as add and modify sort it: a renamed row keeps its place
         If dgv_list.Rows.Count = 0 Then
             sub_bt("norow")
         End If

@@ -73,6 +73,10 @@ Public Class frm_tbl_lng
         ' Must run before the focus calls: it turns on AllowUserToAddRows, which creates the new
         ' row focused at Rows.Count - 1.
         Call sub_bt("add")                                                                          ' sub buttons condition to new
+        If Me.dgv_list.Rows.Count = bnds_lng.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            Me.dgv_list.CurrentCell = Me.dgv_list.Item("dgv_list_col_2", Me.dgv_list.Rows.Count - 1)
+            Me.dgv_list.CancelEdit()
+        End If
         Try
             ' With a single row, index 0 and Rows.Count - 1 are the same row, so both branches
             ' focus the same place.
@@ -198,6 +202,7 @@ Public Class frm_tbl_lng
                 For Each row In Me.dgv_list.SelectedRows
                     row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
+                Me.dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
 
                 ' When the last row is removed the form switches to the no-row state.
                 If Me.dgv_list.Rows.Count < 1 Then
@@ -226,8 +231,8 @@ Public Class frm_tbl_lng
         bnds_lng.CancelEdit()                                                                    ' cancel and restore all values from database
         adpt_lng.Fill(ds.tbl_lng)
         ' Restores the sort by the name column of the interface language, e.g. "EN" gives
-        ' "lng_en", replacing the id sort set by add.
-        bnds_lng.Sort = "lng_" & gstr_lng.ToLower
+        ' "lng_en", replacing the id sort set by add and modify, unless a mode is kept.
+        bnds_lng.Sort = If(str_bt = "add" Or str_bt = "delete" Or str_bt = "modify", "id_lng", "lng_" & gstr_lng.ToLower) ' a mode kept below stays sorted by id, as add and modify sort it: a renamed row keeps its place
 
         ' Order matters: norow is applied first, then the saved mode from str_bt overrides it, so
         ' an empty table during add still leaves the add buttons on.

@@ -86,6 +86,10 @@ Public Class frm_tbl_vat_rate
         m_bnd.bnds_vat.Sort = "id_vat"
         str_bt = "add"
         Call sub_bt("add")
+        If dgv_list.Rows.Count = m_bnd.bnds_vat.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_1", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
         Try
             ' A single row here is only the new-row placeholder of an empty table. It gets focus
             ' but is not selected.
@@ -171,6 +175,7 @@ Public Class frm_tbl_vat_rate
                 For Each r In dgv_list.SelectedRows
                     r.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
+                dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
                 ' After the last row is deleted, the form goes to the empty state.
                 If dgv_list.Rows.Count < 1 Then
                     str_bt = "open"
@@ -194,7 +199,7 @@ Public Class frm_tbl_vat_rate
         ' database.
         m_bnd.bnds_vat.CancelEdit()
         m_bnd.adpt_vat.Fill(m_bnd.ds.tbl_vat)
-        m_bnd.bnds_vat.Sort = "vat"
+        m_bnd.bnds_vat.Sort = If(str_bt = "add" Or str_bt = "delete" Or str_bt = "modify", "id_vat", "vat") ' a mode kept below stays sorted by id, as add and modify sort it: a renamed row keeps its place
         If dgv_list.Rows.Count = 0 Then
             Call sub_bt("norow")
         End If
