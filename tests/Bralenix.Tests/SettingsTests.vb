@@ -121,6 +121,45 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
+    ' Job 52: Validate drops a category whose name was left empty; the other categories keep theirs.
+    <Fact>
+    Public Sub Category_with_an_empty_name_is_dropped_on_validate()
+        Dim row_cat = m_bnd.ds.tbl_cat.NewRow() : row_cat("id_cat") = 2 : row_cat("cat_en") = ""
+        m_bnd.ds.tbl_cat.Rows.Add(row_cat) : m_bnd.adpt_cat.Update(m_bnd.ds.tbl_cat)
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION/TRADUCTION"}, tbl.Select().Select(Function(r) r("cat_en") & "/" & r("cat_fr")))
+    End Sub
+
+    ' Job 55: a currency renamed so that it sorts elsewhere, the user then choosing another row,
+    ' changes only its own row.
+    <Fact>
+    Public Sub Currency_renamed_to_sort_elsewhere_changes_only_its_own_row()
+        m_bnd.ds.tbl_cur.Rows.Add(2, "USD") : m_bnd.ds.tbl_cur.Rows.Add(3, "GBP") : m_bnd.adpt_cur.Update(m_bnd.ds.tbl_cur)
+        Mdi()
+        OnShown("frm_tbl_cur", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cur), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("dgv_list_col_1").Value) = "GBP").Cells("dgv_list_col_1")
+                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "AUD"
+                                   dgv.CurrentCell = dgv.Rows(0).Cells("dgv_list_col_1")
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cur.PerformClick()
+        Dim tbl As New ds_frm.tbl_curDataTable
+        m_bnd.adpt_cur.Fill(tbl)
+        Assert.Equal({"1 EUR", "2 USD", "3 AUD"}, tbl.Select("", "id_cur").Select(Function(r) r("id_cur") & " " & r("cur")))
+    End Sub
+
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
     ' modified, in the Administration Center are offered in Settings, and the profile chosen there
     ' is kept as the documents' default.
