@@ -108,9 +108,10 @@ Public Class frm_purchases_add
                 str_id_prch = int_max_id
             End If
             '----------------------------------------------------------------------------
+            bnds_prch.Filter = "[id_prch] = '" & str_id_prch & "'" ' Mono (a host fault): the boxes write into the purchase browsed, which Validate saves; bound to the new id they hold no row
             h_lbl_id.Text = str_id_prch
             '----------------------------------------------------------------------------
-            Me.lst_suppliers.Text = ""
+            Me.lst_suppliers.SelectedIndex = -1 : Me.lst_suppliers.Text = "" ' Mono (a host fault): an empty text leaves the list on its first entry, which a click then does not commit
             '----------------------------------------------------------------------------
             bnds_prch_ord_add.Filter = ""
             '----------------------------------------------------------------------------
@@ -256,7 +257,7 @@ Public Class frm_purchases_add
     ''' </summary>
     Private Sub lst_orders_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles lst_orders.SelectionChangeCommitted
         ' Vide la liste
-        lst_suppliers.Text = ""
+        lst_suppliers.SelectedIndex = -1 : lst_suppliers.Text = "" ' Mono (a host fault): as in sub_dft_values
     End Sub
     Private Sub lst_orders_TextChanged(sender As Object, e As System.EventArgs) Handles lst_orders.TextChanged
         ' Control de Text
@@ -556,7 +557,7 @@ Public Class frm_purchases_add
                 bnds_dtl_cst.Filter = "[id_ord] = '" & str_w & "'"
             End If
             '---------------------------------------------------------------------------------------------
-            Me.Enabled = True : Me.Close() ' Mono ignores Close on a disabled form
+            Me.Enabled = True : txt_1.CausesValidation = False : Me.Close() ' Mono ignores Close on a disabled form, and its Close validates every box (the number, cleared above, would be "Mandatory data!")
             '---------------------------------------------------------------------------------------------
             msg.sub_msg_311(str_purchase, gstr_appli)
             '-------------------------------------------------------------------------------------------------------

@@ -514,7 +514,8 @@ Public Class lst_purchases
         'PARAMETERS
         '
         Try
-            For Each row As DataGridViewRow In dgv_list_2.Rows
+            For int_i As Integer = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once
+                Dim row As DataGridViewRow = dgv_list_2.Rows(int_i)
                 If IsDate(row.Cells("dgv_list_2_col_2").Value) Then
                     ' The flag cycles through 'n' (not delivered), 'd' (delivered) and 'p' (paid).
                     ' A row with a valid date moves on to 'd', so after the reload it leaves the
@@ -555,7 +556,8 @@ Public Class lst_purchases
         'PARAMETERS
         '
         Try
-            For Each row As DataGridViewRow In dgv_list_3.Rows
+            For int_i As Integer = dgv_list_3.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once
+                Dim row As DataGridViewRow = dgv_list_3.Rows(int_i)
                 If IsDate(row.Cells("dgv_list_3_col_2").Value) Then
                     ' A dated row becomes 'p' and drops out of the payment filter on reload. An
                     ' undated row keeps 'd' and stays listed.

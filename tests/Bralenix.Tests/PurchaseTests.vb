@@ -83,13 +83,25 @@ Public Class PurchaseTests
         Return prj.frm_purchases
     End Function
 
-    ' Add: the order O-1, then the supplier Delta picked in its list, Validate.
-    Private Sub sub_add(frm As frm_purchases)
+    ' A second order O-2 with the same two Delta cost lines.
+    Private Shared Sub sub_ord_2()
+        Dim row_ord_2 = m_bnd.ds.tbl_ord.NewRow() : row_ord_2.ItemArray = m_bnd.ds.tbl_ord.Rows(0).ItemArray
+        row_ord_2("id_ord") = 2 : row_ord_2("ord_nb") = "O-2" : m_bnd.ds.tbl_ord.Rows.Add(row_ord_2)
+        For Each row_cst As DataRow In m_bnd.ds.tbl_dtl_cst.Select()
+            m_bnd.ds.tbl_dtl_cst.Rows.Add(Nothing, 2, 0, row_cst("id_supp"), 1, 1, 1, row_cst("dtl_rate"), 1, row_cst("dtl_total"))
+        Next
+        m_records.sub_ord_updt()
+    End Sub
+
+    ' Add: the order O-1, then the supplier Delta picked in its list, a subject typed, Validate.
+    Private Sub sub_add(frm As frm_purchases, Optional str_object As String = "")
         OnShown(prj.frm_purchases_add, Sub(f)
                                          Dim add As frm_purchases_add = f
                                          add.lst_orders.SelectedIndex = 0
                                          add.lst_suppliers.SelectedIndex = -1 : add.lst_suppliers.SelectedIndex = 0
                                          sub_raise(add, "lst_suppliers_SelectionChangeCommitted")
+                                         add.ActiveControl = add.txt_object : add.txt_object.Text = str_object
+                                         add.ActiveControl = add.bt_validate ' the click takes the focus first
                                          add.bt_validate_Click(Nothing, Nothing)
                                      End Sub)
         TestSupport.AnswerDialogs()
@@ -190,24 +202,33 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub Purchases_are_delivered_then_settled_in_bulk_from_the_menus()
-        sub_add(f_data())
+    Public Sub Two_purchases_added_one_after_another_are_stored_as_typed_then_delivered_and_settled_in_bulk()
+        Dim frm = f_data()
+        sub_add(frm, "First")
+        sub_ord_2()
+        sub_add(frm, "Second")
+        Assert.Equal({"A new record was added successfully under No.: O-2_Del"}, TestSupport.Shown)
+        Assert.Equal({"O-1_Del First", "O-2_Del Second"}, m_bnd.adpt_prch.GetData().Select("", "id_prch").Select(Function(r) r("prch_nb") & " " & r("prch_object")))
         For Each mnu In {prj.frm_01_mdi.AppMenu_dlvr_prch, prj.frm_01_mdi.AppMenu_settl_prch}
             OnShown(prj.lst_purchases, Sub(f)
                                          Dim lst As lst_purchases = f
                                          Dim str_n As String = If(mnu Is prj.frm_01_mdi.AppMenu_dlvr_prch, "2", "3")
                                          Dim dgv As DataGridView = If(str_n = "2", lst.dgv_list_2, lst.dgv_list_3)
-                                         Assert.Equal({1, 1}, {dgv.Rows.Count, lst.tbc_1.TabPages.Count})
-                                         ' a tick (Mono's click toggles and commits the box in its content click) dates the row today
-                                         dgv.CurrentCell = dgv.Rows(0).Cells("dgv_list_" & str_n & "_col_1")
-                                         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, 0)})
+                                         Assert.Equal({2, 1}, {dgv.Rows.Count, lst.tbc_1.TabPages.Count})
+                                         ' two ticks (Mono's click toggles and commits the box in its content click) date the rows today
+                                         For i = 0 To 1
+                                             dgv.CurrentCell = dgv.Rows(i).Cells("dgv_list_" & str_n & "_col_1")
+                                             GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, i)})
+                                         Next
                                          sub_raise(lst, "bt_validate_" & str_n & "_Click")
                                          lst.bt_close_Click(Nothing, Nothing)
                                      End Sub)
             TestSupport.AnswerDialogs()
             mnu.PerformClick()
         Next
-        Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
+        For Each row As ds_frm.tbl_prchRow In m_bnd.adpt_prch.GetData().Rows
+            Assert.Equal({str_today, str_today, "p"}, {row.prch_done_date, row.prch_paid, row.prch_flt})
+        Next
         Assert.Empty(TestSupport.Shown)
     End Sub
 
