@@ -550,6 +550,8 @@ Partial Public Class frm_orders_mdf
                 Exit Sub
             End If
 
+            ' Mono (a host fault): EndEdit takes no value that code set into a bound box; taken before the grids rebuilt below recount them.
+            txt_totalht.DataBindings("Text").WriteValue() : txt_costs.DataBindings("Text").WriteValue()
             ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
             dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False
             ' deleting uneeded lines - for details
@@ -563,8 +565,6 @@ Partial Public Class frm_orders_mdf
             m_bnd.adpt_dtl_cst.Fill(m_bnd.ds.tbl_dtl_cst)
 
             ' Order
-            ' Mono (a host fault): EndEdit takes no value that code set into a bound box.
-            txt_totalht.DataBindings("Text").WriteValue() : txt_costs.DataBindings("Text").WriteValue()
             m_bnd.bnds_ord.EndEdit()
             ' The order row is saved only after its detail and cost lines have been written.
             m_records.sub_ord_updt()

@@ -278,10 +278,10 @@ Public Class EstimateOrderTests
     <Fact>
     Public Sub An_order_is_modified_delivered_and_deleted()
         Dim frm As frm_orders = f_open(2)
-        sub_add_ord("Website", Sub(add) m_bnd.ds.tbl_dtl_cst.Rows(m_bnd.ds.tbl_dtl_cst.Rows.Count - 1).Delete()) : sub_add_ord("Brochure")
+        sub_add_ord("Website") : sub_add_ord("Brochure")
         Dim int_id_1 = m_bnd.adpt_ord.GetData().Rows(0)("id_ord"), int_id_2 = m_bnd.adpt_ord.GetData().Rows(1)("id_ord")
 
-        ' Modify (modal), an order without costs: Validate clicked while a quantity is still being typed.
+        ' Modify (modal): Validate clicked while a quantity is still being typed; the costs stay.
         frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
                                            mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
@@ -293,7 +293,7 @@ Public Class EstimateOrderTests
         frm.bt_modify.PerformClick() : Application.DoEvents()
         Assert.Equal("Web site", m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_object)
         Assert.Equal("2000", CStr(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_qty")))
-        Assert.Equal(CDec(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_total")), m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_total)
+        Assert.Equal({"200", "40"}, {CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_total), CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_costs)})
         Assert.Null(m_bnd.ds.tbl_dtl.GetChanges()) ' no empty line added by the grid while the save rebuilt it
 
         ' Delivered (the context item): today's date and the flag "d".
