@@ -26,6 +26,7 @@ Partial Public Class frm_orders_add
         'Standards 
         m_fonts.sub_fonts_orders_add()
         m_colors.sub_clr_orders_add()
+        Me.tbp_03.Handle.ToString() ' Mono (a host fault): a control moved onto a page with no window yet stays in Mono's hidden window if hidden when the page shows (the contact list)
         m_design.sub_dsgn_orders_add()
         'Start Form
         m_bnd.bnds_ord.Filter = "[id_ord] = '-1'" ' Mono (a host fault): boxes bound to the order browsed keep it (its note) once filtered to the new one
@@ -118,9 +119,10 @@ Partial Public Class frm_orders_add
             ' CInt makes the filter value a whole number, so a contact id of 12 gives "[id_cont] =
             ' '12'". A non-numeric value throws here instead of reaching the filter text.
             m_bnd.bnds_cont.Filter = "[id_cont] = '" & CStr(CInt(Me.lst_contacts.SelectedValue)) & "'"
-            h_lbl_id_cont.Text = Me.lst_contacts.SelectedValue.ToString
-            ' The contact detail grid is only shown while the contacts box stays ticked.
+            ' The contact detail grid is only shown, and the contact only kept, while the contacts
+            ' box stays ticked (the list also moves when the customer filters it: no contact picked).
             If Me.chk_contacts.Checked Then
+                h_lbl_id_cont.Text = Me.lst_contacts.SelectedValue.ToString
                 Me.dgv_contacts.Visible = True
             Else
                 Me.dgv_contacts.Visible = False

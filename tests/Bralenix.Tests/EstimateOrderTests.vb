@@ -303,13 +303,12 @@ Public Class EstimateOrderTests
         Dim row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1)
         Assert.Equal({Today.ToShortDateString, "d"}, {row_ord.ord_done_date, row_ord.ord_flt})
 
-        ' Lists › Deliveries › Orders: only the other order waits; a date typed in ticks it, Validate saves.
+        ' Lists › Deliveries › Orders: only the other order waits; a tick (Mono's click toggles and commits the box in its content click) dates it today, Validate saves.
         Dim int_rows As Integer
         sub_on_shown("lst_orders", Sub(f As lst_orders)
                                        int_rows = f.dgv_list_2.Rows.Count
-                                       f.dgv_list_2.CurrentCell = f.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2")
-                                       f.dgv_list_2.BeginEdit(True) : f.dgv_list_2.EditingControl.Text = Today.ToShortDateString
-                                       f.GetType().GetMethod("dgv_list_2_CurrentCellDirtyStateChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list_2, EventArgs.Empty})
+                                       f.dgv_list_2.CurrentCell = f.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1")
+                                       GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.dgv_list_2, {New DataGridViewCellEventArgs(f.dgv_list_2.CurrentCell.ColumnIndex, 0)})
                                        f.bt_validate.PerformClick()
                                        f.Close()
                                    End Sub)
