@@ -284,6 +284,7 @@ Public Class EstimateOrderTests
         ' Modify (modal): Validate clicked while a quantity is still being typed; the costs stay.
         frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           CType(m_bnd.bnds_ord.Current, DataRowView).BeginEdit() ' the order row in edit, as the running program holds it from the form's start
                                            mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
                                            mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
                                            mdf.dgv_detail.Focus() : mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_qty")
