@@ -636,6 +636,7 @@ Partial Public Class frm_orders_mdf
         frm_orders.lst_listing.Visible = True
 
         Call Me.Close()
+        m_bnd.bnds_ord.CancelEdit() ' Mono (a host fault): its Close validates every box, which leaves the order saved in edit with the totals its refilled grids recounted without rows
 
     End Sub
 
