@@ -286,12 +286,13 @@ Public Class EstimateOrderTests
     <Fact>
     Public Sub An_order_is_modified_delivered_and_deleted()
         Dim frm As frm_orders = f_open(2)
-        sub_add_ord("Website", Sub(add) m_bnd.ds.tbl_dtl_cst.Rows(m_bnd.ds.tbl_dtl_cst.Rows.Count - 1).Delete()) : sub_add_ord("Brochure")
+        sub_add_ord("Website") : sub_add_ord("Brochure")
         Dim int_id_1 = m_bnd.adpt_ord.GetData().Rows(0)("id_ord"), int_id_2 = m_bnd.adpt_ord.GetData().Rows(1)("id_ord")
 
-        ' Modify (modal), an order without costs: Validate clicked while a quantity is still being typed.
+        ' Modify (modal): Validate clicked while a quantity is still being typed; the costs stay.
         frm.lst_listing.SelectedValue = int_id_1 : Application.DoEvents()
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           CType(m_bnd.bnds_ord.Current, DataRowView).BeginEdit() ' the order row in edit, as the running program holds it from the form's start
                                            mdf.txt_object.Text = "Web site" : mdf.txt_object.DataBindings("Text").WriteValue() ' as leaving the box does
                                            mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
                                            mdf.dgv_detail.Focus() : mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_qty")
@@ -301,7 +302,7 @@ Public Class EstimateOrderTests
         frm.bt_modify.PerformClick() : Application.DoEvents()
         Assert.Equal("Web site", m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_object)
         Assert.Equal("2000", CStr(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_qty")))
-        Assert.Equal(CDec(Assert.Single(m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id_1))("dtl_total")), m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_total)
+        Assert.Equal({"200", "40"}, {CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_total), CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1).ord_costs)})
         Assert.Null(m_bnd.ds.tbl_dtl.GetChanges()) ' no empty line added by the grid while the save rebuilt it
 
         ' Delivered (the context item): today's date and the flag "d".
@@ -311,13 +312,12 @@ Public Class EstimateOrderTests
         Dim row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id_1)
         Assert.Equal({Today.ToShortDateString, "d"}, {row_ord.ord_done_date, row_ord.ord_flt})
 
-        ' Lists › Deliveries › Orders: only the other order waits; a date typed in ticks it, Validate saves.
+        ' Lists › Deliveries › Orders: only the other order waits; a tick (Mono's click toggles and commits the box in its content click) dates it today, Validate saves.
         Dim int_rows As Integer
         sub_on_shown("lst_orders", Sub(f As lst_orders)
                                        int_rows = f.dgv_list_2.Rows.Count
-                                       f.dgv_list_2.CurrentCell = f.dgv_list_2.Rows(0).Cells("dgv_list_2_col_2")
-                                       f.dgv_list_2.BeginEdit(True) : f.dgv_list_2.EditingControl.Text = Today.ToShortDateString
-                                       f.GetType().GetMethod("dgv_list_2_CurrentCellDirtyStateChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list_2, EventArgs.Empty})
+                                       f.dgv_list_2.CurrentCell = f.dgv_list_2.Rows(0).Cells("dgv_list_2_col_1")
+                                       GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.dgv_list_2, {New DataGridViewCellEventArgs(f.dgv_list_2.CurrentCell.ColumnIndex, 0)})
                                        f.bt_validate.PerformClick()
                                        f.Close()
                                    End Sub)
