@@ -575,9 +575,10 @@ Public Class frm_tbl_cat
 
         If gstr_lng = "EN" Then
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
-                If Not bt_cancel.Focused Then
+                If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
                     msg.sub_msg_011(gstr_appli)
                     e.Cancel = True
+                    dgv_list.CancelEdit() ' Mono (a host fault): it saves the refused record anyway and checks the open edit again on each row its rebuild moves over; ending the edit here gives one message
                 End If
             End If
         End If
