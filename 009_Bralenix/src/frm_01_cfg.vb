@@ -1,6 +1,8 @@
 Partial Public Class frm_01_cfg
     ' Set while a derived form's CellValidating commits the edit (see there)
     Friend bol_commit As Boolean
+    ' Set when a derived form's CellValidating refuses a cell as the grid is left (f_refuse)
+    Friend bol_refused As Boolean
     ''' <summary>
     ''' Opacity is zeroed so the window stays invisible while it is sized and styled. Nothing in
     ''' this class raises it again, so a derived form must restore it, for example in Shown, or the
@@ -154,6 +156,16 @@ Partial Public Class frm_01_cfg
     End Sub
     Friend Overridable Sub dgv_list_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.DefaultValuesNeeded
 
+    End Sub
+    ' Mono (a host fault): leaving the grid, a cell refused is saved with its new record all the same, checked again on each row
+    ' the grid's rebuild moves over, and the button clicked takes the click. So a cell refused as the grid is left is let go and
+    ' the grid's own Validating is refused: the cursor stays in the grid, as it does on Windows. The value for e.Cancel.
+    Friend Function f_refuse() As Boolean
+        bol_refused = Not (ActiveControl Is dgv_list OrElse dgv_list.Contains(ActiveControl))
+        Return Not bol_refused
+    End Function
+    Private Sub dgv_list_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dgv_list.Validating
+        e.Cancel = bol_refused : bol_refused = False
     End Sub
     ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the row the user adds gets its defaults here.
     Private Sub dgv_list_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.UserAddedRow

@@ -372,6 +372,7 @@ Public Class frm_tbl_cat
         '----------------------------------------
         MyBase.bt_cancel_Click(sender, e)
 
+        sub_bt("cancel") ' Mono (a host fault): in add mode its grid would count the record cancelled as its new row and crash, and check the rows the refill below empties
         bnds_cat.CancelEdit()
         adpt_cat.Fill(ds.tbl_cat)
 
@@ -384,7 +385,7 @@ Public Class frm_tbl_cat
             sub_bt("norow")
         End If
 
-        If str_bt = "add" Then sub_bt("add")
+        If str_bt = "add" Then bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then sub_bt("delete")
         If str_bt = "modify" Then sub_bt("modify")
 
@@ -411,7 +412,7 @@ Public Class frm_tbl_cat
         MyBase.bt_validate_Click(sender, e)
 
         Try
-            dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
+                dgv_list.ReadOnly = True ' Mono (a host fault): the refill below moves the grid's current cell over rows it has emptied and would check them as typed
             bnds_cat.EndEdit()
             adpt_cat.Update(ds.tbl_cat)
             adpt_cat.Fill(ds.tbl_cat)
@@ -458,7 +459,7 @@ Public Class frm_tbl_cat
 
             lbl_counter.Text = fnc.f_dgv_rows_nb(dgv_list)
             bt_close.Focus()
-
+    
         Catch ex As Exception
             msg.sub_msg_000("frm_tbl_cat / bt_validate", Err.Description, gstr_appli)
             bt_cancel.PerformClick()
@@ -577,8 +578,7 @@ Public Class frm_tbl_cat
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
                 If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
                     msg.sub_msg_011(gstr_appli)
-                    e.Cancel = True
-                    dgv_list.CancelEdit() ' Mono (a host fault): it saves the refused record anyway and checks the open edit again on each row its rebuild moves over; ending the edit here gives one message
+                    e.Cancel = f_refuse()
                 End If
             End If
         End If
@@ -587,7 +587,7 @@ Public Class frm_tbl_cat
         ' bt_validate_Click removes such rows instead of blocking the save.
         If gstr_lng <> "EN" Then
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" And _
-                    Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And bt_validate.Focused Then
+                    Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And (bt_validate.Focused Or ActiveControl Is bt_validate) Then
                 Exit Sub
             End If
 
@@ -601,22 +601,22 @@ Public Class frm_tbl_cat
                 Case 0
 
                     If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then
-                        If Not bt_cancel.Focused Then
+                        If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
                             msg.sub_msg_011(gstr_appli)
-                            e.Cancel = True
+                            e.Cancel = f_refuse()
                         End If
                     End If
 
                 Case 1
 
                     If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
-                        If Not bt_cancel.Focused Then
+                        If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
                             i = msg.f_msg_220(gstr_appli)
 
                             ' Only a return of 7 keeps the user in the cell. Any other answer
                             ' accepts an empty second column when the first one is filled.
                             If i = 7 Then
-                                e.Cancel = True
+                                e.Cancel = f_refuse()
                             End If
                         End If
                     End If

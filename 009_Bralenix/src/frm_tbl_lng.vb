@@ -228,6 +228,7 @@ Public Class frm_tbl_lng
     Friend Overrides Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         MyBase.bt_cancel_Click(sender, e)                                                       ' specifics to this form
         ' Cancel discards all pending changes by reloading the table from the database.
+        Call sub_bt("cancel") ' Mono (a host fault): in add mode its grid would count the record cancelled as its new row and crash, and check the rows the refill below empties
         bnds_lng.CancelEdit()                                                                    ' cancel and restore all values from database
         adpt_lng.Fill(ds.tbl_lng)
         ' Restores the sort by the name column of the interface language, e.g. "EN" gives
@@ -237,7 +238,7 @@ Public Class frm_tbl_lng
         ' Order matters: norow is applied first, then the saved mode from str_bt overrides it, so
         ' an empty table during add still leaves the add buttons on.
         If Me.dgv_list.Rows.Count = 0 Then Call sub_bt("norow")                                 ' sub buttons condition to no row
-        If str_bt = "add" Then Call sub_bt("add")                                               ' sub buttons condition to previous state from "add"
+        If str_bt = "add" Then Call bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then Call sub_bt("delete")                                         ' sub buttons condition to previous state from "delete"
         If str_bt = "modify" Then Call sub_bt("modify")                                         ' sub buttons condition to previous state from "modify"
 
@@ -369,9 +370,9 @@ Public Class frm_tbl_lng
             If Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
                 ' Skipped while the cancel button has focus, so an empty cell never blocks
                 ' cancelling the edit.
-                If Me.bt_cancel.Focused = False Then
+                If Me.bt_cancel.Focused = False And Not ActiveControl Is bt_cancel Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
                     Call msg.sub_msg_011(gstr_appli)
-                    e.Cancel = True ' if true, value not valid
+                    e.Cancel = f_refuse() ' if true, value not valid
                     Exit Sub
                 End If
             End If
@@ -380,27 +381,27 @@ Public Class frm_tbl_lng
         If gstr_lng <> "EN" Then
             ' A row with both names empty is let through when validate has focus; bt_validate then
             ' removes such rows instead of refusing the save.
-            If Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" And Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And bt_validate.Focused Then Exit Sub
+            If Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" And Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And (bt_validate.Focused Or ActiveControl Is bt_validate) Then Exit Sub
 
             ' Column indexes 0 and 1 are taken to be dgv_list_col_1 and dgv_list_col_2; reordering
             ' the columns changes which rule applies.
             Select Case Me.dgv_list.CurrentCell.ColumnIndex
                 Case 0
                     If Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then
-                        If Me.bt_cancel.Focused = False Then
+                        If Me.bt_cancel.Focused = False And Not ActiveControl Is bt_cancel Then
                             Call msg.sub_msg_011(gstr_appli)
-                            e.Cancel = True ' if true, value not valid
+                            e.Cancel = f_refuse() ' if true, value not valid
                             Exit Sub
                         End If
                     End If
 
                 Case 1
                     If Trim(Me.dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
-                        If Me.bt_cancel.Focused = False Then
+                        If Me.bt_cancel.Focused = False And Not ActiveControl Is bt_cancel Then
                             ' An empty second name is only a warning: answering No keeps the cell
                             ' in edit, any other answer accepts it empty.
                             int_rpl = msg.f_msg_220(gstr_appli)
-                            If int_rpl = vbNo Then e.Cancel = True ' if true, value not valid
+                            If int_rpl = vbNo Then e.Cancel = f_refuse() ' if true, value not valid
                         End If
                     End If
             End Select
