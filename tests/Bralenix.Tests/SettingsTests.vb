@@ -121,6 +121,29 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
+    ' Job 52: Validate with the new category's name still empty gives one message and keeps the row
+    ' being typed; the name typed into it then is saved, and no other row changes.
+    <Fact>
+    Public Sub Category_left_empty_gives_one_message_and_takes_the_name_typed_after()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat)
+                                   frm.bt_add_Click(Nothing, Nothing)
+                                   frm.bt_validate.Select() : Application.DoEvents()
+                                   frm.dgv_list.BeginEdit(True)
+                                   frm.dgv_list.EditingControl.Text = "PROOFREADING" : Application.DoEvents()
+                                   frm.bt_validate.Select() : Application.DoEvents()
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim lst_msg = TestSupport.Shown.ToList()
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION/TRADUCTION", "PROOFREADING/"}, tbl.Select().Select(Function(r) r("cat_en") & "/" & r("cat_fr")))
+        Assert.Equal({msg_text("sub_msg_011")}, lst_msg)
+    End Sub
+
     ' Job 52: Validate drops a category whose name was left empty; the other categories keep theirs.
     <Fact>
     Public Sub Category_with_an_empty_name_is_dropped_on_validate()
