@@ -286,11 +286,11 @@ Public Class frm_estimates_add
 
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each dgvr As DataGridViewRow In dgv_detail.Rows
-            ' The hidden ids are copied into the combo columns so the combos show the stored
+            ' The names of the hidden ids go into the combo columns so the combos show the stored
             ' category and languages.
-            If dgvr.Cells("col_id_cat").Value >= 0 Then dgvr.Cells("col_cat_lst").Value = dgvr.Cells("col_id_cat").Value
-            If dgvr.Cells("col_id_lng_s").Value >= 0 Then dgvr.Cells("col_lng_s_lst").Value = dgvr.Cells("col_id_lng_s").Value
-            If dgvr.Cells("col_id_lng_t").Value >= 0 Then dgvr.Cells("col_lng_t_lst").Value = dgvr.Cells("col_id_lng_t").Value
+            If dgvr.Cells("col_id_cat").Value >= 0 Then dgvr.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(dgvr.Cells("col_cat_lst"), dgvr.Cells("col_id_cat").Value)
+            If dgvr.Cells("col_id_lng_s").Value >= 0 Then dgvr.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(dgvr.Cells("col_lng_s_lst"), dgvr.Cells("col_id_lng_s").Value)
+            If dgvr.Cells("col_id_lng_t").Value >= 0 Then dgvr.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(dgvr.Cells("col_lng_t_lst"), dgvr.Cells("col_id_lng_t").Value)
         Next
     End Sub
     Private Sub dgv_detail_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEnter
@@ -305,6 +305,7 @@ Public Class frm_estimates_add
     ''' row, and any result other than "ok" is error text, which stops before sub_calcul.
     ''' </summary>
     Private Sub dgv_detail_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEndEdit
+        If dgv_detail.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
         Dim myIndex_s As Integer = dgv_detail.Columns("col_lng_s_lst").Index
         Dim myIndex_t As Integer = dgv_detail.Columns("col_lng_t_lst").Index
         If dgv_detail.CurrentCell.ColumnIndex = myIndex_s Then
@@ -315,6 +316,8 @@ Public Class frm_estimates_add
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) Then dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0 Else _
                 dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
         End If
+        If dgv_detail.CurrentCell.ColumnIndex = dgv_detail.Columns("col_cat_lst").Index AndAlso dgv_detail.CurrentRow.Cells("col_cat_lst").Value & "" <> "" Then _
+            dgv_detail.CurrentRow.Cells("col_id_cat").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
 
         Dim int_qty As Integer = dgv_detail.Columns("col_qty").Index
         Dim int_rte As Integer = dgv_detail.Columns("col_rate").Index
@@ -344,7 +347,7 @@ Public Class frm_estimates_add
                     ' value 0.
                     If dgv_detail.CurrentRow.IsNewRow Then cbx_dtl.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_cat_lst").Value Is Nothing Then cbx_dtl.SelectedValue = 0 Else _
-                    cbx_dtl.SelectedValue = dgv_detail.CurrentRow.Cells("col_cat_lst").Value
+                    cbx_dtl.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst"))
                 End If
             Case Is = "col_lng_s_lst"
                 Dim cbx_dtl As ComboBox = DirectCast(e.Control, ComboBox)
@@ -354,7 +357,7 @@ Public Class frm_estimates_add
                 If cbx_dtl.Items.Count > 0 Then
                     If dgv_detail.CurrentRow.IsNewRow Then cbx_dtl.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value Is Nothing Then cbx_dtl.SelectedValue = 0 Else _
-                        cbx_dtl.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                        cbx_dtl.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
                 End If
             Case Is = "col_lng_t_lst"
                 Dim cbx_dtl As ComboBox = DirectCast(e.Control, ComboBox)
@@ -364,7 +367,7 @@ Public Class frm_estimates_add
                 If cbx_dtl.Items.Count > 0 Then
                     If dgv_detail.CurrentRow.IsNewRow Then cbx_dtl.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value Is Nothing Then cbx_dtl.SelectedValue = 0 Else _
-                        cbx_dtl.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                        cbx_dtl.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
                 End If
         End Select
     End Sub

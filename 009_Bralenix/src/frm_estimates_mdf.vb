@@ -433,14 +433,14 @@ Public Class frm_estimates_mdf
 #Region "Grille"
 
     ''' <summary>
-    ''' The combo columns are unbound. After each binding the stored ids are copied from col_id_*
-    ''' into them so the saved choices show.
+    ''' The combo columns are unbound. After each binding the names of the stored ids in col_id_*
+    ''' go into them so the saved choices show.
     ''' </summary>
     Private Sub dgv_detail_DataBindingComplete1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each r As DataGridViewRow In dgv_detail.Rows
-            If r.Cells("col_id_cat").Value >= 0 Then r.Cells("col_cat_lst").Value = r.Cells("col_id_cat").Value
-            If r.Cells("col_id_lng_s").Value >= 0 Then r.Cells("col_lng_s_lst").Value = r.Cells("col_id_lng_s").Value
-            If r.Cells("col_id_lng_t").Value >= 0 Then r.Cells("col_lng_t_lst").Value = r.Cells("col_id_lng_t").Value
+            If r.Cells("col_id_cat").Value >= 0 Then r.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cat_lst"), r.Cells("col_id_cat").Value)
+            If r.Cells("col_id_lng_s").Value >= 0 Then r.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_s_lst"), r.Cells("col_id_lng_s").Value)
+            If r.Cells("col_id_lng_t").Value >= 0 Then r.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_t_lst"), r.Cells("col_id_lng_t").Value)
         Next
     End Sub
 
@@ -454,18 +454,20 @@ Public Class frm_estimates_mdf
     End Sub
 
     Private Sub dgv_detail_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEndEdit
+        If dgv_detail.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
 
         Dim col_lng_s_lst As Integer = dgv_detail.Columns("col_lng_s_lst").Index
         Dim col_lng_t_lst As Integer = dgv_detail.Columns("col_lng_t_lst").Index
 
         ' Language combos write their id when the edit ends, and a cleared combo stores 0.
-        ' Category ids are written only in cbx_dtl_SelectionChangeCommitted.
+        ' Category ids are written in cbx_dtl_SelectionChangeCommitted and when the edit ends.
         If dgv_detail.CurrentCell.ColumnIndex = col_lng_s_lst Then
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_s").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
         End If
         If dgv_detail.CurrentCell.ColumnIndex = col_lng_t_lst Then
             If IsNothing(dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value) = True Then dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = 0 Else dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
         End If
+        If dgv_detail.CurrentCell.ColumnIndex = dgv_detail.Columns("col_cat_lst").Index AndAlso dgv_detail.CurrentRow.Cells("col_cat_lst").Value & "" <> "" Then dgv_detail.CurrentRow.Cells("col_id_cat").Value = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
 
         Dim int_col_rate As Integer = Me.dgv_detail.Columns("col_rate").Index
         Dim int_col_qty As Integer = Me.dgv_detail.Columns("col_qty").Index
@@ -501,7 +503,7 @@ Public Class frm_estimates_mdf
                 If cbx_col_cat_lst.Items.Count > 0 Then
                     If dgv_detail.CurrentRow.IsNewRow = True Then cbx_col_cat_lst.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_cat_lst").Value Is Nothing Then cbx_col_cat_lst.SelectedValue = 0 : Exit Sub
-                    cbx_col_cat_lst.SelectedValue = dgv_detail.CurrentRow.Cells("col_cat_lst").Value
+                    cbx_col_cat_lst.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst"))
                 End If
             Case "col_lng_s_lst"
                 Dim cbx_col_lng_s_lst As ComboBox = CType(e.Control, ComboBox)
@@ -510,7 +512,7 @@ Public Class frm_estimates_mdf
                 If cbx_col_lng_s_lst.Items.Count > 0 Then
                     If dgv_detail.CurrentRow.IsNewRow = True Then cbx_col_lng_s_lst.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value Is Nothing Then cbx_col_lng_s_lst.SelectedValue = 0 : Exit Sub
-                    cbx_col_lng_s_lst.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                    cbx_col_lng_s_lst.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
                 End If
             Case "col_lng_t_lst"
                 Dim cbx_col_lng_t_lst As ComboBox = CType(e.Control, ComboBox)
@@ -519,7 +521,7 @@ Public Class frm_estimates_mdf
                 If cbx_col_lng_t_lst.Items.Count > 0 Then
                     If dgv_detail.CurrentRow.IsNewRow = True Then cbx_col_lng_t_lst.SelectedIndex = 0 : Exit Sub
                     If dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value Is Nothing Then cbx_col_lng_t_lst.SelectedValue = 0 : Exit Sub
-                    cbx_col_lng_t_lst.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                    cbx_col_lng_t_lst.SelectedValue = fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
                 End If
         End Select
 

@@ -321,13 +321,13 @@ Partial Public Class frm_orders_add
         ' saved rows. An id below 0 leaves the combo empty.
         For Each ligne As DataGridViewRow In Me.dgv_detail.Rows
             If ligne.Cells("col_id_cat").Value >= 0 Then
-                ligne.Cells("col_cat_lst").Value = ligne.Cells("col_id_cat").Value
+                ligne.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cat_lst"), ligne.Cells("col_id_cat").Value)
             End If
             If ligne.Cells("col_id_lng_s").Value >= 0 Then
-                ligne.Cells("col_lng_s_lst").Value = ligne.Cells("col_id_lng_s").Value
+                ligne.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_lng_s_lst"), ligne.Cells("col_id_lng_s").Value)
             End If
             If ligne.Cells("col_id_lng_t").Value >= 0 Then
-                ligne.Cells("col_lng_t_lst").Value = ligne.Cells("col_id_lng_t").Value
+                ligne.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_lng_t_lst"), ligne.Cells("col_id_lng_t").Value)
             End If
         Next
     End Sub
@@ -338,16 +338,16 @@ Partial Public Class frm_orders_add
         For Each ligne As DataGridViewRow In Me.dgv_detail_costs.Rows
             ' Same mirroring for cost rows, including the supplier.
             If ligne.Cells("col_cst_id_supp").Value >= 0 Then
-                ligne.Cells("col_cst_supp_lst").Value = ligne.Cells("col_cst_id_supp").Value
+                ligne.Cells("col_cst_supp_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cst_supp_lst"), ligne.Cells("col_cst_id_supp").Value)
             End If
             If ligne.Cells("col_cst_id_cat").Value >= 0 Then
-                ligne.Cells("col_cst_cat_lst").Value = ligne.Cells("col_cst_id_cat").Value
+                ligne.Cells("col_cst_cat_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cst_cat_lst"), ligne.Cells("col_cst_id_cat").Value)
             End If
             If ligne.Cells("col_cst_id_lng_s").Value >= 0 Then
-                ligne.Cells("col_cst_lng_s_lst").Value = ligne.Cells("col_cst_id_lng_s").Value
+                ligne.Cells("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cst_lng_s_lst"), ligne.Cells("col_cst_id_lng_s").Value)
             End If
             If ligne.Cells("col_cst_id_lng_t").Value >= 0 Then
-                ligne.Cells("col_cst_lng_t_lst").Value = ligne.Cells("col_cst_id_lng_t").Value
+                ligne.Cells("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cst_lng_t_lst"), ligne.Cells("col_cst_id_lng_t").Value)
             End If
         Next
     End Sub
@@ -382,6 +382,7 @@ Partial Public Class frm_orders_add
 
     Private Sub dgv_detail_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
     Handles dgv_detail.CellEndEdit
+        If Me.dgv_detail.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
 
         ' col_key update
         Dim int_col_key As Integer
@@ -410,6 +411,11 @@ Partial Public Class frm_orders_add
             End If
         End If
 
+        ' cat
+        If Me.dgv_detail.CurrentCell.ColumnIndex = Me.dgv_detail.Columns("col_cat_lst").Index AndAlso Me.dgv_detail.CurrentRow.Cells("col_cat_lst").Value & "" <> "" Then
+            Me.dgv_detail.CurrentRow.Cells("col_id_cat").Value = fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_cat_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
+        End If
+
         ' total
         Dim int_col_rate As Integer = Me.dgv_detail.Columns("col_rate").Index
         Dim int_col_qty As Integer = Me.dgv_detail.Columns("col_qty").Index
@@ -433,6 +439,7 @@ Partial Public Class frm_orders_add
     Private Sub dgv_detail_costs_CellEndEdit(ByVal sender As Object, _
                                              ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
     Handles dgv_detail_costs.CellEndEdit
+        If Me.dgv_detail_costs.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
 
         ' col_key update
         Dim int_col_key As Integer
@@ -458,6 +465,14 @@ Partial Public Class frm_orders_add
                 Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = _
                   fnc.f_dgv_cbx(Me.dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
             End If
+        End If
+
+        ' supp, cat
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = Me.dgv_detail_costs.Columns("col_cst_supp_lst").Index AndAlso Me.dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value & "" <> "" Then
+            Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_supp").Value = fnc.f_dgv_cbx(Me.dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
+        End If
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = Me.dgv_detail_costs.Columns("col_cst_cat_lst").Index AndAlso Me.dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value & "" <> "" Then
+            Me.dgv_detail_costs.CurrentRow.Cells("col_cst_id_cat").Value = fnc.f_dgv_cbx(Me.dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst"))
         End If
 
         ' cst_total
@@ -510,7 +525,7 @@ Partial Public Class frm_orders_add
                         If Me.dgv_detail.CurrentRow.Cells("col_cat_lst").Value Is Nothing Then
                             cbx_cat.SelectedValue = 0
                         Else
-                            cbx_cat.SelectedValue = Me.dgv_detail.CurrentRow.Cells("col_cat_lst").Value
+                            cbx_cat.SelectedValue = fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_cat_lst"))
                         End If
                     End If
                 End If
@@ -525,7 +540,7 @@ Partial Public Class frm_orders_add
                         If Me.dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value Is Nothing Then
                             cbx_s.SelectedValue = 0
                         Else
-                            cbx_s.SelectedValue = Me.dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                            cbx_s.SelectedValue = fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
                         End If
                     End If
                 End If
@@ -540,7 +555,7 @@ Partial Public Class frm_orders_add
                         If Me.dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value Is Nothing Then
                             cbx_t.SelectedValue = 0
                         Else
-                            cbx_t.SelectedValue = Me.dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                            cbx_t.SelectedValue = fnc.f_dgv_cbx(Me.dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
                         End If
                     End If
                 End If

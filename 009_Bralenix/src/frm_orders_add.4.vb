@@ -26,7 +26,7 @@ Partial Public Class frm_orders_add
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value Is Nothing Then
                             cb1.SelectedValue = 0
                         Else
-                            cb1.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value
+                            cb1.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst"))
                         End If
                     End If
                 End If
@@ -41,7 +41,7 @@ Partial Public Class frm_orders_add
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value Is Nothing Then
                             cb2.SelectedValue = 0
                         Else
-                            cb2.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value
+                            cb2.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst"))
                         End If
                     End If
                 End If
@@ -56,7 +56,7 @@ Partial Public Class frm_orders_add
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value Is Nothing Then
                             cb3.SelectedValue = 0
                         Else
-                            cb3.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value
+                            cb3.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst"))
                         End If
                     End If
                 End If
@@ -71,7 +71,7 @@ Partial Public Class frm_orders_add
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value Is Nothing Then
                             cb4.SelectedValue = 0
                         Else
-                            cb4.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value
+                            cb4.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
                         End If
                     End If
                 End If

@@ -648,17 +648,17 @@ Partial Public Class frm_orders_mdf
         For Each vrows In dgv_detail.Rows
             ' categorie
             If vrows.Cells("col_id_cat").Value >= 0 Then
-                vrows.Cells("col_cat_lst").Value = vrows.Cells("col_id_cat").Value
+                vrows.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(vrows.Cells("col_cat_lst"), vrows.Cells("col_id_cat").Value)
             End If
 
             ' language source
             If vrows.Cells("col_id_lng_s").Value >= 0 Then
-                vrows.Cells("col_lng_s_lst").Value = vrows.Cells("col_id_lng_s").Value
+                vrows.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(vrows.Cells("col_lng_s_lst"), vrows.Cells("col_id_lng_s").Value)
             End If
 
             ' language target
             If vrows.Cells("col_id_lng_t").Value >= 0 Then
-                vrows.Cells("col_lng_t_lst").Value = vrows.Cells("col_id_lng_t").Value
+                vrows.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(vrows.Cells("col_lng_t_lst"), vrows.Cells("col_id_lng_t").Value)
             End If
 
         Next
@@ -675,22 +675,22 @@ Partial Public Class frm_orders_mdf
 
             ' supplier
             If vrowc.Cells("col_cst_id_supp").Value >= 0 Then
-                vrowc.Cells("col_cst_supp_lst").Value = vrowc.Cells("col_cst_id_supp").Value
+                vrowc.Cells("col_cst_supp_lst").Value = fnc.f_dgv_cbx(vrowc.Cells("col_cst_supp_lst"), vrowc.Cells("col_cst_id_supp").Value)
             End If
 
             ' category
             If vrowc.Cells("col_cst_id_cat").Value >= 0 Then
-                vrowc.Cells("col_cst_cat_lst").Value = vrowc.Cells("col_cst_id_cat").Value
+                vrowc.Cells("col_cst_cat_lst").Value = fnc.f_dgv_cbx(vrowc.Cells("col_cst_cat_lst"), vrowc.Cells("col_cst_id_cat").Value)
             End If
 
             ' language source
             If vrowc.Cells("col_cst_id_lng_s").Value >= 0 Then
-                vrowc.Cells("col_cst_lng_s_lst").Value = vrowc.Cells("col_cst_id_lng_s").Value
+                vrowc.Cells("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(vrowc.Cells("col_cst_lng_s_lst"), vrowc.Cells("col_cst_id_lng_s").Value)
             End If
 
             ' language target
             If vrowc.Cells("col_cst_id_lng_t").Value >= 0 Then
-                vrowc.Cells("col_cst_lng_t_lst").Value = vrowc.Cells("col_cst_id_lng_t").Value
+                vrowc.Cells("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(vrowc.Cells("col_cst_lng_t_lst"), vrowc.Cells("col_cst_id_lng_t").Value)
             End If
 
         Next

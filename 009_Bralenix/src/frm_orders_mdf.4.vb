@@ -35,6 +35,7 @@ Partial Public Class frm_orders_mdf
     End Sub
 
     Private Sub dgv_detail_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEndEdit
+        If dgv_detail.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
         ' int_col_rate and int_col_qty hold the indexes of the col_lng_s_lst and col_lng_t_lst
         ' combo columns, not of the rate and quantity columns.
         Dim int_col_rate As Integer = dgv_detail.Columns("col_lng_s_lst").Index
@@ -56,6 +57,10 @@ Partial Public Class frm_orders_mdf
             Else
                 dgv_detail.CurrentRow.Cells("col_id_lng_t").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
             End If
+        End If
+
+        If dgv_detail.CurrentCell.ColumnIndex = dgv_detail.Columns("col_cat_lst").Index AndAlso dgv_detail.CurrentRow.Cells("col_cat_lst").Value & "" <> "" Then
+            dgv_detail.CurrentRow.Cells("col_id_cat").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
         End If
 
         Dim int_col_id_rate As Integer = dgv_detail.Columns("col_rate").Index
@@ -80,6 +85,7 @@ Partial Public Class frm_orders_mdf
     End Sub
 
     Private Sub dgv_detail_costs_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail_costs.CellEndEdit
+        If dgv_detail_costs.CurrentRow.DataBoundItem Is Nothing Then Exit Sub ' Mono (a host fault): the grid ends the edit again once its list is refilled, on a row no longer bound
         ' As in dgv_detail_CellEndEdit, int_col_rate and int_col_qty hold the col_cst_lng_s_lst
         ' and col_cst_lng_t_lst indexes.
         Dim int_col_rate As Integer = dgv_detail_costs.Columns("col_cst_lng_s_lst").Index
@@ -99,6 +105,13 @@ Partial Public Class frm_orders_mdf
             Else
                 dgv_detail_costs.CurrentRow.Cells("col_cst_id_lng_t").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
             End If
+        End If
+
+        If dgv_detail_costs.CurrentCell.ColumnIndex = dgv_detail_costs.Columns("col_cst_supp_lst").Index AndAlso dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value & "" <> "" Then
+            dgv_detail_costs.CurrentRow.Cells("col_cst_id_supp").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst")) ' Mono (a host fault): a pick by keyboard raises no SelectionChangeCommitted
+        End If
+        If dgv_detail_costs.CurrentCell.ColumnIndex = dgv_detail_costs.Columns("col_cst_cat_lst").Index AndAlso dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value & "" <> "" Then
+            dgv_detail_costs.CurrentRow.Cells("col_cst_id_cat").Value = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst"))
         End If
 
         Dim int_col_id_rate As Integer = dgv_detail_costs.Columns("col_cst_rate").Index
@@ -148,7 +161,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail.CurrentRow.Cells("col_cat_lst").Value Is Nothing Then
                             cbx_detail.SelectedValue = 0
                         Else
-                            cbx_detail.SelectedValue = dgv_detail.CurrentRow.Cells("col_cat_lst").Value
+                            cbx_detail.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_cat_lst"))
 
                         End If
                     End If
@@ -165,7 +178,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value Is Nothing Then
                             cbx_detail.SelectedValue = 0
                         Else
-                            cbx_detail.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_s_lst").Value
+                            cbx_detail.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_s_lst"))
 
                         End If
                     End If
@@ -182,7 +195,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value Is Nothing Then
                             cbx_detail.SelectedValue = 0
                         Else
-                            cbx_detail.SelectedValue = dgv_detail.CurrentRow.Cells("col_lng_t_lst").Value
+                            cbx_detail.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail.CurrentRow.Cells("col_lng_t_lst"))
 
                         End If
                     End If
@@ -211,7 +224,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value Is Nothing Then
                             cbx_detail_costs.SelectedValue = 0
                         Else
-                            cbx_detail_costs.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst").Value
+                            cbx_detail_costs.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_supp_lst"))
 
                         End If
                     End If
@@ -228,7 +241,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value Is Nothing Then
                             cbx_detail_costs.SelectedValue = 0
                         Else
-                            cbx_detail_costs.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst").Value
+                            cbx_detail_costs.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_cat_lst"))
 
                         End If
                     End If
@@ -245,7 +258,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value Is Nothing Then
                             cbx_detail_costs.SelectedValue = 0
                         Else
-                            cbx_detail_costs.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst").Value
+                            cbx_detail_costs.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_s_lst"))
 
                         End If
                     End If
@@ -262,7 +275,7 @@ Partial Public Class frm_orders_mdf
                         If dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value Is Nothing Then
                             cbx_detail_costs.SelectedValue = 0
                         Else
-                            cbx_detail_costs.SelectedValue = dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst").Value
+                            cbx_detail_costs.SelectedValue = m_varsys.fnc.f_dgv_cbx(dgv_detail_costs.CurrentRow.Cells("col_cst_lng_t_lst"))
 
                         End If
                     End If

@@ -628,7 +628,7 @@ Partial Public Class frm_suppliers_add
                             If dgv_services.CurrentRow.Cells("dgv_services_col_1").Value Is Nothing Then
                                 .SelectedValue = 0
                             Else
-                                .SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+                                .SelectedValue = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
                             End If
 
                         End If
@@ -670,7 +670,7 @@ Partial Public Class frm_suppliers_add
                             If dgv_services.CurrentRow.Cells("dgv_services_col_2").Value Is Nothing Then
                                 .SelectedValue = 0
                             Else
-                                .SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+                                .SelectedValue = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
                             End If
 
                         End If

@@ -213,15 +213,15 @@ Partial Public Class frm_suppliers_mdf
 #Region " DataGridView Events "
     ' ========================================================================
     Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
-        ' After every bind, the stored language ids are copied into the two pick columns so the
-        ' pickers show the saved choice. CellEndEdit copies them back the other way.
+        ' After every bind, the names of the stored language ids go into the two pick columns so
+        ' the pickers show the saved choice. CellEndEdit stores their ids back the other way.
         For Each dgvr As DataGridViewRow In dgv_services.Rows
             ' Only ids of 0 or more are copied, so a negative id leaves the pick cell as it was.
             If dgvr.Cells("dgv_services_col_id_slng").Value >= 0 Then
-                dgvr.Cells("dgv_services_col_1").Value = dgvr.Cells("dgv_services_col_id_slng").Value
+                dgvr.Cells("dgv_services_col_1").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_1"), dgvr.Cells("dgv_services_col_id_slng").Value)
             End If
             If dgvr.Cells("dgv_services_col_id_tlng").Value >= 0 Then
-                dgvr.Cells("dgv_services_col_2").Value = dgvr.Cells("dgv_services_col_id_tlng").Value
+                dgvr.Cells("dgv_services_col_2").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_2"), dgvr.Cells("dgv_services_col_id_tlng").Value)
             End If
         Next
     End Sub
@@ -487,7 +487,7 @@ Partial Public Class frm_suppliers_mdf
                             ' than keeping whatever the reused control last held.
                             dgvc_cbx_product.SelectedValue = 0
                         Else
-                            dgvc_cbx_product.SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_1").Value
+                            dgvc_cbx_product.SelectedValue = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
                         End If
                     End If
                 End If
@@ -510,7 +510,7 @@ Partial Public Class frm_suppliers_mdf
                         If dgv_services.CurrentRow.Cells("dgv_services_col_2").Value Is Nothing Then
                             dgvc_cbx_product.SelectedValue = 0
                         Else
-                            dgvc_cbx_product.SelectedValue = dgv_services.CurrentRow.Cells("dgv_services_col_2").Value
+                            dgvc_cbx_product.SelectedValue = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
                         End If
                     End If
                 End If
