@@ -294,6 +294,7 @@ Partial Public Class frm_orders_add
 
         ' record is valid : records a displayed in main form 
         frm_orders.lst_listing.SetSelected(0, True)
+        frm_orders.sub_flt() ' Mono (a host fault): its grids raise no DataBindingComplete once their lists are refilled, so the names are put again
         ' Selecting the first entry, recalculating and returning to the first tab show the new
         ' state of the orders list.
         frm_orders.sub_no_records(False)

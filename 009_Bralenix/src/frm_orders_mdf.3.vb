@@ -627,6 +627,7 @@ Partial Public Class frm_orders_mdf
         frm_orders.lst_year.Text = vstr_year
         ' Selecting index 0 requires lst_listing to hold at least one entry after the save.
         frm_orders.lst_listing.SetSelected(0, True)
+        frm_orders.sub_flt() ' Mono (a host fault): its grids raise no DataBindingComplete once their lists are refilled, so the names are put again
         frm_orders.sub_no_records(False)
 
         frm_orders.sub_calcul()

@@ -377,6 +377,7 @@ Partial Public Class frm_orders_mdf
         End With
 
         m_bnd.sub_bnd_ord_mdf()
+        dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises DataBindingComplete before the rows of a filtered list are made
 
     End Sub
 
