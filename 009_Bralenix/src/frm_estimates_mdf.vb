@@ -58,6 +58,7 @@ Public Class frm_estimates_mdf
                 ' recalculates the totals.
                 bnds_est.Filter = "[id_est] = '" & CInt(a_id) & "'"
                 bnds_dtl.Filter = "[id_est] = '" & CInt(a_id) & "'"
+                dgv_detail_DataBindingComplete1(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
             sub_calcul()
             lbl_subtitle.Text = txt_1.Text

@@ -151,6 +151,7 @@ Partial Public Class frm_suppliers_mdf
                 m_bnd.bnds_bnk.Filter = "[id_supp] = '" & CInt(a_id) & "'"
 
                 m_bnd.bnds_srv.Filter = "[id_supp] = '" & CInt(a_id) & "'"
+                dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_suppliers_mdf / sub_flt", Err.Description, m_varsys.gstr_appli)
