@@ -276,6 +276,21 @@ Public Class EstimateOrderTests
     End Sub
 
     <Fact>
+    Public Sub A_service_picked_by_keyboard_on_an_order_line_is_stored_as_its_id()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Keys", Sub(add)
+                                ' Picked by keyboard: Mono raises no SelectionChangeCommitted, its cell holds the name when the edit ends.
+                                Dim dgv As DataGridView = add.dgv_detail, row As DataGridViewRow = dgv.Rows(0)
+                                DirectCast(row.DataBoundItem, DataRowView)("id_cat") = 0
+                                dgv.Focus() : dgv.CurrentCell = row.Cells("col_cat_lst") : Application.DoEvents()
+                                dgv.BeginEdit(True) : CType(dgv.EditingControl, ComboBox).Text = "TRANSLATION" : dgv.NotifyCurrentCellDirty(True)
+                                dgv.EndEdit()
+                            End Sub)
+        Assert.Equal(1, m_bnd.adpt_dtl.GetData().Rows(0)("id_cat"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub An_order_is_modified_delivered_and_deleted()
         Dim frm As frm_orders = f_open(2)
         sub_add_ord("Website", Sub(add) m_bnd.ds.tbl_dtl_cst.Rows(m_bnd.ds.tbl_dtl_cst.Rows.Count - 1).Delete()) : sub_add_ord("Brochure")
