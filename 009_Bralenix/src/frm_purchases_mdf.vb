@@ -479,11 +479,11 @@ Public Class frm_purchases_mdf
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
 
         For Each row As System.Windows.Forms.DataGridViewRow In dgv_detail.Rows
-            ' The combo columns show the entries matching the id columns. A negative id leaves the
+            ' The combo columns show the names of the ids in the id columns. A negative id leaves the
             ' cell blank.
-            If row.Cells("col_cst_id_cat").Value >= 0 Then row.Cells("col_cst_cat_lst").Value = row.Cells("col_cst_id_cat").Value
-            If row.Cells("col_cst_id_lng_s").Value >= 0 Then row.Cells("col_cst_lng_s_lst").Value = row.Cells("col_cst_id_lng_s").Value
-            If row.Cells("col_cst_id_lng_t").Value >= 0 Then row.Cells("col_cst_lng_t_lst").Value = row.Cells("col_cst_id_lng_t").Value
+            If row.Cells("col_cst_id_cat").Value >= 0 Then row.Cells("col_cst_cat_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_cat_lst"), row.Cells("col_cst_id_cat").Value)
+            If row.Cells("col_cst_id_lng_s").Value >= 0 Then row.Cells("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_lng_s_lst"), row.Cells("col_cst_id_lng_s").Value)
+            If row.Cells("col_cst_id_lng_t").Value >= 0 Then row.Cells("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_lng_t_lst"), row.Cells("col_cst_id_lng_t").Value)
         Next
 
     End Sub
@@ -548,6 +548,7 @@ Public Class frm_purchases_mdf
             If IsNumeric(str_id_prch) Then
 
                 bnds_dtl_cst.Filter = "[id_prch] = '" & CInt(str_id_prch) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
                 If IsNumeric(str_supp) Then
                     If str_id_supp = "0" Then
                         bnds_mail.Filter = "[id_supp] = -1"
