@@ -364,9 +364,10 @@ Public Class frm_estimates_mdf
                     If r1.Cells("col_est_sel").Value = True Then r1.Selected = True
                 Next
                 For Each r2 As DataGridViewRow In dgv_detail.SelectedRows
-                    dgv_detail.Rows.Remove(r2)
+                    r2.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
             Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / bt_dlt", Err.Description, gstr_appli) : End Try
+            sub_calcul() ' the total without the lines deleted, as the orders' modify form recalculates
         End If
     End Sub
 

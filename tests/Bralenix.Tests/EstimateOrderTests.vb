@@ -213,6 +213,25 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_ticked_line_deleted_in_modify_leaves_the_table_and_the_total()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Manual") ' 120 + 60
+        Dim int_id = CInt(frm.h_lbl_id.Text)
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_qty").Value = 2).Cells("col_est_sel")
+                                              mdf.dgv_detail.CurrentCell.Value = True ' ticked, as Mono's cell holds it
+                                              TestSupport.AnswerDialogs(DialogResult.Yes)
+                                              mdf.bt_dlt.PerformClick() : Application.DoEvents()
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal(1, m_bnd.adpt_dtl.GetData().Select("id_est = " & int_id).Length)
+        Assert.Equal(120D, m_bnd.adpt_est.GetData().FindByid_est(int_id).est_total)
+        frm.Close()
+    End Sub
+
     ' Add on the orders screen opens frm_orders_add modally: an order for ACME at its address, a line
     ' of 100 and a cost of 40 from PRINTCO (quantities of 1000); act runs on the form before Validate.
     Private Shared Sub sub_add_ord(str_object As String, Optional act As Action(Of frm_orders_add) = Nothing)
