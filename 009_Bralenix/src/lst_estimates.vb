@@ -45,6 +45,8 @@ Public Class lst_estimates
         rpv.RefreshReport()
         sub_flt()
         lst_selection.Text = ""
+        ' Mono (a host fault) keeps the first customer selected behind the empty text: choosing it would change nothing.
+        lst_selection.SelectedIndex = -1
         rb_list_1.Checked = True
 
     End Sub
@@ -85,7 +87,7 @@ Public Class lst_estimates
 
 #Region "filter"
 
-    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_selection.SelectedValueChanged ' Mono raises no TextChanged on the first choice
         MyBase.lst_selection_TextChanged(sender, e)
 
         If lst_selection.Text = "" Then
