@@ -247,7 +247,7 @@ Public Class frm_estimates_add
         Try
             ' The order matters: f_est_add creates the estimate first and returns "Error" on
             ' failure, then the detail lines are pushed and reloaded, and only then is the
-            ' estimate row committed by sub_est_updt.
+            ' estimate row written, then sub_est_updt reloads the lists.
             Dim str_maj_est As String = m_records.f_est_add()
             ' Every exit path shows lst_year and lst_listing again, since they are hidden for the
             ' whole save.
@@ -258,6 +258,7 @@ Public Class frm_estimates_add
             m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
             m_bnd.adpt_dtl.Fill(m_bnd.ds.tbl_dtl)
             m_bnd.bnds_est.EndEdit()
+            m_bnd.adpt_est.Update(m_bnd.ds.tbl_est) ' an estimate not stored ends in the Catch below, as a failed f_est_add does, not in the success message
             m_records.sub_est_updt()
 
             'delete detail rows with all id 0
@@ -282,7 +283,7 @@ Public Class frm_estimates_add
             txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and the number just saved now exists
             Me.Close() : m_varsys.msg.sub_msg_311(str_est_reel, gstr_appli) : Exit Sub
         Catch ex As Exception
-            m_varsys.msg.sub_msg_000("frm_estimates_add / bt_validate", Err.Description, gstr_appli) : Me.bt_cancel.PerformClick() : Exit Sub
+            m_varsys.msg.sub_msg_000("frm_estimates_add / bt_validate", Err.Description, gstr_appli) : frm_estimates.lst_year.Visible = True : frm_estimates.lst_listing.Visible = True : Me.bt_cancel.PerformClick() : Exit Sub
         End Try
     End Sub
 
@@ -425,6 +426,7 @@ Public Class frm_estimates_add
     ''' closing.
     ''' </summary>
     Private Sub sub_cancel()
+        dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the reload below moves its current cell onto its new row, which adds an empty line the next add form trips on
         m_bnd.bnds_cust.CancelEdit()
         m_bnd.adpt_cust.Fill(m_bnd.ds.tbl_cust)
         m_bnd.bnds_ord.CancelEdit()

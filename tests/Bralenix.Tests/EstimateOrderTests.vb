@@ -131,6 +131,19 @@ Public Class EstimateOrderTests
     End Sub
 
     <Fact>
+    Public Sub An_estimate_not_stored_is_not_reported_added()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("First")
+        Dim tbl = m_bnd.adpt_est.GetData(), row = tbl.NewRow() ' another estimate stored under the number the add form gives next
+        row("id_est") = 2 : row("id_cust") = 0 : row("id_cont") = 0 : row("id_ord") = 0 : row("id_prs") = 1 : row("id_appli_leg") = 0
+        tbl.Rows.Add(row) : m_bnd.adpt_est.Update(tbl)
+        f_add_est("Manual")
+        Assert.Contains("UNIQUE", TestSupport.Shown(0))
+        Assert.DoesNotContain(TestSupport.Shown, Function(str) str.Contains("added successfully"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
