@@ -329,6 +329,10 @@ Module m_records
             Dim row As ds_frm.tbl_estRow = tbl.FindByid_est(CInt(frm_estimates_mdf.h_lbl_id.Text))
 
             With frm_estimates_mdf
+                ' Mono (a host fault): each value written refreshes the boxes bound to this row, so the total the screen computed is taken first.
+                If IsNumeric(.txt_totalht.Text) Then
+                    row.est_total = CDec(.txt_totalht.Text)
+                End If
                 row.id_est = CInt(.h_lbl_id.Text)
                 If IsNumeric(.h_lbl_id_cust.Text) Then
                     row.id_cust = CInt(.h_lbl_id_cust.Text)
@@ -348,9 +352,6 @@ Module m_records
                 row.est_object = .txt_object.Text
                 row.est_terms = .txt_due_date.Text
                 row.est_comments = .txt_comment.Text
-                If IsNumeric(.txt_totalht.Text) Then
-                    row.est_total = CDec(.txt_totalht.Text)
-                End If
                 row.est_cur_issued = .lbl_cur.Text
                 ' This CDec is not guarded by IsNumeric. A blank or non-numeric rate throws, and
                 ' the whole change returns "error".
