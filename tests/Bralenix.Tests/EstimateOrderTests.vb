@@ -131,6 +131,19 @@ Public Class EstimateOrderTests
     End Sub
 
     <Fact>
+    Public Sub An_estimate_not_stored_is_not_reported_added()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("First")
+        Dim tbl = m_bnd.adpt_est.GetData(), row = tbl.NewRow() ' another estimate stored under the number the add form gives next
+        row("id_est") = 2 : row("id_cust") = 0 : row("id_cont") = 0 : row("id_ord") = 0 : row("id_prs") = 1 : row("id_appli_leg") = 0
+        tbl.Rows.Add(row) : m_bnd.adpt_est.Update(tbl)
+        f_add_est("Manual")
+        Assert.Contains("UNIQUE", TestSupport.Shown(0))
+        Assert.DoesNotContain(TestSupport.Shown, Function(str) str.Contains("added successfully"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
@@ -210,6 +223,25 @@ Public Class EstimateOrderTests
         Assert.Equal(0, m_bnd.adpt_ord.GetData().Rows(0)("id_est"))
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord") & " And id_est = 0").Length)
 
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_ticked_line_deleted_in_modify_leaves_the_table_and_the_total()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Manual") ' 120 + 60
+        Dim int_id = CInt(frm.h_lbl_id.Text)
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_qty").Value = 2).Cells("col_est_sel")
+                                              mdf.dgv_detail.CurrentCell.Value = True ' ticked, as Mono's cell holds it
+                                              TestSupport.AnswerDialogs(DialogResult.Yes)
+                                              mdf.bt_dlt.PerformClick() : Application.DoEvents()
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal(1, m_bnd.adpt_dtl.GetData().Select("id_est = " & int_id).Length)
+        Assert.Equal(120D, m_bnd.adpt_est.GetData().FindByid_est(int_id).est_total)
         frm.Close()
     End Sub
 
