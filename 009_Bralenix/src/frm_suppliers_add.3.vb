@@ -59,6 +59,8 @@ Partial Public Class frm_suppliers_add
                 Exit Sub
             End If
 
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
+            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
             '/ UPDATE VOLET POINTES
             '/ ===============================================================
             m_records.sub_supp_updt()
