@@ -12,7 +12,8 @@ Public Class CustomerSupplierTests
         Bralenix.My.MySettings.Default.Reset()
     End Sub
 
-    ' Adds a customer through frm_customers_add with one row in each address, phone and mail grid.
+    ' Adds a customer through frm_customers_add with one row in each address, phone and mail grid
+    ' (none without a mail).
     Private Shared Function AddCustomer(str_name As String, str_web As String, str_mail As String) As frm_customers
         Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
         If Not frm_c.Visible Then frm_c.Show() : Application.DoEvents()
@@ -21,9 +22,9 @@ Public Class CustomerSupplierTests
         frm.txt_1.Text = str_name
         frm.txt_link_web.Text = str_web
         Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
-        For Each grid In {({m_bnd.ds.tbl_addr, "addr_1", "1 Main Street"}), ({m_bnd.ds.tbl_faddr, "faddr_1", "PO Box 9"}),
+        For Each grid In If(str_mail Is Nothing, {}, {({m_bnd.ds.tbl_addr, "addr_1", "1 Main Street"}), ({m_bnd.ds.tbl_faddr, "faddr_1", "PO Box 9"}),
                           ({m_bnd.ds.tbl_phone, "phone", "0102030405"}), ({m_bnd.ds.tbl_mail, "mail", str_mail}),
-                          ({m_bnd.ds.tbl_bnk, "bnk_iban", "FR76 0000"})}
+                          ({m_bnd.ds.tbl_bnk, "bnk_iban", "FR76 0000"})})
             Dim row As DataRow = CType(grid(0), DataTable).NewRow()
             row(CStr(grid(1))) = grid(2) : row("id_cust") = int_id
             CType(grid(0), DataTable).Rows.Add(row)
@@ -51,6 +52,37 @@ Public Class CustomerSupplierTests
         Assert.Equal({"Acme", "0102030405", "info@acme.example"}, {lst.dgv_list.Rows(0).Cells("dgv_list_col_1").Value,
                      lst.dgv_list.Rows(0).Cells("dgv_list_col_2").Value, lst.dgv_list.Rows(0).Cells("dgv_list_col_5").Value})
         lst.Close() : frm_c.Close()
+    End Sub
+
+    ' The browse screen clears the boxes of an invoicing address the customer has not.
+    <Fact>
+    Public Sub A_customer_without_invoicing_address_is_browsed_without_the_previous_ones()
+        TestSupport.OpenData()
+        AddCustomer("Acme", "", "info@acme.example")
+        Dim frm_c = AddCustomer("Beta", "", Nothing)
+        Assert.Equal({"Beta", ""}, {frm_c.txt_1.Text, frm_c.txt_faddr_1.Text})
+        frm_c.Close()
+    End Sub
+
+    ' Customers › Modify: a phone typed into the new row (its note cell left in edit) is saved.
+    <Fact>
+    Public Sub A_phone_typed_into_the_modify_forms_new_row_is_saved()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        Dim dgv As DataGridView = frm_m.dgv_phone
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "0607080910" : dgv.EndEdit()
+        dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_phone_col_2") : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0102030405", "0607080910"}, tbl.Select("id_cust = " & frm_c.h_lbl_id.Text, "id_phone").Select(Function(r) CStr(r("phone"))))
+        frm_c.Close()
     End Sub
 
     <Fact>
@@ -147,9 +179,10 @@ Public Class CustomerSupplierTests
         Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
         frm_m.Show() : Application.DoEvents()
         frm_m.txt_1.Text = "Lingua Ltd" : frm_m.txt_1.DataBindings("Text").WriteValue()
+        frm_m.txt_link_web.Text = "http://lingua.example" : frm_m.txt_link_web.DataBindings("Text").WriteValue()
         TestSupport.AnswerDialogs()
         frm_m.bt_validate.PerformClick() : Application.DoEvents()
-        Assert.Equal("Lingua Ltd", m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_name)
+        Assert.Equal({"Lingua Ltd", "http://lingua.example"}, {m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_name, m_bnd.adpt_supp.GetData().FindByid_supp(int_id).supp_web})
 
         Assert.Contains("tbl_srv_rpt: 1 rows", TestSupport.PrintedBy(frm_s.bt_print))
 
