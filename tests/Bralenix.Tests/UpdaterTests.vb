@@ -34,6 +34,26 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
+    Public Sub Ok_ends_the_program_running_as_a_mono_process_of_Bralenix_exe()
+        ' the program as it runs here: "mono <folder>/Bralenix.exe" (a copy of the Updater, waiting on its screen)
+        ' (OK ends every such process of this host, as the Updater does)
+        File.Copy(Path.Combine(AppContext.BaseDirectory, "Updater.exe"), Path.Combine(str_app, "Bralenix.exe"))
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(str_app, "Bralenix.exe") & """ EN """ & str_app & """") With {.UseShellExecute = False}
+        psi.EnvironmentVariables("MONO_PATH") = AppContext.BaseDirectory
+        Using prcss As Process = Process.Start(psi)
+            Threading.Thread.Sleep(2000)
+            Assert.False(prcss.HasExited)
+            Dim frm As Form = Updater.My.MyProject.Forms.frm_open
+            frm.Show()
+            CType(frm.Controls("bt_ok"), Button).PerformClick()
+            Updater.My.MyProject.Forms.frm_updt.Dispose()
+            Dim b_ended As Boolean = prcss.WaitForExit(5000)
+            If Not b_ended Then prcss.Kill()
+            Assert.True(b_ended)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Update_downloads_the_zip_and_unpacks_it_over_the_existing_files()
         ' the update served from a folder (WebClient reads file:// as it reads http://updates.example)
         Dim str_src As String = Directory.CreateDirectory(Path.Combine(str_app, "web")).FullName
