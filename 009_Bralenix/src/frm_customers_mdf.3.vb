@@ -311,15 +311,15 @@ Partial Public Class frm_customers_mdf
 
     Private Sub dgv_addr_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellClick
 
-        Dim int_checkbox As Integer = dgv_addr.CurrentCell.ColumnIndex
+        Dim int_checkbox As Integer = e.ColumnIndex ' Mono (a host fault): it raises CellClick as the mouse goes down, before the current cell moves to the cell clicked
         Dim int_ord As Integer
         Dim int_inv As Integer
         Dim str_sel As String
 
-        ' Column 0 is the tick column. The column comes from CurrentCell, not from e.
-        If int_checkbox = 0 Then
+        ' Column 0 is the tick column.
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 Then
 
-            str_sel = dgv_addr.CurrentRow.Cells("addr_id").Value.ToString()
+            str_sel = dgv_addr.Rows(e.RowIndex).Cells("addr_id").Value.ToString()
 
             '1. FILTER
             bnds_ord.Filter = "[id_addr] = '" + str_sel + "'"
@@ -334,9 +334,9 @@ Partial Public Class frm_customers_mdf
                 msg.sub_msg_320("", int_ord, "", int_inv, gstr_appli)
                 ' Locking the tick keeps an address that orders refer to from being marked for
                 ' deletion.
-                dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = True
+                dgv_addr.Rows(e.RowIndex).Cells("col_addr_sel").ReadOnly = True
             Else
-                dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = False
+                dgv_addr.Rows(e.RowIndex).Cells("col_addr_sel").ReadOnly = False
             End If
 
         End If
@@ -345,14 +345,14 @@ Partial Public Class frm_customers_mdf
 
     Private Sub dgv_faddr_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellClick
 
-        Dim int_checkbox As Integer = dgv_faddr.CurrentCell.ColumnIndex
+        Dim int_checkbox As Integer = e.ColumnIndex ' Mono (a host fault): it raises CellClick as the mouse goes down, before the current cell moves to the cell clicked
         Dim int_ord As Integer
         Dim int_inv As Integer
         Dim str_sel As String
 
-        If int_checkbox = 0 Then
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 Then
 
-            str_sel = dgv_faddr.CurrentRow.Cells("faddr_id").Value.ToString()
+            str_sel = dgv_faddr.Rows(e.RowIndex).Cells("faddr_id").Value.ToString()
 
             '1. FILTER
             bnds_ord.Filter = "[id_faddr] = '" + str_sel + "'"
@@ -363,9 +363,9 @@ Partial Public Class frm_customers_mdf
 
             If int_ord > 0 Then
                 msg.sub_msg_320("", int_ord, "", int_inv, gstr_appli)
-                dgv_faddr.CurrentRow.Cells("col_faddr_sel").ReadOnly = True
+                dgv_faddr.Rows(e.RowIndex).Cells("col_faddr_sel").ReadOnly = True
             Else
-                dgv_faddr.CurrentRow.Cells("col_faddr_sel").ReadOnly = False
+                dgv_faddr.Rows(e.RowIndex).Cells("col_faddr_sel").ReadOnly = False
             End If
 
         End If

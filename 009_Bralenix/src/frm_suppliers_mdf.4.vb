@@ -230,11 +230,11 @@ Partial Public Class frm_suppliers_mdf
     ' ========================================================================
     Private Sub dgv_addr_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellClick
         ' Only clicks in column 0 are checked. Other columns are ignored.
-        Select Case dgv_addr.CurrentCell.ColumnIndex
+        Select Case If(e.RowIndex >= 0, e.ColumnIndex, -1) ' Mono (a host fault): it raises CellClick as the mouse goes down, before the current cell moves to the cell clicked
             Case 0
                 ' This local str_id_supp hides the form-level field of the same name within this
                 ' block.
-                Dim str_id_supp As String = dgv_addr.CurrentRow.Cells("addr_id_supp").Value.ToString
+                Dim str_id_supp As String = dgv_addr.Rows(e.RowIndex).Cells("addr_id_supp").Value.ToString
 
                 ' ----------------------------------------------------------------
                 ' check if prchse/co existing
@@ -247,9 +247,9 @@ Partial Public Class frm_suppliers_mdf
                 Dim int = bnds_prch.Count
                 If int > 0 Then
                     msg.sub_msg_320("", "", int, "", gstr_appli)
-                    dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = True
+                    dgv_addr.Rows(e.RowIndex).Cells("col_addr_sel").ReadOnly = True
                 Else
-                    dgv_addr.CurrentRow.Cells("col_addr_sel").ReadOnly = False
+                    dgv_addr.Rows(e.RowIndex).Cells("col_addr_sel").ReadOnly = False
                 End If
 
         End Select
