@@ -82,11 +82,13 @@ Partial Public Class frm_orders_add
         ' Each new detail line takes the current order id. CInt throws if str_id_ord is not
         ' numeric.
         dgv_detail.CurrentRow.Cells("col_id_ord").Value = CInt(str_id_ord)
+        dgv_detail_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_detail.CurrentRow)) ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the line the user adds gets its id here
     End Sub
 
     Private Sub dgv_detail_costs_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail_costs.UserAddedRow
         ' Each new cost line takes the current order id in the same way.
         dgv_detail_costs.CurrentRow.Cells("col_cst_id_ord").Value = CInt(str_id_ord)
+        dgv_detail_costs_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_detail_costs.CurrentRow)) ' Mono (a host fault): as the detail grid
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded

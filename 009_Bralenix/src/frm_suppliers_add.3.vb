@@ -422,7 +422,14 @@ Partial Public Class frm_suppliers_add
             End If
         End If
         '/ --------------------------------------------------------------------------------------------
+        ' Mono (a host fault): the service typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it;
+        ' Tab out of its last cell leaves the grid, which drops that row: it is ended before.
+        If dgv_services.CurrentCell.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then m_bnd.bnds_srv.EndEdit() : Me.BeginInvoke(New MethodInvoker(AddressOf sub_srv_end))
 
+    End Sub
+    Private Sub sub_srv_end()
+        m_bnd.bnds_srv.EndEdit()
+        m_bnd.bnds_srv.ResetBindings(False) ' Mono (a host fault): its grid rebuilt while the service was typed keeps a dead row; rebuilt again, it ends on a new row
     End Sub
 
 #End Region
@@ -753,6 +760,7 @@ Partial Public Class frm_suppliers_add
     ''' </summary>
     Private Sub dgv_services_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_services.UserAddedRow
         dgv_services.CurrentRow.Cells("dgv_services_col_id_supp").Value = CInt(h_lbl_id.Text)
+        dgv_services_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_services.CurrentRow)) ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the service the user adds gets its id here
     End Sub
 
 #End Region
