@@ -387,7 +387,7 @@ Partial Public Class frm_suppliers_add
     ''' <summary>
     ''' The two combo columns hold the user's choice. Ending an edit stores its id in the matching id
     ''' column: dgv_services_col_1 into dgv_services_col_id_slng, and dgv_services_col_2 into
-    ''' dgv_services_col_id_tlng. An empty choice stores 0.
+    ''' dgv_services_col_id_tlng. An empty cell stores nothing.
     ''' </summary>
     Private Sub dgv_services_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_services.CellEndEdit
 
@@ -399,9 +399,8 @@ Partial Public Class frm_suppliers_add
 
         '/ dgv_services_col_1
         '/ --------------------------------------------------------------------------------------------
-        If dgv_services.CurrentCell.ColumnIndex = index_1 Then
-            ' Only Nothing counts as empty here. A DBNull value is not Nothing and gets the id of
-            ' the list's empty item.
+        If dgv_services.CurrentCell.ColumnIndex = index_1 AndAlso dgv_services.CurrentRow.Cells("dgv_services_col_1").Value & "" <> "" Then ' Mono (a host fault): the grid rebuilt after a service ends its edit again on a cell left empty
+            ' An empty cell (Nothing or DBNull) leaves the stored id as it is.
             If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_1").Value) Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
             Else
@@ -412,9 +411,8 @@ Partial Public Class frm_suppliers_add
 
         '/ dgv_services_col_2
         '/ --------------------------------------------------------------------------------------------
-        If dgv_services.CurrentCell.ColumnIndex = index_2 Then
-            ' Same rule as for the first combo column: Nothing stores 0, and any other value,
-            ' DBNull included, stores the id of its item.
+        If dgv_services.CurrentCell.ColumnIndex = index_2 AndAlso dgv_services.CurrentRow.Cells("dgv_services_col_2").Value & "" <> "" Then
+            ' Same rule as for the first combo column: an empty cell leaves the stored id as it is.
             If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_2").Value) Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = 0
             Else
