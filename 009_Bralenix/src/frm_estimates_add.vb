@@ -333,11 +333,7 @@ Public Class frm_estimates_add
         End Select
         sub_calcul()
         ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
-        If dgv_detail.CurrentCell.ColumnIndex = int_qty Then Me.BeginInvoke(New MethodInvoker(AddressOf sub_dtl_end))
-    End Sub
-    Private Sub sub_dtl_end()
-        m_bnd.bnds_dtl.EndEdit()
-        m_bnd.bnds_dtl.ResetBindings(False) ' Mono (a host fault): its grid rebuilt while the line was typed keeps a dead row; rebuilt again, it ends on a new row
+        If dgv_detail.CurrentCell.ColumnIndex = int_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl)
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod

@@ -438,12 +438,8 @@ Partial Public Class frm_orders_add
 
         sub_calcul()
         ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf sub_dtl_end), m_bnd.bnds_dtl)
+        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl)
 
-    End Sub
-    Private Sub sub_dtl_end(ByVal bnds As BindingSource)
-        bnds.EndEdit()
-        bnds.ResetBindings(False) ' Mono (a host fault): its grid rebuilt while the line was typed keeps a dead row; rebuilt again, it ends on a new row
     End Sub
 
     Private Sub dgv_detail_costs_CellEndEdit(ByVal sender As Object, _
@@ -502,7 +498,7 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf sub_dtl_end), m_bnd.bnds_dtl_cst) ' Mono (a host fault): as the detail grid
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl_cst) ' Mono (a host fault): as the detail grid
 
     End Sub
 

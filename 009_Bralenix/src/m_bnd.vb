@@ -133,4 +133,14 @@ Partial Module m_bnd
   Friend bnds_prch_delivery As BindingSource = New BindingSource, adpt_prch_delivery As ds_lstTableAdapters.tbl_prch_delivery_adpt = New ds_lstTableAdapters.tbl_prch_delivery_adpt
   Friend bnds_prch_paid As BindingSource = New BindingSource, adpt_prch_paid As ds_lstTableAdapters.tbl_prch_paid_adpt = New ds_lstTableAdapters.tbl_prch_paid_adpt
 
+  ''' <summary>
+  ''' Mono (a host fault): ends the record typed into a grid's new row where no other row can end it
+  ''' (bnds_mono), posted by the add forms once a line is typed. Its grid, rebuilt while the record
+  ''' was typed, keeps a dead row; rebuilt again, it ends on a new row.
+  ''' </summary>
+  Friend Sub sub_bnds_end(ByVal bnds As BindingSource)
+    bnds.EndEdit()
+    bnds.ResetBindings(False)
+  End Sub
+
 End Module
