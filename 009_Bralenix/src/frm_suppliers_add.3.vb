@@ -401,11 +401,7 @@ Partial Public Class frm_suppliers_add
         '/ --------------------------------------------------------------------------------------------
         If dgv_services.CurrentCell.ColumnIndex = index_1 AndAlso dgv_services.CurrentRow.Cells("dgv_services_col_1").Value & "" <> "" Then ' Mono (a host fault): the grid rebuilt after a service ends its edit again on a cell left empty
             ' An empty cell (Nothing or DBNull) leaves the stored id as it is.
-            If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_1").Value) Then
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
-            Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
-            End If
+            dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
         End If
         '/ --------------------------------------------------------------------------------------------
 
@@ -413,21 +409,13 @@ Partial Public Class frm_suppliers_add
         '/ --------------------------------------------------------------------------------------------
         If dgv_services.CurrentCell.ColumnIndex = index_2 AndAlso dgv_services.CurrentRow.Cells("dgv_services_col_2").Value & "" <> "" Then
             ' Same rule as for the first combo column: an empty cell leaves the stored id as it is.
-            If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_2").Value) Then
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = 0
-            Else
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
-            End If
+            dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
         End If
         '/ --------------------------------------------------------------------------------------------
         ' Mono (a host fault): the service typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it;
         ' Tab out of its last cell leaves the grid, which drops that row: it is ended before.
-        If dgv_services.CurrentCell.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then m_bnd.bnds_srv.EndEdit() : Me.BeginInvoke(New MethodInvoker(AddressOf sub_srv_end))
+        If dgv_services.CurrentCell.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then m_bnd.bnds_srv.EndEdit() : Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_srv)
 
-    End Sub
-    Private Sub sub_srv_end()
-        m_bnd.bnds_srv.EndEdit()
-        m_bnd.bnds_srv.ResetBindings(False) ' Mono (a host fault): its grid rebuilt while the service was typed keeps a dead row; rebuilt again, it ends on a new row
     End Sub
 
 #End Region
