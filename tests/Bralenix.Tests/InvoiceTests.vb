@@ -159,14 +159,19 @@ Public Class InvoiceTests
         Assert.Empty(TestSupport.Shown)
     End Sub
 
-    <Fact>
-    Public Sub Invoices_modified_one_after_another_each_keep_their_own_values()
+    ' Two orders invoiced one per order, then Start screen › Invoices.
+    Private Function TwoInvoicesOnScreen() As frm_invoices
         sub_data()
         TestSupport.AnswerDialogs()
         sub_invoicing("bt_separate", 2)
         Fm.frm_start.bt_cmd_4.PerformClick()
         Application.DoEvents()
-        Dim frm As frm_invoices = Fm.frm_invoices
+        Return Fm.frm_invoices
+    End Function
+
+    <Fact>
+    Public Sub Invoices_modified_one_after_another_each_keep_their_own_values()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
         Dim str_y As String = Format(Today, "yy")
         Dim lst_nb As New List(Of String)
         For Each str_obj In {"Second", "First"}
@@ -187,12 +192,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub An_invoice_is_settled_printed_previewed_and_a_paid_one_is_kept_from_deletion()
-        sub_data()
-        TestSupport.AnswerDialogs()
-        sub_invoicing("bt_separate", 2)
-        Fm.frm_start.bt_cmd_4.PerformClick()
-        Application.DoEvents()
-        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
         Dim str_y As String = Format(Today, "yy")
         Assert.Equal("INV-" & str_y & "-002", frm.txt_1.Text)
 
