@@ -273,6 +273,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnbnk_note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_bnk}, true))
             Me.columnid_bnk.AutoIncrement = true
+            Me.columnid_bnk.AutoIncrementSeed = 1 ' 0 means none to the code (prints): ids start at 1, as SQL Server Compact's identity
             Me.columnid_bnk.AllowDBNull = false
             Me.columnid_bnk.Unique = true
             Me.columnid_cust.AllowDBNull = false

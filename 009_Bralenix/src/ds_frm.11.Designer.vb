@@ -59,6 +59,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnaddr_country)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_addr}, true))
             Me.columnid_addr.AutoIncrement = true
+            Me.columnid_addr.AutoIncrementSeed = 1 ' 0 means none to the code (orders, prints): ids start at 1, as SQL Server Compact's identity
             Me.columnid_addr.AllowDBNull = false
             Me.columnid_addr.Unique = true
             Me.columnid_cust.AllowDBNull = false

@@ -80,6 +80,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columncont_note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_cont}, true))
             Me.columnid_cont.AutoIncrement = true
+            Me.columnid_cont.AutoIncrementSeed = 1 ' 0 means none to the code (orders): ids start at 1, as SQL Server Compact's identity
             Me.columnid_cont.AllowDBNull = false
             Me.columnid_cont.Unique = true
             Me.columnid_cust.AllowDBNull = false
@@ -407,6 +408,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columnleg_note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_leg}, true))
             Me.columnid_leg.AutoIncrement = true
+            Me.columnid_leg.AutoIncrementSeed = 1 ' 0 means none to the code (prints): ids start at 1, as SQL Server Compact's identity
             Me.columnid_leg.AllowDBNull = false
             Me.columnid_leg.Unique = true
             Me.columnid_cust.AllowDBNull = false
