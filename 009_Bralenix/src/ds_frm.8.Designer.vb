@@ -313,6 +313,7 @@ Partial Public Class ds_frm
             MyBase.Columns.Add(Me.columncust_note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_cust}, true))
             Me.columnid_cust.AutoIncrement = true
+            Me.columnid_cust.AutoIncrementSeed = 1 ' frm_estimates gives a new customer's order Max + 1, or 1 when there is none: ids start at 1, as SQL Server Compact's identity
             Me.columnid_cust.AllowDBNull = false
             Me.columnid_cust.Unique = true
             Me.columncust_rdate.DefaultValue = CType("",String)
