@@ -85,6 +85,31 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Add: two mails, each with a note, typed one after the other into the grid's new row.
+    <Fact>
+    Public Sub Two_mails_with_notes_typed_into_the_add_forms_grid_are_saved()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Acme"
+        Dim dgv As DataGridView = frm.dgv_mail
+        dgv.Focus()
+        For Each str_mail In {"a@acme.example", "b@acme.example"}
+            dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_mail_col_1") : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_mail : dgv.EndEdit()
+            dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_mail_col_2") : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = "sales" : dgv.EndEdit() : Application.DoEvents()
+        Next
+        TestSupport.AnswerDialogs()
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
+        Assert.Equal({"a@acme.example sales", "b@acme.example sales"}, tbl.Select("id_cust = " & frm_c.h_lbl_id.Text, "id_mail").Select(Function(r) r("mail") & " " & r("mail_inf")))
+        frm_c.Close()
+    End Sub
+
     <Fact>
     Public Sub A_customer_without_a_name_is_refused_with_the_programs_message()
         TestSupport.OpenData()
