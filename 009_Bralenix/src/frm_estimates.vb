@@ -197,6 +197,7 @@ Public Class frm_estimates
                     Dim tbl_cust As New DataTable
                     tbl_cust = m_bnd.ds.tbl_cust
                     Dim row_cust As DataRow = tbl_cust.NewRow()
+                    row_cust("id_cust") = _id_cust ' the id its order names
                     row_cust("cust_rdate") = Today.ToShortDateString()
                     row_cust("cust_name") = h_est_cust.Text
                     row_cust("cust_reg") = "y"
