@@ -446,7 +446,6 @@ Public Class frm_estimates_add
                 ' gives "58", and an empty table gives "1".
                 Dim i_max As Integer = m_bnd.ds.tbl_est.Compute("Max(id_est)", Nothing) : i_max += 1 : str_id_est = i_max
             End If
-            h_lbl_id.Text = str_id_est
             If m_bnd.ds.tbl_est.Rows.Count < 1 Then
                 txt_1.Text = m_varsys.nb_add.f_nb_estimates(gstr_lng, Nothing)
             Else
@@ -469,6 +468,7 @@ Public Class frm_estimates_add
             ' Both the estimate and the detail bindings are narrowed to the new id, so the form
             ' shows only this estimate and its lines.
             m_bnd.bnds_est.Filter = "[id_est] = '" & str_id_est & "'"
+            h_lbl_id.Text = str_id_est ' Mono (a host fault): a label bound to a list filtered empty keeps its last id, that of the estimate the listing was moved onto above
 
             h_lbl_id_cust.Text = "0" : h_lbl_id_cont.Text = "0"
             h_lbl_id_ord.Text = "0" : h_est_year.Text = Year(Now)

@@ -144,6 +144,16 @@ Public Class EstimateOrderTests
     End Sub
 
     <Fact>
+    Public Sub An_estimate_added_while_an_older_one_is_browsed_gets_the_next_id()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("First") : f_add_est("Second")
+        frm.lst_listing.SelectedIndex = 1 : Application.DoEvents() ' the first estimate chosen in the listing
+        f_add_est("Third")
+        Assert.Equal({"1 First", "2 Second", "3 Third"}, m_bnd.adpt_est.GetData().Select(Function(r) r.id_est & " " & r.est_object))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub An_estimate_is_modified_converted_into_an_order_and_printed()
         Dim frm As frm_estimates = f_open(1)
         Dim str_nb = f_add_est("Manual")
