@@ -27,6 +27,7 @@ Public Class frm_estimates_add
         m_colors.sub_clr_estimates_add()
         m_design.sub_dsgn_estimates_add()
 
+        If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SelectedIndex = 0 ' Mono (a host fault): moved in sub_dft_values, once this form is bound, it put that estimate into the grid, which then failed at the next click or Tab
         sub_start()
         If gstr_error = "error" Then gstr_error = "" : Me.Close()
         str_est_flt = m_bnd.bnds_est.Filter.ToString
@@ -468,7 +469,7 @@ Public Class frm_estimates_add
             ' Both the estimate and the detail bindings are narrowed to the new id, so the form
             ' shows only this estimate and its lines.
             m_bnd.bnds_est.Filter = "[id_est] = '" & str_id_est & "'"
-            h_lbl_id.Text = str_id_est ' Mono (a host fault): a label bound to a list filtered empty keeps its last id, that of the estimate the listing was moved onto above
+            h_lbl_id.Text = str_id_est ' Mono (a host fault): a label bound to a list filtered empty keeps its last id, that of the estimate the year or listing above moved onto
 
             h_lbl_id_cust.Text = "0" : h_lbl_id_cont.Text = "0"
             h_lbl_id_ord.Text = "0" : h_est_year.Text = Year(Now)
