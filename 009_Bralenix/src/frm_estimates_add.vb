@@ -470,6 +470,7 @@ Public Class frm_estimates_add
             ' shows only this estimate and its lines.
             m_bnd.bnds_est.Filter = "[id_est] = '" & str_id_est & "'"
             h_lbl_id.Text = str_id_est ' Mono (a host fault): a label bound to a list filtered empty keeps its last id, that of the estimate the year or listing above moved onto
+            txt_object.Text = "" : txt_due_date.Text = "" : txt_comment.Text = "" : txt_note.Text = "" ' Mono (a host fault): boxes bound to a list filtered empty keep the text of the estimate shown before
 
             h_lbl_id_cust.Text = "0" : h_lbl_id_cont.Text = "0"
             h_lbl_id_ord.Text = "0" : h_est_year.Text = Year(Now)

@@ -97,7 +97,7 @@ Public Class EstimateOrderTests
         sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
                                               add.rb_registred.Checked = True : add.rb_registred.PerformClick()
                                               add.lst_customers.SelectedValue = 1
-                                              add.txt_object.Text = str_object
+                                              add.txt_object.Text &= str_object ' typed: added to what the box holds
                                               add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
                                               sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 0.12D, 1000)
                                               sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 30, 2)
@@ -144,7 +144,7 @@ Public Class EstimateOrderTests
     End Sub
 
     <Fact>
-    Public Sub An_estimate_added_while_an_older_one_is_browsed_gets_the_next_id()
+    Public Sub An_estimate_added_while_an_older_one_is_browsed_gets_the_next_id_and_its_own_subject()
         Dim frm As frm_estimates = f_open(1)
         f_add_est("First") : f_add_est("Second")
         frm.lst_listing.SelectedIndex = 1 : Application.DoEvents() ' the first estimate chosen in the listing
