@@ -616,6 +616,16 @@ Partial Public Class frm_customers_mdf
         dgv_bnk.CurrentRow.Cells("bnk_id_cust").Value = CInt(h_lbl_id.Text)
     End Sub
 
+    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
+        ' Mono (a host fault): a row typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end).
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender)
+    End Sub
+
+    Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_faddr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
+        ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell, not the cell clicked.
+        If sender.CurrentCell.ColumnIndex = 0 Then Me.BeginInvoke(New Action(Of DataGridViewCell)(Sub(c) sender.CurrentCell = c), sender.CurrentRow.Cells(1))
+    End Sub
+
     Private Sub dgv_addr_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.DefaultValuesNeeded
 
         Dim int_newid As Integer
