@@ -443,6 +443,10 @@ Partial Public Class frm_suppliers
                 bnds_srv.Filter = "[id_supp] = '" + CStr(CInt(a_id)) + "'"
                 dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
+            ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous supplier's text.
+            For Each bnds As BindingSource In {bnds_addr, bnds_leg, bnds_bnk}
+                If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
+            Next
 
             ' legal entity labels
             lbl_addr_nb.Text = fnc.f_position(bnds_addr)

@@ -194,6 +194,16 @@ Public Class CustomerSupplierTests
         sel.Close() : frm_s.Close()
     End Sub
 
+    ' The browse screen clears the address boxes of a supplier without an address.
+    <Fact>
+    Public Sub A_supplier_without_address_is_browsed_without_the_previous_ones()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        frm_s.sub_flt(99)
+        Assert.Equal("", frm_s.txt_addr_1.Text)
+        frm_s.Close()
+    End Sub
+
     <Fact>
     Public Sub A_supplier_is_modified_printed_and_deleted()
         TestSupport.OpenData()
