@@ -742,12 +742,7 @@ Partial Public Class frm_suppliers_add
     End Sub
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
         ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow).
-        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf sub_dgv_end), sender)
-    End Sub
-    Private Sub sub_dgv_end(ByVal dgv As DataGridView)
-        dgv.AllowUserToAddRows = False ' Mono (a host fault): a row ended while its grid holds it as the new row crashes in the grid's CancelEdit, as on validate
-        dgv.DataSource.EndEdit()
-        dgv.AllowUserToAddRows = True
+        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
 
     ''' <summary>

@@ -157,4 +157,15 @@ Partial Module m_bnd
     sub_bnds_end(dgv.DataSource)
   End Sub
 
+  ''' <summary>
+  ''' Mono (a host fault): ends the record typed into an add form's grid, where no other row can end
+  ''' it (bnds_mono), posted once its last cell is typed. A row ended while its grid holds it as the
+  ''' new row crashes in the grid's CancelEdit: the new row is taken away meanwhile, as on validate.
+  ''' </summary>
+  Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
+    dgv.AllowUserToAddRows = False
+    dgv.DataSource.EndEdit()
+    dgv.AllowUserToAddRows = True
+  End Sub
+
 End Module
