@@ -30,6 +30,7 @@ Public Class frm_customers_add
 
         m_bnd.bnds_cust.Filter = "[id_cust] = '-1'" : sub_flt("-1") ' Mono (a host fault): boxes and grids bound to the record browsed keep it (grids a dead current cell) once filtered to the new one
         Call sub_start()
+        m_bnd.bnds_cont.Sort = "id_cont" ' Mono (a host fault): a contact typed, sorted in by name, took the cell in edit of the row before it (its id: UNIQUE constraint failed); sorted by name again once saved or cancelled
 
         ' The shared error flag is cleared before closing, so it does not affect the next form
         ' that reads it.
@@ -95,6 +96,9 @@ Public Class frm_customers_add
         End If
     End Sub
     Private Sub bt_cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
+        ' Mono (a host fault): a grid in edit writes its cell's text into the row the refilter below puts there, another customer's.
+        For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.EndEdit() : dgv.ReadOnly = True : Next
+        m_bnd.bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
         ' The customers form is refiltered on its current selection only when its list has items.
         If frm_customers.lst_listing.Items.Count > 0 Then frm_customers.sub_flt(frm_customers.lst_listing.SelectedValue)
         Me.Close()
@@ -126,8 +130,9 @@ Public Class frm_customers_add
                 Exit Sub
             End If
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
-            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line;
+            ' and a grid in edit (EditOnEnter) writes its cell's text into the row each refilter of the save puts there, another customer's.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.EndEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
             ' The sort orders below are applied after the update, so the new address, billing
             ' address, legal and bank rows, which have the highest ids, come first.
             m_records.sub_cust_updt()

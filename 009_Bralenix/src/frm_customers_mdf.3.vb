@@ -273,8 +273,9 @@ Partial Public Class frm_customers_mdf
             ' typed and not the previous one.
             bnds_cust.EndEdit()
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
-            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line;
+            ' and a grid in edit (EditOnEnter) writes its cell's text into the row each refilter of the save puts there, another customer's.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.EndEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
             'RECORD
             sub_cust_updt()
 

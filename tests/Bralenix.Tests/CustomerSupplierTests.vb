@@ -296,4 +296,29 @@ Public Class CustomerSupplierTests
         lst.Close() : frm_c.Close()
     End Sub
 
+    ' Customers › Add while another customer is browsed, a phone typed, then corrected and Validate clicked with the cell in
+    ' edit: the saves leave the other customer's rows as they were.
+    <Fact>
+    Public Sub Adding_customers_leaves_the_other_customers_rows_as_they_were()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Foxtrot"
+        Dim dgv As DataGridView = frm.dgv_phone
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "0999" : dgv.EndEdit()
+        dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_phone_col_2") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "office" : dgv.EndEdit() : Application.DoEvents()
+        dgv.CurrentCell = dgv.Rows(0).Cells("dgv_phone_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "0998" ' corrected
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        AddCustomer("Golf", "", Nothing)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"1 0102030405", "2 0998"}, tbl.Select("id_cust > 0", "id_phone").Select(Function(r) r("id_cust") & " " & r("phone")))
+        frm_c.Close()
+    End Sub
+
 End Class
