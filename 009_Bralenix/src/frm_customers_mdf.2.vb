@@ -215,9 +215,9 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_addr = 0
         For Each wdgv_row In dgv_addr.Rows
-            ' Only a cell whose value equals 1 counts as checked. A cell that was never ticked has
-            ' no value and is skipped.
-            If wdgv_row.Cells.Item("col_addr_sel").Value = 1 Then
+            ' TrueValue of col_addr_sel is "1", so a checked cell converts to True (Mono, a host
+            ' fault: its ticked cell holds True itself). A cell never ticked has no value and is skipped.
+            If wdgv_row.Cells.Item("col_addr_sel").Value = True Then
                 icpt_addr += 1 : End If
         Next
 
@@ -252,7 +252,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_addr.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_addr_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_addr_sel").Value = True Then
 
                         ' select row
 
@@ -267,7 +267,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_addr.SelectedRows
 
                     ' delete row
-                    dgv_addr.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 
@@ -306,7 +306,7 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_faddr = 0
         For Each wdgv_row In dgv_faddr.Rows
-            If wdgv_row.Cells.Item("col_faddr_sel").Value = 1 Then
+            If wdgv_row.Cells.Item("col_faddr_sel").Value = True Then
                 icpt_faddr += 1 : End If
         Next
 
@@ -341,7 +341,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_faddr.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_faddr_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_faddr_sel").Value = True Then
 
                         ' select row
 
@@ -356,7 +356,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_faddr.SelectedRows
 
                     ' delete row
-                    dgv_faddr.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 
@@ -395,7 +395,7 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_phone = 0
         For Each wdgv_row In dgv_phone.Rows
-            If wdgv_row.Cells.Item("col_phone_sel").Value = 1 Then
+            If wdgv_row.Cells.Item("col_phone_sel").Value = True Then
                 icpt_phone += 1 : End If
         Next
 
@@ -430,7 +430,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_phone.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_phone_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_phone_sel").Value = True Then
 
                         ' select row
 
@@ -445,7 +445,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_phone.SelectedRows
 
                     ' delete row
-                    dgv_phone.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 
@@ -484,7 +484,7 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_fax = 0
         For Each wdgv_row In dgv_fax.Rows
-            If wdgv_row.Cells.Item("col_fax_sel").Value = 1 Then
+            If wdgv_row.Cells.Item("col_fax_sel").Value = True Then
                 icpt_fax += 1 : End If
         Next
 
@@ -519,7 +519,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_fax.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_fax_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_fax_sel").Value = True Then
 
                         ' select row
 
@@ -534,7 +534,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_fax.SelectedRows
 
                     ' delete row
-                    dgv_fax.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 
@@ -573,7 +573,7 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_mail = 0
         For Each wdgv_row In dgv_mail.Rows
-            If wdgv_row.Cells.Item("col_mail_sel").Value = 1 Then
+            If wdgv_row.Cells.Item("col_mail_sel").Value = True Then
                 icpt_mail += 1 : End If
         Next
 
@@ -608,7 +608,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_mail.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_mail_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_mail_sel").Value = True Then
 
                         ' select row
 
@@ -623,7 +623,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_mail.SelectedRows
 
                     ' delete row
-                    dgv_mail.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 
@@ -662,7 +662,7 @@ Partial Public Class frm_customers_mdf
         ' check if at least one line selected
         icpt_mobil = 0
         For Each wdgv_row In dgv_mobil.Rows
-            If wdgv_row.Cells.Item("col_mobil_sel").Value = 1 Then
+            If wdgv_row.Cells.Item("col_mobil_sel").Value = True Then
                 icpt_mobil += 1 : End If
         Next
 
@@ -697,7 +697,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_mobil.Rows
 
                     ' select row
-                    If wdgv_row.Cells.Item("col_mobil_sel").Value = 1 Then
+                    If wdgv_row.Cells.Item("col_mobil_sel").Value = True Then
 
                         ' select row
 
@@ -712,7 +712,7 @@ Partial Public Class frm_customers_mdf
                 For Each wdgv_row In dgv_mobil.SelectedRows
 
                     ' delete row
-                    dgv_mobil.Rows.Remove(wdgv_row)
+                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
                 Next
 

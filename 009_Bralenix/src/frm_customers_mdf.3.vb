@@ -19,9 +19,9 @@ Partial Public Class frm_customers_mdf
 
         For Each dgvr_row In dgv_contacts.Rows
 
-            ' A row counts as ticked only when its cell compares equal to 1. Nothing or 0 is not
-            ' counted.
-            If dgvr_row.Cells("col_contacts_sel").Value = 1 Then
+            ' A row counts as ticked only when its cell converts to True (TrueValue "1"; Mono, a host
+            ' fault: its ticked cell holds True itself). Nothing or 0 is not counted.
+            If dgvr_row.Cells("col_contacts_sel").Value = True Then
 
                 int_ctr = int_ctr + 1
 
@@ -60,7 +60,7 @@ Partial Public Class frm_customers_mdf
 
                 ' Ticked rows are first turned into the grid selection so that one pass over
                 ' SelectedRows removes them all.
-                If dgvr_row.Cells("col_contacts_sel").Value = 1 Then
+                If dgvr_row.Cells("col_contacts_sel").Value = True Then
 
                     dgvr_row.Selected = True
 
@@ -72,7 +72,7 @@ Partial Public Class frm_customers_mdf
             ' removal walks SelectedRows rather than the ticks.
             For Each dgvr_row In dgv_contacts.SelectedRows
 
-                dgv_contacts.Rows.Remove(dgvr_row)
+                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
             Next
 
@@ -99,7 +99,7 @@ Partial Public Class frm_customers_mdf
 
         For Each dgvr_row In dgv_leg.Rows
 
-            If dgvr_row.Cells("col_leg_sel").Value = 1 Then
+            If dgvr_row.Cells("col_leg_sel").Value = True Then
 
                 int_ctr = int_ctr + 1
 
@@ -134,7 +134,7 @@ Partial Public Class frm_customers_mdf
             'GRID - EMPTY
             For Each dgvr_row In dgv_leg.Rows
 
-                If dgvr_row.Cells("col_leg_sel").Value = 1 Then
+                If dgvr_row.Cells("col_leg_sel").Value = True Then
 
                     dgvr_row.Selected = True
 
@@ -144,7 +144,7 @@ Partial Public Class frm_customers_mdf
 
             For Each dgvr_row In dgv_leg.SelectedRows
 
-                dgv_leg.Rows.Remove(dgvr_row)
+                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
             Next
 
@@ -170,7 +170,7 @@ Partial Public Class frm_customers_mdf
 
         For Each dgvr_row In dgv_bnk.Rows
 
-            If dgvr_row.Cells("col_bnk_sel").Value = 1 Then
+            If dgvr_row.Cells("col_bnk_sel").Value = True Then
 
                 int_ctr = int_ctr + 1
 
@@ -205,7 +205,7 @@ Partial Public Class frm_customers_mdf
             'GRID - EMPTY
             For Each dgvr_row In dgv_bnk.Rows
 
-                If dgvr_row.Cells("col_bnk_sel").Value = 1 Then
+                If dgvr_row.Cells("col_bnk_sel").Value = True Then
 
                     dgvr_row.Selected = True
 
@@ -215,7 +215,7 @@ Partial Public Class frm_customers_mdf
 
             For Each dgvr_row In dgv_bnk.SelectedRows
 
-                dgv_bnk.Rows.Remove(dgvr_row)
+                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
 
             Next
 

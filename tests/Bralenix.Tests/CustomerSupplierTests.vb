@@ -321,4 +321,23 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Modify: a phone ticked (Mono's tick holds True) is deleted, confirmed, and leaves the table on Validate.
+    <Fact>
+    Public Sub A_ticked_phone_is_deleted_in_modify()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        frm_m.dgv_phone.Rows(0).Cells("col_phone_sel").Value = True
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_m.bt_dlt_phone.PerformClick() : Application.DoEvents()
+        Assert.Equal({"CAUTION! - DANGER!" & vbLf & "This action cannot be undone." & vbLf & vbLf & "Do you wish to proceed anyway?"}, TestSupport.Shown)
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal(0, tbl.Select("id_cust = " & frm_c.h_lbl_id.Text).Length)
+        frm_c.Close()
+    End Sub
+
 End Class
