@@ -137,6 +137,9 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub sub_cancel()
         Try
+            ' Mono (a host fault): each grid, rebuilt by a reload below, wrote its cell in edit into the row put at its place
+            ' and moved onto its new row, a blank record that Validate stored.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.CancelEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
 
             ' cancel cust
             m_bnd.bnds_cust.CancelEdit()
@@ -171,6 +174,7 @@ Partial Public Class frm_customers_mdf
 
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''Filtre
             sub_flt(str_id_cust)
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.ReadOnly = False : dgv.AllowUserToAddRows = True : Next
 
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_customers_mdf / sub_cancel", Err.Description, m_varsys.gstr_appli)

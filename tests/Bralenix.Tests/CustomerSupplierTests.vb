@@ -340,4 +340,28 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Modify › Cancel, then a click into a grid's new row and Validate: the customer's rows stay as stored, no
+    ' blank one added.
+    <Fact>
+    Public Sub Modify_cancelled_then_validated_stores_the_rows_as_they_were()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm_m.bt_cancel.PerformClick() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_m.dgv_phone
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents() ' clicked into, nothing typed
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
+        Assert.Equal({"info@acme.example"}, tbl.Select("", "id_mail").Select(Function(r) r("mail") & ""))
+        Dim tbl_phone As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl_phone)
+        Assert.Equal({"0102030405"}, tbl_phone.Select("id_cust > 0", "id_phone").Select(Function(r) r("phone") & ""))
+        frm_c.Close()
+    End Sub
+
 End Class
