@@ -364,4 +364,30 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Cust. info (modal, as the estimates and orders screens open it): the card of a customer without invoicing address,
+    ' opened after one with it, shows none.
+    <Fact>
+    Public Sub The_customer_card_shows_no_invoicing_address_of_the_customer_shown_before()
+        TestSupport.OpenData()
+        AddCustomer("Acme", "", "info@acme.example")
+        Dim frm_c = AddCustomer("Beta", "", Nothing)
+        Dim lst_seen As New List(Of String)
+        For Each str_id In {"1", "2"}
+            Dim frm As frm_customers_cst = Bralenix.My.MyProject.Forms.frm_customers_cst
+            Dim h As EventHandler = Nothing
+            h = Sub(o, e)
+                    RemoveHandler frm.Shown, h
+                    frm.BeginInvoke(Sub()
+                                        lst_seen.Add(frm.txt_1.Text & " " & frm.txt_faddr_1.Text)
+                                        frm.bt_close.PerformClick()
+                                    End Sub)
+                End Sub
+            AddHandler frm.Shown, h
+            gstr_pass_1 = str_id
+            m_functions.sub_open_modal(frm)
+        Next
+        Assert.Equal({"Acme PO Box 9", "Beta "}, lst_seen)
+        frm_c.Close()
+    End Sub
+
 End Class
