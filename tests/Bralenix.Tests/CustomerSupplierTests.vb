@@ -390,4 +390,25 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Add › Cancel after a phone was typed: the next customer added gets no phone.
+    <Fact>
+    Public Sub A_phone_typed_into_a_cancelled_add_is_not_given_to_the_next_customer()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_phone
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "0999" : dgv.EndEdit()
+        dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_phone_col_2") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "office" : dgv.EndEdit() : Application.DoEvents()
+        frm.bt_cancel.PerformClick() : Application.DoEvents()
+        AddCustomer("Golf", "", Nothing)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Empty(tbl.Select("id_cust > 0"))
+        frm_c.Close()
+    End Sub
+
 End Class
