@@ -411,4 +411,31 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Add: three contacts typed in reverse name order, each ended by Tab out of its last cell, are all stored.
+    <Fact>
+    Public Sub Three_contacts_typed_in_reverse_name_order_are_stored()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Acme"
+        Dim dgv As DataGridView = frm.dgv_contacts
+        dgv.Focus()
+        For Each str_name In {"Zulu", "Mike", "Alpha"}
+            dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_contacts_col_1") : Application.DoEvents()
+            For Each i In Enumerable.Range(1, 7)
+                dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_contacts_col_" & i)
+                dgv.BeginEdit(True) : dgv.EditingControl.Text = str_name & i
+            Next
+            dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_contacts_col_id") : Application.DoEvents() ' Tab
+        Next
+        TestSupport.AnswerDialogs()
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"Zulu2", "Mike2", "Alpha2"}, tbl.Select("", "id_cont").Select(Function(r) r("cont_fname") & ""))
+        frm_c.Close()
+    End Sub
+
 End Class
