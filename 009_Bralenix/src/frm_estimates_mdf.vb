@@ -356,17 +356,20 @@ Public Class frm_estimates_mdf
                 r.Cells("col_est_sel").Value = 0
             Next
         Else
-            'met tous les lignes à supprimer en couleur de selection
             Try
-                ' Checked rows are selected and then removed through SelectedRows. The removal
-                ' only affects tbl_dtl in memory; the database changes when bt_validate runs
-                ' adpt_dtl.Update.
+                ' The lines of checked rows are removed. The removal only affects tbl_dtl in memory;
+                ' the database changes when bt_validate runs adpt_dtl.Update. Mono (a host fault): a
+                ' line the tick added stays pending, and deleted so its grid drops another row: the
+                ' lines are taken first, that line is ended (m_bnd.sub_dgv_end), then all are deleted.
+                Dim lst_dtl As New List(Of Object)
                 For Each r1 As DataGridViewRow In dgv_detail.Rows
-                    If r1.Cells("col_est_sel").Value = True Then r1.Selected = True
+                    If r1.Cells("col_est_sel").Value = True AndAlso r1.DataBoundItem IsNot Nothing Then lst_dtl.Add(r1.DataBoundItem)
                 Next
-                For Each r2 As DataGridViewRow In dgv_detail.SelectedRows
-                    r2.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
+                If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.IsNew Then m_bnd.sub_dgv_end(dgv_detail)
+                For Each drv In lst_dtl
+                    drv.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
+                dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
             Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / bt_dlt", Err.Description, gstr_appli) : End Try
             sub_calcul() ' the total without the lines deleted, as the orders' modify form recalculates
         End If
@@ -399,6 +402,7 @@ Public Class frm_estimates_mdf
             ' On "error" both lists are shown again and the cancel button reloads both tables,
             ' dropping all edits.
             If str_valid = "error" Then frm_estimates.lst_listing.Visible = True : frm_estimates.lst_year.Visible = True : bt_cancel.PerformClick() : Exit Sub
+            dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             ' Update runs before Fill so the refill reads back what was just saved.
             bnds_dtl.EndEdit() : adpt_dtl.Update(ds.tbl_dtl) : adpt_dtl.Fill(ds.tbl_dtl)
             bnds_est.EndEdit() : sub_est_updt()
@@ -533,6 +537,11 @@ Public Class frm_estimates_mdf
         ' New lines get this estimate's id so they stay inside the id_est filter and are saved
         ' under it.
         dgv_detail.CurrentRow.Cells("col_id_est").Value = CInt(str_id_est)
+    End Sub
+
+    Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown
+        ' Mono (a host fault): a line typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end).
+        If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.IsNew Then m_bnd.sub_dgv_end(dgv_detail) : dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded
