@@ -408,12 +408,11 @@ Public Class frm_estimates
             m_varsys.msg.sub_msg_300(m_varsys.gstr_appli)
         Else
             sub_no_records(False)
-            ' With estimates remaining, the filter follows the listing's current value and the
-            ' first item is selected.
-            m_bnd.bnds_est.Filter = "[id_est] = '" & lst_listing.SelectedValue & "'"
-            ' choose the first item on the list
-            lbl_counter.Text = lst_listing.Items.Count.ToString
+            ' With estimates remaining, the first item is selected and the filter follows it
+            ' (Mono, a host fault: the listing that lost its selected row has no value).
             lst_listing.SetSelected(0, True)
+            m_bnd.bnds_est.Filter = "[id_est] = '" & lst_listing.SelectedValue & "'"
+            lbl_counter.Text = lst_listing.Items.Count.ToString
             lbl_subtitle.Text = lst_listing.Text
             ' enable the listing
             lst_listing.Visible = True

@@ -652,10 +652,11 @@ Public Class frm_purchases
         End If
 
 
-        ' The form filter follows the purchase now selected, compared as quoted text.
+        ' The form filter follows the first purchase, selected first, compared as quoted text
+        ' (Mono, a host fault: the listing that lost its selected row has no value).
+        lst_listing.SetSelected(0, True)
         m_bnd.bnds_prch_frm.Filter = "[id_prch] = '" & lst_listing.SelectedValue & "'"
         lbl_counter.Text = lst_listing.Items.Count.ToString
-        lst_listing.SetSelected(0, True)
         lbl_subtitle.Text = lst_listing.Text
         lst_listing.Visible = True
 
