@@ -1,6 +1,12 @@
 Public Class frm_estimates_cst
 
 #Region " - 3.FORM "
+    Private Sub frm_estimates_cst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The card filtered the estimate, detail and order sources the estimates screen shares:
+        ' that screen, open behind the list, goes back to the estimate its listing holds.
+        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_estimates Then frm_estimates.lst_listing_SelectedIndexChanged(Nothing, Nothing)
+    End Sub
+
 #Region " - LOAD "
     Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.frm_01_mod_Load(sender, e)
@@ -132,17 +138,17 @@ Public Class frm_estimates_cst
 
             ' id cat
             If Rw.Cells("col_id_cat").Value >= 0 Then
-                Rw.Cells("col_cat_lst").Value = Rw.Cells("col_id_cat").Value
+                Rw.Cells("col_cat_lst").Value = m_varsys.fnc.f_dgv_cbx(Rw.Cells("col_cat_lst"), Rw.Cells("col_id_cat").Value)
             End If
 
             ' id lng_s
             If Rw.Cells("col_id_lng_s").Value >= 0 Then
-                Rw.Cells("col_lng_s_lst").Value = Rw.Cells("col_id_lng_s").Value
+                Rw.Cells("col_lng_s_lst").Value = m_varsys.fnc.f_dgv_cbx(Rw.Cells("col_lng_s_lst"), Rw.Cells("col_id_lng_s").Value)
             End If
 
             ' id lng_t
             If Rw.Cells("col_id_lng_t").Value >= 0 Then
-                Rw.Cells("col_lng_t_lst").Value = Rw.Cells("col_id_lng_t").Value
+                Rw.Cells("col_lng_t_lst").Value = m_varsys.fnc.f_dgv_cbx(Rw.Cells("col_lng_t_lst"), Rw.Cells("col_id_lng_t").Value)
             End If
 
         Next
@@ -195,10 +201,12 @@ Public Class frm_estimates_cst
                 ' "[id_est] = '7'", and a decimal such as "7.5" is rounded by CInt first.
                 m_bnd.bnds_est.Filter = "[id_est] = '" & CInt(m_varsys.gstr_pass_1) & "'"
                 m_bnd.bnds_dtl.Filter = "[id_est] = '" & CInt(m_varsys.gstr_pass_1) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
 
                 ' CInt on the hidden order id throws when that label is not numeric, and the Catch
                 ' then skips the total, subtitle and lbl_id lines below.
                 m_bnd.bnds_ord.Filter = "[id_ord] = '" & CInt(Me.h_lbl_id_ord.Text) & "'"
+                If m_bnd.bnds_ord.Count < 1 Then Me.txt_order_nb.Text = "" ' Mono (a host fault): a box bound to a list filtered empty keeps its last text
             End If
 
             ' calcul
