@@ -393,4 +393,37 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Two_estimates_modified_one_after_the_other_keep_their_own_lines()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("First") : f_add_est("Second") ' 120 + 60 each
+        For Each int_id In {1, 2}
+            frm.lst_listing.SelectedValue = int_id : Application.DoEvents()
+            sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                                  mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                                  mdf.dgv_detail.Focus() : mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_qty")
+                                                  sub_validate(mdf)
+                                              End Sub)
+            frm.bt_modify.PerformClick() : Application.DoEvents()
+            Assert.False(CType(m_bnd.bnds_dtl.Current, DataRowView).IsNew) ' no empty line left pending by the save, for the next modify's grid to store
+        Next
+        Assert.Equal({"1 120", "1 60", "2 120", "2 60"}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.id_est & " " & r.dtl_total))
+        Assert.Equal({180D, 180D}, m_bnd.adpt_est.GetData().Select(Function(r) r.est_total))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_middle_and_the_first_estimate_of_the_listing_are_deleted()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("A") : f_add_est("B") : f_add_est("C")
+        For Each int_i In {1, 0}
+            frm.lst_listing.SelectedIndex = int_i : Application.DoEvents()
+            TestSupport.AnswerDialogs(DialogResult.Yes)
+            frm.bt_delete.PerformClick() : Application.DoEvents()
+        Next
+        Assert.Equal({"1 A"}, m_bnd.adpt_est.GetData().Select(Function(r) r.id_est & " " & r.est_object))
+        Assert.Equal("A", frm.txt_object.Text) ' the screen on the estimate left
+        frm.Close()
+    End Sub
+
 End Class

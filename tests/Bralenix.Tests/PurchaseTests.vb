@@ -232,4 +232,24 @@ Public Class PurchaseTests
         Assert.Empty(TestSupport.Shown)
     End Sub
 
+    <Fact>
+    Public Sub A_middle_and_the_last_purchase_of_the_listing_are_deleted()
+        Dim frm = f_data()
+        sub_add(frm, "First")
+        sub_ord_2()
+        sub_add(frm, "Second")
+        Dim row_ord_3 = m_bnd.ds.tbl_ord.NewRow() : row_ord_3.ItemArray = m_bnd.ds.tbl_ord.Rows(0).ItemArray ' a third order, as the second
+        row_ord_3("id_ord") = 3 : row_ord_3("ord_nb") = "O-3" : m_bnd.ds.tbl_ord.Rows.Add(row_ord_3)
+        m_bnd.ds.tbl_dtl_cst.Rows.Add(Nothing, 3, 0, m_bnd.ds.tbl_supp.Rows(0)("id_supp"), 1, 1, 1, 10, 1, 10)
+        m_records.sub_ord_updt()
+        sub_add(frm, "Third")
+        For Each int_i In {1, 1}
+            frm.lst_listing.SelectedIndex = int_i : Application.DoEvents()
+            TestSupport.AnswerDialogs(DialogResult.Yes)
+            frm.bt_delete_Click(Nothing, Nothing)
+        Next
+        Assert.Equal({"First"}, m_bnd.adpt_prch.GetData().Select(Function(r) r.prch_object))
+        Assert.Equal("First", frm.txt_object.Text) ' the screen on the purchase left
+    End Sub
+
 End Class
