@@ -61,7 +61,9 @@ Partial Public Class frm_01_cfg
     ''' override, so an override that adds its own Handles runs twice per event.
     ''' </summary>
     Friend Overridable Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
-
+        ' Mono (a host fault): a row typed into the new row stays pending with no new row under it, so Add went back onto it and
+        ' the next text replaced it. It is ended first (m_bnd.sub_dgv_end): the grid is rebuilt with a new row at its end.
+        If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
     End Sub
     Friend Overridable Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
 
@@ -75,6 +77,7 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub bt_validate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_validate.Click
         ' Moving focus off the grid ends any open cell edit, which raises its validation events
         ' before an override saves. An override should call this base first.
+        dgv_list.AllowUserToAddRows = False ' Mono (a host fault): its grid counts the record typed last as its new row, and the blank-row removal skipped it; the new row goes first, as on validate
         bt_validate.Focus()
     End Sub
 

@@ -71,6 +71,10 @@ Public Class frm_tbl_acc
         m_bnd.bnds_acc.Sort = "id_acc"
         str_bt = "add"
         sub_bt("add")
+        If dgv_list.Rows.Count = m_bnd.bnds_acc.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_1", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
 
         Try
             ' With adding allowed, the row count includes the placeholder row, so the last index

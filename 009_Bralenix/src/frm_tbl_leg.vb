@@ -90,6 +90,10 @@ Public Class frm_tbl_leg
 
         '▪ boutons
         sub_bt("add")
+        If dgv_list.Rows.Count = bnds_appli_leg.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_2", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
 
         '▪ focus dgv_cell
         Try
@@ -273,13 +277,13 @@ Public Class frm_tbl_leg
             adpt_appli_leg.Fill(ds.tbl_appli_leg)
 
             '▪ checks avant update dgv
-            For Each row As DataGridViewRow In dgv_list.Rows
+            For Each row As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
                 If row.Cells("dgv_list_col_1").Value = String.Empty And _
                    row.Cells("dgv_list_col_2").Value = String.Empty Then
                     ' The grid's new-row placeholder is skipped because an uncommitted new row
                     ' cannot be removed.
                     If Not row.IsNewRow Then
-                        dgv_list.Rows.Remove(row)
+                        row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                     End If
                 End If
             Next

@@ -98,6 +98,10 @@ Public Class frm_tbl_terms
         ' --- Add
         str_bt = "add"
         sub_bt("add")
+        If dgv_list.Rows.Count = bnds_terms.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_2", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
 
         ' --- Focus
         Try
@@ -407,9 +411,9 @@ Public Class frm_tbl_terms
                 If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
 
                     ' --- If there is no validation and cancel
-                    If bt_cancel.Focused = False Then
+                    If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
                         msg.sub_msg_011(gstr_appli)
-                        e.Cancel = True
+                        e.Cancel = f_refuse()
                     End If
                 End If
 
@@ -420,7 +424,7 @@ Public Class frm_tbl_terms
                 ' --- If all columns are empty
                 Dim bol_cl As Boolean = Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" And
                                         Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And
-                                        bt_validate.Focused = True
+                                        (bt_validate.Focused Or ActiveControl Is bt_validate)
 
                 ' A row with both names empty passes when Validate has focus, because Validate
                 ' removes such rows.
@@ -436,9 +440,9 @@ Public Class frm_tbl_terms
                         If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then
 
                             ' --- If there is no validation and cancel
-                            If bt_cancel.Focused = False Then
+                            If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
                                 msg.sub_msg_011(gstr_appli)
-                                e.Cancel = True
+                                e.Cancel = f_refuse()
                             End If
                         End If
 
@@ -449,13 +453,13 @@ Public Class frm_tbl_terms
                         If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
 
                             ' --- If there is no validation and cancel
-                            If bt_cancel.Focused = False Then
+                            If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
 
                                 ' --- Message
                                 Dim int_msg As Integer = msg.f_msg_220(gstr_appli)
 
                                 ' --- No
-                                If int_msg = MsgBoxResult.No Then e.Cancel = True
+                                If int_msg = MsgBoxResult.No Then e.Cancel = f_refuse()
 
                             End If
                         End If

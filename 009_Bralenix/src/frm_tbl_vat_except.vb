@@ -76,6 +76,10 @@ Public Class frm_tbl_vat_except
         'Détermine le bouton ayant demandé la fonction
         str_bt = "add"
         sub_bt("add")
+        If dgv_list.Rows.Count = m_bnd.bnds_vat_except.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
+            dgv_list.CurrentCell = dgv_list.Item("dgv_list_col_2", dgv_list.Rows.Count - 1)
+            dgv_list.CancelEdit()
+        End If
         Try
             ' A single row is only the placeholder for the new row, so it gets focus at index 0.
             ' Otherwise the last row is the placeholder.

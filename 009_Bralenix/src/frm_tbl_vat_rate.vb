@@ -323,13 +323,14 @@ Public Class frm_tbl_vat_rate
         MyBase.dgv_list_DataError(sender, e)
         ' A data error raised while Cancel has focus is dropped silently so the cancel can go on
         ' without a message.
-        If bt_cancel.Focused Then
+        If bt_cancel.Focused Or ActiveControl Is bt_cancel Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
             m_bnd.bnds_vat.CancelEdit()
             Exit Sub
         End If
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
         ' Cancelling the error keeps the user in the cell until the value can be stored.
-        e.Cancel = True
+        e.Cancel = f_refuse()
+        If bol_refused Then dgv_list.CancelEdit() ' Mono (a host fault): a text refused as the grid is left stays in edit and is checked again on each row its rebuild moves over; it is dropped, the row kept to be typed
     End Sub
 #End Region
 
