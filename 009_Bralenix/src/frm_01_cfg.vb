@@ -233,7 +233,7 @@ Partial Public Class frm_01_cfg
 
             Case "frm_ut_pwd"
                 Width = 400
-                Height = 500
+                Height = 600 ' at 500 the foot of pnl_c (its least height, 375, below the grid's top) fell out of the window, and Validate and Close with it
 
             Case Else
                 '30% of screen width and 85% of the screen height

@@ -7,6 +7,7 @@ Public Class frm_ut_pwd
         sub_clr_ut_pwd()
         sub_dsgn_ut_pwd()
         sub_txt_ut_pwd()
+        bt_ok.Font = dsgn.fnt_txt_7_reg ' Mono (a host fault): a button's text taller than the button is not drawn at all; the small font of the other small buttons (Reset) fits the text box's height
     End Sub
 
 
