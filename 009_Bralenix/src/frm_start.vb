@@ -26,8 +26,9 @@ Public Class frm_start
         frm_01_mdi.menu_bt_preview.Enabled = False
 
         ' The password dialog opens during Load, while the form is still minimized and fully
-        ' transparent from the designer settings.
-        If My.Settings.st_pwd_yes = "Yes" Then
+        ' transparent from the designer settings. The start screen reopened by the clearing of the
+        ' database, inside that same password dialog (gstr_pass_1 "db_clear"), asks for none.
+        If My.Settings.st_pwd_yes = "Yes" And gstr_pass_1 <> "db_clear" Then
             Call sub_open_modal(frm_pwd)
         End If
 

@@ -26,7 +26,7 @@ Module m_functions
             msg.sub_msg_000("m_functions / sub_open_frm",
                             Err.Description,
                             gstr_appli)
-            sub_open_frm(frm_start)
+            If a_form.Name <> "frm_start" Then sub_open_frm(frm_start) ' the start screen failing is not reopened again and again
         End Try
 
     End Sub
