@@ -92,6 +92,12 @@ Partial Public Class frm_01_cfg
     End Sub
 
 
+    ' Mono (a host fault): the grid of a closed editor stays bound to the program's shared binding source and takes the row
+    ' deletions of the next editor opened on it, whose own grid then misses them. It is unbound as the editor closes.
+    Private Sub frm_01_cfg_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        dgv_list.DataSource = Nothing
+    End Sub
+
     Friend Overridable Sub pct_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pct_help.Click
 
     End Sub
