@@ -347,6 +347,128 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ' Jobs 52-57: in one Modify, Add, a row typed and ended with Return, Add again and a second row:
+    ' Validate stores both, and the row typed first keeps its text.
+    <Fact>
+    Public Sub Two_categories_added_in_one_Modify_are_both_saved()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   For Each str_cat In {"PROOFREADING", "INTERPRETING"}
+                                       frm.bt_add_Click(Nothing, Nothing)
+                                       dgv.BeginEdit(True) : dgv.EditingControl.Text = str_cat : Application.DoEvents()
+                                       dgv.EndEdit() : Application.DoEvents()
+                                   Next
+                                   frm.bt_validate.Select() : Application.DoEvents()
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_cat.PerformClick()
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "PROOFREADING", "INTERPRETING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
+    End Sub
+
+    ' Job 56: a VAT rate typed as "abc" gives one message and changes no rate; the 7 typed after it
+    ' is stored as a new rate.
+    <Fact>
+    Public Sub Vat_rate_abc_gives_one_message_and_the_rate_typed_after_is_added()
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown("frm_tbl_vat_rate", Sub(f)
+                                        Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
+                                        frm.bt_add_Click(Nothing, Nothing)
+                                        dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : Application.DoEvents()
+                                        frm.bt_validate.Select() : Application.DoEvents()
+                                        lst_msg.AddRange(TestSupport.Shown)
+                                        If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                        dgv.EditingControl.Text = "7" : Application.DoEvents()
+                                        frm.bt_validate.Select() : Application.DoEvents()
+                                        frm.bt_validate_Click(Nothing, Nothing)
+                                    End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_vat.PerformClick()
+        Dim tbl As New ds_frm.tbl_vatDataTable
+        m_bnd.adpt_vat.Fill(tbl)
+        Assert.Equal({"1 0", "2 7"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
+        Assert.Equal({msg_text("sub_msg_015")}, lst_msg)
+    End Sub
+
+    ' Jobs 67 and 68: a VAT number cleared in legal data (opened for the second time) and a bank
+    ' account row left empty (twice) are dropped on Validate, with no other message; the other rows
+    ' stay as they were.
+    <Fact>
+    Public Sub Legal_number_cleared_and_empty_bank_account_leave_no_blank_row()
+        m_bnd.ds.tbl_appli_leg.Rows.Add(1, Nothing, "CZ111") : m_bnd.ds.tbl_appli_leg.Rows.Add(2, Nothing, "CZ222")
+        m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg)
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN", "BANK", "DE00", "BIC") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND", "BANK", "", "")
+        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown("frm_tbl_leg", Sub(f)
+                               End Sub)
+        m_functions.sub_open_modal(Fm.frm_tbl_leg) ' opened and closed once before
+        OnShown("frm_tbl_leg", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_leg), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   dgv.CurrentCell = dgv.Rows(0).Cells("dgv_list_col_2")
+                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "" : Application.DoEvents()
+                                   frm.bt_validate.Select() : Application.DoEvents()
+                                   frm.bt_validate_Click(Nothing, Nothing)
+                                   lst_msg.AddRange(TestSupport.Shown)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_leg)
+        OnShown("frm_tbl_acc", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_acc)
+                                   For i = 1 To 2
+                                       frm.bt_modify_Click(Nothing, Nothing)
+                                       frm.bt_add_Click(Nothing, Nothing)
+                                       frm.bt_validate_Click(Nothing, Nothing)
+                                   Next
+                                   lst_msg.AddRange(TestSupport.Shown)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_acc)
+        Dim tbl_leg As New ds_frm.tbl_appli_legDataTable, tbl_acc As New ds_frm.tbl_accDataTable
+        m_bnd.adpt_appli_leg.Fill(tbl_leg) : m_bnd.adpt_acc.Fill(tbl_acc)
+        Assert.Equal({"2 CZ222"}, tbl_leg.Select("", "id_appli_leg").Select(Function(r) r("id_appli_leg") & " " & r("appli_leg_vatnb")))
+        Assert.Equal({"1 MAIN", "2 SECOND"}, tbl_acc.Select("", "id_acc").Select(Function(r) r("id_acc") & " " & r("acc_name")))
+        Assert.Equal(Enumerable.Repeat(msg_text("sub_msg_222"), 3), lst_msg)
+    End Sub
+
+    ' Job 73: with the start password on, the database erased from another screen, its password
+    ' given, ends on the start screen with no error.
+    <Fact>
+    Public Sub Database_erased_with_the_start_password_on_ends_on_the_start_screen()
+        Dim str_pwd_yes As String = St.st_pwd_yes, str_appl As String = gstr_path_appl, str_db As String = gstr_db_path
+        Fm.frm_01_mdi = Nothing : Fm.frm_customers = Nothing ' a main window of its own, with no screen left by another test
+        Mdi()
+        Try
+            gstr_path_appl = CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) : gstr_db_path = gstr_path_appl
+            St.st_pwd_yes = "Yes"
+            m_functions.sub_open_frm(Fm.frm_customers) : Application.DoEvents()
+            OnShown("frm_pwd", Sub(f)
+                                   OnShown("frm_rgst_msg", Sub(g)
+                                                           End Sub)
+                                   OnShown("frm_msg_db", Sub(g)
+                                                         End Sub)
+                                   DirectCast(f, frm_pwd).txt_pwd.Text = St.st_pwd
+                                   DirectCast(f, frm_pwd).bt_ok.PerformClick()
+                               End Sub)
+            TestSupport.AnswerDialogs(DialogResult.Yes)
+            Fm.frm_01_mdi.DBMenu_clear.PerformClick()
+            For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+            Assert.Equal("All the records have been removed from the database.", TestSupport.Shown.Last())
+            Assert.Equal("frm_start", Fm.frm_01_mdi.ActiveMdiChild?.Name)
+            Assert.Equal(0, m_bnd.ds.tbl_cust.Rows.Count)
+        Finally
+            St.st_pwd_yes = str_pwd_yes : St.Save() : gstr_path_appl = str_appl : gstr_db_path = str_db
+        End Try
+    End Sub
+
+
     ' The text a msg routine shows, as the program shows it.
     Private Shared Function msg_text(str_sub As String) As String
         TestSupport.AnswerDialogs()
