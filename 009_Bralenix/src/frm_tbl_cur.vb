@@ -288,9 +288,9 @@ Public Class frm_tbl_cur
         If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then ' compulsory entry
             ' The empty-entry check is skipped while Cancel has focus, so the user can leave an
             ' empty cell by cancelling.
-            If bt_cancel.Focused = False Then
+            If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
                 msg.sub_msg_011(gstr_appli)
-                e.Cancel = True ' lose focus
+                e.Cancel = f_refuse() ' lose focus
                 dgv_list.CurrentCell.Selected = True
             End If
             Exit Sub

@@ -261,8 +261,8 @@ Public Class frm_tbl_vat_except
             ' In English an empty dgv_list_col_2 is refused. It is let through only when Cancel
             ' has the focus, so the user can still leave.
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
-                If Not bt_cancel.Focused Then
-                    msg.sub_msg_011(gstr_appli) : e.Cancel = True : Exit Sub
+                If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
+                    msg.sub_msg_011(gstr_appli) : e.Cancel = f_refuse() : Exit Sub
                 End If
             End If
         Else
@@ -270,23 +270,23 @@ Public Class frm_tbl_vat_except
             ' such rows.
             If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" And _
                Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" And _
-               bt_validate.Focused = True _
+               (bt_validate.Focused Or ActiveControl Is bt_validate) _
                Then Exit Sub
             Select Case dgv_list.CurrentCell.ColumnIndex
                 ' An empty cell in column index 0 is refused.
                 Case 0
                     If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_1").Value) = "" Then
-                        If Not bt_cancel.Focused Then
-                            msg.sub_msg_011(gstr_appli) : e.Cancel = True : Exit Sub
+                        If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
+                            msg.sub_msg_011(gstr_appli) : e.Cancel = f_refuse() : Exit Sub
                         End If
                     End If
                 ' An empty cell in column index 1 only asks for confirmation. Answering No keeps
                 ' the user in the cell.
                 Case 1
                     If Trim(dgv_list.CurrentRow.Cells("dgv_list_col_2").Value) = "" Then
-                        If Not bt_cancel.Focused Then
+                        If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
                             Dim int_msg As Integer = msg.f_msg_220(gstr_appli)
-                            If int_msg = System.Windows.Forms.DialogResult.No Then e.Cancel = True
+                            If int_msg = System.Windows.Forms.DialogResult.No Then e.Cancel = f_refuse()
                         End If
                     End If
             End Select
