@@ -114,9 +114,10 @@ Partial Public Class frm_suppliers_mdf
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_addr.Rows
-            ' A row counts as checked only when its selection cell equals 1; with none checked the
-            ' user gets a message and nothing happens.
-            If row_sel.Cells("col_addr_sel").Value = 1 Then int_countsel += 1
+            ' A row counts as checked when its selection cell is ticked: TrueValue "1" converts to
+            ' True (Mono, a host fault: its ticked cell holds True itself, in every grid of this
+            ' form); with none checked the user gets a message and nothing happens.
+            If row_sel.Cells("col_addr_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -138,17 +139,18 @@ Partial Public Class frm_suppliers_mdf
                 Dim row_sel1 As DataGridViewRow
                 ' Rows are marked through Selected so that the removal below works on SelectedRows
                 ' rather than on the Rows collection being walked.
+                dgv_addr.CurrentCell = Nothing ' Mono (a host fault): a grid left on a row deleted moves onto its new row, which adds an empty record (so in every grid of this form)
                 For Each row_sel1 In dgv_addr.Rows
-                    If row_sel1.Cells("col_addr_sel").Value = 1 Then
+                    If row_sel1.Cells("col_addr_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
-                ' SelectedRows also holds rows the user had highlighted before clicking, so those
-                ' rows are removed here too even when their box is unchecked.
+                ' Rows highlighted before the click lose their selection with the current cell above,
+                ' so only checked rows are removed.
                 For Each row_dlt In dgv_addr.SelectedRows
-                    dgv_addr.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table (so in every grid of this form)
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - addresse", Err.Description, gstr_appli)
@@ -158,12 +160,12 @@ Partial Public Class frm_suppliers_mdf
 
     Private Sub bt_dlt_fax_Click(sender As Object, e As EventArgs) Handles bt_dlt_fax.Click
         ' Same steps as for addresses: one row means nothing to delete, a No answer clears every
-        ' box, otherwise checked and already highlighted rows are removed.
+        ' box, otherwise checked rows are removed.
         If dgv_fax.Rows.Count = 1 Then Exit Sub
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_fax.Rows
-            If row_sel.Cells("col_fax_sel").Value = 1 Then int_countsel += 1
+            If row_sel.Cells("col_fax_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -181,15 +183,16 @@ Partial Public Class frm_suppliers_mdf
             Try
                 'select the valeur from the checkbox 
                 Dim row_sel1 As DataGridViewRow
+                dgv_fax.CurrentCell = Nothing
                 For Each row_sel1 In dgv_fax.Rows
-                    If row_sel1.Cells("col_fax_sel").Value = 1 Then
+                    If row_sel1.Cells("col_fax_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
                 For Each row_dlt In dgv_fax.SelectedRows
-                    dgv_fax.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete()
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - fax", Err.Description, gstr_appli)
@@ -203,7 +206,7 @@ Partial Public Class frm_suppliers_mdf
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_mail.Rows
-            If row_sel.Cells("col_mail_sel").Value = 1 Then int_countsel += 1
+            If row_sel.Cells("col_mail_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -221,15 +224,16 @@ Partial Public Class frm_suppliers_mdf
             Try
                 'select the valeur from the checkbox 
                 Dim row_sel1 As DataGridViewRow
+                dgv_mail.CurrentCell = Nothing
                 For Each row_sel1 In dgv_mail.Rows
-                    If row_sel1.Cells("col_mail_sel").Value = 1 Then
+                    If row_sel1.Cells("col_mail_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
                 For Each row_dlt In dgv_mail.SelectedRows
-                    dgv_mail.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete()
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - mail", Err.Description, gstr_appli)
@@ -243,7 +247,7 @@ Partial Public Class frm_suppliers_mdf
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_mobil.Rows
-            If row_sel.Cells("col_mobil_sel").Value = 1 Then int_countsel += 1
+            If row_sel.Cells("col_mobil_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -261,15 +265,16 @@ Partial Public Class frm_suppliers_mdf
             Try
                 'select the valeur from the checkbox 
                 Dim row_sel1 As DataGridViewRow
+                dgv_mobil.CurrentCell = Nothing
                 For Each row_sel1 In dgv_mobil.Rows
-                    If row_sel1.Cells("col_mobil_sel").Value = 1 Then
+                    If row_sel1.Cells("col_mobil_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
                 For Each row_dlt In dgv_mobil.SelectedRows
-                    dgv_mobil.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete()
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - mobil", Err.Description, gstr_appli)
@@ -283,7 +288,7 @@ Partial Public Class frm_suppliers_mdf
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_phone.Rows
-            If row_sel.Cells("col_phone_sel").Value = 1 Then int_countsel += 1
+            If row_sel.Cells("col_phone_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -301,15 +306,16 @@ Partial Public Class frm_suppliers_mdf
             Try
                 'select the valeur from the checkbox 
                 Dim row_sel1 As DataGridViewRow
+                dgv_phone.CurrentCell = Nothing
                 For Each row_sel1 In dgv_phone.Rows
-                    If row_sel1.Cells("col_phone_sel").Value = 1 Then
+                    If row_sel1.Cells("col_phone_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
                 For Each row_dlt In dgv_phone.SelectedRows
-                    dgv_phone.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete()
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - phone", Err.Description, gstr_appli)
@@ -323,7 +329,7 @@ Partial Public Class frm_suppliers_mdf
         Dim int_countsel As Integer = 0
         Dim row_sel As DataGridViewRow
         For Each row_sel In dgv_contacts.Rows
-            If row_sel.Cells("col_contacts_sel").Value = 1 Then int_countsel += 1
+            If row_sel.Cells("col_contacts_sel").Value = True Then int_countsel += 1
         Next
         If int_countsel < 1 Then
             msg.sub_msg_012(gstr_appli)
@@ -341,15 +347,16 @@ Partial Public Class frm_suppliers_mdf
             Try
                 'select the valeur from the checkbox 
                 Dim row_sel1 As DataGridViewRow
+                dgv_contacts.CurrentCell = Nothing
                 For Each row_sel1 In dgv_contacts.Rows
-                    If row_sel1.Cells("col_contacts_sel").Value = 1 Then
+                    If row_sel1.Cells("col_contacts_sel").Value = True Then
                         row_sel1.Selected = True
                     End If
                 Next
                 'delete the row 
                 Dim row_dlt As DataGridViewRow
                 For Each row_dlt In dgv_contacts.SelectedRows
-                    dgv_contacts.Rows.Remove(row_dlt)
+                    row_dlt.DataBoundItem.Delete()
                 Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - contacts", Err.Description, gstr_appli)

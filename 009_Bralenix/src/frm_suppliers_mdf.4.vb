@@ -10,7 +10,7 @@ Partial Public Class frm_suppliers_mdf
             Dim int_count As Integer = 0
 
             For Each dgr As DataGridViewRow In dgv_leg.Rows
-                If dgr.Cells("col_leg_sel").Value = 1 Then
+                If dgr.Cells("col_leg_sel").Value = True Then
                     int_count = int_count + 1
                 End If
             Next
@@ -31,8 +31,9 @@ Partial Public Class frm_suppliers_mdf
 
 
                     Try
+                        dgv_leg.CurrentCell = Nothing ' Mono (a host fault): a grid left on a row deleted moves onto its new row, which adds an empty record (so in every grid of this form)
                         For Each dgvr As DataGridViewRow In dgv_leg.Rows
-                            If dgvr.Cells("col_leg_sel").Value = 1 Then
+                            If dgvr.Cells("col_leg_sel").Value = True Then
                                 dgvr.Selected = True
                             End If
                         Next
@@ -41,7 +42,7 @@ Partial Public Class frm_suppliers_mdf
                         ' SelectedRows is built as its own collection when read, so removing grid
                         ' rows does not disturb this loop.
                         For Each dgr As DataGridViewRow In dgv_leg.SelectedRows
-                            dgv_leg.Rows.Remove(dgr)
+                            dgr.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table (so in every grid of this form)
                         Next
 
                     Catch ex As Exception
@@ -60,7 +61,7 @@ Partial Public Class frm_suppliers_mdf
         Else
             Dim int_count As Integer = 0
             For Each dgr As DataGridViewRow In dgv_bnk.Rows
-                If dgr.Cells("col_bnk_sel").Value = 1 Then
+                If dgr.Cells("col_bnk_sel").Value = True Then
                     int_count = int_count + 1
                 End If
             Next
@@ -75,8 +76,9 @@ Partial Public Class frm_suppliers_mdf
                     Next
                 Else
                     Try
+                        dgv_bnk.CurrentCell = Nothing
                         For Each dgvr As DataGridViewRow In dgv_bnk.Rows
-                            If dgvr.Cells("col_bnk_sel").Value = 1 Then
+                            If dgvr.Cells("col_bnk_sel").Value = True Then
                                 dgvr.Selected = True
                             End If
                         Next
@@ -84,7 +86,7 @@ Partial Public Class frm_suppliers_mdf
                         ' Two passes for the same reason as the legal grid: mark checked rows,
                         ' then remove from the SelectedRows collection.
                         For Each dgr As DataGridViewRow In dgv_bnk.SelectedRows
-                            dgv_bnk.Rows.Remove(dgr)
+                            dgr.DataBoundItem.Delete()
                         Next
 
                     Catch ex As Exception
@@ -106,7 +108,7 @@ Partial Public Class frm_suppliers_mdf
             Dim int_count As Integer = 0
 
             For Each dgr As DataGridViewRow In dgv_services.Rows
-                If dgr.Cells("col_services_sel").Value = 1 Then
+                If dgr.Cells("col_services_sel").Value = True Then
                     int_count = int_count + 1
                 End If
             Next
@@ -122,8 +124,9 @@ Partial Public Class frm_suppliers_mdf
                     Next
                 Else
                     Try
+                        dgv_services.CurrentCell = Nothing
                         For Each dgvr As DataGridViewRow In dgv_services.Rows
-                            If dgvr.Cells("col_services_sel").Value = 1 Then
+                            If dgvr.Cells("col_services_sel").Value = True Then
                                 dgvr.Selected = True
                             End If
                         Next
@@ -131,7 +134,7 @@ Partial Public Class frm_suppliers_mdf
                         ' Two passes for the same reason as the legal grid: mark checked rows,
                         ' then remove from the SelectedRows collection.
                         For Each dgr As DataGridViewRow In dgv_services.SelectedRows
-                            dgv_services.Rows.Remove(dgr)
+                            dgr.DataBoundItem.Delete()
                         Next
 
                     Catch ex As Exception
@@ -555,9 +558,10 @@ Partial Public Class frm_suppliers_mdf
 
     End Sub
     ' ========================================================================
-    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
-        ' Mono (a host fault): a row typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end).
-        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender)
+    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
+        ' Mono (a host fault): a row typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end);
+        ' the services grid so rebuilt raises no DataBindingComplete, which puts its language names back.
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender) : If sender Is dgv_services Then dgv_services_DataBindingComplete(Nothing, Nothing)
     End Sub
     ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow

@@ -160,6 +160,8 @@ Partial Public Class frm_suppliers_mdf
 
     Private Sub sub_cancel()
         Try
+            ' Mono (a host fault): a grid rebuilt by the reload below moves its current cell onto its new row, which adds empty lines (as on validate).
+            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
             ' Each pending edit is cancelled before its table is refilled, so the uncommitted row
             ' is dropped rather than carried into the reload.
             m_bnd.bnds_supp.CancelEdit()
@@ -189,6 +191,7 @@ Partial Public Class frm_suppliers_mdf
             ' The supplier filter is set again after all tables are refilled, so every list shows
             ' only this supplier.
             sub_flt(str_id_supp)
+            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = True : Next
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_suppliers_mdf / sub_cancel", Err.Description, m_varsys.gstr_appli)
         End Try
