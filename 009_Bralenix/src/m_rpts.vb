@@ -98,8 +98,10 @@ Module m_rpts
     Friend Sub sub_rpt_supp(ByRef rpv As ReportViewer, ByVal a_id_supp As String, ByVal a_id_addr As String, ByVal a_id_bnk As String, _
                             ByVal a_id_leg As String, ByVal a_comments As String)
         Try
+            ' After Suppliers › List (tbl_pmfe_supp) a supplier has a row per phone, fax and mobile: its table is
+            ' taken from a data set as ds_list, which holds them with its key unchecked, one line each on the sheet.
             sub_rpt(rpv, "rpt_supp.rdlc", f_prms_doc(a_comments), _
-                    f_src("tbl_supp_lst", adpt_supp_lst, New ds_lst.tbl_supp_lstDataTable, "id_supp", a_id_supp), _
+                    f_src("tbl_supp_lst", adpt_supp_lst, New ds_lst().tbl_supp_lst, "id_supp", a_id_supp), _
                     f_src("tbl_addr", adpt_addr, New ds_frm.tbl_addrDataTable, "id_addr", a_id_addr), _
                     f_src("tbl_bnk", adpt_bnk, New ds_frm.tbl_bnkDataTable, "id_bnk", a_id_bnk), _
                     f_src("tbl_leg", adpt_leg, New ds_frm.tbl_legDataTable, "id_leg", a_id_leg), _
