@@ -9,16 +9,16 @@ Partial Public Class frm_suppliers_cst
     '------------------------------------------------------------------------------------------------------
 
     Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
-        ' Copies the hidden language ids into the two combo columns and turns the stored y/n flags
+        ' Puts the names of the hidden language ids into the two combo columns and turns the stored y/n flags
         ' into checkbox states. It runs after every rebind, so each filter change repopulates
         ' these cells. A flag other than "y" or "n" leaves its checkbox as it was.
         For Each Row As DataGridViewRow In dgv_services.Rows
             'Language pair
             If Row.Cells("dgv_services_col_id_slng").Value >= 0 Then
-                Row.Cells("dgv_services_col_1").Value = Row.Cells("dgv_services_col_id_slng").Value
+                Row.Cells("dgv_services_col_1").Value = m_varsys.fnc.f_dgv_cbx(Row.Cells("dgv_services_col_1"), Row.Cells("dgv_services_col_id_slng").Value)
             End If
             If Row.Cells("dgv_services_col_id_tlng").Value >= 0 Then
-                Row.Cells("dgv_services_col_2").Value = Row.Cells("dgv_services_col_id_tlng").Value
+                Row.Cells("dgv_services_col_2").Value = m_varsys.fnc.f_dgv_cbx(Row.Cells("dgv_services_col_2"), Row.Cells("dgv_services_col_id_tlng").Value)
             End If
             'Formatting checkbox
             If Row.Cells("dgv_services_col_cons").Value = "n" Then
@@ -134,7 +134,12 @@ Partial Public Class frm_suppliers_cst
                 m_bnd.bnds_leg.Filter = "[id_supp] = '" & CInt(a_val_1) & "'"
                 m_bnd.bnds_bnk.Filter = "[id_supp] = '" & CInt(a_val_1) & "'"
                 m_bnd.bnds_srv.Filter = "[id_supp] = '" & CInt(a_val_1) & "'"
+                dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
+            ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous supplier's text.
+            For Each bnds As BindingSource In {m_bnd.bnds_addr, m_bnd.bnds_leg, m_bnd.bnds_bnk}
+                If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
+            Next
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_suppliers_cst / sub_flt", Err.Description, m_varsys.gstr_appli)
         End Try

@@ -304,6 +304,8 @@ Public Class frm_suppliers_sel
         ' modally.
         m_varsys.gstr_pass_1 = dgv_services.CurrentRow.Cells("dgv_services_col_id").Value.ToString
         m_functions.sub_open_modal(frm_suppliers_cst)
+        ' The card filtered the shared sources to its supplier: the main screen shows its own again.
+        frm_suppliers.sub_flt(frm_suppliers.lst_listing.SelectedValue)
         dgv_services.ClearSelection()
 
 

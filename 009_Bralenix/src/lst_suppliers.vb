@@ -170,6 +170,8 @@ Public Class lst_suppliers
 
         ' APPEL FORMULAIRE
         sub_open_modal(frm_suppliers_cst)
+        ' The card filtered the shared sources to its supplier: the main screen shows its own again.
+        frm_suppliers.sub_flt(frm_suppliers.lst_listing.SelectedValue)
 
         ' ENLEVER SELECTION DGV
         Me.dgv_list.ClearSelection()
