@@ -129,7 +129,7 @@ Public Class frm_suppliers_sel
 
 #Region " sel - change "
 
-    Private Sub lst_l_source_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_l_source.TextChanged
+    Private Sub lst_l_source_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_l_source.TextChanged, lst_l_source.SelectedValueChanged ' Mono's drop-down list raises no TextChanged on a choice made after All
 
         If lst_l_source.Text = "" Then
             flt_slng = 0
@@ -142,7 +142,7 @@ Public Class frm_suppliers_sel
 
     End Sub
 
-    Private Sub lst_l_target_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_l_target.TextChanged
+    Private Sub lst_l_target_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_l_target.TextChanged, lst_l_target.SelectedValueChanged
 
         If lst_l_target.Text = "" Then
             flt_tlng = 0
@@ -210,6 +210,7 @@ Public Class frm_suppliers_sel
     ''' </summary>
     Private Sub bt_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_all.Click
 
+        lst_l_source.SelectedIndex = -1 : lst_l_target.SelectedIndex = -1 ' Mono (a host fault): a combo whose text is blanked keeps its item, and picking it again changes no text
         lst_l_source.Text = ""
         lst_l_target.Text = ""
         chb_cat.Checked = False
