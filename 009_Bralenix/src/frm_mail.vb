@@ -54,6 +54,7 @@ Partial Public Class frm_mail
 
             Me.dgv_list_col_1.HeaderText = lng.str_custs
             Me.dgv_list_col_1.DataPropertyName = "cust_name"
+            Me.dgv_list.DataSource = Nothing : Me.dgv_list.DataSource = bnds_mail_cust_supp ' Mono (a host fault): its grid reads a column's new DataPropertyName only once bound again
             ' Only rows whose id_cust is above 0 are listed.
             bnds_mail_cust_supp.Filter = "[id_cust] > 0"
 
@@ -69,6 +70,7 @@ Partial Public Class frm_mail
 
             Me.dgv_list_col_1.HeaderText = lng.str_supps
             Me.dgv_list_col_1.DataPropertyName = "supp_name"
+            Me.dgv_list.DataSource = Nothing : Me.dgv_list.DataSource = bnds_mail_cust_supp
             bnds_mail_cust_supp.Filter = "[id_supp] > 0"
 
             Call fnc.sub_cell_clr(Me.dgv_list, "dgv_list_col_1", dsgn.clr_dgv_row_1, dsgn.clr_dgv_row_2)
