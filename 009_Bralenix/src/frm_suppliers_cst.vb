@@ -134,7 +134,8 @@ Partial Public Class frm_suppliers_cst
         Dim str_link As String = lbl_link_web.Text
         ' The label text is handed to the shell as is, so it opens with whatever handler the
         ' system has for it.
-        Process.Start(str_link)
+        ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's browser.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_link & Chr(34)) Else Process.Start(str_link)
     End Sub
 
 #End Region
