@@ -296,4 +296,113 @@ Public Class CustomerSupplierTests
         lst.Close() : frm_c.Close()
     End Sub
 
+    ' Suppliers › List rebuilds the contact directory with a row per phone: the supplier's sheet prints
+    ' after it, a line per phone.
+    <Fact>
+    Public Sub A_supplier_sheet_prints_after_the_suppliers_list()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        For Each str_phone In {"111", "112"}
+            Dim row As DataRow = m_bnd.ds.tbl_phone.NewRow()
+            row("phone") = str_phone : row("id_supp") = CInt(frm_s.h_lbl_id.Text) : row("id_cust") = 0
+            m_bnd.ds.tbl_phone.Rows.Add(row)
+        Next
+        m_bnd.adpt_phone.Update(m_bnd.ds.tbl_phone)
+        Dim lst As lst_suppliers = Bralenix.My.MyProject.Forms.lst_suppliers
+        lst.Show() : Application.DoEvents()
+        lst.Close()
+        Assert.Contains("tbl_supp_lst: 2 rows", TestSupport.PrintedBy(frm_s.bt_print))
+        Assert.Equal({"Remaining printings: 20"}, TestSupport.Shown)
+        frm_s.Close()
+    End Sub
+
+    ' Suppliers › Modify: of two services and two phones, a ticked one of each (a ticked cell holds True
+    ' under Mono) is deleted, and Validate stores it.
+    <Fact>
+    Public Sub A_ticked_service_and_phone_are_deleted_by_the_modify_form()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim int_id As Integer = CInt(frm_s.h_lbl_id.Text)
+        For Each str_phone In {"111", "112"}
+            Dim row As DataRow = m_bnd.ds.tbl_phone.NewRow()
+            row("phone") = str_phone : row("id_supp") = int_id : row("id_cust") = 0
+            m_bnd.ds.tbl_phone.Rows.Add(row)
+        Next
+        m_bnd.adpt_phone.Update(m_bnd.ds.tbl_phone)
+        Dim row_srv As DataRow = m_bnd.ds.tbl_srv.NewRow()
+        row_srv("id_srv") = 9 : row_srv("id_supp") = int_id : row_srv("srv_id_slng") = 1 : row_srv("srv_id_tlng") = 1 : row_srv("srv_note") = "second"
+        m_bnd.ds.tbl_srv.Rows.Add(row_srv)
+        m_bnd.adpt_srv.Update(m_bnd.ds.tbl_srv)
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(4) : Application.DoEvents() ' Services
+        frm_m.dgv_services.CurrentCell = frm_m.dgv_services.Rows(1).Cells(2) ' the tick is left for another row, as by a click
+        frm_m.dgv_services.Rows(0).Cells("col_services_sel").Value = True
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_m.bt_dlt_srv.PerformClick() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents() ' Phone - Fax - E-mail
+        frm_m.dgv_phone.CurrentCell = frm_m.dgv_phone.Rows(0).Cells(1)
+        frm_m.dgv_phone.Rows(1).Cells("col_phone_sel").Value = True
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_m.bt_dlt_phone.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl_srv As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl_srv)
+        Dim tbl_phone As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl_phone)
+        Assert.Equal({"second"}, tbl_srv.Select("id_supp = " & int_id).Select(Function(r) CStr(r("srv_note"))))
+        Assert.Equal({"111"}, tbl_phone.Select("id_supp = " & int_id).Select(Function(r) CStr(r("phone"))))
+        frm_s.Close()
+    End Sub
+
+    ' Suppliers › List: the card of a supplier shows its services' languages, that of a supplier without
+    ' address no address; once it is closed, the main screen shows the supplier its list has selected.
+    <Fact>
+    Public Sub The_supplier_card_shows_its_own_languages_and_address_and_the_main_screen_its_own_supplier()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim frm_add As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm_add.Show() : Application.DoEvents()
+        frm_add.txt_1.Text = "Beta"
+        TestSupport.AnswerDialogs()
+        frm_add.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.lst_listing.SelectedIndex = frm_s.lst_listing.FindString("Lingua") : Application.DoEvents()
+        Dim lst As lst_suppliers = Bralenix.My.MyProject.Forms.lst_suppliers
+        lst.Show() : Application.DoEvents()
+        Dim str_card As New List(Of String)
+        Dim h As EventHandler = Sub(o, e)
+                                    Dim frm = DirectCast(o, frm_suppliers_cst)
+                                    frm.BeginInvoke(Sub()
+                                                        str_card.Add(frm.txt_1.Text & " " & frm.txt_addr_1.Text & " " & String.Join(" ", frm.dgv_services.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("dgv_services_col_1").Value & ">" & r.Cells("dgv_services_col_2").Value)))
+                                                        frm.Close()
+                                                    End Sub)
+                                End Sub
+        For Each str_name In {"Lingua", "Beta"}
+            AddHandler Bralenix.My.MyProject.Forms.frm_suppliers_cst.Shown, h
+            Dim dgvr = lst.dgv_list.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("dgv_list_col_1").Value).StartsWith(str_name))
+            lst.dgv_list.CurrentCell = dgvr.Cells("dgv_list_col_1")
+            GetType(lst_suppliers).GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+        Next
+        Assert.Equal({"Lingua 2 Quay ENGLISH>ENGLISH", "Beta  "}, str_card)
+        Assert.Equal({"Lingua", "2 Quay"}, {frm_s.txt_1.Text, frm_s.txt_addr_1.Text})
+        lst.Close() : frm_s.Close()
+    End Sub
+
+    ' Tools › Send e-mail › Suppliers: the address book lists the suppliers by name.
+    <Fact>
+    Public Sub The_mail_dialog_lists_suppliers_by_name()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim row As DataRow = m_bnd.ds.tbl_mail.NewRow()
+        row("mail") = "info@lingua.example" : row("id_supp") = CInt(frm_s.h_lbl_id.Text) : row("id_cust") = 0
+        m_bnd.ds.tbl_mail.Rows.Add(row)
+        m_bnd.adpt_mail.Update(m_bnd.ds.tbl_mail)
+        m_bnd.adpt_mail_cust_supp.Fill(m_bnd.ds_list.tbl_mail_cust_supp)
+        Dim frm As frm_mail = Bralenix.My.MyProject.Forms.frm_mail
+        frm.Show() : Application.DoEvents()
+        frm.rb_supp.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Lingua info@lingua.example"}, frm.dgv_list.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
+        frm.Close() : frm_s.Close()
+    End Sub
+
 End Class
