@@ -380,6 +380,10 @@ Public Class lst_invoices
         End Select
     End Sub
 
+    Private Sub dgv_list_2_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_list_2.CellEndEdit ' Mono (a host fault): a typed date raises no dirty state, only its end of edit
+        If dgv_list_2.Columns(e.ColumnIndex).Name = "dgv_list_2_col_2" Then dgv_list_2_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
+
     Private Sub dgv_list_2_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
 
         Dim str_col As String = dgv_list_2.Columns(dgv_list_2.CurrentCell.ColumnIndex).Name
@@ -404,12 +408,13 @@ Public Class lst_invoices
             Case "dgv_list_2_col_2"
                 dgv_list_2.EndEdit()
                 ' A valid date is rewritten in short date form and ticks the box; anything else
-                ' clears both the date and the tick.
+                ' clears both the date and the tick, a text that is no date with a message.
                 If IsDate(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value) = True Then
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = True
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = _
                         CDate(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value).ToShortDateString
                 Else
+                    If Trim(Convert.ToString(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value)) <> "" Then m_varsys.msg.sub_msg_010(m_varsys.gstr_appli)
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = False
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = ""
                 End If

@@ -381,6 +381,10 @@ Public Class lst_orders
         dgv_list_2.ClearSelection()
     End Sub
 
+    Private Sub dgv_list_2_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv_list_2.CellEndEdit ' Mono (a host fault): a typed date raises no dirty state, only its end of edit
+        If dgv_list_2.Columns(e.ColumnIndex).Name = "dgv_list_2_col_2" Then dgv_list_2_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
+
     Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Dim bool As Boolean
 
@@ -404,12 +408,13 @@ Public Class lst_orders
                 dgv_list_2.EndEdit()
 
                 ' Any parseable date ticks the box and is rewritten as a short date. Anything else
-                ' clears both the box and the date.
+                ' clears both the box and the date; a text that is no date is refused with a message.
                 If IsDate(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value) = True Then
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = True
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = CDate(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value).ToShortDateString
 
                 Else
+                    If Trim(Convert.ToString(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value)) <> "" Then m_varsys.msg.sub_msg_010(m_varsys.gstr_appli)
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = False
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = ""
                 End If

@@ -367,6 +367,10 @@ Public Class lst_purchases
         dgv_list_2.ClearSelection()
     End Sub
 
+    Private Sub dgv_list_2_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv_list_2.CellEndEdit ' Mono (a host fault): a typed date raises no dirty state, only its end of edit
+        If dgv_list_2.Columns(e.ColumnIndex).Name = "dgv_list_2_col_2" Then dgv_list_2_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
+
     Private Sub dgv_list_2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_2.CurrentCellDirtyStateChanged, dgv_list_2.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Select Case dgv_list_2.Columns(dgv_list_2.CurrentCell.ColumnIndex).Name
             Case "dgv_list_2_col_1"
@@ -389,6 +393,7 @@ Public Class lst_purchases
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = True
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = CDate(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value).ToShortDateString
                 Else
+                    If Trim(Convert.ToString(dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value)) <> "" Then msg.sub_msg_010(gstr_appli) ' a text that is no date is refused
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_1").Value = False
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = ""
                 End If
@@ -418,6 +423,10 @@ Public Class lst_purchases
         dgv_list_3.ClearSelection()
     End Sub
 
+    Private Sub dgv_list_3_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv_list_3.CellEndEdit ' Mono (a host fault): a typed date raises no dirty state, only its end of edit
+        If dgv_list_3.Columns(e.ColumnIndex).Name = "dgv_list_3_col_2" Then dgv_list_3_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
+
     Private Sub dgv_list_3_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list_3.CurrentCellDirtyStateChanged, dgv_list_3.CellContentClick ' Mono (a host fault): a tick commits at once, with no dirty state
         Select Case dgv_list_3.Columns(dgv_list_3.CurrentCell.ColumnIndex).Name
             Case "dgv_list_3_col_1"
@@ -435,6 +444,7 @@ Public Class lst_purchases
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_1").Value = True
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value = CDate(dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value).ToShortDateString
                 Else
+                    If Trim(Convert.ToString(dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value)) <> "" Then msg.sub_msg_010(gstr_appli) ' a text that is no date is refused
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_1").Value = False
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value = ""
                 End If
