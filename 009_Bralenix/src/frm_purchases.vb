@@ -450,7 +450,7 @@ Public Class frm_purchases
                     Dim tbl_prch As Bralenix.ds_frm.tbl_prchDataTable
 
                     ' The row is read from a fresh copy of the table fetched with GetData, not
-                    ' from the bound m_bnd.ds. It is written back there, and the three bound
+                    ' from the bound m_bnd.ds. It is written back there, and the bound
                     ' tables are then refilled so the screen shows the new state.
                     tbl_prch = m_bnd.adpt_prch.GetData
 
@@ -473,6 +473,8 @@ Public Class frm_purchases
                     m_bnd.adpt_prch.Fill(m_bnd.ds.tbl_prch)
                     m_bnd.adpt_prch_frm.Fill(m_bnd.ds_list.tbl_prch_frm)
                     m_bnd.adpt_prch_lst.Fill(m_bnd.ds_list.tbl_prch_lst)
+                    m_bnd.adpt_prch_delivery.Fill(m_bnd.ds_list.tbl_prch_delivery) ' the delivery and payment lists follow it, as after m_records.sub_prch_updt
+                    m_bnd.adpt_prch_paid.Fill(m_bnd.ds_list.tbl_prch_paid)
 
                 End If
 
