@@ -488,7 +488,8 @@ Public Class lst_invoices
 
         Try
             ' affecte flt à 'y' dans la table des factures impayées
-            For Each r As DataGridViewRow In dgv_list_2.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row leaves the filter during the loop
+            For int_i As Integer = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once (its row list rebuilt: a row kept from before is empty)
+                Dim r As DataGridViewRow = dgv_list_2.Rows(int_i)
                 ' Rows with a payment date get flag 'y' and all others 'n', so every row is
                 ' written again on each save.
                 If IsDate(r.Cells("dgv_list_2_col_2").Value) = True Then
