@@ -152,4 +152,129 @@ Public Class ListTests
         Assert.Equal("ACME", ds.tbl_mail_cust_supp.Select("[id_cust] > 0").Single()("cust_name"))
     End Sub
 
+    ' The program on a fresh database (TestSupport.OpenData), rows of the year inserted, the lists
+    ' refilled as the program refills them, then the main window.
+    Private Sub sub_program(ParamArray acts() As Action)
+        TestSupport.OpenData()
+        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 1, "y", "ACME")
+        sub_add("tbl_supp", "id_supp, supp_cat, supp_name, supp_compl", 1, "t", "Novak", "")
+        sub_add("tbl_prs", "id_prs, prs_profil", 1, "Main") ' a profile, so the start screen asks for none
+        m_bnd.adpt_prs.Fill(m_bnd.ds.tbl_prs)
+        For Each act In acts : act() : Next
+        m_records.sub_ord_updt() : m_records.sub_prch_updt() : m_records.sub_inv_updt()
+        gstr_pass_1 = "lng"
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub sub_prch(id As Integer, str_done As String)
+        sub_add("tbl_prch", "id_prch, id_supp, id_ord, id_prs, id_appli_leg, prch_nb, prch_date, prch_year, prch_due_date, " & _
+                "prch_done_date, prch_paid, prch_total, prch_cur, prch_rate, prch_total_cur, prch_cur_issued, prch_flt", id, 1, 0, 0, 0, "P-" & id, _
+                Today.ToShortDateString, CStr(Year(Today)), Today.ToShortDateString, str_done, "", 40, "EUR", 1, 40, "EUR", If(str_done = "", "n", "d"))
+    End Sub
+
+    ' A list opened modal from a menu: the action runs once it is shown (the program's loop turns meanwhile),
+    ' then the list is closed, as its Close button does; unless kept for the next opening, it is disposed, so
+    ' that the next test gets a new one.
+    Private Shared Sub sub_on_list(mnu As ToolStripMenuItem, str_frm As String, act As Action(Of Form), Optional bol_keep As Boolean = False)
+        Dim t As New Timer With {.Interval = 100}, frm As Form = Nothing : TestSupport.Waits.Add(t)
+        AddHandler t.Tick, Sub()
+                               frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                               If frm Is Nothing Then Exit Sub
+                               t.Stop()
+                               Try : act(frm) : Finally : frm.Close() : End Try
+                           End Sub
+        t.Start()
+        Try : mnu.PerformClick() : Finally : If frm IsNot Nothing AndAlso Not bol_keep Then frm.Dispose()
+        End Try
+    End Sub
+
+    ' A tick as Mono's click gives it (the box toggled and committed in its content click).
+    Private Shared Sub sub_tick(dgv As DataGridView, int_row As Integer)
+        dgv.CurrentCell = dgv.Rows(int_row).Cells(dgv.Name & "_col_1")
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, int_row)})
+    End Sub
+
+    <Fact>
+    Public Sub A_text_typed_over_a_delivery_or_settlement_date_that_is_no_date_is_refused_and_nothing_stored_for_it()
+        sub_program(Sub()
+                        For id = 1 To 4
+                            sub_add("tbl_ord", "id_ord, id_cust, id_addr, id_faddr, id_inv, ord_inv_bn, ord_nb, ord_date, ord_year, ord_due_date, " & _
+                                    "ord_done_date, ord_costs, ord_total, ord_flt", id, 1, 0, 0, 0, "", "O-" & id, Today.ToShortDateString, CStr(Year(Today)), _
+                                    Today.ToShortDateString, "", 0, 100, "n")
+                            sub_prch(id, Today.ToShortDateString)
+                            sub_inv(id, Today.ToShortDateString, "", 100, 20, 0)
+                        Next
+                    End Sub)
+        Dim str_typed As String = New Date(Year(Today), 1, 2).ToString("d/M/yyyy") ' a real date, not in the short form
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
+        ' Lists › Deliveries › Orders, Settlements › Purchases, Settlements › Invoices: two rows ticked,
+        ' a real date typed in the third, "abc" typed in the fourth (Return ends each edit), Validate.
+        For Each lst In {Tuple.Create(mdi.AppMenu_dlvr_ord, "lst_orders", "dgv_list_2"), Tuple.Create(mdi.AppMenu_settl_prch, "lst_purchases", "dgv_list_3"),
+                         Tuple.Create(mdi.AppMenu_settl_inv, "lst_invoices", "dgv_list_2")}
+            TestSupport.AnswerDialogs()
+            sub_on_list(lst.Item1, lst.Item2, Sub(f)
+                                                   Dim dgv As DataGridView = f.Controls.Find(lst.Item3, True)(0)
+                                                   Assert.Equal(4, dgv.Rows.Count)
+                                                   sub_tick(dgv, 0) : sub_tick(dgv, 1)
+                                                   For Each r In {2, 3}
+                                                       dgv.Focus() : dgv.CurrentCell = dgv.Rows(r).Cells(lst.Item3 & "_col_2") : dgv.BeginEdit(True)
+                                                       dgv.EditingControl.Text = If(r = 2, str_typed, "abc")
+                                                       dgv.EndEdit()
+                                                       Application.DoEvents()
+                                                   Next
+                                                   CType(f.Controls.Find("bt_validate" & If(lst.Item3 = "dgv_list_3", "_3", ""), True)(0), Button).PerformClick()
+                                               End Sub)
+            Assert.Equal({"Invalid format!"}, TestSupport.Shown)
+        Next
+        Dim str_today As String = Today.ToShortDateString, str_date As String = CDate(str_typed).ToShortDateString
+        Assert.Equal({str_today & " d", str_today & " d", str_date & " d", " n"}, m_bnd.adpt_ord.GetData().OrderBy(Function(r) r.id_ord).Select(Function(r) r.ord_done_date & " " & r.ord_flt))
+        Assert.Equal({str_today & " p", str_today & " p", str_date & " p", " d"}, m_bnd.adpt_prch.GetData().OrderBy(Function(r) r.id_prch).Select(Function(r) r.prch_paid & " " & r.prch_flt))
+        Assert.Equal({str_today & " y", str_today & " y", str_date & " y", " n"}, m_bnd.adpt_inv.GetData().OrderBy(Function(r) r.id_inv).Select(Function(r) r.inv_paid & " " & r.inv_flt))
+        mdi.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_purchase_marked_delivered_by_right_click_is_then_settled_in_the_payment_list()
+        sub_program(Sub() sub_prch(1, ""))
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi, frm = Bralenix.My.MyProject.Forms.frm_purchases
+        Bralenix.My.MyProject.Forms.frm_start.GetType().GetMethod("bt_cmd_3_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Bralenix.My.MyProject.Forms.frm_start, {Nothing, EventArgs.Empty})
+        Application.DoEvents()
+        ' Purchases › right-click › Delivered, then Lists › Settlements › Purchases: tick it, Validate.
+        frm.GetType().GetMethod("bt_cntm_1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+        TestSupport.AnswerDialogs()
+        Dim lst_rows As New List(Of String)
+        sub_on_list(mdi.AppMenu_settl_prch, "lst_purchases", Sub(f)
+                                                                 Dim lst As lst_purchases = f
+                                                                 lst_rows.AddRange(lst.dgv_list_3.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("dgv_list_3_col_3").Value) & " " & CStr(r.Cells("dgv_list_3_col_4").Value)))
+                                                                 sub_tick(lst.dgv_list_3, 0)
+                                                                 lst.bt_validate_3.PerformClick()
+                                                             End Sub)
+        Assert.Equal({"P-1 " & Today.ToShortDateString}, lst_rows)
+        Dim row = m_bnd.adpt_prch.GetData().FindByid_prch(1)
+        Assert.Equal({Today.ToShortDateString, Today.ToShortDateString, "p"}, {row.prch_done_date, row.prch_paid, row.prch_flt})
+        Assert.Empty(TestSupport.Shown)
+        mdi.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Invoices_are_settled_again_in_a_settlement_list_opened_a_second_time()
+        sub_program(Sub()
+                        For id = 1 To 3 : sub_inv(id, Today.ToShortDateString, "", 100, 20, 0) : Next
+                    End Sub)
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
+        ' Lists › Settlements › Invoices: one ticked, Validate, closed; opened again: the two left ticked, Validate.
+        For Each int_ticks In {1, 2}
+            TestSupport.AnswerDialogs()
+            sub_on_list(mdi.AppMenu_settl_inv, "lst_invoices", Sub(f)
+                                                                   Dim lst As lst_invoices = f
+                                                                   For i = 0 To int_ticks - 1 : sub_tick(lst.dgv_list_2, i) : Next
+                                                                   lst.bt_validate.PerformClick()
+                                                               End Sub, int_ticks = 1)
+            Assert.Empty(TestSupport.Shown)
+        Next
+        Assert.Equal({"y", "y", "y"}, m_bnd.adpt_inv.GetData().Select(Function(r) r.inv_flt))
+        mdi.Close()
+    End Sub
+
 End Class
