@@ -296,8 +296,6 @@ Partial Public Class frm_orders_add
             h_lbl_id_cont.Text = "0"
             h_lbl_id_addr.Text = "0"
             h_lbl_id_faddr.Text = "0"
-            h_id_addr.Text = "0"
-            h_id_faddr.Text = "0"
             m_bnd.bnds_dtl.Filter = "[id_ord] = '" & str_id_ord & "'"
             m_bnd.bnds_dtl_cst.Filter = "[id_ord] = '" & str_id_ord & "'"
             txt_date.Text = Today
