@@ -393,4 +393,12 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Orders_added_in_a_row_for_the_customer_shown_are_stored_with_its_address()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : sub_add_ord("Brochure") ' the second for the customer of the order shown
+        Assert.Equal({"1 1", "2 1"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.id_ord & " " & r.id_addr))
+        frm.Close()
+    End Sub
+
 End Class
