@@ -605,10 +605,12 @@ Module m_records
 
     Friend Function f_ord_mdf()
         Try
-            Dim tbl As ds_frm.tbl_ordDataTable = m_bnd.adpt_ord.GetData
+            Dim tbl As ds_frm.tbl_ordDataTable = m_bnd.ds.tbl_ord ' the table sub_ord_updt saves
             Dim row As ds_frm.tbl_ordRow = tbl.FindByid_ord(CInt(frm_orders_mdf.h_lbl_id.Text))
 
             With frm_orders_mdf
+                ' Mono (a host fault): each value written refreshes the boxes bound to this row, so the totals the screen computed are read first.
+                Dim str_costs As String = .txt_costs.Text, str_total As String = .txt_totalht.Text
                 row.id_ord = CInt(.h_lbl_id.Text)
                 If IsNumeric(.h_lbl_id_cust.Text) Then
                     row.id_cust = CInt(.h_lbl_id_cust.Text)
@@ -634,11 +636,11 @@ Module m_records
                 row.ord_object = .txt_object.Text
                 row.ord_due_date = .txt_due_date.Text
                 row.ord_done_date = .txt_done_date.Text
-                If IsNumeric(.txt_costs.Text) Then
-                    row.ord_costs = CDec(.txt_costs.Text)
+                If IsNumeric(str_costs) Then
+                    row.ord_costs = CDec(str_costs)
                 End If
-                If IsNumeric(.txt_totalht.Text) Then
-                    row.ord_total = CDec(.txt_totalht.Text)
+                If IsNumeric(str_total) Then
+                    row.ord_total = CDec(str_total)
                 End If
                 row.ord_note = .txt_note.Text
             End With
