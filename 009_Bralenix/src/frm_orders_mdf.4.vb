@@ -289,12 +289,20 @@ Partial Public Class frm_orders_mdf
         ' str_id_ord must already be set by sub_dft_values. Every new line is tied to the order
         ' being edited.
         dgv_detail.CurrentRow.Cells("col_id_ord").Value = CInt(str_id_ord)
+        dgv_detail_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_detail.CurrentRow)) ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the line the user adds gets its id here
     End Sub
 
     Private Sub dgv_detail_costs_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail_costs.UserAddedRow
         ' As for item lines, every new cost line gets the order id from str_id_ord.
         dgv_detail_costs.CurrentRow.Cells("col_cst_id_ord").Value = CInt(str_id_ord)
+        dgv_detail_costs_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dgv_detail_costs.CurrentRow)) ' Mono (a host fault): as the detail grid
 
+    End Sub
+
+    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown, dgv_detail_costs.MouseDown
+        ' Mono (a host fault): a line typed into the new row, or a line changed, is ended before a click moves off it (m_bnd.sub_dgv_end); entering its new row cancelled the line changed.
+        ' Its grid rebuilt raises no DataBindingComplete: the names are put again, or a line's empty service cell would take the list's first.
+        If sender.DataSource.Current IsNot Nothing AndAlso (sender.DataSource.Current.IsNew OrElse sender.DataSource.Current.IsEdit) Then m_bnd.sub_dgv_end(sender) : dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded
