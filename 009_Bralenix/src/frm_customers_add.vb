@@ -132,14 +132,7 @@ Public Class frm_customers_add
                 Exit Sub
             End If
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line;
-            ' and a grid in edit (EditOnEnter) writes its cell's text into the row each refilter of the save puts there, another customer's.
-            ' A new row clicked into is a record left pending (Mono, a host fault), stored blank: it is dropped if nothing was typed.
-            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk}
-                dgv.EndEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
-                Dim drv As DataRowView = dgv.DataSource.Current
-                If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName) & "" = "") Then drv.CancelEdit()
-            Next
+            m_bnd.sub_dgv_save_end(dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk)
             ' The sort orders below are applied after the update, so the new address, billing
             ' address, legal and bank rows, which have the highest ids, come first.
             m_records.sub_cust_updt()

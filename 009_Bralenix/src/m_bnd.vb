@@ -168,4 +168,18 @@ Partial Module m_bnd
     dgv.AllowUserToAddRows = True
   End Sub
 
+  ''' <summary>
+  ''' Mono (a host fault), before a save: a grid rebuilt by the save moves its current cell onto its new
+  ''' row, which adds an empty line; a grid in edit (EditOnEnter) writes its cell's text into the row each
+  ''' refilter of the save puts there, another record's. A new row clicked into is a record left pending,
+  ''' stored blank: it is dropped if nothing was typed.
+  ''' </summary>
+  Friend Sub sub_dgv_save_end(ByVal ParamArray dgvs() As DataGridView)
+    For Each dgv As DataGridView In dgvs
+      dgv.EndEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
+      Dim drv As DataRowView = dgv.DataSource.Current
+      If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName) & "" = "") Then drv.CancelEdit()
+    Next
+  End Sub
+
 End Module
