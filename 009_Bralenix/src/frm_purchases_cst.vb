@@ -229,11 +229,11 @@ Public Class frm_purchases_cst
     End Sub
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each row As DataGridViewRow In dgv_detail.Rows
-            ' The ids are copied into the combo columns so the combos show matching entries. A
-            ' negative id leaves its combo empty.
-            If row.Cells("col_cst_id_cat").Value >= 0 Then row.Cells("col_cst_cat_lst").Value = row.Cells("col_cst_id_cat").Value
-            If row.Cells("col_cst_id_lng_s").Value >= 0 Then row.Cells("col_cst_lng_s_lst").Value = row.Cells("col_cst_id_lng_s").Value
-            If row.Cells("col_cst_id_lng_t").Value >= 0 Then row.Cells("col_cst_lng_t_lst").Value = row.Cells("col_cst_id_lng_t").Value
+            ' The combo columns show the names of the ids in the id columns. A negative id leaves
+            ' its combo empty.
+            If row.Cells("col_cst_id_cat").Value >= 0 Then row.Cells("col_cst_cat_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_cat_lst"), row.Cells("col_cst_id_cat").Value)
+            If row.Cells("col_cst_id_lng_s").Value >= 0 Then row.Cells("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_lng_s_lst"), row.Cells("col_cst_id_lng_s").Value)
+            If row.Cells("col_cst_id_lng_t").Value >= 0 Then row.Cells("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cst_lng_t_lst"), row.Cells("col_cst_id_lng_t").Value)
         Next
     End Sub
     Private Sub dgv_detail_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_detail.Click
@@ -272,6 +272,7 @@ Public Class frm_purchases_cst
                 ' text [id_prch] = '12'.
                 m_bnd.bnds_prch_frm.Filter = "[id_prch] = '" & CInt(gstr_pass_1) & "'"
                 m_bnd.bnds_dtl_cst.Filter = "[id_prch] = '" & CInt(gstr_pass_1) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
 
             ' -----------------------------------------------------------------------------------------
@@ -285,6 +286,7 @@ Public Class frm_purchases_cst
             ' je filtre le supplier qui m'interresse.
             ' -----------------------------------------------------------------------------------------
             m_bnd.bnds_prs.Filter = "[id_prs] = '" & CInt(h_lbl_id_prs.Text) & "'"
+            m_bnd.bnds_mail.Filter = "[id_supp] = '" & CInt(h_lbl_id_supp.Text) & "'"
 
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_purchases_cst / sub_flt", Err.Description, gstr_appli)
