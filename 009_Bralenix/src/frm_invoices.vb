@@ -60,6 +60,7 @@ Public Class frm_invoices
             sub_open_frm(frm_start)
         End If
 
+        bnds_inv_frm.ResetBindings(False) ' the profile and account lists, bound after the invoice, put their first entry into h_lbl_id_prs and h_lbl_id_acc: the invoice's own are read again
         If IsNumeric(h_lbl_id_prs.Text) Then lst_profil.SelectedValue = CInt(h_lbl_id_prs.Text)
 
         If lst_listing.Items.Count > 0 Then ' no invoice yet: the screen opens empty, as frm_orders does
@@ -351,11 +352,11 @@ Public Class frm_invoices
 
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each row As DataGridViewRow In dgv_detail.Rows
-            ' Ids are copied into the combo columns so these show their display text. A negative
-            ' id leaves the combo cell empty.
-            If row.Cells("col_id_cat").Value >= 0 Then row.Cells("col_cat_lst").Value = row.Cells("col_id_cat").Value
-            If row.Cells("col_id_lng_s").Value >= 0 Then row.Cells("col_lng_s_lst").Value = row.Cells("col_id_lng_s").Value
-            If row.Cells("col_id_lng_t").Value >= 0 Then row.Cells("col_lng_t_lst").Value = row.Cells("col_id_lng_t").Value
+            ' The combo columns show the names of the ids in the id columns. A negative id leaves
+            ' the combo cell empty.
+            If row.Cells("col_id_cat").Value >= 0 Then row.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cat_lst"), row.Cells("col_id_cat").Value)
+            If row.Cells("col_id_lng_s").Value >= 0 Then row.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(row.Cells("col_lng_s_lst"), row.Cells("col_id_lng_s").Value)
+            If row.Cells("col_id_lng_t").Value >= 0 Then row.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(row.Cells("col_lng_t_lst"), row.Cells("col_id_lng_t").Value)
         Next
     End Sub
 
@@ -404,6 +405,7 @@ Public Class frm_invoices
             If IsNumeric(str_id) Then
                 bnds_inv_frm.Filter = "[id_inv] = '" & CInt(str_id) & "'"
                 bnds_dtl.Filter = "[id_inv] = '" & CInt(str_id) & "'"
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
                 bnds_ord_listing.Filter = "[id_inv] = '" & CInt(str_id) & "'"
                 ' Account and profile sources stay unfiltered so their lists offer every entry.
                 bnds_acc.Filter = ""

@@ -378,6 +378,7 @@ Public Class frm_invoices_add
                     frm_invoices.lst_listing.SetSelected(0, True)
                     frm_invoices.lbl_counter.Text = frm_invoices.lst_listing.Items.Count
                     frm_invoices.tbc_1.SelectTab(0) : frm_invoices.sub_no_records(False)
+                    frm_invoices.sub_flt() ' Mono (a host fault): its grid raises no DataBindingComplete for the lines the save moved into its list, so their names are put again
                 End If
                 If frm_01_mdi.ActiveMdiChild.Name = "frm_orders" Then
                     frm_orders.lst_listing.Visible = True

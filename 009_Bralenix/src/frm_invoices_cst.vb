@@ -141,16 +141,15 @@ Public Class frm_invoices_cst
 
         For Each dgv_row As DataGridViewRow In dgv_detail.Rows
 
-            ' Only non-negative ids are copied into the combo columns, so those cells show the
-            ' matching list entry.
+            ' The combo columns show the names of the ids in the id columns, for ids of 0 or more.
             If dgv_row.Cells("col_id_cat").Value >= 0 Then
-                dgv_row.Cells("col_cat_lst").Value = dgv_row.Cells("col_id_cat").Value
+                dgv_row.Cells("col_cat_lst").Value = m_varsys.fnc.f_dgv_cbx(dgv_row.Cells("col_cat_lst"), dgv_row.Cells("col_id_cat").Value)
             End If
             If dgv_row.Cells("col_id_lng_s").Value >= 0 Then
-                dgv_row.Cells("col_lng_s_lst").Value = dgv_row.Cells("col_id_lng_s").Value
+                dgv_row.Cells("col_lng_s_lst").Value = m_varsys.fnc.f_dgv_cbx(dgv_row.Cells("col_lng_s_lst"), dgv_row.Cells("col_id_lng_s").Value)
             End If
             If dgv_row.Cells("col_id_lng_t").Value >= 0 Then
-                dgv_row.Cells("col_lng_t_lst").Value = dgv_row.Cells("col_id_lng_t").Value
+                dgv_row.Cells("col_lng_t_lst").Value = m_varsys.fnc.f_dgv_cbx(dgv_row.Cells("col_lng_t_lst"), dgv_row.Cells("col_id_lng_t").Value)
             End If
 
         Next
@@ -207,6 +206,7 @@ Public Class frm_invoices_cst
             m_bnd.bnds_inv_frm.Filter = "[id_inv] = '" & l_int_id & "'"
 
             m_bnd.bnds_dtl.Filter = "[id_inv] = '" & l_int_id & "'"
+            dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
 
             ' The address ids are read from the hidden labels only after the invoice filter is
             ' set, so keep this order.
@@ -216,6 +216,7 @@ Public Class frm_invoices_cst
 
             m_bnd.bnds_ord_listing.Filter = "[id_inv] = '" & l_int_id & "'"
 
+            m_bnd.bnds_acc.Position = 0 : m_bnd.bnds_prs.Position = 0 ' Mono (a host fault): a list refiltered keeps its position, past its end once fewer rows are left, and a box bound to it the row it showed (the other account)
             ' An account id of "0" leaves bnds_acc with whatever filter it already had.
             If Not h_lbl_id_acc.Text = "0" Then
                 m_bnd.bnds_acc.Filter = "[id_acc] = '" & CInt(h_lbl_id_acc.Text) & "'"

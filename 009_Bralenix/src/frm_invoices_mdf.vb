@@ -494,21 +494,21 @@ Public Class frm_invoices_mdf
 
 
         For Each row As DataGridViewRow In dgv_detail.Rows
-            ' The combo cells take their values from the hidden id columns after each binding.
-            ' Negative ids leave the combo unset.
+            ' The combo cells show the names of the ids in the hidden id columns after each
+            ' binding. Negative ids leave the combo unset.
             If row.Cells("col_id_cat").Value >= 0 Then
-                row.Cells("col_cat_lst").Value = row.Cells("col_id_cat").Value
+                row.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(row.Cells("col_cat_lst"), row.Cells("col_id_cat").Value)
             End If
 
 
             If row.Cells("col_id_lng_s").Value >= 0 Then
 
-                row.Cells("col_lng_s_lst").Value = row.Cells("col_id_lng_s").Value
+                row.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(row.Cells("col_lng_s_lst"), row.Cells("col_id_lng_s").Value)
             End If
 
             If row.Cells("col_id_lng_t").Value >= 0 Then
 
-                row.Cells("col_lng_t_lst").Value = row.Cells("col_id_lng_t").Value
+                row.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(row.Cells("col_lng_t_lst"), row.Cells("col_id_lng_t").Value)
             End If
         Next
     End Sub

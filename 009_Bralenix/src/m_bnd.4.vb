@@ -70,8 +70,8 @@ Partial Module m_bnd
                 .lbl_cur.DataBindings.Add("Text", bnds_inv, "inv_cur_issued")
                 .txt_note.DataBindings.Add("Text", bnds_inv, "inv_note")
 
-                'customer
-                .txt_client.DataBindings.Add("Text", bnds_cust, "cust_name")
+                'customer (the invoice's, as the invoice screen shows it: nothing puts bnds_cust on it)
+                .txt_client.DataBindings.Add("Text", bnds_inv_frm, "cust_name")
 
                 'address
                 .h_id_addr.DataBindings.Add("Text", bnds_addr, "id_addr")
