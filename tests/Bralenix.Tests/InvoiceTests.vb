@@ -299,4 +299,41 @@ Public Class InvoiceTests
         Assert.Empty(TestSupport.Shown.Skip(2))
     End Sub
 
+    <Fact>
+    Public Sub Two_invoices_of_other_customers_and_accounts_show_their_own_on_the_screen_and_in_Modify()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
+        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("cust_name") = "Beta" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        ' The second invoice is Beta's, on the account SECOND; the first Acme's, on MAIN.
+        Dim int_acc() As Integer = {1, 2}
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        tbl_inv(0).id_acc = int_acc(0)
+        tbl_inv(1).id_acc = int_acc(1) : tbl_inv(1).id_cust = m_bnd.ds.tbl_cust.Select("cust_name = 'Beta'")(0)("id_cust")
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim lst_seen As New List(Of String)
+        For i = 0 To 1
+            Dim dgv_row = frm.dgv_detail.Rows(0)
+            lst_seen.Add(frm.txt_client.Text & "|" & frm.lbl_account_txt.Text & "|" & dgv_row.Cells("col_cat_lst").Value & "|" & dgv_row.Cells("col_lng_s_lst").Value)
+            OnShown("frm_invoices_mdf", Sub(f)
+                                            Dim mdf As frm_invoices_mdf = f
+                                            lst_seen.Add(mdf.txt_client.Text & "|" & mdf.lst_acount.Text & "|" & mdf.dgv_detail.Rows(0).Cells("col_cat_lst").Value)
+                                            mdf.bt_validate.PerformClick()
+                                        End Sub)
+            frm.bt_modify.PerformClick()
+            frm.lst_listing.SelectedIndex = 1
+        Next
+        Assert.Equal({"Beta|SECOND|TRANSLATION|ENGLISH", "Beta|SECOND|TRANSLATION", "Acme|MAIN|TRANSLATION|ENGLISH", "Acme|MAIN|TRANSLATION"}, lst_seen)
+        Assert.Equal(int_acc, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
+    End Sub
+
 End Class
