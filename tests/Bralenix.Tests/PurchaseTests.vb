@@ -232,4 +232,38 @@ Public Class PurchaseTests
         Assert.Empty(TestSupport.Shown)
     End Sub
 
+    <Fact>
+    Public Sub The_purchase_card_shows_the_mail_of_its_own_supplier()
+        Dim frm = f_data()
+        sub_add(frm)
+        ' A second supplier, Echo, with its own mail, and a purchase of Echo's; the screen shows Delta's.
+        Dim row_supp = m_bnd.ds.tbl_supp.NewRow() : row_supp("supp_name") = "Echo" : row_supp("supp_compl") = ""
+        m_bnd.ds.tbl_supp.Rows.Add(row_supp)
+        m_records.sub_supp_updt()
+        Dim int_supp As Integer = m_bnd.ds.tbl_supp.Select("supp_name = 'Echo'")(0)("id_supp")
+        m_bnd.ds.tbl_mail.Rows.Add(Nothing, 0, int_supp, "office@echo.example")
+        m_records.sub_supp_updt()
+        Dim row_prch = m_bnd.ds.tbl_prch.NewRow() : row_prch.ItemArray = m_bnd.ds.tbl_prch.Rows(0).ItemArray
+        row_prch("id_prch") = 2 : row_prch("id_supp") = int_supp : row_prch("prch_nb") = "O-1_Ech"
+        m_bnd.ds.tbl_prch.Rows.Add(row_prch)
+        m_records.sub_prch_updt()
+        Assert.Equal("orders@delta.example", frm.lbx_mail.Text)
+        ' List: the card of Echo's purchase.
+        Dim str_card As String = ""
+        OnShown(prj.lst_purchases, Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     OnShown(prj.frm_purchases_cst, Sub(c)
+                                                                      Dim cst As frm_purchases_cst = c
+                                                                      str_card = cst.txt_1.Text & " " & cst.lbx_mail.Text
+                                                                      cst.bt_close_Click(Nothing, Nothing)
+                                                                  End Sub)
+                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(1).Cells("dgv_list_col_1")
+                                     sub_raise(lst, "dgv_list_DoubleClick")
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_liste_Click(Nothing, Nothing)
+        Assert.Equal("O-1_Ech office@echo.example", str_card)
+    End Sub
+
 End Class
