@@ -344,6 +344,7 @@ Partial Public Class frm_orders_mdf
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
+            sender.CancelEdit() ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again); it is dropped, the line kept to be typed, as the table editors do (f_refuse)
         End If
     End Sub
 
@@ -354,6 +355,7 @@ Partial Public Class frm_orders_mdf
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
+            sender.CancelEdit() ' Mono (a host fault): as the detail grid
         End If
     End Sub
 
