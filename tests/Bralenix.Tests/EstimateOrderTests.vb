@@ -434,4 +434,31 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_rate_typed_wrong_in_modify_then_a_click_gives_one_message_and_the_rate_typed_after_is_stored()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website")
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), str_shown As String = ""
+        Dim lst_shown As New List(Of String)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           TestSupport.AnswerDialogs()
+                                           Dim dgv As DataGridView = mdf.dgv_detail
+                                           dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_rate")
+                                           dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : dgv.NotifyCurrentCellDirty(True)
+                                           ' a click on the quantity: the form's MouseDown, then the grid's own move
+                                           mdf.GetType().GetMethod("dgv_MouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdf, {dgv, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                                           Try : dgv.CurrentCell = dgv.Rows(0).Cells("col_qty") : Catch ex As InvalidOperationException : End Try
+                                           lst_shown.AddRange(TestSupport.Shown)
+                                           dgv.CurrentCell = dgv.Rows(0).Cells("col_rate")
+                                           dgv.BeginEdit(True) : dgv.EditingControl.Text = "0.2" : dgv.NotifyCurrentCellDirty(True) : dgv.EndEdit()
+                                           str_shown = mdf.txt_totalht.Text
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Enter a numerical value."}, lst_shown)
+        Assert.Equal({"200.00", "200"}, {str_shown, CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_total)})
+        frm.Close()
+    End Sub
+
 End Class
