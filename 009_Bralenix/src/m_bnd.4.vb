@@ -434,8 +434,7 @@ Partial Module m_bnd
                 bnds_supp.DataSource = dts_supp
                 adpt_supp_listing.Fill(dts_supp)
                 ' Here the supplier list with its blank first row is what col_cst_supp_lst shows.
-                bnds_supp.AddNew()
-                bnds_supp.EndEdit()
+                dts_supp.Rows.Add(0) ' Mono (a host fault): added through the BindingSource (AddNew), the blank row stayed last under the sort until the list was reset under a pick on a new line, which then took the blank (0 stored); added to the table before the sort, as Modify's list (sub_bnd_ord_mdf)
                 bnds_supp.Sort = "name_supp"
 
                 .col_cst_supp_lst.DisplayMember = "name_supp"
