@@ -461,4 +461,35 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Add, a new costs grid: the supplier picked on its first line (was stored as 0: the list's blank entry moved under the pick).
+    <Fact>
+    Public Sub A_supplier_picked_by_mouse_on_the_first_cost_line_of_a_new_order_is_stored()
+        Dim frm As frm_orders = f_open(2)
+        Dim row_supp = m_bnd.ds.tbl_supp.NewRow()
+        row_supp("id_supp") = 2 : row_supp("supp_name") = "BERGER" : row_supp("supp_compl") = "Hans"
+        m_bnd.ds.tbl_supp.Rows.Add(row_supp)
+        m_records.sub_supp_updt()
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add)
+                                           add.lst_customers.SelectedValue = 1
+                                           add.GetType().GetMethod("lst_customers_SelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {add.lst_customers, EventArgs.Empty})
+                                           add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+                                           Dim dgv As DataGridView = add.dgv_detail_costs
+                                           dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_cst_supp_lst") : Application.DoEvents()
+                                           dgv.BeginEdit(True) : Application.DoEvents()
+                                           Dim cb As ComboBox = dgv.EditingControl
+                                           ' Picked by mouse where the list shows it, then Mono raises SelectionChangeCommitted.
+                                           cb.SelectedIndex = cb.Items.Cast(Of Object).ToList().FindIndex(Function(i) i("name_supp") & "" = "BERGER Hans")
+                                           add.GetType().GetMethod("cbx_cst_SelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {cb, EventArgs.Empty})
+                                           dgv.NotifyCurrentCellDirty(True) : dgv.EndEdit() : Application.DoEvents()
+                                           For Each str_col In {"col_cst_rate", "col_cst_qty"}
+                                               dgv.CurrentCell = dgv.Rows(0).Cells(str_col)
+                                               dgv.BeginEdit(True) : dgv.EditingControl.Text = "10" : dgv.NotifyCurrentCellDirty(True) : dgv.EndEdit() : Application.DoEvents()
+                                           Next
+                                           sub_validate(add)
+                                       End Sub)
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal({"2 100"}, m_bnd.adpt_dtl_cst.GetData().Select(Function(r) r("id_supp") & " " & r("dtl_total")))
+        frm.Close()
+    End Sub
+
 End Class
