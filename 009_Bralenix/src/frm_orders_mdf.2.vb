@@ -148,6 +148,7 @@ Partial Public Class frm_orders_mdf
             If IsDate(txt_done_date.Text) = True Then
                 txt_done_date.Text = CDate(txt_done_date.Text).ToShortDateString
             End If
+            m_bnd.bnds_ord.Current.Row.BeginEdit() ' Mono (a host fault): a row not in edit puts its stored values back into every bound box at each value written into it (the totals the lines gave, once a stored date that is no date is emptied)
 
         End If
     End Sub
