@@ -461,4 +461,31 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Modify_with_a_delivery_date_that_is_no_date_and_a_cancel_shows_and_stores_the_totals_of_the_lines()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") ' a line of 100, a cost of 40
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), lst_shown As New List(Of String)
+        Dim row_ord = m_bnd.ds.tbl_ord.FindByid_ord(int_id) ' stored with a delivery date that is no date and totals 0
+        row_ord.ord_done_date = "abc" : row_ord.ord_total = 0 : row_ord.ord_costs = 0 : row_ord.EndEdit() : m_bnd.adpt_ord.Update(m_bnd.ds.tbl_ord)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           TestSupport.AnswerDialogs()
+                                           ' the date box left (the form starts there): its text refused and emptied, then written into the order as leaving the box does
+                                           mdf.GetType().GetMethod("txt_done_date_Leave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdf, {mdf.txt_done_date, EventArgs.Empty})
+                                           mdf.txt_done_date.DataBindings("Text").WriteValue()
+                                           lst_shown.AddRange({mdf.txt_totalht.Text, mdf.txt_costs.Text})
+                                           ' Cancel: the order and its lines read again, and the date box left once more
+                                           mdf.bt_cancel.PerformClick() : Application.DoEvents()
+                                           mdf.txt_done_date.DataBindings("Text").WriteValue()
+                                           lst_shown.AddRange({mdf.txt_totalht.Text, mdf.txt_costs.Text}) : lst_shown.AddRange(TestSupport.Shown)
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"100.00", "40.00", "100.00", "40.00", "Invalid format!", "Invalid format!"}, lst_shown)
+        row_ord = m_bnd.adpt_ord.GetData().FindByid_ord(int_id)
+        Assert.Equal({"100", "40", ""}, {CStr(row_ord.ord_total), CStr(row_ord.ord_costs), row_ord.ord_done_date})
+        Assert.Equal({1, 1}, {m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id).Length, m_bnd.adpt_dtl_cst.GetData().Select("id_ord = " & int_id).Length})
+        frm.Close()
+    End Sub
+
 End Class
