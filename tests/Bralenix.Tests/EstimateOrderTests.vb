@@ -461,4 +461,32 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_new_row_clicked_into_in_modify_then_left_untyped_stores_no_empty_line()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website")
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord"))
+        ' a click on a cell, as the mouse gives it: the grid's MouseDown (the form's handler, then the grid's own move), then its MouseUp
+        Dim sub_click = Sub(dgv As DataGridView, int_row As Integer, str_col As String)
+                            Dim rct = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith(str_col)).Index, int_row, False)
+                            Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
+                            For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                                GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
+                            Next
+                            Application.DoEvents()
+                        End Sub
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           For Each dgv As DataGridView In {mdf.dgv_detail, mdf.dgv_detail_costs}
+                                               dgv.Focus()
+                                               sub_click(dgv, dgv.NewRowIndex, "rate") ' the new row's rate, nothing typed
+                                               sub_click(dgv, 0, "qty") ' then the first line's quantity
+                                           Next
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({1, 1}, {m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id).Length, m_bnd.adpt_dtl_cst.GetData().Select("id_ord = " & int_id).Length})
+        frm.Close()
+    End Sub
+
 End Class
