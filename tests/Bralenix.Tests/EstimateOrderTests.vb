@@ -477,11 +477,10 @@ Public Class EstimateOrderTests
                         End Sub
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
                                            mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
-                                           For Each dgv As DataGridView In {mdf.dgv_detail, mdf.dgv_detail_costs}
-                                               dgv.Focus()
-                                               sub_click(dgv, dgv.NewRowIndex, "rate") ' the new row's rate, nothing typed
-                                               sub_click(dgv, 0, "qty") ' then the first line's quantity
-                                           Next
+                                           ' the new rows' rates, nothing typed, each left by a click: in the other grid, then on the first cost line's quantity
+                                           mdf.dgv_detail.Focus() : sub_click(mdf.dgv_detail, mdf.dgv_detail.NewRowIndex, "rate")
+                                           mdf.dgv_detail_costs.Focus() : sub_click(mdf.dgv_detail_costs, mdf.dgv_detail_costs.NewRowIndex, "rate")
+                                           sub_click(mdf.dgv_detail_costs, 0, "qty")
                                            sub_validate(mdf)
                                        End Sub)
         frm.bt_modify.PerformClick() : Application.DoEvents()
