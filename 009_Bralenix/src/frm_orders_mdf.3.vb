@@ -554,6 +554,8 @@ Partial Public Class frm_orders_mdf
                 Exit Sub
             End If
 
+            ' Mono (a host fault): a grid's new row entered and left untyped by this click is a line; it is dropped as a click in a grid does (it was stored all 0).
+            dgv_MouseDown(Nothing, Nothing)
             ' Mono (a host fault): EndEdit takes no value that code set into a bound box; taken before the grids rebuilt below recount them.
             txt_totalht.DataBindings("Text").WriteValue() : txt_costs.DataBindings("Text").WriteValue()
             ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
