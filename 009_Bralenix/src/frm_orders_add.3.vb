@@ -438,7 +438,8 @@ Partial Public Class frm_orders_add
 
         sub_calcul()
         ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl)
+        ' Its grid rebuilt raises no DataBindingComplete: the names are put again, or a language cell left blank would store 0.
+        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_detail_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 
@@ -498,8 +499,14 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl_cst) ' Mono (a host fault): as the detail grid
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl_cst) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
 
+    End Sub
+
+    Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown, dgv_detail_costs.MouseDown
+        ' Mono (a host fault): a line typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end); ended by Mono's own move, its grid was rebuilt inside that move, which crashed in OnCellLeave.
+        ' Its grid rebuilt raises no DataBindingComplete: the names are put again.
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender) : dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
     End Sub
 
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, _
