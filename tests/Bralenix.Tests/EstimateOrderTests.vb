@@ -461,4 +461,14 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub An_order_added_while_an_older_one_is_browsed_is_stored_with_its_lines()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        frm.lst_listing.SelectedIndex = 1 : Application.DoEvents() ' the older order browsed, then Add
+        sub_add_ord("Flyer")
+        Assert.Equal({"1 100 40", "2 100 40", "3 100 40"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.id_ord & " " & r.ord_total & " " & r.ord_costs))
+        frm.Close()
+    End Sub
+
 End Class
