@@ -218,6 +218,8 @@ Partial Public Class frm_orders_add
                 Exit Sub
             End If
 
+            ' Mono (a host fault): a grid's new row entered and left untyped by this click is a line; it is dropped as a click in a grid does (it was stored all 0).
+            dgv_detail_MouseDown(Nothing, Nothing)
             ' updt tbl_dtl
             ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
             dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False
@@ -506,7 +508,16 @@ Partial Public Class frm_orders_add
     Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown, dgv_detail_costs.MouseDown
         ' Mono (a host fault): a line typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end); ended by Mono's own move, its grid was rebuilt inside that move, which crashed in OnCellLeave.
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again.
-        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender) : dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
+        ' Mono (a host fault): its new row clicked into is a line; left with nothing typed (a click elsewhere, in either grid, or Validate), it is dropped, as Windows adds none (it was stored all 0). Clicked again, it is kept.
+        For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
+            Dim drv As DataRowView = dgv.DataSource.Current
+            If drv IsNot Nothing AndAlso drv.IsNew Then
+                Dim bln_new As Boolean = Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position)
+                m_bnd.sub_dgv_end(dgv)
+                If bln_new AndAlso drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+                dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
+            End If
+        Next
     End Sub
 
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, _
