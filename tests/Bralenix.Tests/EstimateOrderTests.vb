@@ -557,4 +557,26 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_new_row_clicked_into_in_add_then_left_untyped_stores_no_empty_line()
+        Dim frm As frm_orders = f_open(2)
+        ' a click on a cell, as the mouse gives it: the grid's MouseDown (the form's handler, then the grid's own move), then its MouseUp
+        Dim sub_click = Sub(dgv As DataGridView, int_row As Integer, str_col As String)
+                            Dim rct = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith(str_col)).Index, int_row, False)
+                            Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
+                            For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                                GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
+                            Next
+                            Application.DoEvents()
+                        End Sub
+        ' the new rows' rates, nothing typed, each left: the lines' by a click in the other grid, the costs' by Validate
+        sub_add_ord("Website", Sub(add)
+                                   add.dgv_detail.AllowUserToAddRows = True : add.dgv_detail_costs.AllowUserToAddRows = True : Application.DoEvents() ' their new rows, as the form shows them
+                                   add.dgv_detail.Focus() : sub_click(add.dgv_detail, add.dgv_detail.NewRowIndex, "rate")
+                                   add.dgv_detail_costs.Focus() : sub_click(add.dgv_detail_costs, add.dgv_detail_costs.NewRowIndex, "rate")
+                               End Sub)
+        Assert.Equal({"1 100", "1 40"}, {m_bnd.adpt_dtl.GetData(), m_bnd.adpt_dtl_cst.GetData()}.Select(Function(t) t.Rows.Count & " " & t.Rows(0)("dtl_total")))
+        frm.Close()
+    End Sub
+
 End Class
