@@ -557,4 +557,28 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify, by keyboard: "abc" as the new row's rate, then Tab (was stored an all-0 line, and the first line's names shown blank stored 0 once entered).
+    <Fact>
+    Public Sub A_rate_typed_wrong_on_the_new_row_in_modify_then_tab_stores_no_empty_line_and_keeps_the_lines_services()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") ' a line of 100: service 1, languages 1 and 1
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord"))
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           TestSupport.AnswerDialogs()
+                                           Dim dgv As DataGridView = mdf.dgv_detail
+                                           dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("col_rate")
+                                           dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : dgv.NotifyCurrentCellDirty(True)
+                                           Try : dgv.CurrentCell = dgv.Rows(dgv.CurrentCell.RowIndex).Cells("col_qty") : Catch ex As InvalidOperationException : End Try ' Tab
+                                           Application.DoEvents()
+                                           For Each str_col In {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"} ' the first line's cells entered and left, as by Tab
+                                               dgv.CurrentCell = dgv.Rows(0).Cells(str_col) : dgv.BeginEdit(True) : Application.DoEvents() : dgv.EndEdit()
+                                           Next
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"1 1 1 100"}, m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id).Select(Function(r) r("id_cat") & " " & r("id_lng_s") & " " & r("id_lng_t") & " " & r("dtl_total")))
+        frm.Close()
+    End Sub
+
 End Class
