@@ -356,6 +356,7 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             sender.CancelEdit() ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again); it is dropped, the line kept to be typed, as the table editors do (f_refuse)
             dgv_MouseDown(Nothing, Nothing) ' Mono (a host fault): refused on the new row by Tab, the line was made all 0 (stored so) and the grid rebuilt with its names blank (a blank cell entered stored 0): an untyped line is dropped and the names put again, as on a click
+            sub_drop_0(sender) ' Mono (a host fault): the new row clicked into, then refused by Tab, is a line already ended all 0
         End If
     End Sub
 
@@ -368,7 +369,16 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             sender.CancelEdit() ' Mono (a host fault): as the detail grid
             dgv_MouseDown(Nothing, Nothing) ' Mono (a host fault): as the detail grid
+            sub_drop_0(sender)
         End If
+    End Sub
+
+    ' A line added here and left all 0 (nothing typed) is dropped, as dgv_MouseDown drops an untyped new row.
+    Private Sub sub_drop_0(ByVal dgv As DataGridView)
+        Dim drv As DataRowView = dgv.DataSource.Current
+        If drv Is Nothing OrElse drv.Row.RowState <> DataRowState.Added OrElse Not drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then Exit Sub
+        dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+        dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
     End Sub
 
     Private Sub sub_start()
