@@ -441,7 +441,9 @@ Partial Public Class frm_orders_add
         sub_calcul()
         ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again, or a language cell left blank would store 0.
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        ' Ended meanwhile by a click on another row (dgv_detail_MouseDown), the grid is on Mono's new row, which is left as it is (ended, it showed 0 and the next click crashed in OnCellLeave).
+        Dim row_end As DataRow = m_bnd.bnds_dtl.Current.Row
+        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_bnds_end(m_bnd.bnds_dtl) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 
@@ -501,20 +503,21 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl_cst) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
+        Dim row_end As DataRow = m_bnd.bnds_dtl_cst.Current.Row
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_bnds_end(m_bnd.bnds_dtl_cst) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
 
     End Sub
 
     Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown, dgv_detail_costs.MouseDown
         ' Mono (a host fault): a line typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end); ended by Mono's own move, its grid was rebuilt inside that move, which crashed in OnCellLeave.
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again.
-        ' Mono (a host fault): its new row clicked into is a line; left with nothing typed (a click elsewhere, in either grid, or Validate), it is dropped, as Windows adds none (it was stored all 0). Clicked again, it is kept.
+        ' Mono (a host fault): its new row clicked into is a line; left with nothing typed (a click elsewhere, in either grid, or Validate), it is dropped, as Windows adds none (it was stored all 0).
+        ' A click on the line's own row moves no row: it is left to Mono (ended there, the grid was rebuilt inside Mono's move, the same crash).
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
-            If drv IsNot Nothing AndAlso drv.IsNew Then
-                Dim bln_new As Boolean = Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position)
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
                 m_bnd.sub_dgv_end(dgv)
-                If bln_new AndAlso drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+                If drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
