@@ -513,6 +513,8 @@ Partial Public Class frm_orders_add
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again.
         ' Mono (a host fault): its new row clicked into is a line; left with nothing typed (a click elsewhere, in either grid, or Validate), it is dropped, as Windows adds none (it was stored all 0).
         ' A click on the line's own row moves no row: it is left to Mono (ended there, the grid was rebuilt inside Mono's move, the same crash).
+        ' The grid clicked takes the focus first: the other grid, left after its rebuild, crashed in OnLostFocus.
+        If sender IsNot Nothing Then sender.Focus()
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
             If drv IsNot Nothing AndAlso drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
