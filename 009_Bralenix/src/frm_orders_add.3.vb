@@ -518,8 +518,7 @@ Partial Public Class frm_orders_add
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
             If drv IsNot Nothing AndAlso drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
-                m_bnd.sub_dgv_end(dgv)
-                If drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+                m_bnd.sub_dgv_end(dgv) : m_bnd.f_dgv_drop_0(dgv, drv)
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next

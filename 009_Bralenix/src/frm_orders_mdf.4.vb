@@ -309,7 +309,7 @@ Partial Public Class frm_orders_mdf
             If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) Then
                 Dim bln_new As Boolean = drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position)
                 m_bnd.sub_dgv_end(dgv)
-                If bln_new AndAlso drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+                If bln_new Then m_bnd.f_dgv_drop_0(dgv, drv)
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
@@ -376,8 +376,7 @@ Partial Public Class frm_orders_mdf
     ' A line added here and left all 0 (nothing typed) is dropped, as dgv_MouseDown drops an untyped new row.
     Private Sub sub_drop_0(ByVal dgv As DataGridView)
         Dim drv As DataRowView = dgv.DataSource.Current
-        If drv Is Nothing OrElse drv.Row.RowState <> DataRowState.Added OrElse Not drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then Exit Sub
-        dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+        If drv Is Nothing OrElse drv.Row.RowState <> DataRowState.Added OrElse Not m_bnd.f_dgv_drop_0(dgv, drv) Then Exit Sub
         dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
     End Sub
 

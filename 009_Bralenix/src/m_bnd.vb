@@ -158,6 +158,16 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault): a grid's new row clicked into is a record; left with nothing typed (every value
+  ''' after its two ids 0), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
+  ''' </summary>
+  Friend Function f_dgv_drop_0(ByVal dgv As DataGridView, ByVal drv As DataRowView) As Boolean
+    If Not drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then Return False
+    dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+    Return True
+  End Function
+
+  ''' <summary>
   ''' Mono (a host fault): ends the record typed into an add form's grid, where no other row can end
   ''' it (bnds_mono), posted once its last cell is typed. A row ended while its grid holds it as the
   ''' new row crashes in the grid's CancelEdit: the new row is taken away meanwhile, as on validate.
