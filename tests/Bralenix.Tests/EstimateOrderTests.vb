@@ -64,6 +64,16 @@ Public Class EstimateOrderTests
     End Sub
 
     ' A modal form: the action runs once a form of that name is shown.
+    ' A click on a cell, as the mouse gives it: the grid's MouseDown (the form's handler, then the grid's own move), then its MouseUp.
+    Private Shared Sub sub_click(dgv As DataGridView, int_row As Integer, str_col As String)
+        Dim rct = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith(str_col)).Index, int_row, False)
+        Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
+        Next
+        Application.DoEvents()
+    End Sub
+
     Private Shared Sub sub_on_shown(str_frm As String, act As Action(Of Object))
         Dim tmr As New Timer With {.Interval = 100} : TestSupport.Waits.Add(tmr)
         AddHandler tmr.Tick, Sub()
@@ -524,15 +534,6 @@ Public Class EstimateOrderTests
         Dim frm As frm_orders = f_open(2)
         sub_add_ord("Website")
         Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord"))
-        ' a click on a cell, as the mouse gives it: the grid's MouseDown (the form's handler, then the grid's own move), then its MouseUp
-        Dim sub_click = Sub(dgv As DataGridView, int_row As Integer, str_col As String)
-                            Dim rct = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith(str_col)).Index, int_row, False)
-                            Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
-                            For Each str_on In {"OnMouseDown", "OnMouseUp"}
-                                GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
-                            Next
-                            Application.DoEvents()
-                        End Sub
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
                                            mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
                                            ' the new rows' rates, nothing typed, each left by a click: in the other grid, on the first cost line's quantity, on Validate
@@ -560,15 +561,6 @@ Public Class EstimateOrderTests
     <Fact>
     Public Sub A_new_row_clicked_into_in_add_then_left_untyped_stores_no_empty_line()
         Dim frm As frm_orders = f_open(2)
-        ' a click on a cell, as the mouse gives it: the grid's MouseDown (the form's handler, then the grid's own move), then its MouseUp
-        Dim sub_click = Sub(dgv As DataGridView, int_row As Integer, str_col As String)
-                            Dim rct = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith(str_col)).Index, int_row, False)
-                            Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
-                            For Each str_on In {"OnMouseDown", "OnMouseUp"}
-                                GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
-                            Next
-                            Application.DoEvents()
-                        End Sub
         ' the new rows' rates, nothing typed, each left: the lines' by a click in the other grid, the costs' by Validate
         sub_add_ord("Website", Sub(add)
                                    add.dgv_detail.AllowUserToAddRows = True : add.dgv_detail_costs.AllowUserToAddRows = True : Application.DoEvents() ' their new rows, as the form shows them
