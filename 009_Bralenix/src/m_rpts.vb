@@ -86,8 +86,10 @@ Module m_rpts
             Dim src_addr As ReportDataSource = f_src("tbl_addr", adpt_addr, New ds_frm.tbl_addrDataTable, "id_addr", a_id_addr)
             Dim dv_addr As DataView = src_addr.Value
             Dim str_id_cust As String = If(dv_addr.Count > 0, dv_addr(0)("id_cust").ToString, "")
+            ' After Customers › List (tbl_pmfe_cust) a customer has a row per phone: its table is taken from a data set
+            ' as the supplier's (sub_rpt_supp), one line each on the sheet.
             sub_rpt(rpv, "rpt_cust.rdlc", f_prms_doc(a_comments), _
-                    f_src("tbl_cust_lst", adpt_cust_lst, New ds_lst.tbl_cust_lstDataTable, "id_cust", str_id_cust), src_addr, _
+                    f_src("tbl_cust_lst", adpt_cust_lst, New ds_lst().tbl_cust_lst, "id_cust", str_id_cust), src_addr, _
                     f_src("tbl_bnk", adpt_bnk, New ds_frm.tbl_bnkDataTable, "id_bnk", a_id_bnk), _
                     f_src("tbl_leg", adpt_leg, New ds_frm.tbl_legDataTable, "id_leg", a_id_leg))
         Catch ex As Exception
