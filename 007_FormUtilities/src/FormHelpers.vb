@@ -269,6 +269,17 @@ Public Class FormHelpers
     End Sub
 
     ''' <summary>
+    ''' Opens a web address or a document as the shell does. Mono (a host fault) opens none by shell execute: the
+    ''' desktop's opener starts the host's browser or reader (a path with /), a web address written from "www." on
+    ''' handed to it as a web page, as Windows' shell opens it (else "file does not exist").
+    ''' </summary>
+    Public Sub sub_shell_open(ByVal a_target As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Process.Start(a_target) : Exit Sub
+        If a_target.StartsWith("www.", StringComparison.OrdinalIgnoreCase) Then a_target = "http://" & a_target
+        Process.Start("xdg-open", Chr(34) & a_target.Replace("\", "/") & Chr(34))
+    End Sub
+
+    ''' <summary>
     ''' Takes the program path from the command of the default HTTP handler, lowercased and with
     ''' quotes removed. Any arguments after ".exe" are cut off, so `"c:\apps\browser.exe" -- "%1"`
     ''' becomes `c:\apps\browser.exe`. If the key is absent, the desktop's opener xdg-open stands for

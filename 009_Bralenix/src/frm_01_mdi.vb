@@ -455,8 +455,8 @@ Public Class frm_01_mdi
                 Call msg.sub_msg_061(gstr_appli)
                 Try
                     ' Opening a .pdf relies on the file association of the shell.
-                    ' Mono (a host fault) opens no file by its association: the desktop's opener starts the host's reader (its path with /).
-                    If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_file_en.Replace("\", "/") & Chr(34)) Else Process.Start(str_file_en)
+                    ' Mono (a host fault) opens no file by its association: fnc.sub_shell_open.
+                    fnc.sub_shell_open(str_file_en)
                 Catch ex As Exception
                     If product_name = "acrobat" Then
                         Call msg.sub_msg_000("Help open", Err.Description, gstr_appli)
@@ -468,7 +468,7 @@ Public Class frm_01_mdi
             End If
         End If
         Try
-            If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_file.Replace("\", "/") & Chr(34)) Else Process.Start(str_file)
+            fnc.sub_shell_open(str_file)
 
         Catch ex As Exception
             If product_name = "acrobat" Then

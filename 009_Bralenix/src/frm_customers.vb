@@ -374,10 +374,9 @@ Partial Public Class frm_customers
 
             Try 'affichage de la page web dans le navigateur par défaut si connexion ok
                 Dim url As String = lbl_link_web.Text
-                ' The label text is passed as it stands to the default handler. An empty text
+                ' The label text is passed as it stands to the default handler (fnc.sub_shell_open). An empty text
                 ' throws (xdg-open only fails), and the catch below shows the message.
-                ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's browser.
-                If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & url & Chr(34)) Else Process.Start(url)
+                fnc.sub_shell_open(url)
 
             Catch ex As Exception
 

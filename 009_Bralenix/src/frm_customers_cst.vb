@@ -147,8 +147,7 @@ Public Class frm_customers_cst
         'values
         Dim strt_link As String = Me.lbl_link_web.Text
 
-        ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's browser.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then System.Diagnostics.Process.Start("xdg-open", Chr(34) & strt_link & Chr(34)) Else System.Diagnostics.Process.Start(strt_link)
+        m_varsys.fnc.sub_shell_open(strt_link) ' Mono (a host fault): see sub_shell_open
 
     End Sub
 

@@ -156,9 +156,8 @@ Partial Public Class frm_suppliers
         Else
             Dim path As String = Me.lbl_link_web.Text
             ' The label text goes as is to the shell, which opens a web address in the default
-            ' browser.
-            ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's browser.
-            If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & path & Chr(34)) Else System.Diagnostics.Process.Start(path)
+            ' browser (under Mono, m_varsys.fnc.sub_shell_open).
+            m_varsys.fnc.sub_shell_open(path)
         End If
     End Sub
 

@@ -133,9 +133,8 @@ Partial Public Class frm_suppliers_cst
         End If
         Dim str_link As String = lbl_link_web.Text
         ' The label text is handed to the shell as is, so it opens with whatever handler the
-        ' system has for it.
-        ' Mono (a host fault) opens no link by shell execute: the desktop's opener starts the host's browser.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", Chr(34) & str_link & Chr(34)) Else Process.Start(str_link)
+        ' system has for it (under Mono, m_varsys.fnc.sub_shell_open).
+        m_varsys.fnc.sub_shell_open(str_link)
     End Sub
 
 #End Region
