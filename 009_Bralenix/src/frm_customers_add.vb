@@ -97,8 +97,8 @@ Public Class frm_customers_add
     End Sub
     Private Sub bt_cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
         ' Mono (a host fault): a grid in edit writes its cell's text into the row the refilter below puts there, another customer's;
-        ' a row half typed stays pending in its source, out of reach of RejectChanges (the next customer added got it): it is cancelled.
-        For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.EndEdit() : dgv.ReadOnly = True : dgv.DataSource.CancelEdit() : Next
+        ' a row half typed stays pending in its source, out of reach of RejectChanges (the next customer added got it): m_bnd.sub_dgv_cancel.
+        For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
         m_bnd.bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
         ' The rows typed are dropped: kept, the next save stored them for the next customer added (it gets the same number).
         For Each tbl As DataTable In {m_bnd.ds.tbl_addr, m_bnd.ds.tbl_faddr, m_bnd.ds.tbl_phone, m_bnd.ds.tbl_fax, m_bnd.ds.tbl_mobil, m_bnd.ds.tbl_mail, m_bnd.ds.tbl_cont, m_bnd.ds.tbl_leg, m_bnd.ds.tbl_bnk} : tbl.RejectChanges() : Next

@@ -138,9 +138,9 @@ Partial Public Class frm_customers_mdf
     Private Sub sub_cancel()
         Try
             ' Mono (a host fault): each grid, rebuilt by a reload below, wrote its cell in edit into the row put at its place
-            ' and moved onto its new row, a blank record that Validate stored. A row half typed, still pending, is cancelled before
-            ' its grid's new row is taken away: after, the grid dropped a stored row too and crashed at the next row typed (OnCellLeave).
-            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.CancelEdit() : dgv.DataSource.CancelEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
+            ' and moved onto its new row, a blank record that Validate stored. A row half typed is cancelled (m_bnd.sub_dgv_cancel)
+            ' before its grid's new row is taken away: after, the grid dropped a stored row too and crashed at the next row typed.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
 
             ' cancel cust
             m_bnd.bnds_cust.CancelEdit()

@@ -158,6 +158,16 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), on Cancel: leaves a grid's cell in edit and cancels the record half typed into its new row, still
+  ''' pending in its source (out of reach of RejectChanges and of a reload). Mono's flag of a new row in edit stays set once
+  ''' that record is gone, and the next record typed then crashed (OnCellEnter): it is cleared.
+  ''' </summary>
+  Friend Sub sub_dgv_cancel(ByVal dgv As DataGridView)
+    dgv.CancelEdit() : dgv.DataSource.CancelEdit()
+    GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault): a grid's new row clicked into is a record; left with nothing typed (every value
   ''' after its two ids 0), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
   ''' </summary>
