@@ -390,7 +390,8 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
-    ' Customers › Add › Cancel after a phone was typed: the next customer added gets no phone.
+    ' Customers › Add › Cancel after a phone was typed and a fax half typed (Tab out of its first cell only): the next
+    ' customer added gets neither.
     <Fact>
     Public Sub A_phone_typed_into_a_cancelled_add_is_not_given_to_the_next_customer()
         TestSupport.OpenData()
@@ -404,10 +405,17 @@ Public Class CustomerSupplierTests
         dgv.BeginEdit(True) : dgv.EditingControl.Text = "0999" : dgv.EndEdit()
         dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_phone_col_2") : Application.DoEvents()
         dgv.BeginEdit(True) : dgv.EditingControl.Text = "office" : dgv.EndEdit() : Application.DoEvents()
+        dgv = frm.dgv_fax
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_fax_col_1") : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "0998" : dgv.EndEdit()
+        dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_fax_col_2") : Application.DoEvents()
         frm.bt_cancel.PerformClick() : Application.DoEvents()
         AddCustomer("Golf", "", Nothing)
         Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
         Assert.Empty(tbl.Select("id_cust > 0"))
+        Dim tbl_fax As New ds_frm.tbl_faxDataTable : m_bnd.adpt_fax.Fill(tbl_fax)
+        Assert.Empty(tbl_fax.Select("id_cust > 0"))
         frm_c.Close()
     End Sub
 
@@ -545,6 +553,54 @@ Public Class CustomerSupplierTests
         frm.rb_supp.PerformClick() : Application.DoEvents()
         Assert.Equal({"Lingua info@lingua.example"}, frm.dgv_list.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
         frm.Close() : frm_s.Close()
+    End Sub
+
+    ' A customer added as by AddCustomer, with a second phone (112) stored.
+    Private Shared Function AddCustomerTwoPhones() As frm_customers
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim row As DataRow = m_bnd.ds.tbl_phone.NewRow()
+        row("phone") = "112" : row("id_cust") = CInt(frm_c.h_lbl_id.Text) : row("id_supp") = 0
+        m_bnd.ds.tbl_phone.Rows.Add(row) : m_bnd.adpt_phone.Update(m_bnd.ds.tbl_phone)
+        Return frm_c
+    End Function
+
+    ' Customers › Modify › Cancel after a phone half typed under two stored ones, then a phone typed and Validate: the two
+    ' and the new one are stored.
+    <Fact>
+    Public Sub Modify_cancelled_with_a_phone_half_typed_keeps_the_stored_phones()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomerTwoPhones()
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_m.dgv_phone
+        dgv.Focus()
+        TestSupport.AnswerDialogs()
+        For Each str_phone In {"0999", "0607"}
+            dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_phone : dgv.EndEdit()
+            dgv.CurrentCell = dgv.CurrentRow.Cells("dgv_phone_col_2") : Application.DoEvents()
+            If str_phone = "0999" Then frm_m.ActiveControl = frm_m.bt_cancel : frm_m.bt_cancel.PerformClick() : Application.DoEvents()
+        Next
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0102030405", "0607", "112"}, tbl.Select("id_cust > 0", "phone").Select(Function(r) CStr(r("phone"))))
+        frm_c.Close()
+    End Sub
+
+    ' Customers › List rebuilds the contact directory with a row per phone: the customer's sheet prints after it, a line per phone.
+    <Fact>
+    Public Sub A_customer_sheet_prints_after_the_customers_list()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomerTwoPhones()
+        Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
+        lst.Show() : Application.DoEvents()
+        lst.Close()
+        Assert.Contains("tbl_cust_lst: 2 rows", TestSupport.PrintedBy(frm_c.bt_print))
+        frm_c.Close()
     End Sub
 
 End Class

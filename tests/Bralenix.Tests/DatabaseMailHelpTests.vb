@@ -300,4 +300,17 @@ Public Class DatabaseMailHelpTests
         Next
     End Sub
 
+    ' Customers: a web address written www.… with no http://, its link clicked, is handed to the host's opener as a web page.
+    <Fact>
+    Public Sub A_web_address_without_http_opens_as_a_web_page()
+        Dim str_dir As String = Open()
+        Dim str_log As String = Recorder(Path.Combine(str_dir, "xdg-open"))
+        Dim frm As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm.lbl_link_web.Text = "www.acme.example"
+        TestSupport.AnswerDialogs()
+        Online(str_dir, Sub() Raise(frm, "lbl_link_web_Click"))
+        Assert.Equal(Path.Combine(str_dir, "xdg-open") & " http://www.acme.example", Recorded(str_log))
+        Assert.Empty(TestSupport.Shown)
+    End Sub
+
 End Class
