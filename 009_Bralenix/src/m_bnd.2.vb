@@ -253,7 +253,9 @@ Partial Module m_bnd
     ''' </summary>
     Friend Sub sub_lng_cat()
         ' A fresh table is built on each call, apart from ds.tbl_cat, so the extra row added here
-        ' never reaches the shared dataset. Each call also replaces the data sources set below.
+        ' never reaches the shared dataset. Each call also gives new binding sources: lists still bound
+        ' to the previous ones (an open Selection, a closed form's combo) keep their own table, since
+        ' Mono's combo, when its source's table is swapped, reads its old rows with the new columns.
         ' This method has no handler of its own; when called from sub_bnd_est, errors land in that
         ' Catch.
         Dim tbl_cat As New ds_frm.tbl_catDataTable
@@ -274,9 +276,9 @@ Partial Module m_bnd
         adpt_lng.Fill(tbl_lng2)
         tbl_lng2.Rows.Add(0)
         tbl_lng2.AcceptChanges()
-        bnds_dtl_cat.DataSource = tbl_cat
-        bnds_dtl_slng.DataSource = tbl_lng
-        bnds_dtl_tlng.DataSource = tbl_lng2
+        bnds_dtl_cat = New BindingSource(tbl_cat, "")
+        bnds_dtl_slng = New BindingSource(tbl_lng, "")
+        bnds_dtl_tlng = New BindingSource(tbl_lng2, "")
         ' The sort key is built from gstr_lng. For example, "EN" gives "cat_en". Setting Sort to a
         ' column that does not exist throws.
         bnds_dtl_cat.Sort = "cat_" & gstr_lng.ToLower
