@@ -130,8 +130,12 @@ Public Class SqlCeCommand
         End Using
     End Function
 
+    ' The SQLite command, disposed while its reader is open, is disposed by the reader as it closes
+    ' (Mono.Data.Sqlite), so no statement outlives the connection to be finalized on the finalizer thread.
     Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-        Return f_cmd_lite().ExecuteReader(behavior)
+        Using cmd As SqliteCommand = f_cmd_lite()
+            Return cmd.ExecuteReader(behavior)
+        End Using
     End Function
 
     ' The SQLite command: the SQL in SQLite's dialect, each parameter bound by its name.
