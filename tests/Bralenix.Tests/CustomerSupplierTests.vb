@@ -547,4 +547,33 @@ Public Class CustomerSupplierTests
         frm.Close() : frm_s.Close()
     End Sub
 
+    ' Suppliers › Selection, closed and opened again: each double-click on a row opens the supplier's card
+    ' (under Mono, the lists still bound to the language list of an earlier Selection once failed it).
+    <Fact>
+    Public Sub Selection_opened_again_opens_the_card_at_each_double_click()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        Dim str_card As New List(Of String)
+        Dim h As EventHandler = Sub(o, e)
+                                    Dim frm = DirectCast(o, frm_suppliers_cst)
+                                    frm.BeginInvoke(Sub()
+                                                        str_card.Add(frm.txt_1.Text)
+                                                        frm.Close()
+                                                    End Sub)
+                                End Sub
+        TestSupport.AnswerDialogs()
+        For Each int_cards In {1, 2}
+            Dim sel As frm_suppliers_sel = Bralenix.My.MyProject.Forms.frm_suppliers_sel
+            sel.Show() : Application.DoEvents()
+            For i = 1 To int_cards
+                AddHandler Bralenix.My.MyProject.Forms.frm_suppliers_cst.Shown, h
+                GetType(frm_suppliers_sel).GetMethod("dgv_services_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sel, {Nothing, Nothing})
+            Next
+            sel.Close() : Application.DoEvents()
+        Next
+        Assert.Equal({"Lingua", "Lingua", "Lingua"}, str_card)
+        Assert.Empty(TestSupport.Shown)
+        frm_s.Close()
+    End Sub
+
 End Class
