@@ -7,6 +7,7 @@
 ''' added (the rest of that message); that record is then an ordinary row until it is saved (the
 ''' program's EndEdit, or choosing another row) or cancelled; once saved, the grid's rows are
 ''' rebuilt with a new row at the end.
+''' Its Filter also keeps the position within the list filtered (bnds_cust uses it for that alone).
 ''' </summary>
 Friend Class bnds_mono
     Inherits BindingSource
@@ -51,5 +52,19 @@ Friend Class bnds_mono
         bln_reset = False
         Return MyBase.GetEnumerator()
     End Function
+
+    ' Mono (a host fault): a filter that leaves fewer rows than the position keeps that position, past the list's end:
+    ' its boxes keep the record shown before and Current fails ("list position"). The filter is then set again from the first row.
+    Public Overrides Property Filter As String
+        Get
+            Return MyBase.Filter
+        End Get
+        Set(ByVal value As String)
+            Dim str_flt As String = MyBase.Filter
+            MyBase.Filter = value
+            If Position < Count Then Exit Property
+            MyBase.Filter = str_flt : MoveFirst() : MyBase.Filter = value
+        End Set
+    End Property
 
 End Class

@@ -89,7 +89,7 @@ Partial Module m_bnd
   ''' Every BindingSource here starts with no DataSource. Until one is set it exposes an empty list,
   ''' Count is zero and Current is Nothing, so code reading Current must allow for Nothing.
   ''' </summary>
-  Friend bnds_addr As BindingSource = New bnds_mono, bnds_bnk As BindingSource = New bnds_mono, bnds_cont As BindingSource = New bnds_mono, bnds_cont_listing As BindingSource = New BindingSource, bnds_cust As BindingSource = New BindingSource
+  Friend bnds_addr As BindingSource = New bnds_mono, bnds_bnk As BindingSource = New bnds_mono, bnds_cont As BindingSource = New bnds_mono, bnds_cont_listing As BindingSource = New BindingSource, bnds_cust As BindingSource = New bnds_mono
   Friend bnds_cust_listing As BindingSource = New BindingSource, bnds_dtl As BindingSource = New bnds_mono, bnds_dtl_cst As BindingSource = New bnds_mono, bnds_est As BindingSource = New BindingSource, bnds_est_listing As BindingSource = New BindingSource
   Friend bnds_est_year As BindingSource = New BindingSource, bnds_faddr As BindingSource = New bnds_mono, bnds_fax As BindingSource = New bnds_mono, bnds_inv As BindingSource = New BindingSource, bnds_inv_frm As BindingSource = New BindingSource
   Friend bnds_inv_listing As BindingSource = New BindingSource, bnds_inv_year As BindingSource = New BindingSource, bnds_mail As BindingSource = New bnds_mono, bnds_mobil As BindingSource = New bnds_mono, bnds_leg As BindingSource = New bnds_mono

@@ -595,4 +595,29 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Cust. info after an estimate added for another customer (the add form's list leaves the shared customer source on
+    ' its pick, past the end of a list filtered to one): the card shows its own customer, id and address, and closes.
+    <Fact>
+    Public Sub The_customer_card_after_an_estimate_added_for_another_customer_shows_its_own_and_closes()
+        f_open(1)
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow()
+        row_cust("id_cust") = 2 : row_cust("cust_name") = "ABC" : row_cust("cust_reg") = "y" ' listed before ACME
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust)
+        m_records.sub_cust_updt()
+        Dim row_addr = m_bnd.ds.tbl_addr.NewRow()
+        row_addr("id_addr") = 2 : row_addr("id_cust") = 2 : row_addr("id_supp") = 0 : row_addr("addr_city") = "Brno"
+        m_bnd.ds.tbl_addr.Rows.Add(row_addr)
+        m_bnd.adpt_addr.Update(m_bnd.ds.tbl_addr)
+        f_add_est("Website") ' for ACME
+        Dim str_seen As String = ""
+        sub_on_shown("frm_customers_cst", Sub(cst As frm_customers_cst)
+                                              str_seen = cst.txt_1.Text & " " & cst.lbl_id.Text & " " & cst.txt_city.Text
+                                              cst.bt_close.PerformClick()
+                                              If cst.Visible Then str_seen &= " (not closed)" : cst.Dispose()
+                                          End Sub)
+        gstr_pass_1 = "2" ' as the estimates screen's Cust. info opens it
+        m_functions.sub_open_modal(Bralenix.My.MyProject.Forms.frm_customers_cst)
+        Assert.Equal("ABC 0002 Brno", str_seen)
+    End Sub
+
 End Class
