@@ -250,8 +250,8 @@ Public Class CustomerSupplierTests
         Bralenix.My.MyProject.Forms.frm_customers.bt_add_Click(Nothing, Nothing)
     End Sub
 
-    <Fact>
-    Public Sub Customers_are_added_one_after_another_from_the_start_screen()
+    ' A profile (no setup guide), then the start screen's Customers.
+    Private Shared Sub sub_open_customers()
         TestSupport.OpenData()
         Dim row_prs = m_bnd.ds.tbl_prs.NewRow() : row_prs("id_prs") = 1 : row_prs("prs_profil") = "MAIN"
         m_bnd.ds.tbl_prs.Rows.Add(row_prs)
@@ -260,6 +260,11 @@ Public Class CustomerSupplierTests
         Bralenix.My.MyProject.Forms.frm_01_mdi.Show() : Application.DoEvents()
         CType(Bralenix.My.MyProject.Forms.frm_start.Controls.Find("bt_cmd_5", True)(0), Button).PerformClick()
         Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Customers_are_added_one_after_another_from_the_start_screen()
+        sub_open_customers()
         sub_add_modal("Acme", "1 Main Street")
         Assert.Equal({"The new record was added successfully."}, TestSupport.Shown)
         ' the second one opens while the first one's address is shown
@@ -545,6 +550,31 @@ Public Class CustomerSupplierTests
         frm.rb_supp.PerformClick() : Application.DoEvents()
         Assert.Equal({"Lingua info@lingua.example"}, frm.dgv_list.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
         frm.Close() : frm_s.Close()
+    End Sub
+
+    ' Customers › List › a row's card, closed: the Customers screen behind shows again the customer its listing holds
+    ' (the card filtered the sources that screen shares to its own customer).
+    <Fact>
+    Public Sub The_customers_screen_shows_its_listings_customer_again_once_the_card_from_the_list_is_closed()
+        sub_open_customers()
+        sub_add_modal("Acme", "1 Main Street")
+        sub_add_modal("Beta", "9 Road")
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.lst_listing.SelectedIndex = 0 : Application.DoEvents() ' Acme
+        Dim lst As lst_customers = Bralenix.My.MyProject.Forms.lst_customers
+        lst.Show() : Application.DoEvents()
+        Dim h As EventHandler = Nothing
+        h = Sub(o, e)
+                RemoveHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+                Dim frm = DirectCast(o, frm_customers_cst)
+                frm.BeginInvoke(Sub() frm.bt_close.PerformClick())
+            End Sub
+        AddHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+        lst.dgv_list.CurrentCell = lst.dgv_list.Rows(1).Cells("dgv_list_col_1") ' Beta
+        GetType(lst_customers).GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+        lst.Close()
+        Assert.Equal("Acme 1 Main Street", frm_c.txt_1.Text & " " & frm_c.txt_addr_1.Text)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
     End Sub
 
 End Class
