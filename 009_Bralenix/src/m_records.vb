@@ -420,7 +420,7 @@ Module m_records
                 End If
                 row.Item("id_prs") = My.Settings.st_prs
                 row.Item("id_acc") = My.Settings.st_acc
-                row.Item("id_terms") = My.Settings.st_term
+                row.Item("id_terms") = CInt(.h_lbl_id_terms.Text) ' the term picked (the default term until one is)
                 row.Item("id_appli_leg") = My.Settings.st_appli_leg
                 row.Item("inv_nb") = Trim(.txt_1.Text)
                 row.Item("inv_date") = .txt_date.Text
