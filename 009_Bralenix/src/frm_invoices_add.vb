@@ -374,6 +374,7 @@ Public Class frm_invoices_add
             Case True
                 If frm_01_mdi.ActiveMdiChild.Name = "frm_invoices" Then
                     frm_invoices.lst_listing.Visible = True
+                    frm_invoices.lst_year.Visible = True
                     Me.Opacity = 0 'FORM INVISIBLE
                     frm_invoices.lst_listing.SetSelected(0, True)
                     frm_invoices.lbl_counter.Text = frm_invoices.lst_listing.Items.Count
