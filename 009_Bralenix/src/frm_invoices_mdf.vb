@@ -294,6 +294,7 @@ Public Class frm_invoices_mdf
             Select Case return_value
                 Case "ok"
                 Case "exit"
+                    h_lbl_flt.Text = "n" ' the date refused is emptied: no paid date, so not paid
                     msg.sub_msg_010(gstr_appli)
                     Exit Sub
                 Case Else
