@@ -51,15 +51,17 @@ Public Class frm_invoices_mdf
             Me.Close()
         End If
 
-        ' The currency button is offered only while no paid date is shown.
+        '####################################################################################  lecture des data requis dans les form parent
+
+        sub_dft_values()
+
+        ' The currency button is offered only while no paid date is shown (read once sub_dft_values
+        ' has put the invoice's own row on the boxes).
         If txt_paid.Text = "" Or txt_paid.Text = String.Empty Then
             bt_cur.Visible = True
         Else
             bt_cur.Visible = False
         End If
-        '####################################################################################  lecture des data requis dans les form parent
-
-        sub_dft_values()
 
         '###################################################################################### récupérer l'info des langues sélectionnées
         sub_flt()
