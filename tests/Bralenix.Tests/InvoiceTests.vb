@@ -37,7 +37,7 @@ Public Class InvoiceTests
 
     ' A profile, VAT rates 20 and 0, a term, a customer with an address and two delivered orders
     ' of 100 and 50 with their lines; then the main window with the start screen.
-    Private Sub sub_data()
+    Private Sub sub_data(Optional dec_totals() As Decimal = Nothing)
         TestSupport.OpenData()
         Dim st = Bralenix.My.MySettings.Default
         sub_row(m_bnd.ds.tbl_prs, m_bnd.adpt_prs, "prs_profil", "Main")
@@ -57,7 +57,7 @@ Public Class InvoiceTests
         row_addr("id_cust") = int_cust : row_addr("id_supp") = 0 : row_addr("addr_1") = "1 Main St" : row_addr("addr_city") = "Town"
         m_bnd.ds.tbl_addr.Rows.Add(row_addr)
         m_records.sub_cust_updt()
-        For Each dec_total In {100D, 50D}
+        For Each dec_total In If(dec_totals, {100D, 50D})
             Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
             row_ord("id_cust") = int_cust : row_ord("id_addr") = m_bnd.ds.tbl_addr.Rows(0)("id_addr") : row_ord("id_faddr") = 0
             row_ord("ord_nb") = "O-" & dec_total : row_ord("ord_project") = "P" & dec_total
@@ -82,10 +82,10 @@ Public Class InvoiceTests
     End Sub
 
     ' Start screen › Invoicing, tick the orders, then Separate or Global, then Validate.
-    Private Sub sub_invoicing(str_bt As String, int_validate As Integer, Optional str_date As String = "")
+    Private Sub sub_invoicing(str_bt As String, int_validate As Integer, Optional str_date As String = "", Optional int_rows As Integer = Integer.MaxValue, Optional bt_from As Button = Nothing, Optional int_term As Integer = 0)
         OnShown("frm_invoicing", Sub(f)
                                      Dim frm As frm_invoicing = f
-                                     For Each row As DataGridViewRow In frm.dgv_list.Rows : row.Cells("dgv_col_1").Value = True : Next
+                                     For Each row As DataGridViewRow In frm.dgv_list.Rows.Cast(Of DataGridViewRow).Take(int_rows) : row.Cells("dgv_col_1").Value = True : Next
                                      CType(frm.Controls.Find(str_bt, True)(0), Button).PerformClick()
                                      frm.Close()
                                  End Sub)
@@ -93,10 +93,11 @@ Public Class InvoiceTests
         OnShown("frm_invoices_add", Sub(f)
                                         For i = 1 To int_validate
                                             If i = 1 AndAlso str_date <> "" Then CType(f, frm_invoices_add).txt_date.Text = str_date
+                                            If int_term > 0 Then CType(f, frm_invoices_add).lst_term.SelectedValue = int_term ' a term picked
                                             CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing)
                                         Next
                                     End Sub)
-        Fm.frm_start.bt_cmd_8.PerformClick()
+        CType(If(bt_from, Fm.frm_start.bt_cmd_8), Button).PerformClick()
     End Sub
 
     <Fact>
@@ -334,6 +335,78 @@ Public Class InvoiceTests
         Next
         Assert.Equal({"Beta|SECOND|TRANSLATION|ENGLISH", "Beta|SECOND|TRANSLATION", "Acme|MAIN|TRANSLATION|ENGLISH", "Acme|MAIN|TRANSLATION"}, lst_seen)
         Assert.Equal(int_acc, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub An_invoice_added_from_the_invoices_screen_keeps_the_term_picked_and_the_year_list()
+        sub_data()
+        sub_row(m_bnd.ds.tbl_terms, m_bnd.adpt_terms, "terms_en", "60 days")
+        Dim int_term As Integer = m_bnd.ds.tbl_terms.Select("terms_en = '60 days'")(0)("id_terms")
+        TestSupport.AnswerDialogs()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        sub_invoicing("bt_separate", 1, , 1, Fm.frm_invoices.bt_add, int_term)
+        Assert.Equal({int_term}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_terms).ToArray())
+        Assert.True(Fm.frm_invoices.lst_year.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub A_global_invoice_shows_its_lines_after_browsing_once_the_orders_screen_is_closed()
+        sub_data({100D, 50D, 30D})
+        TestSupport.AnswerDialogs()
+        Fm.frm_start.bt_cmd_2.PerformClick()
+        Application.DoEvents()
+        sub_invoicing("bt_global", 1, , 2, Fm.frm_orders.bt_cmd_8)
+        sub_invoicing("bt_separate", 1, , , Fm.frm_orders.bt_cmd_8)
+        Fm.frm_orders.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        frm.lst_listing.SelectedIndex = 1 ' the global invoice, after the other
+        Assert.Equal({"100|TRANSLATION", "50|TRANSLATION"}, frm.dgv_detail.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("col_total").Value) & "|" & CStr(r.Cells("col_cat_lst").Value)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub After_a_card_from_the_list_the_invoices_screen_shows_the_invoice_selected()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
+                                    lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+                                    lst.Close()
+                                End Sub)
+        OnShown("frm_invoices_cst", Sub(f) f.Close())
+        frm.bt_liste.PerformClick()
+        Assert.Equal({"INV-" & Format(Today, "yy") & "-002", "2", "60.00"}, {frm.txt_1.Text, frm.h_lbl_id.Text, frm.txt_totalttc.Text})
+    End Sub
+
+    <Fact>
+    Public Sub A_paid_date_refused_in_Modify_leaves_the_invoice_unpaid()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        Dim mdf As frm_invoices_mdf = f
+                                        mdf.txt_paid.Text = "31/02/2026"
+                                        mdf.GetType().GetMethod("txt_paid_Leave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(mdf, {Nothing, Nothing})
+                                        mdf.bt_validate.PerformClick()
+                                    End Sub)
+        frm.bt_modify.PerformClick()
+        Assert.Contains("Invalid format!", TestSupport.Shown)
+        Assert.Equal({"|n", "|n"}, m_bnd.adpt_inv.GetData().Select(Function(r) r.inv_paid & "|" & r.inv_flt).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub The_currency_button_is_offered_on_an_unpaid_invoice_modified_after_a_paid_one()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
+        frm.cntm_frm.Items("cntm_frm_paid").PerformClick()
+        Dim lst_cur As New List(Of Boolean)
+        For i = 0 To 1
+            OnShown("frm_invoices_mdf", Sub(f)
+                                            lst_cur.Add(CType(f, frm_invoices_mdf).bt_cur.Visible)
+                                            CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                        End Sub)
+            frm.bt_modify.PerformClick()
+            frm.lst_listing.SelectedIndex = 1
+        Next
+        Assert.Equal({False, True}, lst_cur)
     End Sub
 
 End Class
