@@ -168,6 +168,7 @@ Partial Public Class frm_orders_add
     ''' form closes.
     ''' </summary>
     Private Sub sub_cancel()
+        dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the reload below moves its current cell onto its new row, which adds an empty line (the screen and Modify then showed it), as estimates add
         m_bnd.bnds_dtl.CancelEdit()
         m_bnd.adpt_dtl.Fill(m_bnd.ds.tbl_dtl)
         m_bnd.bnds_dtl_cst.CancelEdit()
@@ -176,6 +177,7 @@ Partial Public Class frm_orders_add
         m_bnd.adpt_est.Fill(m_bnd.ds.tbl_est)
         m_bnd.bnds_ord.CancelEdit()
         m_bnd.adpt_ord.Fill(m_bnd.ds.tbl_ord)
+        frm_orders.lst_listing_SelectedIndexChanged(Nothing, Nothing) ' the screen is put back on the order it lists, as Validate does (its lines were left filtered on the new order's id, and its order on the year's first once the numbering refiltered the year list)
         Me.Close()
     End Sub
 
