@@ -91,11 +91,12 @@ Partial Public Class frm_orders_add
             Me.chk_contacts.Checked = False
             Me.lst_contacts.Visible = False
             Me.dgv_contacts.Visible = False
+            lst_customers_SelectionChangeCommitted(sender, e) ' Mono (a host fault): a customer picked by keyboard, or selected again by the list once shown, raises no SelectionChangeCommitted (it was stored with no address, and the previous customer's contacts offered)
         End If
     End Sub
     ''' <summary>
-    ''' SelectionChangeCommitted fires only when the user picks a customer, not when the code sets
-    ''' SelectedIndex. The address panels are only re-filtered and rewound on a real choice.
+    ''' The address panels are re-filtered and rewound to the customer's first address, with its
+    ''' contacts, each time a customer is selected.
     ''' </summary>
     Private Sub lst_customers_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.SelectionChangeCommitted
         sub_flt()
