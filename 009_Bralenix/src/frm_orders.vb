@@ -174,6 +174,7 @@ Partial Public Class frm_orders
             ' The shared variable is set before opening, so the purchase form can read it.
             gstr_pass_1 = "id_ord"
             sub_open_modal(frm_purchases_add)
+            dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete once the purchase refilled its list, so the names are put again
             frm_purchases_add.lst_orders.SelectedValue = CInt(lbl_id.Text)
         End If
     End Sub
