@@ -595,4 +595,28 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Add, the customer picked by keyboard (or selected again by its list once shown): no SelectionChangeCommitted (was stored with address 0).
+    <Fact>
+    Public Sub An_order_for_the_customer_picked_by_keyboard_is_stored_with_its_address()
+        Dim frm As frm_orders = f_open(2)
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add)
+                                           add.lst_customers.SelectedValue = 1
+                                           sub_validate(add)
+                                       End Sub)
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal({"1 1 1"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.id_ord & " " & r.id_cust & " " & r.id_addr))
+        frm.Close()
+    End Sub
+
+    ' Orders › Add › Cancel (was: another order's data on the screen, its lines filtered away, and Modify stored 0/0).
+    <Fact>
+    Public Sub Add_cancelled_leaves_the_screen_on_its_order_with_its_lines()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add) add.bt_cancel.PerformClick())
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal({"2", frm.lst_listing.Text, "1 1"}, {frm.h_lbl_id.Text, frm.txt_1.Text, m_bnd.bnds_dtl.Count & " " & m_bnd.bnds_dtl_cst.Count})
+        frm.Close()
+    End Sub
+
 End Class
