@@ -487,6 +487,7 @@ Public Class lst_invoices
     Private Sub sub_validate()
 
         Try
+            m_bnd.sub_bnds_end(m_bnd.bnds_inv_paid) ' Mono (a host fault): the cell Return moved into stays open; refilled so, the grid lost its rows
             ' affecte flt à 'y' dans la table des factures impayées
             For int_i As Integer = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once (its row list rebuilt: a row kept from before is empty)
                 Dim r As DataGridViewRow = dgv_list_2.Rows(int_i)

@@ -484,6 +484,7 @@ Public Class lst_orders
 
     Private Sub sub_validate()
         Try
+            m_bnd.sub_bnds_end(m_bnd.bnds_ord_delivery) ' Mono (a host fault): the cell Return moved into stays open; refilled so, the grid lost its rows
             For _i = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' from the end: a delivered order leaves the filtered grid
                 Dim dgv_row As DataGridViewRow = dgv_list_2.Rows(_i)
                 ' The flag follows the date alone: "d" for any parseable date, "n" otherwise. The

@@ -524,6 +524,7 @@ Public Class lst_purchases
         'PARAMETERS
         '
         Try
+            m_bnd.sub_bnds_end(m_bnd.bnds_prch_delivery) ' Mono (a host fault): the cell Return moved into stays open; refilled so, the grid lost its rows
             For int_i As Integer = dgv_list_2.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once
                 Dim row As DataGridViewRow = dgv_list_2.Rows(int_i)
                 If IsDate(row.Cells("dgv_list_2_col_2").Value) Then
@@ -566,6 +567,7 @@ Public Class lst_purchases
         'PARAMETERS
         '
         Try
+            m_bnd.sub_bnds_end(m_bnd.bnds_prch_paid) ' Mono (a host fault): the cell Return moved into stays open; refilled so, the grid lost its rows
             For int_i As Integer = dgv_list_3.Rows.Count - 1 To 0 Step -1 ' Mono (a host fault): a row whose new flag leaves the grid's filter drops out of it at once
                 Dim row As DataGridViewRow = dgv_list_3.Rows(int_i)
                 If IsDate(row.Cells("dgv_list_3_col_2").Value) Then
