@@ -535,6 +535,8 @@ Public Class frm_purchases
                     m_bnd.adpt_prch.Fill(m_bnd.ds.tbl_prch)
                     m_bnd.adpt_prch_frm.Fill(m_bnd.ds_list.tbl_prch_frm)
                     m_bnd.adpt_prch_lst.Fill(m_bnd.ds_list.tbl_prch_lst)
+                    m_bnd.adpt_prch_delivery.Fill(m_bnd.ds_list.tbl_prch_delivery) ' as bt_cntm_1: the payment list no longer offers it
+                    m_bnd.adpt_prch_paid.Fill(m_bnd.ds_list.tbl_prch_paid)
 
                 End If
 
