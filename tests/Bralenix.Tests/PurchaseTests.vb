@@ -286,4 +286,47 @@ Public Class PurchaseTests
         Assert.Equal("O-1_Ech office@echo.example", str_card)
     End Sub
 
+    <Fact>
+    Public Sub A_date_typed_then_Return_then_Validate_keeps_the_other_purchase_listed_for_delivery()
+        Dim frm = f_data()
+        sub_add(frm, "First")
+        sub_ord_2()
+        sub_add(frm, "Second")
+        Dim int_rows As Integer = -1
+        OnShown(prj.lst_purchases, Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     Dim dgv As DataGridView = lst.dgv_list_2
+                                     ' the first row's date typed, Return: the caret opens the second row's date cell
+                                     dgv.CurrentCell = dgv.Rows(0).Cells("dgv_list_2_col_2")
+                                     dgv.EditingControl.Text = str_today
+                                     dgv.CurrentCell = dgv.Rows(1).Cells("dgv_list_2_col_2")
+                                     sub_raise(lst, "bt_validate_2_Click")
+                                     int_rows = dgv.Rows.Count
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        prj.frm_01_mdi.AppMenu_dlvr_prch.PerformClick()
+        Assert.Equal(1, int_rows)
+        Assert.Equal({str_today, ""}, m_bnd.adpt_prch.GetData().Select("", "id_prch").Select(Function(r) r("prch_done_date")))
+    End Sub
+
+    <Fact>
+    Public Sub A_purchase_settled_by_right_click_is_no_longer_offered_for_settling()
+        Dim frm = f_data()
+        sub_add(frm)
+        sub_raise(frm, "bt_cntm_1_Click")
+        sub_raise(frm, "bt_cntm_2_Click")
+        Dim int_rows As Integer = -1
+        OnShown(prj.lst_purchases, Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     int_rows = lst.dgv_list_3.Rows.Count
+                                     sub_raise(lst, "bt_validate_3_Click")
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_liste_Click(Nothing, Nothing)
+        Assert.Equal(0, int_rows)
+        Assert.Equal({str_today, "p"}, {f_prch().prch_paid, f_prch().prch_flt})
+    End Sub
+
 End Class
