@@ -308,6 +308,7 @@ Public Class PurchaseTests
         prj.frm_01_mdi.AppMenu_dlvr_prch.PerformClick()
         Assert.Equal(1, int_rows)
         Assert.Equal({str_today, ""}, m_bnd.adpt_prch.GetData().Select("", "id_prch").Select(Function(r) r("prch_done_date")))
+        Assert.Empty(TestSupport.Shown)
     End Sub
 
     <Fact>
@@ -327,6 +328,7 @@ Public Class PurchaseTests
         frm.bt_liste_Click(Nothing, Nothing)
         Assert.Equal(0, int_rows)
         Assert.Equal({str_today, "p"}, {f_prch().prch_paid, f_prch().prch_flt})
+        Assert.Empty(TestSupport.Shown)
     End Sub
 
 End Class
