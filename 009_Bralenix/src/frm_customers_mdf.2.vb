@@ -248,28 +248,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_addr.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_addr_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_addr.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_addr, "col_addr_sel")
 
                 ' error
             Catch ex As Exception
@@ -337,28 +317,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_faddr.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_faddr_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_faddr.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_faddr, "col_faddr_sel")
 
                 ' error
             Catch ex As Exception
@@ -426,28 +386,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_phone.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_phone_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_phone.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_phone, "col_phone_sel")
 
                 ' error
             Catch ex As Exception
@@ -515,28 +455,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_fax.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_fax_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_fax.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_fax, "col_fax_sel")
 
                 ' error
             Catch ex As Exception
@@ -604,28 +524,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_mail.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_mail_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_mail.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_mail, "col_mail_sel")
 
                 ' error
             Catch ex As Exception
@@ -693,28 +593,8 @@ Partial Public Class frm_customers_mdf
             ' delete selected rows
             Try
 
-                ' select rows
-                For Each wdgv_row In dgv_mobil.Rows
-
-                    ' select row
-                    If wdgv_row.Cells.Item("col_mobil_sel").Value = True Then
-
-                        ' select row
-
-
-                        wdgv_row.Selected = True
-
-                    End If
-
-                Next
-
-                ' delete selected rows
-                For Each wdgv_row In dgv_mobil.SelectedRows
-
-                    ' delete row
-                    wdgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-                Next
+                ' delete the ticked rows
+                m_bnd.sub_dgv_dlt_sel(dgv_mobil, "col_mobil_sel")
 
                 ' error
             Catch ex As Exception

@@ -56,25 +56,7 @@ Partial Public Class frm_customers_mdf
         Try
 
             'GRID - EMPTY
-            For Each dgvr_row In dgv_contacts.Rows
-
-                ' Ticked rows are first turned into the grid selection so that one pass over
-                ' SelectedRows removes them all.
-                If dgvr_row.Cells("col_contacts_sel").Value = True Then
-
-                    dgvr_row.Selected = True
-
-                End If
-
-            Next
-
-            ' Rows the user had already selected without a tick are removed as well, because
-            ' removal walks SelectedRows rather than the ticks.
-            For Each dgvr_row In dgv_contacts.SelectedRows
-
-                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-            Next
+            m_bnd.sub_dgv_dlt_sel(dgv_contacts, "col_contacts_sel")
 
 
         Catch ex As Exception
@@ -132,21 +114,7 @@ Partial Public Class frm_customers_mdf
         Try
 
             'GRID - EMPTY
-            For Each dgvr_row In dgv_leg.Rows
-
-                If dgvr_row.Cells("col_leg_sel").Value = True Then
-
-                    dgvr_row.Selected = True
-
-                End If
-
-            Next
-
-            For Each dgvr_row In dgv_leg.SelectedRows
-
-                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-            Next
+            m_bnd.sub_dgv_dlt_sel(dgv_leg, "col_leg_sel")
 
 
         Catch ex As Exception
@@ -203,21 +171,7 @@ Partial Public Class frm_customers_mdf
         Try
 
             'GRID - EMPTY
-            For Each dgvr_row In dgv_bnk.Rows
-
-                If dgvr_row.Cells("col_bnk_sel").Value = True Then
-
-                    dgvr_row.Selected = True
-
-                End If
-
-            Next
-
-            For Each dgvr_row In dgv_bnk.SelectedRows
-
-                dgvr_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-
-            Next
+            m_bnd.sub_dgv_dlt_sel(dgv_bnk, "col_bnk_sel")
 
 
         Catch ex As Exception

@@ -358,17 +358,8 @@ Public Class frm_estimates_mdf
         Else
             Try
                 ' The lines of checked rows are removed. The removal only affects tbl_dtl in memory;
-                ' the database changes when bt_validate runs adpt_dtl.Update. Mono (a host fault): a
-                ' line the tick added stays pending, and deleted so its grid drops another row: the
-                ' lines are taken first, that line is ended (m_bnd.sub_dgv_end), then all are deleted.
-                Dim lst_dtl As New List(Of Object)
-                For Each r1 As DataGridViewRow In dgv_detail.Rows
-                    If r1.Cells("col_est_sel").Value = True AndAlso r1.DataBoundItem IsNot Nothing Then lst_dtl.Add(r1.DataBoundItem)
-                Next
-                If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.IsNew Then m_bnd.sub_dgv_end(dgv_detail)
-                For Each drv In lst_dtl
-                    drv.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
-                Next
+                ' the database changes when bt_validate runs adpt_dtl.Update.
+                m_bnd.sub_dgv_dlt_sel(dgv_detail, "col_est_sel")
                 dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
             Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / bt_dlt", Err.Description, gstr_appli) : End Try
             sub_calcul() ' the total without the lines deleted, as the orders' modify form recalculates

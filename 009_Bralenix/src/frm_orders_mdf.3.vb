@@ -364,8 +364,8 @@ Partial Public Class frm_orders_mdf
 
         vint_count = 0
         For Each vrows_dtl In dgv_detail.Rows
-            ' A check box value of 1 marks a line chosen for deletion.
-            If vrows_dtl.Cells("col_sel").Value = 1 Then
+            ' A ticked check box (TrueValue 1; Mono, a host fault: it holds True) marks a line chosen for deletion.
+            If vrows_dtl.Cells("col_sel").Value = True Then
                 vint_count = vint_count + 1
             End If
         Next
@@ -401,18 +401,9 @@ Partial Public Class frm_orders_mdf
 
             ' select lines to be deleted
             Try
-                ' Checked rows are marked as selected first so that SelectedRows holds exactly the
-                ' lines to remove.
-                For Each vrows_dtl In dgv_detail.Rows
-                    If vrows_dtl.Cells("col_sel").Value = 1 Then
-                        vrows_dtl.Selected = True
-                    End If
-                Next
-
                 ' deleting
-                For Each vrows_dtl In dgv_detail.SelectedRows
-                    dgv_detail.Rows.Remove(vrows_dtl)
-                Next
+                m_bnd.sub_dgv_dlt_sel(dgv_detail, "col_sel")
+                dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): the grid rebuilt raises no DataBindingComplete, so the names are put again
 
             Catch ex As Exception
                 m_varsys.msg.sub_msg_000("frm_orders_mdf / bt_dlt", Err.Description, m_varsys.gstr_appli)
@@ -439,7 +430,7 @@ Partial Public Class frm_orders_mdf
 
         vint_count = 0
         For Each vrows_dtl_cst In dgv_detail_costs.Rows
-            If vrows_dtl_cst.Cells("col_cst_sel").Value = 1 Then
+            If vrows_dtl_cst.Cells("col_cst_sel").Value = True Then
                 vint_count = vint_count + 1
             End If
         Next
@@ -470,16 +461,9 @@ Partial Public Class frm_orders_mdf
 
             ' select lines to be deleted
             Try
-                For Each vrows_dtl_cst In dgv_detail_costs.Rows
-                    If vrows_dtl_cst.Cells("col_cst_sel").Value = 1 Then
-                        vrows_dtl_cst.Selected = True
-                    End If
-                Next
-
                 ' deleting
-                For Each vrows_dtl_cst In dgv_detail_costs.SelectedRows
-                    dgv_detail_costs.Rows.Remove(vrows_dtl_cst)
-                Next
+                m_bnd.sub_dgv_dlt_sel(dgv_detail_costs, "col_cst_sel")
+                dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): as the detail grid
 
             Catch ex As Exception
                 m_varsys.msg.sub_msg_000("frm_orders_mdf / bt_dlt_cst", Err.Description, m_varsys.gstr_appli)

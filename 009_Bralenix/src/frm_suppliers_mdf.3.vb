@@ -135,23 +135,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                ' Rows are marked through Selected so that the removal below works on SelectedRows
-                ' rather than on the Rows collection being walked.
-                dgv_addr.CurrentCell = Nothing ' Mono (a host fault): a grid left on a row deleted moves onto its new row, which adds an empty record (so in every grid of this form)
-                For Each row_sel1 In dgv_addr.Rows
-                    If row_sel1.Cells("col_addr_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                ' Rows highlighted before the click lose their selection with the current cell above,
-                ' so only checked rows are removed.
-                For Each row_dlt In dgv_addr.SelectedRows
-                    row_dlt.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table (so in every grid of this form)
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_addr, "col_addr_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - addresse", Err.Description, gstr_appli)
             End Try
@@ -181,19 +166,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                dgv_fax.CurrentCell = Nothing
-                For Each row_sel1 In dgv_fax.Rows
-                    If row_sel1.Cells("col_fax_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                For Each row_dlt In dgv_fax.SelectedRows
-                    row_dlt.DataBoundItem.Delete()
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_fax, "col_fax_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - fax", Err.Description, gstr_appli)
             End Try
@@ -222,19 +196,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                dgv_mail.CurrentCell = Nothing
-                For Each row_sel1 In dgv_mail.Rows
-                    If row_sel1.Cells("col_mail_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                For Each row_dlt In dgv_mail.SelectedRows
-                    row_dlt.DataBoundItem.Delete()
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_mail, "col_mail_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - mail", Err.Description, gstr_appli)
             End Try
@@ -263,19 +226,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                dgv_mobil.CurrentCell = Nothing
-                For Each row_sel1 In dgv_mobil.Rows
-                    If row_sel1.Cells("col_mobil_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                For Each row_dlt In dgv_mobil.SelectedRows
-                    row_dlt.DataBoundItem.Delete()
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_mobil, "col_mobil_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - mobil", Err.Description, gstr_appli)
             End Try
@@ -304,19 +256,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                dgv_phone.CurrentCell = Nothing
-                For Each row_sel1 In dgv_phone.Rows
-                    If row_sel1.Cells("col_phone_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                For Each row_dlt In dgv_phone.SelectedRows
-                    row_dlt.DataBoundItem.Delete()
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_phone, "col_phone_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - phone", Err.Description, gstr_appli)
             End Try
@@ -345,19 +286,8 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         Else
             Try
-                'select the valeur from the checkbox 
-                Dim row_sel1 As DataGridViewRow
-                dgv_contacts.CurrentCell = Nothing
-                For Each row_sel1 In dgv_contacts.Rows
-                    If row_sel1.Cells("col_contacts_sel").Value = True Then
-                        row_sel1.Selected = True
-                    End If
-                Next
-                'delete the row 
-                Dim row_dlt As DataGridViewRow
-                For Each row_dlt In dgv_contacts.SelectedRows
-                    row_dlt.DataBoundItem.Delete()
-                Next
+                'delete the rows ticked
+                m_bnd.sub_dgv_dlt_sel(dgv_contacts, "col_contacts_sel")
             Catch ex As Exception
                 msg.sub_msg_000("frm_suppliers_mdf / bt_delete - contacts", Err.Description, gstr_appli)
             End Try

@@ -31,19 +31,7 @@ Partial Public Class frm_suppliers_mdf
 
 
                     Try
-                        dgv_leg.CurrentCell = Nothing ' Mono (a host fault): a grid left on a row deleted moves onto its new row, which adds an empty record (so in every grid of this form)
-                        For Each dgvr As DataGridViewRow In dgv_leg.Rows
-                            If dgvr.Cells("col_leg_sel").Value = True Then
-                                dgvr.Selected = True
-                            End If
-                        Next
-                        ' Rows cannot be removed while enumerating dgv_leg.Rows, so checked rows
-                        ' are first marked as selected and removed in this second pass.
-                        ' SelectedRows is built as its own collection when read, so removing grid
-                        ' rows does not disturb this loop.
-                        For Each dgr As DataGridViewRow In dgv_leg.SelectedRows
-                            dgr.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table (so in every grid of this form)
-                        Next
+                        m_bnd.sub_dgv_dlt_sel(dgv_leg, "col_leg_sel")
 
                     Catch ex As Exception
                         msg.sub_msg_000("frm_suppliers_mdf / bt_delete - legal", Err.Description, gstr_appli)
@@ -76,18 +64,7 @@ Partial Public Class frm_suppliers_mdf
                     Next
                 Else
                     Try
-                        dgv_bnk.CurrentCell = Nothing
-                        For Each dgvr As DataGridViewRow In dgv_bnk.Rows
-                            If dgvr.Cells("col_bnk_sel").Value = True Then
-                                dgvr.Selected = True
-                            End If
-                        Next
-
-                        ' Two passes for the same reason as the legal grid: mark checked rows,
-                        ' then remove from the SelectedRows collection.
-                        For Each dgr As DataGridViewRow In dgv_bnk.SelectedRows
-                            dgr.DataBoundItem.Delete()
-                        Next
+                        m_bnd.sub_dgv_dlt_sel(dgv_bnk, "col_bnk_sel")
 
                     Catch ex As Exception
                         msg.sub_msg_000("frm_suppliers_mdf / bt_delete - bank", Err.Description, gstr_appli)
@@ -124,18 +101,8 @@ Partial Public Class frm_suppliers_mdf
                     Next
                 Else
                     Try
-                        dgv_services.CurrentCell = Nothing
-                        For Each dgvr As DataGridViewRow In dgv_services.Rows
-                            If dgvr.Cells("col_services_sel").Value = True Then
-                                dgvr.Selected = True
-                            End If
-                        Next
-
-                        ' Two passes for the same reason as the legal grid: mark checked rows,
-                        ' then remove from the SelectedRows collection.
-                        For Each dgr As DataGridViewRow In dgv_services.SelectedRows
-                            dgr.DataBoundItem.Delete()
-                        Next
+                        m_bnd.sub_dgv_dlt_sel(dgv_services, "col_services_sel")
+                        dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): the grid rebuilt raises no DataBindingComplete, so the names are put again
 
                     Catch ex As Exception
                         msg.sub_msg_000("frm_suppliers_mdf / bt_delete - services", Err.Description, gstr_appli)
