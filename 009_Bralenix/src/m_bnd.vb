@@ -161,18 +161,19 @@ Partial Module m_bnd
   ''' A modify grid's delete, once confirmed: the records of the rows ticked in its check column, and no others
   ''' (a row clicked was deleted with them from the selection), are deleted. Mono (host faults): a ticked cell
   ''' holds True, not its TrueValue "1"; Rows.Remove leaves the bound row in the table; a line pending in the new
-  ''' row or in edit is ended first, or the grid drops another row or keeps a dead one; a grid left on a row
-  ''' deleted moves onto its new row, which adds an empty record; the grid rebuilt keeps each unbound tick at its
-  ''' row position: they are cleared.
+  ''' row is ended first, or the grid drops another row; a grid left on a row deleted moves onto its new row, which
+  ''' adds an empty record; with another row in edit, the grid kept a dead row (ids for names): it is rebuilt from
+  ''' its records, and keeps each unbound tick at its row position: they are cleared.
   ''' </summary>
   Friend Sub sub_dgv_dlt_sel(ByVal dgv As DataGridView, ByVal str_col As String)
     Dim lst_drv As New List(Of Object)
     For Each r As DataGridViewRow In dgv.Rows
       If r.Cells(str_col).Value = True AndAlso r.DataBoundItem IsNot Nothing Then lst_drv.Add(r.DataBoundItem)
     Next
-    If dgv.DataSource.Current IsNot Nothing AndAlso (dgv.DataSource.Current.IsNew OrElse dgv.DataSource.Current.IsEdit) Then sub_dgv_end(dgv)
+    If dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then sub_dgv_end(dgv)
     dgv.CurrentCell = Nothing
     For Each drv In lst_drv : drv.Delete() : Next
+    sub_bnds_end(dgv.DataSource)
     For Each r As DataGridViewRow In dgv.Rows
       If Not r.IsNewRow Then r.Cells(str_col).Value = 0 ' set in the new row, the value would add a record
     Next
