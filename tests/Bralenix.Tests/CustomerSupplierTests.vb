@@ -547,4 +547,59 @@ Public Class CustomerSupplierTests
         frm.Close() : frm_s.Close()
     End Sub
 
+    ' Customers › Modify: of three mails, the one ticked is deleted, not the one clicked last (it was deleted with it).
+    <Fact>
+    Public Sub The_mail_ticked_is_deleted_and_not_the_mail_clicked()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "a@acme.example")
+        For Each str_mail In {"b@acme.example", "c@acme.example"}
+            Dim row As DataRow = m_bnd.ds.tbl_mail.NewRow()
+            row("mail") = str_mail : row("id_cust") = CInt(frm_c.h_lbl_id.Text) : row("id_supp") = 0
+            m_bnd.ds.tbl_mail.Rows.Add(row)
+        Next
+        m_bnd.adpt_mail.Update(m_bnd.ds.tbl_mail)
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        frm_m.dgv_mail.Rows(1).Cells("col_mail_sel").Value = True ' ticked, as Mono's cell holds it
+        frm_m.dgv_mail.CurrentCell = frm_m.dgv_mail.Rows(0).Cells("dgv_mail_col_1") : Application.DoEvents() ' then the first mail clicked
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_m.bt_dlt_mail.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
+        Assert.Equal({"a@acme.example", "c@acme.example"}, tbl.Select("id_cust = " & frm_c.h_lbl_id.Text, "id_mail").Select(Function(r) r("mail") & ""))
+        frm_c.Close()
+    End Sub
+
+    ' Suppliers › Modify: the first of three services ticked and deleted, the services left show their own languages and no tick
+    ' (Mono kept the deleted service's languages and the tick at its row, and the next delete took the service moved up).
+    <Fact>
+    Public Sub The_services_left_after_a_delete_show_their_own_languages_and_no_tick()
+        TestSupport.OpenData()
+        Dim row_lng As DataRow = m_bnd.ds.tbl_lng.NewRow()
+        row_lng("id_lng") = 2 : row_lng("lng_en") = "CZECH"
+        m_bnd.ds.tbl_lng.Rows.Add(row_lng)
+        m_bnd.adpt_lng.Update(m_bnd.ds.tbl_lng)
+        Dim frm_s = AddSupplier("Lingua") ' ENGLISH>ENGLISH
+        For Each int_srv In {8, 9}
+            Dim row As DataRow = m_bnd.ds.tbl_srv.NewRow()
+            row("id_srv") = int_srv : row("id_supp") = CInt(frm_s.h_lbl_id.Text) : row("srv_id_slng") = 2 : row("srv_id_tlng") = int_srv - 7
+            m_bnd.ds.tbl_srv.Rows.Add(row)
+        Next
+        m_bnd.adpt_srv.Update(m_bnd.ds.tbl_srv)
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(4) : Application.DoEvents() ' Services
+        Dim dgv As DataGridView = frm_m.dgv_services
+        dgv.CurrentCell = dgv.Rows(1).Cells(3) ' the tick is left for another row, as by a click
+        dgv.Rows(0).Cells("col_services_sel").Value = True
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_m.bt_dlt_srv.PerformClick() : Application.DoEvents()
+        Assert.Equal({"False CZECH>ENGLISH", "False CZECH>CZECH"}, dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) (r.Cells("col_services_sel").Value = True) & " " & r.Cells("dgv_services_col_1").Value & ">" & r.Cells("dgv_services_col_2").Value))
+        frm_m.Close() : frm_s.Close()
+    End Sub
+
 End Class

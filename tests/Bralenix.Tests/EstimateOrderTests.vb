@@ -595,4 +595,24 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify: a line ticked (Mono's tick holds True, not its TrueValue 1: it said "No record is selected!") is deleted by D.
+    <Fact>
+    Public Sub A_ticked_line_is_deleted_in_modify()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website", Sub(add) sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_ord", add.h_lbl_id.Text, 0.2D, 1000)) ' lines of 100 and 200
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord"))
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_sel")
+                                           mdf.dgv_detail.CurrentCell.Value = True ' ticked, as Mono's cell holds it
+                                           TestSupport.AnswerDialogs(DialogResult.Yes)
+                                           mdf.bt_dlt.PerformClick() : Application.DoEvents()
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"200"}, m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id).Select(Function(r) CStr(r("dtl_total"))))
+        Assert.Equal(200D, m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_total)
+        frm.Close()
+    End Sub
+
 End Class
