@@ -603,8 +603,8 @@ Public Class EstimateOrderTests
         Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord"))
         sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
                                            mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
-                                           mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(0).Cells("col_sel")
-                                           mdf.dgv_detail.CurrentCell.Value = True ' ticked, as Mono's cell holds it
+                                           mdf.dgv_detail.CurrentCell = mdf.dgv_detail.Rows(1).Cells("col_rate") ' the tick is left for the other line, as by a click
+                                           mdf.dgv_detail.Rows(0).Cells("col_sel").Value = True ' ticked, as Mono's cell holds it
                                            TestSupport.AnswerDialogs(DialogResult.Yes)
                                            mdf.bt_dlt.PerformClick() : Application.DoEvents()
                                            sub_validate(mdf)
