@@ -66,7 +66,9 @@ Partial Public Class frm_01_cfg
         If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
     End Sub
     Friend Overridable Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
-
+        ' Mono (a host fault): in add mode its grid would count the record an override cancels as its new row and crash, and
+        ' check the rows its refill empties; the grid leaves the mode first, as on validate. An override restores the mode after.
+        dgv_list.ReadOnly = True : dgv_list.AllowUserToAddRows = False
     End Sub
     Friend Overridable Sub bt_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_delete.Click
 

@@ -181,7 +181,7 @@ Public Class frm_tbl_acc
         ' Norow is set first when the grid is empty, then str_bt may override it so the user stays
         ' in the editing mode they were in.
         If dgv_list.Rows.Count = 0 Then sub_bt("norow")
-        If str_bt = "add" Then sub_bt("add")
+        If str_bt = "add" Then bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then sub_bt("delete")
         If str_bt = "modify" Then sub_bt("modify")
     End Sub

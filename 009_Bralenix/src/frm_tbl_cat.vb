@@ -372,7 +372,6 @@ Public Class frm_tbl_cat
         '----------------------------------------
         MyBase.bt_cancel_Click(sender, e)
 
-        sub_bt("cancel") ' Mono (a host fault): in add mode its grid would count the record cancelled as its new row and crash, and check the rows the refill below empties
         bnds_cat.CancelEdit()
         adpt_cat.Fill(ds.tbl_cat)
 

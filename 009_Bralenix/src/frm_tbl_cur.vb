@@ -184,8 +184,7 @@ Public Class frm_tbl_cur
         ' The mode that was active before Cancel is applied again, so the user stays in add,
         ' delete or modify.
         If str_bt = "add" Then
-            ' reset button situation
-            sub_bt("add")
+            bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         End If
         If str_bt = "delete" Then
             sub_bt("delete")

@@ -253,7 +253,7 @@ Public Class frm_tbl_leg
         bnds_appli_leg.Sort = "id_appli_leg"
 
         If dgv_list.Rows.Count = 0 Then sub_bt("norow")
-        If str_bt = "add" Then sub_bt("add")
+        If str_bt = "add" Then bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then sub_bt("delete")
         If str_bt = "modify" Then sub_bt("modify")
 

@@ -228,7 +228,6 @@ Public Class frm_tbl_lng
     Friend Overrides Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         MyBase.bt_cancel_Click(sender, e)                                                       ' specifics to this form
         ' Cancel discards all pending changes by reloading the table from the database.
-        Call sub_bt("cancel") ' Mono (a host fault): in add mode its grid would count the record cancelled as its new row and crash, and check the rows the refill below empties
         bnds_lng.CancelEdit()                                                                    ' cancel and restore all values from database
         adpt_lng.Fill(ds.tbl_lng)
         ' Restores the sort by the name column of the interface language, e.g. "EN" gives

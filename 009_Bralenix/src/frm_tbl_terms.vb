@@ -255,7 +255,7 @@ Public Class frm_tbl_terms
         If dgv_list.Rows.Count = 0 Then sub_bt("norow")
         ' After the reload, the form returns to the mode the user was in, so Cancel drops unsaved
         ' edits without leaving that mode.
-        If str_bt = "add" Then sub_bt("add")
+        If str_bt = "add" Then bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then sub_bt("delete")
         If str_bt = "modify" Then sub_bt("modify")
 

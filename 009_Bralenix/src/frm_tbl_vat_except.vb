@@ -169,7 +169,7 @@ Public Class frm_tbl_vat_except
         'Vérifie si il n'y a pas d'enregistrements
         If dgv_list.Rows.Count = 0 Then sub_bt("norow")
         'RAZ de la dgv
-        If str_bt = "add" Then sub_bt("add")
+        If str_bt = "add" Then bt_add_Click(sender, E) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then sub_bt("delete")
         If str_bt = "modify" Then sub_bt("modify")
     End Sub

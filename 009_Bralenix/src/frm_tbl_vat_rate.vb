@@ -206,7 +206,7 @@ Public Class frm_tbl_vat_rate
         ' Cancel keeps the current mode (add, delete or modify) so the user can carry on. Only
         ' validate clears str_bt. The add, delete or modify call here overrides the "norow" state
         ' set above.
-        If str_bt = "add" Then Call sub_bt("add")
+        If str_bt = "add" Then Call bt_add_Click(sender, e) ' as Add does: Mono (a host fault) would count the last row refilled as the new row
         If str_bt = "delete" Then Call sub_bt("delete")
         If str_bt = "modify" Then Call sub_bt("modify")
     End Sub
