@@ -1649,6 +1649,9 @@ Module m_fonts
             ' command font.
             .bt_reset.Font = dsgn.fnt_txt_7_reg
             .bt_default.Font = dsgn.fnt_txt_7_reg
+            .bt_pw.Font = dsgn.fnt_txt_7_reg ' Mono (a host fault): a button's text taller than the button is not drawn at all; these three are 20 px high, as the password dialog's OK
+            .bt_logo.Font = dsgn.fnt_txt_7_reg
+            .bt_sign.Font = dsgn.fnt_txt_7_reg
             .txt_appli.Font = dsgn.fnt_txt_8_reg
             .lst_version.Font = dsgn.fnt_txt_8_reg
             .lst_cur.Font = .lst_version.Font
