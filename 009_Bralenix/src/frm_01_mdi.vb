@@ -285,7 +285,10 @@ Public Class frm_01_mdi
         startup.MdiParent = Me
         startup.Text = ""
         startup.Show()
-        ' The window is maximized only after Show, once it is an MDI child.
+        ' The window is maximized only after Show, once it is an MDI child. Mono (a host fault): it raises Shown before it counts
+        ' the form as shown, so the start screen's Shown only notes Maximized, and with the password asked in Load nothing applies
+        ' it; setting the same state again does nothing, so it is set from Normal.
+        startup.WindowState = FormWindowState.Normal
         startup.WindowState = FormWindowState.Maximized
 
         Dim str_msg As String = ""
