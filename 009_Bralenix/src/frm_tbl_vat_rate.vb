@@ -330,7 +330,10 @@ Public Class frm_tbl_vat_rate
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
         ' Cancelling the error keeps the user in the cell until the value can be stored.
         e.Cancel = f_refuse()
-        If bol_refused Then dgv_list.CancelEdit() ' Mono (a host fault): a text refused as the grid is left stays in edit and is checked again on each row its rebuild moves over; it is dropped, the row kept to be typed
+        ' Mono (a host fault): a text refused as the grid is left stays in edit and is checked again on each row its rebuild moves
+        ' over, and its record is stored all the same (rate 0), under a grid rebuilt without its rows: the text and the record are
+        ' dropped, and once the grid is left alone Add gives the row to be typed again.
+        If bol_refused Then dgv_list.CancelEdit() : m_bnd.bnds_vat.CancelEdit() : BeginInvoke(New MethodInvoker(Sub() bt_add_Click(bt_add, EventArgs.Empty)))
     End Sub
 #End Region
 
