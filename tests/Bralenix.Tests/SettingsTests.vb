@@ -371,9 +371,11 @@ Public Class SettingsTests
     End Sub
 
     ' Job 56: a VAT rate typed as "abc" gives one message and changes no rate; the 7 typed after it
-    ' is stored as a new rate.
-    <Fact>
-    Public Sub Vat_rate_abc_gives_one_message_and_the_rate_typed_after_is_added()
+    ' (ended by Validate, or by Return) is stored as the one new rate.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub Vat_rate_abc_gives_one_message_and_the_rate_typed_after_is_added(bol_return As Boolean)
         Mdi()
         Dim lst_msg As New List(Of String)
         OnShown("frm_tbl_vat_rate", Sub(f)
@@ -384,6 +386,7 @@ Public Class SettingsTests
                                         lst_msg.AddRange(TestSupport.Shown)
                                         If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
                                         dgv.EditingControl.Text = "7" : Application.DoEvents()
+                                        If bol_return Then GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
                                         frm.bt_validate.Select() : Application.DoEvents()
                                         frm.bt_validate_Click(Nothing, Nothing)
                                     End Sub)
@@ -442,8 +445,22 @@ Public Class SettingsTests
     ' given, ends on the start screen with no error.
     <Fact>
     Public Sub Database_erased_with_the_start_password_on_ends_on_the_start_screen()
+        FromCustomersWithStartPassword(Sub()
+                                           TestSupport.AnswerDialogs(DialogResult.Yes)
+                                           Fm.frm_01_mdi.DBMenu_clear.PerformClick()
+                                           For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+                                           Assert.Equal("All the records have been removed from the database.", TestSupport.Shown.Last())
+                                           Assert.Equal("frm_start", Fm.frm_01_mdi.ActiveMdiChild?.Name)
+                                           Assert.Equal(0, m_bnd.ds.tbl_cust.Rows.Count)
+                                       End Sub)
+    End Sub
+
+    ' The main window (of its own, with no screen left by another test) on the customers screen, the
+    ' start password on: act runs with the password to be given and the reminders closed when the
+    ' start screen asks. The password setting and the paths are given back after.
+    Private Sub FromCustomersWithStartPassword(act As Action)
         Dim str_pwd_yes As String = St.st_pwd_yes, str_appl As String = gstr_path_appl, str_db As String = gstr_db_path
-        Fm.frm_01_mdi = Nothing : Fm.frm_customers = Nothing ' a main window of its own, with no screen left by another test
+        Fm.frm_01_mdi = Nothing : Fm.frm_customers = Nothing
         Mdi()
         Try
             gstr_path_appl = CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) : gstr_db_path = gstr_path_appl
@@ -457,17 +474,54 @@ Public Class SettingsTests
                                    DirectCast(f, frm_pwd).txt_pwd.Text = St.st_pwd
                                    DirectCast(f, frm_pwd).bt_ok.PerformClick()
                                End Sub)
-            TestSupport.AnswerDialogs(DialogResult.Yes)
-            Fm.frm_01_mdi.DBMenu_clear.PerformClick()
-            For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
-            Assert.Equal("All the records have been removed from the database.", TestSupport.Shown.Last())
-            Assert.Equal("frm_start", Fm.frm_01_mdi.ActiveMdiChild?.Name)
-            Assert.Equal(0, m_bnd.ds.tbl_cust.Rows.Count)
+            act()
         Finally
             St.st_pwd_yes = str_pwd_yes : St.Save() : gstr_path_appl = str_appl : gstr_db_path = str_db
         End Try
     End Sub
 
+
+    ' A button clicked as the user clicks it: it takes the focus first.
+    Private Shared Sub Click(bt As Button)
+        bt.Select() : Application.DoEvents()
+        bt.PerformClick() : Application.DoEvents()
+    End Sub
+
+    ' Job 54 (as 55-57, 62, 67): Add › Cancel in the bank accounts leaves the editor in add mode with the
+    ' stored rows; the account added after it is saved.
+    <Fact>
+    Public Sub Bank_account_added_after_Add_Cancel_is_saved()
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN", "BANK", "DE00", "BIC") : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        OnShown("frm_tbl_acc", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_acc)
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   Click(frm.bt_add) : Click(frm.bt_cancel)
+                                   AddRow(f, "SECOND")
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_acc)
+        Dim tbl As New ds_frm.tbl_accDataTable
+        m_bnd.adpt_acc.Fill(tbl)
+        Assert.Equal({"MAIN", "SECOND"}, tbl.Select("", "id_acc").Select(Function(r) CStr(r("acc_name"))))
+    End Sub
+
+    ' Job 72: with the start password on, the database restored from another screen, its password
+    ' given, brings the start screen back filling the main window.
+    <Fact>
+    Public Sub Database_restored_with_the_start_password_on_brings_the_start_screen_back_maximized()
+        FromCustomersWithStartPassword(Sub()
+                                           Dim str_bak = IO.Path.Combine(IO.Path.GetTempPath(), "StockDB-test.sdf")
+                                           IO.File.Copy(IO.Path.Combine(gstr_db_path, "BralenixDB.sdf"), str_bak, True)
+                                           OnFileDialog(str_bak)
+                                           TestSupport.AnswerDialogs()
+                                           Fm.frm_01_mdi.DBMenu_restore.PerformClick()
+                                           For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+                                           Dim mdc = Fm.frm_01_mdi.Controls.OfType(Of MdiClient).Single()
+                                           Assert.Equal("frm_start", Fm.frm_01_mdi.ActiveMdiChild?.Name)
+                                           Assert.True(Fm.frm_start.Width >= mdc.ClientSize.Width AndAlso Fm.frm_start.Height >= mdc.ClientSize.Height, Fm.frm_start.Bounds.ToString & " in " & mdc.ClientSize.ToString)
+                                       End Sub)
+    End Sub
 
     ' The text a msg routine shows, as the program shows it.
     Private Shared Function msg_text(str_sub As String) As String
