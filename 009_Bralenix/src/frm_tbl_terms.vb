@@ -286,14 +286,14 @@ Public Class frm_tbl_terms
             Dim row As DataGridViewRow
             ' A row whose two names are both empty is removed, and then the second Update deletes
             ' it from the database. The placeholder new row cannot be removed, so it is skipped.
-            For Each row In dgv_list.Rows
+            For Each row In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
 
                 ' --- If datagridview row is empty
                 If row.Cells("dgv_list_col_1").Value = String.Empty And
                    row.Cells("dgv_list_col_2").Value = String.Empty Then
 
                     ' --- If real row : remove it
-                    If Not row.IsNewRow Then dgv_list.Rows.Remove(row)
+                    If Not row.IsNewRow Then row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 End If
             Next
 
