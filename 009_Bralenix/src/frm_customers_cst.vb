@@ -420,7 +420,7 @@ Public Class frm_customers_cst
             m_bnd.bnds_leg.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             m_bnd.bnds_bnk.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous customer's text.
-            For Each bnds As BindingSource In {m_bnd.bnds_addr, m_bnd.bnds_faddr, m_bnd.bnds_leg, m_bnd.bnds_bnk}
+            For Each bnds As BindingSource In {m_bnd.bnds_cust, m_bnd.bnds_addr, m_bnd.bnds_faddr, m_bnd.bnds_leg, m_bnd.bnds_bnk}
                 If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
             Next
 

@@ -46,7 +46,9 @@ Public Class lst_estimates
         sub_flt()
         lst_selection.Text = ""
         ' Mono (a host fault) keeps the first customer selected behind the empty text: choosing it would change nothing.
-        lst_selection.SelectedIndex = -1
+        ' The first -1 moves the shared customer list, left on the customer last shown or added, to its first row, which
+        ' the box then takes: the second clears it.
+        lst_selection.SelectedIndex = -1 : lst_selection.SelectedIndex = -1
         rb_list_1.Checked = True
 
     End Sub

@@ -664,4 +664,21 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Cust. info of an estimate for a customer not registered (id 0) after the card of a registered one: its source filtered
+    ' empty, Mono's boxes kept that customer's name, id and date.
+    <Fact>
+    Public Sub The_customer_card_of_a_customer_not_registered_shows_no_other_customer()
+        f_open(1)
+        Dim str_seen As String = ""
+        For Each str_id In {"1", "0"}
+            sub_on_shown("frm_customers_cst", Sub(cst As frm_customers_cst)
+                                                  str_seen = cst.lbl_subtitle.Text & "|" & cst.lbl_id.Text & "|" & cst.lbl_rdate.Text
+                                                  cst.bt_close.PerformClick()
+                                              End Sub)
+            gstr_pass_1 = str_id ' as the estimates screen's Cust. info opens it
+            m_functions.sub_open_modal(Bralenix.My.MyProject.Forms.frm_customers_cst)
+        Next
+        Assert.Equal("|0000|", str_seen)
+    End Sub
+
 End Class

@@ -277,4 +277,28 @@ Public Class ListTests
         mdi.Close()
     End Sub
 
+    ' Lists › Estimates after Customers › Add (its listing, which the list's customer box shares, left on the new customer):
+    ' Mono's box took the first customer back, and with "All" ticked only that one's estimates were listed.
+    <Fact>
+    Public Sub The_estimates_list_after_a_customer_added_shows_every_estimate()
+        sub_program(Sub()
+                        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "y", "BOHEMIA")
+                        For id = 1 To 2
+                            sub_add("tbl_est", "id_est, id_cust, id_cont, id_ord, id_prs, id_appli_leg, est_nb, est_date, est_year, est_total, est_cust", _
+                                    id, id, 0, 0, 0, 0, "E-" & id, Today.ToShortDateString, CStr(Year(Today)), 100 * id, If(id = 1, "ACME", "BOHEMIA"))
+                        Next
+                        m_records.sub_cust_updt() : m_records.sub_est_updt()
+                    End Sub)
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
+        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_5.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_customers.lst_listing.SelectedValue = 2 ' as Customers › Add leaves it
+        Dim str_seen As String = ""
+        sub_on_list(mdi.AppMenu_est, "lst_estimates", Sub(f)
+                                                          Dim lst As lst_estimates = f
+                                                          str_seen = lst.lst_selection.Text & "|" & lst.rb_list_1.Checked & "|" & lst.lbl_counter.Text & "|" & lst.lbl_total_txt.Text
+                                                      End Sub)
+        Assert.Equal("|True|2|300.00", str_seen)
+        mdi.Close()
+    End Sub
+
 End Class
