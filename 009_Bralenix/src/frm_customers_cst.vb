@@ -410,15 +410,15 @@ Public Class frm_customers_cst
 
             'write things
             m_bnd.bnds_cust.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
-            m_bnd.bnds_addr.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
+            m_bnd.bnds_addr.Filter = "[id_cust] = '" & CInt(a_val_1) & "' AND [id_supp] = '0'"
             m_bnd.bnds_faddr.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             m_bnd.bnds_phone.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             m_bnd.bnds_fax.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             m_bnd.bnds_mobil.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
             m_bnd.bnds_mail.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
-            m_bnd.bnds_cont.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
-            m_bnd.bnds_leg.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
-            m_bnd.bnds_bnk.Filter = "[id_cust] = '" & CInt(a_val_1) & "'"
+            m_bnd.bnds_cont.Filter = "[id_cust] = '" & CInt(a_val_1) & "' AND [id_supp] = '0'"
+            m_bnd.bnds_leg.Filter = "[id_cust] = '" & CInt(a_val_1) & "' AND [id_supp] = '0'"
+            m_bnd.bnds_bnk.Filter = "[id_cust] = '" & CInt(a_val_1) & "' AND [id_supp] = '0'"
             ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous customer's text.
             For Each bnds As BindingSource In {m_bnd.bnds_cust, m_bnd.bnds_addr, m_bnd.bnds_faddr, m_bnd.bnds_leg, m_bnd.bnds_bnk}
                 If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
