@@ -410,6 +410,7 @@ Public Class frm_invoices
                 ' Account and profile sources stay unfiltered so their lists offer every entry.
                 bnds_acc.Filter = ""
                 bnds_prs.Filter = ""
+                bnds_inv_frm.ResetBindings(False) ' a card's filter undone, the account and profile lists put their first entry into h_lbl_id_acc and h_lbl_id_prs: the invoice's own are read again
             End If
 
             sub_calcul()

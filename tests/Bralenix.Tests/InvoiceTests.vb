@@ -409,4 +409,36 @@ Public Class InvoiceTests
         Assert.Equal({False, True}, lst_cur)
     End Sub
 
+    <Fact>
+    Public Sub After_a_card_from_the_list_the_invoices_screen_and_Modify_keep_the_invoice_account()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
+        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        tbl_inv(0).id_acc = 1 : tbl_inv(1).id_acc = 2 ' the card's invoice on MAIN, the one selected on SECOND
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
+                                    lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+                                    lst.Close()
+                                End Sub)
+        OnShown("frm_invoices_cst", Sub(f) f.Close())
+        frm.bt_liste.PerformClick()
+        Dim str_mdf As String = ""
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        str_mdf = CType(f, frm_invoices_mdf).lst_acount.Text
+                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                    End Sub)
+        frm.bt_modify.PerformClick()
+        Assert.Equal({"SECOND", "SECOND"}, {frm.lbl_account_txt.Text, str_mdf})
+        Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
+    End Sub
+
 End Class
