@@ -439,11 +439,14 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
+        ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: m_bnd.sub_dgv_add_end,
+        ' as the other add forms (ended by sub_bnds_end, the line was rebuilt under the cell a click on its own row had put in edit: the next click or key crashed in OnCellLeave).
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again, or a language cell left blank would store 0.
         ' Ended meanwhile by a click on another row (dgv_detail_MouseDown), the grid is on Mono's new row, which is left as it is (ended, it showed 0 and the next click crashed in OnCellLeave).
-        Dim row_end As DataRow = m_bnd.bnds_dtl.Current.Row
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_bnds_end(m_bnd.bnds_dtl) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        ' The line is the grid's row whose cell ended, not the source's current record: a new row's quantity clicked, Mono ends that cell on the line above once it has added the new line (which was ended untyped, the same crash).
+        ' A quantity left untyped (the new row's clicked, then another of its cells) ends no line: it was stored all 0; the line is ended by a click elsewhere or Validate, or dropped untyped.
+        Dim row_end As DataRow = Me.dgv_detail.CurrentRow.DataBoundItem.Row
+        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail.CurrentCell.Value & "") <> 0 Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 
@@ -503,8 +506,8 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        Dim row_end As DataRow = m_bnd.bnds_dtl_cst.Current.Row
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_bnds_end(m_bnd.bnds_dtl_cst) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
+        Dim row_end As DataRow = Me.dgv_detail_costs.CurrentRow.DataBoundItem.Row
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail_costs.CurrentCell.Value & "") <> 0 Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail_costs) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
 
     End Sub
 

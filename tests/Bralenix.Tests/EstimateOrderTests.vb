@@ -664,4 +664,17 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Add, by mouse: the new row's quantity clicked, then its service (ended the program: ArgumentOutOfRangeException in OnCellLeave).
+    <Fact>
+    Public Sub The_new_rows_quantity_then_its_service_clicked_in_add_store_the_order_with_its_line()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website", Sub(add)
+                                   add.dgv_detail.AllowUserToAddRows = True : Application.DoEvents() ' its new row, as the form shows it
+                                   add.dgv_detail.Focus() : sub_click(add.dgv_detail, add.dgv_detail.NewRowIndex, "qty")
+                                   sub_click(add.dgv_detail, add.dgv_detail.CurrentCellAddress.Y, "cat_lst")
+                               End Sub)
+        Assert.Equal({"100"}, m_bnd.adpt_dtl.GetData().Select(Function(r) CStr(r("dtl_total"))))
+        frm.Close()
+    End Sub
+
 End Class
