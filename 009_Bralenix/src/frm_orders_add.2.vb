@@ -79,22 +79,7 @@ Partial Public Class frm_orders_add
         End If
     End Sub
     Private Sub frm_orders_add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        ' Mono (a host fault): a key Down or Up (or Return, its list open) the grid gets while its list cell is in edit both
-        ' takes the list's item and moves the grid's current cell, twice on one key, which crashed in OnCellLeave. As on
-        ' Windows, where the list in edit has the focus, the key only takes the item (as frm_orders_mdf).
-        Dim dgv As DataGridView = If(Me.dgv_detail.ContainsFocus, Me.dgv_detail, Me.dgv_detail_costs)
-        If Not dgv.ContainsFocus OrElse Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
-        Dim cbx As ComboBox = dgv.EditingControl
-        Select Case e.KeyCode
-            Case Keys.Down, Keys.Up
-                cbx.SelectedIndex = Math.Max(0, Math.Min(cbx.Items.Count - 1, cbx.SelectedIndex + If(e.KeyCode = Keys.Down, 1, -1)))
-            Case Keys.Return
-                If Not cbx.DroppedDown Then Exit Sub
-                cbx.DroppedDown = False
-            Case Else
-                Exit Sub
-        End Select
-        e.Handled = True
+        m_bnd.sub_dgv_list_key(If(Me.dgv_detail.ContainsFocus, Me.dgv_detail, Me.dgv_detail_costs), e) ' Mono (a host fault): as frm_orders_mdf
     End Sub
     'Form customer
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged

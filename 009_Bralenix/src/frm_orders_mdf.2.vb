@@ -233,26 +233,8 @@ Partial Public Class frm_orders_mdf
 
     End Sub
 
-    ''' <summary>
-    ''' Mono (a host fault): a key Down or Up (or Return, its list open) the grid gets while its list cell is in edit
-    ''' both takes the list's item and moves the grid, from a new row onto the one it has just added, which the next key
-    ''' gives an item (a line never typed, stored). As on Windows, where the list in edit has the focus, the key only
-    ''' takes the item.
-    ''' </summary>
     Private Sub frm_orders_mdf_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim dgv As DataGridView = If(dgv_detail.ContainsFocus, dgv_detail, dgv_detail_costs)
-        If Not dgv.ContainsFocus OrElse Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
-        Dim cbx As ComboBox = dgv.EditingControl
-        Select Case e.KeyCode
-            Case Keys.Down, Keys.Up
-                cbx.SelectedIndex = Math.Max(0, Math.Min(cbx.Items.Count - 1, cbx.SelectedIndex + If(e.KeyCode = Keys.Down, 1, -1)))
-            Case Keys.Return ' the list open: the item is chosen, the grid stays on its row
-                If Not cbx.DroppedDown Then Exit Sub
-                cbx.DroppedDown = False
-            Case Else
-                Exit Sub
-        End Select
-        e.Handled = True
+        m_bnd.sub_dgv_list_key(If(dgv_detail.ContainsFocus, dgv_detail, dgv_detail_costs), e)
     End Sub
 
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged

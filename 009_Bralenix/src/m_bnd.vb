@@ -190,6 +190,26 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), a form's KeyDown (KeyPreview): a key Down or Up (or Return, its list open) the grid gets while its
+  ''' list cell is in edit both takes the list's item and moves the grid's current cell (onto a row it has just added, or
+  ''' twice on one key: a crash in OnCellLeave). As on Windows, where the list in edit has the focus, the key only takes the item.
+  ''' </summary>
+  Friend Sub sub_dgv_list_key(ByVal dgv As DataGridView, ByVal e As KeyEventArgs)
+    If Not dgv.ContainsFocus OrElse Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
+    Dim cbx As ComboBox = dgv.EditingControl
+    Select Case e.KeyCode
+      Case Keys.Down, Keys.Up
+        cbx.SelectedIndex = Math.Max(0, Math.Min(cbx.Items.Count - 1, cbx.SelectedIndex + If(e.KeyCode = Keys.Down, 1, -1)))
+      Case Keys.Return ' the list open: the item is chosen, the grid stays on its row
+        If Not cbx.DroppedDown Then Exit Sub
+        cbx.DroppedDown = False
+      Case Else
+        Exit Sub
+    End Select
+    e.Handled = True
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault): a grid's new row clicked into is a record; left with nothing typed (every value
   ''' after its two ids 0), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
   ''' </summary>
