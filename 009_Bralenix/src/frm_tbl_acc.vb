@@ -151,6 +151,7 @@ Public Class frm_tbl_acc
                 For Each row As DataGridViewRow In dgv_list.SelectedRows
                     row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 Next
+                dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
 
                 If dgv_list.Rows.Count < 1 Then
                     ' The value "open" matches none of the modes that bt_cancel_Click restores, so

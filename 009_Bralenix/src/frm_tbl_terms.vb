@@ -216,6 +216,7 @@ Public Class frm_tbl_terms
                 ' Validate.
                 row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
+            dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
 
             ' --- If no rows in dgv, then nothing to save : reopen the form
             If dgv_list.Rows.Count < 1 Then

@@ -145,6 +145,7 @@ Public Class frm_tbl_vat_except
             For Each int_row As DataGridViewRow In dgv_list.SelectedRows
                 int_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
             Next
+            dgv_list.CancelEdit() ' Mono (a host fault): the delete begins an edit of the row moved up with the text of the row below it, which would be written into it
             'si la datagrid ne contient plus aucune ligne...
             If dgv_list.Rows.Count < 1 Then
                 'modifier la fonction

@@ -330,10 +330,12 @@ Public Class frm_tbl_vat_rate
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
         ' Cancelling the error keeps the user in the cell until the value can be stored.
         e.Cancel = f_refuse()
-        ' Mono (a host fault): a text refused as the grid is left stays in edit and is checked again on each row its rebuild moves
-        ' over, and its record is stored all the same (rate 0), under a grid rebuilt without its rows: the text and the record are
-        ' dropped, and once the grid is left alone Add gives the row to be typed again.
-        If bol_refused Then dgv_list.CancelEdit() : m_bnd.bnds_vat.CancelEdit() : BeginInvoke(New MethodInvoker(Sub() bt_add_Click(bt_add, EventArgs.Empty)))
+        ' Mono (a host fault): a text refused (as the grid is left, or by Return) stays in edit and is checked again on each row its
+        ' rebuild moves over, and the record typed into the new row is ended all the same (rate 0): the text is dropped, and the
+        ' record with it, the grid out of add mode first, as on Cancel (it counted the record as its new row and crashed); once the
+        ' grid is left alone, Add gives the row to be typed again.
+        dgv_list.CancelEdit()
+        If m_bnd.bnds_vat.Current IsNot Nothing AndAlso m_bnd.bnds_vat.Current.IsNew Then dgv_list.AllowUserToAddRows = False : m_bnd.bnds_vat.CancelEdit() : BeginInvoke(New MethodInvoker(Sub() bt_add_Click(bt_add, EventArgs.Empty)))
     End Sub
 #End Region
 

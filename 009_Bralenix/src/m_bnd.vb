@@ -148,10 +148,11 @@ Partial Module m_bnd
   ''' (bnds_mono); ended by Mono's own move, its grid is rebuilt inside that move, which crashes.
   ''' Mono's flag of a new row in edit stays set while that record is pending and would cancel it
   ''' once saved: it is cleared. Tab out of the grid leaves no current cell: the record's first
-  ''' cell after the tick is taken.
+  ''' cell after the tick is taken, or its first where that one is hidden (a hidden current cell
+  ''' crashed the rebuild: the currencies' and VAT rates' editors).
   ''' </summary>
   Friend Sub sub_dgv_end(ByVal dgv As DataGridView)
-    If dgv.CurrentCell Is Nothing Then dgv.CurrentCell = dgv.Rows(dgv.DataSource.Position).Cells(1)
+    If dgv.CurrentCell Is Nothing Then dgv.CurrentCell = dgv.Rows(dgv.DataSource.Position).Cells(If(dgv.Columns(1).Visible, 1, 0))
     dgv.EndEdit()
     GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
     sub_bnds_end(dgv.DataSource)
