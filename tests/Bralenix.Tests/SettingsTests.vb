@@ -532,4 +532,58 @@ Public Class SettingsTests
         Return TestSupport.Shown.FirstOrDefault()
     End Function
 
+    ' Jobs 54, 57, 67, 68: the middle row of four deleted in payment terms, VAT exemptions, legal data or
+    ' bank accounts; Validate stores the other three as they were (the row below took its place).
+    <Theory>
+    <InlineData("frm_tbl_terms", "tbl_terms", 1)>
+    <InlineData("frm_tbl_vat_except", "tbl_vat_except", 1)>
+    <InlineData("frm_tbl_leg", "tbl_appli_leg", 2)>
+    <InlineData("frm_tbl_acc", "tbl_acc", 1)>
+    Public Sub Middle_row_of_four_deleted_leaves_the_other_three_stored(str_frm As String, str_tbl As String, int_col As Integer)
+        For i = 1 To 4
+            m_bnd.ds.tbl_terms.Rows.Add(i, "ROW " & i) : m_bnd.ds.tbl_vat_except.Rows.Add(i, "ROW " & i)
+            m_bnd.ds.tbl_appli_leg.Rows.Add(i, Nothing, "ROW " & i) : m_bnd.ds.tbl_acc.Rows.Add(i, "ROW " & i)
+        Next
+        m_bnd.adpt_terms.Update(m_bnd.ds.tbl_terms) : m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
+        m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg) : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        OnShown(str_frm, Sub(f)
+                             Dim frm = DirectCast(f, frm_01_cfg), dgv = frm.dgv_list
+                             frm.bt_modify_Click(Nothing, Nothing)
+                             dgv.CurrentCell = dgv.Rows(1).Cells(dgv.CurrentCell.ColumnIndex) : Application.DoEvents()
+                             Click(frm.bt_delete) : Click(frm.bt_validate)
+                         End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(CallByName(Fm, str_frm, CallType.Get))
+        Dim ds As New ds_frm
+        m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
+        Assert.Equal({"1 ROW 1", "3 ROW 3", "4 ROW 4"}, ds.Tables(str_tbl).Select("", ds.Tables(str_tbl).Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(int_col)))
+    End Sub
+
+    ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
+    ' the one rate 7 added; and a rate typed, Tab, Add and a second rate: both added.
+    <Theory>
+    <InlineData("abc", "7", "0 20 7")>
+    <InlineData("10", "7", "0 20 10 7")>
+    Public Sub Vat_rates_typed_after_abc_or_after_a_rate_and_Tab_are_stored(str_1 As String, str_2 As String, str_vat As String)
+        m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
+        Mdi()
+        OnShown("frm_tbl_vat_rate", Sub(f)
+                                        Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
+                                        frm.bt_modify_Click(Nothing, Nothing)
+                                        Click(frm.bt_add)
+                                        dgv.BeginEdit(True) : dgv.EditingControl.Text = str_1 : Application.DoEvents()
+                                        If IsNumeric(str_1) Then GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add) Else frm.bt_validate.Select() ' its click goes to the message
+                                        Application.DoEvents()
+                                        If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                        dgv.EditingControl.Text = str_2 : Application.DoEvents()
+                                        Click(frm.bt_validate)
+                                    End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_vat.PerformClick()
+        Dim tbl As New ds_frm.tbl_vatDataTable
+        m_bnd.adpt_vat.Fill(tbl)
+        Assert.Equal(str_vat, String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
+    End Sub
+
 End Class
