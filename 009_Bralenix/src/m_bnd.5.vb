@@ -522,8 +522,11 @@ Partial Module m_bnd
                                                                          "id_ord",
                                                                          "id_prch")
                 ' lst_orders shows this detached copy rather than tbl_prch_ord_add, so rows
-                ' reached through the list are not rows of ds_list.
-                bnds_prch_ord_add.DataSource = tb_uni_prch_add_ord
+                ' reached through the list are not rows of ds_list. Each call gives a new binding
+                ' source, as sub_lng_cat does: a closed form's list, which Mono never unbinds, keeps
+                ' the previous copy (Mono's combo, its source's table swapped, reads its old rows
+                ' with the new columns: "Column 'ord_nb' does not belong to table").
+                bnds_prch_ord_add = New BindingSource(tb_uni_prch_add_ord, "")
 
 
                 .lst_orders.DisplayMember = "ord_nb"

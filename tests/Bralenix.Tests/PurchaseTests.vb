@@ -331,4 +331,39 @@ Public Class PurchaseTests
         Assert.Empty(TestSupport.Shown)
     End Sub
 
+    <Fact>
+    Public Sub Add_opens_its_form_each_time_after_a_purchase_added_and_an_Add_cancelled()
+        Dim frm = f_data()
+        sub_ord_2()
+        Dim row_ord_3 = m_bnd.ds.tbl_ord.NewRow() : row_ord_3.ItemArray = m_bnd.ds.tbl_ord.Rows(0).ItemArray ' a third order, as the second
+        row_ord_3("id_ord") = 3 : row_ord_3("ord_nb") = "O-3" : m_bnd.ds.tbl_ord.Rows.Add(row_ord_3)
+        m_bnd.ds.tbl_dtl_cst.Rows.Add(Nothing, 3, 0, m_bnd.ds.tbl_supp.Rows(0)("id_supp"), 1, 1, 1, 10, 1, 10)
+        m_records.sub_ord_updt()
+        sub_add(frm, "First")
+        For i = 1 To 3
+            OnShown(prj.frm_purchases_add, Sub(f) CType(f, frm_purchases_add).bt_cancel.PerformClick())
+            TestSupport.AnswerDialogs()
+            frm.bt_add_Click(Nothing, Nothing)
+            Assert.DoesNotContain(TestSupport.Shown, Function(s) s.Contains("ord_nb"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub After_a_card_from_the_list_the_purchases_screen_shows_the_purchase_selected()
+        Dim frm = f_data()
+        sub_add(frm, "First")
+        sub_ord_2()
+        sub_add(frm, "Second")
+        OnShown(prj.lst_purchases, Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     OnShown(prj.frm_purchases_cst, Sub(c) CType(c, frm_purchases_cst).bt_close_Click(Nothing, Nothing))
+                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_1")
+                                     sub_raise(lst, "dgv_list_DoubleClick")
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_liste_Click(Nothing, Nothing)
+        Assert.Equal({"O-2_Del", "O-2_Del", "Second"}, {frm.lst_listing.Text, frm.txt_1.Text, frm.txt_object.Text})
+    End Sub
+
 End Class
