@@ -493,7 +493,7 @@ Public Class frm_purchases_add
         MyBase.bt_cancel_Click(sender, e)
         '--------------------------------------------------------------------------------------------------
 
-        Me.Close()
+        txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box (the number, empty until a supplier is picked, would be "Mandatory data!")
 
     End Sub
     Friend Overrides Sub bt_validate_Click(sender As System.Object, e As System.EventArgs)
