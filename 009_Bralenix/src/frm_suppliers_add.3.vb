@@ -59,8 +59,9 @@ Partial Public Class frm_suppliers_add
                 Exit Sub
             End If
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
-            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a grid
+            ' in edit wrote its cell's text into the row the refill below puts there, the first supplier's (stored at the next save).
+            m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
             '/ UPDATE VOLET POINTES
             '/ ===============================================================
             m_records.sub_supp_updt()

@@ -203,11 +203,14 @@ Partial Module m_bnd
   ''' Mono (a host fault): ends the record typed into an add form's grid, where no other row can end
   ''' it (bnds_mono), posted once its last cell is typed. A row ended while its grid holds it as the
   ''' new row crashes in the grid's CancelEdit: the new row is taken away meanwhile, as on validate.
+  ''' Posted as a click left the grid for another, the grid rebuilt began an edit and took the focus back: the other grid crashed
+  ''' in its Leave, inside the EndEdit, which left the record in its table still in edit on its own values, and Cancel's
+  ''' RejectChanges then ended the program. Read only meanwhile, the grid begins no edit.
   ''' </summary>
   Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
-    dgv.AllowUserToAddRows = False
+    dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
     dgv.DataSource.EndEdit()
-    dgv.AllowUserToAddRows = True
+    dgv.AllowUserToAddRows = True : dgv.ReadOnly = False
   End Sub
 
   ''' <summary>

@@ -717,4 +717,31 @@ Public Class CustomerSupplierTests
         frm_m.Close() : frm_s.Close()
     End Sub
 
+    ' Customers › Add › a phone typed and Tab, a click into the mail grid and a mail typed › Cancel: the phone's end, run once the
+    ' mail grid had the focus, left the phone in its table still in edit, and Cancel ended the program. Nothing is stored.
+    <Fact>
+    Public Sub Add_cancelled_after_a_phone_and_a_mail_typed_stores_neither()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(1) : Application.DoEvents()
+        frm.dgv_phone.Focus() : Application.DoEvents()
+        frm.dgv_phone.CurrentCell = frm.dgv_phone.Rows(0).Cells(0) : Application.DoEvents()
+        frm.dgv_phone.BeginEdit(True) : frm.dgv_phone.EditingControl.Text = "0999" : frm.dgv_phone.EndEdit()
+        frm.dgv_phone.CurrentCell = frm.dgv_phone.Rows(0).Cells(1) : Application.DoEvents() ' Tab
+        frm.dgv_mail.Focus() ' then a click into the mail grid: its new row is typed before the phone's end runs
+        frm.dgv_mail.CurrentCell = frm.dgv_mail.Rows(0).Cells(0)
+        frm.dgv_mail.BeginEdit(True) : frm.dgv_mail.EditingControl.Text = "0999" : Application.DoEvents()
+        frm.dgv_mail.EndEdit() : frm.dgv_mail.CurrentCell = frm.dgv_mail.Rows(0).Cells(1) : Application.DoEvents() ' Tab
+        frm.dgv_mail.BeginEdit(True) : frm.dgv_mail.EndEdit() : Application.DoEvents() ' Tab
+        frm.bt_cancel.PerformClick() : Application.DoEvents()
+        AddCustomer("Golf", "", "g@golf.example")
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Dim tbl_mail As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl_mail)
+        Assert.Empty(tbl.Select("phone = '0999'").Concat(tbl_mail.Select("mail = '0999'")))
+        frm_c.Close()
+    End Sub
+
 End Class
