@@ -366,20 +366,6 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub After_a_card_from_the_list_the_invoices_screen_shows_the_invoice_selected()
-        Dim frm As frm_invoices = TwoInvoicesOnScreen()
-        OnShown("lst_invoices", Sub(f)
-                                    Dim lst As lst_invoices = f
-                                    lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
-                                    lst.GetType().GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
-                                    lst.Close()
-                                End Sub)
-        OnShown("frm_invoices_cst", Sub(f) f.Close())
-        frm.bt_liste.PerformClick()
-        Assert.Equal({"INV-" & Format(Today, "yy") & "-002", "2", "60.00"}, {frm.txt_1.Text, frm.h_lbl_id.Text, frm.txt_totalttc.Text})
-    End Sub
-
-    <Fact>
     Public Sub A_paid_date_refused_in_Modify_leaves_the_invoice_unpaid()
         Dim frm As frm_invoices = TwoInvoicesOnScreen()
         OnShown("frm_invoices_mdf", Sub(f)
@@ -410,7 +396,7 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub After_a_card_from_the_list_the_invoices_screen_and_Modify_keep_the_invoice_account()
+    Public Sub After_a_card_from_the_list_the_invoices_screen_and_Modify_keep_the_invoice_selected_and_its_account()
         sub_data()
         TestSupport.AnswerDialogs()
         sub_invoicing("bt_separate", 2)
@@ -431,6 +417,7 @@ Public Class InvoiceTests
                                 End Sub)
         OnShown("frm_invoices_cst", Sub(f) f.Close())
         frm.bt_liste.PerformClick()
+        Assert.Equal({"INV-" & Format(Today, "yy") & "-002", "2", "60.00", "SECOND"}, {frm.txt_1.Text, frm.h_lbl_id.Text, frm.txt_totalttc.Text, frm.lbl_account_txt.Text})
         Dim str_mdf As String = ""
         OnShown("frm_invoices_mdf", Sub(f)
                                         str_mdf = CType(f, frm_invoices_mdf).lst_acount.Text
