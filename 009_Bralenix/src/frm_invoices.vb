@@ -226,6 +226,7 @@ Public Class frm_invoices
                 adpt_inv_frm.Fill(ds_list.tbl_inv_frm)
                 adpt_inv_lst.Fill(ds_list.tbl_inv_lst)
                 adpt_ord_inv.Fill(ds_list.tbl_ord_inv)
+                adpt_inv_paid.Fill(ds_list.tbl_inv_paid) ' the payment list no longer offers it, as after m_records.sub_inv_updt
             End If
 
         Catch ex As Exception
