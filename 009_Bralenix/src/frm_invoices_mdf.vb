@@ -269,7 +269,7 @@ Public Class frm_invoices_mdf
             Case "ok"
                 ' The year goes to h_lbl_year, which bt_validate uses to select the year again in
                 ' the parent.
-                h_lbl_year.Text = Year((txt_date.Text))
+                If IsDate(txt_date.Text) Then h_lbl_year.Text = Year((txt_date.Text)) ' an empty date passes the check too
             Case "exit"
                 msg.sub_msg_010(gstr_appli)
                 Exit Sub
