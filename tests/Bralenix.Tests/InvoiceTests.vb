@@ -428,4 +428,34 @@ Public Class InvoiceTests
         Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub An_invoice_settled_by_right_click_stays_settled_after_a_bulk_payment_with_nothing_typed()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
+        frm.cntm_frm.Items("cntm_frm_paid").PerformClick()
+        OnShown("lst_invoices", Sub(f)
+                                    Dim lst As lst_invoices = f
+                                    lst.bt_validate.PerformClick()
+                                    lst.bt_close_Click(Nothing, Nothing)
+                                End Sub)
+        Fm.frm_01_mdi.AppMenu_settl_inv.PerformClick()
+        Assert.Equal({"|n", Today.ToShortDateString & "|y"}, m_bnd.adpt_inv.GetData().OrderBy(Function(r) r.id_inv).Select(Function(r) r.inv_paid & "|" & r.inv_flt).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub An_emptied_date_in_Modify_is_left_and_a_date_typed_again_is_stored()
+        Dim frm As frm_invoices = TwoInvoicesOnScreen()
+        Dim str_date As String = New Date(Year(Today), 1, 2).ToShortDateString
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        Dim mdf As frm_invoices_mdf = f
+                                        Dim leave = mdf.GetType().GetMethod("txt_date_Leave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                        mdf.txt_date.Text = ""
+                                        leave.Invoke(mdf, {Nothing, Nothing})
+                                        mdf.txt_date.Text = str_date
+                                        leave.Invoke(mdf, {Nothing, Nothing})
+                                        mdf.bt_validate.PerformClick()
+                                    End Sub)
+        frm.bt_modify.PerformClick()
+        Assert.Equal(str_date, m_bnd.adpt_inv.GetData().FindByid_inv(2).inv_date)
+    End Sub
+
 End Class
