@@ -490,7 +490,8 @@ Partial Public Class frm_orders_mdf
     Private Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
 
         ' Mono (a host fault): a grid rebuilt by the refill moves its current cell onto its new row, which adds an empty line all its rows then show (totals 0.00, and Validate stored them).
-        dgv_detail.AllowUserToAddRows = False : dgv_detail_costs.AllowUserToAddRows = False
+        ' A row half typed is cancelled (m_bnd.sub_dgv_cancel) before its grid's new row is taken away: after, the grid dropped a stored line (Validate stored the costs without it).
+        For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : Next
         Call sub_cancel()
         dgv_detail.AllowUserToAddRows = True : dgv_detail_costs.AllowUserToAddRows = True
         dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): no DataBindingComplete once its lists are refilled, so the names are put again

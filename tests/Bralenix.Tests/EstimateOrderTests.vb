@@ -694,4 +694,24 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify: a supplier picked on the new cost row, then Cancel (the grid dropped a stored cost line), then Validate (stored the costs without it).
+    <Fact>
+    Public Sub Cancel_in_modify_with_a_half_typed_cost_line_then_validate_stores_the_costs_of_the_stored_lines()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website", Sub(add) sub_line(add, add.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", add.h_lbl_id.Text, 0.02D, 1000)) ' costs 40 + 20
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), int_shown As Integer
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           Dim dgv As DataGridView = mdf.dgv_detail_costs
+                                           dgv.Focus() : sub_click(dgv, dgv.NewRowIndex, "supp_lst")
+                                           dgv.BeginEdit(True) : CType(dgv.EditingControl, ComboBox).SelectedIndex = 0 : dgv.NotifyCurrentCellDirty(True) : Application.DoEvents()
+                                           mdf.bt_cancel.PerformClick() : Application.DoEvents()
+                                           int_shown = dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"2", "60"}, {CStr(int_shown), CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_costs)})
+        frm.Close()
+    End Sub
+
 End Class
