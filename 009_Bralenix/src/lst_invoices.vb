@@ -42,7 +42,9 @@ Public Class lst_invoices
         sub_flt()
         lst_selection.Text = ""
         ' Mono (a host fault) keeps the first customer selected behind the empty text: choosing it would change nothing.
-        lst_selection.SelectedIndex = -1
+        ' The first -1 moves the shared customer list, left on the customer last shown or added, to its first row, which
+        ' the box then takes: the second clears it.
+        lst_selection.SelectedIndex = -1 : lst_selection.SelectedIndex = -1
         lbl_counter.Text = m_varsys.fnc.f_dgv_rows_nb(dgv_list)
 
         ' sub_validate relies on rb_checked, so it must be set before any save can run.

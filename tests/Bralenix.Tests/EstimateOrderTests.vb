@@ -694,4 +694,27 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Cust. info of an estimate for a customer not registered (id 0): a supplier's phone and mail (their rows carry
+    ' customer id 0) were listed as the customer's.
+    <Fact>
+    Public Sub The_customer_card_of_a_customer_not_registered_lists_no_suppliers_phone_or_mail()
+        f_open(1)
+        Dim row_phone = m_bnd.ds.tbl_phone.NewRow()
+        row_phone("id_phone") = 1 : row_phone("id_cust") = 0 : row_phone("id_supp") = 1 : row_phone("phone") = "0102030405"
+        m_bnd.ds.tbl_phone.Rows.Add(row_phone)
+        m_bnd.adpt_phone.Update(m_bnd.ds.tbl_phone)
+        Dim row_mail = m_bnd.ds.tbl_mail.NewRow()
+        row_mail("id_mail") = 1 : row_mail("id_cust") = 0 : row_mail("id_supp") = 1 : row_mail("mail") = "info@printco.example"
+        m_bnd.ds.tbl_mail.Rows.Add(row_mail)
+        m_bnd.adpt_mail.Update(m_bnd.ds.tbl_mail)
+        Dim str_seen As String = ""
+        sub_on_shown("frm_customers_cst", Sub(cst As frm_customers_cst)
+                                              str_seen = cst.dgv_phone.Rows.Count & " " & cst.dgv_mail.Rows.Count
+                                              cst.bt_close.PerformClick()
+                                          End Sub)
+        gstr_pass_1 = "0" ' as the estimates screen's Cust. info opens it
+        m_functions.sub_open_modal(Bralenix.My.MyProject.Forms.frm_customers_cst)
+        Assert.Equal("0 0", str_seen)
+    End Sub
+
 End Class

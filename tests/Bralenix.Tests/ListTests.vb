@@ -301,4 +301,29 @@ Public Class ListTests
         mdi.Close()
     End Sub
 
+    ' Lists › Invoices after Customers › Add (its listing, which the list's customer box shares, left on the new customer):
+    ' Mono's box took the first customer back, and with "All" ticked only that one's invoices were listed and totalled.
+    <Fact>
+    Public Sub The_invoices_list_after_a_customer_added_shows_every_invoice()
+        sub_program(Sub()
+                        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "y", "BOHEMIA")
+                        For id = 1 To 2
+                            sub_add("tbl_inv", "id_inv, id_cust, id_addr, id_faddr, id_prs, id_acc, id_terms, id_appli_leg, inv_nb, inv_date, inv_year, " & _
+                                    "inv_paid, inv_total, inv_vat, inv_deposit, inv_rate, inv_flt", id, id, 0, 0, 0, 0, 0, 0, "I-" & id, Today.ToShortDateString, _
+                                    CStr(Year(Today)), "", 100 * id, 20, 0, 1, "n")
+                        Next
+                        m_records.sub_cust_updt()
+                    End Sub)
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
+        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_5.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_customers.lst_listing.SelectedValue = 2 ' as Customers › Add leaves it
+        Dim str_seen As String = ""
+        sub_on_list(mdi.AppMenu_inv, "lst_invoices", Sub(f)
+                                                         Dim lst As lst_invoices = f
+                                                         str_seen = lst.lst_selection.Text & "|" & lst.rb_list_1.Checked & "|" & lst.lbl_counter.Text & "|" & lst.lbl_totalttc_txt.Text
+                                                     End Sub)
+        Assert.Equal("|True|2|360.00", str_seen)
+        mdi.Close()
+    End Sub
+
 End Class
