@@ -277,52 +277,32 @@ Public Class ListTests
         mdi.Close()
     End Sub
 
-    ' Lists › Estimates after Customers › Add (its listing, which the list's customer box shares, left on the new customer):
-    ' Mono's box took the first customer back, and with "All" ticked only that one's estimates were listed.
+    ' Lists › Estimates, Lists › Invoices after Customers › Add (its listing, which the list's customer box shares, left on the
+    ' new customer): Mono's box took the first customer back, and with "All" ticked only that one's rows were listed.
     <Fact>
-    Public Sub The_estimates_list_after_a_customer_added_shows_every_estimate()
+    Public Sub The_estimates_and_invoices_lists_after_a_customer_added_show_every_row()
         sub_program(Sub()
                         sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "y", "BOHEMIA")
                         For id = 1 To 2
                             sub_add("tbl_est", "id_est, id_cust, id_cont, id_ord, id_prs, id_appli_leg, est_nb, est_date, est_year, est_total, est_cust", _
                                     id, id, 0, 0, 0, 0, "E-" & id, Today.ToShortDateString, CStr(Year(Today)), 100 * id, If(id = 1, "ACME", "BOHEMIA"))
+                            sub_add("tbl_inv", "id_inv, id_cust, id_addr, id_faddr, id_prs, id_acc, id_terms, id_appli_leg, inv_nb, inv_date, inv_year, " & _
+                                    "inv_paid, inv_total, inv_vat, inv_deposit, inv_rate, inv_flt", id, id, 0, 0, 0, 0, 0, 0, "I-" & id, Today.ToShortDateString, _
+                                    CStr(Year(Today)), "", 100 * id, 20, 0, 1, "n")
                         Next
                         m_records.sub_cust_updt() : m_records.sub_est_updt()
                     End Sub)
         Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
         Bralenix.My.MyProject.Forms.frm_start.bt_cmd_5.PerformClick() : Application.DoEvents()
-        Bralenix.My.MyProject.Forms.frm_customers.lst_listing.SelectedValue = 2 ' as Customers › Add leaves it
-        Dim str_seen As String = ""
-        sub_on_list(mdi.AppMenu_est, "lst_estimates", Sub(f)
-                                                          Dim lst As lst_estimates = f
-                                                          str_seen = lst.lst_selection.Text & "|" & lst.rb_list_1.Checked & "|" & lst.lbl_counter.Text & "|" & lst.lbl_total_txt.Text
-                                                      End Sub)
-        Assert.Equal("|True|2|300.00", str_seen)
-        mdi.Close()
-    End Sub
-
-    ' Lists › Invoices after Customers › Add (its listing, which the list's customer box shares, left on the new customer):
-    ' Mono's box took the first customer back, and with "All" ticked only that one's invoices were listed and totalled.
-    <Fact>
-    Public Sub The_invoices_list_after_a_customer_added_shows_every_invoice()
-        sub_program(Sub()
-                        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "y", "BOHEMIA")
-                        For id = 1 To 2
-                            sub_add("tbl_inv", "id_inv, id_cust, id_addr, id_faddr, id_prs, id_acc, id_terms, id_appli_leg, inv_nb, inv_date, inv_year, " & _
-                                    "inv_paid, inv_total, inv_vat, inv_deposit, inv_rate, inv_flt", id, id, 0, 0, 0, 0, 0, 0, "I-" & id, Today.ToShortDateString, _
-                                    CStr(Year(Today)), "", 100 * id, 20, 0, 1, "n")
-                        Next
-                        m_records.sub_cust_updt()
-                    End Sub)
-        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
-        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_5.PerformClick() : Application.DoEvents()
-        Bralenix.My.MyProject.Forms.frm_customers.lst_listing.SelectedValue = 2 ' as Customers › Add leaves it
-        Dim str_seen As String = ""
-        sub_on_list(mdi.AppMenu_inv, "lst_invoices", Sub(f)
-                                                         Dim lst As lst_invoices = f
-                                                         str_seen = lst.lst_selection.Text & "|" & lst.rb_list_1.Checked & "|" & lst.lbl_counter.Text & "|" & lst.lbl_totalttc_txt.Text
-                                                     End Sub)
-        Assert.Equal("|True|2|360.00", str_seen)
+        For Each lst In {Tuple.Create(mdi.AppMenu_est, "lst_estimates", "lbl_total_txt", "300.00"), Tuple.Create(mdi.AppMenu_inv, "lst_invoices", "lbl_totalttc_txt", "360.00")}
+            Bralenix.My.MyProject.Forms.frm_customers.lst_listing.SelectedValue = 2 ' as Customers › Add leaves it
+            Dim str_seen As String = ""
+            sub_on_list(lst.Item1, lst.Item2, Sub(f)
+                                                  Dim ctl = Function(str_name As String) f.Controls.Find(str_name, True)(0)
+                                                  str_seen = ctl("lst_selection").Text & "|" & CType(ctl("rb_list_1"), RadioButton).Checked & "|" & ctl("lbl_counter").Text & "|" & ctl(lst.Item3).Text
+                                              End Sub)
+            Assert.Equal("|True|2|" & lst.Item4, str_seen)
+        Next
         mdi.Close()
     End Sub
 
