@@ -121,6 +121,10 @@ Partial Public Class frm_suppliers_add
     End Sub
 
     Private Sub bt_cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
+        ' As the customers' add form does: each grid is ended (m_bnd.sub_dgv_cancel) and the rows typed are dropped; kept,
+        ' the supplier screen showed them and the next save stored them for the next supplier added (it gets the same number).
+        For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
+        For Each tbl As DataTable In {m_bnd.ds.tbl_addr, m_bnd.ds.tbl_phone, m_bnd.ds.tbl_fax, m_bnd.ds.tbl_mobil, m_bnd.ds.tbl_mail, m_bnd.ds.tbl_cont, m_bnd.ds.tbl_leg, m_bnd.ds.tbl_bnk, m_bnd.ds.tbl_srv} : tbl.RejectChanges() : Next
         ' The supplier list is refiltered on its current selection, but only when it has items.
         If My.Forms.frm_suppliers.lst_listing.Items.Count > 0 Then
             My.Forms.frm_suppliers.sub_flt(My.Forms.frm_suppliers.lst_listing.SelectedValue)
