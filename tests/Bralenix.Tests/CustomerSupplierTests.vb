@@ -744,4 +744,28 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Suppliers › Add › a phone typed and Tab, a mail typed › Cancel: the rows stayed in their tables, and the next supplier added
+    ' (given the same number) got them beside its own.
+    <Fact>
+    Public Sub A_phone_and_a_mail_typed_into_a_cancelled_supplier_add_are_not_given_to_the_next_supplier()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(1) : Application.DoEvents()
+        For Each dgv As DataGridView In {frm.dgv_phone, frm.dgv_mail}
+            dgv.Focus()
+            dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0) : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = "0999" : dgv.EndEdit()
+            dgv.CurrentCell = dgv.CurrentRow.Cells(1) : Application.DoEvents() ' Tab
+        Next
+        frm.bt_cancel.PerformClick() : Application.DoEvents()
+        AddSupplier("Lingua")
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Dim tbl_mail As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl_mail)
+        Assert.Empty(tbl.Select("phone = '0999'").Concat(tbl_mail.Select("mail = '0999'")))
+        frm_s.Close()
+    End Sub
+
 End Class
