@@ -744,8 +744,8 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
-    ' Suppliers › Add › a phone typed and Tab, a mail typed › Cancel: the rows stayed in their tables, and the next supplier added
-    ' (given the same number) got them beside its own.
+    ' Suppliers › Add › a phone and a mail typed, each with its note › Cancel: the rows stayed in their tables, and the next supplier
+    ' added (given the same number) got them beside its own.
     <Fact>
     Public Sub A_phone_and_a_mail_typed_into_a_cancelled_supplier_add_are_not_given_to_the_next_supplier()
         TestSupport.OpenData()
@@ -759,6 +759,7 @@ Public Class CustomerSupplierTests
             dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0) : Application.DoEvents()
             dgv.BeginEdit(True) : dgv.EditingControl.Text = "0999" : dgv.EndEdit()
             dgv.CurrentCell = dgv.CurrentRow.Cells(1) : Application.DoEvents() ' Tab
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = "tmp" : dgv.EndEdit() : Application.DoEvents()
         Next
         frm.bt_cancel.PerformClick() : Application.DoEvents()
         AddSupplier("Lingua")
