@@ -521,7 +521,7 @@ Partial Public Class frm_orders_add
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
             If drv IsNot Nothing AndAlso drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
-                m_bnd.sub_dgv_end(dgv) : m_bnd.f_dgv_drop_0(dgv, drv)
+                dgv.ReadOnly = True : m_bnd.sub_dgv_end(dgv) : m_bnd.f_dgv_drop_0(dgv, drv) : dgv.ReadOnly = False ' the other grid, rebuilt, began an edit and took the focus back (its half line's item blanked, the keys went to it): read only meanwhile, as m_bnd.sub_dgv_add_end
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
