@@ -148,9 +148,9 @@ Partial Public Class frm_orders_add
         ' Tab 2 needs a customer. Without one the user is sent back to tab 1. Otherwise a TAB
         ' keystroke moves focus to the first control of the page.
         If Me.lst_customers.Text = "" Then
-            tbc_1.SelectedTab = Me.tbp_01
+            Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectedTab = Me.tbp_01)) ' Mono (a host fault): sent back inside its own page change, the tab control held the Order tab under the page shown, and a click on the Order tab no longer switched pages (the keys went on to the customer list, which picked a customer unseen)
             ' hack because focus change simultaneously with tab change  
-            Me.lst_customers.Select()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.lst_customers.Select))
         Else
             Call System.Windows.Forms.SendKeys.Send("{TAB}")
         End If
@@ -161,9 +161,9 @@ Partial Public Class frm_orders_add
         ' Tab 3 needs a customer as well, but unlike tab 2 it does not send a TAB when a customer
         ' is set.
         If Me.lst_customers.Text = "" Then
-            tbc_1.SelectedTab = Me.tbp_01
+            Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectedTab = Me.tbp_01)) ' Mono (a host fault): as tab 2
             ' hack because focus change simultaneously with tab change  
-            Me.lst_customers.Select()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.lst_customers.Select))
         End If
     End Sub
 
