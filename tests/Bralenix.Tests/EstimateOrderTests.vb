@@ -694,4 +694,19 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Add opened with no customer shown, Detail clicked (the Detail page stayed under the Order tab, whose click no longer switched pages).
+    <Fact>
+    Public Sub Detail_clicked_in_add_with_no_customer_shows_the_order_page_under_its_tab()
+        Dim frm As frm_orders = f_open(2)
+        Dim str_seen As String = ""
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add)
+                                           add.tbc_1.SelectedIndex = 1 : Application.DoEvents() ' as the tab's click sets it
+                                           str_seen = add.lst_customers.Text & "|" & add.tbc_1.SelectedIndex & " " & add.tbp_01.Visible & " " & add.tbp_02.Visible
+                                           add.bt_cancel.PerformClick()
+                                       End Sub)
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal("|0 True False", str_seen)
+        frm.Close()
+    End Sub
+
 End Class
