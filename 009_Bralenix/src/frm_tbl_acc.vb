@@ -243,6 +243,10 @@ Public Class frm_tbl_acc
     End Sub
 
     Friend Overrides Sub bt_close_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The invoices screen's account list shares bnds_acc: the editor's sort (id_acc), Modify and refills moved its current
+        ' account, which went into the invoice's (h_lbl_id_acc) and so into Modify. Its sort is put back and the invoice's own read again.
+        m_bnd.bnds_acc.Sort = "acc_name"
+        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_invoices Then frm_invoices.sub_flt()
         MyBase.bt_close_Click(sender, e)
 
     End Sub

@@ -197,6 +197,7 @@ Public Class frm_tbl_vat_rate
         MyBase.bt_cancel_Click(sender, e)
         ' CancelEdit drops the edit on the current row before the table is refilled from the
         ' database.
+        dgv_list.CancelEdit() ' Mono (a host fault): a text its check let go as Cancel was clicked stays in edit, and the refill below would check it again (a message)
         m_bnd.bnds_vat.CancelEdit()
         m_bnd.adpt_vat.Fill(m_bnd.ds.tbl_vat)
         m_bnd.bnds_vat.Sort = If(str_bt = "add" Or str_bt = "delete" Or str_bt = "modify", "id_vat", "vat") ' a mode kept below stays sorted by id, as add and modify sort it: a renamed row keeps its place
@@ -324,7 +325,7 @@ Public Class frm_tbl_vat_rate
         ' A data error raised while Cancel has focus is dropped silently so the cancel can go on
         ' without a message.
         If bt_cancel.Focused Or ActiveControl Is bt_cancel Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
-            m_bnd.bnds_vat.CancelEdit()
+            dgv_list.AllowUserToAddRows = False : m_bnd.bnds_vat.CancelEdit() ' as below, the grid out of add mode first: it counted the record cancelled as its new row and Cancel's Add crashed
             Exit Sub
         End If
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
