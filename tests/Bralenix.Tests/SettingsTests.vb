@@ -586,4 +586,30 @@ Public Class SettingsTests
         Assert.Equal(str_vat, String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
     End Sub
 
+    ' Job 56: beside the rates 0 and 20, Modify, Add, "abc" typed in the new row and Cancel: no crash, no
+    ' message and nothing stored; the 7 typed after it is stored.
+    <Fact>
+    Public Sub Vat_rate_abc_cancelled_stores_nothing_and_the_rate_typed_after_is_stored()
+        m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown("frm_tbl_vat_rate", Sub(f)
+                                        Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
+                                        frm.bt_modify_Click(Nothing, Nothing)
+                                        Click(frm.bt_add) : TestSupport.Shown.Clear()
+                                        dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : Application.DoEvents()
+                                        Click(frm.bt_cancel)
+                                        lst_msg.AddRange(TestSupport.Shown)
+                                        If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                        dgv.EditingControl.Text = "7" : Application.DoEvents()
+                                        Click(frm.bt_validate)
+                                    End Sub)
+        TestSupport.AnswerDialogs()
+        Fm.frm_01_mdi.AppMenu_vat.PerformClick()
+        Dim tbl As New ds_frm.tbl_vatDataTable
+        m_bnd.adpt_vat.Fill(tbl)
+        Assert.Equal("0 20 7", String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
+        Assert.Empty(lst_msg)
+    End Sub
+
 End Class
