@@ -428,4 +428,41 @@ Public Class InvoiceTests
         Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
     End Sub
 
+    ' Job 68: the bank accounts editor opened over the invoices screen, Modify, a row added (first by name) and
+    ' Validate, then closed: the invoice's Modify keeps its own account and stores it.
+    <Fact>
+    Public Sub The_bank_accounts_editor_used_and_closed_leaves_Modify_on_the_invoice_s_own_account()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
+        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        tbl_inv(0).id_acc = 1 : tbl_inv(1).id_acc = 2 ' the invoice selected on SECOND
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        OnShown("frm_tbl_acc", Sub(f)
+                                   Dim acc As frm_tbl_acc = f
+                                   acc.bt_modify.PerformClick() : acc.bt_add.PerformClick() : Application.DoEvents()
+                                   acc.dgv_list.BeginEdit(True) : acc.dgv_list.EditingControl.Text = "AAA" : Application.DoEvents()
+                                   acc.bt_validate.Select() : Application.DoEvents()
+                                   acc.bt_validate.PerformClick() : Application.DoEvents()
+                                   acc.bt_close.PerformClick()
+                               End Sub)
+        m_functions.sub_open_modal(Fm.frm_tbl_acc)
+        Dim str_mdf As String = ""
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        str_mdf = CType(f, frm_invoices_mdf).lst_acount.Text
+                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                    End Sub)
+        frm.bt_modify.PerformClick()
+        Dim tbl_acc As New ds_frm.tbl_accDataTable
+        m_bnd.adpt_acc.Fill(tbl_acc)
+        Assert.Equal({"AAA", "SECOND", "SECOND"}, {CStr(tbl_acc.Select("id_acc = 3")(0)("acc_name")), frm.lbl_account_txt.Text, str_mdf})
+        Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
+    End Sub
+
 End Class
