@@ -397,18 +397,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub After_a_card_from_the_list_the_invoices_screen_and_Modify_keep_the_invoice_selected_and_its_account()
-        sub_data()
-        TestSupport.AnswerDialogs()
-        sub_invoicing("bt_separate", 2)
-        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
-        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
-        Dim tbl_inv = m_bnd.adpt_inv.GetData()
-        tbl_inv(0).id_acc = 1 : tbl_inv(1).id_acc = 2 ' the card's invoice on MAIN, the one selected on SECOND
-        m_bnd.adpt_inv.Update(tbl_inv)
-        m_records.sub_inv_updt()
-        Fm.frm_start.bt_cmd_4.PerformClick()
-        Application.DoEvents()
-        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim frm = frm_two_accounts() ' the card's invoice on MAIN, the one selected on SECOND
         OnShown("lst_invoices", Sub(f)
                                     Dim lst As lst_invoices = f
                                     lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_3")
@@ -418,12 +407,7 @@ Public Class InvoiceTests
         OnShown("frm_invoices_cst", Sub(f) f.Close())
         frm.bt_liste.PerformClick()
         Assert.Equal({"INV-" & Format(Today, "yy") & "-002", "2", "60.00", "SECOND"}, {frm.txt_1.Text, frm.h_lbl_id.Text, frm.txt_totalttc.Text, frm.lbl_account_txt.Text})
-        Dim str_mdf As String = ""
-        OnShown("frm_invoices_mdf", Sub(f)
-                                        str_mdf = CType(f, frm_invoices_mdf).lst_acount.Text
-                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
-                                    End Sub)
-        frm.bt_modify.PerformClick()
+        Dim str_mdf = str_mdf_acc(frm)
         Assert.Equal({"SECOND", "SECOND"}, {frm.lbl_account_txt.Text, str_mdf})
         Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
     End Sub
@@ -432,18 +416,7 @@ Public Class InvoiceTests
     ' Validate, then closed: the invoice's Modify keeps its own account and stores it.
     <Fact>
     Public Sub The_bank_accounts_editor_used_and_closed_leaves_Modify_on_the_invoice_s_own_account()
-        sub_data()
-        TestSupport.AnswerDialogs()
-        sub_invoicing("bt_separate", 2)
-        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
-        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
-        Dim tbl_inv = m_bnd.adpt_inv.GetData()
-        tbl_inv(0).id_acc = 1 : tbl_inv(1).id_acc = 2 ' the invoice selected on SECOND
-        m_bnd.adpt_inv.Update(tbl_inv)
-        m_records.sub_inv_updt()
-        Fm.frm_start.bt_cmd_4.PerformClick()
-        Application.DoEvents()
-        Dim frm As frm_invoices = Fm.frm_invoices
+        Dim frm = frm_two_accounts()
         OnShown("frm_tbl_acc", Sub(f)
                                    Dim acc As frm_tbl_acc = f
                                    acc.bt_modify.PerformClick() : acc.bt_add.PerformClick() : Application.DoEvents()
@@ -453,16 +426,38 @@ Public Class InvoiceTests
                                    acc.bt_close.PerformClick()
                                End Sub)
         m_functions.sub_open_modal(Fm.frm_tbl_acc)
+        Dim str_mdf = str_mdf_acc(frm)
+        Dim tbl_acc As New ds_frm.tbl_accDataTable
+        m_bnd.adpt_acc.Fill(tbl_acc)
+        Assert.Equal({"AAA", "SECOND", "SECOND"}, {CStr(tbl_acc.Select("id_acc = 3")(0)("acc_name")), frm.lbl_account_txt.Text, str_mdf})
+        Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
+    End Sub
+
+    ' Two invoices, the first on the account MAIN, the second (selected on the invoices screen) on SECOND.
+    Private Function frm_two_accounts() As frm_invoices
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.ds.tbl_acc.Rows.Add(2, "SECOND")
+        m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        tbl_inv(0).id_acc = 1 : tbl_inv(1).id_acc = 2
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Return Fm.frm_invoices
+    End Function
+
+    ' The account the invoice's Modify shows; Validate keeps it.
+    Private Function str_mdf_acc(frm As frm_invoices) As String
         Dim str_mdf As String = ""
         OnShown("frm_invoices_mdf", Sub(f)
                                         str_mdf = CType(f, frm_invoices_mdf).lst_acount.Text
                                         CType(f, frm_invoices_mdf).bt_validate.PerformClick()
                                     End Sub)
         frm.bt_modify.PerformClick()
-        Dim tbl_acc As New ds_frm.tbl_accDataTable
-        m_bnd.adpt_acc.Fill(tbl_acc)
-        Assert.Equal({"AAA", "SECOND", "SECOND"}, {CStr(tbl_acc.Select("id_acc = 3")(0)("acc_name")), frm.lbl_account_txt.Text, str_mdf})
-        Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
-    End Sub
+        Return str_mdf
+    End Function
 
 End Class

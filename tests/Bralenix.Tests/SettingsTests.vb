@@ -561,11 +561,13 @@ Public Class SettingsTests
     End Sub
 
     ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
-    ' the one rate 7 added; and a rate typed, Tab, Add and a second rate: both added.
+    ' the one rate 7 added; "abc" and Cancel instead: no crash, no message, the 7 typed after it the one rate added;
+    ' and a rate typed, Tab, Add and a second rate: both added.
     <Theory>
     <InlineData("abc", "7", "0 20 7")>
+    <InlineData("abc", "7", "0 20 7", True)>
     <InlineData("10", "7", "0 20 10 7")>
-    Public Sub Vat_rates_typed_after_abc_or_after_a_rate_and_Tab_are_stored(str_1 As String, str_2 As String, str_vat As String)
+    Public Sub Vat_rates_typed_after_abc_or_after_a_rate_and_Tab_are_stored(str_1 As String, str_2 As String, str_vat As String, Optional bol_cancel As Boolean = False)
         m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
         Mdi()
         OnShown("frm_tbl_vat_rate", Sub(f)
@@ -573,7 +575,13 @@ Public Class SettingsTests
                                         frm.bt_modify_Click(Nothing, Nothing)
                                         Click(frm.bt_add)
                                         dgv.BeginEdit(True) : dgv.EditingControl.Text = str_1 : Application.DoEvents()
-                                        If IsNumeric(str_1) Then GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add) Else frm.bt_validate.Select() ' its click goes to the message
+                                        If bol_cancel Then
+                                            TestSupport.Shown.Clear() : Click(frm.bt_cancel) : Assert.Empty(TestSupport.Shown)
+                                        ElseIf IsNumeric(str_1) Then
+                                            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add)
+                                        Else
+                                            frm.bt_validate.Select() ' its click goes to the message
+                                        End If
                                         Application.DoEvents()
                                         If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
                                         dgv.EditingControl.Text = str_2 : Application.DoEvents()
@@ -584,32 +592,6 @@ Public Class SettingsTests
         Dim tbl As New ds_frm.tbl_vatDataTable
         m_bnd.adpt_vat.Fill(tbl)
         Assert.Equal(str_vat, String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
-    End Sub
-
-    ' Job 56: beside the rates 0 and 20, Modify, Add, "abc" typed in the new row and Cancel: no crash, no
-    ' message and nothing stored; the 7 typed after it is stored.
-    <Fact>
-    Public Sub Vat_rate_abc_cancelled_stores_nothing_and_the_rate_typed_after_is_stored()
-        m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
-        Mdi()
-        Dim lst_msg As New List(Of String)
-        OnShown("frm_tbl_vat_rate", Sub(f)
-                                        Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
-                                        frm.bt_modify_Click(Nothing, Nothing)
-                                        Click(frm.bt_add) : TestSupport.Shown.Clear()
-                                        dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : Application.DoEvents()
-                                        Click(frm.bt_cancel)
-                                        lst_msg.AddRange(TestSupport.Shown)
-                                        If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
-                                        dgv.EditingControl.Text = "7" : Application.DoEvents()
-                                        Click(frm.bt_validate)
-                                    End Sub)
-        TestSupport.AnswerDialogs()
-        Fm.frm_01_mdi.AppMenu_vat.PerformClick()
-        Dim tbl As New ds_frm.tbl_vatDataTable
-        m_bnd.adpt_vat.Fill(tbl)
-        Assert.Equal("0 20 7", String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
-        Assert.Empty(lst_msg)
     End Sub
 
 End Class
