@@ -325,7 +325,7 @@ Public Class frm_tbl_vat_rate
         ' A data error raised while Cancel has focus is dropped silently so the cancel can go on
         ' without a message.
         If bt_cancel.Focused Or ActiveControl Is bt_cancel Then ' Mono (a host fault): the check runs before the focus moves; the button clicked is already the active control
-            dgv_list.AllowUserToAddRows = False : m_bnd.bnds_vat.CancelEdit() ' as below, the grid out of add mode first: it counted the record cancelled as its new row and Cancel's Add crashed
+            dgv_list.CancelEdit() : dgv_list.AllowUserToAddRows = False : m_bnd.bnds_vat.CancelEdit() ' as below: the text dropped, and the grid out of add mode first (it counted the record cancelled as its new row and Cancel's Add crashed)
             Exit Sub
         End If
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)

@@ -561,7 +561,7 @@ Public Class SettingsTests
     End Sub
 
     ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
-    ' the one rate 7 added; "abc" and Cancel instead: no crash, no message, the 7 typed after it the one rate added;
+    ' the one rate 7 added; "abc" and Cancel instead (twice): no crash, no message, the 7 typed after it the one rate added;
     ' and a rate typed, Tab, Add and a second rate: both added.
     <Theory>
     <InlineData("abc", "7", "0 20 7")>
@@ -576,7 +576,10 @@ Public Class SettingsTests
                                         Click(frm.bt_add)
                                         dgv.BeginEdit(True) : dgv.EditingControl.Text = str_1 : Application.DoEvents()
                                         If bol_cancel Then
-                                            TestSupport.Shown.Clear() : Click(frm.bt_cancel) : Assert.Empty(TestSupport.Shown)
+                                            TestSupport.Shown.Clear() : Click(frm.bt_cancel)
+                                            If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                            dgv.EditingControl.Text = str_1 : Application.DoEvents() : Click(frm.bt_cancel) ' again, over the row Cancel gives to be typed
+                                            Assert.Empty(TestSupport.Shown)
                                         ElseIf IsNumeric(str_1) Then
                                             GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add)
                                         Else
