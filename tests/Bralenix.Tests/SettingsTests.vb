@@ -561,11 +561,13 @@ Public Class SettingsTests
     End Sub
 
     ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
-    ' the one rate 7 added; and a rate typed, Tab, Add and a second rate: both added.
+    ' the one rate 7 added; "abc" and Cancel instead (twice): no crash, no message, the 7 typed after it the one rate added;
+    ' and a rate typed, Tab, Add and a second rate: both added.
     <Theory>
     <InlineData("abc", "7", "0 20 7")>
+    <InlineData("abc", "7", "0 20 7", True)>
     <InlineData("10", "7", "0 20 10 7")>
-    Public Sub Vat_rates_typed_after_abc_or_after_a_rate_and_Tab_are_stored(str_1 As String, str_2 As String, str_vat As String)
+    Public Sub Vat_rates_typed_after_abc_or_after_a_rate_and_Tab_are_stored(str_1 As String, str_2 As String, str_vat As String, Optional bol_cancel As Boolean = False)
         m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
         Mdi()
         OnShown("frm_tbl_vat_rate", Sub(f)
@@ -573,7 +575,16 @@ Public Class SettingsTests
                                         frm.bt_modify_Click(Nothing, Nothing)
                                         Click(frm.bt_add)
                                         dgv.BeginEdit(True) : dgv.EditingControl.Text = str_1 : Application.DoEvents()
-                                        If IsNumeric(str_1) Then GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add) Else frm.bt_validate.Select() ' its click goes to the message
+                                        If bol_cancel Then
+                                            TestSupport.Shown.Clear() : Click(frm.bt_cancel)
+                                            If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                            dgv.EditingControl.Text = str_1 : Application.DoEvents() : Click(frm.bt_cancel) ' again, over the row Cancel gives to be typed
+                                            Assert.Empty(TestSupport.Shown)
+                                        ElseIf IsNumeric(str_1) Then
+                                            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Tab)}) : Click(frm.bt_add)
+                                        Else
+                                            frm.bt_validate.Select() ' its click goes to the message
+                                        End If
                                         Application.DoEvents()
                                         If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
                                         dgv.EditingControl.Text = str_2 : Application.DoEvents()
