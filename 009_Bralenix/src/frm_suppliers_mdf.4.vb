@@ -531,6 +531,12 @@ Partial Public Class frm_suppliers_mdf
         If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender) : If sender Is dgv_services Then dgv_services_DataBindingComplete(Nothing, Nothing)
     End Sub
     ' ========================================================================
+    Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
+        ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
+        ' below: the next row typed went nowhere. It is ended as in the add form (m_bnd.sub_dgv_add_end).
+        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
+    End Sub
+    ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
         ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell, not the cell clicked.
         If sender.CurrentCell.ColumnIndex = 0 Then Me.BeginInvoke(New Action(Of DataGridViewCell)(Sub(c) sender.CurrentCell = c), sender.CurrentRow.Cells(1))
