@@ -744,4 +744,54 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Add › a phone typed, Tab from its note, a second phone typed, Tab › Validate: both are stored (the second
+    ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
+    <Fact>
+    Public Sub Add_two_phones_typed_on_with_Tab_stores_both()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Epsilon"
+        frm.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_phone
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells(0) : Application.DoEvents()
+        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each str_phone In {"0991", "0992"}
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_phone : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = "n" : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+        Next
+        TestSupport.AnswerDialogs()
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
+        frm_c.Close()
+    End Sub
+
+    ' Customers › Modify › a new phone typed, Tab from its note, a second typed, Tab › Validate: both are stored (the first
+    ' stayed pending with no new row below, and the second went nowhere).
+    <Fact>
+    Public Sub Modify_two_phones_typed_on_with_Tab_stores_both()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_m.dgv_phone
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
+        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each str_phone In {"0991", "0992"}
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_phone : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = "n" : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+        Next
+        TestSupport.AnswerDialogs()
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
+        frm_c.Close()
+    End Sub
+
 End Class
