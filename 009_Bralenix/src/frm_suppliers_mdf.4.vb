@@ -145,8 +145,9 @@ Partial Public Class frm_suppliers_mdf
             ' sub_supp_updt saves them.
             bnds_supp.EndEdit()
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
-            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (host faults): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a new row
+            ' entered (Tab from the row above) is a record left pending, stored blank: m_bnd.sub_dgv_save_end, as the customers' modify form.
+            m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
             sub_supp_updt()
 
             ' ============================================================
