@@ -744,6 +744,20 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Types phones 0991 and 0992 from a cell, each with its note, Tab after each cell (Mono's own key handling), as a user does.
+    Private Shared Sub TypeTwoPhonesWithTab(dgv As DataGridView, cel As DataGridViewCell)
+        dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
+        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each str_text In {"0991", "n", "0992", "n"}
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+        Next
+        TestSupport.AnswerDialogs()
+    End Sub
+    Private Shared Sub AssertTwoPhonesStored()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
+    End Sub
+
     ' Customers › Add › a phone typed, Tab from its note, a second phone typed, Tab › Validate: both are stored (the second
     ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
     <Fact>
@@ -756,16 +770,9 @@ Public Class CustomerSupplierTests
         frm.txt_1.Text = "Epsilon"
         frm.tbc_1.SelectTab(1) : Application.DoEvents()
         Dim dgv As DataGridView = frm.dgv_phone
-        dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells(0) : Application.DoEvents()
-        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each str_phone In {"0991", "0992"}
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_phone : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = "n" : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
-        Next
-        TestSupport.AnswerDialogs()
+        TypeTwoPhonesWithTab(dgv, dgv.Rows(0).Cells(0))
         frm.bt_validate.PerformClick() : Application.DoEvents()
-        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
-        Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
+        AssertTwoPhonesStored()
         frm_c.Close()
     End Sub
 
@@ -780,17 +787,10 @@ Public Class CustomerSupplierTests
         frm_m.Show() : Application.DoEvents()
         frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
         Dim dgv As DataGridView = frm_m.dgv_phone
-        dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1") : Application.DoEvents()
-        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each str_phone In {"0991", "0992"}
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_phone : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = "n" : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
-        Next
-        TestSupport.AnswerDialogs()
+        TypeTwoPhonesWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1"))
         frm_m.ActiveControl = frm_m.bt_validate
         frm_m.bt_validate.PerformClick() : Application.DoEvents()
-        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
-        Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
+        AssertTwoPhonesStored()
         frm_c.Close()
     End Sub
 
