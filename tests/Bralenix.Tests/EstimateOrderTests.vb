@@ -694,4 +694,47 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify: a supplier picked on the new cost row, then Cancel (the grid dropped a stored cost line), then Validate (stored the costs without it).
+    <Fact>
+    Public Sub Cancel_in_modify_with_a_half_typed_cost_line_then_validate_stores_the_costs_of_the_stored_lines()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website", Sub(add) sub_line(add, add.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", add.h_lbl_id.Text, 0.02D, 1000)) ' costs 40 + 20
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), int_shown As Integer
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           Dim dgv As DataGridView = mdf.dgv_detail_costs
+                                           dgv.Focus() : sub_click(dgv, dgv.NewRowIndex, "supp_lst")
+                                           dgv.BeginEdit(True) : CType(dgv.EditingControl, ComboBox).SelectedIndex = 0 : dgv.NotifyCurrentCellDirty(True) : Application.DoEvents()
+                                           mdf.bt_cancel.PerformClick() : Application.DoEvents()
+                                           int_shown = dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"2", "60"}, {CStr(int_shown), CStr(m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_costs)})
+        frm.Close()
+    End Sub
+
+    ' Cust. info of an estimate for a customer not registered (id 0): a supplier's phone and mail (their rows carry
+    ' customer id 0) were listed as the customer's.
+    <Fact>
+    Public Sub The_customer_card_of_a_customer_not_registered_lists_no_suppliers_phone_or_mail()
+        f_open(1)
+        Dim row_phone = m_bnd.ds.tbl_phone.NewRow()
+        row_phone("id_phone") = 1 : row_phone("id_cust") = 0 : row_phone("id_supp") = 1 : row_phone("phone") = "0102030405"
+        m_bnd.ds.tbl_phone.Rows.Add(row_phone)
+        m_bnd.adpt_phone.Update(m_bnd.ds.tbl_phone)
+        Dim row_mail = m_bnd.ds.tbl_mail.NewRow()
+        row_mail("id_mail") = 1 : row_mail("id_cust") = 0 : row_mail("id_supp") = 1 : row_mail("mail") = "info@printco.example"
+        m_bnd.ds.tbl_mail.Rows.Add(row_mail)
+        m_bnd.adpt_mail.Update(m_bnd.ds.tbl_mail)
+        Dim str_seen As String = ""
+        sub_on_shown("frm_customers_cst", Sub(cst As frm_customers_cst)
+                                              str_seen = cst.dgv_phone.Rows.Count & " " & cst.dgv_mail.Rows.Count
+                                              cst.bt_close.PerformClick()
+                                          End Sub)
+        gstr_pass_1 = "0" ' as the estimates screen's Cust. info opens it
+        m_functions.sub_open_modal(Bralenix.My.MyProject.Forms.frm_customers_cst)
+        Assert.Equal("0 0", str_seen)
+    End Sub
+
 End Class
