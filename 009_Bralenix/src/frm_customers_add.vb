@@ -353,6 +353,10 @@ Public Class frm_customers_add
         ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow).
         If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
+    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
+        ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end).
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender)
+    End Sub
 #End Region
 #Region " Default value conditions"
     Private Sub dgv_addr_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.DefaultValuesNeeded

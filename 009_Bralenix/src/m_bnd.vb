@@ -159,6 +159,24 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), a grid's MouseDown: the record in its new row is ended before a click moves off it (sub_dgv_end; left to
+  ''' Mono's move, the grid was rebuilt inside it, which crashed in OnCellLeave); one left blank (the new row entered by Tab from the
+  ''' row above, or by a click) is dropped: it was stored empty.
+  ''' </summary>
+  Friend Sub sub_dgv_click_end(ByVal dgv As DataGridView)
+    Dim drv As DataRowView = dgv.DataSource.Current
+    sub_dgv_end(dgv)
+    If f_drv_blank(drv) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+  End Sub
+
+  ''' <summary>
+  ''' A grid's record left blank: every value but its ids empty.
+  ''' </summary>
+  Friend Function f_drv_blank(ByVal drv As DataRowView) As Boolean
+    Return drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName) & "" = "")
+  End Function
+
+  ''' <summary>
   ''' Mono (a host fault), on Cancel: leaves a grid's cell in edit and cancels the record half typed into its new row, still
   ''' pending in its source (out of reach of RejectChanges and of a reload). Mono's flag of a new row in edit stays set once
   ''' that record is gone, and the next record typed then crashed (OnCellEnter): it is cleared.
@@ -250,7 +268,7 @@ Partial Module m_bnd
     For Each dgv As DataGridView In dgvs
       dgv.EndEdit() : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
       Dim drv As DataRowView = dgv.DataSource.Current
-      If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName) & "" = "") Then drv.CancelEdit()
+      If drv IsNot Nothing AndAlso drv.IsNew AndAlso f_drv_blank(drv) Then drv.CancelEdit()
     Next
   End Sub
 
