@@ -819,4 +819,61 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
+    ' Types phone 0991 and its note from a cell, Tab after each (Mono's own key handling), then clicks that cell's column on the
+    ' grid's first row (the grid's MouseDown: the form's handler, then the grid's own move), as a user does.
+    Private Shared Sub TypePhoneTabAndClickBack(dgv As DataGridView, cel As DataGridViewCell)
+        dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
+        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each str_text In {"0991", "n"}
+            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+        Next
+        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
+        Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {mea})
+        Next
+        Application.DoEvents()
+        TestSupport.AnswerDialogs()
+    End Sub
+    Private Shared Sub AssertPhoneStoredAndNoEmptyRow()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Single(tbl.Select("phone = '0991'"))
+        Assert.Empty(tbl.Select("phone IS NULL OR phone = ''"))
+    End Sub
+
+    ' Customers › Add › a phone typed, Tab from its note (onto the new row), a click back on the first row › Validate: the click
+    ' ended the program (the blank record of the new row, ended inside Mono's move, rebuilt the grid there: OnCellLeave).
+    <Fact>
+    Public Sub Add_a_click_back_after_Tab_onto_the_new_row_keeps_the_form_and_stores_no_empty_row()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Epsilon"
+        frm.tbc_1.SelectTab(1) : Application.DoEvents()
+        TypePhoneTabAndClickBack(frm.dgv_phone, frm.dgv_phone.Rows(0).Cells(0))
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        AssertPhoneStoredAndNoEmptyRow()
+        frm_c.Close()
+    End Sub
+
+    ' Customers › Modify › a new phone typed, Tab from its note (onto the new row), a click back on the first row › Validate: the
+    ' blank record of the new row, ended by the form's MouseDown, was stored as an empty phone.
+    <Fact>
+    Public Sub Modify_a_click_back_after_Tab_onto_the_new_row_stores_no_empty_row()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_m.dgv_phone
+        TypePhoneTabAndClickBack(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1"))
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        AssertPhoneStoredAndNoEmptyRow()
+        frm_c.Close()
+    End Sub
+
 End Class
