@@ -744,14 +744,38 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
-    ' Types phones 0991 and 0992 from a cell, each with its note, Tab after each cell (Mono's own key handling), as a user does.
-    Private Shared Sub TypeTwoPhonesWithTab(dgv As DataGridView, cel As DataGridViewCell)
+    ' Types the texts given from a cell, Tab after each (Mono's own key handling), as a user does; with bln_click_back, then clicks
+    ' that cell's column on the grid's first row (the grid's MouseDown: the form's handler, then the grid's own move).
+    Private Shared Sub TypeWithTab(dgv As DataGridView, cel As DataGridViewCell, texts As String(), Optional bln_click_back As Boolean = False)
         dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
         Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each str_text In {"0991", "n", "0992", "n"}
+        For Each str_text In texts
             dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
         Next
+        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
+        For Each str_on In If(bln_click_back, {"OnMouseDown", "OnMouseUp"}, {})
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+        Next
+        Application.DoEvents()
         TestSupport.AnswerDialogs()
+    End Sub
+    ' Customers › Add (Epsilon) or Modify (Acme, one phone) › tab Phone - Fax - E-mail › the phone grid typed into from its new
+    ' row's number (typing) › Validate.
+    Private Shared Sub TypePhonesAndValidate(bln_add As Boolean, typing As Action(Of DataGridView, DataGridViewCell))
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As Form = Bralenix.My.MyProject.Forms.frm_customers_add
+        If Not bln_add Then AddCustomer("Acme", "", "info@acme.example") : gstr_pass_1 = frm_c.h_lbl_id.Text : frm = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm.Show() : Application.DoEvents()
+        Dim ctl = Function(str_name As String) frm.Controls.Find(str_name, True)(0)
+        If bln_add Then ctl("txt_1").Text = "Epsilon"
+        CType(ctl("tbc_1"), TabControl).SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = ctl("dgv_phone")
+        typing(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_phone_col_1").Index))
+        frm.ActiveControl = ctl("bt_validate")
+        CType(ctl("bt_validate"), Button).PerformClick() : Application.DoEvents()
+        frm_c.Close()
     End Sub
     Private Shared Sub AssertTwoPhonesStored()
         Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
@@ -762,36 +786,16 @@ Public Class CustomerSupplierTests
     ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
     <Fact>
     Public Sub Add_two_phones_typed_on_with_Tab_stores_both()
-        TestSupport.OpenData()
-        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
-        frm_c.Show() : Application.DoEvents()
-        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
-        frm.Show() : Application.DoEvents()
-        frm.txt_1.Text = "Epsilon"
-        frm.tbc_1.SelectTab(1) : Application.DoEvents()
-        Dim dgv As DataGridView = frm.dgv_phone
-        TypeTwoPhonesWithTab(dgv, dgv.Rows(0).Cells(0))
-        frm.bt_validate.PerformClick() : Application.DoEvents()
+        TypePhonesAndValidate(True, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
         AssertTwoPhonesStored()
-        frm_c.Close()
     End Sub
 
     ' Customers › Modify › a new phone typed, Tab from its note, a second typed, Tab › Validate: both are stored (the first
     ' stayed pending with no new row below, and the second went nowhere).
     <Fact>
     Public Sub Modify_two_phones_typed_on_with_Tab_stores_both()
-        TestSupport.OpenData()
-        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
-        gstr_pass_1 = frm_c.h_lbl_id.Text
-        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
-        frm_m.Show() : Application.DoEvents()
-        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
-        Dim dgv As DataGridView = frm_m.dgv_phone
-        TypeTwoPhonesWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1"))
-        frm_m.ActiveControl = frm_m.bt_validate
-        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        TypePhonesAndValidate(False, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
         AssertTwoPhonesStored()
-        frm_c.Close()
     End Sub
 
     ' Suppliers › Add › a phone and a mail typed, each with its note › Cancel: the rows stayed in their tables, and the next supplier
@@ -819,22 +823,6 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
-    ' Types phone 0991 and its note from a cell, Tab after each (Mono's own key handling), then clicks that cell's column on the
-    ' grid's first row (the grid's MouseDown: the form's handler, then the grid's own move), as a user does.
-    Private Shared Sub TypePhoneTabAndClickBack(dgv As DataGridView, cel As DataGridViewCell)
-        dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
-        Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each str_text In {"0991", "n"}
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
-        Next
-        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
-        Dim mea As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
-        For Each str_on In {"OnMouseDown", "OnMouseUp"}
-            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {mea})
-        Next
-        Application.DoEvents()
-        TestSupport.AnswerDialogs()
-    End Sub
     Private Shared Sub AssertPhoneStoredAndNoEmptyRow()
         Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
         Assert.Single(tbl.Select("phone = '0991'"))
@@ -845,35 +833,16 @@ Public Class CustomerSupplierTests
     ' ended the program (the blank record of the new row, ended inside Mono's move, rebuilt the grid there: OnCellLeave).
     <Fact>
     Public Sub Add_a_click_back_after_Tab_onto_the_new_row_keeps_the_form_and_stores_no_empty_row()
-        TestSupport.OpenData()
-        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
-        frm_c.Show() : Application.DoEvents()
-        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
-        frm.Show() : Application.DoEvents()
-        frm.txt_1.Text = "Epsilon"
-        frm.tbc_1.SelectTab(1) : Application.DoEvents()
-        TypePhoneTabAndClickBack(frm.dgv_phone, frm.dgv_phone.Rows(0).Cells(0))
-        frm.bt_validate.PerformClick() : Application.DoEvents()
+        TypePhonesAndValidate(True, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
         AssertPhoneStoredAndNoEmptyRow()
-        frm_c.Close()
     End Sub
 
     ' Customers › Modify › a new phone typed, Tab from its note (onto the new row), a click back on the first row › Validate: the
     ' blank record of the new row, ended by the form's MouseDown, was stored as an empty phone.
     <Fact>
     Public Sub Modify_a_click_back_after_Tab_onto_the_new_row_stores_no_empty_row()
-        TestSupport.OpenData()
-        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
-        gstr_pass_1 = frm_c.h_lbl_id.Text
-        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
-        frm_m.Show() : Application.DoEvents()
-        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
-        Dim dgv As DataGridView = frm_m.dgv_phone
-        TypePhoneTabAndClickBack(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_phone_col_1"))
-        frm_m.ActiveControl = frm_m.bt_validate
-        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        TypePhonesAndValidate(False, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
         AssertPhoneStoredAndNoEmptyRow()
-        frm_c.Close()
     End Sub
 
 End Class
