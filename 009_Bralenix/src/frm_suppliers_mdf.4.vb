@@ -145,8 +145,9 @@ Partial Public Class frm_suppliers_mdf
             ' sub_supp_updt saves them.
             bnds_supp.EndEdit()
 
-            ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line.
-            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (host faults): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a new row
+            ' entered (Tab from the row above) is a record left pending, stored blank: m_bnd.sub_dgv_save_end, as the customers' modify form.
+            m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
             sub_supp_updt()
 
             ' ============================================================
@@ -526,9 +527,15 @@ Partial Public Class frm_suppliers_mdf
     End Sub
     ' ========================================================================
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
-        ' Mono (a host fault): a row typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end);
+        ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
         ' the services grid so rebuilt raises no DataBindingComplete, which puts its language names back.
-        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(sender) : If sender Is dgv_services Then dgv_services_DataBindingComplete(Nothing, Nothing)
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender) : If sender Is dgv_services Then dgv_services_DataBindingComplete(Nothing, Nothing)
+    End Sub
+    ' ========================================================================
+    Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
+        ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
+        ' below: the next row typed went nowhere. It is ended as in the add form (m_bnd.sub_dgv_add_end).
+        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
     ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
