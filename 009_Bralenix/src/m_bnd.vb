@@ -179,10 +179,12 @@ Partial Module m_bnd
   ''' <summary>
   ''' Mono (a host fault), on Cancel: leaves a grid's cell in edit and cancels the record half typed into its new row, still
   ''' pending in its source (out of reach of RejectChanges and of a reload). Mono's flag of a new row in edit stays set once
-  ''' that record is gone, and the next record typed then crashed (OnCellEnter): it is cleared.
+  ''' that record is gone, and the next record typed then crashed (OnCellEnter): it is cleared. Its source's own flag of a record
+  ''' added, cleared only by CancelNew, stayed set: the next grid cancel on the shared source (a modify form's) dropped another row
+  ''' and crashed in Mono's CancelEdit (OnUserAddedRow): the record is cancelled by CancelNew.
   ''' </summary>
   Friend Sub sub_dgv_cancel(ByVal dgv As DataGridView)
-    dgv.CancelEdit() : dgv.DataSource.CancelEdit()
+    dgv.CancelEdit() : CType(dgv.DataSource, ComponentModel.ICancelAddNew).CancelNew(dgv.DataSource.Position) : dgv.DataSource.CancelEdit()
     GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
   End Sub
 
