@@ -845,4 +845,32 @@ Public Class CustomerSupplierTests
         AssertPhoneStoredAndNoEmptyRow()
     End Sub
 
+    ' Customers › Add › a mail typed into the new row (no Tab) › Cancel, then Modify › a mail typed into the new row › Validate: the
+    ' shared source kept the cancelled record's flag (Mono), and the modify form's mail grid ended the program (CancelEdit).
+    <Fact>
+    Public Sub Modify_after_an_add_cancelled_with_a_mail_half_typed_stores_the_mail_typed()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        AddCustomer("Acme", "", "info@acme.example") : gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(1) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_mail
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0) : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "gone@x.example" : Application.DoEvents()
+        frm.bt_cancel.PerformClick() : Application.DoEvents()
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        dgv = frm_m.dgv_mail
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_mail_col_1").Index), {"new@x.example", "n"})
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
+        Assert.Single(tbl.Select("mail = 'new@x.example'"))
+        Assert.Empty(tbl.Select("mail = 'gone@x.example'"))
+    End Sub
+
 End Class
