@@ -154,8 +154,15 @@ Partial Module m_bnd
   Friend Sub sub_dgv_end(ByVal dgv As DataGridView)
     If dgv.CurrentCell Is Nothing Then dgv.CurrentCell = dgv.Rows(dgv.DataSource.Position).Cells(If(dgv.Columns(1).Visible, 1, 0))
     dgv.EndEdit()
-    GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
+    sub_dgv_new_row_off(dgv)
     sub_bnds_end(dgv.DataSource)
+  End Sub
+
+  ''' <summary>
+  ''' Mono (a host fault): clears the grid's own flag of a new row in edit (sub_dgv_end, sub_dgv_cancel, sub_dgv_add_end).
+  ''' </summary>
+  Private Sub sub_dgv_new_row_off(ByVal dgv As DataGridView)
+    GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
   End Sub
 
   ''' <summary>
@@ -185,7 +192,7 @@ Partial Module m_bnd
   ''' </summary>
   Friend Sub sub_dgv_cancel(ByVal dgv As DataGridView)
     dgv.CancelEdit() : CType(dgv.DataSource, ComponentModel.ICancelAddNew).CancelNew(dgv.DataSource.Position) : dgv.DataSource.CancelEdit()
-    GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
+    sub_dgv_new_row_off(dgv)
   End Sub
 
   ''' <summary>
@@ -254,7 +261,7 @@ Partial Module m_bnd
   Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
     Dim bln_next As Boolean = dgv.ContainsFocus AndAlso (dgv.CurrentCell Is Nothing OrElse Not dgv.IsCurrentCellInEditMode AndAlso dgv.CurrentCell.ColumnIndex = dgv.ColumnCount - 4)
     dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
-    GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgv, False)
+    sub_dgv_new_row_off(dgv)
     dgv.DataSource.EndEdit()
     dgv.AllowUserToAddRows = True : dgv.ReadOnly = False
     If bln_next Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0)
