@@ -102,8 +102,8 @@ Public Class frm_customers_add
         m_bnd.bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
         ' The rows typed are dropped: kept, the next save stored them for the next customer added (it gets the same number).
         For Each tbl As DataTable In {m_bnd.ds.tbl_addr, m_bnd.ds.tbl_faddr, m_bnd.ds.tbl_phone, m_bnd.ds.tbl_fax, m_bnd.ds.tbl_mobil, m_bnd.ds.tbl_mail, m_bnd.ds.tbl_cont, m_bnd.ds.tbl_leg, m_bnd.ds.tbl_bnk} : tbl.RejectChanges() : Next
-        ' The customers form is refiltered on its current selection only when its list has items.
-        If frm_customers.lst_listing.Items.Count > 0 Then frm_customers.sub_flt(frm_customers.lst_listing.SelectedValue)
+        ' The customers form is refiltered on the customer it shows (its list may have no row selected: after a modify's Validate) only when its list has items.
+        If frm_customers.lst_listing.Items.Count > 0 Then frm_customers.sub_flt(frm_customers.h_lbl_id.Text)
         Me.Close()
     End Sub
     Private Sub bt_validate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_validate.Click

@@ -237,6 +237,9 @@ Partial Public Class frm_customers_mdf
             bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
             bnds_leg.Sort = "id_leg DESC"
             bnds_bnk.Sort = "id_bnk DESC"
+            ' The save refilled the customer list, which put the screen on its first customer (under Mono with no row selected): the
+            ' customer modified is selected again, as the other modify forms do.
+            frm_customers.lst_listing.SelectedValue = CInt(str_id_cust)
             ' Position labels are computed after sorting because the sort changes the current
             ' position.
             frm_customers.lbl_addr_nb.Text = fnc.f_position(bnds_addr)
@@ -577,8 +580,9 @@ Partial Public Class frm_customers_mdf
 
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_faddr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
         ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
-        ' below: the next row typed went nowhere. It is ended as in the add form (m_bnd.sub_dgv_add_end).
-        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
+        ' below: the next row typed went nowhere; Tab from a stored row's last cell left no current cell (Mono's Tab does not pass the hidden id
+        ' columns), and the text typed went nowhere. Either is ended as in the add form (m_bnd.sub_dgv_add_end), which goes onto the new row.
+        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
 
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_faddr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow

@@ -157,6 +157,9 @@ Partial Public Class frm_suppliers_mdf
             bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
             bnds_leg.Sort = "id_leg DESC"
             bnds_bnk.Sort = "id_bnk DESC"
+            ' The save refilled the supplier list, which put the screen on its first supplier (under Mono with no row selected): the
+            ' supplier modified is selected again, as the other modify forms do.
+            frm_suppliers.lst_listing.SelectedValue = CInt(str_id_supp)
 
             ' The position labels are read only after the sorts above, so they match the new
             ' order. The descending id sorts put the highest ids first.
@@ -356,6 +359,9 @@ Partial Public Class frm_suppliers_mdf
 
             End If
         End If
+        ' Mono (a host fault): Tab from a service's notes (the id columns follow) left no current cell, and the next key ended the program
+        ' (the form's KeyPress): as the other grids, the service is ended and the new row taken (m_bnd.sub_dgv_add_end), its names put back.
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), dgv_services)
 
     End Sub
 
@@ -534,8 +540,9 @@ Partial Public Class frm_suppliers_mdf
     ' ========================================================================
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
         ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
-        ' below: the next row typed went nowhere. It is ended as in the add form (m_bnd.sub_dgv_add_end).
-        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
+        ' below: the next row typed went nowhere; Tab from a stored row's last cell left no current cell (Mono's Tab does not pass the hidden id
+        ' columns), and the text typed went nowhere. Either is ended as in the add form (m_bnd.sub_dgv_add_end), which goes onto the new row.
+        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
     ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
