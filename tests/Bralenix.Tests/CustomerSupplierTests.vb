@@ -369,6 +369,60 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Customers › Modify › Validate on the second customer, then Add › Cancel, then Modify › Validate: the screen is on the
+    ' customer modified and the modify form on its own rows, and no row is lost (the list kept no row selected after the save,
+    ' the cancel refiltered on nothing: the shared sources stayed on the number cancelled and Modify opened on blank rows).
+    <Fact>
+    Public Sub Modify_after_a_modify_and_an_add_cancelled_opens_on_the_customers_own_rows()
+        TestSupport.OpenData()
+        AddCustomer("Acme", "", "info@acme.example")
+        Dim frm_c = AddCustomer("Beta", "", "info@beta.example")
+        For Each bln_add As Boolean In {False, True}
+            If bln_add Then Bralenix.My.MyProject.Forms.frm_customers_add.Show() : Application.DoEvents() : Bralenix.My.MyProject.Forms.frm_customers_add.bt_cancel.PerformClick() : Application.DoEvents()
+            gstr_pass_1 = frm_c.h_lbl_id.Text
+            Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+            frm_m.Show() : Application.DoEvents()
+            Assert.Equal({"Beta", "info@beta.example"}, {frm_m.txt_1.Text, frm_m.dgv_mail.Rows(0).Cells("dgv_mail_col_1").Value})
+            TestSupport.AnswerDialogs()
+            frm_m.bt_validate.PerformClick() : Application.DoEvents()
+            Assert.Equal({"Beta", "info@beta.example"}, {frm_c.txt_1.Text, frm_c.dgv_mail.Rows(0).Cells("dgv_mail_col_1").Value})
+        Next
+        Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
+        Assert.Equal({"info@acme.example", "info@beta.example"}, tbl.Select("", "id_mail").Select(Function(r) r("mail") & ""))
+        frm_c.Close()
+    End Sub
+
+    ' Customers › Modify › Tab from the stored phone's note, Suppliers › Modify › Tab from the stored address's country, then a
+    ' text typed › Validate: each is stored (Tab went into the address's id columns, where SendKeys does not move on under Mono,
+    ' and from the phone's note, the hidden id columns after it, onto no cell: the text went nowhere), and the suppliers screen
+    ' shows that supplier's addresses.
+    <Fact>
+    Public Sub Modify_text_typed_after_Tab_from_a_stored_rows_last_cell_is_stored()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.tbc_1.SelectTab(1) : Application.DoEvents()
+        TypeWithTab(frm_m.dgv_phone, frm_m.dgv_phone.Rows(0).Cells("dgv_phone_col_2"), {"office", "0607"})
+        frm_m.ActiveControl = frm_m.bt_validate
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim frm_s = AddSupplier("Lingua")
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_sm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_sm.Show() : Application.DoEvents()
+        TypeWithTab(frm_sm.dgv_addr, frm_sm.dgv_addr.Rows(0).Cells("addr_country"), {"France", "7 Place Bellecour"})
+        frm_sm.ActiveControl = frm_sm.bt_validate
+        frm_sm.bt_validate.PerformClick() : Application.DoEvents()
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0102030405 office", "0607 "}, tbl.Select("id_cust > 0", "id_phone").Select(Function(r) r("phone") & " " & r("phone_inf")))
+        Dim tbl_addr As New ds_frm.tbl_addrDataTable : m_bnd.adpt_addr.Fill(tbl_addr)
+        Assert.Equal({"2 Quay France", "7 Place Bellecour "}, tbl_addr.Select("id_supp > 0", "id_addr").Select(Function(r) r("addr_1") & " " & r("addr_country")))
+        Assert.Equal({"Lingua", "7 Place Bellecour", "1/2"}, {frm_s.txt_1.Text, frm_s.txt_addr_1.Text, frm_s.lbl_addr_nb.Text})
+        frm_s.Close()
+    End Sub
+
     ' Cust. info (modal, as the estimates and orders screens open it): the card of a customer without invoicing address,
     ' opened after one with it, shows none.
     <Fact>
