@@ -148,6 +148,11 @@ Partial Public Class frm_suppliers_mdf
             ' Mono (host faults): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a new row
             ' entered (Tab from the row above) is a record left pending, stored blank: m_bnd.sub_dgv_save_end, as the customers' modify form.
             m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
+            ' Mono (a host fault): the services' new row entered (Tab from a service's notes, a click) is a service, stored all 0 with nothing typed: dropped, as Windows adds none.
+            bnds_srv.EndEdit()
+            For Each drv As DataRowView In bnds_srv.List.Cast(Of DataRowView).ToArray()
+                If drv.Row.RowState = DataRowState.Added Then m_bnd.f_dgv_drop_0(dgv_services, drv)
+            Next
             sub_supp_updt()
 
             ' ============================================================
@@ -192,11 +197,12 @@ Partial Public Class frm_suppliers_mdf
         ' After every bind, the names of the stored language ids go into the two pick columns so
         ' the pickers show the saved choice. CellEndEdit stores their ids back the other way.
         For Each dgvr As DataGridViewRow In dgv_services.Rows
-            ' Only ids of 0 or more are copied, so a negative id leaves the pick cell as it was.
-            If dgvr.Cells("dgv_services_col_id_slng").Value >= 0 Then
+            ' Only ids of a language (above 0) are copied. Mono (a host fault): the new row entered is a record (ids 0); its pick
+            ' cell, given no name, held 0, and entering it ended the program (EditingControlShowing found no language for it).
+            If dgvr.Cells("dgv_services_col_id_slng").Value > 0 Then
                 dgvr.Cells("dgv_services_col_1").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_1"), dgvr.Cells("dgv_services_col_id_slng").Value)
             End If
-            If dgvr.Cells("dgv_services_col_id_tlng").Value >= 0 Then
+            If dgvr.Cells("dgv_services_col_id_tlng").Value > 0 Then
                 dgvr.Cells("dgv_services_col_2").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_2"), dgvr.Cells("dgv_services_col_id_tlng").Value)
             End If
         Next
@@ -361,7 +367,7 @@ Partial Public Class frm_suppliers_mdf
         End If
         ' Mono (a host fault): Tab from a service's notes (the id columns follow) left no current cell, and the next key ended the program
         ' (the form's KeyPress): as the other grids, the service is ended and the new row taken (m_bnd.sub_dgv_add_end), its names put back.
-        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), dgv_services)
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), dgv_services) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_services_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 

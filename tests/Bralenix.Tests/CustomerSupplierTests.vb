@@ -423,6 +423,24 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
+    ' Suppliers › Modify › Services: the new row entered (as Tab from a service's notes does), nothing typed › Validate: no service
+    ' is added (Mono's new row entered is a record, and its 0s were stored as a service).
+    <Fact>
+    Public Sub Modify_the_services_new_row_entered_and_left_untyped_adds_no_service()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_sm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_sm.Show() : Application.DoEvents()
+        frm_sm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_sm.dgv_services
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0) : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm_sm.bt_validate.PerformClick() : Application.DoEvents()
+        Assert.Single(m_bnd.adpt_srv.GetData().Select("id_supp = " & gstr_pass_1))
+        frm_s.Close()
+    End Sub
+
     ' Cust. info (modal, as the estimates and orders screens open it): the card of a customer without invoicing address,
     ' opened after one with it, shows none.
     <Fact>
