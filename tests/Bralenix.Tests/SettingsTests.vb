@@ -560,6 +560,50 @@ Public Class SettingsTests
         Assert.Equal({"1 ROW 1", "3 ROW 3", "4 ROW 4"}, ds.Tables(str_tbl).Select("", ds.Tables(str_tbl).Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(int_col)))
     End Sub
 
+    ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
+    ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
+    ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five).
+    <Theory>
+    <InlineData("frm_tbl_cat", "tbl_cat", "PROOFING", "EDITING")>
+    <InlineData("frm_tbl_lng", "tbl_lng", "ENGLISH-UK", "POLISH")>
+    <InlineData("frm_tbl_terms", "tbl_terms", "Net 30", "Net 45")>
+    <InlineData("frm_tbl_cur", "tbl_cur", "GBP", "CHF")>
+    <InlineData("frm_tbl_vat_rate", "tbl_vat", "6", "5")>
+    <InlineData("frm_tbl_vat_except", "tbl_vat_except", "Art. 196", "Art. 138")>
+    <InlineData("frm_tbl_leg", "tbl_appli_leg", "BE0999999999", "BE0444444444")>
+    <InlineData("frm_tbl_acc", "tbl_acc", "Main", "Savings")>
+    Public Sub Row_typed_after_Add_then_a_click_on_the_first_row_and_a_change_there_are_both_stored(str_frm As String, str_tbl As String, str_chg As String, str_new As String)
+        m_bnd.ds.tbl_terms.Rows.Add(1, "ROW 1") : m_bnd.ds.tbl_vat_except.Rows.Add(1, "ROW 1")
+        m_bnd.ds.tbl_appli_leg.Rows.Add(1, Nothing, "ROW 1") : m_bnd.ds.tbl_acc.Rows.Add(1, "ROW 1")
+        m_bnd.adpt_terms.Update(m_bnd.ds.tbl_terms) : m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
+        m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg) : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown(str_frm, Sub(f)
+                             Dim frm = DirectCast(f, frm_01_cfg), dgv = frm.dgv_list
+                             frm.bt_modify_Click(Nothing, Nothing)
+                             Click(frm.bt_add)
+                             dgv.BeginEdit(True) : dgv.EditingControl.Text = str_new : Application.DoEvents()
+                             Dim rct As Rectangle = dgv.GetCellDisplayRectangle(dgv.CurrentCell.ColumnIndex, 0, False)
+                             For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                                 GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+                             Next
+                             Application.DoEvents()
+                             If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                             dgv.EditingControl.Text = str_chg : Application.DoEvents()
+                             Click(frm.bt_validate)
+                             lst_msg.AddRange(TestSupport.Shown)
+                         End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(CallByName(Fm, str_frm, CallType.Get))
+        Dim ds As New ds_frm
+        m_bnd.adpt_cat.Fill(ds.tbl_cat) : m_bnd.adpt_lng.Fill(ds.tbl_lng) : m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_cur.Fill(ds.tbl_cur)
+        m_bnd.adpt_vat.Fill(ds.tbl_vat) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
+        Dim tbl As DataTable = ds.Tables(str_tbl), col As DataColumn = tbl.Columns(If(str_tbl = "tbl_appli_leg", 2, 1))
+        Assert.Equal(str_chg & " " & str_new, String.Join(" ", tbl.Select("", tbl.Columns(0).ColumnName).Select(Function(r) If(TypeOf r(col) Is String, r(col), CDec(r(col)).ToString("0")))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
+    End Sub
+
     ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
     ' the one rate 7 added; "abc" and Cancel instead (twice): no crash, no message, the 7 typed after it the one rate added;
     ' and a rate typed, Tab, Add and a second rate: both added.
