@@ -183,9 +183,14 @@ Partial Public Class frm_01_cfg
         dgv_list_DefaultValuesNeeded(sender, e)
     End Sub
     ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
-    ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave.
+    ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave. One left blank is dropped unchecked (read
+    ' only meanwhile, as the editors' cell checks let it go): its "Mandatory data!" came back on each row the grid's rebuild moved over.
     Private Sub dgv_list_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_list.MouseDown
-        If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(dgv_list)
+        If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
+            dgv_list.ReadOnly = m_bnd.f_drv_blank(dgv_list.DataSource.Current)
+            m_bnd.sub_dgv_click_end(dgv_list)
+            dgv_list.ReadOnly = False
+        End If
     End Sub
     Friend Overridable Sub dgv_list_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_list.DataError
 

@@ -562,7 +562,8 @@ Public Class SettingsTests
 
     ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
     ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
-    ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five).
+    ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five); with nothing
+    ' typed, the change alone (a "Mandatory data!" came back on each row the grid's rebuild moved over, and the rows showed blank).
     <Theory>
     <InlineData("frm_tbl_cat", "tbl_cat", "PROOFING", "EDITING")>
     <InlineData("frm_tbl_lng", "tbl_lng", "ENGLISH-UK", "POLISH")>
@@ -572,6 +573,7 @@ Public Class SettingsTests
     <InlineData("frm_tbl_vat_except", "tbl_vat_except", "Art. 196", "Art. 138")>
     <InlineData("frm_tbl_leg", "tbl_appli_leg", "BE0999999999", "BE0444444444")>
     <InlineData("frm_tbl_acc", "tbl_acc", "Main", "Savings")>
+    <InlineData("frm_tbl_terms", "tbl_terms", "Net 30", "")>
     Public Sub Row_typed_after_Add_then_a_click_on_the_first_row_and_a_change_there_are_both_stored(str_frm As String, str_tbl As String, str_chg As String, str_new As String)
         m_bnd.ds.tbl_terms.Rows.Add(1, "ROW 1") : m_bnd.ds.tbl_vat_except.Rows.Add(1, "ROW 1")
         m_bnd.ds.tbl_appli_leg.Rows.Add(1, Nothing, "ROW 1") : m_bnd.ds.tbl_acc.Rows.Add(1, "ROW 1")
@@ -600,7 +602,7 @@ Public Class SettingsTests
         m_bnd.adpt_cat.Fill(ds.tbl_cat) : m_bnd.adpt_lng.Fill(ds.tbl_lng) : m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_cur.Fill(ds.tbl_cur)
         m_bnd.adpt_vat.Fill(ds.tbl_vat) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
         Dim tbl As DataTable = ds.Tables(str_tbl), col As DataColumn = tbl.Columns(If(str_tbl = "tbl_appli_leg", 2, 1))
-        Assert.Equal(str_chg & " " & str_new, String.Join(" ", tbl.Select("", tbl.Columns(0).ColumnName).Select(Function(r) If(TypeOf r(col) Is String, r(col), CDec(r(col)).ToString("0")))))
+        Assert.Equal(Trim(str_chg & " " & str_new), String.Join(" ", tbl.Select("", tbl.Columns(0).ColumnName).Select(Function(r) If(TypeOf r(col) Is String, r(col), CDec(r(col)).ToString("0")))))
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
