@@ -185,10 +185,13 @@ Partial Public Class frm_01_cfg
     ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
     ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave. One left blank is dropped unchecked (read
     ' only meanwhile, as the editors' cell checks let it go): its "Mandatory data!" came back on each row the grid's rebuild moved over.
+    ' One left with its columns' defaults (a VAT rate's 0) is dropped too, as Windows adds none: it was stored.
     Private Sub dgv_list_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_list.MouseDown
         If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
-            dgv_list.ReadOnly = m_bnd.f_drv_blank(dgv_list.DataSource.Current)
+            Dim drv As DataRowView = dgv_list.DataSource.Current
+            dgv_list.ReadOnly = m_bnd.f_drv_blank(drv)
             m_bnd.sub_dgv_click_end(dgv_list)
+            If drv.Row.RowState = DataRowState.Added AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName).Equals(c.DefaultValue)) Then dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
             dgv_list.ReadOnly = False
         End If
     End Sub

@@ -563,7 +563,8 @@ Public Class SettingsTests
     ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
     ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
     ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five); with nothing
-    ' typed, the change alone (a "Mandatory data!" came back on each row the grid's rebuild moved over, and the rows showed blank).
+    ' typed, the change alone (a "Mandatory data!" came back on each row the grid's rebuild moved over, and the rows showed blank;
+    ' a VAT rate was stored 0).
     <Theory>
     <InlineData("frm_tbl_cat", "tbl_cat", "PROOFING", "EDITING")>
     <InlineData("frm_tbl_lng", "tbl_lng", "ENGLISH-UK", "POLISH")>
@@ -574,6 +575,7 @@ Public Class SettingsTests
     <InlineData("frm_tbl_leg", "tbl_appli_leg", "BE0999999999", "BE0444444444")>
     <InlineData("frm_tbl_acc", "tbl_acc", "Main", "Savings")>
     <InlineData("frm_tbl_terms", "tbl_terms", "Net 30", "")>
+    <InlineData("frm_tbl_vat_rate", "tbl_vat", "6", "")>
     Public Sub Row_typed_after_Add_then_a_click_on_the_first_row_and_a_change_there_are_both_stored(str_frm As String, str_tbl As String, str_chg As String, str_new As String)
         m_bnd.ds.tbl_terms.Rows.Add(1, "ROW 1") : m_bnd.ds.tbl_vat_except.Rows.Add(1, "ROW 1")
         m_bnd.ds.tbl_appli_leg.Rows.Add(1, Nothing, "ROW 1") : m_bnd.ds.tbl_acc.Rows.Add(1, "ROW 1")
@@ -585,7 +587,7 @@ Public Class SettingsTests
                              Dim frm = DirectCast(f, frm_01_cfg), dgv = frm.dgv_list
                              frm.bt_modify_Click(Nothing, Nothing)
                              Click(frm.bt_add)
-                             dgv.BeginEdit(True) : dgv.EditingControl.Text = str_new : Application.DoEvents()
+                             If str_new <> "" Then dgv.BeginEdit(True) : dgv.EditingControl.Text = str_new : Application.DoEvents()
                              Dim rct As Rectangle = dgv.GetCellDisplayRectangle(dgv.CurrentCell.ColumnIndex, 0, False)
                              For Each str_on In {"OnMouseDown", "OnMouseUp"}
                                  GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
