@@ -254,6 +254,8 @@ Public Class frm_estimates_add
             ' whole save.
             If str_maj_est = "Error" Then _
                 frm_estimates.lst_year.Visible = True : frm_estimates.lst_listing.Visible = True : Me.bt_cancel.PerformClick() : Exit Sub
+            Dim drv As DataRowView = m_bnd.bnds_dtl.Current ' Mono (a host fault): the grid's new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped (it was stored all 0)
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.ItemArray.Skip(4).All(Function(v) Val(v & "") = 0) Then drv.CancelEdit()
             dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             m_bnd.bnds_dtl.EndEdit()
             m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
@@ -290,6 +292,7 @@ Public Class frm_estimates_add
 
     Private Sub dgv_detail_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each dgvr As DataGridViewRow In dgv_detail.Rows
+            If dgvr.IsNewRow Then Continue For ' Mono (a host fault): a value put into the grid's new row, entered by Tab from the line above, added a line (the next Tab rebuilt the grid with dead rows)
             ' The names of the hidden ids go into the combo columns so the combos show the stored
             ' category and languages.
             If dgvr.Cells("col_id_cat").Value >= 0 Then dgvr.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(dgvr.Cells("col_cat_lst"), dgvr.Cells("col_id_cat").Value)
@@ -333,8 +336,16 @@ Public Class frm_estimates_add
             Case Else : m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_row", str_rte, gstr_appli) : Exit Sub
         End Select
         sub_calcul()
-        ' Mono (a host fault): the line typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it.
-        If dgv_detail.CurrentCell.ColumnIndex = int_qty Then Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_dtl)
+        ' Mono (a host fault): the line typed into the new row stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: m_bnd.sub_dgv_add_end,
+        ' as the orders' add form (ended by sub_bnds_end, the grid was rebuilt onto the line just ended, and the next line typed took its place). The names are put again.
+        Dim row_end As DataRow = dgv_detail.CurrentRow.DataBoundItem.Row
+        If dgv_detail.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv_detail.CurrentCell.Value & "") <> 0 AndAlso dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+    End Sub
+    Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown
+        ' Mono (a host fault): as in the orders' add form, a line typed into the new row is ended before a click on another row moves off it (m_bnd.sub_dgv_end);
+        ' left to Mono's move, its grid was rebuilt inside that move, which ended the program (OnCellEnter). Read only meanwhile, the grid rebuilt begins no edit
+        ' (the line's service then showed blank); the names are put again.
+        If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.IsNew AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position Then dgv_detail.ReadOnly = True : m_bnd.sub_dgv_end(dgv_detail) : dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod

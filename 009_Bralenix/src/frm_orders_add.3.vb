@@ -326,6 +326,7 @@ Partial Public Class frm_orders_add
         ' Each combo column is set from its id column so the grid shows the selected item for
         ' saved rows. An id below 0 leaves the combo empty.
         For Each ligne As DataGridViewRow In Me.dgv_detail.Rows
+            If ligne.IsNewRow Then Continue For ' Mono (a host fault): a value put into the grid's new row, entered by Tab from the line above, added a line (the next Tab rebuilt the grid with dead rows)
             If ligne.Cells("col_id_cat").Value >= 0 Then
                 ligne.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cat_lst"), ligne.Cells("col_id_cat").Value)
             End If
@@ -342,6 +343,7 @@ Partial Public Class frm_orders_add
                                                      ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) _
     Handles dgv_detail_costs.DataBindingComplete
         For Each ligne As DataGridViewRow In Me.dgv_detail_costs.Rows
+            If ligne.IsNewRow Then Continue For ' Mono (a host fault): as the detail grid
             ' Same mirroring for cost rows, including the supplier.
             If ligne.Cells("col_cst_id_supp").Value >= 0 Then
                 ligne.Cells("col_cst_supp_lst").Value = fnc.f_dgv_cbx(ligne.Cells("col_cst_supp_lst"), ligne.Cells("col_cst_id_supp").Value)
@@ -445,8 +447,9 @@ Partial Public Class frm_orders_add
         ' Ended meanwhile by a click on another row (dgv_detail_MouseDown), the grid is on Mono's new row, which is left as it is (ended, it showed 0 and the next click crashed in OnCellLeave).
         ' The line is the grid's row whose cell ended, not the source's current record: a new row's quantity clicked, Mono ends that cell on the line above once it has added the new line (which was ended untyped, the same crash).
         ' A quantity left untyped (the new row's clicked, then another of its cells) ends no line: it was stored all 0; the line is ended by a click elsewhere or Validate, or dropped untyped.
+        ' A line stored before, its quantity changed, is left as it is (ended so, Tab went onto the new row, which added an empty line).
         Dim row_end As DataRow = Me.dgv_detail.CurrentRow.DataBoundItem.Row
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail.CurrentCell.Value & "") <> 0 Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail.CurrentCell.Value & "") <> 0 AndAlso Me.dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 
@@ -507,7 +510,7 @@ Partial Public Class frm_orders_add
 
         sub_calcul()
         Dim row_end As DataRow = Me.dgv_detail_costs.CurrentRow.DataBoundItem.Row
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail_costs.CurrentCell.Value & "") <> 0 Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail_costs) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
+        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail_costs.CurrentCell.Value & "") <> 0 AndAlso Me.dgv_detail_costs.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail_costs) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
 
     End Sub
 

@@ -254,12 +254,13 @@ Partial Module m_bnd
   ''' Posted as a click left the grid for another, the grid rebuilt began an edit and took the focus back: the other grid crashed
   ''' in its Leave, inside the EndEdit, which left the record in its table still in edit on its own values, and Cancel's
   ''' RejectChanges then ended the program. Read only meanwhile, the grid begins no edit.
-  ''' Tab (no current cell) or Return (its cell out of edit) from the last cell (the three id columns follow) found no new row: the grid, given one, put its
-  ''' current cell back on its first row, and the next row typed took that row's place. It goes onto the new row's first cell.
+  ''' Tab (no current cell, or a total's or id's cell past it) or Return (its cell out of edit) from the last cell (the last shown one typed into, not an id) found
+  ''' no new row: the grid, given one, put its current cell back on its first row, and the next row typed took that row's place. It goes onto the new row's first cell.
   ''' Mono's flag of a new row in edit, still set, kept the record as the grid's new row in a modify form opened again: it is cleared.
   ''' </summary>
   Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
-    Dim bln_next As Boolean = dgv.ContainsFocus AndAlso (dgv.CurrentCell Is Nothing OrElse Not dgv.IsCurrentCellInEditMode AndAlso dgv.CurrentCell.ColumnIndex = dgv.ColumnCount - 4)
+    Dim int_last As Integer = dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index
+    Dim bln_next As Boolean = dgv.ContainsFocus AndAlso (dgv.CurrentCell Is Nothing OrElse Not dgv.IsCurrentCellInEditMode AndAlso dgv.CurrentCell.ColumnIndex >= int_last)
     dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
     sub_dgv_new_row_off(dgv)
     dgv.DataSource.EndEdit()
