@@ -42,11 +42,14 @@ Public Class frm_estimates_mdf
     ''' </summary>
     Private Sub sub_cancel()
         Try
+            ' Mono (a host fault): a grid rebuilt by the refill moves its current cell onto its new row, which adds an empty line in place of a stored one (the line
+            ' hidden, and Validate stored the total without it). As in the orders' modify form, a line half typed is cancelled (m_bnd.sub_dgv_cancel) and the new row taken away meanwhile.
+            m_bnd.sub_dgv_cancel(dgv_detail) : dgv_detail.AllowUserToAddRows = False
             bnds_est.CancelEdit()
             adpt_est.Fill(ds.tbl_est)
             bnds_dtl.CancelEdit()
             adpt_dtl.Fill(ds.tbl_dtl)
-            sub_flt(str_id_est) : txt_date.Focus()
+            sub_flt(str_id_est) : dgv_detail.AllowUserToAddRows = True : txt_date.Focus()
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / sub_cancel", Err.Description, gstr_appli) : End Try
     End Sub
 
@@ -393,6 +396,8 @@ Public Class frm_estimates_mdf
             ' On "error" both lists are shown again and the cancel button reloads both tables,
             ' dropping all edits.
             If str_valid = "error" Then frm_estimates.lst_listing.Visible = True : frm_estimates.lst_year.Visible = True : bt_cancel.PerformClick() : Exit Sub
+            Dim drv As DataRowView = bnds_dtl.Current ' Mono (a host fault): the grid's new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped (it was stored all 0), as in the add form
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.ItemArray.Skip(4).All(Function(v) Val(v & "") = 0) Then drv.CancelEdit()
             dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             ' Update runs before Fill so the refill reads back what was just saved.
             bnds_dtl.EndEdit() : adpt_dtl.Update(ds.tbl_dtl) : adpt_dtl.Fill(ds.tbl_dtl)
@@ -435,6 +440,7 @@ Public Class frm_estimates_mdf
     ''' </summary>
     Private Sub dgv_detail_DataBindingComplete1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_detail.DataBindingComplete
         For Each r As DataGridViewRow In dgv_detail.Rows
+            If r.IsNewRow Then Continue For ' Mono (a host fault): a value put into the grid's new row, entered by Tab from the line above, added a line (as in the add forms)
             If r.Cells("col_id_cat").Value >= 0 Then r.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cat_lst"), r.Cells("col_id_cat").Value)
             If r.Cells("col_id_lng_s").Value >= 0 Then r.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_s_lst"), r.Cells("col_id_lng_s").Value)
             If r.Cells("col_id_lng_t").Value >= 0 Then r.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_t_lst"), r.Cells("col_id_lng_t").Value)
@@ -479,6 +485,10 @@ Public Class frm_estimates_mdf
         End Select
 
         sub_calcul()
+        ' Mono (a host fault): a line typed into the new row, left by Tab or Return from its quantity, stayed pending with no new row below (Tab walked into the ids):
+        ' it is ended as in the add forms (m_bnd.sub_dgv_add_end), and the names put again.
+        Dim row_end As DataRow = dgv_detail.CurrentRow.DataBoundItem.Row
+        If dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(dgv_detail.CurrentCell.Value & "") <> 0 AndAlso dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail) : dgv_detail_DataBindingComplete1(Nothing, Nothing)))
 
     End Sub
 

@@ -255,7 +255,8 @@ Partial Module m_bnd
   ''' in its Leave, inside the EndEdit, which left the record in its table still in edit on its own values, and Cancel's
   ''' RejectChanges then ended the program. Read only meanwhile, the grid begins no edit.
   ''' Tab (no current cell, or a total's or id's cell past it) or Return (its cell out of edit) from the last cell (the last shown one typed into, not an id) found
-  ''' no new row: the grid, given one, put its current cell back on its first row, and the next row typed took that row's place. It goes onto the new row's first cell.
+  ''' no new row: the grid, given one, put its current cell back on its first row, and the next row typed took that row's place. It goes onto the new row's first cell
+  ''' typed into (a modify grid's is past its tick: the keys typed on went nowhere).
   ''' Mono's flag of a new row in edit, still set, kept the record as the grid's new row in a modify form opened again: it is cleared.
   ''' </summary>
   Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
@@ -265,7 +266,7 @@ Partial Module m_bnd
     sub_dgv_new_row_off(dgv)
     dgv.DataSource.EndEdit()
     dgv.AllowUserToAddRows = True : dgv.ReadOnly = False
-    If bln_next Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0)
+    If bln_next Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(If(TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn, 1, 0))
   End Sub
 
   ''' <summary>
