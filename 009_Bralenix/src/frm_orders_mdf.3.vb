@@ -639,6 +639,7 @@ Partial Public Class frm_orders_mdf
         Dim vrows As DataGridViewRow
 
         For Each vrows In dgv_detail.Rows
+            If vrows.IsNewRow Then Continue For ' Mono (a host fault): a value put into the grid's new row, entered by Tab from the line above, added a line (as in the add forms)
             ' categorie
             If vrows.Cells("col_id_cat").Value >= 0 Then
                 vrows.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(vrows.Cells("col_cat_lst"), vrows.Cells("col_id_cat").Value)
@@ -665,6 +666,7 @@ Partial Public Class frm_orders_mdf
         Dim vrowc As DataGridViewRow
 
         For Each vrowc In dgv_detail_costs.Rows
+            If vrowc.IsNewRow Then Continue For ' Mono (a host fault): as the detail grid
 
             ' supplier
             If vrowc.Cells("col_cst_id_supp").Value >= 0 Then
