@@ -752,4 +752,101 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Lines typed by keys into a grid's new row, cell after cell from its service, each cell left by the grid's own Tab (Nothing: a
+    ' list cell only tabbed through); a line ends with Tab from its quantity. The last text of the last line is left in edit if half.
+    Private Shared Sub sub_type_tab(dgv As DataGridView, bln_half As Boolean, ParamArray lines()() As String)
+        Dim tab = GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance)
+        dgv.AllowUserToAddRows = True : dgv.Focus() : Application.DoEvents()
+        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Name.EndsWith("cat_lst")).Index) : Application.DoEvents()
+        Dim texts = lines.SelectMany(Function(l) l).ToArray()
+        For i = 0 To texts.Length - 1
+            If texts(i) IsNot Nothing Then dgv.BeginEdit(True) : dgv.EditingControl.Text = texts(i) : dgv.NotifyCurrentCellDirty(True)
+            If Not (bln_half AndAlso i = texts.Length - 1) Then tab.Invoke(dgv, {Keys.Tab})
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' Estimates › Add (the estimate's customer picked) with its lines typed by keys (act), then Validate.
+    Private Shared Sub sub_add_est_keys(act As Action(Of Form))
+        sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                              add.rb_registred.Checked = True : add.rb_registred.PerformClick()
+                                              add.lst_customers.SelectedValue = 1
+                                              add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+                                              act(add)
+                                              sub_validate(add)
+                                          End Sub)
+        Bralenix.My.MyProject.Forms.frm_estimates.bt_add.PerformClick() : Application.DoEvents()
+    End Sub
+
+    ' Estimates › Add, Orders › Add, Estimates › Modify and Orders › Modify (int_lines stored before): two lines typed by keys one
+    ' after the other, each ended by Tab from its quantity, are both stored, and the total of the lines (Add: the second took the
+    ' first's place, the grid put back on its first row; Modify: the first stayed pending with no new row below, Tab walked into
+    ' the ids and the second went nowhere).
+    <Theory>
+    <InlineData(1, False, 0)>
+    <InlineData(2, False, 1)>
+    <InlineData(1, True, 2)>
+    <InlineData(2, True, 1)>
+    Public Sub Two_lines_typed_on_with_Tab_from_their_quantity_are_both_stored(int_bt As Integer, bln_mdf As Boolean, int_lines As Integer)
+        Dim frm As Form = f_open(int_bt)
+        Dim lines = {({Nothing, Nothing, Nothing, "3", "40"}), ({Nothing, Nothing, Nothing, "25", "2"})}
+        Dim typing As Action(Of Form) = Sub(f) sub_type_tab(f.Controls.Find("dgv_detail", True)(0), False, lines)
+        If int_bt = 1 Then
+            If bln_mdf Then f_add_est("Manual") Else sub_add_est_keys(typing)
+        Else
+            sub_add_ord("Website", If(bln_mdf, Nothing, typing))
+        End If
+        If bln_mdf Then
+            sub_on_shown(If(int_bt = 1, "frm_estimates_mdf", "frm_orders_mdf"), Sub(mdf As Form)
+                                                                                     CType(mdf.Controls.Find("tbc_1", True)(0), TabControl).SelectedIndex = 1 : Application.DoEvents()
+                                                                                     typing(mdf)
+                                                                                     sub_validate(mdf)
+                                                                                 End Sub)
+            CType(frm.Controls.Find("bt_modify", True)(0), Button).PerformClick() : Application.DoEvents()
+        End If
+        Dim row As DataRow = If(int_bt = 1, CType(m_bnd.adpt_est.GetData(), DataTable), m_bnd.adpt_ord.GetData()).Rows(0)
+        Dim str_id = If(int_bt = 1, "id_est", "id_ord")
+        Dim totals = m_bnd.adpt_dtl.GetData().Select(str_id & " = " & row(str_id), "id_dtl").Select(Function(r) CDec(r("dtl_total"))).ToArray()
+        Assert.Equal(int_lines + 2, totals.Length)
+        Assert.Equal({120D, 50D}, totals.Skip(int_lines))
+        Assert.Equal(totals.Sum(), CDec(row(If(int_bt = 1, "est_total", "ord_total"))))
+        frm.Close()
+    End Sub
+
+    ' Estimates › Add: a line typed, Tab from its quantity, a second half typed (its quantity in edit), then a click on the first
+    ' line's quantity: both are stored (the program ended: Mono's move rebuilt the grid inside itself, OnCellEnter).
+    <Fact>
+    Public Sub A_click_on_an_earlier_line_while_a_new_line_is_half_typed_in_estimates_add_keeps_both()
+        Dim frm As frm_estimates = f_open(1)
+        sub_add_est_keys(Sub(add As frm_estimates_add)
+                             sub_type_tab(add.dgv_detail, True, {Nothing, Nothing, Nothing, "3", "40"}, {Nothing, Nothing, Nothing, "30", "2"})
+                             sub_click(add.dgv_detail, 0, "qty")
+                         End Sub)
+        Assert.Equal({"120", "60"}, m_bnd.adpt_dtl.GetData().Select(Function(r) CStr(r("dtl_total"))))
+        Assert.Equal(180D, m_bnd.adpt_est.GetData().Rows(0)("est_total"))
+        frm.Close()
+    End Sub
+
+    ' Estimates › Modify of an estimate of three lines › Cancel › Validate: the three lines are shown and their total stored (the
+    ' grid rebuilt by the refill moved onto its new row, which hid a stored line; Validate stored the total without it).
+    <Fact>
+    Public Sub Cancel_in_estimates_modify_then_validate_keeps_every_line_and_stores_their_total()
+        Dim frm As frm_estimates = f_open(1)
+        sub_add_est_keys(Sub(add As frm_estimates_add)
+                             For Each dec_rate In {1D, 2D, 3D}
+                                 sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, dec_rate, 10)
+                             Next
+                         End Sub) ' 60
+        Dim int_id = CInt(m_bnd.adpt_est.GetData().Rows(0)("id_est")), int_shown As Integer
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              mdf.bt_cancel.PerformClick() : Application.DoEvents()
+                                              int_shown = mdf.dgv_detail.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"3", "60"}, {CStr(int_shown), CStr(m_bnd.adpt_est.GetData().FindByid_est(int_id).est_total)})
+        frm.Close()
+    End Sub
+
 End Class
