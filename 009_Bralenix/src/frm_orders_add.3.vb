@@ -88,7 +88,7 @@ Partial Public Class frm_orders_add
                 ' The order year comes from the order date and is pushed to frm_orders.lst_year
                 ' after a save. If the date check returns "exit", the year falls back to the
                 ' current year.
-                Me.h_lbl_ord_year.Text = Year(Me.txt_date.Text)
+                If IsDate(Me.txt_date.Text) Then Me.h_lbl_ord_year.Text = Year(Me.txt_date.Text) ' an empty date passes the check too
             Case "exit"
                 m_varsys.msg.sub_msg_010(m_varsys.gstr_appli)
                 Me.h_lbl_ord_year.Text = Year(Now)

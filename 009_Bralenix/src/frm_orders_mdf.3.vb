@@ -220,7 +220,7 @@ Partial Public Class frm_orders_mdf
             Case Is = "ok"
 
                 ' changes the year label 
-                h_lbl_ord_year.Text = Year(txt_date.Text)
+                If IsDate(txt_date.Text) Then h_lbl_ord_year.Text = Year(txt_date.Text) ' an empty date passes the check too
 
             Case Is = "exit"
 
