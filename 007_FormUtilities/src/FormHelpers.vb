@@ -368,6 +368,8 @@ Public Class FormHelpers
                 a_txtbox.Text = f_date_fill(a_txtbox.Text)
                 If a_txtbox.Text = "" Then
                     a_txtbox.Focus()
+                    ' Mono (a host fault): left by a click, the box clicked takes the mouse only once the caller's message is closed, whose button up it never gets: the next click went to it
+                    If Control.MouseButtons <> MouseButtons.None AndAlso a_txtbox.FindForm().ActiveControl IsNot Nothing Then AddHandler a_txtbox.FindForm().ActiveControl.MouseDown, AddressOf sub_capture_off
                     Return "exit"
                 Else
                     Return "ok"
@@ -378,6 +380,11 @@ Public Class FormHelpers
             Return Err.Description
         End Try
     End Function
+    ''' <summary>The mouse taken by a control at a button down whose button up went to a message is given back, once.</summary>
+    Private Sub sub_capture_off(ByVal sender As Object, ByVal e As MouseEventArgs)
+        RemoveHandler CType(sender, Control).MouseDown, AddressOf sub_capture_off
+        CType(sender, Control).Capture = False
+    End Sub
     ''' <summary>
     ''' Whatever .sdf file the user picks is copied over a_target\BralenixDB.sdf, replacing the current
     ''' database. The a_target folder is not created here, so a missing folder returns the error
