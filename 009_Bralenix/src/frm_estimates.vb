@@ -84,7 +84,7 @@ Public Class frm_estimates
 
     Friend Overrides Sub lst_year_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.lst_year_SelectedValueChanged(sender, e)
-        If m_bnd.ds_list.tbl_ord_year.Rows.Count >= 1 Then
+        If m_bnd.ds_list.tbl_est_year.Rows.Count >= 1 Then
             m_varsys.gstr_year = lst_year.Text
             ' filter estimates
             m_bnd.bnds_est_listing.Filter = "[est_year] = '" & m_varsys.gstr_year & "'"
