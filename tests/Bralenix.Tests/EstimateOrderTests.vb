@@ -752,4 +752,64 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 68: the estimates' year list with no order yet, Estimates › Add's Detail with no customer, an emptied order date.
+    Private Shared Sub sub_leave(frm As Form, str_box As String)
+        frm.GetType().GetMethod(str_box & "_Leave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' Estimates of two years, no order: each year listed both (the filter waited for the orders' years).
+    <Fact>
+    Public Sub With_no_order_each_year_of_the_estimates_lists_only_its_own()
+        Dim frm As frm_estimates = f_open(1)
+        For Each str_date In {"10/10/2025", Today.ToShortDateString}
+            sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                                  add.rb_registred.Checked = True : add.rb_registred.PerformClick()
+                                                  add.lst_customers.SelectedValue = 1
+                                                  add.txt_date.Text = str_date : sub_leave(add, "txt_date")
+                                                  sub_validate(add)
+                                              End Sub)
+            frm.bt_add.PerformClick() : Application.DoEvents()
+        Next
+        Dim lst_seen As New List(Of String)
+        For Each str_year In {"2025", CStr(Year(Today))}
+            frm.lst_year.Text = str_year : Application.DoEvents()
+            lst_seen.Add(str_year & " " & frm.lst_listing.Items.Count)
+        Next
+        Assert.Equal({"2025 1", Year(Today) & " 1"}, lst_seen)
+        frm.Close()
+    End Sub
+
+    ' Estimates › Add, Detail clicked before a customer is given (the Detail page stayed under the Estimate tab, and no click went back).
+    <Fact>
+    Public Sub Detail_clicked_in_estimates_add_with_no_customer_shows_the_estimate_page_under_its_tab()
+        Dim frm As frm_estimates = f_open(1)
+        Dim str_seen As String = ""
+        sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                              add.tbc_1.SelectedIndex = 1 : Application.DoEvents() ' as the tab's click sets it
+                                              str_seen = add.tbc_1.SelectedIndex & " " & add.tbp_01.Visible & " " & add.tbp_02.Visible
+                                              add.bt_cancel.PerformClick()
+                                          End Sub)
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal("0 True False", str_seen)
+        frm.Close()
+    End Sub
+
+    ' Orders › Add, the date emptied and left, then Modify of that order, its empty date left (ended the program: the year of no date).
+    <Fact>
+    Public Sub An_order_date_emptied_in_add_and_left_empty_in_modify_is_stored_empty()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website", Sub(add)
+                                   add.txt_date.Text = ""
+                                   sub_leave(add, "txt_date")
+                               End Sub)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           sub_leave(mdf, "txt_date")
+                                           mdf.txt_object.Text = "Website 2"
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"|Website 2"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.ord_date & "|" & r.ord_object))
+        frm.Close()
+    End Sub
+
 End Class
