@@ -812,16 +812,19 @@ Partial Class frm_customers_add
         '
         Me.dgv_contacts_col_id.HeaderText = "dgv_contacts_col_id"
         Me.dgv_contacts_col_id.Name = "dgv_contacts_col_id"
+        Me.dgv_contacts_col_id.Visible = False
         '
         'dgv_contacts_col_id_cust
         '
         Me.dgv_contacts_col_id_cust.HeaderText = "dgv_contacts_col_id_cust"
         Me.dgv_contacts_col_id_cust.Name = "dgv_contacts_col_id_cust"
+        Me.dgv_contacts_col_id_cust.Visible = False
         '
         'dgv_contacts_col_id_supp
         '
         Me.dgv_contacts_col_id_supp.HeaderText = "dgv_contacts_col_id_supp"
         Me.dgv_contacts_col_id_supp.Name = "dgv_contacts_col_id_supp"
+        Me.dgv_contacts_col_id_supp.Visible = False
         '
         'dgv_leg
         '
@@ -866,16 +869,19 @@ Partial Class frm_customers_add
         '
         Me.leg_id_leg.HeaderText = "leg_id_leg"
         Me.leg_id_leg.Name = "leg_id_leg"
+        Me.leg_id_leg.Visible = False
         '
         'leg_id_cust
         '
         Me.leg_id_cust.HeaderText = "leg_id_cust"
         Me.leg_id_cust.Name = "leg_id_cust"
+        Me.leg_id_cust.Visible = False
         '
         'leg_id_supp
         '
         Me.leg_id_supp.HeaderText = "leg_id_supp"
         Me.leg_id_supp.Name = "leg_id_supp"
+        Me.leg_id_supp.Visible = False
         '
         'dgv_bnk
         '
@@ -925,16 +931,19 @@ Partial Class frm_customers_add
         '
         Me.bnk_id.HeaderText = "bnk_id"
         Me.bnk_id.Name = "bnk_id"
+        Me.bnk_id.Visible = False
         '
         'bnk_id_cust
         '
         Me.bnk_id_cust.HeaderText = "bnk_id_cust"
         Me.bnk_id_cust.Name = "bnk_id_cust"
+        Me.bnk_id_cust.Visible = False
         '
         'bnk_id_supp
         '
         Me.bnk_id_supp.HeaderText = "bnk_id_supp"
         Me.bnk_id_supp.Name = "bnk_id_supp"
+        Me.bnk_id_supp.Visible = False
         '
         'dgv_addr
         '
@@ -984,16 +993,19 @@ Partial Class frm_customers_add
         '
         Me.addr_id.HeaderText = "addr_id"
         Me.addr_id.Name = "addr_id"
+        Me.addr_id.Visible = False
         '
         'addr_id_cust
         '
         Me.addr_id_cust.HeaderText = "addr_id_cust"
         Me.addr_id_cust.Name = "addr_id_cust"
+        Me.addr_id_cust.Visible = False
         '
         'addr_id_supp
         '
         Me.addr_id_supp.HeaderText = "addr_id_supp"
         Me.addr_id_supp.Name = "addr_id_supp"
+        Me.addr_id_supp.Visible = False
         '
         'dgv_faddr
         '
@@ -1043,16 +1055,19 @@ Partial Class frm_customers_add
         '
         Me.faddr_id.HeaderText = "faddr_id"
         Me.faddr_id.Name = "faddr_id"
+        Me.faddr_id.Visible = False
         '
         'faddr_id_cust
         '
         Me.faddr_id_cust.HeaderText = "faddr_id_cust"
         Me.faddr_id_cust.Name = "faddr_id_cust"
+        Me.faddr_id_cust.Visible = False
         '
         'faddr_id_supp
         '
         Me.faddr_id_supp.HeaderText = "faddr_id_supp"
         Me.faddr_id_supp.Name = "faddr_id_supp"
+        Me.faddr_id_supp.Visible = False
         '
         'lbl_mail
         '

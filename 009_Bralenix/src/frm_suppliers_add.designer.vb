@@ -659,16 +659,19 @@ Partial Class frm_suppliers_add
         '
         Me.addr_id.HeaderText = "addr_id"
         Me.addr_id.Name = "addr_id"
+        Me.addr_id.Visible = False
         '
         'addr_id_cust
         '
         Me.addr_id_cust.HeaderText = "addr_id_cust"
         Me.addr_id_cust.Name = "addr_id_cust"
+        Me.addr_id_cust.Visible = False
         '
         'addr_id_supp
         '
         Me.addr_id_supp.HeaderText = "addr_id_supp"
         Me.addr_id_supp.Name = "addr_id_supp"
+        Me.addr_id_supp.Visible = False
         '
         'dgv_contacts
         '
@@ -736,16 +739,19 @@ Partial Class frm_suppliers_add
         '
         Me.dgv_contacts_col_id.HeaderText = "dgv_contacts_col_id"
         Me.dgv_contacts_col_id.Name = "dgv_contacts_col_id"
+        Me.dgv_contacts_col_id.Visible = False
         '
         'dgv_contacts_col_id_cust
         '
         Me.dgv_contacts_col_id_cust.HeaderText = "dgv_contacts_col_id_cust"
         Me.dgv_contacts_col_id_cust.Name = "dgv_contacts_col_id_cust"
+        Me.dgv_contacts_col_id_cust.Visible = False
         '
         'dgv_contacts_col_id_supp
         '
         Me.dgv_contacts_col_id_supp.HeaderText = "dgv_contacts_col_id_supp"
         Me.dgv_contacts_col_id_supp.Name = "dgv_contacts_col_id_supp"
+        Me.dgv_contacts_col_id_supp.Visible = False
         '
         'dgv_bnk
         '
@@ -795,16 +801,19 @@ Partial Class frm_suppliers_add
         '
         Me.bnk_id.HeaderText = "bnk_id"
         Me.bnk_id.Name = "bnk_id"
+        Me.bnk_id.Visible = False
         '
         'bnk_id_cust
         '
         Me.bnk_id_cust.HeaderText = "bnk_id_cust"
         Me.bnk_id_cust.Name = "bnk_id_cust"
+        Me.bnk_id_cust.Visible = False
         '
         'bnk_id_supp
         '
         Me.bnk_id_supp.HeaderText = "bnk_id_supp"
         Me.bnk_id_supp.Name = "bnk_id_supp"
+        Me.bnk_id_supp.Visible = False
         '
         'dgv_leg
         '
@@ -849,16 +858,19 @@ Partial Class frm_suppliers_add
         '
         Me.leg_id_leg.HeaderText = "leg_id_leg"
         Me.leg_id_leg.Name = "leg_id_leg"
+        Me.leg_id_leg.Visible = False
         '
         'leg_id_cust
         '
         Me.leg_id_cust.HeaderText = "leg_id_cust"
         Me.leg_id_cust.Name = "leg_id_cust"
+        Me.leg_id_cust.Visible = False
         '
         'leg_id_supp
         '
         Me.leg_id_supp.HeaderText = "leg_id_supp"
         Me.leg_id_supp.Name = "leg_id_supp"
+        Me.leg_id_supp.Visible = False
         '
         'dgv_services
         '
