@@ -256,32 +256,35 @@ Public Class frm_customers_add
     End Sub
 #End Region
 #Region "controls / dgv_addr/faddr validated"
-    Private Sub dgv_addr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
-        Select Case dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_addr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated, dgv_addr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_addr.Columns(e.ColumnIndex).Name
             Case "addr_city"
                 ' Cities are stored in upper case. An empty cell (Nothing) is left as it is.
-                If dgv_addr.CurrentCell.Value IsNot Nothing Then
-                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString.ToUpper
+                If dgv_addr(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_addr(e.ColumnIndex, e.RowIndex).Value = dgv_addr(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If
         End Select
     End Sub
-    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated
-        Select Case dgv_faddr.Columns(dgv_faddr.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated, dgv_faddr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_faddr.Columns(e.ColumnIndex).Name
             Case "faddr_city"
-                If dgv_faddr.CurrentCell.Value IsNot Nothing Then
-                    dgv_faddr.CurrentCell.Value = dgv_faddr.CurrentCell.Value.ToString.ToUpper
+                If dgv_faddr(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_faddr(e.ColumnIndex, e.RowIndex).Value = dgv_faddr(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If
         End Select
     End Sub
-    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
-        Select Case dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated, dgv_contacts.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_contacts.Columns(e.ColumnIndex).Name
             Case "dgv_contacts_col_1"
-                If dgv_contacts.CurrentCell.Value IsNot Nothing Then
-                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString.ToUpper
+                If dgv_contacts(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_contacts(e.ColumnIndex, e.RowIndex).Value = dgv_contacts(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If

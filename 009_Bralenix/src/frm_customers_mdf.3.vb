@@ -436,17 +436,18 @@ Partial Public Class frm_customers_mdf
 
     End Sub
 
-    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
+    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated, dgv_addr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
 
-        Select Case dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+        Select Case dgv_addr.Columns(e.ColumnIndex).Name
 
             Case "addr_city"
 
                 ' City names are stored upper-case. A Nothing value is left as it is, because
                 ' ToString would fail on it.
-                If Not dgv_addr.CurrentCell.Value Is Nothing Then
+                If Not dgv_addr(e.ColumnIndex, e.RowIndex).Value Is Nothing Then
 
-                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString().ToUpper()
+                    dgv_addr(e.ColumnIndex, e.RowIndex).Value = dgv_addr(e.ColumnIndex, e.RowIndex).Value.ToString().ToUpper()
 
                 End If
 
@@ -456,15 +457,16 @@ Partial Public Class frm_customers_mdf
 
     End Sub
 
-    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated
+    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated, dgv_faddr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
 
-        Select Case dgv_faddr.Columns(dgv_faddr.CurrentCell.ColumnIndex).Name
+        Select Case dgv_faddr.Columns(e.ColumnIndex).Name
 
             Case "faddr_city"
 
-                If Not dgv_faddr.CurrentCell.Value Is Nothing Then
+                If Not dgv_faddr(e.ColumnIndex, e.RowIndex).Value Is Nothing Then
 
-                    dgv_faddr.CurrentCell.Value = dgv_faddr.CurrentCell.Value.ToString().ToUpper()
+                    dgv_faddr(e.ColumnIndex, e.RowIndex).Value = dgv_faddr(e.ColumnIndex, e.RowIndex).Value.ToString().ToUpper()
 
                 End If
 
@@ -474,16 +476,17 @@ Partial Public Class frm_customers_mdf
 
     End Sub
 
-    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
+    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated, dgv_contacts.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
 
-        Select Case dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+        Select Case dgv_contacts.Columns(e.ColumnIndex).Name
 
             ' This contact column is upper-cased on the same rule as city names.
             Case "dgv_contacts_col_1"
 
-                If Not dgv_contacts.CurrentCell.Value Is Nothing Then
+                If Not dgv_contacts(e.ColumnIndex, e.RowIndex).Value Is Nothing Then
 
-                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString().ToUpper()
+                    dgv_contacts(e.ColumnIndex, e.RowIndex).Value = dgv_contacts(e.ColumnIndex, e.RowIndex).Value.ToString().ToUpper()
 
                 End If
 

@@ -427,18 +427,19 @@ Partial Public Class frm_suppliers_add
     ''' The city is upper-cased once its cell is validated, using the current culture's casing
     ''' rules. For example, "lyon" becomes "LYON". An empty cell is left as it is.
     ''' </summary>
-    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
+    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated, dgv_addr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
 
         '/ Init sort et capital
-        Dim str_colname As String = dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+        Dim str_colname As String = dgv_addr.Columns(e.ColumnIndex).Name
 
         Select Case str_colname
 
             '/ CITY CAPITAL
             '/ =======================================================================================
             Case "addr_city"
-                If Not dgv_addr.CurrentCell.Value Is Nothing Then
-                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString.ToUpper()
+                If Not dgv_addr(e.ColumnIndex, e.RowIndex).Value Is Nothing Then
+                    dgv_addr(e.ColumnIndex, e.RowIndex).Value = dgv_addr(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper()
                 Else
                     Exit Sub
                 End If
@@ -450,11 +451,12 @@ Partial Public Class frm_suppliers_add
     ''' <summary>
     ''' The contact last name is upper-cased on validation, and an empty cell is left unchanged.
     ''' </summary>
-    Private Sub dgv_contacts_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
+    Private Sub dgv_contacts_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated, dgv_contacts.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
 
         '/ Init sort et capital
         '/ --------------------------------------------------------------------------------------------
-        Dim str_colname As String = dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+        Dim str_colname As String = dgv_contacts.Columns(e.ColumnIndex).Name
         '/ --------------------------------------------------------------------------------------------
 
         '/----------------------------------------------------------------------------------------------
@@ -463,8 +465,8 @@ Partial Public Class frm_suppliers_add
             '/ LASTNAME CAPITAL
             '/ =======================================================================================
             Case "dgv_contacts_col_1"
-                If Not dgv_contacts.CurrentCell.Value Is Nothing Then
-                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString.ToUpper()
+                If Not dgv_contacts(e.ColumnIndex, e.RowIndex).Value Is Nothing Then
+                    dgv_contacts(e.ColumnIndex, e.RowIndex).Value = dgv_contacts(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper()
                 Else
                     Exit Sub
                 End If

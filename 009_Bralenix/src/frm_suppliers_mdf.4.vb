@@ -360,15 +360,16 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     ' ========================================================================
-    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
-        Dim cur As String = dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_addr_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated, dgv_addr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Dim cur As String = dgv_addr.Columns(e.ColumnIndex).Name
 
         Select Case cur
             Case "addr_city"
-                If dgv_addr.CurrentCell.Value IsNot Nothing Then
+                If dgv_addr(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
                     ' The city is upper-cased after validation, so the stored value is in
                     ' capitals. An empty cell is left as is.
-                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString().ToUpper()
+                    dgv_addr(e.ColumnIndex, e.RowIndex).Value = dgv_addr(e.ColumnIndex, e.RowIndex).Value.ToString().ToUpper()
                 Else
                     Exit Sub
                 End If
@@ -376,15 +377,16 @@ Partial Public Class frm_suppliers_mdf
         End Select
     End Sub
     ' ========================================================================
-    Private Sub dgv_contacts_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
-        Dim cur As String = dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_contacts_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated, dgv_contacts.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Dim cur As String = dgv_contacts.Columns(e.ColumnIndex).Name
 
         Select Case cur
             Case "dgv_contacts_col_1"
-                If dgv_contacts.CurrentCell.Value IsNot Nothing Then
+                If dgv_contacts(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
                     ' The contact name in dgv_contacts_col_1 is upper-cased the same way. An empty
                     ' cell is left as is.
-                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString().ToUpper()
+                    dgv_contacts(e.ColumnIndex, e.RowIndex).Value = dgv_contacts(e.ColumnIndex, e.RowIndex).Value.ToString().ToUpper()
                 Else
                     Exit Sub
                 End If
