@@ -62,6 +62,9 @@ Partial Public Class frm_suppliers_add
             ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a grid
             ' in edit wrote its cell's text into the row the refill below puts there, the first supplier's (stored at the next save).
             m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
+            ' Mono (a host fault): the service's new row entered by Tab from the last service is a record of 0s, not blank: stored empty, it is cancelled (m_bnd.f_dgv_drop_0).
+            Dim drv_srv As DataRowView = m_bnd.bnds_srv.Current
+            If drv_srv IsNot Nothing AndAlso drv_srv.IsNew AndAlso drv_srv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then drv_srv.CancelEdit()
             '/ UPDATE VOLET POINTES
             '/ ===============================================================
             m_records.sub_supp_updt()
@@ -413,9 +416,11 @@ Partial Public Class frm_suppliers_add
             dgv_services.CurrentRow.Cells("dgv_services_col_id_tlng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_2"))
         End If
         '/ --------------------------------------------------------------------------------------------
-        ' Mono (a host fault): the service typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it;
-        ' Tab out of its last cell leaves the grid, which drops that row: it is ended before.
-        If dgv_services.CurrentCell.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then m_bnd.bnds_srv.EndEdit() : Me.BeginInvoke(New Action(Of BindingSource)(AddressOf m_bnd.sub_bnds_end), m_bnd.bnds_srv)
+        ' Mono (a host fault): the service typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it:
+        ' it is ended after its last cell, as in the other grids (ended inside Mono's own move, Return crashed in OnCellLeave); a service
+        ' stored already is not (the end, posted, ended the record of the new row clicked meanwhile, stored with its 0s).
+        ' The grid so rebuilt raises no DataBindingComplete, which puts its language names back.
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index AndAlso m_bnd.bnds_srv.Current IsNot Nothing AndAlso m_bnd.bnds_srv.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), dgv_services) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
 
     End Sub
 
@@ -747,9 +752,20 @@ Partial Public Class frm_suppliers_add
         ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow).
         If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
-    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
-        ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end).
-        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender)
+    Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
+        ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
+        ' a service's new row holds its 0s (m_bnd.f_dgv_drop_0), and its grid so rebuilt raises no DataBindingComplete, which puts its language names back once the click's move is done;
+        ' a click on the row itself (a language's list opened) moves off nothing (the service, dropped, took the language picked nowhere).
+        Dim drv As DataRowView = sender.DataSource.Current
+        If sender Is dgv_services AndAlso sender.CurrentCell IsNot Nothing AndAlso sender.HitTest(e.X, e.Y).RowIndex = sender.CurrentCell.RowIndex Then Exit Sub
+        If drv IsNot Nothing AndAlso drv.IsNew Then m_bnd.sub_dgv_click_end(sender) : If sender Is dgv_services Then m_bnd.f_dgv_drop_0(sender, drv) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+    End Sub
+    Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
+        ' As in the modify form: the names of the languages picked go back into the two pick columns (unbound); a row with none picked (0) is left.
+        For Each dgvr As DataGridViewRow In dgv_services.Rows
+            If dgvr.Cells("dgv_services_col_id_slng").Value > 0 Then dgvr.Cells("dgv_services_col_1").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_1"), dgvr.Cells("dgv_services_col_id_slng").Value)
+            If dgvr.Cells("dgv_services_col_id_tlng").Value > 0 Then dgvr.Cells("dgv_services_col_2").Value = fnc.f_dgv_cbx(dgvr.Cells("dgv_services_col_2"), dgvr.Cells("dgv_services_col_id_tlng").Value)
+        Next
     End Sub
 
     ''' <summary>
