@@ -873,4 +873,43 @@ Public Class CustomerSupplierTests
         Assert.Empty(tbl.Select("mail = 'gone@x.example'"))
     End Sub
 
+    ' Customers › Add › two addresses typed on with Tab from the first's country, the cities in lower case › Validate: both are stored,
+    ' the cities upper-cased (Tab went onto a visible id column, and the second address took the first's place; the city, upper-cased
+    ' as Mono raised CellValidated, before the cell's edit ended, was then replaced by the text typed).
+    <Fact>
+    Public Sub Add_two_addresses_typed_on_with_Tab_are_stored_with_their_cities_upper_cased()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Helios"
+        TypeWithTab(frm.dgv_addr, frm.dgv_addr.Rows(frm.dgv_addr.NewRowIndex).Cells(0), {"Lindenallee 8", "Haus 2", "10115", "berlin", "Germany", "Werkstrasse 1", "", "80331", "munich", "Germany"})
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim tbl As New ds_frm.tbl_addrDataTable : m_bnd.adpt_addr.Fill(tbl)
+        Assert.Equal({"Lindenallee 8 BERLIN", "Werkstrasse 1 MUNICH"}, tbl.Select("addr_1 LIKE '*e 8' OR addr_1 LIKE '*e 1'", "addr_1").Select(Function(r) r("addr_1") & " " & r("addr_city")))
+    End Sub
+
+    ' Customers › Modify › a contact typed into the new row, its surname in lower case, Tab to its notes › Validate: the surname is
+    ' stored upper-cased (upper-cased as Mono raised CellValidated, before the cell's edit ended, it was replaced by the text typed).
+    <Fact>
+    Public Sub Modify_a_contact_typed_with_Tab_is_stored_with_its_surname_upper_cased()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        AddCustomer("Acme", "", "info@acme.example") : gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(2) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_contacts
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_contacts_col_1").Index), {"roux", "anne", "", "", "", "", "n"})
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"ROUX"}, tbl.Select("cont_fname = 'anne'").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
 End Class
