@@ -750,7 +750,8 @@ Public Class CustomerSupplierTests
         dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
         Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each str_text In texts
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+            dgv.BeginEdit(True) : If str_text IsNot Nothing AndAlso dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = str_text ' Nothing: Tab alone (a tick cell has no text)
+            tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
         Next
         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
         For Each str_on In If(bln_click_back, {"OnMouseDown", "OnMouseUp"}, {})
@@ -910,6 +911,28 @@ Public Class CustomerSupplierTests
         frm_c.Close()
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
         Assert.Equal({"ROUX"}, tbl.Select("cont_fname = 'anne'").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
+    ' Suppliers › Add › Services: a service typed, Tab from its notes, a second typed, Tab › Validate: both are stored, and no empty one
+    ' (the end of the first, inside Mono's own move, rebuilt the grid, which put its current cell back on the first row: the second took
+    ' its place; the new row's record, entered by Tab, was stored with its 0s).
+    <Fact>
+    Public Sub Add_two_services_typed_on_with_Tab_are_stored_and_no_empty_one()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Zoe"
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
+        TypeWithTab(frm.dgv_services, frm.dgv_services.Rows(frm.dgv_services.NewRowIndex).Cells(0), srv("es-cs").Concat(srv("cs-en")).ToArray())
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.Close()
+        Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
+        Assert.Equal({"es-cs 1", "cs-en 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
 
 End Class
