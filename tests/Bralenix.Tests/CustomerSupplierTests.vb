@@ -935,4 +935,40 @@ Public Class CustomerSupplierTests
         Assert.Equal({"es-cs 1", "cs-en 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
 
+    ' Suppliers › Add › Services: a service typed, Tab from its notes, a click back on its notes corrected, a click on the new row, a
+    ' second service typed and ended by Return › Validate: both are stored (the Return ended the program: the service's end rebuilt the
+    ' grid inside Mono's own move, OnCellLeave).
+    <Fact>
+    Public Sub Add_a_service_note_corrected_then_a_second_service_ended_by_Return_are_stored()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Petra"
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_services
+        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(0), srv("fr-cs"))
+        Dim click = Sub(int_col As Integer, int_row As Integer)
+                        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(int_col, int_row, False)
+                        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+                        Next
+                        Application.DoEvents()
+                    End Sub
+        click(12, 0) : dgv.BeginEdit(True) : dgv.EditingControl.Text = "fr-cs legal"
+        Dim int_new As Integer = dgv.RowCount - 1
+        click(0, int_new)
+        TypeWithTab(dgv, dgv.Rows(int_new).Cells(0), srv(Nothing).Take(12).ToArray())
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "de-cs"
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.Close()
+        Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
+        Assert.Equal({"fr-cs legal 1", "de-cs 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
+    End Sub
+
 End Class
