@@ -256,32 +256,35 @@ Public Class frm_customers_add
     End Sub
 #End Region
 #Region "controls / dgv_addr/faddr validated"
-    Private Sub dgv_addr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated
-        Select Case dgv_addr.Columns(dgv_addr.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_addr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellValidated, dgv_addr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_addr.Columns(e.ColumnIndex).Name
             Case "addr_city"
                 ' Cities are stored in upper case. An empty cell (Nothing) is left as it is.
-                If dgv_addr.CurrentCell.Value IsNot Nothing Then
-                    dgv_addr.CurrentCell.Value = dgv_addr.CurrentCell.Value.ToString.ToUpper
+                If dgv_addr(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_addr(e.ColumnIndex, e.RowIndex).Value = dgv_addr(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If
         End Select
     End Sub
-    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated
-        Select Case dgv_faddr.Columns(dgv_faddr.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_faddr_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_faddr.CellValidated, dgv_faddr.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_faddr.Columns(e.ColumnIndex).Name
             Case "faddr_city"
-                If dgv_faddr.CurrentCell.Value IsNot Nothing Then
-                    dgv_faddr.CurrentCell.Value = dgv_faddr.CurrentCell.Value.ToString.ToUpper
+                If dgv_faddr(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_faddr(e.ColumnIndex, e.RowIndex).Value = dgv_faddr(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If
         End Select
     End Sub
-    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated
-        Select Case dgv_contacts.Columns(dgv_contacts.CurrentCell.ColumnIndex).Name
+    Private Sub dgv_contacts_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_contacts.CellValidated, dgv_contacts.CellEndEdit
+        ' Mono (a host fault): CellValidated comes before the cell's edit ends, and the text typed replaced the value upper-cased: upper-cased again once the edit ends
+        Select Case dgv_contacts.Columns(e.ColumnIndex).Name
             Case "dgv_contacts_col_1"
-                If dgv_contacts.CurrentCell.Value IsNot Nothing Then
-                    dgv_contacts.CurrentCell.Value = dgv_contacts.CurrentCell.Value.ToString.ToUpper
+                If dgv_contacts(e.ColumnIndex, e.RowIndex).Value IsNot Nothing Then
+                    dgv_contacts(e.ColumnIndex, e.RowIndex).Value = dgv_contacts(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper
                 Else
                     Exit Sub
                 End If
@@ -350,8 +353,9 @@ Public Class frm_customers_add
         dgv_bnk.CurrentRow.Cells("bnk_id_cust").Value = CInt(h_lbl_id.Text)
     End Sub
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_faddr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
-        ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow).
-        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
+        ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow);
+        ' a row stored already is not, as in the modify form (the end, posted, ended the record of the new row clicked meanwhile, stored empty).
+        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
     End Sub
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end).

@@ -822,7 +822,8 @@ Public Class CustomerSupplierTests
         dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
         Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each str_text In texts
-            dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+            dgv.BeginEdit(True) : If str_text IsNot Nothing AndAlso dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = str_text ' Nothing: Tab alone (a tick cell has no text)
+            tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
         Next
         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
         For Each str_on In If(bln_click_back, {"OnMouseDown", "OnMouseUp"}, {})
@@ -943,6 +944,103 @@ Public Class CustomerSupplierTests
         Dim tbl As New ds_frm.tbl_mailDataTable : m_bnd.adpt_mail.Fill(tbl)
         Assert.Single(tbl.Select("mail = 'new@x.example'"))
         Assert.Empty(tbl.Select("mail = 'gone@x.example'"))
+    End Sub
+
+    ' Customers › Add › two addresses typed on with Tab from the first's country, the cities in lower case › Validate: both are stored,
+    ' the cities upper-cased (Tab went onto a visible id column, and the second address took the first's place; the city, upper-cased
+    ' as Mono raised CellValidated, before the cell's edit ended, was then replaced by the text typed).
+    <Fact>
+    Public Sub Add_two_addresses_typed_on_with_Tab_are_stored_with_their_cities_upper_cased()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Helios"
+        TypeWithTab(frm.dgv_addr, frm.dgv_addr.Rows(frm.dgv_addr.NewRowIndex).Cells(0), {"Lindenallee 8", "Haus 2", "10115", "berlin", "Germany", "Werkstrasse 1", "", "80331", "munich", "Germany"})
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim tbl As New ds_frm.tbl_addrDataTable : m_bnd.adpt_addr.Fill(tbl)
+        Assert.Equal({"Lindenallee 8 BERLIN", "Werkstrasse 1 MUNICH"}, tbl.Select("addr_1 LIKE '*e 8' OR addr_1 LIKE '*e 1'", "addr_1").Select(Function(r) r("addr_1") & " " & r("addr_city")))
+    End Sub
+
+    ' Customers › Modify › a contact typed into the new row, its surname in lower case, Tab to its notes › Validate: the surname is
+    ' stored upper-cased (upper-cased as Mono raised CellValidated, before the cell's edit ended, it was replaced by the text typed).
+    <Fact>
+    Public Sub Modify_a_contact_typed_with_Tab_is_stored_with_its_surname_upper_cased()
+        TestSupport.OpenData()
+        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
+        frm_c.Show() : Application.DoEvents()
+        AddCustomer("Acme", "", "info@acme.example") : gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(2) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_contacts
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_contacts_col_1").Index), {"roux", "anne", "", "", "", "", "n"})
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_c.Close()
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"ROUX"}, tbl.Select("cont_fname = 'anne'").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
+    ' Suppliers › Add › Services: a service typed, Tab from its notes, a second typed, Tab › Validate: both are stored, and no empty one
+    ' (the end of the first, inside Mono's own move, rebuilt the grid, which put its current cell back on the first row: the second took
+    ' its place; the new row's record, entered by Tab, was stored with its 0s).
+    <Fact>
+    Public Sub Add_two_services_typed_on_with_Tab_are_stored_and_no_empty_one()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Zoe"
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
+        TypeWithTab(frm.dgv_services, frm.dgv_services.Rows(frm.dgv_services.NewRowIndex).Cells(0), srv("es-cs").Concat(srv("cs-en")).ToArray())
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.Close()
+        Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
+        Assert.Equal({"es-cs 1", "cs-en 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
+    End Sub
+
+    ' Suppliers › Add › Services: a service typed, Tab from its notes, a click back on its notes corrected, a click on the new row, a
+    ' second service typed and ended by Return › Validate: both are stored (the Return ended the program: the service's end rebuilt the
+    ' grid inside Mono's own move, OnCellLeave).
+    <Fact>
+    Public Sub Add_a_service_note_corrected_then_a_second_service_ended_by_Return_are_stored()
+        TestSupport.OpenData()
+        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
+        frm_s.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = "Petra"
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_services
+        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(0), srv("fr-cs"))
+        Dim click = Sub(int_col As Integer, int_row As Integer)
+                        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(int_col, int_row, False)
+                        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+                        Next
+                        Application.DoEvents()
+                    End Sub
+        click(12, 0) : dgv.BeginEdit(True) : dgv.EditingControl.Text = "fr-cs legal"
+        Dim int_new As Integer = dgv.RowCount - 1
+        click(0, int_new)
+        TypeWithTab(dgv, dgv.Rows(int_new).Cells(0), srv(Nothing).Take(12).ToArray())
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "de-cs"
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.Close()
+        Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
+        Assert.Equal({"fr-cs legal 1", "de-cs 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
 
 End Class
