@@ -346,11 +346,9 @@ Partial Public Class frm_suppliers_mdf
         ' -------------------------------------------------------------------------
         If dgv_services.CurrentCell.ColumnIndex = idx_str_ref Then
 
-            If IsNothing(dgv_services.CurrentRow.Cells("dgv_services_col_1").Value) Then
-                ' An empty source language pick stores 0 as the id. It is not left holding the
-                ' previous id.
-                dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = 0
-            Else
+            ' Mono (a host fault): the grid rebuilt as a new service ends (m_bnd.sub_dgv_add_end) ends its edit again on its source pick,
+            ' left without its name until the names are put back: an empty pick leaves the stored id as it is (it stored 0, the language lost).
+            If dgv_services.CurrentRow.Cells("dgv_services_col_1").Value & "" <> "" Then
                 dgv_services.CurrentRow.Cells("dgv_services_col_id_slng").Value = fnc.f_dgv_cbx(dgv_services.CurrentRow.Cells("dgv_services_col_1"))
             End If
         End If
