@@ -441,6 +441,24 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
+    ' Suppliers › Modify › Services: a service typed into the new row, Tab from its notes › Validate: it is stored with its source
+    ' language (the grid rebuilt as the service ended ended its edit again on its source pick, shown without its name: it stored 0).
+    <Fact>
+    Public Sub Modify_a_service_typed_on_with_Tab_is_stored_with_its_source_language()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Lingua")
+        gstr_pass_1 = frm_s.h_lbl_id.Text
+        Dim frm_sm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_sm.Show() : Application.DoEvents()
+        frm_sm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim dgv As DataGridView = frm_sm.dgv_services
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_services_col_1"), {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "es-cs"})
+        frm_sm.ActiveControl = frm_sm.bt_validate
+        frm_sm.bt_validate.PerformClick() : Application.DoEvents()
+        frm_s.Close()
+        Assert.Equal({"es-cs 1"}, m_bnd.adpt_srv.GetData().Select("id_supp = " & gstr_pass_1 & " AND srv_note = 'es-cs'").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
+    End Sub
+
     ' Cust. info (modal, as the estimates and orders screens open it): the card of a customer without invoicing address,
     ' opened after one with it, shows none.
     <Fact>
