@@ -310,13 +310,15 @@ Partial Public Class frm_orders_mdf
         ' Mono (a host fault): a line typed into the new row, or a line changed, is ended before a click moves off it (m_bnd.sub_dgv_end); entering its new row cancelled the line changed.
         ' Its grid rebuilt raises no DataBindingComplete: the names are put again, or a line's empty service cell would take the list's first.
         ' Mono (a host fault): its new row clicked into is a line; left with nothing typed, it is dropped, as Windows adds none (it was stored all 0). The same for the other grid, left by a click into this one.
-        ' Clicked again, it is kept: the only row of an empty grid is put in edit by the second click.
+        ' Clicked again, it is left to Mono, as in the add form (ended there, it was no new line any more: Tab from its quantity found no new row, and the next key ended the program in KeyPress).
+        ' The other grid is read only while ended (as frm_orders_add.dgv_detail_MouseDown): rebuilt, it began an edit and took the focus back, and the keys typed into an empty grid's first line changed its line.
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
-            If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) Then
-                Dim bln_new As Boolean = drv.IsNew AndAlso Not (dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position)
-                m_bnd.sub_dgv_end(dgv)
+            If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) AndAlso Not (drv.IsNew AndAlso dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
+                Dim bln_new As Boolean = drv.IsNew
+                dgv.ReadOnly = dgv IsNot sender : m_bnd.sub_dgv_end(dgv)
                 If bln_new Then m_bnd.f_dgv_drop_0(dgv, drv)
+                dgv.ReadOnly = False
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
