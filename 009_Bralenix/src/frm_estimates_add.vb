@@ -255,7 +255,7 @@ Public Class frm_estimates_add
             If str_maj_est = "Error" Then _
                 frm_estimates.lst_year.Visible = True : frm_estimates.lst_listing.Visible = True : Me.bt_cancel.PerformClick() : Exit Sub
             Dim drv As DataRowView = m_bnd.bnds_dtl.Current ' Mono (a host fault): the grid's new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped (it was stored all 0)
-            If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.ItemArray.Skip(4).All(Function(v) Val(v & "") = 0) Then drv.CancelEdit()
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso m_bnd.f_drv_0(drv, 4) Then drv.CancelEdit()
             dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             m_bnd.bnds_dtl.EndEdit()
             m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
@@ -338,8 +338,7 @@ Public Class frm_estimates_add
         sub_calcul()
         ' Mono (a host fault): the line typed into the new row stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: m_bnd.sub_dgv_add_end,
         ' as the orders' add form (ended by sub_bnds_end, the grid was rebuilt onto the line just ended, and the next line typed took its place). The names are put again.
-        Dim row_end As DataRow = dgv_detail.CurrentRow.DataBoundItem.Row
-        If dgv_detail.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv_detail.CurrentCell.Value & "") <> 0 AndAlso dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        m_bnd.sub_dgv_line_end(dgv_detail, int_qty, Sub() dgv_detail_DataBindingComplete(Nothing, Nothing))
     End Sub
     Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown
         ' Mono (a host fault): as in the orders' add form, a line typed into the new row is ended before a click on another row moves off it (m_bnd.sub_dgv_end);

@@ -397,7 +397,7 @@ Public Class frm_estimates_mdf
             ' dropping all edits.
             If str_valid = "error" Then frm_estimates.lst_listing.Visible = True : frm_estimates.lst_year.Visible = True : bt_cancel.PerformClick() : Exit Sub
             Dim drv As DataRowView = bnds_dtl.Current ' Mono (a host fault): the grid's new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped (it was stored all 0), as in the add form
-            If drv IsNot Nothing AndAlso drv.IsNew AndAlso drv.Row.ItemArray.Skip(4).All(Function(v) Val(v & "") = 0) Then drv.CancelEdit()
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso m_bnd.f_drv_0(drv, 4) Then drv.CancelEdit()
             dgv_detail.AllowUserToAddRows = False ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line
             ' Update runs before Fill so the refill reads back what was just saved.
             bnds_dtl.EndEdit() : adpt_dtl.Update(ds.tbl_dtl) : adpt_dtl.Fill(ds.tbl_dtl)
@@ -487,8 +487,7 @@ Public Class frm_estimates_mdf
         sub_calcul()
         ' Mono (a host fault): a line typed into the new row, left by Tab or Return from its quantity, stayed pending with no new row below (Tab walked into the ids):
         ' it is ended as in the add forms (m_bnd.sub_dgv_add_end), and the names put again.
-        Dim row_end As DataRow = dgv_detail.CurrentRow.DataBoundItem.Row
-        If dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(dgv_detail.CurrentCell.Value & "") <> 0 AndAlso dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail) : dgv_detail_DataBindingComplete1(Nothing, Nothing)))
+        m_bnd.sub_dgv_line_end(dgv_detail, int_col_qty, Sub() dgv_detail_DataBindingComplete1(Nothing, Nothing))
 
     End Sub
 

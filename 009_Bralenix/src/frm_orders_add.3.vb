@@ -448,8 +448,7 @@ Partial Public Class frm_orders_add
         ' The line is the grid's row whose cell ended, not the source's current record: a new row's quantity clicked, Mono ends that cell on the line above once it has added the new line (which was ended untyped, the same crash).
         ' A quantity left untyped (the new row's clicked, then another of its cells) ends no line: it was stored all 0; the line is ended by a click elsewhere or Validate, or dropped untyped.
         ' A line stored before, its quantity changed, is left as it is (ended so, Tab went onto the new row, which added an empty line).
-        Dim row_end As DataRow = Me.dgv_detail.CurrentRow.DataBoundItem.Row
-        If Me.dgv_detail.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail.CurrentCell.Value & "") <> 0 AndAlso Me.dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        m_bnd.sub_dgv_line_end(Me.dgv_detail, int_col_qty, Sub() dgv_detail_DataBindingComplete(Nothing, Nothing))
 
     End Sub
 
@@ -509,8 +508,7 @@ Partial Public Class frm_orders_add
         End Select
 
         sub_calcul()
-        Dim row_end As DataRow = Me.dgv_detail_costs.CurrentRow.DataBoundItem.Row
-        If Me.dgv_detail_costs.CurrentCell.ColumnIndex = int_col_qty AndAlso Val(Me.dgv_detail_costs.CurrentCell.Value & "") <> 0 AndAlso Me.dgv_detail_costs.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(Me.dgv_detail_costs) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing))) ' Mono (a host fault): as the detail grid
+        m_bnd.sub_dgv_line_end(Me.dgv_detail_costs, int_col_qty, Sub() dgv_detail_costs_DataBindingComplete(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
 
     End Sub
 

@@ -83,8 +83,7 @@ Partial Public Class frm_orders_mdf
         sub_calcul()
         ' Mono (a host fault): a line typed into the new row, left by Tab or Return from its quantity, stayed pending with no new row below (Tab walked into the ids):
         ' it is ended as in the add forms (m_bnd.sub_dgv_add_end), and the names put again.
-        Dim row_end As DataRow = dgv_detail.CurrentRow.DataBoundItem.Row
-        If dgv_detail.CurrentCell.ColumnIndex = int_col_id_qty AndAlso Val(dgv_detail.CurrentCell.Value & "") <> 0 AndAlso dgv_detail.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail) : dgv_detail_DataBindingComplete(Nothing, Nothing)))
+        m_bnd.sub_dgv_line_end(dgv_detail, int_col_id_qty, Sub() dgv_detail_DataBindingComplete(Nothing, Nothing))
 
     End Sub
 
@@ -136,8 +135,7 @@ Partial Public Class frm_orders_mdf
 
         sub_calcul()
         ' Mono (a host fault): as the detail grid.
-        Dim row_end As DataRow = dgv_detail_costs.CurrentRow.DataBoundItem.Row
-        If dgv_detail_costs.CurrentCell.ColumnIndex = int_col_id_qty AndAlso Val(dgv_detail_costs.CurrentCell.Value & "") <> 0 AndAlso dgv_detail_costs.CurrentRow.DataBoundItem.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If m_bnd.bnds_dtl_cst.Current IsNot Nothing AndAlso m_bnd.bnds_dtl_cst.Current.Row Is row_end Then m_bnd.sub_dgv_add_end(dgv_detail_costs) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)))
+        m_bnd.sub_dgv_line_end(dgv_detail_costs, int_col_id_qty, Sub() dgv_detail_costs_DataBindingComplete(Nothing, Nothing))
 
     End Sub
 

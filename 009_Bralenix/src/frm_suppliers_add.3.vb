@@ -62,9 +62,9 @@ Partial Public Class frm_suppliers_add
             ' Mono (a host fault): a grid rebuilt by the save moves its current cell onto its new row, which adds an empty line; a grid
             ' in edit wrote its cell's text into the row the refill below puts there, the first supplier's (stored at the next save).
             m_bnd.sub_dgv_save_end(dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services)
-            ' Mono (a host fault): the service's new row entered by Tab from the last service is a record of 0s, not blank: stored empty, it is cancelled (m_bnd.f_dgv_drop_0).
+            ' Mono (a host fault): the service's new row entered by Tab from the last service is a record of 0s, not blank: stored empty, it is cancelled (m_bnd.f_drv_0, the test of m_bnd.f_dgv_drop_0).
             Dim drv_srv As DataRowView = m_bnd.bnds_srv.Current
-            If drv_srv IsNot Nothing AndAlso drv_srv.IsNew AndAlso drv_srv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then drv_srv.CancelEdit()
+            If drv_srv IsNot Nothing AndAlso drv_srv.IsNew AndAlso m_bnd.f_drv_0(drv_srv, 2) Then drv_srv.CancelEdit()
             '/ UPDATE VOLET POINTES
             '/ ===============================================================
             m_records.sub_supp_updt()

@@ -242,9 +242,16 @@ Partial Module m_bnd
   ''' after its two ids 0), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
   ''' </summary>
   Friend Function f_dgv_drop_0(ByVal dgv As DataGridView, ByVal drv As DataRowView) As Boolean
-    If Not drv.Row.ItemArray.Skip(2).All(Function(v) Val(v & "") = 0) Then Return False
+    If Not f_drv_0(drv, 2) Then Return False
     dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
     Return True
+  End Function
+
+  ''' <summary>
+  ''' A grid's record with nothing typed: every value after its first int_ids ids 0 (f_dgv_drop_0; the untyped new line a form's Validate drops).
+  ''' </summary>
+  Friend Function f_drv_0(ByVal drv As DataRowView, ByVal int_ids As Integer) As Boolean
+    Return drv.Row.ItemArray.Skip(int_ids).All(Function(v) Val(v & "") = 0)
   End Function
 
   ''' <summary>
@@ -267,6 +274,17 @@ Partial Module m_bnd
     dgv.DataSource.EndEdit()
     dgv.AllowUserToAddRows = True : dgv.ReadOnly = False
     If bln_next Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(If(TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn, 1, 0))
+  End Sub
+
+  ''' <summary>
+  ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
+  ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
+  ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
+  ''' puts its names back.
+  ''' </summary>
+  Friend Sub sub_dgv_line_end(ByVal dgv As DataGridView, ByVal int_qty As Integer, ByVal a_names As MethodInvoker)
+    Dim row_end As DataRow = dgv.CurrentRow.DataBoundItem.Row
+    If dgv.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv.CurrentCell.Value & "") <> 0 AndAlso dgv.CurrentRow.DataBoundItem.IsNew Then dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.Row Is row_end Then sub_dgv_add_end(dgv) : a_names()))
   End Sub
 
   ''' <summary>
