@@ -6,7 +6,7 @@ Public Class frm_estimates_add
     Private Sub frm_estimates_add_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not Me.Modal Then Me.Dispose() ' sub_open_modal disposes it: Mono's modal loop breaks on a form disposed while closing
         m_bnd.bnds_est.CancelEdit() ' Mono (a host fault): its Close validates every box, which writes this form's boxes into the current estimate
-        If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SetSelected(0, True) ' none before the first estimate
+        If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SetSelected(0, True) : frm_estimates.lst_listing_SelectedValueChanged(Nothing, Nothing) ' none before the first estimate. Mono (a host fault): the year list refilled by the save put the screen on the year's first estimate, and the listing, left on its first line, raised no change: the screen's id is the listing's
         frm_estimates.sub_flt()
     End Sub
     ''' <summary>
@@ -344,7 +344,14 @@ Public Class frm_estimates_add
         ' Mono (a host fault): as in the orders' add form, a line typed into the new row is ended before a click on another row moves off it (m_bnd.sub_dgv_end);
         ' left to Mono's move, its grid was rebuilt inside that move, which ended the program (OnCellEnter). Read only meanwhile, the grid rebuilt begins no edit
         ' (the line's service then showed blank); the names are put again.
-        If m_bnd.bnds_dtl.Current IsNot Nothing AndAlso m_bnd.bnds_dtl.Current.IsNew AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position Then dgv_detail.ReadOnly = True : m_bnd.sub_dgv_end(dgv_detail) : dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
+        ' Mono (a host fault): its new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped
+        ' (it was stored all 0), as m_bnd.f_dgv_drop_0 drops one (whose test stops at the line's id_est).
+        Dim drv As DataRowView = m_bnd.bnds_dtl.Current
+        If drv IsNot Nothing AndAlso drv.IsNew AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position Then
+            dgv_detail.ReadOnly = True : m_bnd.sub_dgv_end(dgv_detail)
+            If m_bnd.f_drv_0(drv, 4) Then dgv_detail.CurrentCell = Nothing : drv.Row.Delete() : m_bnd.bnds_dtl.ResetBindings(False)
+            dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
+        End If
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod

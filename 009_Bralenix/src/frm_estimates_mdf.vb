@@ -121,7 +121,7 @@ Public Class frm_estimates_mdf
             Case "0"
             ' Any id_ord other than "0" blocks editing. The form moves off screen, the message
             ' shows the order number and the form closes.
-            Case Else : Me.Left = -20000 : msg.sub_msg_331(frm_estimates.txt_order_nb.Text, gstr_appli) : Me.Close()
+            Case Else : Me.Left = -20000 : msg.sub_msg_331(frm_estimates.txt_order_nb.Text, gstr_appli) : txt_1.CausesValidation = False : Me.Close() : Exit Sub ' the form loads no further (as the orders' modify form); Mono (a host fault): its Close validates every box, and the number box, not yet filled, was refused
         End Select
 
         'charger cette valeur
@@ -418,11 +418,13 @@ Public Class frm_estimates_mdf
             frm_estimates.lst_year.Text = str_est_rate
             ' CInt throws if str_id_est is empty, which goes to the Catch.
             frm_estimates.lst_listing.SelectedValue = CInt(str_id_est)
+            frm_estimates.lst_listing_SelectedValueChanged(Nothing, Nothing) : frm_estimates.sub_flt() ' Mono (a host fault): the year list refilled by the save put the screen (and this form) on the year's first estimate, and the listing, left on this one, raised no change: the screen's id is the listing's, as in the add form
             frm_estimates.sub_calcul()
             frm_estimates.tbc_1.SelectTab(0)
             frm_estimates.lst_year.Visible = True
             frm_estimates.lst_listing.Visible = True
 
+            txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and a number changed now exists (as the add form)
             Me.Close()
 
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / bt_validate", Err.Description, gstr_appli) : sub_cancel()
@@ -541,7 +543,13 @@ Public Class frm_estimates_mdf
 
     Private Sub dgv_detail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_detail.MouseDown
         ' Mono (a host fault): a line typed into the new row is ended before a click moves off it (m_bnd.sub_dgv_end).
-        If bnds_dtl.Current IsNot Nothing AndAlso bnds_dtl.Current.IsNew Then m_bnd.sub_dgv_end(dgv_detail) : dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
+        ' Mono (a host fault): its new row entered (Tab or Return from a line's last cell) is a line; left untyped, it is dropped (it was stored all 0), as in the add form.
+        Dim drv As DataRowView = bnds_dtl.Current
+        If drv IsNot Nothing AndAlso drv.IsNew Then
+            m_bnd.sub_dgv_end(dgv_detail)
+            If m_bnd.f_drv_0(drv, 4) Then dgv_detail.CurrentCell = Nothing : drv.Row.Delete() : bnds_dtl.ResetBindings(False)
+            dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
+        End If
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded
