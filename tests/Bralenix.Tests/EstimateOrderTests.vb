@@ -909,4 +909,73 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 75: Estimates › Add and Modify, a click on an earlier line after Tab from a new line; the screen after Add or Modify › Validate;
+    ' Modify of a converted estimate.
+
+    ' A line typed by keys, Tab from its quantity (onto the new row), then a click on the first line's quantity: no all-0 line is stored
+    ' (the new row's line, ended by the click, was stored so).
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub A_click_on_an_earlier_line_after_Tab_from_a_new_lines_quantity_stores_no_empty_line(bln_mdf As Boolean)
+        Dim frm As frm_estimates = f_open(1)
+        Dim typing As Action(Of Form) = Sub(f)
+                                            Dim dgv As DataGridView = f.Controls.Find("dgv_detail", True)(0)
+                                            sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "3", "40"})
+                                            sub_click(dgv, 0, "qty")
+                                        End Sub
+        If bln_mdf Then
+            f_add_est("Manual")
+            sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                                  mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                                  typing(mdf) : sub_validate(mdf)
+                                              End Sub)
+            frm.bt_modify.PerformClick() : Application.DoEvents()
+        Else
+            sub_add_est_keys(typing)
+        End If
+        Assert.Equal(If(bln_mdf, {"120", "60", "120"}, {"120"}), m_bnd.adpt_dtl.GetData().Select(Function(r) CStr(r("dtl_total"))))
+        frm.Close()
+    End Sub
+
+    ' Estimates of two years; after Add › Validate, then Modify › Validate of the listing's first, the screen is on that estimate with
+    ' its total formatted, and no number question (the year list refilled by the save put the screen on the year's first estimate).
+    <Fact>
+    Public Sub After_add_and_modify_the_screen_shows_the_estimate_selected_with_no_number_question()
+        Dim frm As frm_estimates = f_open(1)
+        For Each str_date In {"10/10/2025", Today.ToShortDateString, Today.ToShortDateString}
+            sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                                  add.rb_registred.Checked = True : add.rb_registred.PerformClick()
+                                                  add.lst_customers.SelectedValue = 1
+                                                  add.txt_date.Text = str_date : sub_leave(add, "txt_date")
+                                                  sub_line(add, add.dgv_detail, m_bnd.ds.tbl_dtl, "id_est", add.h_lbl_id.Text, 0.5D, 3)
+                                                  sub_validate(add)
+                                              End Sub)
+            frm.bt_add.PerformClick() : Application.DoEvents()
+        Next
+        Dim lst_seen As New List(Of String) From {frm.lst_listing.Text & " " & frm.txt_1.Text}
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.txt_object.Text = "Changed" : mdf.txt_object.DataBindings("Text").WriteValue()
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        lst_seen.Add(frm.lst_listing.Text & " " & frm.txt_1.Text & " " & frm.txt_totalht.Text & " " & TestSupport.Shown.Count)
+        Dim str_nb = m_bnd.adpt_est.GetData().FindByid_est(3).est_nb
+        Assert.Equal({str_nb & " " & str_nb, str_nb & " " & str_nb & " " & FormatNumber(1.5, 2) & " 0"}, lst_seen)
+        frm.Close()
+    End Sub
+
+    ' Modify of an estimate converted into an order: its one message (a second one, on the number, followed).
+    <Fact>
+    Public Sub Modify_of_a_converted_estimate_shows_its_one_message()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Manual")
+        TestSupport.AnswerDialogs()
+        frm.bt_option.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Single(TestSupport.Shown) : Assert.Contains(frm.txt_order_nb.Text, TestSupport.Shown(0))
+        frm.Close()
+    End Sub
+
 End Class
