@@ -277,6 +277,17 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), a modify form's CellEndEdit: a row ended from its last cell (int_row) is ended by sub_dgv_add_end, posted. Return from
+  ''' the last cell of a record typed into the new row went down onto the grid's new row below it (there once a row before was ended) and began
+  ''' an edit there: the end took that row away with its cell in edit, the grid kept it as current cell, and the next click hung the program
+  ''' (OnGotFocus). That edit is cancelled first.
+  ''' </summary>
+  Friend Sub sub_dgv_mdf_end(ByVal dgv As DataGridView, ByVal int_row As Integer)
+    If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex <> int_row AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then dgv.CancelEdit()
+    sub_dgv_add_end(dgv)
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
   ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
   ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
