@@ -345,11 +345,11 @@ Public Class frm_estimates_add
         ' left to Mono's move, its grid was rebuilt inside that move, which ended the program (OnCellEnter). Read only meanwhile, the grid rebuilt begins no edit
         ' (the line's service then showed blank); the names are put again.
         ' Mono (a host fault): its new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped
-        ' (it was stored all 0), as m_bnd.f_dgv_drop_0 drops one (whose test stops at the line's id_est).
+        ' (it was stored all 0), by m_bnd.f_dgv_drop_0.
         Dim drv As DataRowView = m_bnd.bnds_dtl.Current
         If drv IsNot Nothing AndAlso drv.IsNew AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position Then
             dgv_detail.ReadOnly = True : m_bnd.sub_dgv_end(dgv_detail)
-            If m_bnd.f_drv_0(drv, 4) Then dgv_detail.CurrentCell = Nothing : drv.Row.Delete() : m_bnd.bnds_dtl.ResetBindings(False)
+            m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
         End If
     End Sub

@@ -547,7 +547,7 @@ Public Class frm_estimates_mdf
         Dim drv As DataRowView = bnds_dtl.Current
         If drv IsNot Nothing AndAlso drv.IsNew Then
             m_bnd.sub_dgv_end(dgv_detail)
-            If m_bnd.f_drv_0(drv, 4) Then dgv_detail.CurrentCell = Nothing : drv.Row.Delete() : bnds_dtl.ResetBindings(False)
+            m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
         End If
     End Sub

@@ -239,10 +239,10 @@ Partial Module m_bnd
 
   ''' <summary>
   ''' Mono (a host fault): a grid's new row clicked into is a record; left with nothing typed (every value
-  ''' after its two ids 0), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
+  ''' after its int_ids ids 0, two unless given), it is dropped, as Windows adds none (it was stored all 0). True once dropped.
   ''' </summary>
-  Friend Function f_dgv_drop_0(ByVal dgv As DataGridView, ByVal drv As DataRowView) As Boolean
-    If Not f_drv_0(drv, 2) Then Return False
+  Friend Function f_dgv_drop_0(ByVal dgv As DataGridView, ByVal drv As DataRowView, Optional ByVal int_ids As Integer = 2) As Boolean
+    If Not f_drv_0(drv, int_ids) Then Return False
     dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
     Return True
   End Function
