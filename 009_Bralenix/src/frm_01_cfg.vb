@@ -126,8 +126,12 @@ Partial Public Class frm_01_cfg
 
     End Sub
     Friend Overridable Sub dgv_list_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_list.CellEndEdit
-
-
+        ' Mono (a host fault): a row typed into the new row, left by Return or Tab from its last cell shown, stayed pending with no new row below: the next
+        ' row typed replaced it, and the text typed after Tab went nowhere. It is ended as in the line grids (m_bnd.sub_dgv_add_end), which goes onto the new
+        ' row, if still the record typed (not on Add, whose move onto the new row ends the cell left, nor once saved or cancelled).
+        Dim drv As DataRowView = If(dgv_list.DataSource Is Nothing, Nothing, dgv_list.DataSource.Current)
+        If drv Is Nothing OrElse Not drv.IsNew OrElse e.RowIndex <> dgv_list.DataSource.Position OrElse e.ColumnIndex <> dgv_list.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible).Index Then Exit Sub
+        BeginInvoke(New MethodInvoker(Sub() If dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso dgv_list.DataSource.Current.Row Is drv.Row Then m_bnd.sub_dgv_add_end(dgv_list)))
     End Sub
     Friend Overridable Sub dgv_list_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgv_list.CellValidating
 
@@ -364,6 +368,7 @@ Partial Public Class frm_01_cfg
                 dgv_list_col_2.Width = dgv_list.Width * 0.3
                 dgv_list_col_3.Width = dgv_list.Width * 0.35
                 dgv_list_col_4.Width = dgv_list.Width * 0.15
+                dgv_list_col_id.Visible = False ' as in the other editors: shown, Tab reached it (its SendKeys skip did not move under Mono), and the next Modify ended the program
 
             Case Else
                 'width
