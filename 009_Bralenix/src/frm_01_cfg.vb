@@ -1,8 +1,10 @@
-Partial Public Class frm_01_cfg
+﻿Partial Public Class frm_01_cfg
     ' Set while a derived form's CellValidating commits the edit (see there)
     Friend bol_commit As Boolean
     ' Set when a derived form's CellValidating refuses a cell as the grid is left (f_refuse)
     Friend bol_refused As Boolean
+    ' The record the grid added for its new row, until a key is typed into the grid (f_drv_untyped)
+    Private row_untyped As DataRow
     ''' <summary>
     ''' Opacity is zeroed so the window stays invisible while it is sized and styled. Nothing in
     ''' this class raises it again, so a derived form must restore it, for example in Shown, or the
@@ -62,8 +64,8 @@ Partial Public Class frm_01_cfg
     ''' </summary>
     Friend Overridable Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
         ' Mono (a host fault): a row typed into the new row stays pending with no new row under it, so Add went back onto it and
-        ' the next text replaced it. It is ended first (m_bnd.sub_dgv_end): the grid is rebuilt with a new row at its end.
-        If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
+        ' the next text replaced it. It is ended first (m_bnd.sub_dgv_end): the grid is rebuilt with a new row at its end. One left untyped is dropped (f_drop_untyped).
+        If Not f_drop_untyped() AndAlso dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
     End Sub
     Friend Overridable Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
         ' Mono (a host fault): in add mode its grid would count the record an override cancels as its new row and crash, and
@@ -79,6 +81,7 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub bt_validate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_validate.Click
         ' Moving focus off the grid ends any open cell edit, which raises its validation events
         ' before an override saves. An override should call this base first.
+        f_drop_untyped()
         dgv_list.AllowUserToAddRows = False ' Mono (a host fault): its grid counts the record typed last as its new row, and the blank-row removal skipped it; the new row goes first, as on validate
         bt_validate.Focus()
     End Sub
@@ -134,7 +137,9 @@ Partial Public Class frm_01_cfg
         BeginInvoke(New MethodInvoker(Sub() If dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso dgv_list.DataSource.Current.Row Is drv.Row Then m_bnd.sub_dgv_add_end(dgv_list)))
     End Sub
     Friend Overridable Sub dgv_list_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgv_list.CellValidating
-
+        ' Mono (a host fault): Add clicked on the record of the grid's new row, untyped (entered by Return or Tab), checked it: a false "Mandatory data!".
+        ' Read only meanwhile (until Add's mode), the editors' checks let it go; Add drops it (f_drop_untyped).
+        If ActiveControl Is bt_add AndAlso dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso f_drv_untyped(dgv_list.DataSource.Current) Then dgv_list.ReadOnly = True
     End Sub
     Friend Overridable Sub dgv_list_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_list.CellValidated
 
@@ -182,20 +187,37 @@ Partial Public Class frm_01_cfg
     Private Sub dgv_list_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dgv_list.Validating
         e.Cancel = bol_refused : bol_refused = False
     End Sub
+    ' A key typed into the grid (KeyPreview): the record of its new row is then kept, even at its columns' defaults (a VAT rate 0 typed).
+    Private Sub frm_01_cfg_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
+        If dgv_list.ContainsFocus AndAlso Not Char.IsControl(e.KeyChar) Then row_untyped = Nothing
+    End Sub
+    ' The record of the grid's new row with nothing typed into it: its columns at their defaults (a VAT rate's 0), no key typed since the grid added it.
+    Private Function f_drv_untyped(ByVal drv As DataRowView) As Boolean
+        Return drv.Row Is row_untyped AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName).Equals(c.DefaultValue))
+    End Function
+    ' Mono (a host fault): the record of the grid's new row, entered by Return or Tab (or Add) and left untyped, was stored (a VAT rate 0) or ended as Add or
+    ' Validate was clicked (the grid left ends it). It is dropped, as Windows adds none: cancelled while pending, the grid out of add mode first, as on Cancel. True once dropped.
+    Private Function f_drop_untyped() As Boolean
+        Dim drv As DataRowView = If(dgv_list.DataSource Is Nothing, Nothing, dgv_list.DataSource.Current)
+        If drv Is Nothing OrElse Not f_drv_untyped(drv) Then Return False
+        If drv.IsNew Then dgv_list.AllowUserToAddRows = False : m_bnd.sub_dgv_cancel(dgv_list) Else dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
+        Return True
+    End Function
     ' Mono (a host fault): its grid raises no DefaultValuesNeeded; the row the user adds gets its defaults here.
     Private Sub dgv_list_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.UserAddedRow
         dgv_list_DefaultValuesNeeded(sender, e)
+        row_untyped = If(dgv_list.DataSource?.Current Is Nothing, Nothing, dgv_list.DataSource.Current.Row)
     End Sub
     ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
     ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave. One left blank is dropped unchecked (read
     ' only meanwhile, as the editors' cell checks let it go): its "Mandatory data!" came back on each row the grid's rebuild moved over.
-    ' One left with its columns' defaults (a VAT rate's 0) is dropped too, as Windows adds none: it was stored.
+    ' One left untyped, with its columns' defaults (a VAT rate's 0), is dropped too, as Windows adds none: it was stored (a 0 typed is kept: f_drv_untyped).
     Private Sub dgv_list_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_list.MouseDown
         If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
             Dim drv As DataRowView = dgv_list.DataSource.Current
             dgv_list.ReadOnly = m_bnd.f_drv_blank(drv)
             m_bnd.sub_dgv_click_end(dgv_list)
-            If drv.Row.RowState = DataRowState.Added AndAlso drv.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.ColumnName.StartsWith("id_") OrElse drv(c.ColumnName).Equals(c.DefaultValue)) Then dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
+            If drv.Row.RowState = DataRowState.Added AndAlso f_drv_untyped(drv) Then dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
             dgv_list.ReadOnly = False
         End If
     End Sub

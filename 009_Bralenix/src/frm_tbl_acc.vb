@@ -256,6 +256,19 @@ Public Class frm_tbl_acc
 
     End Sub
 
+    Friend Overrides Sub dgv_list_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+        MyBase.dgv_list_CellEnter(sender, e)
+
+        Dim str_col_name As String = dgv_list.Columns(dgv_list.CurrentCell.ColumnIndex).Name
+
+        Select Case str_col_name
+            Case "dgv_list_col_id"
+                ' The id column is skipped with a Tab, so the generated id cannot be typed over.
+                SendKeys.Send("{TAB}")
+        End Select
+
+    End Sub
+
     Friend Overrides Sub dgv_list_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
 
