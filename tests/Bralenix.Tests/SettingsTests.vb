@@ -645,4 +645,51 @@ Public Class SettingsTests
         Assert.Equal(str_vat, String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
     End Sub
 
+    ' Jobs 52-57 (issue 79): in one Add, a category typed and ended by Return, then a second typed: both stored (the second replaced the first).
+    <Fact>
+    Public Sub Two_categories_typed_in_one_Add_the_first_ended_by_Return_are_both_stored()
+        Mdi()
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   Click(frm.bt_add)
+                                   For Each str_cat In {"DUBBING", "SUBTITLING"}
+                                       If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                       dgv.EditingControl.Text = str_cat : Application.DoEvents()
+                                       GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
+                                   Next
+                                   Click(frm.bt_validate)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_cat)
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "DUBBING", "SUBTITLING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
+    End Sub
+
+    ' Job 56 (issue 79): Add, a VAT rate 0 typed (a key), then a click on the first row: the 0 is stored (it was dropped as untyped).
+    <Fact>
+    Public Sub Vat_rate_0_typed_then_a_click_on_the_first_row_is_stored()
+        Mdi()
+        OnShown("frm_tbl_vat_rate", Sub(f)
+                                        Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
+                                        frm.bt_modify_Click(Nothing, Nothing)
+                                        Click(frm.bt_add)
+                                        If dgv.EditingControl Is Nothing Then dgv.BeginEdit(True)
+                                        GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, {New KeyPressEventArgs("0"c)})
+                                        dgv.EditingControl.Text = "0" : Application.DoEvents()
+                                        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(dgv.CurrentCell.ColumnIndex, 0, False)
+                                        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                                            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+                                        Next
+                                        Application.DoEvents()
+                                        Click(frm.bt_validate)
+                                    End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_vat_rate)
+        Dim tbl As New ds_frm.tbl_vatDataTable
+        m_bnd.adpt_vat.Fill(tbl)
+        Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
+    End Sub
+
 End Class
