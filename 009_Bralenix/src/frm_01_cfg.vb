@@ -1,4 +1,4 @@
-﻿Partial Public Class frm_01_cfg
+Partial Public Class frm_01_cfg
     ' Set while a derived form's CellValidating commits the edit (see there)
     Friend bol_commit As Boolean
     ' Set when a derived form's CellValidating refuses a cell as the grid is left (f_refuse)
