@@ -909,4 +909,22 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify, an order with no cost line: one click into the empty cost grid's supplier leaves the keys to that cell (they changed the order grid's current line, or landed on the tick).
+    <Fact>
+    Public Sub One_click_into_an_empty_cost_grid_in_modify_leaves_the_keys_to_the_cell_clicked()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website")
+        m_bnd.ds.tbl_dtl_cst.Rows(0).Delete() : m_bnd.adpt_dtl_cst.Update(m_bnd.ds.tbl_dtl_cst)
+        Dim str_seen As String = ""
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           mdf.dgv_detail.Focus() : sub_click(mdf.dgv_detail_costs, 0, "supp_lst") : Application.DoEvents()
+                                           str_seen = mdf.dgv_detail_costs.ContainsFocus & " " & mdf.dgv_detail_costs.CurrentCell?.OwningColumn.Name
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal("True col_cst_supp_lst", str_seen)
+        frm.Close()
+    End Sub
+
 End Class
