@@ -369,7 +369,9 @@ Public Class FormHelpers
                 If a_txtbox.Text = "" Then
                     a_txtbox.Focus()
                     ' Mono (a host fault): left by a click, the box clicked takes the mouse only once the caller's message is closed, whose button up it never gets: the next click went to it
-                    If Control.MouseButtons <> MouseButtons.None AndAlso a_txtbox.FindForm().ActiveControl IsNot Nothing Then AddHandler a_txtbox.FindForm().ActiveControl.MouseDown, AddressOf sub_capture_off
+                    Dim ctl As Control = a_txtbox.FindForm().ActiveControl
+                    If ctl IsNot Nothing AndAlso TypeOf ctl.Parent Is ComboBox Then ctl = ctl.Parent ' an editable list's text box hands its button down on to the list, which takes the mouse last
+                    If Control.MouseButtons <> MouseButtons.None AndAlso ctl IsNot Nothing Then AddHandler ctl.MouseDown, AddressOf sub_capture_off
                     Return "exit"
                 Else
                     Return "ok"
