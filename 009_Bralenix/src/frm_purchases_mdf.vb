@@ -465,7 +465,7 @@ Public Class frm_purchases_mdf
             frm_purchases.lst_year.Visible = True
             frm_purchases.lst_listing.Visible = True
 
-            Me.Close()
+            txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box (the number, just saved, would be found as another's)
 
         Catch ex As Exception
 
@@ -527,6 +527,7 @@ Public Class frm_purchases_mdf
             str_id_prch = frm_purchases.h_lbl_id.Text : str_id_supp = frm_purchases.h_lbl_id_supp.Text
 
             bnds_prch.Filter = "[id_prch] = '" & CInt(str_id_prch) & "'"
+            CType(bnds_prch.Current, DataRowView).BeginEdit() ' Mono (a host fault): its row is not held in edit, so each box validated wrote it and put back the flag, supplier and number set in code
 
             lst_suppliers.SelectedValue = CInt(str_id_supp) ' the list holds numbers (Mono matches no text)
 
