@@ -419,13 +419,13 @@ Public Class frm_estimates_mdf
             ' CInt throws if str_id_est is empty, which goes to the Catch.
             frm_estimates.lst_listing.SelectedValue = CInt(str_id_est)
             frm_estimates.lst_listing_SelectedValueChanged(Nothing, Nothing) : frm_estimates.sub_flt() ' Mono (a host fault): the year list refilled by the save put the screen (and this form) on the year's first estimate, and the listing, left on this one, raised no change: the screen's id is the listing's, as in the add form
-            frm_estimates.sub_calcul()
             frm_estimates.tbc_1.SelectTab(0)
             frm_estimates.lst_year.Visible = True
             frm_estimates.lst_listing.Visible = True
 
             txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and a number changed now exists (as the add form)
             Me.Close()
+            frm_estimates.sub_calcul() ' Mono (a host fault): its Close validates every box into the estimate, which showed its total unformatted again (a middle one of the listing)
 
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / bt_validate", Err.Description, gstr_appli) : sub_cancel()
         End Try

@@ -996,4 +996,16 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 75: Modify › Validate of a middle estimate of the listing shows its total formatted (the modify form's Close wrote it back unformatted).
+    <Fact>
+    Public Sub After_modify_of_a_middle_estimate_the_screen_shows_its_total_formatted()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("A") : f_add_est("B") : f_add_est("C")
+        frm.lst_listing.SelectedValue = 2 : Application.DoEvents()
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf) sub_validate(mdf))
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal(frm.lst_listing.Text & " " & FormatNumber(180, 2), frm.txt_1.Text & " " & frm.txt_totalht.Text)
+        frm.Close()
+    End Sub
+
 End Class
