@@ -527,7 +527,7 @@ Public Class frm_purchases_mdf
             str_id_prch = frm_purchases.h_lbl_id.Text : str_id_supp = frm_purchases.h_lbl_id_supp.Text
 
             bnds_prch.Filter = "[id_prch] = '" & CInt(str_id_prch) & "'"
-            CType(bnds_prch.Current, DataRowView).BeginEdit() ' Mono (a host fault): its row is not held in edit, so each box validated wrote it and put back the flag, supplier and number set in code
+            CType(bnds_prch.Current, DataRowView).Row.BeginEdit() ' Mono (a host fault): its row is not held in edit, so each box validated wrote it and put back the flag, supplier and number set in code (the row's own BeginEdit: the view's waits for a box written, and after Cancel none was)
 
             lst_suppliers.SelectedValue = CInt(str_id_supp) ' the list holds numbers (Mono matches no text)
 

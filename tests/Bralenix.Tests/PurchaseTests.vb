@@ -366,4 +366,26 @@ Public Class PurchaseTests
         Assert.Equal({"O-2_Del", "O-2_Del", "Second"}, {frm.lst_listing.Text, frm.txt_1.Text, frm.txt_object.Text})
     End Sub
 
+    <Fact>
+    Public Sub Modify_Cancel_then_another_supplier_and_Validate_stores_the_purchase_under_it()
+        Dim frm = f_data()
+        sub_add(frm)
+        Dim row_supp = m_bnd.ds.tbl_supp.NewRow() : row_supp("supp_name") = "Echo" : row_supp("supp_compl") = ""
+        m_bnd.ds.tbl_supp.Rows.Add(row_supp)
+        m_records.sub_supp_updt() : m_bnd.adpt_supp_listing.Fill(m_bnd.ds_list.tbl_supp_listing)
+        Dim int_supp As Integer = m_bnd.ds.tbl_supp.Select("supp_name = 'Echo'")(0)("id_supp")
+        OnShown(prj.frm_purchases_mdf, Sub(f)
+                                         Dim mdf As frm_purchases_mdf = f
+                                         mdf.ActiveControl = mdf.bt_cancel ' the click takes the focus first
+                                         mdf.bt_cancel.PerformClick()
+                                         mdf.ActiveControl = mdf.lst_suppliers : mdf.lst_suppliers.SelectedValue = int_supp
+                                         sub_raise(mdf, "lst_suppliers_SelectionChangeCommitted")
+                                         mdf.ActiveControl = mdf.bt_validate
+                                         mdf.bt_validate.PerformClick()
+                                     End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_modify_Click(Nothing, Nothing)
+        Assert.Equal({"O-1_Ech", CStr(int_supp)}, {f_prch().prch_nb, CStr(f_prch().id_supp)})
+    End Sub
+
 End Class
