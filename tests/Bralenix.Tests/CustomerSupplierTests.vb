@@ -452,7 +452,7 @@ Public Class CustomerSupplierTests
         frm_sm.Show() : Application.DoEvents()
         frm_sm.tbc_1.SelectTab(4) : Application.DoEvents()
         Dim dgv As DataGridView = frm_sm.dgv_services
-        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_services_col_1"), {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "es-cs"})
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_services_col_1"), Service("es-cs"))
         frm_sm.ActiveControl = frm_sm.bt_validate
         frm_sm.bt_validate.PerformClick() : Application.DoEvents()
         frm_s.Close()
@@ -850,9 +850,9 @@ Public Class CustomerSupplierTests
         Application.DoEvents()
         TestSupport.AnswerDialogs()
     End Sub
-    ' Customers › Add (Epsilon) or Modify (Acme, one phone) › tab Phone - Fax - E-mail › the phone grid typed into from its new
-    ' row's number (typing) › Validate.
-    Private Shared Sub TypePhonesAndValidate(bln_add As Boolean, typing As Action(Of DataGridView, DataGridViewCell))
+    ' Customers › Add (Epsilon) or Modify (Acme, one phone) › tab int_tab › the grid str_grid typed into from its new row's column
+    ' str_col (typing) › Validate.
+    Private Shared Sub TypeAndValidate(bln_add As Boolean, int_tab As Integer, str_grid As String, str_col As String, typing As Action(Of DataGridView, DataGridViewCell))
         TestSupport.OpenData()
         Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
         frm_c.Show() : Application.DoEvents()
@@ -861,13 +861,33 @@ Public Class CustomerSupplierTests
         frm.Show() : Application.DoEvents()
         Dim ctl = Function(str_name As String) frm.Controls.Find(str_name, True)(0)
         If bln_add Then ctl("txt_1").Text = "Epsilon"
-        CType(ctl("tbc_1"), TabControl).SelectTab(1) : Application.DoEvents()
-        Dim dgv As DataGridView = ctl("dgv_phone")
-        typing(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_phone_col_1").Index))
+        CType(ctl("tbc_1"), TabControl).SelectTab(int_tab) : Application.DoEvents()
+        Dim dgv As DataGridView = ctl(str_grid)
+        typing(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns(str_col).Index))
         frm.ActiveControl = ctl("bt_validate")
         CType(ctl("bt_validate"), Button).PerformClick() : Application.DoEvents()
         frm_c.Close()
     End Sub
+    ' Suppliers › Add (str_name) › tab Services.
+    Private Shared Function OpenSupplierAddServices(str_name As String) As frm_suppliers_add
+        TestSupport.OpenData()
+        Bralenix.My.MyProject.Forms.frm_suppliers.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : Application.DoEvents()
+        frm.txt_1.Text = str_name
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Return frm
+    End Function
+    ' Suppliers › Add › Validate, and the suppliers screen closed.
+    Private Shared Sub ValidateSupplierAdd(frm As frm_suppliers_add)
+        frm.ActiveControl = frm.bt_validate
+        frm.bt_validate.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_suppliers.Close()
+    End Sub
+    ' A service's cells typed from its source language: ENGLISH > ENGLISH, quantity 1, its note.
+    Private Shared Function Service(str_note As String) As String()
+        Return {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
+    End Function
     Private Shared Sub AssertTwoPhonesStored()
         Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
         Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
@@ -877,7 +897,7 @@ Public Class CustomerSupplierTests
     ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
     <Fact>
     Public Sub Add_two_phones_typed_on_with_Tab_stores_both()
-        TypePhonesAndValidate(True, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
+        TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
         AssertTwoPhonesStored()
     End Sub
 
@@ -885,7 +905,7 @@ Public Class CustomerSupplierTests
     ' stayed pending with no new row below, and the second went nowhere).
     <Fact>
     Public Sub Modify_two_phones_typed_on_with_Tab_stores_both()
-        TypePhonesAndValidate(False, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
+        TypeAndValidate(False, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n", "0992", "n"}))
         AssertTwoPhonesStored()
     End Sub
 
@@ -924,7 +944,7 @@ Public Class CustomerSupplierTests
     ' ended the program (the blank record of the new row, ended inside Mono's move, rebuilt the grid there: OnCellLeave).
     <Fact>
     Public Sub Add_a_click_back_after_Tab_onto_the_new_row_keeps_the_form_and_stores_no_empty_row()
-        TypePhonesAndValidate(True, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
+        TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
         AssertPhoneStoredAndNoEmptyRow()
     End Sub
 
@@ -932,7 +952,7 @@ Public Class CustomerSupplierTests
     ' blank record of the new row, ended by the form's MouseDown, was stored as an empty phone.
     <Fact>
     Public Sub Modify_a_click_back_after_Tab_onto_the_new_row_stores_no_empty_row()
-        TypePhonesAndValidate(False, Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
+        TypeAndValidate(False, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"0991", "n"}, True))
         AssertPhoneStoredAndNoEmptyRow()
     End Sub
 
@@ -969,16 +989,7 @@ Public Class CustomerSupplierTests
     ' as Mono raised CellValidated, before the cell's edit ended, was then replaced by the text typed).
     <Fact>
     Public Sub Add_two_addresses_typed_on_with_Tab_are_stored_with_their_cities_upper_cased()
-        TestSupport.OpenData()
-        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
-        frm_c.Show() : Application.DoEvents()
-        Dim frm As frm_customers_add = Bralenix.My.MyProject.Forms.frm_customers_add
-        frm.Show() : Application.DoEvents()
-        frm.txt_1.Text = "Helios"
-        TypeWithTab(frm.dgv_addr, frm.dgv_addr.Rows(frm.dgv_addr.NewRowIndex).Cells(0), {"Lindenallee 8", "Haus 2", "10115", "berlin", "Germany", "Werkstrasse 1", "", "80331", "munich", "Germany"})
-        frm.ActiveControl = frm.bt_validate
-        frm.bt_validate.PerformClick() : Application.DoEvents()
-        frm_c.Close()
+        TypeAndValidate(True, 0, "dgv_addr", "addr_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"Lindenallee 8", "Haus 2", "10115", "berlin", "Germany", "Werkstrasse 1", "", "80331", "munich", "Germany"}))
         Dim tbl As New ds_frm.tbl_addrDataTable : m_bnd.adpt_addr.Fill(tbl)
         Assert.Equal({"Lindenallee 8 BERLIN", "Werkstrasse 1 MUNICH"}, tbl.Select("addr_1 LIKE '*e 8' OR addr_1 LIKE '*e 1'", "addr_1").Select(Function(r) r("addr_1") & " " & r("addr_city")))
     End Sub
@@ -987,18 +998,7 @@ Public Class CustomerSupplierTests
     ' stored upper-cased (upper-cased as Mono raised CellValidated, before the cell's edit ended, it was replaced by the text typed).
     <Fact>
     Public Sub Modify_a_contact_typed_with_Tab_is_stored_with_its_surname_upper_cased()
-        TestSupport.OpenData()
-        Dim frm_c As frm_customers = Bralenix.My.MyProject.Forms.frm_customers
-        frm_c.Show() : Application.DoEvents()
-        AddCustomer("Acme", "", "info@acme.example") : gstr_pass_1 = frm_c.h_lbl_id.Text
-        Dim frm As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
-        frm.Show() : Application.DoEvents()
-        frm.tbc_1.SelectTab(2) : Application.DoEvents()
-        Dim dgv As DataGridView = frm.dgv_contacts
-        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(dgv.Columns("dgv_contacts_col_1").Index), {"roux", "anne", "", "", "", "", "n"})
-        frm.ActiveControl = frm.bt_validate
-        frm.bt_validate.PerformClick() : Application.DoEvents()
-        frm_c.Close()
+        TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel) TypeWithTab(dgv, cel, {"roux", "anne", "", "", "", "", "n"}))
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
         Assert.Equal({"ROUX"}, tbl.Select("cont_fname = 'anne'").Select(Function(r) r("cont_lname").ToString()))
     End Sub
@@ -1008,19 +1008,10 @@ Public Class CustomerSupplierTests
     ' its place; the new row's record, entered by Tab, was stored with its 0s).
     <Fact>
     Public Sub Add_two_services_typed_on_with_Tab_are_stored_and_no_empty_one()
-        TestSupport.OpenData()
-        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
-        frm_s.Show() : Application.DoEvents()
-        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
-        frm.Show() : Application.DoEvents()
-        frm.txt_1.Text = "Zoe"
+        Dim frm As frm_suppliers_add = OpenSupplierAddServices("Zoe")
         Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
-        frm.tbc_1.SelectTab(4) : Application.DoEvents()
-        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
-        TypeWithTab(frm.dgv_services, frm.dgv_services.Rows(frm.dgv_services.NewRowIndex).Cells(0), srv("es-cs").Concat(srv("cs-en")).ToArray())
-        frm.ActiveControl = frm.bt_validate
-        frm.bt_validate.PerformClick() : Application.DoEvents()
-        frm_s.Close()
+        TypeWithTab(frm.dgv_services, frm.dgv_services.Rows(frm.dgv_services.NewRowIndex).Cells(0), Service("es-cs").Concat(Service("cs-en")).ToArray())
+        ValidateSupplierAdd(frm)
         Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
         Assert.Equal({"es-cs 1", "cs-en 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
@@ -1030,17 +1021,10 @@ Public Class CustomerSupplierTests
     ' grid inside Mono's own move, OnCellLeave).
     <Fact>
     Public Sub Add_a_service_note_corrected_then_a_second_service_ended_by_Return_are_stored()
-        TestSupport.OpenData()
-        Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
-        frm_s.Show() : Application.DoEvents()
-        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
-        frm.Show() : Application.DoEvents()
-        frm.txt_1.Text = "Petra"
+        Dim frm As frm_suppliers_add = OpenSupplierAddServices("Petra")
         Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
-        frm.tbc_1.SelectTab(4) : Application.DoEvents()
         Dim dgv As DataGridView = frm.dgv_services
-        Dim srv = Function(str_note As String) {"ENGLISH", "ENGLISH", "1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, str_note}
-        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(0), srv("fr-cs"))
+        TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(0), Service("fr-cs"))
         Dim click = Sub(int_col As Integer, int_row As Integer)
                         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(int_col, int_row, False)
                         For Each str_on In {"OnMouseDown", "OnMouseUp"}
@@ -1051,12 +1035,10 @@ Public Class CustomerSupplierTests
         click(12, 0) : dgv.BeginEdit(True) : dgv.EditingControl.Text = "fr-cs legal"
         Dim int_new As Integer = dgv.RowCount - 1
         click(0, int_new)
-        TypeWithTab(dgv, dgv.Rows(int_new).Cells(0), srv(Nothing).Take(12).ToArray())
+        TypeWithTab(dgv, dgv.Rows(int_new).Cells(0), Service(Nothing).Take(12).ToArray())
         dgv.BeginEdit(True) : dgv.EditingControl.Text = "de-cs"
         GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
-        frm.ActiveControl = frm.bt_validate
-        frm.bt_validate.PerformClick() : Application.DoEvents()
-        frm_s.Close()
+        ValidateSupplierAdd(frm)
         Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
         Assert.Equal({"fr-cs legal 1", "de-cs 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
