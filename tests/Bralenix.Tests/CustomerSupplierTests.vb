@@ -427,35 +427,25 @@ Public Class CustomerSupplierTests
     ' is added (Mono's new row entered is a record, and its 0s were stored as a service).
     <Fact>
     Public Sub Modify_the_services_new_row_entered_and_left_untyped_adds_no_service()
-        TestSupport.OpenData()
-        Dim frm_s = AddSupplier("Lingua")
-        gstr_pass_1 = frm_s.h_lbl_id.Text
-        Dim frm_sm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
-        frm_sm.Show() : Application.DoEvents()
-        frm_sm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim frm_sm As frm_suppliers_mdf = OpenSupplierModifyServices()
         Dim dgv As DataGridView = frm_sm.dgv_services
         dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0) : Application.DoEvents()
         TestSupport.AnswerDialogs()
         frm_sm.bt_validate.PerformClick() : Application.DoEvents()
         Assert.Single(m_bnd.adpt_srv.GetData().Select("id_supp = " & gstr_pass_1))
-        frm_s.Close()
+        Bralenix.My.MyProject.Forms.frm_suppliers.Close()
     End Sub
 
     ' Suppliers › Modify › Services: a service typed into the new row, Tab from its notes › Validate: it is stored with its source
     ' language (the grid rebuilt as the service ended ended its edit again on its source pick, shown without its name: it stored 0).
     <Fact>
     Public Sub Modify_a_service_typed_on_with_Tab_is_stored_with_its_source_language()
-        TestSupport.OpenData()
-        Dim frm_s = AddSupplier("Lingua")
-        gstr_pass_1 = frm_s.h_lbl_id.Text
-        Dim frm_sm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
-        frm_sm.Show() : Application.DoEvents()
-        frm_sm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim frm_sm As frm_suppliers_mdf = OpenSupplierModifyServices()
         Dim dgv As DataGridView = frm_sm.dgv_services
         TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells("dgv_services_col_1"), Service("es-cs"))
         frm_sm.ActiveControl = frm_sm.bt_validate
         frm_sm.bt_validate.PerformClick() : Application.DoEvents()
-        frm_s.Close()
+        Bralenix.My.MyProject.Forms.frm_suppliers.Close()
         Assert.Equal({"es-cs 1"}, m_bnd.adpt_srv.GetData().Select("id_supp = " & gstr_pass_1 & " AND srv_note = 'es-cs'").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
 
@@ -868,6 +858,15 @@ Public Class CustomerSupplierTests
         CType(ctl("bt_validate"), Button).PerformClick() : Application.DoEvents()
         frm_c.Close()
     End Sub
+    ' Suppliers › Add Lingua (one service), then Modify › tab Services.
+    Private Shared Function OpenSupplierModifyServices() As frm_suppliers_mdf
+        TestSupport.OpenData()
+        gstr_pass_1 = AddSupplier("Lingua").h_lbl_id.Text
+        Dim frm As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm.Show() : Application.DoEvents()
+        frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Return frm
+    End Function
     ' Suppliers › Add (str_name) › tab Services.
     Private Shared Function OpenSupplierAddServices(str_name As String) As frm_suppliers_add
         TestSupport.OpenData()
