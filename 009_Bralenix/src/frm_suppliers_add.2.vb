@@ -34,6 +34,7 @@ Partial Public Class frm_suppliers_add
         '
         m_bnd.bnds_supp.Filter = "[id_supp] = '-1'" : sub_flt("-1") ' Mono (a host fault): boxes and grids bound to the record browsed keep it (grids a dead current cell) once filtered to the new one
         sub_start()
+        m_bnd.bnds_cont.Sort = "id_cont" ' Mono (a host fault): as in the customers' add form, a contact ended, sorted in by name, moved the rows (a blank one ended by a click went first: the contact clicked took the next one's surname); sorted by name again once saved or cancelled
         ' --
         If gstr_error = "error" Then
             gstr_error = ""
@@ -124,6 +125,7 @@ Partial Public Class frm_suppliers_add
         ' As the customers' add form does: each grid is ended (m_bnd.sub_dgv_cancel) and the rows typed are dropped; kept,
         ' the supplier screen showed them and the next save stored them for the next supplier added (it gets the same number).
         For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
+        m_bnd.bnds_cont.Sort = "cont_lname ASC, cont_fname ASC"
         For Each tbl As DataTable In {m_bnd.ds.tbl_addr, m_bnd.ds.tbl_phone, m_bnd.ds.tbl_fax, m_bnd.ds.tbl_mobil, m_bnd.ds.tbl_mail, m_bnd.ds.tbl_cont, m_bnd.ds.tbl_leg, m_bnd.ds.tbl_bnk, m_bnd.ds.tbl_srv} : tbl.RejectChanges() : Next
         ' The supplier list is refiltered on its current selection, but only when it has items.
         If My.Forms.frm_suppliers.lst_listing.Items.Count > 0 Then

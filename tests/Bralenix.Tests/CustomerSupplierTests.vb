@@ -1042,4 +1042,17 @@ Public Class CustomerSupplierTests
         Assert.Equal({"fr-cs legal 1", "de-cs 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
     End Sub
 
+    ' Suppliers › Add › Contacts: two contacts typed on with Tab, a click back on the first › Validate: both are stored (the blank
+    ' contact of the new row, ended by the click, sorted in by name before them: the first's surname cell took the second's).
+    <Fact>
+    Public Sub Add_two_contacts_typed_on_with_Tab_then_a_click_on_the_first_are_both_stored()
+        Dim frm As frm_suppliers_add = OpenSupplierAddServices("Temp")
+        Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
+        frm.tbc_1.SelectTab(2) : Application.DoEvents()
+        TypeWithTab(frm.dgv_contacts, frm.dgv_contacts.Rows(frm.dgv_contacts.NewRowIndex).Cells(0), {"alpha", "A1", "", "", "", "", "a", "beta", "B1", "", "", "", "", "b"}, True)
+        ValidateSupplierAdd(frm)
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"ALPHA A1", "BETA B1"}, tbl.Select("id_supp = " & int_id, "cont_fname").Select(Function(r) r("cont_lname") & " " & r("cont_fname")))
+    End Sub
+
 End Class
