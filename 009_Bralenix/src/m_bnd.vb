@@ -168,12 +168,15 @@ Partial Module m_bnd
   ''' <summary>
   ''' Mono (a host fault), a grid's MouseDown: the record in its new row is ended before a click moves off it (sub_dgv_end; left to
   ''' Mono's move, the grid was rebuilt inside it, which crashed in OnCellLeave); one left blank (the new row entered by Tab from the
-  ''' row above, or by a click) is dropped: it was stored empty.
+  ''' row above, or by a click) is dropped: it was stored empty. The grid, rebuilt, went back to its top before Mono placed the click: a click
+  ''' in a grid scrolled edited the row as many rows above as it was scrolled. Its scroll is put back (Mono's FirstDisplayedScrollingRowIndex
+  ''' does nothing: its scroll bar's value, and its handler of a scroll).
   ''' </summary>
   Friend Sub sub_dgv_click_end(ByVal dgv As DataGridView)
-    Dim drv As DataRowView = dgv.DataSource.Current
+    Dim drv As DataRowView = dgv.DataSource.Current, vsb As ScrollBar = GetType(DataGridView).GetProperty("VerticalScrollBar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dgv), int_v As Integer = vsb.Value
     sub_dgv_end(dgv)
     If f_drv_blank(drv) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+    vsb.Value = int_v : GetType(DataGridView).GetMethod("OnVScrollBarScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(dgv, {vsb, New ScrollEventArgs(ScrollEventType.ThumbPosition, int_v)})
   End Sub
 
   ''' <summary>
