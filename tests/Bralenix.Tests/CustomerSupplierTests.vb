@@ -825,7 +825,7 @@ Public Class CustomerSupplierTests
     End Sub
 
     ' Types the texts given from a cell, Tab after each (Mono's own key handling), as a user does; with bln_click_back, then clicks
-    ' that cell's column on the grid's first row (the grid's MouseDown: the form's handler, then the grid's own move).
+    ' that cell's column on the grid's first row shown (the grid's MouseDown: the form's handler, then the grid's own move).
     Private Shared Sub TypeWithTab(dgv As DataGridView, cel As DataGridViewCell, texts As String(), Optional bln_click_back As Boolean = False)
         dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
         Dim tab As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -835,7 +835,7 @@ Public Class CustomerSupplierTests
         Next
         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, 0, False)
         For Each str_on In If(bln_click_back, {"OnMouseDown", "OnMouseUp"}, {})
-            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, dgv.ColumnHeadersHeight + 5, 0)})
         Next
         Application.DoEvents()
         TestSupport.AnswerDialogs()
@@ -1053,6 +1053,18 @@ Public Class CustomerSupplierTests
         ValidateSupplierAdd(frm)
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
         Assert.Equal({"ALPHA A1", "BETA B1"}, tbl.Select("id_supp = " & int_id, "cont_fname").Select(Function(r) r("cont_lname") & " " & r("cont_fname")))
+    End Sub
+
+    ' Customers › Modify › Contacts: eight contacts typed on with Tab (the grid scrolled a row), a click on the first row shown (the
+    ' second), its surname set › Validate: the second is changed (the grid, rebuilt in the click, went back to its top: the first was).
+    <Fact>
+    Public Sub Modify_a_click_in_a_scrolled_grid_edits_the_row_clicked()
+        TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel)
+                                                                          TypeWithTab(dgv, cel, Enumerable.Range(1, 8).SelectMany(Function(i) {"c" & i, "", "", "", "", "", "n" & i}).ToArray(), True)
+                                                                          dgv.CurrentRow.Cells("dgv_contacts_col_1").Value = "X"
+                                                                      End Sub)
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"C1", "X"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n1', 'n2')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
     End Sub
 
 End Class
