@@ -186,8 +186,8 @@ Public Class frm_estimates_mdf
     End Sub
 
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged
-        ' While the list has no selection, the id is left as it was.
-        If IsNothing(Me.lst_customers.SelectedValue) = True Then Exit Sub
+        ' While the list has no selection, the id is left as it was; so for a customer not registered (type n, in no list: Mono, a host fault, put the list on its first entry, stored as the customer).
+        If IsNothing(Me.lst_customers.SelectedValue) = True Or h_est_cust_type.Text = "n" Then Exit Sub
         h_lbl_id_cust.Text = Me.lst_customers.SelectedValue.ToString
     End Sub
 
@@ -198,7 +198,7 @@ Public Class frm_estimates_mdf
 
     Private Sub lst_customers_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.TextChanged, lst_customers.SelectedValueChanged ' Mono's drop-down list raises no TextChanged on a choice
 
-        If IsNothing(Me.lst_customers.SelectedValue) = True Then Exit Sub
+        If IsNothing(Me.lst_customers.SelectedValue) = True Or h_est_cust_type.Text = "n" Then Exit Sub ' a customer not registered keeps its name (as above)
 
         'si le composant est visible et que l'utilisateur le vide
 

@@ -1008,4 +1008,20 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 82: Modify of an estimate for a customer not registered (Mono left the customers' list on its first entry, which was stored).
+    <Fact>
+    Public Sub Modify_of_an_estimate_for_a_customer_not_registered_keeps_that_customer()
+        Dim frm As frm_estimates = f_open(1)
+        sub_on_shown("frm_estimates_add", Sub(add As frm_estimates_add)
+                                              add.rb_notregistered.Checked = True : add.rb_notregistered.PerformClick()
+                                              add.txt_customer.Text = "EVA NOVAK" : add.GetType().GetMethod("txt_customer_Validated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(add, {Nothing, EventArgs.Empty})
+                                              sub_validate(add)
+                                          End Sub)
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf) sub_validate(mdf))
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"0 EVA NOVAK n"}, m_bnd.adpt_est.GetData().Select(Function(r) r.id_cust & " " & r.est_cust & " " & r.est_cust_type))
+        frm.Close()
+    End Sub
+
 End Class
