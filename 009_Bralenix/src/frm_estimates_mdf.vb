@@ -283,7 +283,7 @@ Public Class frm_estimates_mdf
             Dim int_trg_est_nb_trm As Integer = bnds_est_lst.Find("est_nb", str_est_nb_trm)
             If int_trg_est_nb_trm <> -1 Then
                 Dim int_msg_140 As Integer = msg.f_msg_016(gstr_appli)
-                If int_msg_140 = vbNo Then txt_1.Text = str_est_nb : txt_date.Focus() : Exit Sub
+                If int_msg_140 = vbNo Then txt_1.Text = str_est_nb : txt_1.DataBindings("Text").WriteValue() : txt_date.Focus() : Exit Sub ' into the row too, where its binding had put the number refused (the box, left, is not validated again: the date box validated put it back, and it was stored)
                 txt_date.Focus()
             End If
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / txt_1_validated", Err.Description, gstr_appli) : txt_1.Text = str_est_nb : End Try

@@ -1024,4 +1024,22 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 82: Modify, the number of another estimate typed and refused with No: the estimate's row kept it (the date box validated by
+    ' the click on Validate put it back into the number box, and it was stored).
+    <Fact>
+    Public Sub A_number_refused_with_No_in_modify_is_not_stored()
+        Dim frm As frm_estimates = f_open(1)
+        Dim str_nb_1 = f_add_est("A"), str_nb_2 = f_add_est("B"), str_seen As String = ""
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.ActiveControl = mdf.txt_1 : mdf.txt_1.Text = str_nb_1
+                                              TestSupport.AnswerDialogs(DialogResult.No)
+                                              mdf.ActiveControl = mdf.txt_date : Application.DoEvents() ' Tab
+                                              str_seen = CType(m_bnd.bnds_est.Current, DataRowView)("est_nb")
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({str_nb_2, str_nb_1, str_nb_2}, {str_seen}.Concat(m_bnd.adpt_est.GetData().Select(Function(r) r.est_nb)))
+        frm.Close()
+    End Sub
+
 End Class
