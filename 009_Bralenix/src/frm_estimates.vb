@@ -91,8 +91,9 @@ Public Class frm_estimates
             m_bnd.bnds_est.Filter = "[est_year] = '" & m_varsys.gstr_year & "'"
             'counter
             lbl_counter.Text = lst_listing.Items.Count.ToString
-            ' Selecting item 0 raises the selection events, which run sub_flt for that estimate.
-            If lst_listing.Items.Count > 0 Then lst_listing.SetSelected(0, True)
+            ' Selecting item 0 raises the selection events, which run sub_flt for that estimate; an item 0 already selected raises none (the page
+            ' stayed on the year's first estimate, Print and Modify on another, total unformatted): the screen's id is the listing's, as after Modify.
+            If lst_listing.Items.Count > 0 Then lst_listing.SetSelected(0, True) : lst_listing_SelectedValueChanged(Nothing, Nothing) : sub_flt()
             lst_listing.Focus()
         End If
     End Sub
@@ -408,10 +409,10 @@ Public Class frm_estimates
             m_varsys.msg.sub_msg_300(m_varsys.gstr_appli)
         Else
             sub_no_records(False)
-            ' With estimates remaining, the first item is selected and the filter follows it
-            ' (Mono, a host fault: the listing that lost its selected row has no value).
+            ' With estimates remaining, the first item is selected and the screen follows it, as after Modify
+            ' (Mono, a host fault: the listing that lost its selected row has no value; an item 0 already selected raises no change).
             lst_listing.SetSelected(0, True)
-            m_bnd.bnds_est.Filter = "[id_est] = '" & lst_listing.SelectedValue & "'"
+            lst_listing_SelectedValueChanged(Nothing, Nothing) : sub_flt()
             lbl_counter.Text = lst_listing.Items.Count.ToString
             lbl_subtitle.Text = lst_listing.Text
             ' enable the listing
