@@ -311,7 +311,7 @@ Partial Public Class frm_orders_mdf
         ' Clicked again, it is left to Mono, as in the add form (ended there, it was no new line any more: Tab from its quantity found no new row, and the next key ended the program in KeyPress).
         ' The other grid is read only while ended (as frm_orders_add.dgv_detail_MouseDown): rebuilt, it began an edit.
         ' Mono (a host fault): the other grid ended (a line of it current, even unchanged, is in edit) takes the focus back: the grid clicked takes it once they are ended (the keys typed into an empty grid changed the other grid's current line).
-        ' Mono (a host fault): an empty grid's new row clicked into is made a line with its current cell on the tick (the keys typed on landed one cell left): it is put on the cell clicked once Mono's move is done, posted after its source's own posted end of the add (bnds_mono.sub_added; before it, the grid took that line for its new row and cancelled it).
+        ' Mono (a host fault): an empty grid's new row clicked into is made a line with its current cell on the tick (the keys typed on landed one cell left): it is put on the cell clicked once Mono's move is done, posted after its source's own posted end of the add (bnds_mono.sub_added; before it, the grid took that line for its new row and cancelled it). A click on its blank part gave it no current cell (the next key ended the program in KeyPress): its first cell, as Windows gives.
         For Each dgv As DataGridView In {dgv_detail, dgv_detail_costs}
             Dim drv As DataRowView = dgv.DataSource.Current
             If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) AndAlso Not (drv.IsNew AndAlso dgv Is sender AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.DataSource.Position) Then
@@ -325,7 +325,7 @@ Partial Public Class frm_orders_mdf
         If sender Is Nothing Then Exit Sub
         sender.Focus()
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
-        If sender.NewRowIndex = 0 AndAlso hti.RowIndex = 0 Then sender.BeginInvoke(New MethodInvoker(Sub() sender.BeginInvoke(New MethodInvoker(Sub() sender.CurrentCell = sender.Rows(0).Cells(hti.ColumnIndex)))))
+        If sender.NewRowIndex = 0 AndAlso hti.RowIndex <= 0 Then sender.BeginInvoke(New MethodInvoker(Sub() sender.BeginInvoke(New MethodInvoker(Sub() sender.CurrentCell = sender.Rows(0).Cells(Math.Max(hti.ColumnIndex, 0))))))
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded

@@ -1008,4 +1008,35 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 83: a click on the blank part of an empty grid (below its new row), as the mouse gives it: the grid's current cell once the posted moves are done.
+    Private Shared Function f_click_blank(dgv As DataGridView) As String
+        Dim mea As New MouseEventArgs(MouseButtons.Left, 1, dgv.Width \ 2, dgv.Height - 5, 0)
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {mea})
+        Next
+        Application.DoEvents() : Application.DoEvents()
+        Return dgv.CurrentCell?.OwningColumn.Name
+    End Function
+
+    ' Issue 83: Orders › Add and Modify, Estimates › Add: a click on the blank part of an empty grid gives it its first cell of the new row, as Windows does
+    ' (it had none: the next key ended the program in the form's KeyPress, NullReferenceException).
+    <Theory>
+    <InlineData("frm_orders_add", "col_cst_supp_lst")>
+    <InlineData("frm_orders_mdf", "col_cst_sel")>
+    <InlineData("frm_estimates_add", "col_cat_lst")>
+    Public Sub A_click_on_the_blank_part_of_an_empty_grid_gives_it_its_first_cell(str_frm As String, str_col As String)
+        Dim frm As Form = f_open(If(str_frm = "frm_estimates_add", 1, 2)), str_seen As String = ""
+        If str_frm = "frm_orders_mdf" Then sub_add_ord("Website") : m_bnd.ds.tbl_dtl_cst.Rows(0).Delete() : m_bnd.adpt_dtl_cst.Update(m_bnd.ds.tbl_dtl_cst)
+        sub_on_shown(str_frm, Sub(f As Form)
+                                  If str_frm = "frm_orders_add" Then CType(f, frm_orders_add).lst_customers.SelectedValue = 1
+                                  If str_frm = "frm_estimates_add" Then CType(f, frm_estimates_add).rb_registred.PerformClick() : CType(f, frm_estimates_add).lst_customers.SelectedValue = 1
+                                  CType(f.Controls.Find("tbc_1", True)(0), TabControl).SelectedIndex = 1 : Application.DoEvents()
+                                  str_seen = f_click_blank(f.Controls.Find(If(str_frm = "frm_estimates_add", "dgv_detail", "dgv_detail_costs"), True)(0))
+                                  sub_validate(f)
+                              End Sub)
+        CType(frm.Controls.Find(If(str_frm = "frm_orders_mdf", "bt_modify", "bt_add"), True)(0), Button).PerformClick() : Application.DoEvents()
+        Assert.Equal(str_col, str_seen)
+        frm.Close()
+    End Sub
+
 End Class
