@@ -52,7 +52,7 @@ Public Class frm_estimates_add
         End If
     End Sub
     Private Sub frm_estimates_add_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If dgv_detail.ContainsFocus Then
+        If dgv_detail.ContainsFocus AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
             ' Columns 3 and 4 are col_rate and col_qty in the designer column order. Moving the
             ' columns breaks this. The decimal key is swapped to "." for EN and to "," otherwise.
             If dgv_detail.CurrentCell.ColumnIndex = 3 Or dgv_detail.CurrentCell.ColumnIndex = 4 Then

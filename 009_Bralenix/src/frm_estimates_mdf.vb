@@ -172,7 +172,7 @@ Public Class frm_estimates_mdf
     End Sub
 
     Private Sub frm_estimates_mdf_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If dgv_detail.ContainsFocus = True Then
+        If dgv_detail.ContainsFocus = True AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
             ' Indexes 3 and 4 are positions in the designer's column order of dgv_detail. Moving
             ' or inserting a column changes which cells get the separator swap. Under "EN" a typed
             ' comma becomes a dot; otherwise a dot becomes a comma.

@@ -54,7 +54,7 @@ Partial Public Class frm_orders_add
         ' Form-level KeyPress sees keys typed into the grid editors. In columns 3 and 4 a typed
         ' comma or point is swapped for the separator of the interface language: "EN" gets a
         ' point, every other language a comma. Reordering the grid's columns breaks this mapping.
-        If dgv_detail.ContainsFocus Then
+        If dgv_detail.ContainsFocus AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): a grid entered by Tab has no current cell (Windows gives its first): the key is left to the grid
             Select Case dgv_detail.CurrentCell.ColumnIndex
                 Case 3, 4
                     Select Case m_varsys.gstr_lng
@@ -65,7 +65,7 @@ Partial Public Class frm_orders_add
                     End Select
             End Select
         End If
-        If dgv_detail_costs.ContainsFocus Then
+        If dgv_detail_costs.ContainsFocus AndAlso dgv_detail_costs.CurrentCell IsNot Nothing Then
             ' The costs grid has the same swap, but in columns 4 and 5.
             Select Case dgv_detail_costs.CurrentCell.ColumnIndex
                 Case 4, 5

@@ -193,7 +193,7 @@ Partial Public Class frm_orders_mdf
         ' for the datagridview <dgv_detail>
         ' change "," into "." if the language is English
         ' change "." into "," if the language is French
-        If dgv_detail.ContainsFocus = True Then
+        If dgv_detail.ContainsFocus = True AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
 
             ' Total Dt / column Rate
             ' Total Dt / column Quantity
@@ -213,7 +213,7 @@ Partial Public Class frm_orders_mdf
         End If
 
         ' The costs grid uses the next two column indexes for its rate and quantity.
-        If dgv_detail_costs.ContainsFocus = True Then
+        If dgv_detail_costs.ContainsFocus = True AndAlso dgv_detail_costs.CurrentCell IsNot Nothing Then
             ' Total Ct / column Rate
             ' Total Ct / column Quantity
             If dgv_detail_costs.CurrentCell.ColumnIndex = 4 Or _

@@ -1018,14 +1018,14 @@ Public Class EstimateOrderTests
         Return dgv.CurrentCell?.OwningColumn.Name
     End Function
 
-    ' Issue 83: Orders › Add and Modify, Estimates › Add and Modify: a click on the blank part of an empty grid gives it its first cell of the new row, as Windows does
-    ' (it had none: the next key ended the program in the form's KeyPress, NullReferenceException).
+    ' Issue 83: Orders › Add and Modify, Estimates › Add and Modify: a key in an empty grid entered with no current cell (Tab) is left to the grid, and a click on its
+    ' blank part gives it its first cell of the new row, as Windows does (the key ended the program in the form's KeyPress, NullReferenceException).
     <Theory>
     <InlineData("frm_orders_add", "col_cst_supp_lst")>
     <InlineData("frm_orders_mdf", "col_cst_sel")>
     <InlineData("frm_estimates_add", "col_cat_lst")>
     <InlineData("frm_estimates_mdf", "col_est_sel")>
-    Public Sub A_click_on_the_blank_part_of_an_empty_grid_gives_it_its_first_cell(str_frm As String, str_col As String)
+    Public Sub A_key_in_an_empty_grid_entered_by_Tab_ends_nothing_and_a_click_on_its_blank_part_gives_it_its_first_cell(str_frm As String, str_col As String)
         Dim frm As Form = f_open(If(str_frm.StartsWith("frm_estimates"), 1, 2)), str_seen As String = ""
         If str_frm = "frm_orders_mdf" Then sub_add_ord("Website") : m_bnd.ds.tbl_dtl_cst.Rows(0).Delete() : m_bnd.adpt_dtl_cst.Update(m_bnd.ds.tbl_dtl_cst)
         If str_frm = "frm_estimates_mdf" Then f_add_est("Manual") : m_bnd.ds.tbl_dtl.Select().ToList().ForEach(Sub(r) r.Delete()) : m_bnd.adpt_dtl.Update(m_bnd.ds.tbl_dtl)
@@ -1033,7 +1033,9 @@ Public Class EstimateOrderTests
                                   If str_frm = "frm_orders_add" Then CType(f, frm_orders_add).lst_customers.SelectedValue = 1
                                   If str_frm = "frm_estimates_add" Then CType(f, frm_estimates_add).rb_registred.PerformClick() : CType(f, frm_estimates_add).lst_customers.SelectedValue = 1
                                   CType(f.Controls.Find("tbc_1", True)(0), TabControl).SelectedIndex = 1 : Application.DoEvents()
-                                  str_seen = f_click_blank(f.Controls.Find(If(str_frm.StartsWith("frm_estimates"), "dgv_detail", "dgv_detail_costs"), True)(0))
+                                  Dim dgv As DataGridView = f.Controls.Find(If(str_frm.StartsWith("frm_estimates"), "dgv_detail", "dgv_detail_costs"), True)(0)
+                                  dgv.Focus() : f.GetType().GetMethod(str_frm & "_KeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, New KeyPressEventArgs("t"c)})
+                                  str_seen = f_click_blank(dgv)
                                   sub_validate(f)
                               End Sub)
         CType(frm.Controls.Find(If(str_frm.EndsWith("mdf"), "bt_modify", "bt_add"), True)(0), Button).PerformClick() : Application.DoEvents()
