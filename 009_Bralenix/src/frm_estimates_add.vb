@@ -52,7 +52,7 @@ Public Class frm_estimates_add
         End If
     End Sub
     Private Sub frm_estimates_add_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If dgv_detail.ContainsFocus Then
+        If dgv_detail.ContainsFocus AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
             ' Columns 3 and 4 are col_rate and col_qty in the designer column order. Moving the
             ' columns breaks this. The decimal key is swapped to "." for EN and to "," otherwise.
             If dgv_detail.CurrentCell.ColumnIndex = 3 Or dgv_detail.CurrentCell.ColumnIndex = 4 Then
@@ -352,6 +352,7 @@ Public Class frm_estimates_add
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
         End If
+        If dgv_detail.NewRowIndex = 0 AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex < 0 Then dgv_detail.BeginInvoke(New MethodInvoker(Sub() dgv_detail.CurrentCell = dgv_detail.Rows(0).Cells(0))) ' Mono (a host fault): as frm_orders_add.dgv_detail_MouseDown
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod
