@@ -294,26 +294,26 @@ Public Class frm_purchases_mdf
 
         ' h_lbl_flt is "p" with a valid paid date, "d" with only a done date, and "n" otherwise.
         If Trim(txt_done_date.Text) = String.Empty Then _
-        h_lbl_flt.Text = "n" : Exit Sub
+        h_lbl_flt.Text = If(IsDate(txt_paid.Text), "p", "n") : Exit Sub
 
         Dim rslt As String = fnc.f_date_check(txt_done_date)
 
         Select Case rslt
             Case "ok"
 
-                h_lbl_flt.Text = "d"
+                h_lbl_flt.Text = If(IsDate(txt_paid.Text), "p", "d")
 
             Case "exit"
 
                 msg.sub_msg_010(gstr_appli)
 
-                h_lbl_flt.Text = "n"
+                h_lbl_flt.Text = If(IsDate(txt_paid.Text), "p", "n")
 
             Case Else
 
                 msg.sub_msg_000("jrmfnc / sub_date_check", rslt, gstr_appli)
 
-                h_lbl_flt.Text = "n"
+                h_lbl_flt.Text = If(IsDate(txt_paid.Text), "p", "n")
 
         End Select
 

@@ -388,4 +388,20 @@ Public Class PurchaseTests
         Assert.Equal({"O-1_Ech", CStr(int_supp)}, {f_prch().prch_nb, CStr(f_prch().id_supp)})
     End Sub
 
+    <Fact>
+    Public Sub Modify_a_Settled_date_typed_before_the_Delivered_date_stores_the_purchase_paid()
+        Dim frm = f_data()
+        sub_add(frm)
+        OnShown(prj.frm_purchases_mdf, Sub(f)
+                                         Dim mdf As frm_purchases_mdf = f
+                                         mdf.txt_paid.Text = str_today : sub_raise(mdf, "txt_paid_Leave")
+                                         mdf.txt_done_date.Text = str_today : sub_raise(mdf, "txt_done_date_Leave")
+                                         mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
+                                         mdf.bt_validate.PerformClick()
+                                     End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_modify_Click(Nothing, Nothing)
+        Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
+    End Sub
+
 End Class
