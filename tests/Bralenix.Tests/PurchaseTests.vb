@@ -389,7 +389,7 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub Modify_a_Settled_date_typed_before_the_Delivered_date_stores_the_purchase_paid()
+    Public Sub Modify_Settled_typed_then_Delivered_stores_the_purchase_paid()
         Dim frm = f_data()
         sub_add(frm)
         OnShown(prj.frm_purchases_mdf, Sub(f)
