@@ -137,9 +137,9 @@ Partial Public Class frm_01_cfg
         BeginInvoke(New MethodInvoker(Sub() If dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso dgv_list.DataSource.Current.Row Is drv.Row Then m_bnd.sub_dgv_add_end(dgv_list)))
     End Sub
     Friend Overridable Sub dgv_list_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgv_list.CellValidating
-        ' Mono (a host fault): Add clicked on the record of the grid's new row, untyped (entered by Return or Tab), checked it: a false "Mandatory data!".
-        ' Read only meanwhile (until Add's mode), the editors' checks let it go; Add drops it (f_drop_untyped).
-        If ActiveControl Is bt_add AndAlso dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso f_drv_untyped(dgv_list.DataSource.Current) Then dgv_list.ReadOnly = True
+        ' Mono (a host fault): Add or Validate clicked on the record of the grid's new row, untyped (entered by Return or Tab), checked it: a false "Mandatory data!".
+        ' Read only meanwhile (until Add's or Validate's mode), the editors' checks let it go; Add and Validate drop it (f_drop_untyped).
+        If (ActiveControl Is bt_add OrElse ActiveControl Is bt_validate) AndAlso dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso f_drv_untyped(dgv_list.DataSource.Current) Then dgv_list.ReadOnly = True
     End Sub
     Friend Overridable Sub dgv_list_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_list.CellValidated
 

@@ -121,14 +121,15 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Job 52: Validate with the new category's name still empty gives one message and keeps the row
-    ' being typed; the name typed into it then is saved, and no other row changes.
+    ' Job 52: Validate with the new category's name typed and rubbed out (a key typed: one wholly untyped is dropped) gives one
+    ' message and keeps the row being typed; the name typed into it then is saved, and no other row changes.
     <Fact>
     Public Sub Category_left_empty_gives_one_message_and_takes_the_name_typed_after()
         Mdi()
         OnShown("frm_tbl_cat", Sub(f)
                                    Dim frm = DirectCast(f, frm_tbl_cat)
                                    frm.bt_add_Click(Nothing, Nothing)
+                                   frm.dgv_list.BeginEdit(True) : GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, {New KeyPressEventArgs("P"c)})
                                    frm.bt_validate.Select() : Application.DoEvents()
                                    frm.dgv_list.BeginEdit(True)
                                    frm.dgv_list.EditingControl.Text = "PROOFREADING" : Application.DoEvents()
@@ -690,6 +691,29 @@ Public Class SettingsTests
         Dim tbl As New ds_frm.tbl_vatDataTable
         m_bnd.adpt_vat.Fill(tbl)
         Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
+    End Sub
+
+    ' Jobs 52-57 (issue 86): Add, a category typed and ended by Return, then a click on Validate: stored, with no message
+    ' but Modify's (the untyped record of the new row the Return went onto was checked as the grid was left: "Mandatory data!").
+    <Fact>
+    Public Sub Category_ended_by_Return_then_Validate_is_stored_with_no_message()
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   Click(frm.bt_add)
+                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "DUBBING" : Application.DoEvents()
+                                   GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
+                                   Click(frm.bt_validate)
+                                   lst_msg.AddRange(TestSupport.Shown)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_cat)
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "DUBBING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
 End Class
