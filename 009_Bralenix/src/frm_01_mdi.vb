@@ -29,6 +29,12 @@ Public Class frm_01_mdi
 
     End Sub
 
+    ' Mono (a host fault): it puts a maximized screen's control box (its menu, minimize, restore, close) in the menu bar though the
+    ' screens have none (ControlBox = False); its X closed the last screen, and each editor's Validate then failed on no screen open.
+    Private Sub MenuStrip_ItemAdded(ByVal sender As Object, ByVal e As ToolStripItemEventArgs) Handles MenuStrip.ItemAdded
+        If e.Item.GetType().DeclaringType?.Name = "MdiControlStrip" Then e.Item.Visible = False
+    End Sub
+
     Private Sub AppMenu_cat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppMenu_cat.Click
 
         ' The wait cursor covers only the call. The default cursor returns when sub_open_modal

@@ -716,4 +716,14 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
+    ' Jobs 52-57, 67, 68 (issue 86): the invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
+    ' (Mono drew one: its X closed the last screen, and each editor's Validate then failed on no screen open).
+    <Fact>
+    Public Sub The_invoices_screen_shows_no_close_box_in_the_menu_bar()
+        Mdi()
+        Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
+        Assert.Equal(FormWindowState.Maximized, Fm.frm_invoices.WindowState)
+        Assert.DoesNotContain(Fm.frm_01_mdi.MenuStrip.Items.Cast(Of ToolStripItem), Function(i) i.Available AndAlso i.GetType().DeclaringType?.Name = "MdiControlStrip")
+    End Sub
+
 End Class
