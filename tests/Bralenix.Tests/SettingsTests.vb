@@ -726,4 +726,34 @@ Public Class SettingsTests
         Assert.DoesNotContain(Fm.frm_01_mdi.MenuStrip.Items.Cast(Of ToolStripItem), Function(i) i.Available AndAlso i.GetType().DeclaringType?.Name = "MdiControlStrip")
     End Sub
 
+    ' Jobs 66, 31 (issue 86): an invoice on the profile Main; the profiles editor (opened on the other profile) used and closed: the
+    ' invoice's Modify shows Main and Validate keeps it (the editor left the shared profile list on Lyon office, which Modify stored).
+    <Fact>
+    Public Sub After_the_profiles_editor_an_invoice_s_Modify_keeps_its_own_profile()
+        For Each str_prs In {"Main", "Lyon office"}
+            Dim row_prs = m_bnd.ds.tbl_prs.NewRow() : row_prs("prs_profil") = str_prs : m_bnd.ds.tbl_prs.Rows.Add(row_prs)
+        Next
+        m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs) : m_bnd.adpt_prs.Fill(m_bnd.ds.tbl_prs)
+        Dim row_inv = m_bnd.ds.tbl_inv.NewRow()
+        For Each str_id In {"id_cust", "id_addr", "id_faddr", "id_acc", "id_terms", "id_appli_leg"} : row_inv(str_id) = 0 : Next
+        row_inv("id_prs") = m_bnd.ds.tbl_prs.Select("prs_profil = 'Main'")(0)("id_prs") : row_inv("inv_nb") = "INV-26-001"
+        row_inv("inv_date") = Today.ToShortDateString : row_inv("inv_year") = CStr(Year(Today)) : row_inv("inv_total") = 100
+        m_bnd.ds.tbl_inv.Rows.Add(row_inv) : m_records.sub_inv_updt()
+        Mdi()
+        Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        OnShown("frm_ut_perso", Sub(f)
+                                    Dim frm = DirectCast(f, frm_ut_perso)
+                                    frm.bt_modify.PerformClick() : frm.txt_phone.Text = "222" : frm.bt_validate.PerformClick() : frm.bt_close.PerformClick()
+                                End Sub)
+        m_functions.sub_open_modal(Fm.frm_ut_perso)
+        Dim str_mdf As String = ""
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        str_mdf = CType(f, frm_invoices_mdf).lst_profil.Text
+                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                    End Sub)
+        Fm.frm_invoices.bt_modify.PerformClick()
+        Assert.Equal({"Main", "Main"}, {str_mdf, CStr(m_bnd.ds.tbl_prs.Select("id_prs = " & m_bnd.adpt_inv.GetData()(0).id_prs)(0)("prs_profil"))})
+    End Sub
+
 End Class
