@@ -121,14 +121,15 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Job 52: Validate with the new category's name still empty gives one message and keeps the row
-    ' being typed; the name typed into it then is saved, and no other row changes.
+    ' Job 52: Validate with the new category's name typed and rubbed out (a key typed: one wholly untyped is dropped) gives one
+    ' message and keeps the row being typed; the name typed into it then is saved, and no other row changes.
     <Fact>
     Public Sub Category_left_empty_gives_one_message_and_takes_the_name_typed_after()
         Mdi()
         OnShown("frm_tbl_cat", Sub(f)
                                    Dim frm = DirectCast(f, frm_tbl_cat)
                                    frm.bt_add_Click(Nothing, Nothing)
+                                   frm.dgv_list.BeginEdit(True) : GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, {New KeyPressEventArgs("P"c)})
                                    frm.bt_validate.Select() : Application.DoEvents()
                                    frm.dgv_list.BeginEdit(True)
                                    frm.dgv_list.EditingControl.Text = "PROOFREADING" : Application.DoEvents()
@@ -690,6 +691,69 @@ Public Class SettingsTests
         Dim tbl As New ds_frm.tbl_vatDataTable
         m_bnd.adpt_vat.Fill(tbl)
         Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
+    End Sub
+
+    ' Jobs 52-57 (issue 86): Add, a category typed and ended by Return, then a click on Validate: stored, with no message
+    ' but Modify's (the untyped record of the new row the Return went onto was checked as the grid was left: "Mandatory data!").
+    <Fact>
+    Public Sub Category_ended_by_Return_then_Validate_is_stored_with_no_message()
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown("frm_tbl_cat", Sub(f)
+                                   Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
+                                   frm.bt_modify_Click(Nothing, Nothing)
+                                   Click(frm.bt_add)
+                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "DUBBING" : Application.DoEvents()
+                                   GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
+                                   Click(frm.bt_validate)
+                                   lst_msg.AddRange(TestSupport.Shown)
+                               End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(Fm.frm_tbl_cat)
+        Dim tbl As New ds_frm.tbl_catDataTable
+        m_bnd.adpt_cat.Fill(tbl)
+        Assert.Equal({"TRANSLATION", "DUBBING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
+    End Sub
+
+    ' Jobs 52-57, 67, 68 (issue 86): the invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
+    ' (Mono drew one: its X closed the last screen, and each editor's Validate then failed on no screen open).
+    <Fact>
+    Public Sub The_invoices_screen_shows_no_close_box_in_the_menu_bar()
+        Mdi()
+        Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
+        Assert.Equal(FormWindowState.Maximized, Fm.frm_invoices.WindowState)
+        Assert.DoesNotContain(Fm.frm_01_mdi.MenuStrip.Items.Cast(Of ToolStripItem), Function(i) i.Available AndAlso i.GetType().DeclaringType?.Name = "MdiControlStrip")
+    End Sub
+
+    ' Jobs 66, 31 (issue 86): an invoice on the profile Main; the profiles editor (opened on the other profile) used and closed: the
+    ' invoice's Modify shows Main and Validate keeps it (the editor left the shared profile list on Lyon office, which Modify stored).
+    <Fact>
+    Public Sub After_the_profiles_editor_an_invoice_s_Modify_keeps_its_own_profile()
+        For Each str_prs In {"Main", "Lyon office"}
+            Dim row_prs = m_bnd.ds.tbl_prs.NewRow() : row_prs("prs_profil") = str_prs : m_bnd.ds.tbl_prs.Rows.Add(row_prs)
+        Next
+        m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs) : m_bnd.adpt_prs.Fill(m_bnd.ds.tbl_prs)
+        Dim row_inv = m_bnd.ds.tbl_inv.NewRow()
+        For Each str_id In {"id_cust", "id_addr", "id_faddr", "id_acc", "id_terms", "id_appli_leg"} : row_inv(str_id) = 0 : Next
+        row_inv("id_prs") = m_bnd.ds.tbl_prs.Select("prs_profil = 'Main'")(0)("id_prs") : row_inv("inv_nb") = "INV-26-001"
+        row_inv("inv_date") = Today.ToShortDateString : row_inv("inv_year") = CStr(Year(Today)) : row_inv("inv_total") = 100
+        m_bnd.ds.tbl_inv.Rows.Add(row_inv) : m_records.sub_inv_updt()
+        Mdi()
+        Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        OnShown("frm_ut_perso", Sub(f)
+                                    Dim frm = DirectCast(f, frm_ut_perso)
+                                    frm.bt_modify.PerformClick() : frm.txt_phone.Text = "222" : frm.bt_validate.PerformClick() : frm.bt_close.PerformClick()
+                                End Sub)
+        m_functions.sub_open_modal(Fm.frm_ut_perso)
+        Dim str_mdf As String = ""
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        str_mdf = CType(f, frm_invoices_mdf).lst_profil.Text
+                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                    End Sub)
+        Fm.frm_invoices.bt_modify.PerformClick()
+        Assert.Equal({"Main", "Main"}, {str_mdf, CStr(m_bnd.ds.tbl_prs.Select("id_prs = " & m_bnd.adpt_inv.GetData()(0).id_prs)(0)("prs_profil"))})
     End Sub
 
 End Class
