@@ -98,9 +98,9 @@ Partial Public Class frm_orders
             bnds_ord_listing.Filter = "[ord_year] = '" & gstr_year & "'"
             bnds_ord_frm.Filter = "[ord_year] = '" & gstr_year & "'"
             lbl_counter.Text = lst_listing.Items.Count.ToString
-            ' Selecting the first item raises SelectedIndexChanged, which calls sub_flt for that
-            ' order.
-            If lst_listing.Items.Count > 0 Then lst_listing.SetSelected(0, True)
+            ' Selecting the first item raises SelectedIndexChanged, which calls sub_flt for that order; a first item already selected raises none (the page
+            ' stayed on the year's first order, Print and Modify mixed it with the listing's, total unformatted): the screen's id is the listing's, as in the estimates.
+            If lst_listing.Items.Count > 0 Then lst_listing.SetSelected(0, True) : lst_listing_SelectedValueChanged(Nothing, Nothing) : sub_flt()
             lst_listing.Focus()
         End If
     End Sub

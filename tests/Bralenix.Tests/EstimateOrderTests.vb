@@ -1077,4 +1077,14 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 82: Orders, the year picked again: the page stayed on the year's first order, the listing and title on another, total unformatted.
+    <Fact>
+    Public Sub The_year_picked_again_on_orders_shows_the_order_of_the_listing_with_its_total_formatted()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        frm.lst_year_SelectedValueChanged(frm.lst_year, EventArgs.Empty) : Application.DoEvents() ' as Mono raises it on a pick of the year shown
+        Assert.Equal(frm.lst_listing.Text & " " & FormatNumber(100, 2), frm.txt_1.Text & " " & frm.txt_totalht.Text)
+        frm.Close()
+    End Sub
+
 End Class
