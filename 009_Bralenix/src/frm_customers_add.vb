@@ -359,7 +359,7 @@ Public Class frm_customers_add
     End Sub
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end).
-        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender)
+        If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender, e)
     End Sub
 #End Region
 #Region " Default value conditions"

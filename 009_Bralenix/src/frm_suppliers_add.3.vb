@@ -759,7 +759,7 @@ Partial Public Class frm_suppliers_add
         ' a click on the row itself (a language's list opened) moves off nothing (the service, dropped, took the language picked nowhere).
         Dim drv As DataRowView = sender.DataSource.Current
         If sender Is dgv_services AndAlso sender.CurrentCell IsNot Nothing AndAlso sender.HitTest(e.X, e.Y).RowIndex = sender.CurrentCell.RowIndex Then Exit Sub
-        If drv IsNot Nothing AndAlso drv.IsNew Then m_bnd.sub_dgv_click_end(sender) : If sender Is dgv_services Then m_bnd.f_dgv_drop_0(sender, drv) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+        If drv IsNot Nothing AndAlso drv.IsNew Then m_bnd.sub_dgv_click_end(sender, e) : If sender Is dgv_services Then m_bnd.f_dgv_drop_0(sender, drv) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
     End Sub
     Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
         ' As in the modify form: the names of the languages picked go back into the two pick columns (unbound); a row with none picked (0) is left.

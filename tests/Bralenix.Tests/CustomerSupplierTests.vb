@@ -1067,4 +1067,16 @@ Public Class CustomerSupplierTests
         Assert.Equal({"C1", "X"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n1', 'n2')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
     End Sub
 
+    ' Customers › Modify › Contacts: seven contacts typed on with Tab, each sorted in before the last (the grid, scrolled a row by the blank
+    ' one after them, fits once it is dropped), a click on the first row shown (the second), its surname set › Validate: the second is changed (the first was).
+    <Fact>
+    Public Sub Modify_a_click_in_a_grid_scrolled_by_its_blank_row_edits_the_row_clicked()
+        TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel)
+                                                                          TypeWithTab(dgv, cel, Enumerable.Range(1, 7).SelectMany(Function(i) {"c" & 8 - i, "", "", "", "", "", "n" & i}).ToArray(), True)
+                                                                          dgv.CurrentRow.Cells("dgv_contacts_col_1").Value = "X"
+                                                                      End Sub)
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"X", "C1"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n6', 'n7')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
 End Class
