@@ -463,9 +463,9 @@ Public Class frm_purchases
                     ' shown in.
                     row_prch.prch_due_date = txt_due_date.Text
                     row_prch.prch_done_date = Me.h_lbl_cntm_1.Text
-                    ' The flag is set to "d" with the done date. bt_cntm_2 sets "p" with the paid
-                    ' date.
-                    row_prch.prch_flt = "d"
+                    ' The flag is set to "d" with the done date, and stays "p" when a paid date is
+                    ' already set. bt_cntm_2 sets "p" with the paid date.
+                    row_prch.prch_flt = If(IsDate(Me.txt_paid.Text), "p", "d")
 
                     m_bnd.bnds_prch.EndEdit()
 

@@ -404,4 +404,20 @@ Public Class PurchaseTests
         Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
     End Sub
 
+    <Fact>
+    Public Sub A_settled_purchase_marked_delivered_by_right_click_stays_paid()
+        Dim frm = f_data()
+        sub_add(frm)
+        OnShown(prj.frm_purchases_mdf, Sub(f)
+                                         Dim mdf As frm_purchases_mdf = f
+                                         mdf.txt_paid.Text = str_today : sub_raise(mdf, "txt_paid_Leave")
+                                         mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
+                                         mdf.bt_validate.PerformClick()
+                                     End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_modify_Click(Nothing, Nothing)
+        sub_raise(frm, "bt_cntm_1_Click")
+        Assert.Equal({str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_flt})
+    End Sub
+
 End Class
