@@ -77,6 +77,11 @@ Public Module TestSupport
         lng.sub_txt_init(gstr_lng)
         msg.sub_msg_init(gstr_lng)
         AnswerDialogs()
+        ' as at a start, new rows' ids count from the seed again, not on from the last test's (the fill then
+        ' passes the rows read); Mono moves a counter back only from a seed beyond it or equal to it
+        For Each c In m_bnd.ds.Tables.Cast(Of DataTable).SelectMany(Function(t) t.Columns.Cast(Of DataColumn)).Where(Function(d) d.AutoIncrement)
+            Dim lng_seed = c.AutoIncrementSeed : c.AutoIncrementSeed = Long.MaxValue : c.AutoIncrementSeed = lng_seed
+        Next
         m_bnd.sub_bnds_open()
         Return str_dir
     End Function
