@@ -16,7 +16,7 @@ Public Class InvoiceTests
     Private Sub OnShown(str_frm As String, act As Action(Of Form))
         Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
         AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
+                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible AndAlso x.Opacity > 0) ' shown: not while still unseen in its Load (a message there)
                                If f Is Nothing Then Exit Sub
                                t.Stop()
                                Try : act(f) : Catch ex As Exception : err = ex : f.Close() : End Try
