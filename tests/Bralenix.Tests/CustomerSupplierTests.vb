@@ -153,7 +153,7 @@ Public Class CustomerSupplierTests
         frm.txt_1.Text = str_name
         Dim int_id As Integer = CInt(frm.h_lbl_id.Text)
         Dim row As DataRow = m_bnd.ds.tbl_addr.NewRow()
-        row("addr_1") = "2 Quay" : row("id_supp") = int_id : row("id_addr") = 1
+        row("addr_1") = "2 Quay" : row("id_supp") = int_id
         m_bnd.ds.tbl_addr.Rows.Add(row)
         row = m_bnd.ds.tbl_srv.NewRow()
         row("id_srv") = 1 : row("id_supp") = int_id : row("srv_id_slng") = 1 : row("srv_id_tlng") = 1 : row("srv_word") = 0.12
