@@ -388,35 +388,31 @@ Public Class PurchaseTests
         Assert.Equal({"O-1_Ech", CStr(int_supp)}, {f_prch().prch_nb, CStr(f_prch().id_supp)})
     End Sub
 
-    <Fact>
-    Public Sub Modify_Settled_typed_then_Delivered_stores_the_purchase_paid()
+    ' A purchase added, then Modify: its Settled date typed (and its Delivered date after it), Validate.
+    Private Function f_settled(bln_done As Boolean) As frm_purchases
         Dim frm = f_data()
         sub_add(frm)
         OnShown(prj.frm_purchases_mdf, Sub(f)
                                          Dim mdf As frm_purchases_mdf = f
                                          mdf.txt_paid.Text = str_today : sub_raise(mdf, "txt_paid_Leave")
-                                         mdf.txt_done_date.Text = str_today : sub_raise(mdf, "txt_done_date_Leave")
+                                         If bln_done Then mdf.txt_done_date.Text = str_today : sub_raise(mdf, "txt_done_date_Leave")
                                          mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
                                          mdf.bt_validate.PerformClick()
                                      End Sub)
         TestSupport.AnswerDialogs()
         frm.bt_modify_Click(Nothing, Nothing)
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Modify_Settled_typed_then_Delivered_stores_the_purchase_paid()
+        f_settled(True)
         Assert.Equal({str_today, str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_paid, f_prch().prch_flt})
     End Sub
 
     <Fact>
     Public Sub A_settled_purchase_marked_delivered_by_right_click_stays_paid()
-        Dim frm = f_data()
-        sub_add(frm)
-        OnShown(prj.frm_purchases_mdf, Sub(f)
-                                         Dim mdf As frm_purchases_mdf = f
-                                         mdf.txt_paid.Text = str_today : sub_raise(mdf, "txt_paid_Leave")
-                                         mdf.ActiveControl = mdf.bt_validate ' the click takes the focus first
-                                         mdf.bt_validate.PerformClick()
-                                     End Sub)
-        TestSupport.AnswerDialogs()
-        frm.bt_modify_Click(Nothing, Nothing)
-        sub_raise(frm, "bt_cntm_1_Click")
+        sub_raise(f_settled(False), "bt_cntm_1_Click")
         Assert.Equal({str_today, "p"}, {f_prch().prch_done_date, f_prch().prch_flt})
     End Sub
 
