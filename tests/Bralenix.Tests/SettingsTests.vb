@@ -647,9 +647,12 @@ Public Class SettingsTests
     End Sub
 
     ' Jobs 52-57 (issue 79): in one Add, a category typed and ended by Return, then a second typed: both stored (the second replaced the first).
+    ' Issue 86: the second ended by Return too, then Validate: no message but Modify's (the untyped record of the new row the Return went onto
+    ' was checked as the grid was left: "Mandatory data!").
     <Fact>
     Public Sub Two_categories_typed_in_one_Add_the_first_ended_by_Return_are_both_stored()
         Mdi()
+        Dim lst_msg As New List(Of String)
         OnShown("frm_tbl_cat", Sub(f)
                                    Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
                                    frm.bt_modify_Click(Nothing, Nothing)
@@ -660,12 +663,14 @@ Public Class SettingsTests
                                        GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
                                    Next
                                    Click(frm.bt_validate)
+                                   lst_msg.AddRange(TestSupport.Shown)
                                End Sub)
         TestSupport.AnswerDialogs()
         m_functions.sub_open_modal(Fm.frm_tbl_cat)
         Dim tbl As New ds_frm.tbl_catDataTable
         m_bnd.adpt_cat.Fill(tbl)
         Assert.Equal({"TRANSLATION", "DUBBING", "SUBTITLING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
     ' Job 56 (issue 79): Add, a VAT rate 0 typed (a key), then a click on the first row: the 0 is stored (it was dropped as untyped).
@@ -691,29 +696,6 @@ Public Class SettingsTests
         Dim tbl As New ds_frm.tbl_vatDataTable
         m_bnd.adpt_vat.Fill(tbl)
         Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
-    End Sub
-
-    ' Jobs 52-57 (issue 86): Add, a category typed and ended by Return, then a click on Validate: stored, with no message
-    ' but Modify's (the untyped record of the new row the Return went onto was checked as the grid was left: "Mandatory data!").
-    <Fact>
-    Public Sub Category_ended_by_Return_then_Validate_is_stored_with_no_message()
-        Mdi()
-        Dim lst_msg As New List(Of String)
-        OnShown("frm_tbl_cat", Sub(f)
-                                   Dim frm = DirectCast(f, frm_tbl_cat), dgv = frm.dgv_list
-                                   frm.bt_modify_Click(Nothing, Nothing)
-                                   Click(frm.bt_add)
-                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "DUBBING" : Application.DoEvents()
-                                   GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New KeyEventArgs(Keys.Enter)}) : Application.DoEvents()
-                                   Click(frm.bt_validate)
-                                   lst_msg.AddRange(TestSupport.Shown)
-                               End Sub)
-        TestSupport.AnswerDialogs()
-        m_functions.sub_open_modal(Fm.frm_tbl_cat)
-        Dim tbl As New ds_frm.tbl_catDataTable
-        m_bnd.adpt_cat.Fill(tbl)
-        Assert.Equal({"TRANSLATION", "DUBBING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
-        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
     ' Jobs 52-57, 67, 68 (issue 86): the invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
