@@ -352,7 +352,7 @@ Public Class frm_estimates_add
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
         End If
-        If dgv_detail.NewRowIndex = 0 AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex < 0 Then dgv_detail.BeginInvoke(New MethodInvoker(Sub() dgv_detail.CurrentCell = dgv_detail.Rows(0).Cells(0))) ' Mono (a host fault): as frm_orders_add.dgv_detail_MouseDown
+        m_bnd.sub_dgv_first_cell(dgv_detail, e)
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod

@@ -550,7 +550,7 @@ Public Class frm_estimates_mdf
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
         End If
-        If dgv_detail.NewRowIndex = 0 AndAlso dgv_detail.HitTest(e.X, e.Y).RowIndex < 0 Then dgv_detail.BeginInvoke(New MethodInvoker(Sub() dgv_detail.CurrentCell = dgv_detail.Rows(0).Cells(0))) ' Mono (a host fault): as frm_orders_add.dgv_detail_MouseDown
+        m_bnd.sub_dgv_first_cell(dgv_detail, e)
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded

@@ -526,7 +526,7 @@ Partial Public Class frm_orders_add
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
-        If sender IsNot Nothing AndAlso sender.NewRowIndex = 0 AndAlso sender.HitTest(e.X, e.Y).RowIndex < 0 Then sender.BeginInvoke(New MethodInvoker(Sub() sender.CurrentCell = sender.Rows(0).Cells(0))) ' Mono (a host fault): an empty grid focused by a click on its blank part had no current cell (the next key ended the program in KeyPress): its first cell, as Windows gives, once Mono's click is done
+        If sender IsNot Nothing Then m_bnd.sub_dgv_first_cell(sender, e)
     End Sub
 
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, _

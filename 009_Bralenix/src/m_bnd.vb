@@ -183,6 +183,14 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), a grid's MouseDown: an empty grid focused by a click on its blank part (below its new row) had no current cell, and the
+  ''' next key ended the program in the form's KeyPress: it gets its first cell, as Windows gives, once Mono's click is done.
+  ''' </summary>
+  Friend Sub sub_dgv_first_cell(ByVal dgv As DataGridView, ByVal e As MouseEventArgs)
+    If dgv.NewRowIndex = 0 AndAlso dgv.HitTest(e.X, e.Y).RowIndex < 0 Then dgv.BeginInvoke(New MethodInvoker(Sub() dgv.CurrentCell = dgv.Rows(0).Cells(0)))
+  End Sub
+
+  ''' <summary>
   ''' A grid's record left blank: every value but its ids empty.
   ''' </summary>
   Friend Function f_drv_blank(ByVal drv As DataRowView) As Boolean
