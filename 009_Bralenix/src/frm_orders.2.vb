@@ -103,11 +103,12 @@ Partial Public Class frm_orders
         Try
 
             ' Detaches details from the order
-            For Each dgvr As DataGridViewRow In dgv_detail.Rows
+            For _i = dgv_detail.Rows.Count - 1 To 0 Step -1 ' from the end: a line detached leaves the filtered grid
+                Dim dgvr As DataGridViewRow = dgv_detail.Rows(_i)
                 ' Rows also tied to an estimate are kept: only their order id is cleared, so the
                 ' selection loop below skips them and they stay with the estimate.
                 If dgvr.Cells.Item("col_id_est").Value > 0 Then
-                    dgvr.Cells.Item("col_id_ord").Value = 0
+                    CType(dgvr.DataBoundItem, DataRowView).Row("id_ord") = 0 ' in the table at once, as the estimates' Delete does
                 End If
             Next
 
