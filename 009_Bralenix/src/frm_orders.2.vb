@@ -224,6 +224,7 @@ Partial Public Class frm_orders
 
         ' Updates the record status for the record
         m_records.sub_sts_updt()
+        dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grids raise no DataBindingComplete for the tables refilled above (the lines showed no names)
 
 #End Region
 #Region "Fin du code - reaffichage des donnees"
