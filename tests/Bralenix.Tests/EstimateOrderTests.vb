@@ -1087,4 +1087,25 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 90: Orders › Delete of the order an estimate made (Detail shown): each line given back to the estimate left Mono's filtered grid at once and the next
+    ' was skipped (it kept the deleted order's id, or nothing was deleted); issue 89: the order shown after it, its lines without names.
+    <Fact>
+    Public Sub Delete_of_an_order_made_from_an_estimate_gives_every_line_back_and_the_order_shown_after_has_its_names()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : CType(frm.Controls.Find("bt_cmd_1", True)(0), Button).PerformClick() : Application.DoEvents()
+        Dim frm_est As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        f_add_est("Manual") : Dim int_id_est = CInt(frm_est.h_lbl_id.Text)
+        TestSupport.AnswerDialogs()
+        frm_est.bt_option.PerformClick() : Application.DoEvents()
+        CType(frm_est.Controls.Find("bt_cmd_2", True)(0), Button).PerformClick() : Application.DoEvents()
+        frm = Bralenix.My.MyProject.Forms.frm_orders ' the screen opened anew
+        frm.lst_listing.SelectedValue = 2 : Application.DoEvents()
+        frm.tbc_1.SelectedTab = frm.tbp_02 : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.OK, DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal({"0 0", "0 0"}, m_bnd.adpt_dtl.GetData().Select("id_est = " & int_id_est).Select(Function(r) r("id_ord") & " " & m_bnd.adpt_est.GetData().FindByid_est(int_id_est).id_ord))
+        Assert.Equal("TRANSLATION", frm.dgv_detail.Rows(0).Cells("col_cat_lst").Value)
+        frm.Close()
+    End Sub
+
 End Class
