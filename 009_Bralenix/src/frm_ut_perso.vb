@@ -315,8 +315,11 @@ Public Class frm_ut_perso
     Friend Overrides Sub bt_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The invoices screen's profile list shares bnds_prs: the editor's sort (id_prs) and moves changed its current profile, which
         ' went into the invoice's (h_lbl_id_prs) and so into Modify. Its sort is put back and the invoice's own read again, as for bnds_acc.
+        ' The estimates screen's page, Modify and Print ride on bnds_est itself, which Modify and Delete filtered on the profile: the
+        ' estimate selected in its listing is read again, with its profile (the purchases and invoices pages ride on their own lists).
         m_bnd.bnds_prs.Sort = "prs_profil"
         If TypeOf frm_01_mdi.ActiveMdiChild Is frm_invoices Then frm_invoices.sub_flt()
+        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_estimates Then frm_estimates.lst_listing_SelectedIndexChanged(Nothing, Nothing)
         Call MyBase.bt_close_Click(sender, e)
 
     End Sub
