@@ -721,13 +721,21 @@ Public Class SettingsTests
         row_inv("id_prs") = m_bnd.ds.tbl_prs.Select("prs_profil = 'Main'")(0)("id_prs") : row_inv("inv_nb") = "INV-26-001"
         row_inv("inv_date") = Today.ToShortDateString : row_inv("inv_year") = CStr(Year(Today)) : row_inv("inv_total") = 100
         m_bnd.ds.tbl_inv.Rows.Add(row_inv) : m_records.sub_inv_updt()
+        For Each str_prs In {"Lyon office", "Main"} ' an estimate on each profile
+            Dim row_est = m_bnd.ds.tbl_est.NewRow()
+            For Each str_id In {"id_cust", "id_cont", "id_ord", "id_appli_leg"} : row_est(str_id) = 0 : Next
+            row_est("id_prs") = m_bnd.ds.tbl_prs.Select("prs_profil = '" & str_prs & "'")(0)("id_prs") : row_est("est_nb") = "ES-" & Left(str_prs, 4)
+            row_est("est_year") = CStr(Year(Today)) : m_bnd.ds.tbl_est.Rows.Add(row_est)
+        Next
+        m_records.sub_est_updt()
         Mdi()
         Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
         TestSupport.AnswerDialogs()
-        OnShown("frm_ut_perso", Sub(f)
-                                    Dim frm = DirectCast(f, frm_ut_perso)
-                                    frm.bt_modify.PerformClick() : frm.txt_phone.Text = "222" : frm.bt_validate.PerformClick() : frm.bt_close.PerformClick()
-                                End Sub)
+        Dim act_prs As Action(Of Form) = Sub(f)
+                                             Dim frm = DirectCast(f, frm_ut_perso)
+                                             frm.bt_modify.PerformClick() : frm.txt_phone.Text = "222" : frm.bt_validate.PerformClick() : frm.bt_close.PerformClick()
+                                         End Sub
+        OnShown("frm_ut_perso", act_prs)
         m_functions.sub_open_modal(Fm.frm_ut_perso)
         Dim str_mdf As String = ""
         OnShown("frm_invoices_mdf", Sub(f)
@@ -736,6 +744,12 @@ Public Class SettingsTests
                                     End Sub)
         Fm.frm_invoices.bt_modify.PerformClick()
         Assert.Equal({"Main", "Main"}, {str_mdf, CStr(m_bnd.ds.tbl_prs.Select("id_prs = " & m_bnd.adpt_inv.GetData()(0).id_prs)(0)("prs_profil"))})
+        ' The estimates screen on ES-Lyon: the editor shows Main, whose in-use count filtered the estimates' own source (its page went to ES-Main).
+        Fm.frm_invoices.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Fm.frm_estimates.lst_listing.SelectedIndex = 1 : Application.DoEvents()
+        OnShown("frm_ut_perso", act_prs)
+        m_functions.sub_open_modal(Fm.frm_ut_perso)
+        Assert.Equal({"ES-Lyon", "ES-Lyon", "Lyon office"}, {Fm.frm_estimates.lst_listing.Text, Fm.frm_estimates.txt_1.Text, Fm.frm_estimates.lst_profil.Text})
     End Sub
 
 End Class
