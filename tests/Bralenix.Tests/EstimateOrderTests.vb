@@ -1087,4 +1087,21 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 90: Orders opened again after another screen, a year then this year picked: the closed screen's year list, still bound to the
+    ' shared year source, put the page back on the year's first order (listing and title on another, Print and Modify on it, total unformatted).
+    <Fact>
+    Public Sub The_years_picked_on_orders_opened_again_show_the_order_of_the_listing()
+        f_open(2)
+        sub_add_ord("Old", Sub(add)
+                               add.txt_date.Text = "10/10/2025" : sub_leave(add, "txt_date")
+                           End Sub)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_estimates.bt_cmd_2.PerformClick() : Application.DoEvents()
+        Dim frm As frm_orders = Bralenix.My.MyProject.Forms.frm_orders
+        For Each int_i In {1, 0} : frm.lst_year.SelectedIndex = int_i : Application.DoEvents() : Next ' 2025, then this year
+        Assert.Equal(frm.lst_listing.Text & " " & FormatNumber(100, 2), frm.txt_1.Text & " " & frm.txt_totalht.Text)
+        frm.Close()
+    End Sub
+
 End Class
