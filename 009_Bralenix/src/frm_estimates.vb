@@ -297,6 +297,7 @@ Public Class frm_estimates
             m_records.sub_est_updt()
             m_records.sub_ord_updt()
             m_records.sub_sts_updt()
+            dgv_detail_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete once its lines are refilled, so the names are put again
             m_varsys.msg.sub_msg_311(_nb, m_varsys.gstr_appli)
         End If
     End Sub

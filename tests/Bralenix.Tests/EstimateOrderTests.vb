@@ -198,6 +198,8 @@ Public Class EstimateOrderTests
         Assert.Equal({int_id, row_ord("id_ord")}, {row_ord("id_est"), m_bnd.adpt_est.GetData().FindByid_est(int_id).id_ord})
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord")).Length)
         Assert.Equal(row_ord("ord_nb"), frm.txt_order_nb.Text)
+        Dim row_dtl = frm.dgv_detail.Rows(0) ' its lines with their names (issue 89: the grid refilled raised no DataBindingComplete)
+        Assert.Equal({"TRANSLATION", "ENGLISH", "ENGLISH"}, {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"}.Select(Function(c) CStr(row_dtl.Cells(c).Value)))
         ' Converting it again is refused with the program's message.
         TestSupport.AnswerDialogs()
         frm.bt_option.PerformClick() : Application.DoEvents()
