@@ -198,6 +198,8 @@ Public Class EstimateOrderTests
         Assert.Equal({int_id, row_ord("id_ord")}, {row_ord("id_est"), m_bnd.adpt_est.GetData().FindByid_est(int_id).id_ord})
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord")).Length)
         Assert.Equal(row_ord("ord_nb"), frm.txt_order_nb.Text)
+        Dim row_dtl = frm.dgv_detail.Rows(0) ' its lines with their names (issue 89: the grid refilled raised no DataBindingComplete)
+        Assert.Equal({"TRANSLATION", "ENGLISH", "ENGLISH"}, {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"}.Select(Function(c) CStr(row_dtl.Cells(c).Value)))
         ' Converting it again is refused with the program's message.
         TestSupport.AnswerDialogs()
         frm.bt_option.PerformClick() : Application.DoEvents()
@@ -1105,6 +1107,23 @@ Public Class EstimateOrderTests
         frm.bt_delete.PerformClick() : Application.DoEvents()
         Assert.Equal({"0 0", "0 0"}, m_bnd.adpt_dtl.GetData().Select("id_est = " & int_id_est).Select(Function(r) r("id_ord") & " " & m_bnd.adpt_est.GetData().FindByid_est(int_id_est).id_ord))
         Assert.Equal("TRANSLATION", frm.dgv_detail.Rows(0).Cells("col_cat_lst").Value)
+        frm.Close()
+    End Sub
+
+    ' Issue 90: Orders opened again after another screen, a year then this year picked: the closed screen's year list, still bound to the
+    ' shared year source, put the page back on the year's first order (listing and title on another, Print and Modify on it, total unformatted).
+    <Fact>
+    Public Sub The_years_picked_on_orders_opened_again_show_the_order_of_the_listing()
+        f_open(2)
+        sub_add_ord("Old", Sub(add)
+                               add.txt_date.Text = "10/10/2025" : sub_leave(add, "txt_date")
+                           End Sub)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_estimates.bt_cmd_2.PerformClick() : Application.DoEvents()
+        Dim frm As frm_orders = Bralenix.My.MyProject.Forms.frm_orders
+        For Each int_i In {1, 0} : frm.lst_year.SelectedIndex = int_i : Application.DoEvents() : Next ' 2025, then this year
+        Assert.Equal(frm.lst_listing.Text & " " & FormatNumber(100, 2), frm.txt_1.Text & " " & frm.txt_totalht.Text)
         frm.Close()
     End Sub
 
