@@ -74,11 +74,11 @@ Public Class frm_01_frm
 
     End Sub ' frm_01_frm_Shown
 
-    ' Mono (a host fault): the listing of a closed screen stays bound to the program's shared listing source, which the
-    ' screen opened next filters (the invoices screen its orders), and its selection handler then refilters the shared
-    ' sources under that screen (a grouped invoice showed one order's line). It is unbound as the screen closes.
+    ' Mono (a host fault): the listing and the year list of a closed screen stay bound to the program's shared sources, which the
+    ' screen opened next filters (the invoices screen its orders) or moves (a year picked), and their selection handlers then refilter
+    ' the shared sources under that screen (a grouped invoice showed one order's line; an order's page went to the year's first). They are unbound as the screen closes.
     Private Sub frm_01_frm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        lst_listing.DataSource = Nothing
+        lst_listing.DataSource = Nothing : lst_year.DataSource = Nothing
     End Sub
 
     Friend Sub frm_01_frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

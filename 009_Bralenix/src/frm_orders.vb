@@ -10,9 +10,6 @@ Partial Public Class frm_orders
     Private Sub frm_orders_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'BD_GLOBAL_VARIABLES - start
         Me.Opacity = 0
-        ' Mono (a host fault): as the listing (frm_01_frm), the year list of a closed screen stays bound to the shared year source, and its
-        ' selection handler refiltered the shared sources under the screen opened again (the page on the year's first order): it is unbound.
-        lst_year.DataSource = Nothing
         ' The shared year is reset to the current year when the form closes.
         gstr_year = Year(Now)
         'BD_GLOBAL_VARIABLES - end
