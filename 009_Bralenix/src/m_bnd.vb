@@ -171,13 +171,14 @@ Partial Module m_bnd
   ''' row above, or by a click) is dropped: it was stored empty. The grid, rebuilt, went back to its top before Mono placed the click: a click
   ''' in a grid scrolled edited the row as many rows above as it was scrolled. Its scroll is put back (Mono's FirstDisplayedScrollingRowIndex
   ''' does nothing: its scroll bar's value, and its handler of a scroll). A grid that the blank row dropped no longer scrolls went back to its
-  ''' top all the same: the click (e, its MouseDown's) is put onto the row it was on, where Mono places it.
+  ''' top all the same: the click (e, its MouseDown's) is put onto the row it was on, where Mono places it. Given int_ids, a record with nothing typed
+  ''' (f_drv_0: a new row's defaults of 0) is dropped as one left blank.
   ''' </summary>
-  Friend Sub sub_dgv_click_end(ByVal dgv As DataGridView, Optional ByVal e As MouseEventArgs = Nothing)
+  Friend Sub sub_dgv_click_end(ByVal dgv As DataGridView, Optional ByVal e As MouseEventArgs = Nothing, Optional ByVal int_ids As Integer = 0)
     Dim drv As DataRowView = dgv.DataSource.Current, vsb As ScrollBar = GetType(DataGridView).GetProperty("VerticalScrollBar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dgv), int_v As Integer = vsb.Value
     Dim int_row As Integer = If(e Is Nothing, -1, dgv.HitTest(e.X, e.Y).RowIndex), int_dy As Integer = If(int_row < 0, 0, e.Y - dgv.GetRowDisplayRectangle(int_row, False).Y)
     sub_dgv_end(dgv)
-    If f_drv_blank(drv) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
+    If f_drv_blank(drv) OrElse int_ids > 0 AndAlso f_drv_0(drv, int_ids) Then dgv.CurrentCell = Nothing : drv.Row.Delete() : dgv.DataSource.ResetBindings(False)
     vsb.Value = int_v : GetType(DataGridView).GetMethod("OnVScrollBarScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(dgv, {vsb, New ScrollEventArgs(ScrollEventType.ThumbPosition, int_v)})
     If int_row >= 0 AndAlso int_row < dgv.RowCount AndAlso dgv.GetRowDisplayRectangle(int_row, False).Height > 0 Then GetType(MouseEventArgs).GetField("y", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(e, dgv.GetRowDisplayRectangle(int_row, False).Y + int_dy)
   End Sub
