@@ -548,8 +548,8 @@ Partial Public Class frm_suppliers_mdf
         ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
         ' below: the next row typed went nowhere; Tab from a stored row's last cell left no current cell (Mono's Tab does not pass the hidden id
         ' columns), and the text typed went nowhere. Either is ended as in the add form (m_bnd.sub_dgv_add_end), which goes onto the new row; after Return
-        ' from a new row's last cell, the grid's new row below it is first left (m_bnd.sub_dgv_mdf_end).
-        If e.ColumnIndex = sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView, Integer)(AddressOf m_bnd.sub_dgv_mdf_end), sender, e.RowIndex)
+        ' from a new row's last cell, the grid's new row below it is first left (m_bnd.sub_dgv_mdf_end); a new row's record left by Return from another cell is ended too.
+        Me.BeginInvoke(New Action(Of DataGridView, Integer, Integer)(AddressOf m_bnd.sub_dgv_mdf_end), sender, e.RowIndex, If(e.ColumnIndex = sender.ColumnCount - 4, -1, e.ColumnIndex))
     End Sub
     ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow

@@ -1079,4 +1079,19 @@ Public Class CustomerSupplierTests
         Assert.Equal({"X", "C1"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n6', 'n7')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
     End Sub
 
+    ' Customers › Modify › Contacts: two contacts typed into the new row, each ended by Return from its surname › Validate: both are stored
+    ' (the grid has no new row while a contact is pending: the Return stayed on it, and the second wrote over the first).
+    <Fact>
+    Public Sub Modify_two_contacts_ended_by_Return_from_their_surname_are_both_stored()
+        TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel)
+                                                                          dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
+                                                                          For Each str_name In {"olivier", "perrin"}
+                                                                              dgv.BeginEdit(True) : dgv.EditingControl.Text = str_name
+                                                                              GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+                                                                          Next
+                                                                      End Sub)
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"OLIVIER", "PERRIN"}, tbl.Select("id_cust = " & gstr_pass_1, "cont_lname").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
 End Class
