@@ -296,14 +296,15 @@ Partial Module m_bnd
   ''' the last cell of a record typed into the new row went down onto the grid's new row below it (there once a row before was ended) and began
   ''' an edit there: the end took that row away with its cell in edit, the grid kept it as current cell, and the next click hung the program
   ''' (OnGotFocus). That edit is cancelled first. Return from another cell (int_col) of that record found no row below (the grid has no new row
-  ''' while the record is pending): it stayed, and the next keys wrote over it. It is ended too, and the grid goes down onto its new row's same cell.
+  ''' while the record is pending): it stayed, and the next keys wrote over it. It is ended too, and the grid goes onto its new row's first cell, as from
+  ''' the last cell (put on the cell below the one ended, a contact typed without a surname, sorted away by name, was stored blank once the next was ended).
   ''' </summary>
   Friend Sub sub_dgv_mdf_end(ByVal dgv As DataGridView, ByVal int_row As Integer, Optional ByVal int_col As Integer = -1)
     Dim bln_return As Boolean = int_col >= 0 AndAlso dgv.ContainsFocus AndAlso dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = int_row AndAlso dgv.CurrentCell.ColumnIndex = int_col AndAlso Not dgv.IsCurrentCellInEditMode AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew
     If int_col >= 0 AndAlso Not bln_return Then Exit Sub
     If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex <> int_row AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then dgv.CancelEdit()
     sub_dgv_add_end(dgv)
-    If bln_return Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(int_col)
+    If bln_return Then dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(If(TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn, 1, 0))
   End Sub
 
   ''' <summary>
