@@ -292,7 +292,7 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
-  ''' Mono (a host fault), a modify form's CellEndEdit: a row ended from its last cell (int_row) is ended by sub_dgv_add_end, posted. Return from
+  ''' Mono (a host fault), a modify form's CellEndEdit (an add form's for Return from another cell): a row ended from its last cell (int_row) is ended by sub_dgv_add_end, posted. Return from
   ''' the last cell of a record typed into the new row went down onto the grid's new row below it (there once a row before was ended) and began
   ''' an edit there: the end took that row away with its cell in edit, the grid kept it as current cell, and the next click hung the program
   ''' (OnGotFocus). That edit is cancelled first. Return from another cell (int_col) of that record found no row below (the grid has no new row
