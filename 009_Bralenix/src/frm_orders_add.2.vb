@@ -79,7 +79,7 @@ Partial Public Class frm_orders_add
         End If
     End Sub
     Private Sub frm_orders_add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        m_bnd.sub_dgv_list_key(If(Me.dgv_detail.ContainsFocus, Me.dgv_detail, Me.dgv_detail_costs), e) ' Mono (a host fault): as frm_orders_mdf
+        m_bnd.sub_dgv_list_key(If(Me.dgv_detail.ContainsFocus, Me.dgv_detail, Me.dgv_detail_costs), e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as frm_orders_mdf
     End Sub
     'Form customer
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged

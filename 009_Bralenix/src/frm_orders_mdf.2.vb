@@ -234,7 +234,7 @@ Partial Public Class frm_orders_mdf
     End Sub
 
     Private Sub frm_orders_mdf_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        m_bnd.sub_dgv_list_key(If(dgv_detail.ContainsFocus, dgv_detail, dgv_detail_costs), e)
+        m_bnd.sub_dgv_list_key(If(dgv_detail.ContainsFocus, dgv_detail, dgv_detail_costs), e, Sub() dgv_MouseDown(Nothing, Nothing))
     End Sub
 
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged

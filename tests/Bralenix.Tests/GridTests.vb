@@ -58,4 +58,29 @@ Public Class GridTests
         frm.Close() : frm_s.Close()
     End Sub
 
+    ' Issue 89: Estimates › Add, a line typed by keys and ended by Tab from its quantity (the grid then on a line of its new row), then Up as the
+    ' keyboard gives it (the form's KeyDown, KeyPreview, then the grid's): the grid is on the line above, its new row no line (Mono's move ended the
+    ' line of the new row inside itself and rebuilt the grid there: the program ended, OnCellLeave).
+    <Fact>
+    Public Sub Up_after_a_line_ended_by_Tab_in_estimates_add_goes_onto_the_line_above()
+        TestSupport.OpenData()
+        Dim frm_e As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        frm_e.Show() : Application.DoEvents()
+        Dim frm As frm_estimates_add = Bralenix.My.MyProject.Forms.frm_estimates_add
+        frm.Show() : Application.DoEvents()
+        frm.rb_notregistered.Checked = True : frm.txt_customer.Text = "ACME" : frm.tbc_1.SelectedTab = frm.tbp_02 : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_detail, f_on = Function(t As Type, str_m As String) t.GetMethod(str_m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_cat_lst") : Application.DoEvents()
+        For Each str_text In {Nothing, Nothing, Nothing, "3", "40"} ' a list cell only tabbed through
+            If str_text IsNot Nothing Then dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : dgv.NotifyCurrentCellDirty(True)
+            f_on(GetType(DataGridView), "ProcessDialogKey").Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+        Next
+        Dim kea As New KeyEventArgs(Keys.Up)
+        f_on(GetType(Control), "OnKeyDown").Invoke(frm, {kea})
+        If Not kea.Handled Then f_on(GetType(DataGridView), "ProcessDataGridViewKey").Invoke(dgv, {kea})
+        Application.DoEvents()
+        Assert.Equal("0 1 120", dgv.CurrentCellAddress.Y & " " & m_bnd.bnds_dtl.Count & " " & CType(m_bnd.bnds_dtl(0), DataRowView)("dtl_total"))
+        frm.bt_cancel.PerformClick() : frm_e.Close()
+    End Sub
+
 End Class
