@@ -80,7 +80,7 @@ Public Class GridTests
         If Not kea.Handled Then f_on(GetType(DataGridView), "ProcessDataGridViewKey").Invoke(dgv, {kea})
         Application.DoEvents()
         Assert.Equal("0 1 120", dgv.CurrentCellAddress.Y & " " & m_bnd.bnds_dtl.Count & " " & CType(m_bnd.bnds_dtl(0), DataRowView)("dtl_total"))
-        frm.bt_cancel.PerformClick() : frm_e.Close()
+        frm.bt_cancel.PerformClick() : Application.DoEvents() : frm_e.Close() : Application.DoEvents()
     End Sub
 
 End Class
