@@ -52,7 +52,7 @@ Public Class frm_estimates_add
         End If
     End Sub
     Private Sub frm_estimates_add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        m_bnd.f_dgv_up_end(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_add
+        m_bnd.sub_dgv_list_key(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_add
     End Sub
     Private Sub frm_estimates_add_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If dgv_detail.ContainsFocus AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
@@ -350,7 +350,7 @@ Public Class frm_estimates_add
         ' Mono (a host fault): its new row entered (Tab or Return from a line's last cell) is a line; left untyped, every value after its ids 0, it is dropped
         ' (it was stored all 0), by m_bnd.f_dgv_drop_0.
         Dim drv As DataRowView = m_bnd.bnds_dtl.Current
-        If drv IsNot Nothing AndAlso drv.IsNew AndAlso (e Is Nothing OrElse dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position) Then ' (no click: a key Up, m_bnd.f_dgv_up_end)
+        If drv IsNot Nothing AndAlso drv.IsNew AndAlso (e Is Nothing OrElse dgv_detail.HitTest(e.X, e.Y).RowIndex <> m_bnd.bnds_dtl.Position) Then ' (no click: a key Up, m_bnd.sub_dgv_list_key)
             dgv_detail.ReadOnly = True : m_bnd.sub_dgv_end(dgv_detail)
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)

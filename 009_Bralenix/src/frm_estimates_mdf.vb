@@ -172,7 +172,7 @@ Public Class frm_estimates_mdf
     End Sub
 
     Private Sub frm_estimates_mdf_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        m_bnd.f_dgv_up_end(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_mdf
+        m_bnd.sub_dgv_list_key(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_mdf
     End Sub
 
     Private Sub frm_estimates_mdf_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
@@ -550,7 +550,7 @@ Public Class frm_estimates_mdf
         ' Mono (a host fault): its new row entered (Tab or Return from a line's last cell) is a line; left untyped, it is dropped (it was stored all 0), as in the add form.
         ' A click on that line's own row moves no row: it is left to Mono, as in the add form (dropped at each click, an empty grid's new row clicked into opened no editor).
         Dim drv As DataRowView = bnds_dtl.Current
-        If drv IsNot Nothing AndAlso drv.IsNew AndAlso (e Is Nothing OrElse dgv_detail.HitTest(e.X, e.Y).RowIndex <> bnds_dtl.Position) Then ' (no click: a key Up, m_bnd.f_dgv_up_end)
+        If drv IsNot Nothing AndAlso drv.IsNew AndAlso (e Is Nothing OrElse dgv_detail.HitTest(e.X, e.Y).RowIndex <> bnds_dtl.Position) Then ' (no click: a key Up, m_bnd.sub_dgv_list_key)
             m_bnd.sub_dgv_end(dgv_detail)
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
