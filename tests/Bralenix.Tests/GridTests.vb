@@ -63,7 +63,7 @@ Public Class GridTests
     ' line of the new row inside itself and rebuilt the grid there: the program ended, OnCellLeave).
     <Fact>
     Public Sub Up_after_a_line_ended_by_Tab_in_estimates_add_goes_onto_the_line_above()
-        TestSupport.OpenData()
+        TestSupport.OpenData() : Bralenix.My.MySettings.Default.st_prs = 1 ' a profile set up, as EstimateOrderTests (Reset above leaves none: the add form opened the profile's setup)
         Dim frm_e As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
         frm_e.Show() : Application.DoEvents()
         Dim frm As frm_estimates_add = Bralenix.My.MyProject.Forms.frm_estimates_add
