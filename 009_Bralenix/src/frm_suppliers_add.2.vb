@@ -62,7 +62,7 @@ Partial Public Class frm_suppliers_add
 
     Private Sub frm_suppliers_add_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' The form only receives keys typed in child controls when its KeyPreview is on.
-        If dgv_services.ContainsFocus = True Then
+        If dgv_services.ContainsFocus = True AndAlso dgv_services.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress (Tab from a stored service's last cell leaves no current cell)
             With Me.dgv_services
                 ' Only keys typed into cells in columns 2 to 7 are changed; keys in every other
                 ' column pass through untouched.
