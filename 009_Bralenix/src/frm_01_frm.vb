@@ -78,7 +78,8 @@ Public Class frm_01_frm
     ' screen opened next filters (the invoices screen its orders) or moves (a year picked), and their selection handlers then refilter
     ' the shared sources under that screen (a grouped invoice showed one order's line; an order's page went to the year's first). They are unbound as the screen closes.
     Private Sub frm_01_frm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        lst_listing.DataSource = Nothing : lst_year.DataSource = Nothing
+        lst_listing.DataSource = Nothing
+        If lst_year IsNot Nothing Then lst_year.DataSource = Nothing ' (the statistics screen lets its year list go as it closes)
     End Sub
 
     Friend Sub frm_01_frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
