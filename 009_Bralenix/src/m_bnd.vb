@@ -236,10 +236,19 @@ Partial Module m_bnd
   ''' Mono (a host fault), a form's KeyDown (KeyPreview): a key Down or Up (or Return, its list open) the grid gets while its
   ''' list cell is in edit both takes the list's item and moves the grid's current cell (onto a row it has just added, or
   ''' twice on one key: a crash in OnCellLeave). As on Windows, where the list in edit has the focus, the key only takes the item.
-  ''' A key Up on a line of the new row is first left to f_dgv_up_end (a_end).
+  ''' A key Up on a line of the new row (pending, bnds_mono; there once a line is ended by Tab or Return) moved the grid's source off it, which
+  ''' ended it inside Mono's move: the grid rebuilt there ended the program (OnCellLeave). It is ended first by a_end, the form's end of that line
+  ''' before a click (one untyped dropped, the names put again); dropped, the grid is on the line above: the key is taken.
   ''' </summary>
   Friend Sub sub_dgv_list_key(ByVal dgv As DataGridView, ByVal e As KeyEventArgs, ByVal a_end As MethodInvoker)
-    If f_dgv_up_end(dgv, e, a_end) OrElse Not dgv.ContainsFocus OrElse Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
+    If Not dgv.ContainsFocus Then Exit Sub
+    If e.KeyCode = Keys.Up AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then
+      Dim int_count As Integer = dgv.DataSource.Count
+      a_end()
+      e.Handled = dgv.DataSource.Count < int_count
+      Exit Sub
+    End If
+    If Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
     Dim cbx As ComboBox = dgv.EditingControl
     Select Case e.KeyCode
       Case Keys.Down, Keys.Up
@@ -252,20 +261,6 @@ Partial Module m_bnd
     End Select
     e.Handled = True
   End Sub
-
-  ''' <summary>
-  ''' Mono (a host fault), a form's KeyDown (KeyPreview): a key Up on a line of the new row (pending, bnds_mono; there once a line is ended by Tab
-  ''' or Return) moved the grid's source off it, which ended it inside Mono's move: the grid rebuilt there ended the program (OnCellLeave). It is
-  ''' ended first by a_end, the form's end of that line before a click (one untyped dropped, the names put again); dropped, the grid is on the line
-  ''' above: the key is taken. True where the key was Up on such a line.
-  ''' </summary>
-  Friend Function f_dgv_up_end(ByVal dgv As DataGridView, ByVal e As KeyEventArgs, ByVal a_end As MethodInvoker) As Boolean
-    If e.KeyCode <> Keys.Up OrElse Not dgv.ContainsFocus OrElse dgv.DataSource.Current Is Nothing OrElse Not dgv.DataSource.Current.IsNew Then Return False
-    Dim int_count As Integer = dgv.DataSource.Count
-    a_end()
-    e.Handled = dgv.DataSource.Count < int_count
-    Return True
-  End Function
 
   ''' <summary>
   ''' Mono (a host fault): a grid's new row clicked into is a record; left with nothing typed (every value
