@@ -63,6 +63,11 @@ Public Module TestSupport
     ''' </summary>
     Public Function OpenData() As String
         StopWaits()
+        ' Mono (a host fault): the fonts and other drawing objects the last test left are finalized on the finalizer
+        ' thread; finalized while a test drew, libgdiplus now and then corrupted its heap (double free in GdipDeleteFont:
+        ' SIGABRT, then the run hung). They are finalized here, between tests: test.runsettings gives Mono a nursery
+        ' that no test fills, so that no collection falls within a test.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         Dim str_dir As String = FreshData()
         gstr_lng = "EN" : gstr_appli = "Bralenix" : gstr_year = CStr(Year(Now))
         ' unregistered, as the licence check leaves this install, with the 20 prints of each start
