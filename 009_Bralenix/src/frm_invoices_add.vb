@@ -261,7 +261,7 @@ Public Class frm_invoices_add
                     .Select("id_ord = " & CInt(str_id_ord))
                 For c As Integer = 0 To rws.Count - 1
                     rws(c)("id_inv") = str_id_inv 'BE CAREFUL !
-                    rws(c)("ord_inv_bn") = str_inv_nb
+                    rws(c)("ord_inv_bn") = Trim(txt_1.Text)
                     rws(c)("ord_flt") = "d"
                 Next
                 adpt_ord.Update(tbl)
@@ -274,7 +274,7 @@ Public Class frm_invoices_add
             Next
             adpt_dtl.Update(ds.tbl_dtl)
             'SHOW RECORD ADDED
-            msg.sub_msg_311(str_inv_nb, gstr_appli)
+            msg.sub_msg_311(Trim(txt_1.Text), gstr_appli)
             'UPDATE ORDERS VALUES
             sub_ord_updt()
             'UPDATE BINDINGS
@@ -293,7 +293,7 @@ Public Class frm_invoices_add
                     adpt_dtl_rpt_inv.Fill(ds_list.tbl_dtl_rpt_inv)
                     'FORM
                     sub_visibility(True)
-                    Me.Close()
+                    txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box, and the number typed now exists
                 Case Else : sub_dft_values()
             End Select
         Catch ex As Exception
@@ -320,7 +320,7 @@ Public Class frm_invoices_add
                     Dim rws() As tbl_ordRow = .Select("id_ord = " & id_ord)
                     For c As Integer = 0 To rws.Count - 1
                         rws(c)("id_inv") = str_id_inv 'BE CAREFUL !
-                        rws(c)("ord_inv_bn") = str_inv_nb
+                        rws(c)("ord_inv_bn") = Trim(txt_1.Text)
                         rws(c)("ord_flt") = "d"
                     Next
                     adpt_ord.Update(tbl)
@@ -336,7 +336,7 @@ Public Class frm_invoices_add
             Next
             adpt_dtl.Update(ds.tbl_dtl)
             'SHOW RECORD ADDED
-            msg.sub_msg_311(str_inv_nb, gstr_appli)
+            msg.sub_msg_311(Trim(txt_1.Text), gstr_appli)
             'UPDATE ORDERS VALUES
             adpt_ord.Update(ds.tbl_ord)
             'RESET FORM
@@ -349,7 +349,7 @@ Public Class frm_invoices_add
             adpt_dtl_rpt.Fill(ds_list.tbl_dtl_rpt)
             adpt_dtl_rpt_inv.Fill(ds_list.tbl_dtl_rpt_inv)
             sub_visibility(True)
-            Me.Close()
+            txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box, and the number typed now exists
         Catch ex As Exception
             msg.sub_msg_000("frm_invoices_add / sub_glb", ex.Message.ToString, gstr_appli)
             bt_cancel.PerformClick() : Exit Sub

@@ -82,7 +82,7 @@ Public Class InvoiceTests
     End Sub
 
     ' Start screen › Invoicing, tick the orders, then Separate or Global, then Validate.
-    Private Sub sub_invoicing(str_bt As String, int_validate As Integer, Optional str_date As String = "", Optional int_rows As Integer = Integer.MaxValue, Optional bt_from As Button = Nothing, Optional int_term As Integer = 0)
+    Private Sub sub_invoicing(str_bt As String, int_validate As Integer, Optional str_date As String = "", Optional int_rows As Integer = Integer.MaxValue, Optional bt_from As Button = Nothing, Optional int_term As Integer = 0, Optional str_nb As String = "")
         OnShown("frm_invoicing", Sub(f)
                                      Dim frm As frm_invoicing = f
                                      For Each row As DataGridViewRow In frm.dgv_list.Rows.Cast(Of DataGridViewRow).Take(int_rows) : row.Cells("dgv_col_1").Value = True : Next
@@ -93,6 +93,7 @@ Public Class InvoiceTests
         OnShown("frm_invoices_add", Sub(f)
                                         For i = 1 To int_validate
                                             If i = 1 AndAlso str_date <> "" Then CType(f, frm_invoices_add).txt_date.Text = str_date
+                                            If i = 1 AndAlso str_nb <> "" Then CType(f, frm_invoices_add).txt_1.Text = str_nb ' typed over the proposal
                                             If int_term > 0 Then CType(f, frm_invoices_add).lst_term.SelectedValue = int_term ' a term picked
                                             CType(f, frm_invoices_add).bt_validate_Click(Nothing, Nothing)
                                         Next
@@ -488,6 +489,18 @@ Public Class InvoiceTests
                                     End Sub)
         frm.bt_modify.PerformClick()
         Assert.Equal(str_date, m_bnd.adpt_inv.GetData().FindByid_inv(2).inv_date)
+    End Sub
+
+    ' Job 29: a number typed over the proposal, for one order (Separate) then for the other (Global).
+    <Fact>
+    Public Sub A_number_typed_over_the_proposal_goes_to_the_invoice_its_orders_and_the_message()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 1, , 1, , , "INV-A-050")
+        sub_invoicing("bt_global", 1, , , , , "INV-B-060")
+        Assert.Equal({"A new record was added successfully under No.: INV-A-050", "A new record was added successfully under No.: INV-B-060"}, TestSupport.Shown)
+        Assert.Equal({"INV-A-050", "INV-B-060"}, m_bnd.adpt_inv.GetData().Select(Function(r) r.inv_nb).ToArray())
+        Assert.Equal({"INV-A-050", "INV-B-060"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.ord_inv_bn).ToArray())
     End Sub
 
 End Class
