@@ -42,6 +42,7 @@ Public Class frm_invoices_mdf
         m_colors.sub_clr_invoices_mdf()
         m_design.sub_dsgn_invoices_mdf()
 
+        bnds_inv.Filter = "[id_inv] = '-1'" ' Mono (a host fault): focus moved while the boxes bind (lst_term, lst_profil) validates the txt_term emptied into the invoice the screen's year shows first
         sub_start()
 
         If gstr_error = "error" Then

@@ -503,4 +503,29 @@ Public Class InvoiceTests
         Assert.Equal({"INV-A-050", "INV-B-060"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.ord_inv_bn).ToArray())
     End Sub
 
+    ' Job 31: Modify of an invoice of a past year, picked on the invoices screen, leaves the other one of that year as it was.
+    <Fact>
+    Public Sub Modify_of_an_invoice_of_a_past_year_leaves_the_other_invoices_of_that_year()
+        sub_data({100D, 50D, 30D})
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 3)
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        For Each row In tbl_inv.Take(2) : row.inv_date = "01/06/2025" : row.inv_year = "2025" : Next
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        Dim frm As frm_invoices = Fm.frm_invoices
+        frm.lst_year.Text = "2025"
+        frm.lst_listing.SelectedValue = 1
+        Dim str_other As String = String.Join("|", m_bnd.adpt_inv.GetData().FindByid_inv(2).ItemArray)
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        CType(f, frm_invoices_mdf).txt_refcust.Text = "REF-7"
+                                        CType(f, frm_invoices_mdf).bt_validate.PerformClick()
+                                    End Sub)
+        frm.bt_modify.PerformClick()
+        Assert.Equal("REF-7", m_bnd.adpt_inv.GetData().FindByid_inv(1).inv_refcust)
+        Assert.Equal(str_other, String.Join("|", m_bnd.adpt_inv.GetData().FindByid_inv(2).ItemArray))
+    End Sub
+
 End Class
