@@ -44,6 +44,7 @@ Partial Public Class frm_customers_mdf
 
         ' start form
         sub_start()
+        bnds_cont.Sort = "id_cont" ' Mono (a host fault): as in the add form, a contact ended by Return, sorted in by name before the others, moved the rows under the grid's current cell and the click put back (the next keys went nowhere or wrote over another contact); sorted by name again once saved
 
         ' stop if error
         If m_varsys.gstr_error = "error" Then

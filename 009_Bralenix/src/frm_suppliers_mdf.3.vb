@@ -24,6 +24,7 @@ Partial Public Class frm_suppliers_mdf
         m_design.sub_dsgn_suppliers_mdf()
 
         sub_start()
+        bnds_cont.Sort = "id_cont" ' Mono (a host fault): as in the add form, a contact ended by Return, sorted in by name before the others, moved the rows under the grid's current cell and the click put back (a click edited another contact); sorted by name again once saved
         ' sub_start flags failure through gstr_error; it is cleared before closing so the next
         ' form does not see it. Close does not leave this method, so the steps below still run.
         If gstr_error = "error" Then
