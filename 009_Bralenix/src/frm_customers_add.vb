@@ -362,8 +362,8 @@ Public Class frm_customers_add
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
         ' so is a grid left with no current cell (Tab from a stored row's last cell: Mono's Tab does not pass the hidden id columns): Mono's click on the new row
-        ' of a grid scrolled then added an empty row above another, and the row typed there went nowhere.
-        If sender.DataSource.Current IsNot Nothing AndAlso (sender.DataSource.Current.IsNew OrElse sender.CurrentCell Is Nothing) Then m_bnd.sub_dgv_click_end(sender, e)
+        ' of a grid scrolled then added an empty row above another, and the row typed there went nowhere; so is a click on the new row from a stored row (Return from its last cell).
+        If sender.DataSource.Current IsNot Nothing AndAlso (sender.DataSource.Current.IsNew OrElse sender.CurrentCell Is Nothing OrElse sender.HitTest(e.X, e.Y).RowIndex = sender.NewRowIndex) Then m_bnd.sub_dgv_click_end(sender, e)
     End Sub
 #End Region
 #Region " Default value conditions"

@@ -758,13 +758,13 @@ Partial Public Class frm_suppliers_add
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
         ' so is a grid left with no current cell (Tab from a stored row's last cell: Mono's Tab does not pass the hidden id columns): Mono's click on the new row
-        ' of a grid scrolled then added an empty row above another, and the row typed there went nowhere.
+        ' of a grid scrolled then added an empty row above another, and the row typed there went nowhere; so is a click on the new row from a stored row (Return from its last cell).
         ' A service's new row holds its 0s: it is dropped there too (its 2 ids given), before the click is put back on its row (dropped after, the grid scrolled
         ' went up a row and the click edited the service above); its grid so rebuilt raises no DataBindingComplete, which puts its language names back once the click's move is done;
         ' a click on the row itself (a language's list opened) moves off nothing (the service, dropped, took the language picked nowhere).
         Dim drv As DataRowView = sender.DataSource.Current
         If sender Is dgv_services AndAlso sender.CurrentCell IsNot Nothing AndAlso sender.HitTest(e.X, e.Y).RowIndex = sender.CurrentCell.RowIndex Then Exit Sub
-        If drv IsNot Nothing AndAlso (drv.IsNew OrElse sender.CurrentCell Is Nothing) Then m_bnd.sub_dgv_click_end(sender, e, If(sender Is dgv_services, 2, 0)) : If sender Is dgv_services Then Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+        If drv IsNot Nothing AndAlso (drv.IsNew OrElse sender.CurrentCell Is Nothing OrElse sender.HitTest(e.X, e.Y).RowIndex = sender.NewRowIndex) Then m_bnd.sub_dgv_click_end(sender, e, If(sender Is dgv_services, 2, 0)) : If sender Is dgv_services Then Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
     End Sub
     Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
         ' As in the modify form: the names of the languages picked go back into the two pick columns (unbound); a row with none picked (0) is left.
