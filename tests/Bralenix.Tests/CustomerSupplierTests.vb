@@ -1067,8 +1067,9 @@ Public Class CustomerSupplierTests
         Assert.Equal({"C1", "X"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n1', 'n2')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
     End Sub
 
-    ' Customers › Modify › Contacts: seven contacts typed on with Tab, each sorted in before the last (the grid, scrolled a row by the blank
-    ' one after them, fits once it is dropped), a click on the first row shown (the second), its surname set › Validate: the second is changed (the first was).
+    ' Customers › Modify › Contacts: seven contacts typed on with Tab, a click on the first row shown, its surname set › Validate: that one is
+    ' changed (sorted by name as they were typed, each went in before the last; the grid, scrolled a row by the blank one after them, fitted once
+    ' it was dropped, and the click edited the row above the one clicked).
     <Fact>
     Public Sub Modify_a_click_in_a_grid_scrolled_by_its_blank_row_edits_the_row_clicked()
         TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel)
@@ -1076,7 +1077,7 @@ Public Class CustomerSupplierTests
                                                                           dgv.CurrentRow.Cells("dgv_contacts_col_1").Value = "X"
                                                                       End Sub)
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
-        Assert.Equal({"X", "C1"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n6', 'n7')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
+        Assert.Equal({"X", "C6"}, tbl.Select("id_cust = " & gstr_pass_1 & " AND cont_note IN ('n1', 'n2')", "cont_note").Select(Function(r) r("cont_lname").ToString()))
     End Sub
 
     ' Customers › Modify › Contacts: two contacts typed into the new row, each ended by Return from its surname › Validate: both are stored
@@ -1092,6 +1093,46 @@ Public Class CustomerSupplierTests
                                                                       End Sub)
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
         Assert.Equal({"OLIVIER", "PERRIN"}, tbl.Select("id_cust = " & gstr_pass_1, "cont_lname").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
+    ' Customers › Modify › Contacts: a contact typed on with Tab, then three whose names sort before it, each ended by Return from its surname
+    ' › Validate: all are stored (sorted in by name, each moved the rows under the grid's current cell: the next contact's edit ended the program).
+    <Fact>
+    Public Sub Modify_contacts_ended_by_Return_whose_names_sort_before_the_others_are_stored()
+        TypeAndValidate(False, 2, "dgv_contacts", "dgv_contacts_col_1", Sub(dgv, cel)
+                                                                          TypeWithTab(dgv, cel, {"zola", "", "", "", "", "", "n"})
+                                                                          For Each str_name In {"cohen", "eliot", "faure"}
+                                                                              dgv.BeginEdit(True) : dgv.EditingControl.Text = str_name
+                                                                              GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+                                                                          Next
+                                                                      End Sub)
+        Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
+        Assert.Equal({"COHEN", "ELIOT", "FAURE", "ZOLA"}, tbl.Select("id_cust = " & gstr_pass_1, "cont_lname").Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
+    ' Customers › Add › seven phones typed on with Tab (the grid scrolls), the first shown's note corrected and ended by Return, a click on
+    ' the new row, a phone typed › Validate: it is stored, and no empty phone (the click, from the stored row Return went onto, added an
+    ' empty row in Mono's own move, and the phone typed went nowhere).
+    <Fact>
+    Public Sub Add_a_click_on_the_new_row_after_Return_from_a_stored_phones_note_stores_the_phone_typed()
+        TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
+                                                                   TypeWithTab(dgv, cel, Enumerable.Range(1, 7).SelectMany(Function(i) {"090" & i, "n" & i}).ToArray())
+                                                                   Dim click = Sub(int_y As Integer)
+                                                                                   Dim rct As Rectangle = dgv.GetColumnDisplayRectangle(1, False)
+                                                                                   For Each str_on In {"OnMouseDown", "OnMouseUp"}
+                                                                                       GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, int_y, 0)})
+                                                                                   Next
+                                                                                   Application.DoEvents()
+                                                                               End Sub
+                                                                   click(dgv.ColumnHeadersHeight + 5)
+                                                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "n3a"
+                                                                   GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+                                                                   click(dgv.GetRowDisplayRectangle(dgv.NewRowIndex, False).Y + 5)
+                                                                   If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = "0908" ' the keys go into the cell in edit (EditOnEnter), else nowhere
+                                                               End Sub)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Single(tbl.Select("phone = '0908'"))
+        Assert.Empty(tbl.Select("phone IS NULL OR phone = ''"))
     End Sub
 
 End Class
