@@ -61,6 +61,7 @@ Public Class frm_estimates_mdf
                 ' recalculates the totals.
                 bnds_est.Filter = "[id_est] = '" & CInt(a_id) & "'"
                 bnds_dtl.Filter = "[id_est] = '" & CInt(a_id) & "'"
+                bnds_est.Current.Row.BeginEdit() ' Mono (a host fault): a row not in edit puts its stored values back into every bound box at each value written into it (the rate and currency a conversion gave, f_est_mdf), as in the invoices' modify form
                 dgv_detail_DataBindingComplete1(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
             sub_calcul()
@@ -99,6 +100,8 @@ Public Class frm_estimates_mdf
             Else
                 txt_totalht.Text = FormatNumber("0", 2)
             End If
+            ' The total in the currency issued, at the estimate's rate (as the invoices' modify form).
+            If IsNumeric(h_lbl_rate.Text) = True Then txt_totalht_cur.Text = FormatNumber(CDec(txt_totalht.Text) * CDec(h_lbl_rate.Text), 2)
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / sub_calcul", Err.Description, gstr_appli) : txt_totalht.Text = FormatNumber("0", 2) : End Try
     End Sub
 

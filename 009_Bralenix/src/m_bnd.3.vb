@@ -211,6 +211,7 @@ Partial Module m_bnd
                 .h_est_cont.DataBindings.Add("Text", bnds_est, "est_cont")
 
                 .h_lbl_rate.DataBindings.Add("Text", bnds_est, "est_rate")
+                .lbl_cur.DataBindings.Add("Text", bnds_est, "est_cur_issued")
                 .txt_1.DataBindings.Add("Text", bnds_est, "est_nb")
                 .txt_date.DataBindings.Add("Text", bnds_est, "est_date")
                 .txt_object.DataBindings.Add("Text", bnds_est, "est_object")

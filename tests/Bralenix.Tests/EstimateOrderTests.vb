@@ -1127,4 +1127,34 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 99: Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
+    ' a conversion validated with nothing else changed stored the currency at rate 1.
+    <Fact>
+    Public Sub An_estimate_converted_in_modify_keeps_its_currency_and_rate_when_modified_again()
+        f_open(2)
+        m_bnd.ds.tbl_cur.Rows.Add(2, "USD") : m_bnd.adpt_cur.Update(m_bnd.ds.tbl_cur)
+        m_bnd.ds.tbl_est.Rows.Add(1, 1, 0, 0, 1, "ES-1", Today.ToShortDateString, CStr(Year(Now)), "Manual", "", "", 180D, "EUR", "EUR", 1D, "", "n", "y", "ACME", "", 0)
+        m_bnd.ds.tbl_dtl.Rows.Add(1, 0, 0, 1, 1, 1, 1, 0.18D, 1000D, 180D)
+        m_records.sub_est_updt()
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents() ' an estimate stored, then the estimates screen
+        Dim frm As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        Dim lst_shown As New List(Of String)
+        For Each str_rate In {"1.08", ""} ' converted, then modified with no change
+            sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                                  lst_shown.AddRange({mdf.lbl_cur.Text, mdf.txt_totalht_cur.Text})
+                                                  If str_rate <> "" Then mdf.bt_cur.PerformClick()
+                                                  sub_validate(mdf)
+                                              End Sub)
+            If str_rate <> "" Then sub_on_shown("frm_cur", Sub(cur As frm_cur)
+                                                               cur.lst_cur.Text = "USD" : cur.txt_rate.Text = str_rate
+                                                               cur.bt_ok.PerformClick() : cur.bt_validate.PerformClick()
+                                                           End Sub)
+            frm.bt_modify.PerformClick() : Application.DoEvents()
+            Dim row = m_bnd.adpt_est.GetData()(0)
+            Assert.Equal("USD 1.08", row.est_cur_issued & " " & row.est_rate)
+        Next
+        Assert.Equal({"EUR", "180.00", "USD", "194.40"}, lst_shown)
+        frm.Close()
+    End Sub
+
 End Class
