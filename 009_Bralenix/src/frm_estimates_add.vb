@@ -418,10 +418,11 @@ Public Class frm_estimates_add
     ''' Otherwise the message is shown and the cell stays in edit.
     ''' </summary>
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
-        If Not dgv_detail.IsCurrentCellDirty Then dgv_detail.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
+        If Not TypeOf dgv_detail.EditingControl Is TextBox Then dgv_detail.CancelEdit() : Exit Sub ' Mono (a host fault): as frm_orders_add
         If bt_cancel.Focused Then m_bnd.bnds_dtl.CancelEdit() : Exit Sub
         msg.sub_msg_015(gstr_appli)
         e.Cancel = True
+        m_bnd.sub_dgv_refused(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_add
     End Sub
 
 #Region "subs"

@@ -114,7 +114,7 @@ Partial Public Class frm_orders_add
     End Sub
 
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
-        If Not sender.IsCurrentCellDirty Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
+        If Not TypeOf sender.EditingControl Is TextBox Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name); its IsCurrentCellDirty is never set: only a text box holds what the user typed
         ' When the cancel button has focus, the bad edit is dropped silently so the form can
         ' close. Otherwise the message is shown and e.Cancel keeps the cell in edit until the
         ' value is valid.
@@ -123,17 +123,19 @@ Partial Public Class frm_orders_add
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
+            m_bnd.sub_dgv_refused(sender, e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): the line typed was ended all the same, a blank row left, and a list picked then ended the program
         End If
     End Sub
 
     Private Sub dgv_detail_costs_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail_costs.DataError
-        If Not sender.IsCurrentCellDirty Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): it commits a cell left unchanged, from its shown text (a category's name)
+        If Not TypeOf sender.EditingControl Is TextBox Then sender.CancelEdit() : Exit Sub ' Mono (a host fault): as the detail grid
         ' Same rule as the detail grid, applied to the cost lines.
         If bt_cancel.Focused = True Then
             m_bnd.bnds_dtl_cst.CancelEdit()
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
+            m_bnd.sub_dgv_refused(sender, e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
         End If
     End Sub
 

@@ -318,6 +318,18 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), an add form's line grid's DataError, its message shown: Mono's EndEdit, its commit refused, ends the line typed into
+  ''' the new row all the same and rebuilds the grid inside its move, which keeps the refused text in edit (the message again, a blank row, and a
+  ''' list picked then ended the program). As frm_orders_mdf, the text is dropped and the line ended first by a_end, the form's end of a line
+  ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, for the
+  ''' number to be typed there.
+  ''' </summary>
+  Friend Sub sub_dgv_refused(ByVal dgv As DataGridView, ByVal e As DataGridViewDataErrorEventArgs, ByVal a_end As MethodInvoker)
+    dgv.CancelEdit() : a_end()
+    dgv.BeginInvoke(New MethodInvoker(Sub() If e.RowIndex < dgv.NewRowIndex Then dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)))
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
   ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
   ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
