@@ -40,9 +40,10 @@ Public Class frm_estimates
             m_varsys.gstr_error = ""
             m_functions.sub_open_frm(My.Forms.frm_start)
         End If
+        Call sub_flt()
+        h_lbl_id_prs.DataBindings("Text").ReadValue() ' (after sub_flt) its profile list, its filter cleared, put back its entry, the estimate's shown before the screen closed, into h_lbl_id_prs: the listed estimate's own is read again
         'display the corresponding profil
         If IsNumeric(h_lbl_id_prs.Text) Then lst_profil.SelectedValue = CInt(h_lbl_id_prs.Text)
-        Call sub_flt()
         WindowState = FormWindowState.Maximized
     End Sub
     Private Sub frm_estimates_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
