@@ -1079,6 +1079,47 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 97: Orders › Add, a rate typed as no number on the line being typed, then Tab: no message (Mono's IsCurrentCellDirty is never set), the line
+    ' ended all the same with a blank row. The message, then the number typed on the rate is stored.
+    <Fact>
+    Public Sub A_rate_typed_wrong_on_the_line_being_typed_in_orders_add_gives_the_message_and_the_rate_typed_after_is_stored()
+        f_open(2)
+        Dim lst_shown As New List(Of String), f_on = Function(t As Type, str_m As String) t.GetMethod(str_m, BindingFlags.Instance Or BindingFlags.NonPublic)
+        sub_on_shown("frm_orders_add", Sub(add As frm_orders_add)
+                                           add.lst_customers.SelectedValue = 1
+                                           f_on(GetType(frm_orders_add), "lst_customers_SelectionChangeCommitted").Invoke(add, {add.lst_customers, EventArgs.Empty})
+                                           add.tbc_1.SelectedTab = add.tbp_02 : Application.DoEvents()
+                                           Dim dgv As DataGridView = add.dgv_detail
+                                           dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_cat_lst") : Application.DoEvents()
+                                           TestSupport.AnswerDialogs()
+                                           For Each str_text In {"TRANSLATION", "ENGLISH", "ENGLISH", "abc", "12", "3"}
+                                               If str_text IsNot Nothing Then dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text
+                                               f_on(GetType(DataGridView), "ProcessDialogKey").Invoke(dgv, {Keys.Tab}) : Application.DoEvents() : Application.DoEvents()
+                                           Next
+                                           lst_shown.AddRange(TestSupport.Shown)
+                                           sub_validate(add)
+                                       End Sub)
+        Bralenix.My.MyProject.Forms.frm_orders.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Enter a numerical value."}, lst_shown)
+        Assert.Equal({"12 3 36"}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.dtl_rate & " " & r.dtl_qty & " " & r.dtl_total))
+        Bralenix.My.MyProject.Forms.frm_orders.Close()
+    End Sub
+
+    ' Issue 97: Estimates opened again after another estimate on another profile was chosen: the Profile box (and Print) kept that estimate's profile.
+    <Fact>
+    Public Sub Estimates_opened_again_show_the_profile_of_the_listed_estimate()
+        Dim frm As frm_estimates = f_open(1)
+        Dim row_prs = m_bnd.ds.tbl_prs.NewRow()
+        row_prs("id_prs") = 2 : row_prs("prs_profil") = "LYON" : m_bnd.ds.tbl_prs.Rows.Add(row_prs) : m_bnd.adpt_prs.Update(m_bnd.ds.tbl_prs)
+        f_add_est("Main") : Bralenix.My.MySettings.Default.st_prs = 2 : f_add_est("Lyon")
+        frm.lst_listing.SelectedIndex = 1 : Application.DoEvents() ' the estimate on profile 1
+        frm.bt_cmd_2.PerformClick() : Application.DoEvents()
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents()
+        frm = Bralenix.My.MyProject.Forms.frm_estimates
+        Assert.Equal("Lyon 2 2", frm.txt_object.Text & " " & frm.lst_profil.SelectedValue & " " & frm.h_lbl_id_prs.Text)
+        frm.Close()
+    End Sub
+
     ' Issue 82: Orders, the year picked again: the page stayed on the year's first order, the listing and title on another, total unformatted.
     <Fact>
     Public Sub The_year_picked_again_on_orders_shows_the_order_of_the_listing_with_its_total_formatted()
