@@ -140,7 +140,9 @@ Partial Public Class frm_customers_mdf
             ' Mono (a host fault): each grid, rebuilt by a reload below, wrote its cell in edit into the row put at its place
             ' and moved onto its new row, a blank record that Validate stored. A row half typed is cancelled (m_bnd.sub_dgv_cancel)
             ' before its grid's new row is taken away: after, the grid dropped a stored row too and crashed at the next row typed.
-            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : dgv.ReadOnly = True : Next
+            ' The grid is read only first: the record its new row made after a row ended by Return, cancelled, put it on that row, in edit
+            ' (EditOnEnter); the reload left it with no row but that box, and the next click ended the program.
+            For Each dgv As DataGridView In {dgv_addr, dgv_faddr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk} : dgv.ReadOnly = True : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : Next
 
             ' cancel cust
             m_bnd.bnds_cust.CancelEdit()

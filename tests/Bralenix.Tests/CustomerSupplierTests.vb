@@ -1135,4 +1135,49 @@ Public Class CustomerSupplierTests
         Assert.Empty(tbl.Select("phone IS NULL OR phone = ''"))
     End Sub
 
+    ' Customers (bln_cust) or Suppliers › Modify of a record with one contact (seeded without the add form: its grid, bound to the same contacts,
+    ' took their changes too) › Contacts › "zola" typed into the new row, ended by Return, the cell below left (the Cancel button takes the focus)
+    ' › Cancel › a click on the contact › Validate: the grid showed no row but a box in edit, and the click ended the program ("list position").
+    Private Shared Sub ModifyCancelledAfterAContactEndedByReturn(bln_cust As Boolean)
+        TestSupport.OpenData()
+        Dim tbl As DataTable = If(bln_cust, CType(m_bnd.ds.tbl_cust, DataTable), m_bnd.ds.tbl_supp), str_id As String = If(bln_cust, "id_cust", "id_supp")
+        Dim row As DataRow = tbl.NewRow() : row(str_id) = 1 : row(If(bln_cust, "cust_name", "supp_name")) = "Draco" : tbl.Rows.Add(row)
+        row = m_bnd.ds.tbl_cont.NewRow() : row("cont_lname") = "DUBOIS" : row("id_cust") = 0 : row("id_supp") = 0 : row(str_id) = 1 : m_bnd.ds.tbl_cont.Rows.Add(row)
+        If bln_cust Then m_records.sub_cust_updt() Else m_records.sub_supp_updt()
+        Dim frm_l As Form = If(bln_cust, CType(Bralenix.My.MyProject.Forms.frm_customers, Form), Bralenix.My.MyProject.Forms.frm_suppliers)
+        frm_l.Show() : Application.DoEvents()
+        gstr_pass_1 = "1"
+        Dim frm As Form = If(bln_cust, CType(Bralenix.My.MyProject.Forms.frm_customers_mdf, Form), Bralenix.My.MyProject.Forms.frm_suppliers_mdf)
+        frm.Show() : Application.DoEvents()
+        Dim ctl = Function(str_name As String) frm.Controls.Find(str_name, True)(0)
+        CType(ctl("tbc_1"), TabControl).SelectTab(2) : Application.DoEvents()
+        Dim dgv As DataGridView = ctl("dgv_contacts")
+        dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(1) : Application.DoEvents()
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = "zola"
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        dgv.EndEdit()
+        frm.ActiveControl = ctl("bt_cancel") : CType(ctl("bt_cancel"), Button).PerformClick() : Application.DoEvents()
+        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(1, 0, False)
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + 5, 0)})
+        Next
+        Application.DoEvents()
+        frm.ActiveControl = ctl("bt_validate")
+        CType(ctl("bt_validate"), Button).PerformClick() : Application.DoEvents()
+        frm_l.Close()
+        Dim tbl_cont As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl_cont)
+        Assert.Equal({"DUBOIS"}, tbl_cont.Select().Select(Function(r) r("cont_lname").ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub Customers_Modify_cancelled_after_a_contact_ended_by_Return_keeps_its_contacts_and_the_next_click()
+        ModifyCancelledAfterAContactEndedByReturn(True)
+    End Sub
+
+    ' Suppliers › Modify: as above (its Cancel took the new rows away only, before the record of the new row was cancelled).
+    <Fact>
+    Public Sub Suppliers_Modify_cancelled_after_a_contact_ended_by_Return_keeps_its_contacts_and_the_next_click()
+        ModifyCancelledAfterAContactEndedByReturn(False)
+    End Sub
+
 End Class
