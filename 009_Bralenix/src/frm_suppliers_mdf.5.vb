@@ -160,8 +160,10 @@ Partial Public Class frm_suppliers_mdf
 
     Private Sub sub_cancel()
         Try
-            ' Mono (a host fault): a grid rebuilt by the reload below moves its current cell onto its new row, which adds empty lines (as on validate).
-            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = False : Next
+            ' Mono (a host fault): a grid rebuilt by the reload below moves its current cell onto its new row, which adds empty lines (as on validate);
+            ' each grid is first made read only and its row half typed cancelled, as in the customers' modify form (after a row ended by Return or
+            ' a row half typed, the grid showed no row but a box in edit, and the next click ended the program).
+            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.ReadOnly = True : m_bnd.sub_dgv_cancel(dgv) : dgv.AllowUserToAddRows = False : Next
             ' Each pending edit is cancelled before its table is refilled, so the uncommitted row
             ' is dropped rather than carried into the reload.
             m_bnd.bnds_supp.CancelEdit()
@@ -191,7 +193,7 @@ Partial Public Class frm_suppliers_mdf
             ' The supplier filter is set again after all tables are refilled, so every list shows
             ' only this supplier.
             sub_flt(str_id_supp)
-            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.AllowUserToAddRows = True : Next
+            For Each dgv As DataGridView In {dgv_addr, dgv_phone, dgv_fax, dgv_mobil, dgv_mail, dgv_contacts, dgv_leg, dgv_bnk, dgv_services} : dgv.ReadOnly = False : dgv.AllowUserToAddRows = True : Next
         Catch ex As Exception
             m_varsys.msg.sub_msg_000("frm_suppliers_mdf / sub_cancel", Err.Description, m_varsys.gstr_appli)
         End Try
