@@ -840,6 +840,17 @@ Public Class CustomerSupplierTests
         Application.DoEvents()
         TestSupport.AnswerDialogs()
     End Sub
+    ' A key pressed in the grid (Mono's own key handling), as a user does.
+    Private Shared Sub PressKey(dgv As DataGridView, key As Keys)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {key}) : Application.DoEvents()
+    End Sub
+    ' A click at x, y on the grid (the grid's MouseDown: the form's handler, then the grid's own move).
+    Private Shared Sub ClickAt(dgv As DataGridView, int_x As Integer, int_y As Integer)
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, int_x, int_y, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
     ' Customers › Add (Epsilon) or Modify (Acme, one phone) › tab int_tab › the grid str_grid typed into from its new row's column
     ' str_col (typing) › Validate.
     Private Shared Sub TypeAndValidate(bln_add As Boolean, int_tab As Integer, str_grid As String, str_col As String, typing As Action(Of DataGridView, DataGridViewCell))
@@ -1026,17 +1037,14 @@ Public Class CustomerSupplierTests
         TypeWithTab(dgv, dgv.Rows(dgv.NewRowIndex).Cells(0), Service("fr-cs"))
         Dim click = Sub(int_col As Integer, int_row As Integer)
                         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(int_col, int_row, False)
-                        For Each str_on In {"OnMouseDown", "OnMouseUp"}
-                            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)})
-                        Next
-                        Application.DoEvents()
+                        ClickAt(dgv, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2)
                     End Sub
         click(12, 0) : dgv.BeginEdit(True) : dgv.EditingControl.Text = "fr-cs legal"
         Dim int_new As Integer = dgv.RowCount - 1
         click(0, int_new)
         TypeWithTab(dgv, dgv.Rows(int_new).Cells(0), Service(Nothing).Take(12).ToArray())
         dgv.BeginEdit(True) : dgv.EditingControl.Text = "de-cs"
-        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        PressKey(dgv, Keys.Return)
         ValidateSupplierAdd(frm)
         Dim tbl As New ds_frm.tbl_srvDataTable : m_bnd.adpt_srv.Fill(tbl)
         Assert.Equal({"fr-cs legal 1", "de-cs 1"}, tbl.Select("id_supp = " & int_id, "id_srv").Select(Function(r) r("srv_note") & " " & r("srv_id_slng")))
@@ -1088,7 +1096,7 @@ Public Class CustomerSupplierTests
                                                                           dgv.Focus() : dgv.CurrentCell = cel : Application.DoEvents()
                                                                           For Each str_name In {"olivier", "perrin"}
                                                                               dgv.BeginEdit(True) : dgv.EditingControl.Text = str_name
-                                                                              GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+                                                                              PressKey(dgv, Keys.Return)
                                                                           Next
                                                                       End Sub)
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
@@ -1103,7 +1111,7 @@ Public Class CustomerSupplierTests
                                                                           TypeWithTab(dgv, cel, {"zola", "", "", "", "", "", "n"})
                                                                           For Each str_name In {"cohen", "eliot", "faure"}
                                                                               dgv.BeginEdit(True) : dgv.EditingControl.Text = str_name
-                                                                              GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+                                                                              PressKey(dgv, Keys.Return)
                                                                           Next
                                                                       End Sub)
         Dim tbl As New ds_frm.tbl_contDataTable : m_bnd.adpt_cont.Fill(tbl)
@@ -1117,17 +1125,11 @@ Public Class CustomerSupplierTests
     Public Sub Add_a_click_on_the_new_row_after_Return_from_a_stored_phones_note_stores_the_phone_typed()
         TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
                                                                    TypeWithTab(dgv, cel, Enumerable.Range(1, 7).SelectMany(Function(i) {"090" & i, "n" & i}).ToArray())
-                                                                   Dim click = Sub(int_y As Integer)
-                                                                                   Dim rct As Rectangle = dgv.GetColumnDisplayRectangle(1, False)
-                                                                                   For Each str_on In {"OnMouseDown", "OnMouseUp"}
-                                                                                       GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, int_y, 0)})
-                                                                                   Next
-                                                                                   Application.DoEvents()
-                                                                               End Sub
-                                                                   click(dgv.ColumnHeadersHeight + 5)
+                                                                   Dim rct As Rectangle = dgv.GetColumnDisplayRectangle(1, False)
+                                                                   ClickAt(dgv, rct.X + rct.Width \ 2, dgv.ColumnHeadersHeight + 5)
                                                                    dgv.BeginEdit(True) : dgv.EditingControl.Text = "n3a"
-                                                                   GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
-                                                                   click(dgv.GetRowDisplayRectangle(dgv.NewRowIndex, False).Y + 5)
+                                                                   PressKey(dgv, Keys.Return)
+                                                                   rct = dgv.GetColumnDisplayRectangle(1, False) : ClickAt(dgv, rct.X + rct.Width \ 2, dgv.GetRowDisplayRectangle(dgv.NewRowIndex, False).Y + 5) ' (the grid scrolled by the Return)
                                                                    If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = "0908" ' the keys go into the cell in edit (EditOnEnter), else nowhere
                                                                End Sub)
         Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
@@ -1154,14 +1156,11 @@ Public Class CustomerSupplierTests
         Dim dgv As DataGridView = ctl("dgv_contacts")
         dgv.Focus() : dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(1) : Application.DoEvents()
         dgv.BeginEdit(True) : dgv.EditingControl.Text = "zola"
-        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        PressKey(dgv, Keys.Return)
         dgv.EndEdit()
         frm.ActiveControl = ctl("bt_cancel") : CType(ctl("bt_cancel"), Button).PerformClick() : Application.DoEvents()
         Dim rct As Rectangle = dgv.GetCellDisplayRectangle(1, 0, False)
-        For Each str_on In {"OnMouseDown", "OnMouseUp"}
-            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + 5, 0)})
-        Next
-        Application.DoEvents()
+        ClickAt(dgv, rct.X + rct.Width \ 2, rct.Y + 5)
         frm.ActiveControl = ctl("bt_validate")
         CType(ctl("bt_validate"), Button).PerformClick() : Application.DoEvents()
         frm_l.Close()

@@ -1093,7 +1093,7 @@ Public Class EstimateOrderTests
                                            dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_cat_lst") : Application.DoEvents()
                                            TestSupport.AnswerDialogs()
                                            For Each str_text In {"TRANSLATION", "ENGLISH", "ENGLISH", "abc", "12", "3"}
-                                               If str_text IsNot Nothing Then dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text
+                                               dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text
                                                f_on(GetType(DataGridView), "ProcessDialogKey").Invoke(dgv, {Keys.Tab}) : Application.DoEvents() : Application.DoEvents()
                                            Next
                                            lst_shown.AddRange(TestSupport.Shown)
