@@ -597,6 +597,30 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 102: Estimates › Modify, by keyboard: "abc" as the new row's quantity, then Tab (the message again and again, and the next number went into the first line).
+    <Fact>
+    Public Sub A_quantity_typed_wrong_on_the_new_row_in_estimates_modify_gives_one_message_and_the_number_after_is_stored_on_that_line()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Manual") ' lines of 120 and 60
+        Dim int_id = CInt(m_bnd.adpt_est.GetData().Rows(0)("id_est")), lst_shown As New List(Of String)
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              TestSupport.AnswerDialogs()
+                                              Dim dgv As DataGridView = mdf.dgv_detail
+                                              sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "10", "abc"})
+                                              Application.DoEvents() ' the number typed on, where the grid then is
+                                              dgv.BeginEdit(True) : dgv.EditingControl.Text = "5" : dgv.NotifyCurrentCellDirty(True)
+                                              GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+                                              lst_shown.AddRange(TestSupport.Shown)
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Enter a numerical value."}, lst_shown)
+        Assert.Equal({"120", "60", "50"}, m_bnd.adpt_dtl.GetData().Select("id_est = " & int_id, "id_dtl").Select(Function(r) CStr(r("dtl_total"))))
+        Assert.Equal(230D, m_bnd.adpt_est.GetData().FindByid_est(int_id).est_total)
+        frm.Close()
+    End Sub
+
     ' Cust. info after an estimate added for another customer (the add form's list leaves the shared customer source on
     ' its pick, past the end of a list filtered to one): the card shows its own customer, id and address, and closes.
     <Fact>
