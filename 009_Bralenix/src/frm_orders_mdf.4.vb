@@ -367,8 +367,7 @@ Partial Public Class frm_orders_mdf
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
-            sender.CancelEdit() ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again); it is dropped, the line kept to be typed, as the table editors do (f_refuse)
-            dgv_MouseDown(Nothing, Nothing) ' Mono (a host fault): refused on the new row by Tab, the line was made all 0 (stored so) and the grid rebuilt with its names blank (a blank cell entered stored 0): an untyped line is dropped and the names put again, as on a click
+            m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again): it is dropped, the line ended as on a click (an untyped one dropped, the names put again), and the grid goes back onto the refused cell, as frm_orders_add (the number typed after went nowhere)
             sub_drop_0(sender) ' Mono (a host fault): the new row clicked into, then refused by Tab, is a line already ended all 0
         End If
     End Sub
@@ -380,8 +379,7 @@ Partial Public Class frm_orders_mdf
         Else
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
-            sender.CancelEdit() ' Mono (a host fault): as the detail grid
-            dgv_MouseDown(Nothing, Nothing) ' Mono (a host fault): as the detail grid
+            m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
             sub_drop_0(sender)
         End If
     End Sub
