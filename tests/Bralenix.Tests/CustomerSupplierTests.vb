@@ -1137,6 +1137,21 @@ Public Class CustomerSupplierTests
         Assert.Empty(tbl.Select("phone IS NULL OR phone = ''"))
     End Sub
 
+    ' Customers › Modify (Acme, one phone) › Return from its note (onto the new row), a click on the new row's phone, a phone typed › Validate:
+    ' both are stored, and no empty phone (the end posted for the stored row cancelled the record begun on the new row: Mono's grid added
+    ' empty rows, stored, and the phone typed went nowhere).
+    <Fact>
+    Public Sub Modify_a_click_on_the_new_row_after_Return_from_a_stored_phones_note_stores_the_phone_typed()
+        TypeAndValidate(False, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
+                                                                    dgv.Focus() : dgv.CurrentCell = dgv(2, 0) : Application.DoEvents()
+                                                                    PressKey(dgv, Keys.Return)
+                                                                    Dim rct As Rectangle = dgv.GetCellDisplayRectangle(1, dgv.RowCount - 1, False) : ClickAt(dgv, rct.X + rct.Width \ 2, rct.Y + 5)
+                                                                    If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = "0908" ' the keys go into the cell in edit (EditOnEnter), else nowhere
+                                                                End Sub)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0102030405", "0908"}, tbl.Select("id_cust = " & gstr_pass_1, "phone").Select(Function(r) r("phone") & ""))
+    End Sub
+
     ' Customers (bln_cust) or Suppliers › Modify of a record with one contact (seeded without the add form: its grid, bound to the same contacts,
     ' took their changes too) › Contacts › "zola" typed into the new row, ended by Return, the cell below left (the Cancel button takes the focus)
     ' › Cancel › a click on the contact › Validate: the grid showed no row but a box in edit, and the click ended the program ("list position").
