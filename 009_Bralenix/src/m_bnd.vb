@@ -321,12 +321,12 @@ Partial Module m_bnd
   ''' Mono (a host fault), an add form's line grid's DataError, its message shown: Mono's EndEdit, its commit refused, ends the line typed into
   ''' the new row all the same and rebuilds the grid inside its move, which keeps the refused text in edit (the message again, a blank row, and a
   ''' list picked then ended the program). As frm_orders_mdf, the text is dropped and the line ended first by a_end, the form's end of a line
-  ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, for the
-  ''' number to be typed there.
+  ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, and begins
+  ''' its edit, for the number to be typed there (a stored line's cell, still the current one, began no edit: the number typed after went nowhere).
   ''' </summary>
   Friend Sub sub_dgv_refused(ByVal dgv As DataGridView, ByVal e As DataGridViewDataErrorEventArgs, ByVal a_end As MethodInvoker)
     dgv.CancelEdit() : a_end()
-    dgv.BeginInvoke(New MethodInvoker(Sub() If e.RowIndex < dgv.NewRowIndex Then dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)))
+    dgv.BeginInvoke(New MethodInvoker(Sub() If e.RowIndex < dgv.NewRowIndex Then dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)))
   End Sub
 
   ''' <summary>

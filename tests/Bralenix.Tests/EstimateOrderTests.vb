@@ -597,6 +597,27 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 102 check: Orders › Modify, by keyboard: "abc" as the new row's quantity, then Tab, then a number (it went nowhere: the line stored 10 × 0).
+    <Fact>
+    Public Sub A_quantity_typed_wrong_on_the_new_row_in_orders_modify_gives_one_message_and_the_number_after_is_stored_on_that_line()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") ' a line of 100
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), lst_shown As New List(Of String)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           TestSupport.AnswerDialogs()
+                                           Dim dgv As DataGridView = mdf.dgv_detail
+                                           sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "10", "abc"}, {"5"})
+                                           lst_shown.AddRange(TestSupport.Shown)
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Enter a numerical value."}, lst_shown)
+        Assert.Equal({"100", "50"}, m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id, "id_dtl").Select(Function(r) CStr(r("dtl_total"))))
+        Assert.Equal(150D, m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_total)
+        frm.Close()
+    End Sub
+
     ' Issue 102: Estimates › Modify, by keyboard: "abc" as the new row's quantity, then Tab (the message again and again, and the next number went into the first line).
     <Fact>
     Public Sub A_quantity_typed_wrong_on_the_new_row_in_estimates_modify_gives_one_message_and_the_number_after_is_stored_on_that_line()
