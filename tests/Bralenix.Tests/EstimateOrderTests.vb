@@ -628,10 +628,7 @@ Public Class EstimateOrderTests
                                               mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
                                               TestSupport.AnswerDialogs()
                                               Dim dgv As DataGridView = mdf.dgv_detail
-                                              sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "10", "abc"})
-                                              Application.DoEvents() ' the number typed on, where the grid then is
-                                              dgv.BeginEdit(True) : dgv.EditingControl.Text = "5" : dgv.NotifyCurrentCellDirty(True)
-                                              GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {Keys.Tab}) : Application.DoEvents()
+                                              sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "10", "abc"}, {"5"})
                                               lst_shown.AddRange(TestSupport.Shown)
                                               sub_validate(mdf)
                                           End Sub)
