@@ -318,9 +318,9 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
-  ''' Mono (a host fault), an add form's line grid's DataError, its message shown: Mono's EndEdit, its commit refused, ends the line typed into
-  ''' the new row all the same and rebuilds the grid inside its move, which keeps the refused text in edit (the message again, a blank row, and a
-  ''' list picked then ended the program). As frm_orders_mdf, the text is dropped and the line ended first by a_end, the form's end of a line
+  ''' Mono (a host fault), a line grid's DataError (estimates and orders, add and modify), its message shown: Mono's EndEdit, its commit refused,
+  ''' ends the line typed into the new row all the same and rebuilds the grid inside its move, which keeps the refused text in edit (the message
+  ''' again, a blank row, and a list picked then ended the program). The text is dropped and the line ended first by a_end, the form's end of a line
   ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, and begins
   ''' its edit, for the number to be typed there (a stored line's cell, still the current one, began no edit: the number typed after went nowhere).
   ''' </summary>
