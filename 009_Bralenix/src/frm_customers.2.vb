@@ -195,11 +195,6 @@ Partial Public Class frm_customers
                 bt_modify.Enabled = False
                 bt_delete.Enabled = False
 
-                lbl_addr_nb.Text = fnc.f_position(bnds_addr)
-                lbl_faddr_nb.Text = fnc.f_position(bnds_faddr)
-                lbl_legal_nb.Text = fnc.f_position(bnds_leg)
-                lbl_bank_nb.Text = fnc.f_position(bnds_bnk)
-
                 Dim ctrl As Control
                 ' Only TextBoxes placed directly on tbp_01 are cleared. Boxes nested in other
                 ' containers keep their text.
@@ -208,6 +203,8 @@ Partial Public Class frm_customers
                         ctrl.Text = ""
                     End If
                 Next ctrl
+                ' Mono (a host fault): boxes bound to a source filtered empty keep their text; sub_flt, given no id, keeps the filters above, empties them and sets the counters.
+                sub_flt("")
 
                 h_lbl_id.Text = "0"
                 lbl_id.Text = h_lbl_id.Text.PadLeft(4, "0"c)
