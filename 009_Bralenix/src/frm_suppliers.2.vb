@@ -538,15 +538,13 @@ Partial Public Class frm_suppliers
 
                 ' for tab 1
 
-                lbl_addr_nb.Text = fnc.f_position(bnds_addr)
-                lbl_legal_nb.Text = fnc.f_position(bnds_leg)
-                lbl_bank_nb.Text = fnc.f_position(bnds_bnk)
-
                 ' Only TextBoxes placed directly on tbp_01 are cleared. Controls nested inside
                 ' containers on the tab keep their text.
                 For Each ctrl As Control In tbp_01.Controls
                     If TypeOf ctrl Is TextBox Then ctrl.Text = ""
                 Next
+                ' Mono (a host fault): boxes bound to a source filtered empty keep their text; sub_flt, given no id, keeps the filters above, empties them and sets the counters.
+                sub_flt("")
 
                 h_lbl_id.Text = "0"
                 lbl_id.Text = h_lbl_id.Text.PadLeft(4, "0"c)
