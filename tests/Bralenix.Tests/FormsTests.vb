@@ -51,4 +51,25 @@ Public Class FormsTests
         End Try
     End Sub
 
+    ' Issue 107: Suppliers, then Customers with no customer: the supplier's address shows not there, nor on Suppliers once
+    ' its last supplier is deleted. Each screen closes the one before, as the screens' bar does.
+    <Fact>
+    Public Sub Customers_with_no_customer_and_suppliers_after_the_last_deleted_show_no_address()
+        TestSupport.OpenData()
+        Dim row = m_bnd.ds.tbl_supp.NewRow() : row("id_supp") = 1 : row("supp_name") = "Halvorsen" : row("supp_cat") = "n"
+        m_bnd.ds.tbl_supp.Rows.Add(row) : m_bnd.adpt_supp.Update(m_bnd.ds.tbl_supp)
+        row = m_bnd.ds.tbl_addr.NewRow() : row("id_supp") = 1 : row("id_cust") = 0 : row("addr_1") = "Rue du Lac 4"
+        m_bnd.ds.tbl_addr.Rows.Add(row) : m_bnd.adpt_addr.Update(m_bnd.ds.tbl_addr)
+        m_bnd.sub_bnds_open() ' the listings, as at a start
+        Dim frms = Bralenix.My.MyProject.Forms
+        frms.frm_suppliers.Show() : Application.DoEvents()
+        frms.frm_suppliers.Close() : frms.frm_customers.Show() : Application.DoEvents()
+        Assert.Equal("", frms.frm_customers.txt_addr_1.Text)
+        frms.frm_customers.Close() : frms.frm_suppliers.Show() : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frms.frm_suppliers.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal("", frms.frm_suppliers.txt_addr_1.Text)
+        frms.frm_suppliers.Close()
+    End Sub
+
 End Class
