@@ -364,6 +364,7 @@ Public Class frm_customers_add
         ' so is a grid left with no current cell (Tab from a stored row's last cell: Mono's Tab does not pass the hidden id columns): Mono's click on the new row
         ' of a grid scrolled then added an empty row above another, and the row typed there went nowhere; so is a click on the new row from a stored row (Return from its last cell).
         If sender.DataSource.Current IsNot Nothing AndAlso (sender.DataSource.Current.IsNew OrElse sender.CurrentCell Is Nothing OrElse sender.HitTest(e.X, e.Y).RowIndex = sender.NewRowIndex) Then m_bnd.sub_dgv_click_end(sender, e)
+        m_bnd.sub_dgv_click_cell(sender, e) ' a click on the new row edits the cell clicked
     End Sub
 #End Region
 #Region " Default value conditions"
