@@ -765,6 +765,7 @@ Partial Public Class frm_suppliers_add
         Dim drv As DataRowView = sender.DataSource.Current
         If sender Is dgv_services AndAlso sender.CurrentCell IsNot Nothing AndAlso sender.HitTest(e.X, e.Y).RowIndex = sender.CurrentCell.RowIndex Then Exit Sub
         If drv IsNot Nothing AndAlso (drv.IsNew OrElse sender.CurrentCell Is Nothing OrElse sender.HitTest(e.X, e.Y).RowIndex = sender.NewRowIndex) Then m_bnd.sub_dgv_click_end(sender, e, If(sender Is dgv_services, 2, 0)) : If sender Is dgv_services Then Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+        m_bnd.sub_dgv_click_cell(sender, e) ' a click on the new row edits the cell clicked
     End Sub
     Private Sub dgv_services_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgv_services.DataBindingComplete
         ' As in the modify form: the names of the languages picked go back into the two pick columns (unbound); a row with none picked (0) is left.
