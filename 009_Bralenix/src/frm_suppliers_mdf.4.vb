@@ -210,7 +210,7 @@ Partial Public Class frm_suppliers_mdf
     ' ========================================================================
     Private Sub dgv_addr_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellClick
         ' Only clicks in column 0 are checked. Other columns are ignored.
-        Select Case If(e.RowIndex >= 0, e.ColumnIndex, -1) ' Mono (a host fault): it raises CellClick as the mouse goes down, before the current cell moves to the cell clicked
+        Select Case If(e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_addr.NewRowIndex, e.ColumnIndex, -1) ' Mono (a host fault): it raises CellClick as the mouse goes down, before the current cell moves to the cell clicked; the new row's tick (no record yet, no id) ended the program
             Case 0
                 ' This local str_id_supp hides the form-level field of the same name within this
                 ' block.
@@ -544,6 +544,7 @@ Partial Public Class frm_suppliers_mdf
         ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
         ' the services grid so rebuilt raises no DataBindingComplete, which puts its language names back.
         If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender, e) : If sender Is dgv_services Then dgv_services_DataBindingComplete(Nothing, Nothing)
+        m_bnd.sub_dgv_click_cell(sender, e) ' a click on the new row edits the cell clicked
     End Sub
     ' ========================================================================
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
@@ -556,11 +557,6 @@ Partial Public Class frm_suppliers_mdf
         ' and the row typed went nowhere.
         Dim drv As DataRowView = sender.Rows(e.RowIndex).DataBoundItem, bln_end As Boolean = e.ColumnIndex <> sender.ColumnCount - 4 OrElse drv IsNot Nothing AndAlso drv.IsNew AndAlso Not m_bnd.f_drv_blank(drv)
         Me.BeginInvoke(New MethodInvoker(Sub() If bln_end OrElse sender.CurrentCell Is Nothing Then m_bnd.sub_dgv_mdf_end(sender, e.RowIndex, If(e.ColumnIndex = sender.ColumnCount - 4, -1, e.ColumnIndex))))
-    End Sub
-    ' ========================================================================
-    Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
-        ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell, not the cell clicked.
-        If sender.CurrentCell.ColumnIndex = 0 Then Me.BeginInvoke(New Action(Of DataGridViewCell)(Sub(c) sender.CurrentCell = c), sender.CurrentRow.Cells(1))
     End Sub
     ' ========================================================================
 #End Region
