@@ -903,6 +903,19 @@ Public Class CustomerSupplierTests
         Assert.Equal({"0991", "0992"}, tbl.Select("phone LIKE '099*'", "phone").Select(Function(r) r("phone").ToString()))
     End Sub
 
+    ' Customers › Add › a first click on the empty address grid's City › "Lyon" Tab "69001" › Validate: stored as city and country
+    ' (issue 106: Mono's click put the caret in Address, and the text went into the address lines).
+    <Fact>
+    Public Sub Add_a_first_click_on_the_empty_address_grids_city_edits_the_city()
+        TypeAndValidate(True, 0, "dgv_addr", "addr_city", Sub(dgv, cel)
+                                                              Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, cel.RowIndex, False)
+                                                              dgv.Focus() : ClickAt(dgv, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2)
+                                                              For Each str_text In {"Lyon", "69001"} : dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : PressKey(dgv, Keys.Tab) : Next
+                                                          End Sub)
+        Dim tbl As New ds_frm.tbl_addrDataTable : m_bnd.adpt_addr.Fill(tbl)
+        Assert.Equal({"|LYON|69001"}, tbl.Select("addr_city = 'LYON' OR addr_1 = 'Lyon'").Select(Function(r) r("addr_1") & "|" & r("addr_city") & "|" & r("addr_country")))
+    End Sub
+
     ' Customers › Add › a phone typed, Tab from its note, a second phone typed, Tab › Validate: both are stored (the second
     ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
     <Fact>
