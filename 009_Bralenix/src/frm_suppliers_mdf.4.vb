@@ -559,6 +559,11 @@ Partial Public Class frm_suppliers_mdf
         Me.BeginInvoke(New MethodInvoker(Sub() If bln_end OrElse sender.CurrentCell Is Nothing Then m_bnd.sub_dgv_mdf_end(sender, e.RowIndex, If(e.ColumnIndex = sender.ColumnCount - 4, -1, e.ColumnIndex))))
     End Sub
     ' ========================================================================
+    Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
+        ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell (by a key; a click's cell is put back by m_bnd.sub_dgv_click_cell, before this).
+        Me.BeginInvoke(New MethodInvoker(Sub() If sender.CurrentCell IsNot Nothing AndAlso sender.CurrentCell.ColumnIndex = 0 Then sender.CurrentCell = sender.CurrentRow.Cells(1)))
+    End Sub
+    ' ========================================================================
 #End Region
 
 End Class
