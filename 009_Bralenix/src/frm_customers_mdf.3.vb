@@ -274,7 +274,7 @@ Partial Public Class frm_customers_mdf
         Dim str_sel As String
 
         ' Column 0 is the tick column.
-        If int_checkbox = 0 AndAlso e.RowIndex >= 0 Then
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_addr.NewRowIndex Then ' the new row's tick (no record yet, no id) ended the program
 
             str_sel = dgv_addr.Rows(e.RowIndex).Cells("addr_id").Value.ToString()
 
@@ -307,7 +307,7 @@ Partial Public Class frm_customers_mdf
         Dim int_inv As Integer
         Dim str_sel As String
 
-        If int_checkbox = 0 AndAlso e.RowIndex >= 0 Then
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_faddr.NewRowIndex Then ' the new row's tick (no record yet, no id) ended the program
 
             str_sel = dgv_faddr.Rows(e.RowIndex).Cells("faddr_id").Value.ToString()
 
@@ -579,6 +579,7 @@ Partial Public Class frm_customers_mdf
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_faddr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown
         ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end).
         If sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then m_bnd.sub_dgv_click_end(sender, e)
+        m_bnd.sub_dgv_click_cell(sender, e) ' a click on the new row edits the cell clicked
     End Sub
 
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_faddr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
@@ -594,8 +595,8 @@ Partial Public Class frm_customers_mdf
     End Sub
 
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_faddr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow
-        ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell, not the cell clicked.
-        If sender.CurrentCell.ColumnIndex = 0 Then Me.BeginInvoke(New Action(Of DataGridViewCell)(Sub(c) sender.CurrentCell = c), sender.CurrentRow.Cells(1))
+        ' Mono (a host fault): in a grid with no row yet, the record added gets its tick as current cell (by a key; a click's cell is put back by m_bnd.sub_dgv_click_cell, before this).
+        Me.BeginInvoke(New MethodInvoker(Sub() If sender.CurrentCell IsNot Nothing AndAlso sender.CurrentCell.ColumnIndex = 0 Then sender.CurrentCell = sender.CurrentRow.Cells(1)))
     End Sub
 
     Private Sub dgv_addr_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.DefaultValuesNeeded
