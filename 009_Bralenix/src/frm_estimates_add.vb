@@ -355,7 +355,7 @@ Public Class frm_estimates_add
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail.ReadOnly = False : dgv_detail_DataBindingComplete(Nothing, Nothing)
         End If
-        If e IsNot Nothing Then m_bnd.sub_dgv_first_cell(dgv_detail, e)
+        If e IsNot Nothing Then m_bnd.sub_dgv_first_cell(dgv_detail, e) : m_bnd.sub_dgv_click_cell(dgv_detail, e) ' a click on the new row edits the cell clicked
     End Sub
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgv_detail.EditingControlShowing
         e.Control.ContextMenuStrip = Me.cntm_mod

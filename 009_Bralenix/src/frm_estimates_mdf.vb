@@ -558,7 +558,7 @@ Public Class frm_estimates_mdf
             m_bnd.f_dgv_drop_0(dgv_detail, drv, 4)
             dgv_detail_DataBindingComplete1(Nothing, Nothing) ' the grid rebuilt shows its names again
         End If
-        If e IsNot Nothing Then m_bnd.sub_dgv_first_cell(dgv_detail, e)
+        If e IsNot Nothing Then m_bnd.sub_dgv_first_cell(dgv_detail, e) : m_bnd.sub_dgv_click_cell(dgv_detail, e) ' a click on the new row edits the cell clicked
     End Sub
 
     Private Sub dgv_detail_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_detail.DefaultValuesNeeded

@@ -526,7 +526,7 @@ Partial Public Class frm_orders_add
                 dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing)
             End If
         Next
-        If sender IsNot Nothing Then m_bnd.sub_dgv_first_cell(sender, e)
+        If sender IsNot Nothing Then m_bnd.sub_dgv_first_cell(sender, e) : m_bnd.sub_dgv_click_cell(sender, e) ' a click on the new row edits the cell clicked
     End Sub
 
     Private Sub dgv_detail_EditingControlShowing(ByVal sender As Object, _
