@@ -1,5 +1,5 @@
 Partial Public Class frm_01_cfg
-    ' Set while a derived form's CellValidating commits the edit (see there)
+    ' Set while a derived form's CellValidating commits the edit (see there), or a click's or a row's end moves the grid (dgv_list_MouseDown, dgv_list_CellEndEdit): no check then
     Friend bol_commit As Boolean
     ' Set when a derived form's CellValidating refuses a cell as the grid is left (f_refuse)
     Friend bol_refused As Boolean
@@ -131,10 +131,11 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub dgv_list_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_list.CellEndEdit
         ' Mono (a host fault): a row typed into the new row, left by Return or Tab from its last cell shown, stayed pending with no new row below: the next
         ' row typed replaced it, and the text typed after Tab went nowhere. It is ended as in the line grids (m_bnd.sub_dgv_add_end), which goes onto the new
-        ' row, if still the record typed (not on Add, whose move onto the new row ends the cell left, nor once saved or cancelled).
+        ' row, if still the record typed (not on Add, whose move onto the new row ends the cell left, nor once saved or cancelled). That move goes unchecked (bol_commit):
+        ' Mono checked the row's first cell again, left empty where a click went past it (dgv_list_MouseDown), a false "Mandatory data!" (Windows checks the cell left only).
         Dim drv As DataRowView = If(dgv_list.DataSource Is Nothing, Nothing, dgv_list.DataSource.Current)
         If drv Is Nothing OrElse Not drv.IsNew OrElse e.RowIndex <> dgv_list.DataSource.Position OrElse e.ColumnIndex <> dgv_list.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible).Index Then Exit Sub
-        BeginInvoke(New MethodInvoker(Sub() If dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso dgv_list.DataSource.Current.Row Is drv.Row Then m_bnd.sub_dgv_add_end(dgv_list)))
+        BeginInvoke(New MethodInvoker(Sub() If dgv_list.DataSource?.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew AndAlso dgv_list.DataSource.Current.Row Is drv.Row Then bol_commit = True : m_bnd.sub_dgv_add_end(dgv_list) : bol_commit = False))
     End Sub
     Friend Overridable Sub dgv_list_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgv_list.CellValidating
         ' Mono (a host fault): Add or Validate clicked on the record of the grid's new row, untyped (entered by Return or Tab), checked it: a false "Mandatory data!".
@@ -212,6 +213,8 @@ Partial Public Class frm_01_cfg
     ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave. One left blank is dropped unchecked (read
     ' only meanwhile, as the editors' cell checks let it go): its "Mandatory data!" came back on each row the grid's rebuild moved over.
     ' One left untyped, with its columns' defaults (a VAT rate's 0), is dropped too, as Windows adds none: it was stored (a 0 typed is kept: f_drv_untyped).
+    ' A click on the new row (an empty grid's) edits the cell clicked, not the first (m_bnd.sub_dgv_click_cell): its move, posted, goes unchecked (bol_commit
+    ' set meanwhile, posted around it), as on Windows the click never makes the first cell current: the first's check refused the move ("Mandatory data!").
     Private Sub dgv_list_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_list.MouseDown
         If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
             Dim drv As DataRowView = dgv_list.DataSource.Current
@@ -220,6 +223,7 @@ Partial Public Class frm_01_cfg
             If drv.Row.RowState = DataRowState.Added AndAlso f_drv_untyped(drv) Then dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
             dgv_list.ReadOnly = False
         End If
+        BeginInvoke(New MethodInvoker(Sub() bol_commit = True)) : m_bnd.sub_dgv_click_cell(dgv_list, e) : BeginInvoke(New MethodInvoker(Sub() bol_commit = False))
     End Sub
     Friend Overridable Sub dgv_list_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_list.DataError
 
