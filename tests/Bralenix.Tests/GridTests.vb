@@ -83,4 +83,22 @@ Public Class GridTests
         frm.bt_cancel.PerformClick() : Application.DoEvents() : frm_e.Close() : Application.DoEvents()
     End Sub
 
+    ' Issue 106: Due dates in the French interface (columns FR, EN), Add, a first click on the empty grid's EN, "net30" Tab "zz": net30 in EN, zz in the
+    ' next row's FR (Windows' Tab), no message (Mono's click put the caret in FR; mended, the row's end after Tab checked FR again: "Mandatory data!").
+    <Fact>
+    Public Sub Due_dates_in_French_a_first_click_on_the_empty_grids_EN_edits_EN()
+        TestSupport.OpenData() : gstr_lng = "FR"
+        Dim frm As frm_tbl_terms = Bralenix.My.MyProject.Forms.frm_tbl_terms, dgv As DataGridView = frm.dgv_list
+        frm.Show() : Application.DoEvents() : frm.bt_add.PerformClick() : Application.DoEvents()
+        Dim rct As Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns("dgv_list_col_2").Index, dgv.NewRowIndex, False) : dgv.Focus()
+        For Each str_on In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(str_on, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, dgv.ColumnHeadersHeight + rct.Height \ 2, 0)})
+        Next
+        Application.DoEvents()
+        For Each str_text In {"net30", "zz"} : dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Tab}) : Application.DoEvents() : Next
+        Assert.Equal({"|net30", "zz|"}, dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("dgv_list_col_1").Value & "|" & r.Cells("dgv_list_col_2").Value))
+        Assert.Empty(TestSupport.Shown)
+        frm.Close() : gstr_lng = "EN"
+    End Sub
+
 End Class
