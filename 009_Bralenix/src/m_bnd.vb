@@ -195,12 +195,13 @@ Partial Module m_bnd
   ''' Mono (a host fault), a grid's MouseDown (after sub_dgv_click_end, which drops a record left blank): a click on the grid's new row (an empty grid's) added its
   ''' record with the first cell (a modify grid's tick) as current cell, not the cell clicked, and the text typed went into the columns before. It goes onto the cell
   ''' clicked (a tick's: the cell after it) once Mono's click is done; meanwhile Mono's flag of a grid binding is set: moved so, the grid added its record again
-  ''' (UserAddedRow), and the one typed into went nowhere.
+  ''' (UserAddedRow), and the one typed into went nowhere. It moves once bnds_mono's post (its record added) has run too: moved before, the grid still counted the row as
+  ''' its new row and began another below it, with no record; Return from the service's last cell went there, and the "Enter a numerical value." looped and crashed.
   ''' </summary>
   Friend Sub sub_dgv_click_cell(ByVal dgv As DataGridView, ByVal e As MouseEventArgs)
     Dim hti As DataGridView.HitTestInfo = dgv.HitTest(e.X, e.Y), int_col As Integer = If(hti.ColumnIndex = 0 AndAlso TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn, 1, hti.ColumnIndex)
     Dim fi_bind As Reflection.FieldInfo = GetType(DataGridView).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-    If hti.RowIndex = dgv.NewRowIndex AndAlso int_col > 0 Then dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = hti.RowIndex Then fi_bind?.SetValue(dgv, True) : dgv.CurrentCell = dgv(int_col, hti.RowIndex) : fi_bind?.SetValue(dgv, False)))
+    If hti.RowIndex = dgv.NewRowIndex AndAlso int_col > 0 Then dgv.BeginInvoke(New MethodInvoker(Sub() dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = hti.RowIndex Then fi_bind?.SetValue(dgv, True) : dgv.CurrentCell = dgv(int_col, hti.RowIndex) : fi_bind?.SetValue(dgv, False)))))
   End Sub
 
   ''' <summary>
