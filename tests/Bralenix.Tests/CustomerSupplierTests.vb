@@ -916,6 +916,22 @@ Public Class CustomerSupplierTests
         Assert.Equal({"|LYON|69001"}, tbl.Select("addr_city = 'LYON' OR addr_1 = 'Lyon'").Select(Function(r) r("addr_1") & "|" & r("addr_city") & "|" & r("addr_country")))
     End Sub
 
+    ' Suppliers › Add › a first click on the empty services grid's proofr. › "3" Return "4" Return: no message, the service holds 4
+    ' (b106 FAULT 1: the click's move began a second new row, with no record; Return went there: "Enter a numerical value." in a loop).
+    <Fact>
+    Public Sub Add_a_first_click_on_the_empty_services_grids_proofreading_then_Return_gives_no_message()
+        TestSupport.OpenData()
+        Bralenix.My.MyProject.Forms.frm_suppliers.Show() : Application.DoEvents()
+        Dim frm As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm.Show() : frm.txt_1.Text = "Lingua" : frm.tbc_1.SelectTab(4) : Application.DoEvents()
+        Dim dgv As DataGridView = frm.dgv_services, rct As Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns("dgv_services_col_5").Index, 0, False)
+        TestSupport.AnswerDialogs() : dgv.Focus() : ClickAt(dgv, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2)
+        For Each str_text In {"3", "4"} : dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : PressKey(dgv, Keys.Enter) : Application.DoEvents() : Next
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal("4", dgv.Rows(0).Cells("dgv_services_col_5").Value.ToString())
+        frm.bt_cancel.PerformClick() : Bralenix.My.MyProject.Forms.frm_suppliers.Close()
+    End Sub
+
     ' Customers › Add › a phone typed, Tab from its note, a second phone typed, Tab › Validate: both are stored (the second
     ' took the first's place: the grid, given its new row once the first was ended, put its current cell back on its first row).
     <Fact>
