@@ -214,7 +214,7 @@ Partial Public Class frm_01_cfg
     ' only meanwhile, as the editors' cell checks let it go): its "Mandatory data!" came back on each row the grid's rebuild moved over.
     ' One left untyped, with its columns' defaults (a VAT rate's 0), is dropped too, as Windows adds none: it was stored (a 0 typed is kept: f_drv_untyped).
     ' A click on the new row (an empty grid's) edits the cell clicked, not the first (m_bnd.sub_dgv_click_cell): its move, posted, goes unchecked (bol_commit
-    ' set meanwhile, posted around it), as on Windows the click never makes the first cell current: the first's check refused the move ("Mandatory data!").
+    ' set meanwhile, posted around it, as the helper posts it twice), as on Windows the click never makes the first cell current: the first's check refused the move ("Mandatory data!").
     Private Sub dgv_list_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_list.MouseDown
         If dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
             Dim drv As DataRowView = dgv_list.DataSource.Current
@@ -223,7 +223,7 @@ Partial Public Class frm_01_cfg
             If drv.Row.RowState = DataRowState.Added AndAlso f_drv_untyped(drv) Then dgv_list.CurrentCell = Nothing : drv.Row.Delete() : dgv_list.DataSource.ResetBindings(False)
             dgv_list.ReadOnly = False
         End If
-        BeginInvoke(New MethodInvoker(Sub() bol_commit = True)) : m_bnd.sub_dgv_click_cell(dgv_list, e) : BeginInvoke(New MethodInvoker(Sub() bol_commit = False))
+        BeginInvoke(New MethodInvoker(Sub() bol_commit = True)) : m_bnd.sub_dgv_click_cell(dgv_list, e) : BeginInvoke(New MethodInvoker(Sub() BeginInvoke(New MethodInvoker(Sub() bol_commit = False))))
     End Sub
     Friend Overridable Sub dgv_list_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_list.DataError
 
