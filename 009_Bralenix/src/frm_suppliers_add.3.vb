@@ -752,8 +752,11 @@ Partial Public Class frm_suppliers_add
         ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow);
         ' a row stored already is not, as in the modify form (the end, posted, ended the record of the new row clicked meanwhile, stored empty).
         ' A row left by Return from another cell is ended too, as in the modify form (m_bnd.sub_dgv_mdf_end): the next row typed wrote over it.
-        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), sender)
-        If e.ColumnIndex <> sender.ColumnCount - 4 Then Me.BeginInvoke(New Action(Of DataGridView, Integer, Integer)(AddressOf m_bnd.sub_dgv_mdf_end), sender, e.RowIndex, e.ColumnIndex)
+        ' Either end runs only while its row is the grid's record still: a cell ended by a click's own end of its row (m_bnd.sub_dgv_click_end) ended, posted, the record
+        ' the click began meanwhile, blank: stored empty, or the text typed after Tab from its last cell went nowhere.
+        Dim row_end As DataRow = CType(sender.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row
+        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If CType(sender.DataSource.Current, DataRowView)?.Row Is row_end Then m_bnd.sub_dgv_add_end(sender)))
+        If e.ColumnIndex <> sender.ColumnCount - 4 Then Me.BeginInvoke(New MethodInvoker(Sub() If CType(sender.DataSource.Current, DataRowView)?.Row Is row_end Then m_bnd.sub_dgv_mdf_end(sender, e.RowIndex, e.ColumnIndex)))
     End Sub
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
