@@ -1223,4 +1223,20 @@ Public Class CustomerSupplierTests
         ModifyCancelledAfterAContactEndedByReturn(False)
     End Sub
 
+    ' Customers › Add › a phone "p1" Tab "n1" Return › a click on the new row's note › "n2" Tab "p2" › Validate: p2 is stored on the next row
+    ' (G1-1: the end posted by the click's own end of the blank row Return went onto ended the record the click began: p2 went nowhere).
+    <Fact>
+    Public Sub Add_a_click_on_the_new_rows_note_below_a_phone_ended_by_Return_then_Tab_stores_the_phone_typed()
+        TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
+                                                                   Dim rct As Rectangle = dgv.GetCellDisplayRectangle(0, 0, False)
+                                                                   dgv.Focus() : ClickAt(dgv, rct.X + 5, rct.Y + 5)
+                                                                   For Each k In {"p1", "n1"} : dgv.BeginEdit(True) : dgv.EditingControl.Text = k : PressKey(dgv, If(k = "p1", Keys.Tab, Keys.Return)) : Next
+                                                                   rct = dgv.GetCellDisplayRectangle(1, 1, False) : ClickAt(dgv, rct.X + 5, rct.Y + 5)
+                                                                   dgv.BeginEdit(True) : dgv.EditingControl.Text = "n2" : PressKey(dgv, Keys.Tab)
+                                                                   If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = "p2" ' the keys go into the cell in edit (EditOnEnter), else nowhere
+                                                               End Sub)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"p1|n1", "|n2", "p2|"}, tbl.Select("phone LIKE 'p*' OR phone_inf LIKE 'n*'", "id_phone").Select(Function(r) r("phone") & "|" & r("phone_inf")))
+    End Sub
+
 End Class
