@@ -274,7 +274,7 @@ Partial Public Class frm_customers_mdf
         Dim str_sel As String
 
         ' Column 0 is the tick column.
-        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_addr.NewRowIndex Then ' the new row's tick (no record yet, no id) ended the program
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_addr.NewRowIndex Then ' Mono (a host fault): CellClick comes before the new row's record is added; its tick (no id yet) ended the program
 
             str_sel = dgv_addr.Rows(e.RowIndex).Cells("addr_id").Value.ToString()
 
@@ -307,7 +307,7 @@ Partial Public Class frm_customers_mdf
         Dim int_inv As Integer
         Dim str_sel As String
 
-        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_faddr.NewRowIndex Then ' the new row's tick (no record yet, no id) ended the program
+        If int_checkbox = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex <> dgv_faddr.NewRowIndex Then ' Mono (a host fault): CellClick comes before the new row's record is added; its tick (no id yet) ended the program
 
             str_sel = dgv_faddr.Rows(e.RowIndex).Cells("faddr_id").Value.ToString()
 
