@@ -749,14 +749,7 @@ Partial Public Class frm_suppliers_add
         dgv_bnk.CurrentRow.Cells("bnk_id_supp").Value = CInt(h_lbl_id.Text)
     End Sub
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
-        ' Mono (a host fault): the row typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it: it is ended after its last cell (the three id columns follow);
-        ' a row stored already is not, as in the modify form (the end, posted, ended the record of the new row clicked meanwhile, stored empty).
-        ' A row left by Return from another cell is ended too, as in the modify form (m_bnd.sub_dgv_mdf_end): the next row typed wrote over it.
-        ' Either end runs only while its row is the grid's record still: a cell ended by a click's own end of its row (m_bnd.sub_dgv_click_end) ended, posted, the record
-        ' the click began meanwhile, blank: stored empty, or the text typed after Tab from its last cell went nowhere.
-        Dim row_end As DataRow = CType(sender.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row
-        If e.ColumnIndex = sender.ColumnCount - 4 AndAlso sender.DataSource.Current IsNot Nothing AndAlso sender.DataSource.Current.IsNew Then Me.BeginInvoke(New MethodInvoker(Sub() If CType(sender.DataSource.Current, DataRowView)?.Row Is row_end Then m_bnd.sub_dgv_add_end(sender)))
-        If e.ColumnIndex <> sender.ColumnCount - 4 Then Me.BeginInvoke(New MethodInvoker(Sub() If CType(sender.DataSource.Current, DataRowView)?.Row Is row_end Then m_bnd.sub_dgv_mdf_end(sender, e.RowIndex, e.ColumnIndex)))
+        m_bnd.sub_dgv_add_cell_end(sender, e) ' Mono (a host fault): the row typed is ended after its last cell, or after Return from another
     End Sub
     Private Sub dgv_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgv_addr.MouseDown, dgv_phone.MouseDown, dgv_fax.MouseDown, dgv_mobil.MouseDown, dgv_mail.MouseDown, dgv_contacts.MouseDown, dgv_leg.MouseDown, dgv_bnk.MouseDown, dgv_services.MouseDown
         ' Mono (a host fault): as in the modify form, a row in the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);

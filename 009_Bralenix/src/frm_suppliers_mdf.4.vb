@@ -548,15 +548,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
     ' ========================================================================
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_addr.CellEndEdit, dgv_phone.CellEndEdit, dgv_fax.CellEndEdit, dgv_mobil.CellEndEdit, dgv_mail.CellEndEdit, dgv_contacts.CellEndEdit, dgv_leg.CellEndEdit, dgv_bnk.CellEndEdit
-        ' Mono (a host fault): a row typed into the new row, left by Tab from its last cell (the three id columns follow), stayed pending with no new row
-        ' below: the next row typed went nowhere; Tab from a stored row's last cell left no current cell (Mono's Tab does not pass the hidden id
-        ' columns), and the text typed went nowhere. Either is ended as in the add form (m_bnd.sub_dgv_add_end), which goes onto the new row; after Return
-        ' from a new row's last cell, the grid's new row below it is first left (m_bnd.sub_dgv_mdf_end); a new row's record left by Return from another cell is ended too.
-        ' A stored row, or one left blank, is so ended from its last cell only when left with no current cell (Tab): left by Return or a click onto the new
-        ' row, the end took the record begun there for one Return went down onto and cancelled it (or ended it blank): Mono's grid added empty rows, stored,
-        ' and the row typed went nowhere.
-        Dim drv As DataRowView = sender.Rows(e.RowIndex).DataBoundItem, bln_end As Boolean = e.ColumnIndex <> sender.ColumnCount - 4 OrElse drv IsNot Nothing AndAlso drv.IsNew AndAlso Not m_bnd.f_drv_blank(drv)
-        Me.BeginInvoke(New MethodInvoker(Sub() If bln_end OrElse sender.CurrentCell Is Nothing Then m_bnd.sub_dgv_mdf_end(sender, e.RowIndex, If(e.ColumnIndex = sender.ColumnCount - 4, -1, e.ColumnIndex))))
+        m_bnd.sub_dgv_mdf_cell_end(sender, e) ' Mono (a host fault): a row left from its last cell, or by Return from another, is ended
     End Sub
     ' ========================================================================
     Private Sub dgv_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.UserAddedRow, dgv_phone.UserAddedRow, dgv_fax.UserAddedRow, dgv_mobil.UserAddedRow, dgv_mail.UserAddedRow, dgv_contacts.UserAddedRow, dgv_leg.UserAddedRow, dgv_bnk.UserAddedRow

@@ -331,6 +331,33 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), the customers' and suppliers' add forms' CellEndEdit: the row typed stays the grid's last row until it is ended (bnds_mono), and there
+  ''' no other row can end it: it is ended after its last cell (the three id columns follow); a row stored already is not, as in the modify forms (the end,
+  ''' posted, ended the record of the new row clicked meanwhile, stored empty). A row left by Return from another cell is ended too (sub_dgv_mdf_end): the next
+  ''' row typed wrote over it. Either end runs only while its row is the grid's record still: a cell ended by a click's own end of its row (sub_dgv_click_end)
+  ''' ended, posted, the record the click began meanwhile, blank: stored empty, or the text typed after Tab from its last cell went nowhere.
+  ''' </summary>
+  Friend Sub sub_dgv_add_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
+    Dim row_end As DataRow = CType(dgv.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row
+    If e.ColumnIndex = dgv.ColumnCount - 4 AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end Then sub_dgv_add_end(dgv)))
+    If e.ColumnIndex <> dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end Then sub_dgv_mdf_end(dgv, e.RowIndex, e.ColumnIndex)))
+  End Sub
+
+  ''' <summary>
+  ''' Mono (a host fault), the customers' and suppliers' modify forms' CellEndEdit: a row typed into the new row, left by Tab from its last cell (the three id
+  ''' columns follow), stayed pending with no new row below: the next row typed went nowhere; Tab from a stored row's last cell left no current cell (Mono's Tab
+  ''' does not pass the hidden id columns), and the text typed went nowhere. Either is ended as in the add forms (sub_dgv_add_end), which goes onto the new row;
+  ''' after Return from a new row's last cell, the grid's new row below it is first left (sub_dgv_mdf_end); a new row's record left by Return from another cell
+  ''' is ended too. A stored row, or one left blank, is so ended from its last cell only when left with no current cell (Tab): left by Return or a click onto the
+  ''' new row, the end took the record begun there for one Return went down onto and cancelled it (or ended it blank): Mono's grid added empty rows, stored, and
+  ''' the row typed went nowhere.
+  ''' </summary>
+  Friend Sub sub_dgv_mdf_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
+    Dim drv As DataRowView = dgv.Rows(e.RowIndex).DataBoundItem, bln_end As Boolean = e.ColumnIndex <> dgv.ColumnCount - 4 OrElse drv IsNot Nothing AndAlso drv.IsNew AndAlso Not f_drv_blank(drv)
+    dgv.BeginInvoke(New MethodInvoker(Sub() If bln_end OrElse dgv.CurrentCell Is Nothing Then sub_dgv_mdf_end(dgv, e.RowIndex, If(e.ColumnIndex = dgv.ColumnCount - 4, -1, e.ColumnIndex))))
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault), a line grid's DataError (estimates and orders, add and modify), its message shown: Mono's EndEdit, its commit refused,
   ''' ends the line typed into the new row all the same and rebuilds the grid inside its move, which keeps the refused text in edit (the message
   ''' again, a blank row, and a list picked then ended the program). The text is dropped and the line ended first by a_end, the form's end of a line
