@@ -332,14 +332,16 @@ Partial Module m_bnd
 
   ''' <summary>
   ''' Mono (a host fault), the customers' and suppliers' add forms' CellEndEdit: the row typed stays the grid's last row until it is ended (bnds_mono), and there
-  ''' no other row can end it: it is ended after its last cell (the three id columns follow); a row stored already is not, as in the modify forms (the end,
-  ''' posted, ended the record of the new row clicked meanwhile, stored empty). A row left by Return from another cell is ended too (sub_dgv_mdf_end): the next
+  ''' no other row can end it: it is ended after its last cell (the three id columns follow); a row stored already only when left with no current cell, as in
+  ''' the modify forms (Tab: Mono's Tab does not pass the hidden id columns, and the next row typed went nowhere), and the grid goes onto its new row. Left by
+  ''' Shift+Tab for the cell before, the row typed is not ended (the grid rebuilt went onto its first column, and the text typed there went into it).
+  ''' A row left by Return from another cell is ended too (sub_dgv_mdf_end): the next
   ''' row typed wrote over it. Either end runs only while its row is the grid's record still: a cell ended by a click's own end of its row (sub_dgv_click_end)
   ''' ended, posted, the record the click began meanwhile, blank: stored empty, or the text typed after Tab from its last cell went nowhere.
   ''' </summary>
   Friend Sub sub_dgv_add_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
-    Dim row_end As DataRow = CType(dgv.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row
-    If e.ColumnIndex = dgv.ColumnCount - 4 AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end Then sub_dgv_add_end(dgv)))
+    Dim row_end As DataRow = CType(dgv.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row, bln_new As Boolean = e.ColumnIndex = dgv.ColumnCount - 4 AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew
+    If e.ColumnIndex = dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end AndAlso (dgv.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv.CurrentCell.RowIndex = e.RowIndex AndAlso dgv.CurrentCell.ColumnIndex < e.ColumnIndex)) Then sub_dgv_add_end(dgv)))
     If e.ColumnIndex <> dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end Then sub_dgv_mdf_end(dgv, e.RowIndex, e.ColumnIndex)))
   End Sub
 
@@ -350,11 +352,11 @@ Partial Module m_bnd
   ''' after Return from a new row's last cell, the grid's new row below it is first left (sub_dgv_mdf_end); a new row's record left by Return from another cell
   ''' is ended too. A stored row, or one left blank, is so ended from its last cell only when left with no current cell (Tab): left by Return or a click onto the
   ''' new row, the end took the record begun there for one Return went down onto and cancelled it (or ended it blank): Mono's grid added empty rows, stored, and
-  ''' the row typed went nowhere.
+  ''' the row typed went nowhere. A row left by Shift+Tab for the cell before is not ended: the grid rebuilt went onto its tick, and the text typed was lost.
   ''' </summary>
   Friend Sub sub_dgv_mdf_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
     Dim drv As DataRowView = dgv.Rows(e.RowIndex).DataBoundItem, bln_end As Boolean = e.ColumnIndex <> dgv.ColumnCount - 4 OrElse drv IsNot Nothing AndAlso drv.IsNew AndAlso Not f_drv_blank(drv)
-    dgv.BeginInvoke(New MethodInvoker(Sub() If bln_end OrElse dgv.CurrentCell Is Nothing Then sub_dgv_mdf_end(dgv, e.RowIndex, If(e.ColumnIndex = dgv.ColumnCount - 4, -1, e.ColumnIndex))))
+    dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell Is Nothing OrElse bln_end AndAlso Not (dgv.CurrentCell.RowIndex = e.RowIndex AndAlso dgv.CurrentCell.ColumnIndex < e.ColumnIndex) Then sub_dgv_mdf_end(dgv, e.RowIndex, If(e.ColumnIndex = dgv.ColumnCount - 4, -1, e.ColumnIndex))))
   End Sub
 
   ''' <summary>
