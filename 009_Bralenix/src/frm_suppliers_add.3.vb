@@ -418,9 +418,11 @@ Partial Public Class frm_suppliers_add
         '/ --------------------------------------------------------------------------------------------
         ' Mono (a host fault): the service typed stays the grid's last row until it is ended (bnds_mono), and here no other row can end it:
         ' it is ended after its last cell, as in the other grids (ended inside Mono's own move, Return crashed in OnCellLeave); a service
-        ' stored already is not (the end, posted, ended the record of the new row clicked meanwhile, stored with its 0s).
-        ' The grid so rebuilt raises no DataBindingComplete, which puts its language names back.
-        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index AndAlso m_bnd.bnds_srv.Current IsNot Nothing AndAlso m_bnd.bnds_srv.Current.IsNew Then Me.BeginInvoke(New Action(Of DataGridView)(AddressOf m_bnd.sub_dgv_add_end), dgv_services) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+        ' stored already only when left with no current cell, as in the modify form (Tab: the id columns follow, and the keys typed next went nowhere);
+        ' left by a click onto the new row, the end, posted, ended the record begun there, stored with its 0s. Left by Shift+Tab for the cell before,
+        ' the service typed is not ended (the grid rebuilt went onto its first column). The grid so rebuilt raises no DataBindingComplete, which puts its language names back.
+        Dim bln_new As Boolean = m_bnd.bnds_srv.Current IsNot Nothing AndAlso m_bnd.bnds_srv.Current.IsNew
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv_services.CurrentCell.RowIndex = e.RowIndex AndAlso dgv_services.CurrentCell.ColumnIndex < e.ColumnIndex) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
 
     End Sub
 

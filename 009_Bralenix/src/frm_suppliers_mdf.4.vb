@@ -366,8 +366,9 @@ Partial Public Class frm_suppliers_mdf
         ' Mono (a host fault): Tab from a service's notes (the id columns follow) left no current cell, and the next key ended the program
         ' (the form's KeyPress): as the other grids, the service is ended and the new row taken (m_bnd.sub_dgv_add_end), its names put back; a stored service so only
         ' when left with no current cell: left by Return or a click onto the new row, the end took the service begun there, and the text typed went nowhere.
+        ' A new service left by Shift+Tab for the cell before is not ended (the grid rebuilt went onto its tick, and the text typed was lost).
         Dim drv As DataRowView = dgv_services.Rows(e.RowIndex).DataBoundItem, bln_new As Boolean = drv IsNot Nothing AndAlso drv.IsNew
-        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If bln_new OrElse dgv_services.CurrentCell Is Nothing Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_services_DataBindingComplete(Nothing, Nothing)))
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv_services.CurrentCell.RowIndex = e.RowIndex AndAlso dgv_services.CurrentCell.ColumnIndex < e.ColumnIndex) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_services_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 
