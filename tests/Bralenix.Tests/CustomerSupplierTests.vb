@@ -1239,4 +1239,34 @@ Public Class CustomerSupplierTests
         Assert.Equal({"p1|n1", "|n2", "p2|"}, tbl.Select("phone LIKE 'p*' OR phone_inf LIKE 'n*'", "id_phone").Select(Function(r) r("phone") & "|" & r("phone_inf")))
     End Sub
 
+    ' Customers › Add › a phone typed on with Tab, a click on its note, a word added, Tab, a second phone typed on with Tab › Validate: both are
+    ' stored (issue 111: Tab from the stored row's last cell left no current cell, and the second phone went nowhere).
+    <Fact>
+    Public Sub Add_a_phone_typed_after_Tab_from_a_stored_rows_last_cell_is_stored()
+        TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
+                                                                   TypeWithTab(dgv, cel, {"0991", "n"})
+                                                                   Dim rct As Rectangle = dgv.GetCellDisplayRectangle(1, 0, False) : ClickAt(dgv, rct.X + 5, rct.Y + 5)
+                                                                   For Each k In {"nx", "0992", "n"} : dgv.BeginEdit(True) : If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = k
+                                                                       PressKey(dgv, Keys.Tab)
+                                                                   Next
+                                                               End Sub)
+        AssertTwoPhonesStored()
+    End Sub
+
+    ' Customers › Modify › a first click on the new row's note, "n9", Shift+Tab, "0991" Tab Tab › Validate: stored as phone and note (issue 111:
+    ' the row was ended at Shift+Tab, the grid rebuilt went onto its tick, and the phone typed was lost).
+    <Fact>
+    Public Sub Modify_a_phone_typed_after_Shift_Tab_from_the_new_rows_note_is_stored()
+        TypeAndValidate(False, 1, "dgv_phone", "dgv_phone_col_2", Sub(dgv, cel)
+                                                                    Dim rct As Rectangle = dgv.GetCellDisplayRectangle(cel.ColumnIndex, cel.RowIndex, False)
+                                                                    dgv.Focus() : ClickAt(dgv, rct.X + 5, rct.Y + 5)
+                                                                    dgv.BeginEdit(True) : dgv.EditingControl.Text = "n9" : PressKey(dgv, Keys.Shift Or Keys.Tab)
+                                                                    For Each k In {"0991", Nothing} : dgv.BeginEdit(True) : If k IsNot Nothing AndAlso dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = k
+                                                                        PressKey(dgv, Keys.Tab)
+                                                                    Next
+                                                                End Sub)
+        Dim tbl As New ds_frm.tbl_phoneDataTable : m_bnd.adpt_phone.Fill(tbl)
+        Assert.Equal({"0102030405|", "0991|n9"}, tbl.Select("id_cust = " & gstr_pass_1, "phone").Select(Function(r) r("phone") & "|" & r("phone_inf")))
+    End Sub
+
 End Class
