@@ -380,8 +380,15 @@ Partial Public Class frm_customers
 
             Else
                 Me.lbl_counter.Text = lst_listing.Items.Count.ToString
-                ' Index 0 is selected, so the listing must hold at least one item at this point.
-                lst_listing.SetSelected(0, True)
+                ' The listing shows Regular or Occasional customers only: the one deleted may have been the last listed,
+                ' and the view is then emptied as rb_occas_Click empties it.
+                If lst_listing.Items.Count > 0 Then
+                    lst_listing.SetSelected(0, True)
+                Else
+                    ' Mono (a host fault): boxes bound to a source left empty keep the deleted customer's text.
+                    For Each b As Binding In bnds_cust.CurrencyManager.Bindings : b.Control.Text = "" : Next
+                    sub_flt("0")
+                End If
                 lbl_subtitle.Text = lst_listing.Text
 
                 lst_listing.Visible = True
