@@ -72,4 +72,24 @@ Public Class FormsTests
         frms.frm_suppliers.Close()
     End Sub
 
+    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
+    <Fact>
+    Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
+        TestSupport.OpenData()
+        For Each c As Object() In {New Object() {1, "y", "ALPHA"}, New Object() {2, "n", "EPSILON"}}
+            Dim row = m_bnd.ds.tbl_cust.NewRow() : row("id_cust") = c(0) : row("cust_reg") = c(1) : row("cust_name") = c(2)
+            m_bnd.ds.tbl_cust.Rows.Add(row)
+        Next
+        m_bnd.adpt_cust.Update(m_bnd.ds.tbl_cust) : m_bnd.sub_bnds_open()
+        Dim frm = Bralenix.My.MyProject.Forms.frm_customers
+        frm.Show() : Application.DoEvents()
+        frm.rb_occas.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal(0, frm.lst_listing.Items.Count)
+        Assert.Equal("", frm.txt_1.Text)
+        Assert.Equal("ALPHA", m_bnd.ds.tbl_cust.Rows.Cast(Of DataRow).Single()("cust_name"))
+        frm.Close()
+    End Sub
+
 End Class
