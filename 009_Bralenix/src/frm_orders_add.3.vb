@@ -368,7 +368,14 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_total", "col_id_dtl", "col_id_ord", "col_id_inv", "col_id_est", "col_id_cat", _
                  "col_id_lng_s", "col_id_lng_t"
-                Call System.Windows.Forms.SendKeys.Send("{TAB}")
+                ' Mono (a host fault): its SendKeys moved no caret (Tab from the quantity stopped in the total, then in the ids, and the digits typed became the line's id):
+                ' the grid goes itself where Tab past them goes, onto the next line's first cell, once Mono's move is done.
+                Dim cel As DataGridViewCell = Me.dgv_detail.CurrentCell, int_row As Integer = cel.RowIndex
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  If Me.dgv_detail.CurrentCell IsNot cel Then Exit Sub
+                                                  If int_row + 1 = Me.dgv_detail.RowCount AndAlso Me.dgv_detail.DataSource.Current IsNot Nothing AndAlso Me.dgv_detail.DataSource.Current.IsNew Then dgv_detail_MouseDown(Nothing, Nothing) : int_row = Me.dgv_detail.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
+                                                  If int_row + 1 < Me.dgv_detail.RowCount Then Me.dgv_detail.CurrentCell = Me.dgv_detail.Rows(int_row + 1).Cells("col_cat_lst")
+                                              End Sub))
             Case Else
                 Exit Sub
         End Select
@@ -382,7 +389,12 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_cst_total", "col_cst_id_dtl", "col_cst_id_ord", "col_cst_id_prch", _
                  "col_cst_id_supp", "col_cst_id_cat", "col_cst_id_lng_s", "col_cst_id_lng_t"
-                Call System.Windows.Forms.SendKeys.Send("{TAB}")
+                Dim cel As DataGridViewCell = Me.dgv_detail_costs.CurrentCell, int_row As Integer = cel.RowIndex ' Mono (a host fault): as the detail grid
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  If Me.dgv_detail_costs.CurrentCell IsNot cel Then Exit Sub
+                                                  If int_row + 1 = Me.dgv_detail_costs.RowCount AndAlso Me.dgv_detail_costs.DataSource.Current IsNot Nothing AndAlso Me.dgv_detail_costs.DataSource.Current.IsNew Then dgv_detail_MouseDown(Nothing, Nothing) : int_row = Me.dgv_detail_costs.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
+                                                  If int_row + 1 < Me.dgv_detail_costs.RowCount Then Me.dgv_detail_costs.CurrentCell = Me.dgv_detail_costs.Rows(int_row + 1).Cells("col_cst_supp_lst")
+                                              End Sub))
             Case Else
                 Exit Sub
         End Select

@@ -17,9 +17,14 @@ Partial Public Class frm_orders_mdf
                 "col_cst_id_lng_s", _
                 "col_cst_id_lng_t"
 
-                ' Computed and id columns are skipped by sending a Tab, so keyboard entry does not
-                ' stop on them. This needs the grid to have focus when the event fires.
-                SendKeys.Send("{TAB}")
+                ' Computed and id columns are skipped, so keyboard entry does not stop on them: it
+                ' moves onto the next line's first cell, past its tick. Mono (a host fault): as frm_orders_add (its SendKeys moved no caret)
+                Dim cel As DataGridViewCell = dgv_detail_costs.CurrentCell, int_row As Integer = cel.RowIndex
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  If dgv_detail_costs.CurrentCell IsNot cel Then Exit Sub
+                                                  If int_row + 1 = dgv_detail_costs.RowCount AndAlso dgv_detail_costs.DataSource.Current IsNot Nothing AndAlso dgv_detail_costs.DataSource.Current.IsNew Then dgv_MouseDown(Nothing, Nothing) : int_row = dgv_detail_costs.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
+                                                  If int_row + 1 < dgv_detail_costs.RowCount Then dgv_detail_costs.CurrentCell = dgv_detail_costs.Rows(int_row + 1).Cells("col_cst_supp_lst")
+                                              End Sub))
 
             Case Else
                 ' A cost line with a purchase id above 0 is locked. The lock is set again on every
@@ -369,6 +374,7 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again): it is dropped, the line ended as on a click (an untyped one dropped, the names put again), and the grid goes back onto the refused cell, as frm_orders_add (the number typed after went nowhere)
             sub_drop_0(sender) ' Mono (a host fault): the new row clicked into, then refused by Tab, is a line already ended all 0
+            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex))) ' Mono (a host fault): as frm_estimates_add (a line refused as its first entry, dropped untyped, left no current cell)
         End If
     End Sub
 
@@ -381,6 +387,7 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
             sub_drop_0(sender)
+            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex)))
         End If
     End Sub
 

@@ -373,11 +373,18 @@ Partial Module m_bnd
   ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
   ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
   ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
-  ''' puts its names back.
+  ''' puts its names back. Left by a click or Shift+Tab onto a cell before its quantity, the line's cell was put in edit before the end:
+  ''' the grid rebuilt put its current cell on the line's first cell (or tick), and the keys typed went nowhere: it goes back onto that cell.
   ''' </summary>
   Friend Sub sub_dgv_line_end(ByVal dgv As DataGridView, ByVal int_qty As Integer, ByVal a_names As MethodInvoker)
     Dim row_end As DataRow = dgv.CurrentRow.DataBoundItem.Row
-    If dgv.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv.CurrentCell.Value & "") <> 0 AndAlso dgv.CurrentRow.DataBoundItem.IsNew Then dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.Row Is row_end Then sub_dgv_add_end(dgv) : a_names()))
+    If dgv.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv.CurrentCell.Value & "") <> 0 AndAlso dgv.CurrentRow.DataBoundItem.IsNew Then dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If dgv.DataSource.Current Is Nothing OrElse dgv.DataSource.Current.Row IsNot row_end Then Exit Sub
+        Dim pt_cell As Point = dgv.CurrentCellAddress
+        sub_dgv_add_end(dgv) : a_names()
+        If pt_cell.X >= 0 AndAlso pt_cell.X < int_qty Then dgv.CurrentCell = dgv(pt_cell.X, pt_cell.Y) : dgv.BeginEdit(True)
+      End Sub))
   End Sub
 
   ''' <summary>
