@@ -587,6 +587,7 @@ Public Class EstimateOrderTests
                                            dgv.BeginEdit(True) : dgv.EditingControl.Text = "abc" : dgv.NotifyCurrentCellDirty(True)
                                            Try : dgv.CurrentCell = dgv.Rows(dgv.CurrentCell.RowIndex).Cells("col_qty") : Catch ex As InvalidOperationException : End Try ' Tab
                                            Application.DoEvents()
+                                           sub_click(dgv, 0, "cat_lst") ' back on the new row's rate, refused, the first line is reached by a click
                                            For Each str_col In {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"} ' the first line's cells entered and left, as by Tab
                                                dgv.CurrentCell = dgv.Rows(0).Cells(str_col) : dgv.BeginEdit(True) : Application.DoEvents() : dgv.EndEdit()
                                            Next
@@ -1237,6 +1238,65 @@ Public Class EstimateOrderTests
             Assert.Equal("USD 1.08", row.est_cur_issued & " " & row.est_rate)
         Next
         Assert.Equal({"EUR", "180.00", "USD", "194.40"}, lst_shown)
+        frm.Close()
+    End Sub
+
+    ' Issue 113: Orders › Modify, the new row's quantity typed, then its rate clicked and typed: the rate is stored (the line's end, posted, rebuilt the grid
+    ' onto the line's tick: the rate typed went nowhere, 0 × 5 stored).
+    <Fact>
+    Public Sub The_rate_clicked_after_the_new_rows_quantity_in_modify_takes_the_rate_typed()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") ' a line of 100
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           Dim dgv As DataGridView = mdf.dgv_detail
+                                           dgv.Focus() : sub_click(dgv, dgv.NewRowIndex, "qty")
+                                           dgv.EditingControl.Text = "5" : dgv.NotifyCurrentCellDirty(True)
+                                           sub_click(dgv, dgv.CurrentCellAddress.Y, "rate")
+                                           If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = "9" : dgv.NotifyCurrentCellDirty(True) ' typed into the cell in edit
+                                           sub_validate(mdf)
+                                       End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"0.1 1000", "9 5"}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.dtl_rate & " " & r.dtl_qty))
+        frm.Close()
+    End Sub
+
+    ' Issue 113: Estimates › Modify, a stored line's quantity typed, then Tab: the caret goes onto the next line's first cell (it stayed in Amount, the next Tab in
+    ' the line's id, which the digits typed there changed: SendKeys moves no caret under Mono).
+    <Fact>
+    Public Sub Tab_from_a_stored_lines_quantity_in_estimates_modify_goes_onto_the_next_lines_service()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Manual") ' two lines
+        Dim str_seen As String = ""
+        sub_on_shown("frm_estimates_mdf", Sub(mdf As frm_estimates_mdf)
+                                              mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                              Dim dgv As DataGridView = mdf.dgv_detail
+                                              dgv.Focus() : dgv.CurrentCell = dgv.Rows(0).Cells("col_qty")
+                                              dgv.BeginEdit(True) : dgv.EditingControl.Text = "9" : dgv.NotifyCurrentCellDirty(True)
+                                              GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {Keys.Tab})
+                                              Application.DoEvents() : Application.DoEvents()
+                                              str_seen = dgv.CurrentCellAddress.Y & " " & dgv.CurrentCell.OwningColumn.Name
+                                              sub_validate(mdf)
+                                          End Sub)
+        frm.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal("1 col_cat_lst", str_seen)
+        frm.Close()
+    End Sub
+
+    ' Issue 113: Estimates › Add, the empty grid's quantity clicked first, "abc" Tab (the message), then "3": taken (the line, dropped untyped, left no current cell).
+    <Fact>
+    Public Sub A_quantity_typed_wrong_as_the_first_entry_in_estimates_add_takes_the_number_typed_next()
+        Dim frm As frm_estimates = f_open(1)
+        sub_add_est_keys(Sub(add As frm_estimates_add)
+                             Dim dgv As DataGridView = add.dgv_detail, tab = GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance)
+                             TestSupport.AnswerDialogs()
+                             dgv.Focus() : sub_click(dgv, dgv.NewRowIndex, "qty")
+                             For Each str_text In {"abc", "3"}
+                                 If dgv.EditingControl IsNot Nothing Then dgv.EditingControl.Text = str_text : dgv.NotifyCurrentCellDirty(True) ' typed into the cell in edit
+                                 tab.Invoke(dgv, {Keys.Tab}) : Application.DoEvents() : Application.DoEvents()
+                             Next
+                         End Sub)
+        Assert.Equal({"0 3"}, m_bnd.adpt_dtl.GetData().Select(Function(r) r.dtl_rate & " " & r.dtl_qty))
         frm.Close()
     End Sub
 
