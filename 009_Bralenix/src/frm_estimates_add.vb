@@ -431,7 +431,6 @@ Public Class frm_estimates_add
         msg.sub_msg_015(gstr_appli)
         e.Cancel = True
         m_bnd.sub_dgv_refused(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_add
-        BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = dgv_detail.NewRowIndex Then m_bnd.sub_dgv_click_cell(dgv_detail, New MouseEventArgs(MouseButtons.Left, 1, dgv_detail.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, dgv_detail.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : dgv_detail.CurrentCell = dgv_detail(e.ColumnIndex, e.RowIndex))) ' Mono (a host fault): the line refused as its first entry, dropped untyped, left no current cell (the number typed next went nowhere): the grid goes onto its new row's cell there, as a click on it (m_bnd.sub_dgv_click_cell; Mono's move onto a new row puts its first cell current)
     End Sub
 
 #Region "subs"

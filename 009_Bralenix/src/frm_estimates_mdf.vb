@@ -590,10 +590,7 @@ Public Class frm_estimates_mdf
         Else
             msg.sub_msg_015(gstr_appli)
             e.Cancel = True
-            If bnds_dtl.Current.IsNew Then
-                m_bnd.sub_dgv_refused(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_estimates_add, on the line typed into the new row: ended all the same, it gave the message again and again, and the next number went into the first line (a stored line keeps its text in edit, to be typed over)
-                BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = dgv_detail.NewRowIndex Then m_bnd.sub_dgv_click_cell(dgv_detail, New MouseEventArgs(MouseButtons.Left, 1, dgv_detail.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, dgv_detail.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : dgv_detail.CurrentCell = dgv_detail(e.ColumnIndex, e.RowIndex))) ' Mono (a host fault): as frm_estimates_add (a line refused as its first entry)
-            End If
+            If bnds_dtl.Current.IsNew Then m_bnd.sub_dgv_refused(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_estimates_add, on the line typed into the new row: ended all the same, it gave the message again and again, and the next number went into the first line (a stored line keeps its text in edit, to be typed over)
         End If
     End Sub
 

@@ -124,7 +124,6 @@ Partial Public Class frm_orders_add
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): the line typed was ended all the same, a blank row left, and a list picked then ended the program
-            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex))) ' Mono (a host fault): as frm_estimates_add (a line refused as its first entry, dropped untyped, left no current cell)
         End If
     End Sub
 
@@ -137,7 +136,6 @@ Partial Public Class frm_orders_add
             m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
-            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex)))
         End If
     End Sub
 

@@ -374,7 +374,6 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): a refused text stays in edit and is checked again at each end of the line and rebuild a click brings (the message again and again): it is dropped, the line ended as on a click (an untyped one dropped, the names put again), and the grid goes back onto the refused cell, as frm_orders_add (the number typed after went nowhere)
             sub_drop_0(sender) ' Mono (a host fault): the new row clicked into, then refused by Tab, is a line already ended all 0
-            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex))) ' Mono (a host fault): as frm_estimates_add (a line refused as its first entry, dropped untyped, left no current cell)
         End If
     End Sub
 
@@ -387,7 +386,6 @@ Partial Public Class frm_orders_mdf
             e.Cancel = True
             m_bnd.sub_dgv_refused(sender, e, Sub() dgv_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as the detail grid
             sub_drop_0(sender)
-            BeginInvoke(New MethodInvoker(Sub() If e.RowIndex = sender.NewRowIndex Then m_bnd.sub_dgv_click_cell(sender, New MouseEventArgs(MouseButtons.Left, 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).X + 1, sender.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Y + 1, 0)) : sender.CurrentCell = sender(e.ColumnIndex, e.RowIndex)))
         End If
     End Sub
 

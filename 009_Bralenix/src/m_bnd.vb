@@ -363,10 +363,20 @@ Partial Module m_bnd
   ''' again, a blank row, and a list picked then ended the program). The text is dropped and the line ended first by a_end, the form's end of a line
   ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, and begins
   ''' its edit, for the number to be typed there (a stored line's cell, still the current one, began no edit: the number typed after went nowhere).
+  ''' A line refused as its first entry, dropped untyped, left no current cell (the number typed next went nowhere): the grid goes onto its new row's
+  ''' cell as a click on it does (sub_dgv_click_cell; Mono's move onto a new row puts its first cell current).
   ''' </summary>
   Friend Sub sub_dgv_refused(ByVal dgv As DataGridView, ByVal e As DataGridViewDataErrorEventArgs, ByVal a_end As MethodInvoker)
     dgv.CancelEdit() : a_end()
-    dgv.BeginInvoke(New MethodInvoker(Sub() If e.RowIndex < dgv.NewRowIndex Then dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)))
+    dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If e.RowIndex < dgv.NewRowIndex Then
+          dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)
+        ElseIf e.RowIndex = dgv.NewRowIndex Then
+          Dim rct As Rectangle = dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+          sub_dgv_click_cell(dgv, New MouseEventArgs(MouseButtons.Left, 1, rct.X + 1, rct.Y + 1, 0)) : dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)
+        End If
+      End Sub))
   End Sub
 
   ''' <summary>
