@@ -459,13 +459,8 @@ Public Class frm_estimates_mdf
     Private Sub dgv_detail_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEnter
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
             Case "col_total", "col_id_dtl", "col_id_ord", "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t"
-                ' Keyboard entry never stops on the total or id columns: it moves onto the next line's first cell, past its tick. Mono (a host fault): as frm_estimates_add (its SendKeys moved no caret)
-                Dim cel As DataGridViewCell = dgv_detail.CurrentCell, int_row As Integer = cel.RowIndex
-                BeginInvoke(New MethodInvoker(Sub()
-                                                  If dgv_detail.CurrentCell IsNot cel Then Exit Sub
-                                                  If int_row + 1 = dgv_detail.RowCount AndAlso dgv_detail.DataSource.Current IsNot Nothing AndAlso dgv_detail.DataSource.Current.IsNew Then dgv_detail_MouseDown(dgv_detail, Nothing) : int_row = dgv_detail.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
-                                                  If int_row + 1 < dgv_detail.RowCount Then dgv_detail.CurrentCell = dgv_detail.Rows(int_row + 1).Cells("col_cat_lst")
-                                              End Sub))
+                ' Keyboard entry never stops on the total or id columns: it moves onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_detail_MouseDown(dgv_detail, Nothing))
             Case Else
         End Select
     End Sub

@@ -368,14 +368,8 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_total", "col_id_dtl", "col_id_ord", "col_id_inv", "col_id_est", "col_id_cat", _
                  "col_id_lng_s", "col_id_lng_t"
-                ' Mono (a host fault): its SendKeys moved no caret (Tab from the quantity stopped in the total, then in the ids, and the digits typed became the line's id):
-                ' the grid goes itself where Tab past them goes, onto the next line's first cell, once Mono's move is done.
-                Dim cel As DataGridViewCell = Me.dgv_detail.CurrentCell, int_row As Integer = cel.RowIndex
-                BeginInvoke(New MethodInvoker(Sub()
-                                                  If Me.dgv_detail.CurrentCell IsNot cel Then Exit Sub
-                                                  If int_row + 1 = Me.dgv_detail.RowCount AndAlso Me.dgv_detail.DataSource.Current IsNot Nothing AndAlso Me.dgv_detail.DataSource.Current.IsNew Then dgv_detail_MouseDown(Nothing, Nothing) : int_row = Me.dgv_detail.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
-                                                  If int_row + 1 < Me.dgv_detail.RowCount Then Me.dgv_detail.CurrentCell = Me.dgv_detail.Rows(int_row + 1).Cells("col_cat_lst")
-                                              End Sub))
+                ' Keyboard entry moves past them, onto the next line's first cell (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_detail_MouseDown(Nothing, Nothing))
             Case Else
                 Exit Sub
         End Select
@@ -389,12 +383,7 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_cst_total", "col_cst_id_dtl", "col_cst_id_ord", "col_cst_id_prch", _
                  "col_cst_id_supp", "col_cst_id_cat", "col_cst_id_lng_s", "col_cst_id_lng_t"
-                Dim cel As DataGridViewCell = Me.dgv_detail_costs.CurrentCell, int_row As Integer = cel.RowIndex ' Mono (a host fault): as the detail grid
-                BeginInvoke(New MethodInvoker(Sub()
-                                                  If Me.dgv_detail_costs.CurrentCell IsNot cel Then Exit Sub
-                                                  If int_row + 1 = Me.dgv_detail_costs.RowCount AndAlso Me.dgv_detail_costs.DataSource.Current IsNot Nothing AndAlso Me.dgv_detail_costs.DataSource.Current.IsNew Then dgv_detail_MouseDown(Nothing, Nothing) : int_row = Me.dgv_detail_costs.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
-                                                  If int_row + 1 < Me.dgv_detail_costs.RowCount Then Me.dgv_detail_costs.CurrentCell = Me.dgv_detail_costs.Rows(int_row + 1).Cells("col_cst_supp_lst")
-                                              End Sub))
+                m_bnd.sub_dgv_skip(dgv_detail_costs, "col_cst_supp_lst", Sub() dgv_detail_MouseDown(Nothing, Nothing))
             Case Else
                 Exit Sub
         End Select

@@ -706,13 +706,8 @@ Partial Public Class frm_orders_mdf
             Case Is = "col_total", "col_id_dtl", "col_id_ord", "col_id_inv" _
             , "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t"
                 ' Totals and id columns are skipped, so keyboard entry moves only through editable
-                ' columns: onto the next line's first cell, past its tick. Mono (a host fault): as frm_orders_add (its SendKeys moved no caret)
-                Dim cel As DataGridViewCell = dgv_detail.CurrentCell, int_row As Integer = cel.RowIndex
-                BeginInvoke(New MethodInvoker(Sub()
-                                                  If dgv_detail.CurrentCell IsNot cel Then Exit Sub
-                                                  If int_row + 1 = dgv_detail.RowCount AndAlso dgv_detail.DataSource.Current IsNot Nothing AndAlso dgv_detail.DataSource.Current.IsNew Then dgv_MouseDown(Nothing, Nothing) : int_row = dgv_detail.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
-                                                  If int_row + 1 < dgv_detail.RowCount Then dgv_detail.CurrentCell = dgv_detail.Rows(int_row + 1).Cells("col_cat_lst")
-                                              End Sub))
+                ' columns: onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_MouseDown(Nothing, Nothing))
         End Select
 
     End Sub

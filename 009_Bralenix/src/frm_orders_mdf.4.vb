@@ -18,13 +18,8 @@ Partial Public Class frm_orders_mdf
                 "col_cst_id_lng_t"
 
                 ' Computed and id columns are skipped, so keyboard entry does not stop on them: it
-                ' moves onto the next line's first cell, past its tick. Mono (a host fault): as frm_orders_add (its SendKeys moved no caret)
-                Dim cel As DataGridViewCell = dgv_detail_costs.CurrentCell, int_row As Integer = cel.RowIndex
-                BeginInvoke(New MethodInvoker(Sub()
-                                                  If dgv_detail_costs.CurrentCell IsNot cel Then Exit Sub
-                                                  If int_row + 1 = dgv_detail_costs.RowCount AndAlso dgv_detail_costs.DataSource.Current IsNot Nothing AndAlso dgv_detail_costs.DataSource.Current.IsNew Then dgv_MouseDown(Nothing, Nothing) : int_row = dgv_detail_costs.NewRowIndex - 1 ' a line typed into the new row has no row below: it is ended first (one untyped dropped), as before a click
-                                                  If int_row + 1 < dgv_detail_costs.RowCount Then dgv_detail_costs.CurrentCell = dgv_detail_costs.Rows(int_row + 1).Cells("col_cst_supp_lst")
-                                              End Sub))
+                ' moves onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail_costs, "col_cst_supp_lst", Sub() dgv_MouseDown(Nothing, Nothing))
 
             Case Else
                 ' A cost line with a purchase id above 0 is locked. The lock is set again on every

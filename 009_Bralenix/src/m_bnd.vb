@@ -380,6 +380,22 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
+  ''' Mono (a host fault), a line grid's CellEnter on its total or an id column (estimates and orders, add and modify): keyboard entry never stops there, it
+  ''' moves onto the next line's first cell (str_first, past a modify grid's tick); the Tab sent to do so (SendKeys) moved no caret: Tab from the quantity
+  ''' stopped in the total, then in the ids, and the digits typed became the line's id. The grid goes there once Mono's move is done, unless its cell changed
+  ''' meanwhile; a line typed into the new row has no row below: it is ended first by a_end, the form's end of a line before a click (one untyped dropped).
+  ''' </summary>
+  Friend Sub sub_dgv_skip(ByVal dgv As DataGridView, ByVal str_first As String, ByVal a_end As MethodInvoker)
+    Dim cel As DataGridViewCell = dgv.CurrentCell, int_row As Integer = cel.RowIndex
+    dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If dgv.CurrentCell IsNot cel Then Exit Sub
+        If int_row + 1 = dgv.RowCount AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then a_end() : int_row = dgv.NewRowIndex - 1
+        If int_row + 1 < dgv.RowCount Then dgv.CurrentCell = dgv.Rows(int_row + 1).Cells(str_first)
+      End Sub))
+  End Sub
+
+  ''' <summary>
   ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
   ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
   ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
