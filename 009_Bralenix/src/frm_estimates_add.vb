@@ -305,8 +305,10 @@ Public Class frm_estimates_add
     End Sub
     Private Sub dgv_detail_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEnter
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
-            ' Total and id columns are never typed into. TAB moves focus past them.
-            Case Is = "col_total", "col_id_dtl", "col_id_ord", "col_id_inv", "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t" : SendKeys.Send("{TAB}") : Exit Sub
+            ' Total and id columns are never typed into. Keyboard entry moves past them, onto the next line's first cell (Mono, a host fault: m_bnd.sub_dgv_skip).
+            Case Is = "col_total", "col_id_dtl", "col_id_ord", "col_id_inv", "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t"
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_detail_MouseDown(dgv_detail, Nothing))
+                Exit Sub
             Case Else : Exit Sub
         End Select
     End Sub

@@ -459,8 +459,8 @@ Public Class frm_estimates_mdf
     Private Sub dgv_detail_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_detail.CellEnter
         Select Case dgv_detail.Columns(dgv_detail.CurrentCell.ColumnIndex).Name
             Case "col_total", "col_id_dtl", "col_id_ord", "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t"
-                ' Keyboard entry never stops on the total or id columns.
-                SendKeys.Send("{TAB}")
+                ' Keyboard entry never stops on the total or id columns: it moves onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_detail_MouseDown(dgv_detail, Nothing))
             Case Else
         End Select
     End Sub

@@ -368,7 +368,8 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_total", "col_id_dtl", "col_id_ord", "col_id_inv", "col_id_est", "col_id_cat", _
                  "col_id_lng_s", "col_id_lng_t"
-                Call System.Windows.Forms.SendKeys.Send("{TAB}")
+                ' Keyboard entry moves past them, onto the next line's first cell (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_detail_MouseDown(Nothing, Nothing))
             Case Else
                 Exit Sub
         End Select
@@ -382,7 +383,7 @@ Partial Public Class frm_orders_add
         Select Case str_col_name
             Case "col_cst_total", "col_cst_id_dtl", "col_cst_id_ord", "col_cst_id_prch", _
                  "col_cst_id_supp", "col_cst_id_cat", "col_cst_id_lng_s", "col_cst_id_lng_t"
-                Call System.Windows.Forms.SendKeys.Send("{TAB}")
+                m_bnd.sub_dgv_skip(dgv_detail_costs, "col_cst_supp_lst", Sub() dgv_detail_MouseDown(Nothing, Nothing))
             Case Else
                 Exit Sub
         End Select

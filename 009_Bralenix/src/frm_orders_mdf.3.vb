@@ -705,9 +705,9 @@ Partial Public Class frm_orders_mdf
         Select Case vstr_col
             Case Is = "col_total", "col_id_dtl", "col_id_ord", "col_id_inv" _
             , "col_id_est", "col_id_cat", "col_id_lng_s", "col_id_lng_t"
-                ' Totals and id columns are skipped by sending Tab, so keyboard entry moves only
-                ' through editable columns.
-                SendKeys.Send("{TAB}")
+                ' Totals and id columns are skipped, so keyboard entry moves only through editable
+                ' columns: onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail, "col_cat_lst", Sub() dgv_MouseDown(Nothing, Nothing))
         End Select
 
     End Sub

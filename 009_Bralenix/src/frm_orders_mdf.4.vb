@@ -17,9 +17,9 @@ Partial Public Class frm_orders_mdf
                 "col_cst_id_lng_s", _
                 "col_cst_id_lng_t"
 
-                ' Computed and id columns are skipped by sending a Tab, so keyboard entry does not
-                ' stop on them. This needs the grid to have focus when the event fires.
-                SendKeys.Send("{TAB}")
+                ' Computed and id columns are skipped, so keyboard entry does not stop on them: it
+                ' moves onto the next line's first cell, past its tick (Mono, a host fault: m_bnd.sub_dgv_skip).
+                m_bnd.sub_dgv_skip(dgv_detail_costs, "col_cst_supp_lst", Sub() dgv_MouseDown(Nothing, Nothing))
 
             Case Else
                 ' A cost line with a purchase id above 0 is locked. The lock is set again on every

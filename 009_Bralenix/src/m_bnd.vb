@@ -365,21 +365,54 @@ Partial Module m_bnd
   ''' again, a blank row, and a list picked then ended the program). The text is dropped and the line ended first by a_end, the form's end of a line
   ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, and begins
   ''' its edit, for the number to be typed there (a stored line's cell, still the current one, began no edit: the number typed after went nowhere).
+  ''' A line refused as its first entry, dropped untyped, left no current cell (the number typed next went nowhere): the grid goes onto its new row's
+  ''' cell as a click on it does (sub_dgv_click_cell; Mono's move onto a new row puts its first cell current).
   ''' </summary>
   Friend Sub sub_dgv_refused(ByVal dgv As DataGridView, ByVal e As DataGridViewDataErrorEventArgs, ByVal a_end As MethodInvoker)
     dgv.CancelEdit() : a_end()
-    dgv.BeginInvoke(New MethodInvoker(Sub() If e.RowIndex < dgv.NewRowIndex Then dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)))
+    dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If e.RowIndex < dgv.NewRowIndex Then
+          dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)
+        ElseIf e.RowIndex = dgv.NewRowIndex Then
+          Dim rct As Rectangle = dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+          sub_dgv_click_cell(dgv, New MouseEventArgs(MouseButtons.Left, 1, rct.X + 1, rct.Y + 1, 0)) : dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)
+        End If
+      End Sub))
+  End Sub
+
+  ''' <summary>
+  ''' Mono (a host fault), a line grid's CellEnter on its total or an id column (estimates and orders, add and modify): keyboard entry never stops there, it
+  ''' moves onto the next line's first cell (str_first, past a modify grid's tick); the Tab sent to do so (SendKeys) moved no caret: Tab from the quantity
+  ''' stopped in the total, then in the ids, and the digits typed became the line's id. The grid goes there once Mono's move is done, unless its cell changed
+  ''' meanwhile; a line typed into the new row has no row below: it is ended first by a_end, the form's end of a line before a click (one untyped dropped).
+  ''' </summary>
+  Friend Sub sub_dgv_skip(ByVal dgv As DataGridView, ByVal str_first As String, ByVal a_end As MethodInvoker)
+    Dim cel As DataGridViewCell = dgv.CurrentCell, int_row As Integer = cel.RowIndex
+    dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If dgv.CurrentCell IsNot cel Then Exit Sub
+        If int_row + 1 = dgv.RowCount AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then a_end() : int_row = dgv.NewRowIndex - 1
+        If int_row + 1 < dgv.RowCount Then dgv.CurrentCell = dgv.Rows(int_row + 1).Cells(str_first)
+      End Sub))
   End Sub
 
   ''' <summary>
   ''' Mono (a host fault), a line grid's CellEndEdit (estimates and orders, add and modify): a line typed into the new row, its quantity
   ''' ended with a quantity typed, is ended by sub_dgv_add_end, posted, while it is still the grid's current line; a line stored before
   ''' is left (ended so, Tab went onto the new row, which added an empty line). The grid rebuilt raises no DataBindingComplete: a_names
-  ''' puts its names back.
+  ''' puts its names back. Left by a click or Shift+Tab onto a cell before its quantity, the line's cell was put in edit before the end:
+  ''' the grid rebuilt put its current cell on the line's first cell (or tick), and the keys typed went nowhere: it goes back onto that cell.
   ''' </summary>
   Friend Sub sub_dgv_line_end(ByVal dgv As DataGridView, ByVal int_qty As Integer, ByVal a_names As MethodInvoker)
     Dim row_end As DataRow = dgv.CurrentRow.DataBoundItem.Row
-    If dgv.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv.CurrentCell.Value & "") <> 0 AndAlso dgv.CurrentRow.DataBoundItem.IsNew Then dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.Row Is row_end Then sub_dgv_add_end(dgv) : a_names()))
+    If dgv.CurrentCell.ColumnIndex = int_qty AndAlso Val(dgv.CurrentCell.Value & "") <> 0 AndAlso dgv.CurrentRow.DataBoundItem.IsNew Then dgv.BeginInvoke(New MethodInvoker(
+      Sub()
+        If dgv.DataSource.Current Is Nothing OrElse dgv.DataSource.Current.Row IsNot row_end Then Exit Sub
+        Dim pt_cell As Point = dgv.CurrentCellAddress
+        sub_dgv_add_end(dgv) : a_names()
+        If pt_cell.X >= 0 AndAlso pt_cell.X < int_qty Then dgv.CurrentCell = dgv(pt_cell.X, pt_cell.Y) : dgv.BeginEdit(True)
+      End Sub))
   End Sub
 
   ''' <summary>
