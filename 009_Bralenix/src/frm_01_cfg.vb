@@ -65,6 +65,9 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
         ' Mono (a host fault): a row typed into the new row stays pending with no new row under it, so Add went back onto it and
         ' the next text replaced it. It is ended first (m_bnd.sub_dgv_end): the grid is rebuilt with a new row at its end. One left untyped is dropped (f_drop_untyped).
+        ' Its own moves onto the new row go unchecked (bol_commit, until they are done): Mono moved over the last row first and checked it (in French, a row with no
+        ' French: "Donnée obligatoire !" on each row the grid rebuilt moved over, then the end of the program). Windows checks the cell left only, as Add is clicked.
+        bol_commit = True : BeginInvoke(New MethodInvoker(Sub() bol_commit = False))
         If Not f_drop_untyped() AndAlso dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
     End Sub
     Friend Overridable Sub bt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_cancel.Click
@@ -181,8 +184,15 @@ Partial Public Class frm_01_cfg
     ' Mono (a host fault): leaving the grid, a cell refused is saved with its new record all the same, checked again on each row
     ' the grid's rebuild moves over, and the button clicked takes the click. So a cell refused as the grid is left is let go and
     ' the grid's own Validating is refused: the cursor stays in the grid, as it does on Windows. The value for e.Cancel.
-    Friend Function f_refuse() As Boolean
+    ' Kept in the grid (Return, Tab), Mono ends the record of a cell refused all the same (its EndEdit's EndCurrentEdit): the record of the new row was stored
+    ' blank and the grid rebuilt inside the check, which came again on each row it moved over, and the text typed next went into the first row. As on Windows,
+    ' that record stays the one typed into (unless bol_keep is False: the caller drops it): its source shows no position to that end until the check is done (posted).
+    Friend Function f_refuse(Optional ByVal bol_keep As Boolean = True) As Boolean
         bol_refused = Not (ActiveControl Is dgv_list OrElse dgv_list.Contains(ActiveControl))
+        If bol_keep AndAlso Not bol_refused AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then
+            Dim cm As CurrencyManager = dgv_list.DataSource.CurrencyManager, int_pos As Integer = cm.Position, fi_pos As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            fi_pos.SetValue(cm, -1) : BeginInvoke(New MethodInvoker(Sub() fi_pos.SetValue(cm, int_pos)))
+        End If
         Return Not bol_refused
     End Function
     Private Sub dgv_list_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dgv_list.Validating

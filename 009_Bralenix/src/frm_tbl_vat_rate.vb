@@ -330,7 +330,7 @@ Public Class frm_tbl_vat_rate
         End If
         m_varsys.msg.sub_msg_015(m_varsys.gstr_appli)
         ' Cancelling the error keeps the user in the cell until the value can be stored.
-        e.Cancel = f_refuse()
+        e.Cancel = f_refuse(False) ' its record of the new row is dropped below
         ' Mono (a host fault): a text refused (as the grid is left, or by Return) stays in edit and is checked again on each row its
         ' rebuild moves over, and the record typed into the new row is ended all the same (rate 0): the text is dropped, and the
         ' record with it, the grid out of add mode first, as on Cancel (it counted the record as its new row and crashed); once the
