@@ -101,4 +101,33 @@ Public Class GridTests
         frm.Close() : gstr_lng = "EN"
     End Sub
 
+    ' Issue 110: Languages › Modify › Add, the new row's cell left empty by Return, then "SPANISH" Return: one "Mandatory data!", SPANISH in the new row (Mono's
+    ' end of the cell refused stored its record blank and rebuilt the grid inside the check: the message three times, and SPANISH written over ENGLISH).
+    <Fact>
+    Public Sub Languages_a_new_row_left_empty_by_Return_gives_one_message_and_takes_the_text_typed_next()
+        TestSupport.OpenData()
+        Dim frm As frm_tbl_lng = Bralenix.My.MyProject.Forms.frm_tbl_lng, dgv As DataGridView = frm.dgv_list
+        frm.Show() : Application.DoEvents() : frm.bt_modify.PerformClick() : frm.bt_add.PerformClick() : Application.DoEvents() : TestSupport.AnswerDialogs()
+        For Each str_text In {"", "SPANISH"}
+            dgv.Focus() : dgv.BeginEdit(True) : dgv.EditingControl.Text = str_text : dgv.NotifyCurrentCellDirty(True)
+            GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {Keys.Return}) : Application.DoEvents()
+        Next
+        Assert.Equal({"Mandatory data!"}, TestSupport.Shown)
+        Assert.Equal({"ENGLISH", "SPANISH"}, m_bnd.ds.tbl_lng.Select("", "id_lng").Select(Function(r) r("lng_en")))
+        frm.Close()
+    End Sub
+
+    ' Issue 110: in French, Languages › Modify › Add with a row stored without its French (ITALIAN, typed in English): the grid on its new row's FR, no message
+    ' (Mono moved over that row first and checked it: "Mandatory data!" four times, then Add's error, whose Cancel ran Add again: list position, the program ended).
+    <Fact>
+    Public Sub Languages_in_French_Add_with_a_row_lacking_French_goes_onto_the_new_row()
+        TestSupport.OpenData() : gstr_lng = "FR" : m_bnd.ds.tbl_lng.LoadDataRow({2, "ITALIAN", ""}, True)
+        Dim frm As frm_tbl_lng = Bralenix.My.MyProject.Forms.frm_tbl_lng, dgv As DataGridView = frm.dgv_list
+        frm.Show() : Application.DoEvents() : frm.bt_modify.PerformClick() : Application.DoEvents() : TestSupport.AnswerDialogs()
+        frm.bt_add.PerformClick() : Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal("2 0", dgv.CurrentCellAddress.Y & " " & dgv.CurrentCellAddress.X)
+        frm.Close() : gstr_lng = "EN"
+    End Sub
+
 End Class
