@@ -65,8 +65,9 @@ Partial Public Class frm_01_cfg
     Friend Overridable Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
         ' Mono (a host fault): a row typed into the new row stays pending with no new row under it, so Add went back onto it and
         ' the next text replaced it. It is ended first (m_bnd.sub_dgv_end): the grid is rebuilt with a new row at its end. One left untyped is dropped (f_drop_untyped).
-        ' Its own moves onto the new row go unchecked (bol_commit, until they are done): Mono moved over the last row first and checked it (in French, a row with no
-        ' French: "Donnée obligatoire !" on each row the grid rebuilt moved over, then the end of the program). Windows checks the cell left only, as Add is clicked.
+        ' Its own move onto the new row goes unchecked (bol_commit, until the grid has added that row's record: dgv_list_UserAddedRow): adding it, Mono moved over the
+        ' last row first and checked it (in French, a row with no French: "Donnée obligatoire !" on each row the grid rebuilt moved over, then the end of the program).
+        ' Windows checks the cell left only, as Add is clicked.
         bol_commit = True : BeginInvoke(New MethodInvoker(Sub() bol_commit = False))
         If Not f_drop_untyped() AndAlso dgv_list.DataSource IsNot Nothing AndAlso dgv_list.DataSource.Current IsNot Nothing AndAlso dgv_list.DataSource.Current.IsNew Then m_bnd.sub_dgv_end(dgv_list)
     End Sub
@@ -218,6 +219,7 @@ Partial Public Class frm_01_cfg
     Private Sub dgv_list_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_list.UserAddedRow
         dgv_list_DefaultValuesNeeded(sender, e)
         row_untyped = If(dgv_list.DataSource?.Current Is Nothing, Nothing, dgv_list.DataSource.Current.Row)
+        bol_commit = False ' Add's move is done (bt_add_Click)
     End Sub
     ' Mono (a host fault): a row typed into the new row is ended before a click moves off it, one left blank dropped (m_bnd.sub_dgv_click_end);
     ' ended by Mono's own move, the grid was rebuilt inside it, which crashed in OnCellLeave. One left blank is dropped unchecked (read
