@@ -90,7 +90,7 @@ Public Class frm_tbl_leg
 
         '▪ boutons
         sub_bt("add")
-        If dgv_list.Rows.Count = bnds_appli_leg.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that, on the column edited next (below): Mono's move from one cell of its new row to the other crashed
+        If dgv_list.Rows.Count = bnds_appli_leg.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that, on the column edited next (below): Mono's move from one cell of its new row, in edit, to the other checked the cell left or crashed (French)
             dgv_list.CurrentCell = dgv_list.Item(If(gstr_lng = "EN", "dgv_list_col_2", "dgv_list_col_1"), dgv_list.Rows.Count - 1)
             dgv_list.CancelEdit()
         End If

@@ -73,8 +73,8 @@ Public Class frm_tbl_lng
         ' Must run before the focus calls: it turns on AllowUserToAddRows, which creates the new
         ' row focused at Rows.Count - 1.
         Call sub_bt("add")                                                                          ' sub buttons condition to new
-        If Me.dgv_list.Rows.Count = bnds_lng.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that
-            Me.dgv_list.CurrentCell = Me.dgv_list.Item("dgv_list_col_2", Me.dgv_list.Rows.Count - 1)
+        If Me.dgv_list.Rows.Count = bnds_lng.Count Then ' Mono (a host fault): its grid adds no new row while it counts the record saved last as the one being typed; cancelling on the last row ends that, on the column edited next (below): Mono's move from one cell of its new row, in edit, to the other checked the cell left or crashed (French)
+            Me.dgv_list.CurrentCell = Me.dgv_list.Item(If(gstr_lng = "EN", "dgv_list_col_2", "dgv_list_col_1"), Me.dgv_list.Rows.Count - 1)
             Me.dgv_list.CancelEdit()
         End If
         Try
