@@ -130,4 +130,17 @@ Public Class GridTests
         frm.Close() : gstr_lng = "EN"
     End Sub
 
+    ' Issue 110: in French, Data required by law › Modify › Add › Cancel with two rows stored: back on the new row's first column, no message (Add's cancel of
+    ' the new row Mono had not added left the grid on its second column, in edit; Add's move onto the first crashed in Mono's grid: "Erreur", then the program ended).
+    <Fact>
+    Public Sub Legal_data_in_French_Add_then_Cancel_goes_back_onto_the_new_row()
+        TestSupport.OpenData() : gstr_lng = "FR" : m_bnd.ds.tbl_appli_leg.Rows.Add(1, "", "FR111") : m_bnd.ds.tbl_appli_leg.Rows.Add(2, "", "FR222") : m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg)
+        Dim frm As frm_tbl_leg = Bralenix.My.MyProject.Forms.frm_tbl_leg, dgv As DataGridView = frm.dgv_list
+        frm.Show() : Application.DoEvents() : frm.bt_modify.PerformClick() : Application.DoEvents() : TestSupport.AnswerDialogs()
+        frm.bt_add.PerformClick() : Application.DoEvents() : frm.bt_cancel.PerformClick() : Application.DoEvents()
+        Assert.Empty(TestSupport.Shown)
+        Assert.Equal("2 0", dgv.CurrentCellAddress.Y & " " & dgv.CurrentCellAddress.X)
+        frm.Close() : gstr_lng = "EN"
+    End Sub
+
 End Class
