@@ -422,7 +422,7 @@ Partial Public Class frm_suppliers_add
         ' left by a click onto the new row, the end, posted, ended the record begun there, stored with its 0s. Left by Shift+Tab for the cell before,
         ' the service typed is not ended (the grid rebuilt went onto its first column). The grid so rebuilt raises no DataBindingComplete, which puts its language names back.
         Dim bln_new As Boolean = m_bnd.bnds_srv.Current IsNot Nothing AndAlso m_bnd.bnds_srv.Current.IsNew
-        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv_services.CurrentCell.RowIndex = e.RowIndex AndAlso dgv_services.CurrentCell.ColumnIndex < e.ColumnIndex) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not m_bnd.f_dgv_back(dgv_services, e) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New DataGridViewBindingCompleteEventHandler(AddressOf dgv_services_DataBindingComplete), Nothing, Nothing)
 
     End Sub
 

@@ -368,7 +368,7 @@ Partial Public Class frm_suppliers_mdf
         ' when left with no current cell: left by Return or a click onto the new row, the end took the service begun there, and the text typed went nowhere.
         ' A new service left by Shift+Tab for the cell before is not ended (the grid rebuilt went onto its tick, and the text typed was lost).
         Dim drv As DataRowView = dgv_services.Rows(e.RowIndex).DataBoundItem, bln_new As Boolean = drv IsNot Nothing AndAlso drv.IsNew
-        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv_services.CurrentCell.RowIndex = e.RowIndex AndAlso dgv_services.CurrentCell.ColumnIndex < e.ColumnIndex) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_services_DataBindingComplete(Nothing, Nothing)))
+        If e.ColumnIndex = dgv_services.Columns("dgv_services_col_13").Index Then Me.BeginInvoke(New MethodInvoker(Sub() If dgv_services.CurrentCell Is Nothing OrElse bln_new AndAlso Not m_bnd.f_dgv_back(dgv_services, e) Then m_bnd.sub_dgv_add_end(dgv_services))) : Me.BeginInvoke(New MethodInvoker(Sub() dgv_services_DataBindingComplete(Nothing, Nothing)))
 
     End Sub
 

@@ -199,10 +199,25 @@ Partial Module m_bnd
   ''' its new row and began another below it, with no record; Return from the service's last cell went there, and the "Enter a numerical value." looped and crashed.
   ''' </summary>
   Friend Sub sub_dgv_click_cell(ByVal dgv As DataGridView, ByVal e As MouseEventArgs)
-    Dim hti As DataGridView.HitTestInfo = dgv.HitTest(e.X, e.Y), int_col As Integer = If(hti.ColumnIndex = 0 AndAlso TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn, 1, hti.ColumnIndex)
-    Dim fi_bind As Reflection.FieldInfo = GetType(DataGridView).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-    If hti.RowIndex = dgv.NewRowIndex AndAlso int_col > 0 Then dgv.BeginInvoke(New MethodInvoker(Sub() dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = hti.RowIndex Then fi_bind?.SetValue(dgv, True) : dgv.CurrentCell = dgv(int_col, hti.RowIndex) : fi_bind?.SetValue(dgv, False)))))
+    Dim hti As DataGridView.HitTestInfo = dgv.HitTest(e.X, e.Y)
+    If hti.RowIndex = dgv.NewRowIndex Then sub_dgv_new_cell(dgv, hti.RowIndex, hti.ColumnIndex)
   End Sub
+
+  ''' <summary>
+  ''' sub_dgv_click_cell's move onto the cell int_col of the new row int_row (a tick's: the cell after it), posted twice, Mono's flag of a grid binding set.
+  ''' </summary>
+  Friend Sub sub_dgv_new_cell(ByVal dgv As DataGridView, ByVal int_row As Integer, ByVal int_col As Integer)
+    If int_col = 0 AndAlso TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn Then int_col = 1
+    Dim fi_bind As Reflection.FieldInfo = GetType(DataGridView).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    If int_col > 0 Then dgv.BeginInvoke(New MethodInvoker(Sub() dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = int_row Then fi_bind?.SetValue(dgv, True) : dgv.CurrentCell = dgv(int_col, int_row) : fi_bind?.SetValue(dgv, False)))))
+  End Sub
+
+  ''' <summary>
+  ''' A grid's cell left (e) for a cell before it in its row (Shift+Tab): the row is still being typed.
+  ''' </summary>
+  Friend Function f_dgv_back(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs) As Boolean
+    Return dgv.CurrentCell IsNot Nothing AndAlso dgv.CurrentCell.RowIndex = e.RowIndex AndAlso dgv.CurrentCell.ColumnIndex < e.ColumnIndex
+  End Function
 
   ''' <summary>
   ''' A grid's record left blank: every value but its ids empty.
@@ -341,7 +356,7 @@ Partial Module m_bnd
   ''' </summary>
   Friend Sub sub_dgv_add_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
     Dim row_end As DataRow = CType(dgv.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row, bln_new As Boolean = e.ColumnIndex = dgv.ColumnCount - 4 AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew
-    If e.ColumnIndex = dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end AndAlso (dgv.CurrentCell Is Nothing OrElse bln_new AndAlso Not (dgv.CurrentCell.RowIndex = e.RowIndex AndAlso dgv.CurrentCell.ColumnIndex < e.ColumnIndex)) Then sub_dgv_add_end(dgv)))
+    If e.ColumnIndex = dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end AndAlso (dgv.CurrentCell Is Nothing OrElse bln_new AndAlso Not f_dgv_back(dgv, e)) Then sub_dgv_add_end(dgv)))
     If e.ColumnIndex <> dgv.ColumnCount - 4 Then dgv.BeginInvoke(New MethodInvoker(Sub() If CType(dgv.DataSource.Current, DataRowView)?.Row Is row_end Then sub_dgv_mdf_end(dgv, e.RowIndex, e.ColumnIndex)))
   End Sub
 
@@ -356,7 +371,7 @@ Partial Module m_bnd
   ''' </summary>
   Friend Sub sub_dgv_mdf_cell_end(ByVal dgv As DataGridView, ByVal e As DataGridViewCellEventArgs)
     Dim drv As DataRowView = dgv.Rows(e.RowIndex).DataBoundItem, bln_end As Boolean = e.ColumnIndex <> dgv.ColumnCount - 4 OrElse drv IsNot Nothing AndAlso drv.IsNew AndAlso Not f_drv_blank(drv)
-    dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell Is Nothing OrElse bln_end AndAlso Not (dgv.CurrentCell.RowIndex = e.RowIndex AndAlso dgv.CurrentCell.ColumnIndex < e.ColumnIndex) Then sub_dgv_mdf_end(dgv, e.RowIndex, If(e.ColumnIndex = dgv.ColumnCount - 4, -1, e.ColumnIndex))))
+    dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.CurrentCell Is Nothing OrElse bln_end AndAlso Not f_dgv_back(dgv, e) Then sub_dgv_mdf_end(dgv, e.RowIndex, If(e.ColumnIndex = dgv.ColumnCount - 4, -1, e.ColumnIndex))))
   End Sub
 
   ''' <summary>
@@ -366,7 +381,7 @@ Partial Module m_bnd
   ''' before a click (one untyped dropped, the names put again); the grid goes back onto the refused cell once Mono's move is done, and begins
   ''' its edit, for the number to be typed there (a stored line's cell, still the current one, began no edit: the number typed after went nowhere).
   ''' A line refused as its first entry, dropped untyped, left no current cell (the number typed next went nowhere): the grid goes onto its new row's
-  ''' cell as a click on it does (sub_dgv_click_cell; Mono's move onto a new row puts its first cell current).
+  ''' cell as a click on it does (sub_dgv_new_cell; Mono's move onto a new row puts its first cell current).
   ''' </summary>
   Friend Sub sub_dgv_refused(ByVal dgv As DataGridView, ByVal e As DataGridViewDataErrorEventArgs, ByVal a_end As MethodInvoker)
     dgv.CancelEdit() : a_end()
@@ -375,8 +390,7 @@ Partial Module m_bnd
         If e.RowIndex < dgv.NewRowIndex Then
           dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex) : dgv.BeginEdit(True)
         ElseIf e.RowIndex = dgv.NewRowIndex Then
-          Dim rct As Rectangle = dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
-          sub_dgv_click_cell(dgv, New MouseEventArgs(MouseButtons.Left, 1, rct.X + 1, rct.Y + 1, 0)) : dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)
+          sub_dgv_new_cell(dgv, e.RowIndex, e.ColumnIndex) : dgv.CurrentCell = dgv(e.ColumnIndex, e.RowIndex)
         End If
       End Sub))
   End Sub
