@@ -121,10 +121,12 @@ Partial Public Class frm_customers
                 bnds_leg.Filter = "[id_cust] = '" & CType(a_id, Integer) & "' AND [id_supp] = '0'"
                 bnds_bnk.Filter = "[id_cust] = '" & CType(a_id, Integer) & "' AND [id_supp] = '0'"
             End If
-            ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous customer's text.
-            For Each bnds As BindingSource In {bnds_addr, bnds_faddr, bnds_leg, bnds_bnk}
+            ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous customer's text (h_lbl_id its id).
+            For Each bnds As BindingSource In {bnds_cust, bnds_addr, bnds_faddr, bnds_leg, bnds_bnk}
                 If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
             Next
+            ' No customer shown: no tick of one (the ticks follow h_lbl_direct and h_lbl_logo only when they hold y or n).
+            If bnds_cust.Count = 0 Then cbx_direct.Checked = False : cbx_logo.Checked = False
 
 
             lbl_addr_nb.Text = fnc.f_position(bnds_addr)
@@ -367,6 +369,8 @@ Partial Public Class frm_customers
 
             Catch ex As Exception
                 msg.sub_msg_000("frm_customers / bt_delete", Err.Description, gstr_appli)
+                ' The listing hidden above is shown again (an empty view, Occasional or Regular, gives no id to delete).
+                lst_listing.Visible = True
                 Exit Sub
 
             End Try
@@ -385,8 +389,6 @@ Partial Public Class frm_customers
                 If lst_listing.Items.Count > 0 Then
                     lst_listing.SetSelected(0, True)
                 Else
-                    ' Mono (a host fault): boxes bound to a source left empty keep the deleted customer's text.
-                    For Each b As Binding In bnds_cust.CurrencyManager.Bindings : b.Control.Text = "" : Next
                     sub_flt("0")
                 End If
                 lbl_subtitle.Text = lst_listing.Text

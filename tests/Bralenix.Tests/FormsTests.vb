@@ -72,23 +72,41 @@ Public Class FormsTests
         frms.frm_suppliers.Close()
     End Sub
 
-    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
-    <Fact>
-    Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
+    ' Customers opened on the customers stored, each id, kind (cust_reg) and name; ALPHA with its site and logo tick; then Occasional.
+    Private Shared Function ShowOccasional(ParamArray customers()() As Object) As frm_customers
         TestSupport.OpenData()
-        For Each c As Object() In {New Object() {1, "y", "ALPHA"}, New Object() {2, "n", "EPSILON"}}
+        For Each c As Object() In customers
             Dim row = m_bnd.ds.tbl_cust.NewRow() : row("id_cust") = c(0) : row("cust_reg") = c(1) : row("cust_name") = c(2)
-            m_bnd.ds.tbl_cust.Rows.Add(row)
+            row("cust_web") = "www.alpha.example" : row("cust_logo") = "y" : m_bnd.ds.tbl_cust.Rows.Add(row)
         Next
         m_bnd.adpt_cust.Update(m_bnd.ds.tbl_cust) : m_bnd.sub_bnds_open()
         Dim frm = Bralenix.My.MyProject.Forms.frm_customers
         frm.Show() : Application.DoEvents()
         frm.rb_occas.PerformClick() : Application.DoEvents()
+        Return frm
+    End Function
+
+    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
+    <Fact>
+    Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
+        Dim frm = ShowOccasional({1, "y", "ALPHA"}, {2, "n", "EPSILON"})
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frm.bt_delete.PerformClick() : Application.DoEvents()
         Assert.Equal(0, frm.lst_listing.Items.Count)
         Assert.Equal("", frm.txt_1.Text)
         Assert.Equal("ALPHA", m_bnd.ds.tbl_cust.Rows.Cast(Of DataRow).Single()("cust_name"))
+        frm.Close()
+    End Sub
+
+    ' Issue 116: ALPHA, Regular, alone › Occasional: its site and tick stayed (Mono: boxes bound to the customer filtered empty keep
+    ' its text, h_lbl_id its id), and Delete › Yes deleted it (then an error left the listing hidden).
+    <Fact>
+    Public Sub Customers_an_Occasional_view_with_none_shows_and_deletes_no_customer()
+        Dim frm = ShowOccasional({1, "y", "ALPHA"})
+        Assert.Equal({"", "False"}, {frm.lbl_link_web.Text, frm.cbx_logo.Checked.ToString()})
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal({"1", "True"}, {m_bnd.ds.tbl_cust.Rows.Count.ToString(), frm.lst_listing.Visible.ToString()})
         frm.Close()
     End Sub
 
