@@ -44,19 +44,19 @@ Partial Public Class frm_customers
 
         Else
 
+            'préselection sur client "régulier"
+            rb_regular.Checked = True
+            ' The listing is shared: it keeps the filter of its last use (Occasional, Orders › Add) until set here, before its
+            ' first item is read and counted.
+            m_bnd.bnds_cust_listing.Filter = "[cust_reg] = 'y'"
+
             sub_no_records(False)
 
             'on sélectionne la première valeur
-            lst_listing.SelectedIndex = 0
+            If lst_listing.Items.Count > 0 Then lst_listing.SelectedIndex = 0
 
-            'on récupère le premier code identifiant la fiche
-            h_lbl_id.Text = lst_listing.SelectedValue.ToString()
-
-            'préselection sur client "régulier"
-            rb_regular.Checked = True
-            ' The id above was read from the list before this filter is set. sub_flt below is
-            ' given that id.
-            m_bnd.bnds_cust_listing.Filter = "[cust_reg] = 'y'"
+            'on récupère le premier code identifiant la fiche (none listed: "0", which sub_flt below shows as none, as rb_regular_Click does)
+            h_lbl_id.Text = If(lst_listing.Items.Count > 0, lst_listing.SelectedValue.ToString(), "0")
 
             ' préselection sur le bon cadran concernant la direct  DEFAUT
             If h_lbl_direct.Text = "y" Then

@@ -110,4 +110,14 @@ Public Class FormsTests
         frm.Close()
     End Sub
 
+    ' Issue 116: Customers left on that view, then opened again: its Load selected item 0 of the shared listing, still filtered to none.
+    <Fact>
+    Public Sub Customers_opened_again_after_an_Occasional_view_with_none_shows_the_regular_one()
+        ShowOccasional({1, "y", "ALPHA"}).Close()
+        Dim frm = Bralenix.My.MyProject.Forms.frm_customers
+        frm.Show() : Application.DoEvents()
+        Assert.Equal("ALPHA", frm.txt_1.Text)
+        frm.Close()
+    End Sub
+
 End Class
