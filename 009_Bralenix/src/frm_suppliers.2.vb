@@ -444,9 +444,11 @@ Partial Public Class frm_suppliers
                 dgv_services_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grid raises no DataBindingComplete for a list refiltered
             End If
             ' Mono (a host fault): boxes bound to a source the filter leaves empty keep the previous supplier's text.
-            For Each bnds As BindingSource In {bnds_addr, bnds_leg, bnds_bnk}
+            For Each bnds As BindingSource In {bnds_supp, bnds_addr, bnds_leg, bnds_bnk}
                 If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
             Next
+            ' No supplier shown: no tick of one (the selection ticks it from h_lbl_cat only when that holds y).
+            If bnds_supp.Count = 0 Then cbx_direct.Checked = False
 
             ' legal entity labels
             lbl_addr_nb.Text = fnc.f_position(bnds_addr)

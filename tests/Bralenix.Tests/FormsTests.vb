@@ -56,7 +56,7 @@ Public Class FormsTests
     <Fact>
     Public Sub Customers_with_no_customer_and_suppliers_after_the_last_deleted_show_no_address()
         TestSupport.OpenData()
-        Dim row = m_bnd.ds.tbl_supp.NewRow() : row("id_supp") = 1 : row("supp_name") = "Halvorsen" : row("supp_cat") = "n"
+        Dim row = m_bnd.ds.tbl_supp.NewRow() : row("id_supp") = 1 : row("supp_name") = "Halvorsen" : row("supp_cat") = "y" : row("supp_web") = "www.halvorsen.example"
         m_bnd.ds.tbl_supp.Rows.Add(row) : m_bnd.adpt_supp.Update(m_bnd.ds.tbl_supp)
         row = m_bnd.ds.tbl_addr.NewRow() : row("id_supp") = 1 : row("id_cust") = 0 : row("addr_1") = "Rue du Lac 4"
         m_bnd.ds.tbl_addr.Rows.Add(row) : m_bnd.adpt_addr.Update(m_bnd.ds.tbl_addr)
@@ -68,7 +68,7 @@ Public Class FormsTests
         frms.frm_customers.Close() : frms.frm_suppliers.Show() : Application.DoEvents()
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frms.frm_suppliers.bt_delete.PerformClick() : Application.DoEvents()
-        Assert.Equal("", frms.frm_suppliers.txt_addr_1.Text)
+        Assert.Equal({"", "", "False"}, {frms.frm_suppliers.txt_addr_1.Text, frms.frm_suppliers.lbl_link_web.Text, frms.frm_suppliers.cbx_direct.Checked.ToString()}) ' (issue 116: its site and tick stayed)
         frms.frm_suppliers.Close()
     End Sub
 
