@@ -56,7 +56,7 @@ Public Class FormsTests
     <Fact>
     Public Sub Customers_with_no_customer_and_suppliers_after_the_last_deleted_show_no_address()
         TestSupport.OpenData()
-        Dim row = m_bnd.ds.tbl_supp.NewRow() : row("id_supp") = 1 : row("supp_name") = "Halvorsen" : row("supp_cat") = "n"
+        Dim row = m_bnd.ds.tbl_supp.NewRow() : row("id_supp") = 1 : row("supp_name") = "Halvorsen" : row("supp_cat") = "y" : row("supp_web") = "www.halvorsen.example"
         m_bnd.ds.tbl_supp.Rows.Add(row) : m_bnd.adpt_supp.Update(m_bnd.ds.tbl_supp)
         row = m_bnd.ds.tbl_addr.NewRow() : row("id_supp") = 1 : row("id_cust") = 0 : row("addr_1") = "Rue du Lac 4"
         m_bnd.ds.tbl_addr.Rows.Add(row) : m_bnd.adpt_addr.Update(m_bnd.ds.tbl_addr)
@@ -68,27 +68,55 @@ Public Class FormsTests
         frms.frm_customers.Close() : frms.frm_suppliers.Show() : Application.DoEvents()
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frms.frm_suppliers.bt_delete.PerformClick() : Application.DoEvents()
-        Assert.Equal("", frms.frm_suppliers.txt_addr_1.Text)
+        Assert.Equal({"", "", "False"}, {frms.frm_suppliers.txt_addr_1.Text, frms.frm_suppliers.lbl_link_web.Text, frms.frm_suppliers.cbx_direct.Checked.ToString()}) ' (issue 116: its site and tick stayed)
         frms.frm_suppliers.Close()
     End Sub
 
-    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
-    <Fact>
-    Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
+    ' Customers opened on the customers stored, each id, kind (cust_reg) and name; ALPHA with its site and logo tick; then Occasional.
+    Private Shared Function ShowOccasional(ParamArray customers()() As Object) As frm_customers
         TestSupport.OpenData()
-        For Each c As Object() In {New Object() {1, "y", "ALPHA"}, New Object() {2, "n", "EPSILON"}}
+        For Each c As Object() In customers
             Dim row = m_bnd.ds.tbl_cust.NewRow() : row("id_cust") = c(0) : row("cust_reg") = c(1) : row("cust_name") = c(2)
-            m_bnd.ds.tbl_cust.Rows.Add(row)
+            row("cust_web") = "www.alpha.example" : row("cust_logo") = "y" : m_bnd.ds.tbl_cust.Rows.Add(row)
         Next
         m_bnd.adpt_cust.Update(m_bnd.ds.tbl_cust) : m_bnd.sub_bnds_open()
         Dim frm = Bralenix.My.MyProject.Forms.frm_customers
         frm.Show() : Application.DoEvents()
         frm.rb_occas.PerformClick() : Application.DoEvents()
+        Return frm
+    End Function
+
+    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
+    <Fact>
+    Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
+        Dim frm = ShowOccasional({1, "y", "ALPHA"}, {2, "n", "EPSILON"})
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frm.bt_delete.PerformClick() : Application.DoEvents()
         Assert.Equal(0, frm.lst_listing.Items.Count)
         Assert.Equal("", frm.txt_1.Text)
         Assert.Equal("ALPHA", m_bnd.ds.tbl_cust.Rows.Cast(Of DataRow).Single()("cust_name"))
+        frm.Close()
+    End Sub
+
+    ' Issue 116: ALPHA, Regular, alone › Occasional: its site and tick stayed (Mono: boxes bound to the customer filtered empty keep
+    ' its text, h_lbl_id its id), and Delete › Yes deleted it (then an error left the listing hidden).
+    <Fact>
+    Public Sub Customers_an_Occasional_view_with_none_shows_and_deletes_no_customer()
+        Dim frm = ShowOccasional({1, "y", "ALPHA"})
+        Assert.Equal({"", "False"}, {frm.lbl_link_web.Text, frm.cbx_logo.Checked.ToString()})
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal({"1", "True"}, {m_bnd.ds.tbl_cust.Rows.Count.ToString(), frm.lst_listing.Visible.ToString()})
+        frm.Close()
+    End Sub
+
+    ' Issue 116: Customers left on that view, then opened again: its Load selected item 0 of the shared listing, still filtered to none.
+    <Fact>
+    Public Sub Customers_opened_again_after_an_Occasional_view_with_none_shows_the_regular_one()
+        ShowOccasional({1, "y", "ALPHA"}).Close()
+        Dim frm = Bralenix.My.MyProject.Forms.frm_customers
+        frm.Show() : Application.DoEvents()
+        Assert.Equal("ALPHA", frm.txt_1.Text)
         frm.Close()
     End Sub
 
