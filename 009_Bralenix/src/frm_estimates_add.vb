@@ -54,6 +54,10 @@ Public Class frm_estimates_add
     Private Sub frm_estimates_add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         m_bnd.sub_dgv_list_key(dgv_detail, e, Sub() dgv_detail_MouseDown(dgv_detail, Nothing)) ' Mono (a host fault): as frm_orders_add
     End Sub
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Dim e As New KeyEventArgs(keyData) : frm_estimates_add_KeyDown(Me, e) ' Mono (a host fault): its grid takes Shift+Tab, and Up in edit, before KeyDown (m_bnd.sub_dgv_list_key)
+        Return e.Handled OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
     Private Sub frm_estimates_add_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If dgv_detail.ContainsFocus AndAlso dgv_detail.CurrentCell IsNot Nothing Then ' Mono (a host fault): as frm_orders_add_KeyPress
             ' Columns 3 and 4 are col_rate and col_qty in the designer column order. Moving the

@@ -81,6 +81,10 @@ Partial Public Class frm_orders_add
     Private Sub frm_orders_add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         m_bnd.sub_dgv_list_key(If(Me.dgv_detail.ContainsFocus, Me.dgv_detail, Me.dgv_detail_costs), e, Sub() dgv_detail_MouseDown(Nothing, Nothing)) ' Mono (a host fault): as frm_orders_mdf
     End Sub
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Dim e As New KeyEventArgs(keyData) : frm_orders_add_KeyDown(Me, e) ' Mono (a host fault): its grid takes Shift+Tab, and Up in edit, before KeyDown (m_bnd.sub_dgv_list_key)
+        Return e.Handled OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
     'Form customer
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged
         ' SelectedValue is Nothing after the customer filter resets the selection to -1. The

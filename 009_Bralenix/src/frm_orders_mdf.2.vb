@@ -236,6 +236,10 @@ Partial Public Class frm_orders_mdf
     Private Sub frm_orders_mdf_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         m_bnd.sub_dgv_list_key(If(dgv_detail.ContainsFocus, dgv_detail, dgv_detail_costs), e, Sub() dgv_MouseDown(Nothing, Nothing))
     End Sub
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Dim e As New KeyEventArgs(keyData) : frm_orders_mdf_KeyDown(Me, e) ' Mono (a host fault): its grid takes Shift+Tab, and Up in edit, before KeyDown (m_bnd.sub_dgv_list_key)
+        Return e.Handled OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
     Private Sub lst_customers_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_customers.SelectedValueChanged
         ' keep the id of the selected customer

@@ -261,19 +261,22 @@ Partial Module m_bnd
   End Sub
 
   ''' <summary>
-  ''' Mono (a host fault), a form's KeyDown (KeyPreview): a key Down or Up (or Return, its list open) the grid gets while its
+  ''' Mono (a host fault), a form's KeyDown (KeyPreview), called first by its ProcessCmdKey (Mono's grid takes Shift+Tab, and Up in edit, before KeyDown):
+  ''' a key Down or Up (or Return, its list open) the grid gets while its
   ''' list cell is in edit both takes the list's item and moves the grid's current cell (onto a row it has just added, or
   ''' twice on one key: a crash in OnCellLeave). As on Windows, where the list in edit has the focus, the key only takes the item.
-  ''' A key Up on a line of the new row (pending, bnds_mono; there once a line is ended by Tab or Return) moved the grid's source off it, which
-  ''' ended it inside Mono's move: the grid rebuilt there ended the program (OnCellLeave). It is ended first by a_end, the form's end of that line
-  ''' before a click (one untyped dropped, the names put again); dropped, the grid is on the line above: the key is taken.
+  ''' A key Up on a line of the new row (pending, bnds_mono; there once a line is ended by Tab or Return), or Shift+Tab from its first cell (or tick), moved the grid's
+  ''' source off it, which ended it inside Mono's move: the grid rebuilt there ended the program (OnCellLeave). It is ended first by a_end, the form's end of that line
+  ''' before a click (one untyped dropped, the names put again), and the key is taken (left to Mono, it moved on the grid rebuilt: the same end): the grid goes
+  ''' onto the line above once the end is done, Up onto the same column, Shift+Tab onto its last cell typed into.
   ''' </summary>
   Friend Sub sub_dgv_list_key(ByVal dgv As DataGridView, ByVal e As KeyEventArgs, ByVal a_end As MethodInvoker)
     If Not dgv.ContainsFocus Then Exit Sub
-    If e.KeyCode = Keys.Up AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then
-      Dim int_count As Integer = dgv.DataSource.Count
+    If (e.KeyCode = Keys.Up OrElse e.KeyData = (Keys.Shift Or Keys.Tab) AndAlso dgv.CurrentCellAddress.X = 0) AndAlso dgv.DataSource.Current IsNot Nothing AndAlso dgv.DataSource.Current.IsNew Then
+      Dim pt_cell As Point = dgv.CurrentCellAddress, bln_back As Boolean = e.KeyCode = Keys.Tab
       a_end()
-      e.Handled = dgv.DataSource.Count < int_count
+      e.Handled = True
+      dgv.BeginInvoke(New MethodInvoker(Sub() If pt_cell.Y > 0 Then dgv.CurrentCell = dgv(If(bln_back, dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index, pt_cell.X), pt_cell.Y - 1)))
       Exit Sub
     End If
     If Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
