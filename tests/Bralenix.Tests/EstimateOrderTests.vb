@@ -1300,4 +1300,21 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 117: Estimates › Add, a line typed by keys, Tab from its quantity (the caret on a line of the new row), then Shift+Tab as the keyboard gives it (the
+    ' form's ProcessCmdKey, then the grid's): the caret is on the line's quantity, the line stored (Mono's move off the new row's line ended it inside itself
+    ' and rebuilt the grid there: the program ended, OnCellLeave).
+    <Fact>
+    Public Sub Shift_Tab_from_the_new_line_in_estimates_add_goes_onto_the_quantity_of_the_line_above()
+        Dim frm As frm_estimates = f_open(1), str_seen As String = ""
+        sub_add_est_keys(Sub(add As frm_estimates_add)
+                             Dim dgv As DataGridView = add.dgv_detail, key As Keys = Keys.Shift Or Keys.Tab
+                             sub_type_tab(dgv, False, {Nothing, Nothing, Nothing, "3", "40"})
+                             If Not GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(add, {New Message(), key}) Then GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {key})
+                             Application.DoEvents()
+                             str_seen = dgv.CurrentCellAddress.Y & " " & dgv.CurrentCell.OwningColumn.Name
+                         End Sub)
+        Assert.Equal({"0 col_qty", "120"}, {str_seen, CStr(m_bnd.adpt_est.GetData().Rows(0)("est_total"))})
+        frm.Close()
+    End Sub
+
 End Class
