@@ -29,7 +29,7 @@ Partial Public Class frm_orders_add
         Me.tbp_03.Handle.ToString() ' Mono (a host fault): a control moved onto a page with no window yet stays in Mono's hidden window if hidden when the page shows (the contact list)
         m_design.sub_dsgn_orders_add()
         'Start Form
-        If frm_orders.lst_listing.Items.Count > 0 Then frm_orders.lst_listing.SelectedIndex = 0 ' Mono (a host fault): sub_dft_values selects the newest order to number the new one; after the grids bound, its lines refiltered them, a grid kept a current cell on no column and its first click or Validate crashed in OnCellLeave
+        m_bnd.bnds_dtl.Filter = "[id_ord] = '-1'" : m_bnd.bnds_dtl_cst.Filter = "[id_ord] = '-1'" ' Mono (a host fault): the grids bind to no lines, as the boxes below; bound to the order browsed, then refiltered to the new one, a grid kept a current cell on no column and its first click or Validate crashed in OnCellLeave
         m_bnd.bnds_ord.Filter = "[id_ord] = '-1'" ' Mono (a host fault): boxes bound to the order browsed keep it (its note) once filtered to the new one
         Call sub_start()
         ' The error flag is shared across forms, so it is cleared before closing. This keeps the

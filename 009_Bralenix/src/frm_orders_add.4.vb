@@ -179,7 +179,7 @@ Partial Public Class frm_orders_add
         m_bnd.adpt_est.Fill(m_bnd.ds.tbl_est)
         m_bnd.bnds_ord.CancelEdit()
         m_bnd.adpt_ord.Fill(m_bnd.ds.tbl_ord)
-        frm_orders.lst_listing_SelectedIndexChanged(Nothing, Nothing) ' the screen is put back on the order it lists, as Validate does (its lines were left filtered on the new order's id, and its order on the year's first once the numbering refiltered the year list)
+        frm_orders.lst_listing_SelectedIndexChanged(Nothing, Nothing) ' the screen is put back on the order it lists, as Validate does (its lines were left filtered on the new order's id)
         Me.Close()
     End Sub
 
@@ -268,23 +268,19 @@ Partial Public Class frm_orders_add
             h_lbl_id.Text = str_id_ord
             m_bnd.bnds_ord.Filter = "[id_ord] = '" & str_id_ord & "'"
             ' The number generator gets Nothing when there are no orders at all or none for the
-            ' current year. Otherwise it gets the text of the first listing entry.
+            ' current year. Otherwise it gets the current year's highest number.
             If (m_bnd.ds.tbl_ord.Rows.Count < 1) Then
                 txt_1.Text = m_varsys.nb_add.f_nb_orders(Nothing)
             Else
                 Dim str_year As String = Year(Now).ToString()
-                m_bnd.bnds_ord_year.Filter = "[ord_year] = '" & str_year & "'"
-                If m_bnd.bnds_ord_year.Count < 1 Then
+                Dim str_max_nb As Object = m_bnd.ds.tbl_ord.Compute("Max(ord_nb)", "[ord_year] = '" & str_year & "'") ' Mono (a host fault): read from the table, as frm_estimates numbers an order; the orders screen's year list and listing, moved to read it, refiltered the lines and costs this form's grids were bound to: a grid ended an edit on that order's lines (its totals shown) and its Validate crashed
+                If IsDBNull(str_max_nb) Then
                     txt_1.Text = m_varsys.nb_add.f_nb_orders(Nothing)
                 Else
-                    frm_orders.lst_listing.SelectedIndex = 0 'necessaire pour trier et avoir le bon numéro
-                    txt_1.Text = m_varsys.nb_add.f_nb_orders(frm_orders.lst_listing.Text)
+                    txt_1.Text = m_varsys.nb_add.f_nb_orders(str_max_nb)
                 End If
             End If
             str_ord_nb = txt_1.Text
-            ' The year filter was only needed to count this year's orders, so it is cleared for
-            ' later use of this binding.
-            m_bnd.bnds_ord_year.Filter = ""
             rb_regular.Checked = True
             ' Only regular customers are listed by default, matching the regular option checked
             ' above.
