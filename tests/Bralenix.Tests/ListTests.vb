@@ -173,10 +173,10 @@ Public Class ListTests
                 Today.ToShortDateString, CStr(Year(Today)), Today.ToShortDateString, str_done, "", 40, "EUR", 1, 40, "EUR", If(str_done = "", "n", "d"))
     End Sub
 
-    ' A list opened modal from a menu: the action runs once it is shown (the program's loop turns meanwhile),
+    ' A list opened modal from a menu (or a form from a button): the action runs once it is shown (the program's loop turns meanwhile),
     ' then the list is closed, as its Close button does; unless kept for the next opening, it is disposed, so
     ' that the next test gets a new one.
-    Private Shared Sub sub_on_list(mnu As ToolStripMenuItem, str_frm As String, act As Action(Of Form), Optional bol_keep As Boolean = False)
+    Private Shared Sub sub_on_list(mnu As Object, str_frm As String, act As Action(Of Form), Optional bol_keep As Boolean = False)
         Dim t As New Timer With {.Interval = 100}, frm As Form = Nothing : TestSupport.Waits.Add(t)
         AddHandler t.Tick, Sub()
                                frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = str_frm AndAlso x.Visible)
@@ -304,6 +304,31 @@ Public Class ListTests
             Assert.Equal("|True|2|" & lst.Item4, str_seen)
         Next
         mdi.Close()
+    End Sub
+
+    ' Orders on last year, then Add (issue 118): the new order's numbering moved the screen onto this year's first order,
+    ' whose lines Mono's grids of the new order, bound by then, took in: its totals were shown, and Validate crashed now and then.
+    <Fact>
+    Public Sub Orders_add_opened_on_last_year_shows_no_other_orders_totals()
+        sub_program(Sub()
+                        For id = 1 To 2
+                            Dim int_year As Integer = Year(Today) + 1 - id
+                            sub_add("tbl_ord", "id_ord, id_cust, id_addr, id_faddr, id_inv, ord_inv_bn, ord_nb, ord_date, ord_year, ord_costs, ord_total, ord_flt", _
+                                    id, 1, 0, 0, 0, "", "O-" & id, d(int_year, 1, 2), CStr(int_year), 10, 100, "n")
+                            sub_add("tbl_dtl", "id_ord, id_inv, id_est, id_cat, id_lng_s, id_lng_t, dtl_rate, dtl_qty, dtl_total", id, 0, 0, 1, 1, 1, 100, 1, 100)
+                        Next
+                        m_bnd.adpt_dtl.Fill(m_bnd.ds.tbl_dtl) : Bralenix.My.MySettings.Default.st_prs = 1
+                    End Sub)
+        Dim frm = Bralenix.My.MyProject.Forms.frm_orders, str_seen As String = ""
+        Bralenix.My.MyProject.Forms.frm_start.bt_cmd_2.PerformClick() : Application.DoEvents()
+        frm.lst_year.SelectedIndex = 1 : Application.DoEvents()
+        sub_on_list(frm.bt_add, "frm_orders_add", Sub(f)
+                                                      Dim add As frm_orders_add = f
+                                                      str_seen = add.lbl_detail_total.Text ' the Detail page's total
+                                                      add.bt_cancel.PerformClick()
+                                                  End Sub)
+        Assert.Equal("0.00", str_seen)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.Close()
     End Sub
 
 End Class
