@@ -268,7 +268,7 @@ Partial Module m_bnd
   ''' A key Up on a line of the new row (pending, bnds_mono; there once a line is ended by Tab or Return), or Shift+Tab from its first cell (or tick), moved the grid's
   ''' source off it, which ended it inside Mono's move: the grid rebuilt there ended the program (OnCellLeave). It is ended first by a_end, the form's end of that line
   ''' before a click (one untyped dropped, the names put again), and the key is taken (left to Mono, it moved on the grid rebuilt: the same end): the grid goes
-  ''' onto the line above once the end is done, Up onto the same column, Shift+Tab onto its last cell typed into.
+  ''' onto the line above once the end is done, Up onto the same column, Shift+Tab onto its last cell typed into; a first line kept keeps the caret where it was.
   ''' </summary>
   Friend Sub sub_dgv_list_key(ByVal dgv As DataGridView, ByVal e As KeyEventArgs, ByVal a_end As MethodInvoker)
     If Not dgv.ContainsFocus Then Exit Sub
@@ -276,7 +276,7 @@ Partial Module m_bnd
       Dim pt_cell As Point = dgv.CurrentCellAddress, bln_back As Boolean = e.KeyCode = Keys.Tab
       a_end()
       e.Handled = True
-      dgv.BeginInvoke(New MethodInvoker(Sub() If pt_cell.Y > 0 Then dgv.CurrentCell = dgv(If(bln_back, dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index, pt_cell.X), pt_cell.Y - 1)))
+      dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Count > 0 Then dgv.CurrentCell = dgv(If(bln_back AndAlso pt_cell.Y > 0, dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index, pt_cell.X), Math.Max(pt_cell.Y - 1, 0))))
       Exit Sub
     End If
     If Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub

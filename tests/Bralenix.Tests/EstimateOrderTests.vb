@@ -1317,4 +1317,19 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 117: Estimates › Add, the first line's rate typed (in edit), then Up: the line is kept and the caret stays on its rate, as there is no line
+    ' above (it was on no cell: the next Tab went onto the source language and the quantity typed was lost).
+    <Fact>
+    Public Sub Up_on_the_first_line_typed_in_estimates_add_keeps_the_caret_on_its_cell()
+        Dim frm As frm_estimates = f_open(1), str_seen As String = ""
+        sub_add_est_keys(Sub(add As frm_estimates_add)
+                             sub_type_tab(add.dgv_detail, True, {Nothing, Nothing, Nothing, "5"})
+                             GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(add, {New Message(), Keys.Up})
+                             Application.DoEvents()
+                             str_seen = add.dgv_detail.CurrentCellAddress.Y & " " & add.dgv_detail.CurrentCell?.OwningColumn.Name
+                         End Sub)
+        Assert.Equal({"0 col_rate", "5"}, {str_seen, CStr(m_bnd.adpt_dtl.GetData().Rows(0)("dtl_rate"))})
+        frm.Close()
+    End Sub
+
 End Class
