@@ -220,6 +220,13 @@ Partial Module m_bnd
   End Function
 
   ''' <summary>
+  ''' A grid's last cell typed into: the last shown one, not read only, not an id.
+  ''' </summary>
+  Friend Function f_dgv_last(ByVal dgv As DataGridView) As Integer
+    Return dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index
+  End Function
+
+  ''' <summary>
   ''' A grid's record left blank: every value but its ids empty.
   ''' </summary>
   Friend Function f_drv_blank(ByVal drv As DataRowView) As Boolean
@@ -276,7 +283,7 @@ Partial Module m_bnd
       Dim pt_cell As Point = dgv.CurrentCellAddress, bln_back As Boolean = e.KeyCode = Keys.Tab
       a_end()
       e.Handled = True
-      dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Count > 0 Then dgv.CurrentCell = dgv(If(bln_back AndAlso pt_cell.Y > 0, dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index, pt_cell.X), Math.Max(pt_cell.Y - 1, 0))))
+      dgv.BeginInvoke(New MethodInvoker(Sub() If dgv.DataSource.Count > 0 Then dgv.CurrentCell = dgv(If(bln_back AndAlso pt_cell.Y > 0, f_dgv_last(dgv), pt_cell.X), Math.Max(pt_cell.Y - 1, 0))))
       Exit Sub
     End If
     If Not TypeOf dgv.EditingControl Is ComboBox Then Exit Sub
@@ -323,7 +330,7 @@ Partial Module m_bnd
   ''' Mono's flag of a new row in edit, still set, kept the record as the grid's new row in a modify form opened again: it is cleared.
   ''' </summary>
   Friend Sub sub_dgv_add_end(ByVal dgv As DataGridView)
-    Dim int_last As Integer = dgv.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso Not c.ReadOnly AndAlso Not c.DataPropertyName.StartsWith("id_")).Index
+    Dim int_last As Integer = f_dgv_last(dgv)
     Dim bln_next As Boolean = dgv.ContainsFocus AndAlso (dgv.CurrentCell Is Nothing OrElse Not dgv.IsCurrentCellInEditMode AndAlso dgv.CurrentCell.ColumnIndex >= int_last)
     dgv.AllowUserToAddRows = False : dgv.ReadOnly = True
     sub_dgv_new_row_off(dgv)
