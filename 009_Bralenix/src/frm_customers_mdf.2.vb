@@ -148,12 +148,14 @@ Partial Public Class frm_customers_mdf
 
     ''' <summary>
     ''' Click fires only on a user action. Setting Checked during load does not raise it, so the
-    ''' loaded flags are not rewritten.
+    ''' loaded flags are not rewritten. Mono (a host fault): EndEdit takes no value that code set
+    ''' into a bound label, so each handler below writes its label into the row (WriteValue).
     ''' </summary>
     Private Sub rb_regular_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_regular.Click
 
         'regular
         h_lbl_reg.Text = "y"
+        h_lbl_reg.DataBindings("Text").WriteValue()
 
     End Sub
 
@@ -161,6 +163,7 @@ Partial Public Class frm_customers_mdf
 
         'occasional
         h_lbl_reg.Text = "n"
+        h_lbl_reg.DataBindings("Text").WriteValue()
 
     End Sub
 
@@ -176,6 +179,7 @@ Partial Public Class frm_customers_mdf
         Else
             h_lbl_direct.Text = "n"
         End If
+        h_lbl_direct.DataBindings("Text").WriteValue()
 
     End Sub
 
@@ -190,6 +194,7 @@ Partial Public Class frm_customers_mdf
         Else
             h_lbl_logo.Text = "n"
         End If
+        h_lbl_logo.DataBindings("Text").WriteValue()
 
     End Sub
 

@@ -107,6 +107,7 @@ Partial Public Class frm_suppliers_mdf
         Else
             h_lbl_cat.Text = "n"
         End If
+        h_lbl_cat.DataBindings("Text").WriteValue() ' Mono (a host fault): EndEdit takes no value that code set into a bound label
     End Sub
 
     Private Sub bt_dlt_addr_Click(sender As Object, e As EventArgs) Handles bt_dlt_addr.Click
