@@ -287,9 +287,10 @@ Partial Module m_bnd
     End Sub
     Friend Sub sub_bnd_supp_mdf()
 
-        ' Binds frm_suppliers_mdf with exactly the same mappings and sorts as sub_bnd_supp_add.
-        ' The two lists match line for line, so a column or field changed in one needs the same
-        ' change in the other.
+        ' Binds frm_suppliers_mdf with the same mappings and sorts as sub_bnd_supp_add, but the
+        ' legal form and web address go to this form's boxes (txt_status, txt_link_web), the ones
+        ' typed into. The two lists match line for line, so a column or field changed in one needs
+        ' the same change in the other.
         Try
             With frm_suppliers_mdf
                 'form
@@ -298,7 +299,7 @@ Partial Module m_bnd
                 .txt_rdate.DataBindings.Add("Text", bnds_supp, "supp_rdate")
                 .txt_1.DataBindings.Add("Text", bnds_supp, "supp_name")
                 .txt_2.DataBindings.Add("Text", bnds_supp, "supp_compl")
-                .lbl_txt_status.DataBindings.Add("Text", bnds_supp, "supp_status")
+                .txt_status.DataBindings.Add("Text", bnds_supp, "supp_status")
                 .txt_link_web.DataBindings.Add("Text", bnds_supp, "supp_web")
                 .txt_note.DataBindings.Add("Text", bnds_supp, "supp_note")
                 ds.tbl_supp.DefaultView.Sort = "supp_name ASC, supp_compl ASC"
