@@ -447,7 +447,7 @@ Partial Public Class frm_suppliers
             For Each bnds As BindingSource In {bnds_supp, bnds_addr, bnds_leg, bnds_bnk}
                 If bnds.Count = 0 Then For Each b As Binding In bnds.CurrencyManager.Bindings : b.Control.Text = "" : Next
             Next
-            ' No supplier shown: no tick of one (the selection ticks it from h_lbl_cat only when that holds y).
+            ' No supplier shown: no tick of one.
             If bnds_supp.Count = 0 Then cbx_direct.Checked = False
 
             ' legal entity labels

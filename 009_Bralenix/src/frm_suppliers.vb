@@ -137,9 +137,11 @@ Partial Public Class frm_suppliers
             ' The filter reads h_lbl_id, so that label must already hold the key of the selected
             ' supplier.
             Me.sub_flt(Me.h_lbl_id.Text)
-            ' Unlike at load, this only ticks cbx_direct and never clears it.
+            ' As at load, cbx_direct is ticked when h_lbl_cat holds "y" and cleared otherwise.
             If Me.h_lbl_cat.Text = "y" Then
                 Me.cbx_direct.Checked = True
+            Else
+                Me.cbx_direct.Checked = False
             End If
         End If
         ' The subtitle is copied after filtering, so it shows txt_1 for the newly selected
