@@ -228,6 +228,63 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
+    ' Customers › Modify: Occasional then Regular, and both ticks, clicked each way, are stored (issue 121).
+    <Fact>
+    Public Sub Modify_stores_Occasional_or_Regular_and_the_ticks_clicked()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", "info@acme.example")
+        Dim int_id As Integer = CInt(frm_c.h_lbl_id.Text)
+        For Each str_yn In {"n", "y"}
+            gstr_pass_1 = CStr(int_id)
+            Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+            frm_m.Show() : Application.DoEvents()
+            If str_yn = "n" Then frm_m.rb_occas.PerformClick() Else frm_m.rb_regular.PerformClick()
+            For Each cbx In {frm_m.cbx_direct, frm_m.cbx_logo}
+                If cbx.Checked <> (str_yn = "n") Then ClickBox(cbx) ' ticked with Occasional, unticked with Regular
+            Next
+            TestSupport.AnswerDialogs()
+            frm_m.bt_validate.PerformClick() : Application.DoEvents()
+            Dim row = m_bnd.adpt_cust.GetData().FindByid_cust(int_id)
+            Assert.Equal({str_yn, If(str_yn = "n", "y", "n"), If(str_yn = "n", "y", "n")}, {row.cust_reg, row.cust_direct, row.cust_logo})
+        Next
+        frm_c.Close()
+    End Sub
+
+    ' Suppliers › Modify opens with the legal form stored and stores a new one and the CA tick clicked; the screen then
+    ' shows a supplier unticked right after a ticked one unticked (issue 121).
+    <Fact>
+    Public Sub Modify_stores_the_legal_form_and_the_CA_tick_and_the_screen_shows_each_suppliers_own_tick()
+        TestSupport.OpenData()
+        Dim frm_s = AddSupplier("Beta")
+        Dim frm_add As frm_suppliers_add = Bralenix.My.MyProject.Forms.frm_suppliers_add
+        frm_add.Show() : Application.DoEvents()
+        frm_add.txt_1.Text = "Alpha" : frm_add.txt_status.Text = "SARL"
+        TestSupport.AnswerDialogs()
+        frm_add.bt_validate.PerformClick() : Application.DoEvents()
+        Dim int_id As Integer = CInt(frm_s.h_lbl_id.Text)
+
+        gstr_pass_1 = CStr(int_id)
+        Dim frm_m As frm_suppliers_mdf = Bralenix.My.MyProject.Forms.frm_suppliers_mdf
+        frm_m.Show() : Application.DoEvents()
+        Assert.Equal("SARL", frm_m.txt_status.Text)
+        frm_m.txt_status.Text = "SAS" : frm_m.txt_status.DataBindings("Text").WriteValue() ' as leaving the box does
+        ClickBox(frm_m.cbx_direct)
+        TestSupport.AnswerDialogs()
+        frm_m.bt_validate.PerformClick() : Application.DoEvents()
+        Dim row = m_bnd.adpt_supp.GetData().FindByid_supp(int_id)
+        Assert.Equal({"y", "SAS"}, {row.supp_cat, row.supp_status})
+
+        frm_s.lst_listing.SelectedIndex = frm_s.lst_listing.FindString("Alpha") : Application.DoEvents()
+        frm_s.lst_listing.SelectedIndex = frm_s.lst_listing.FindString("Beta") : Application.DoEvents()
+        Assert.False(frm_s.cbx_direct.Checked)
+        frm_s.Close()
+    End Sub
+
+    ' A click on a tick box, as the mouse gives it (the tick toggles, then Click).
+    Private Shared Sub ClickBox(cbx As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbx, {EventArgs.Empty})
+    End Sub
+
     ' Start screen › Customers › Add (modal, as the program opens it): the name and one address typed
     ' into the grid's new row, then Validate.
     Private Shared Sub sub_add_modal(str_name As String, str_addr As String)
