@@ -65,6 +65,7 @@ Public Class lst_orders
         Call sub_flt()
 
         lst_selection.Text = ""
+        lst_selection.SelectedIndex = -1 : lst_selection.SelectedIndex = -1 ' Mono (a host fault) keeps the first customer selected behind the empty text: cleared twice, as on lst_invoices
         lbl_counter.Text = m_varsys.fnc.f_dgv_rows_nb(dgv_list)
         rb_checked = rb_list_1
     End Sub
@@ -114,7 +115,7 @@ Public Class lst_orders
 
 #Region "Controls"
 
-    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_selection.SelectedValueChanged ' Mono raises no TextChanged on the first choice
         MyBase.lst_selection_TextChanged(sender, e)
 
         If lst_selection.Text = "" Then

@@ -56,6 +56,7 @@ Public Class lst_purchases
         sub_flt()
         ' To unselect list_selection
         lst_selection.Text = ""
+        lst_selection.SelectedIndex = -1 : lst_selection.SelectedIndex = -1 ' Mono (a host fault) keeps the first supplier selected behind the empty text: cleared twice, as on lst_invoices
         ' To display the rows counter
         lbl_counter.Text = fnc.f_dgv_rows_nb(dgv_list)
         ' To set the checked radio button
@@ -109,7 +110,7 @@ Public Class lst_purchases
         Cursor.Current = Cursors.Default
     End Sub
 
-    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Friend Overrides Sub lst_selection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_selection.SelectedValueChanged ' Mono raises no TextChanged on the first choice
         MyBase.lst_selection_TextChanged(sender, e)
         If lst_selection.Text = "" Then
             m_bnd.bnds_prch_lst.Filter = "[prch_year] = '" & gstr_year & "'"

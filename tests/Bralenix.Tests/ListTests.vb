@@ -167,9 +167,9 @@ Public Class ListTests
         Application.DoEvents()
     End Sub
 
-    Private Sub sub_prch(id As Integer, str_done As String)
+    Private Sub sub_prch(id As Integer, str_done As String, Optional id_supp As Integer = 1)
         sub_add("tbl_prch", "id_prch, id_supp, id_ord, id_prs, id_appli_leg, prch_nb, prch_date, prch_year, prch_due_date, " & _
-                "prch_done_date, prch_paid, prch_total, prch_cur, prch_rate, prch_total_cur, prch_cur_issued, prch_flt", id, 1, 0, 0, 0, "P-" & id, _
+                "prch_done_date, prch_paid, prch_total, prch_cur, prch_rate, prch_total_cur, prch_cur_issued, prch_flt", id, id_supp, 0, 0, 0, "P-" & id, _
                 Today.ToShortDateString, CStr(Year(Today)), Today.ToShortDateString, str_done, "", 40, "EUR", 1, 40, "EUR", If(str_done = "", "n", "d"))
     End Sub
 
@@ -302,6 +302,33 @@ Public Class ListTests
                                                   str_seen = ctl("lst_selection").Text & "|" & CType(ctl("rb_list_1"), RadioButton).Checked & "|" & ctl("lbl_counter").Text & "|" & ctl(lst.Item3).Text
                                               End Sub)
             Assert.Equal("|True|2|" & lst.Item4, str_seen)
+        Next
+        mdi.Close()
+    End Sub
+
+    ' Lists › Purchases, Lists › Orders (issue 122): the box's first supplier or customer picked first, Mono's box already on it
+    ' behind the empty text raised no TextChanged, and every row stayed listed.
+    <Fact>
+    Public Sub The_purchases_and_orders_lists_filter_on_the_first_supplier_or_customer_picked_first()
+        sub_program(Sub()
+                        sub_add("tbl_supp", "id_supp, supp_cat, supp_name, supp_compl", 2, "t", "Zeta", "")
+                        sub_add("tbl_cust", "id_cust, cust_reg, cust_name", 2, "y", "BOHEMIA")
+                        For id = 1 To 3
+                            sub_prch(id, "", If(id = 3, 2, 1))
+                            sub_add("tbl_ord", "id_ord, id_cust, id_addr, id_faddr, id_inv, ord_inv_bn, ord_nb, ord_date, ord_year, ord_costs, ord_total, ord_flt", _
+                                    id, If(id = 3, 2, 1), 0, 0, 0, "", "O-" & id, Today.ToShortDateString, CStr(Year(Today)), 0, 100, "n")
+                        Next
+                        m_records.sub_cust_updt() : m_records.sub_supp_updt()
+                    End Sub)
+        Dim mdi = Bralenix.My.MyProject.Forms.frm_01_mdi
+        For Each lst In {Tuple.Create(mdi.AppMenu_prch, "lst_purchases", "2 80.00"), Tuple.Create(mdi.AppMenu_ord, "lst_orders", "2 200.00")}
+            Dim str_seen As String = ""
+            sub_on_list(lst.Item1, lst.Item2, Sub(f)
+                                                  Dim ctl = Function(str_name As String) f.Controls.Find(str_name, True)(0)
+                                                  CType(ctl("lst_selection"), ComboBox).SelectedIndex = 0 ' Novak, ACME
+                                                  str_seen = ctl("lbl_counter").Text & " " & ctl("lbl_total_txt").Text
+                                              End Sub)
+            Assert.Equal(lst.Item3, str_seen)
         Next
         mdi.Close()
     End Sub
