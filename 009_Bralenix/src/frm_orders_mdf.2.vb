@@ -36,6 +36,7 @@ Partial Public Class frm_orders_mdf
 
             ' call the statement after the "MyBase.AppliLoad" command,
             ' in order to avoid several frm_temp above each other
+            txt_1.CausesValidation = False ' Mono (a host fault): its Close validates every box, and the number box, not yet filled, was refused (as frm_estimates_mdf)
             Me.Close()
         Else
 

@@ -115,6 +115,19 @@ Public Class InvoiceTests
         Assert.Empty(m_bnd.ds_list.tbl_ord_inv)
     End Sub
 
+    ' Orders › Modify of an invoiced order (issue 122): its one message, and the form closes (Mono's Close validated the
+    ' number box, still its designer text, and a second message said its last 3 characters must be numbers).
+    <Fact>
+    Public Sub Modify_of_an_invoiced_order_gives_its_one_message()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 2)
+        Fm.frm_start.bt_cmd_2.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs()
+        Fm.frm_orders.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Equal({"MODIFICATION IS IMPOSSIBLE!" & vbLf & vbLf & "The order has already been invoiced under No. " & Fm.frm_orders.txt_invoice_nb.Text}, TestSupport.Shown)
+    End Sub
+
     <Fact>
     Public Sub A_global_invoice_is_browsed_and_modified_with_totals_at_its_vat_rate()
         sub_data()
