@@ -123,10 +123,9 @@ Public Class frm_tbl_acc
             Try
                 ' Only the current row's id is checked against invoices.
                 str_id_acc_line = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
-                ' The filter stays on bnds_inv after this check. Its count is the number of
-                ' invoices that use this account.
-                m_bnd.bnds_inv.Filter = "[id_acc] = '" & str_id_acc_line & "'"
-                int_inv_nb = m_bnd.bnds_inv.Count
+                ' The number of invoices that use this account, counted on their table (filtered
+                ' here, the invoices screen's source kept the filter).
+                int_inv_nb = m_bnd.ds.tbl_inv.Select("[id_acc] = '" & str_id_acc_line & "'").Length
 
                 ' An account used by at least one invoice is not removed. The selection is cleared
                 ' and the method leaves before the grid enters delete mode.

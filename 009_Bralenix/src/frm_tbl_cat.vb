@@ -250,8 +250,8 @@ Public Class frm_tbl_cat
 #Region "DELETE"
 
     ''' <summary>
-    ''' Deletion is refused while detail rows refer to the category. The counts come from bnds_dtl,
-    ''' filtered on id_est, id_ord and id_inv, and from bnds_dtl_cst, filtered on id_ord and
+    ''' Deletion is refused while detail rows refer to the category. The counts come from tbl_dtl,
+    ''' filtered on id_est, id_ord and id_inv, and from tbl_dtl_cst, filtered on id_ord and
     ''' id_prch. Each filter keeps only rows where that id is greater than zero.
     ''' </summary>
     Friend Overrides Sub bt_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -283,31 +283,23 @@ Public Class frm_tbl_cat
                 str_num_cat = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
 
                 ' Filtre de la table des produits commandés pour le numéro de commande=str_num_prj§
-                bnds_dtl.Filter = "[id_cat] = '" & str_num_cat & "' AND [id_est] > 0"
                 ' Recherche et calcul du nombre de lignes correspondant aux critères de filtrage.§
-                int_a_rws = bnds_dtl.Count
-                ' The filter is cleared before bnds_dtl is reused. Each count is read while its
-                ' own filter is in place.
-                bnds_dtl.Filter = ""
+                int_a_rws = ds.tbl_dtl.Select("[id_cat] = '" & str_num_cat & "' AND [id_est] > 0").Length ' each count on its table: filtered here, the sources the screens share kept the filter (the estimates screen showed no line, and its Add lost the line typed)
 
                 ' Filtre de la table des produits facturés pour le numéro de facture=str_num_prj§
-                bnds_dtl.Filter = "[id_cat] = '" & str_num_cat & "' AND [id_ord] > 0"
                 ' Recherche et calcul du nombre de lignes correspondant aux critères de filtrage.§
-                bnds_dtl_cst.Filter = "[id_cat] = '" & str_num_cat & "' AND [id_ord] > 0"
-                ' int_d_rws is the bnds_dtl count with id_ord > 0. int_c_rws is the bnds_dtl_cst
+                ' int_d_rws is the tbl_dtl count with id_ord > 0. int_c_rws is the tbl_dtl_cst
                 ' count with id_ord > 0.
-                int_d_rws = bnds_dtl.Count
-                int_c_rws = bnds_dtl_cst.Count
+                int_d_rws = ds.tbl_dtl.Select("[id_cat] = '" & str_num_cat & "' AND [id_ord] > 0").Length
+                int_c_rws = ds.tbl_dtl_cst.Select("[id_cat] = '" & str_num_cat & "' AND [id_ord] > 0").Length
 
                 ' Filtre de la table des dépenses pour le numéro d'achat=str_num_prj§
-                bnds_dtl_cst.Filter = "[id_cat] = '" & str_num_cat & "' AND [id_prch] > 0"
                 ' Recherche et calcul du nombre de lignes correspondant aux critères de filtrage.§
-                int_e_rws = bnds_dtl_cst.Count
+                int_e_rws = ds.tbl_dtl_cst.Select("[id_cat] = '" & str_num_cat & "' AND [id_prch] > 0").Length
 
                 ' Filtre de la table de détails des achats pour le numéro d'achat=str_num_prj§
-                bnds_dtl.Filter = "[id_cat] = '" & str_num_cat & "' AND [id_inv] > 0"
                 ' Recherche et calcul du nombre de lignes correspondant aux critères de filtrage.§
-                int_b_rws = bnds_dtl.Count
+                int_b_rws = ds.tbl_dtl.Select("[id_cat] = '" & str_num_cat & "' AND [id_inv] > 0").Length
 
                 ' S'il existe une ligne correspondant à un des critères de filtrage la suppression est interdite.§
                 If int_d_rws > 0 Or int_c_rws > 0 Or int_a_rws > 0 Or int_b_rws > 0 Then

@@ -126,14 +126,11 @@ Public Class frm_tbl_cur
             ' Single quotes are doubled so the code can sit inside the quoted RowFilter literal;
             ' for example, A'B becomes A''B and matches the stored value A'B.
             str_cur = dgv_list.CurrentRow.Cells("dgv_list_col_1").FormattedValue.ToString.Replace("'", "''")
-            bnds_est.Filter = "[est_cur] = " & "'" & str_cur & "'"
-            int_nb_est = bnds_est.Count
-            bnds_prch.Filter = "[prch_cur] = " & "'" & str_cur & "'"
-            int_nb_prch = bnds_prch.Count
-            bnds_inv.Filter = "[inv_cur_issued] = " & "'" & str_cur & "'"
-            int_nb_inv = bnds_inv.Count
+            int_nb_est = ds.tbl_est.Select("[est_cur] = " & "'" & str_cur & "'").Length ' each count on its table: filtered here, the sources the screens share kept the filter (a screen showed another record)
+            int_nb_prch = ds.tbl_prch.Select("[prch_cur] = " & "'" & str_cur & "'").Length
+            int_nb_inv = ds.tbl_inv.Select("[inv_cur_issued] = " & "'" & str_cur & "'").Length
             ' A currency still used by any estimate, purchase or invoice is not deleted; the
-            ' filtered Count of each binding source is the number of documents using it.
+            ' rows of each table that match are the number of documents using it.
             If int_nb_est > 0 Or int_nb_prch > 0 Or int_nb_inv > 0 Then
                 msg.sub_msg_320(int_nb_est, "0", int_nb_prch, int_nb_inv, gstr_appli)
                 ' The selection is cleared so the row that was refused stays unmarked.

@@ -178,12 +178,9 @@ Public Class frm_tbl_leg
                     ' Only the current row's id is checked against quotes, purchases and invoices.
                     str_id = .CurrentRow.Cells("dgv_list_col_id").Value.ToString
                     '
-                    bnds_est.Filter = "[id_appli_leg] = '" & str_id & "'"
-                    int_est = bnds_est.Count
-                    bnds_prch.Filter = "[id_appli_leg] = '" & str_id & "'"
-                    int_prch = bnds_prch.Count
-                    bnds_inv.Filter = "[id_appli_leg] = '" & str_id & "'"
-                    int_inv = bnds_inv.Count
+                    int_est = ds.tbl_est.Select("[id_appli_leg] = '" & str_id & "'").Length ' each count on its table: filtered here, the sources the screens share kept the filter (a screen showed another record)
+                    int_prch = ds.tbl_prch.Select("[id_appli_leg] = '" & str_id & "'").Length
+                    int_inv = ds.tbl_inv.Select("[id_appli_leg] = '" & str_id & "'").Length
                 End With
                 '▪▪▪
                 If int_est > 0 Or int_prch > 0 Or int_inv > 0 Then

@@ -157,22 +157,16 @@ Public Class frm_tbl_lng
                 ' A language can appear as source (id_lng_s) or target (id_lng_t) on a detail
                 ' line, and a nonzero id_est marks the line as part of an estimate. For id 3 the
                 ' filter reads ([id_lng_s] = '3' OR [id_lng_t] = '3') AND [id_est] > 0.
-                bnds_dtl.Filter = "([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_est] > 0"
-                int_est_nb = bnds_dtl.Count
-                bnds_dtl.Filter = ""
+                int_est_nb = ds.tbl_dtl.Select("([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_est] > 0").Length ' each count on its table: filtered here, the sources the screens share kept the filter (the estimates screen showed no line, and its Add lost the line typed)
 
-                bnds_dtl.Filter = "([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_ord] > 0"
-                ' Orders are counted on both detail sources, purchases only on bnds_dtl_cst and
-                ' invoices only on bnds_dtl.
-                bnds_dtl_cst.Filter = "([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_ord] > 0"
-                int_ord_nb = bnds_dtl.Count
-                int_ord_cst_nb = bnds_dtl_cst.Count
+                ' Orders are counted on both detail tables, purchases only on tbl_dtl_cst and
+                ' invoices only on tbl_dtl.
+                int_ord_nb = ds.tbl_dtl.Select("([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_ord] > 0").Length
+                int_ord_cst_nb = ds.tbl_dtl_cst.Select("([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_ord] > 0").Length
 
-                bnds_dtl_cst.Filter = "([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_prch] > 0"
-                int_prch_nb = bnds_dtl_cst.Count
+                int_prch_nb = ds.tbl_dtl_cst.Select("([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_prch] > 0").Length
 
-                bnds_dtl.Filter = "([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_inv] > 0"
-                int_inv_nb = bnds_dtl.Count
+                int_inv_nb = ds.tbl_dtl.Select("([id_lng_s] = '" & str_id & "' OR [id_lng_t] = '" & str_id & "') AND [id_inv] > 0").Length
 
                 ' Any nonzero count refuses the delete; int_ord_cst_nb blocks it too, although it
                 ' is not passed to the message.

@@ -185,10 +185,9 @@ Public Class frm_tbl_terms
             str_tms = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
 
             ' --- Find the number of records which have the same value in other tables
-            bnds_inv.Filter = "[id_terms] = '" & str_tms & "'"
-            ' The filter leaves only invoices whose id_terms equals the selected id. Any match
-            ' blocks deletion, and the count is shown to the user.
-            int_find = bnds_inv.Count
+            ' Only invoices whose id_terms equals the selected id are counted, on their table (filtered here, the
+            ' invoices screen's source kept the filter). Any match blocks deletion, and the count is shown to the user.
+            int_find = ds.tbl_inv.Select("[id_terms] = '" & str_tms & "'").Length
             If int_find > 0 Then
                 msg.sub_msg_320("", "", "", CStr(int_find), gstr_appli)
                 dgv_list.ClearSelection()

@@ -146,10 +146,9 @@ Public Class frm_tbl_vat_rate
                 ' the match depends on the "#0.#0" format and the culture's decimal separator.
                 ' Doubling single quotes keeps the filter expression valid if the text holds a
                 ' quote.
-                m_bnd.bnds_inv.Filter = "[inv_vat] = '" & var_value.Replace("'", "''") & "'"
-                ' Count is taken after the filter, so it is the number of invoices using this
-                ' rate.
-                int_filter = m_bnd.bnds_inv.Count
+                ' The number of invoices using this rate, counted on their table (filtered here,
+                ' the invoices screen's source kept the filter).
+                int_filter = m_bnd.ds.tbl_inv.Select("[inv_vat] = '" & var_value.Replace("'", "''") & "'").Length
                 'If there is at least one record, the selected rate can not be removed
                 If int_filter > 0 Then
                     m_varsys.msg.sub_msg_320(0, 0, 0, int_filter, m_varsys.gstr_appli)
