@@ -1317,6 +1317,23 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 124: Tables › Categories, the Delete of a category in use refused while the estimates screen is open: the screen keeps its
+    ' estimate's lines (the check left their shared source filtered on that category's invoice lines: none shown, and Add lost the line typed).
+    <Fact>
+    Public Sub A_refused_delete_of_a_category_in_use_leaves_the_estimates_screen_its_lines()
+        Dim frm As frm_estimates = f_open(1)
+        f_add_est("Website") ' two lines of TRANSLATION
+        sub_on_shown("frm_tbl_cat", Sub(cat As frm_tbl_cat)
+                                        TestSupport.AnswerDialogs()
+                                        cat.bt_modify_Click(Nothing, Nothing) ' TRANSLATION chosen
+                                        cat.bt_delete_Click(Nothing, Nothing)
+                                        cat.Close()
+                                    End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_cat.PerformClick() : Application.DoEvents()
+        Assert.Equal({"DELETING IS IMPOSSIBLE!", "2"}, {TestSupport.Shown.Last().Split(vbLf)(0).Trim(), CStr(frm.dgv_detail.Rows.Count)})
+        frm.Close()
+    End Sub
+
     ' Issue 117: Estimates › Add, the first line's rate typed (in edit), then Up: the line is kept and the caret stays on its rate, as there is no line
     ' above (it was on no cell: the next Tab went onto the source language and the quantity typed was lost).
     <Fact>
