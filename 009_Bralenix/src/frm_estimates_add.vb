@@ -27,7 +27,7 @@ Public Class frm_estimates_add
         m_colors.sub_clr_estimates_add()
         m_design.sub_dsgn_estimates_add()
 
-        If frm_estimates.lst_listing.Items.Count > 0 Then frm_estimates.lst_listing.SelectedIndex = 0 ' Mono (a host fault): moved in sub_dft_values, once this form is bound, it put that estimate into the grid, which then failed at the next click or Tab
+        m_bnd.bnds_dtl.Filter = "[id_est] = '-1'" ' Mono (a host fault): the grid binds to no lines, as frm_orders_add's; bound to the lines shown (none: an older year's estimate with no line), then refiltered onto this year's first estimate's and the new one's, it kept a current row no longer its own: a line's Service picked ended the program, or the line typed was stored with no estimate
         sub_start()
         If gstr_error = "error" Then gstr_error = "" : Me.Close()
         str_est_flt = m_bnd.bnds_est.Filter.ToString
@@ -480,20 +480,18 @@ Public Class frm_estimates_add
             Else
                 Dim int_year_selected As Integer = Year(Now) : Dim str_year_selected As String = int_year_selected.ToString
                 ' The est_year column is compared as a string to the current year. With no
-                ' estimate this year, f_nb_estimates gets Nothing instead of the first listing
-                ' entry.
-                m_bnd.bnds_est_year.Filter = "[est_year] = '" & str_year_selected & "'"
-                If m_bnd.bnds_est_year.Count < 1 Then
+                ' estimate this year, f_nb_estimates gets Nothing instead of the year's highest
+                ' number.
+                Dim str_max_nb As Object = m_bnd.ds.tbl_est.Compute("Max(est_nb)", "[est_year] = '" & str_year_selected & "'") ' Mono (a host fault): read from the table, as frm_orders_add numbers an order; the estimates screen's year list and listing (highest number first), moved to read it, refiltered the lines this form's grid was bound to
+                If IsDBNull(str_max_nb) Then
                     txt_1.Text = m_varsys.nb_add.f_nb_estimates(gstr_lng, Nothing)
                 Else
-                    frm_estimates.lst_listing.SelectedIndex = 0
-                    txt_1.Text = m_varsys.nb_add.f_nb_estimates(gstr_lng, frm_estimates.lst_listing.Text)
+                    txt_1.Text = m_varsys.nb_add.f_nb_estimates(gstr_lng, str_max_nb)
                 End If
             End If
             str_est_nb = txt_1.Text
 
 
-            m_bnd.bnds_est_year.Filter = ""
             ' Both the estimate and the detail bindings are narrowed to the new id, so the form
             ' shows only this estimate and its lines.
             m_bnd.bnds_est.Filter = "[id_est] = '" & str_id_est & "'"
