@@ -1334,6 +1334,24 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 124: Estimates on last year's estimate, which has no line, then Add with a line typed: the new estimate is stored with its line
+    ' (numbering it moved the screen onto this year's estimate, whose line Mono's grid, bound by then, took in and dropped: the line went
+    ' onto a row no longer the grid's, stored with no estimate, or its Service picked ended the program).
+    <Fact>
+    Public Sub Estimates_add_opened_on_last_years_estimate_with_no_line_stores_the_line_typed()
+        f_open(2)
+        m_bnd.ds.tbl_est.Rows.Add(1, 1, 0, 0, 1, "ES-1", Today.ToShortDateString, CStr(Year(Now)), "This year", "", "", 180D, "EUR", "EUR", 1D, "", "n", "y", "ACME", "", 0)
+        m_bnd.ds.tbl_dtl.Rows.Add(1, 0, 0, 1, 1, 1, 1, 0.18D, 1000D, 180D)
+        m_bnd.ds.tbl_est.Rows.Add(2, 1, 0, 0, 1, "ES-0", "10/10/" & Year(Now) - 1, CStr(Year(Now) - 1), "Last year", "", "", 0D, "EUR", "EUR", 1D, "", "n", "y", "ACME", "", 0)
+        m_records.sub_est_updt()
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Dim frm As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        frm.lst_year.SelectedIndex = 1 : Application.DoEvents() ' last year
+        sub_add_est_keys(Sub(add As frm_estimates_add) sub_type_tab(add.dgv_detail, False, {Nothing, Nothing, Nothing, "3", "40"}))
+        Assert.Equal({"3 120"}, m_bnd.adpt_dtl.GetData().Where(Function(r) r.id_dtl > 1).Select(Function(r) r.id_est & " " & r.dtl_total))
+        frm.Close()
+    End Sub
+
     ' Issue 117: Estimates › Add, the first line's rate typed (in edit), then Up: the line is kept and the caret stays on its rate, as there is no line
     ' above (it was on no cell: the next Tab went onto the source language and the quantity typed was lost).
     <Fact>
