@@ -225,10 +225,12 @@ Partial Public Class frm_customers
         MyBase.bt_delete_Click(sender, e)
 
         ' The trimmed hidden id is compared as a quoted value against id_cust in each document
-        ' table.
-        bnds_est.Filter = "[id_cust] = '" & Trim(h_lbl_id.Text) & "'"
-        bnds_ord.Filter = "[id_cust] = '" & Trim(h_lbl_id.Text) & "'"
-        bnds_inv.Filter = "[id_cust] = '" & Trim(h_lbl_id.Text) & "'"
+        ' table. An empty view (Occasional or Regular) has none (sub_flt blanks it): '' cannot be compared with the Int32
+        ' id_cust once a table has a row, so it is given as '-1', no document's, and the delete goes on as with none.
+        Dim _id As String = If(Trim(h_lbl_id.Text) = "", "-1", Trim(h_lbl_id.Text))
+        bnds_est.Filter = "[id_cust] = '" & _id & "'"
+        bnds_ord.Filter = "[id_cust] = '" & _id & "'"
+        bnds_inv.Filter = "[id_cust] = '" & _id & "'"
 
         Dim _cpt_est As Integer = bnds_est.Count
         Dim _cpt_ord As Integer = bnds_ord.Count
