@@ -144,6 +144,23 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Issue 127: Occasional with none, an estimate stored › Delete ended the program (filter on id_cust '' sub_flt leaves).
+    <Fact>
+    Public Sub Delete_on_an_Occasional_view_with_none_asks_and_deletes_nothing_with_an_estimate_stored()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("GAMMA", "", Nothing)
+        Dim row = m_bnd.ds.tbl_est.NewRow()
+        row("id_est") = 1 : row("id_cust") = CInt(frm_c.h_lbl_id.Text) : row("id_cont") = 0 : row("id_ord") = 0 : row("id_prs") = 1 : row("id_appli_leg") = 0
+        m_bnd.ds.tbl_est.Rows.Add(row)
+        frm_c.rb_occas.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        frm_c.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Equal(2, TestSupport.Shown.Count) ' its question, then its Catch's error
+        Assert.Contains("Input string was not in a correct format.", TestSupport.Shown(1))
+        Assert.Equal(1, m_bnd.ds.tbl_cust.Rows.Count)
+        frm_c.Close()
+    End Sub
+
     ' Adds a supplier through frm_suppliers_add with an address and one service (English to English).
     Private Shared Function AddSupplier(str_name As String) As frm_suppliers
         Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
