@@ -142,8 +142,8 @@ Public Class frm_tbl_vat_rate
             Dim int_filter As Integer 'number of records in inv
             Try
                 var_value = dgv_list.CurrentRow.Cells("dgv_list_col_1").FormattedValue.ToString
-                ' The filter compares the displayed text of the rate, not its stored number, so
-                ' the match depends on the "#0.#0" format and the culture's decimal separator.
+                ' The filter compares the displayed text of the rate, read back as a number in the
+                ' data set's Locale, the culture of the display (sub_lng_change keeps them together).
                 ' Doubling single quotes keeps the filter expression valid if the text holds a
                 ' quote.
                 ' The number of invoices using this rate, counted on their table (filtered here,
