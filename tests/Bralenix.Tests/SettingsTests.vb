@@ -698,6 +698,40 @@ Public Class SettingsTests
         Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
     End Sub
 
+    ' Issue 128: started in English, switched to French (Application › Validate): the VAT rate 20 of an invoice refuses its
+    ' Delete with its count, and Validate keeps it (the rate's text, now "20,00", was read in the English of the start: no match).
+    <Fact>
+    Public Sub Vat_rate_in_use_refuses_its_Delete_after_a_switch_to_French()
+        m_bnd.ds.tbl_vat.Rows.Add(2, 20) : m_bnd.adpt_vat.Update(m_bnd.ds.tbl_vat)
+        Dim row_inv = m_bnd.ds.tbl_inv.NewRow() : row_inv("inv_vat") = 20 : m_bnd.ds.tbl_inv.Rows.Add(row_inv)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        Try
+            OnShown("frm_ut_appli", Sub(f)
+                                        Dim frm = DirectCast(f, frm_ut_appli)
+                                        frm.bt_modify_Click(Nothing, Nothing) : frm.lst_version.Text = "FR" : frm.bt_validate_Click(Nothing, Nothing)
+                                    End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_appli)
+            OnShown("frm_tbl_vat_rate", Sub(f)
+                                            Dim frm = DirectCast(f, frm_tbl_vat_rate), dgv = frm.dgv_list
+                                            frm.bt_modify_Click(Nothing, Nothing)
+                                            dgv.CurrentCell = dgv.Rows(1).Cells("dgv_list_col_1") : Application.DoEvents()
+                                            TestSupport.AnswerDialogs()
+                                            Click(frm.bt_delete) : lst_msg.AddRange(TestSupport.Shown)
+                                            Click(frm.bt_validate)
+                                        End Sub)
+            m_functions.sub_open_modal(Fm.frm_tbl_vat_rate)
+        Finally
+            St.st_lng = "EN" : St.Save()
+            gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
+        End Try
+        Assert.Contains("- factures : 1", Assert.Single(lst_msg))
+        Dim tbl As New ds_frm.tbl_vatDataTable
+        m_bnd.adpt_vat.Fill(tbl)
+        Assert.Equal({"1 0", "2 20"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
+    End Sub
+
     ' Jobs 52-57, 67, 68 (issue 86): the invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
     ' (Mono drew one: its X closed the last screen, and each editor's Validate then failed on no screen open).
     <Fact>

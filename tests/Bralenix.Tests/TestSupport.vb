@@ -73,6 +73,7 @@ Public Module TestSupport
         ' unregistered, as the licence check leaves this install, with the 20 prints of each start
         gstr_rgst = "no" : Bralenix.My.MySettings.Default.st_print = 20
         fnc.f_culture_info(gstr_lng)
+        m_bnd.ds.Locale = Globalization.CultureInfo.CurrentCulture ' as at a start: the data set takes the culture (a language switch left it on its own)
         Dim st = Bralenix.My.MySettings.Default
         ' as the program does at its start: Mono saves settings never assigned as empty values
         For Each p As Configuration.SettingsProperty In st.Properties : st(p.Name) = st(p.Name) : Next
