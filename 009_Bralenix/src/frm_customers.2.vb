@@ -239,7 +239,7 @@ Partial Public Class frm_customers
         ' Any estimate, order or invoice that points at this customer blocks the whole deletion,
         ' so nothing is removed in that case.
         If _cpt_est > 0 Or _cpt_ord > 0 Or _cpt_inv > 0 Then
-            msg.sub_msg_320(CStr(_cpt_est), CStr(_cpt_ord), "0", "0", gstr_appli)
+            msg.sub_msg_320(CStr(_cpt_est), CStr(_cpt_ord), "0", CStr(_cpt_inv), gstr_appli)
 
         Else
 

@@ -161,6 +161,21 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' Issue 133: the refusal gave "- invoices: 0" for a customer with an order and its invoice.
+    <Fact>
+    Public Sub Delete_of_a_customer_with_an_order_and_its_invoice_is_refused_with_both_counted()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("BETA", "", Nothing)
+        Dim int_id As Integer = CInt(frm_c.h_lbl_id.Text)
+        Dim row = m_bnd.ds.tbl_inv.NewRow() : row("id_inv") = 1 : row("id_cust") = int_id : m_bnd.ds.tbl_inv.Rows.Add(row)
+        row = m_bnd.ds.tbl_ord.NewRow() : row("id_ord") = 1 : row("id_cust") = int_id : row("id_inv") = 1 : m_bnd.ds.tbl_ord.Rows.Add(row)
+        TestSupport.AnswerDialogs()
+        frm_c.bt_delete.PerformClick() : Application.DoEvents()
+        Assert.Contains("- orders: 1" & Chr(10) & "- purchases: 0" & Chr(10) & "- invoices: 1", Assert.Single(TestSupport.Shown))
+        Assert.Equal(1, m_bnd.ds.tbl_cust.Rows.Count)
+        frm_c.Close()
+    End Sub
+
     ' Adds a supplier through frm_suppliers_add with an address and one service (English to English).
     Private Shared Function AddSupplier(str_name As String) As frm_suppliers
         Dim frm_s As frm_suppliers = Bralenix.My.MyProject.Forms.frm_suppliers
