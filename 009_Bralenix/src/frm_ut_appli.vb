@@ -273,6 +273,7 @@ Public Class frm_ut_appli
                     msg.sub_msg_000("jrmfnc / f_culture_info", str_culture, gstr_appli)
             End Select
             m_bnd.ds.Locale = System.Globalization.CultureInfo.CurrentCulture ' the data set reads the grids' text and its filters' values in this culture, as after a start in this language
+            lst_cur.SelectedIndex = bnds_cur.Position ' Mono (a host fault): the Locale set refills the lists bound to the data set with none selected (their source keeps its row), as Windows selects it again
             ' The text tables for the new language are loaded before any form text is refreshed
             ' from them.
             lng.sub_txt_init(gstr_lng)
