@@ -255,11 +255,12 @@ Public Class SettingsTests
     End Sub
 
     ' Jobs 62 and 63: in Application settings a new name, the start password, a logo, a counter reset
-    ' and French are saved, and the main window and its menus show them.
+    ' and French are saved, and the main window and its menus show them; a currency picked with French is kept (issue 131: stored empty).
     <Fact>
     Public Sub Application_settings_and_french_are_saved_and_shown()
         Dim str_lng As String = St.st_lng, str_pwd As String = St.st_pwd_yes, str_logo As String = St.st_logo
-        Dim str_path As String = St.st_path_logo, int_counter As Integer = St.st_counter
+        Dim str_path As String = St.st_path_logo, int_counter As Integer = St.st_counter, str_cur As String = St.st_currency
+        m_bnd.ds.tbl_cur.Rows.Add(2, "USD") : m_bnd.adpt_cur.Update(m_bnd.ds.tbl_cur)
         Dim str_img As String = gstr_path_img, str_file As String = IO.Path.GetTempFileName() & ".png"
         Call New Bitmap(8, 8).Save(str_file, Imaging.ImageFormat.Png)
         gstr_path_img = IO.Path.Combine(IO.Path.GetTempPath(), "brx_img_" & Guid.NewGuid().ToString("N"))
@@ -271,18 +272,18 @@ Public Class SettingsTests
                                         frm.bt_modify_Click(Nothing, Nothing)
                                         frm.txt_appli.Text = "MyOffice"
                                         Tick(frm.cbx_open_pw) : Tick(frm.cbx_logo) : frm.bt_reset.PerformClick()
-                                        frm.lst_version.Text = "FR"
+                                        frm.lst_version.Text = "FR" : frm.lst_cur.Text = "USD"
                                         frm.bt_validate_Click(Nothing, Nothing)
                                     End Sub)
             TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_appli)
             St.Reload()
-            Assert.Equal({"MyOffice", "FR", "Yes", "Yes", "0"}, {St.st_appli, St.st_lng, St.st_pwd_yes, St.st_logo, CStr(St.st_counter)})
+            Assert.Equal({"MyOffice", "FR", "Yes", "Yes", "0", "USD"}, {St.st_appli, St.st_lng, St.st_pwd_yes, St.st_logo, CStr(St.st_counter), St.st_currency})
             Assert.True(IO.File.Exists(St.st_path_logo.Replace("\", "/")))
             Assert.Equal({"MyOffice", "Centre d'administration"}, {Fm.frm_01_mdi.Text, Fm.frm_01_mdi.ToolsMenu_ca.Text.Trim()})
         Finally
             St.st_lng = str_lng : St.st_pwd_yes = str_pwd : St.st_logo = str_logo : St.st_path_logo = str_path
-            St.st_counter = int_counter : St.st_appli = "Bralenix" : St.Save()
+            St.st_counter = int_counter : St.st_appli = "Bralenix" : St.st_currency = str_cur : St.Save()
             gstr_appli = "Bralenix" : gstr_path_img = str_img : gstr_path_logo = ""
             gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
         End Try
