@@ -40,6 +40,11 @@ Module m_functions
         ' Dispose runs after ShowDialog returns, so the passed instance cannot be shown again.
         ' Each call needs a fresh form.
         lform_modal.Dispose()
+        ' Mono (a host fault): it ignores the Close of a screen while a dialog is shown (sub_open_frm of the language switch, of
+        ' the clearing of the database), and the screen stays open behind the one opened; it is closed once the dialog is gone.
+        For Each lfrm_child As Form In frm_01_mdi.MdiChildren
+            If frm_01_mdi.ActiveMdiChild IsNot Nothing AndAlso lfrm_child IsNot frm_01_mdi.ActiveMdiChild Then lfrm_child.Close()
+        Next
 
     End Sub
 

@@ -786,4 +786,28 @@ Public Class SettingsTests
         Assert.Equal({"ES-Lyon", "ES-Lyon", "Lyon office"}, {Fm.frm_estimates.lst_listing.Text, Fm.frm_estimates.txt_1.Text, Fm.frm_estimates.lst_profil.Text})
     End Sub
 
+    ' Issue 132 (jobs 50, 63): Statistics open, switched to French (Application › Validate): once the dialog is closed the start
+    ' screen is the only screen left, and Statistics opened again is a new one, in French (Mono kept the old one, in English).
+    <Fact>
+    Public Sub The_screen_open_before_a_switch_to_French_is_closed_and_opens_again_in_French()
+        Mdi()
+        Try
+            Fm.frm_start.bt_cmd_7.PerformClick() : Application.DoEvents()
+            OnShown("frm_ut_appli", Sub(f)
+                                        Dim frm = DirectCast(f, frm_ut_appli)
+                                        OnShown("frm_msg_db", Sub(g)
+                                                              End Sub)
+                                        frm.bt_modify_Click(Nothing, Nothing) : frm.lst_version.Text = "FR" : frm.bt_validate_Click(Nothing, Nothing)
+                                    End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_appli)
+            Assert.Equal({"frm_start"}, Fm.frm_01_mdi.MdiChildren.Select(Function(c) c.Name))
+            Fm.frm_start.bt_cmd_7.PerformClick() : Application.DoEvents()
+            Assert.Equal("Résultats - A", Fm.frm_stats.tbp_01.Text)
+        Finally
+            St.st_lng = "EN" : St.Save()
+            gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
+        End Try
+    End Sub
+
 End Class
