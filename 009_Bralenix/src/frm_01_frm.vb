@@ -82,6 +82,13 @@ Public Class frm_01_frm
         If lst_year IsNot Nothing Then lst_year.DataSource = Nothing ' (the statistics screen lets its year list go as it closes)
     End Sub
 
+    ' Mono (a host fault): its Close validates every box (Windows the one with focus, here the listing), which writes each into the
+    ' record and refuses the Close on one it cannot read: after a switch of language an amount shown in the old one ("0.00" in French)
+    ' kept the screen open beside the start screen. A screen's boxes only show its record.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Friend Sub frm_01_frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' This shortcut reaches the form even while a child control has focus, because KeyPreview
         ' is True in the designer.

@@ -787,13 +787,19 @@ Public Class SettingsTests
         Assert.Equal({"ES-Lyon", "ES-Lyon", "Lyon office"}, {Fm.frm_estimates.lst_listing.Text, Fm.frm_estimates.txt_1.Text, Fm.frm_estimates.lst_profil.Text})
     End Sub
 
-    ' Issue 132 (jobs 50, 63): Statistics open, switched to French (Application › Validate): once the dialog is closed the start
-    ' screen is the only screen left, and Statistics opened again is a new one, in French (Mono kept the old one, in English).
+    ' Issues 132, 136 (jobs 12, 50, 63): Orders open on an order, switched to French (Application › Validate): once the dialog is
+    ' closed the start screen is the only screen left, and Orders opened again is a new one, in French (Mono kept the old one, in
+    ' English: its Close was ignored under the dialog, then refused on its total "0.00", unread in French).
     <Fact>
     Public Sub The_screen_open_before_a_switch_to_French_is_closed_and_opens_again_in_French()
+        Dim row_cust = m_bnd.ds.tbl_cust.NewRow() : row_cust("cust_name") = "Acme" : row_cust("cust_reg") = "y"
+        m_bnd.ds.tbl_cust.Rows.Add(row_cust) : m_records.sub_cust_updt()
+        Dim row_ord = m_bnd.ds.tbl_ord.NewRow() : row_ord("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust") : row_ord("ord_nb") = "O-1"
+        row_ord("ord_date") = Today.ToShortDateString : row_ord("ord_year") = CStr(Year(Today))
+        m_bnd.ds.tbl_ord.Rows.Add(row_ord) : m_records.sub_ord_updt()
         Mdi()
         Try
-            Fm.frm_start.bt_cmd_7.PerformClick() : Application.DoEvents()
+            Fm.frm_start.bt_cmd_2.PerformClick() : Application.DoEvents()
             OnShown("frm_ut_appli", Sub(f)
                                         Dim frm = DirectCast(f, frm_ut_appli)
                                         OnShown("frm_msg_db", Sub(g)
@@ -803,8 +809,8 @@ Public Class SettingsTests
             TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_appli)
             Assert.Equal({"frm_start"}, Fm.frm_01_mdi.MdiChildren.Select(Function(c) c.Name))
-            Fm.frm_start.bt_cmd_7.PerformClick() : Application.DoEvents()
-            Assert.Equal("Résultats - A", Fm.frm_stats.tbp_01.Text)
+            Fm.frm_start.bt_cmd_2.PerformClick() : Application.DoEvents()
+            Assert.Equal({"Commande", "O-1", "0,00"}, {Trim(Fm.frm_orders.tbp_01.Text), Fm.frm_orders.txt_1.Text, Fm.frm_orders.txt_totalht.Text})
         Finally
             St.st_lng = "EN" : St.Save()
             gstr_lng = "EN" : lng.sub_txt_init(gstr_lng) : msg.sub_msg_init(gstr_lng) : fnc.f_culture_info(gstr_lng)
