@@ -1211,6 +1211,22 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 139: Orders › List › another order's card closed: the screen kept the card's order under its listing's (Modify and Delete on it).
+    <Fact>
+    Public Sub After_a_card_from_the_list_the_orders_screen_shows_the_order_selected()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       sub_on_shown("frm_orders_cst", Sub(c As frm_orders_cst) c.Close())
+                                       f.dgv_list.CurrentCell = f.dgv_list.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("dgv_list_col_id").Value) <> frm.h_lbl_id.Text).Cells("dgv_list_col_2")
+                                       f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                       f.Close()
+                                   End Sub)
+        frm.bt_liste.PerformClick() : Application.DoEvents()
+        Assert.Equal({frm.lst_listing.Text, CStr(frm.lst_listing.SelectedValue)}, {frm.txt_1.Text, frm.h_lbl_id.Text})
+        frm.Close()
+    End Sub
+
     ' Issue 99: Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
     ' a conversion validated with nothing else changed stored the currency at rate 1.
     <Fact>
