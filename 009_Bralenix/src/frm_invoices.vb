@@ -314,9 +314,7 @@ Public Class frm_invoices
             Next
             bnds_ord.EndEdit()
             ' Orders are saved and reloaded before the detail lines are processed.
-            adpt_ord.Update(ds.tbl_ord)
-            adpt_ord.Fill(ds.tbl_ord)
-            adpt_ord_inv.Fill(ds_list.tbl_ord_inv) ' its orders can be invoiced again
+            sub_ord_updt() ' its orders show no invoice on the order screens and can be invoiced again
 
             'tbl_dtl (to avoid foreign key orphan)
             For Each row As DataRow In ds.tbl_dtl.Rows

@@ -128,6 +128,19 @@ Public Class InvoiceTests
         Assert.Equal({"MODIFICATION IS IMPOSSIBLE!" & vbLf & vbLf & "The order has already been invoiced under No. " & Fm.frm_orders.txt_invoice_nb.Text}, TestSupport.Shown)
     End Sub
 
+    ' Invoices › Delete (issue 144): the Orders screen shows its order with no invoice (it still showed the invoice's number).
+    <Fact>
+    Public Sub After_Invoices_Delete_the_orders_screen_shows_its_order_with_no_invoice()
+        sub_data({100D})
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 1)
+        Fm.frm_start.bt_cmd_4.PerformClick() : Application.DoEvents()
+        TestSupport.AnswerDialogs(DialogResult.Yes)
+        Fm.frm_invoices.bt_delete.PerformClick()
+        Fm.frm_invoices.bt_cmd_2.PerformClick() : Application.DoEvents()
+        Assert.Equal({"O-100", "", "0"}, {Fm.frm_orders.txt_1.Text, Fm.frm_orders.txt_invoice_nb.Text, Fm.frm_orders.h_lbl_id_inv.Text})
+    End Sub
+
     <Fact>
     Public Sub A_global_invoice_is_browsed_and_modified_with_totals_at_its_vat_rate()
         sub_data()
