@@ -129,12 +129,12 @@ Public Class frm_orders_cst
         '
         For Each r As DataGridViewRow In dgv_detail.Rows
             '
-            If r.Cells("col_id_cat").Value >= 0 Then r.Cells("col_cat_lst").Value = r.Cells("col_id_cat").Value
+            If r.Cells("col_id_cat").Value >= 0 Then r.Cells("col_cat_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cat_lst"), r.Cells("col_id_cat").Value)
             '
-            If r.Cells("col_id_lng_s").Value >= 0 Then r.Cells("col_lng_s_lst").Value = r.Cells("col_id_lng_s").Value
-            ' Copies each hidden id into its combo column so the cell shows the matching list
-            ' entry. A negative id leaves the combo cell empty.
-            If r.Cells("col_id_lng_t").Value >= 0 Then r.Cells("col_lng_t_lst").Value = r.Cells("col_id_lng_t").Value
+            If r.Cells("col_id_lng_s").Value >= 0 Then r.Cells("col_lng_s_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_s_lst"), r.Cells("col_id_lng_s").Value)
+            ' Puts the name of each hidden id into its combo column so the cell shows the matching
+            ' list entry. A negative id leaves the combo cell empty.
+            If r.Cells("col_id_lng_t").Value >= 0 Then r.Cells("col_lng_t_lst").Value = fnc.f_dgv_cbx(r.Cells("col_lng_t_lst"), r.Cells("col_id_lng_t").Value)
             '
         Next
         '
@@ -144,12 +144,12 @@ Public Class frm_orders_cst
         '
         For Each r As DataGridViewRow In dgv_detail_costs.Rows
             '
-            If r.Cells("col_cst_id_supp").Value >= 0 Then r.Cells("col_cst_supp_lst").Value = r.Cells("col_cst_id_supp").Value
+            If r.Cells("col_cst_id_supp").Value >= 0 Then r.Cells("col_cst_supp_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cst_supp_lst"), r.Cells("col_cst_id_supp").Value)
             ' Same mapping for the cost grid, which also has a supplier column.
-            If r.Cells("col_cst_id_cat").Value >= 0 Then r.Cells("col_cst_cat_lst").Value = r.Cells("col_cst_id_cat").Value
+            If r.Cells("col_cst_id_cat").Value >= 0 Then r.Cells("col_cst_cat_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cst_cat_lst"), r.Cells("col_cst_id_cat").Value)
             '
-            If r.Cells("col_cst_id_lng_s").Value >= 0 Then r.Cells("col_cst_lng_s_lst").Value = r.Cells("col_cst_id_lng_s").Value
-            If r.Cells("col_cst_id_lng_t").Value >= 0 Then r.Cells("col_cst_lng_t_lst").Value = r.Cells("col_cst_id_lng_t").Value
+            If r.Cells("col_cst_id_lng_s").Value >= 0 Then r.Cells("col_cst_lng_s_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cst_lng_s_lst"), r.Cells("col_cst_id_lng_s").Value)
+            If r.Cells("col_cst_id_lng_t").Value >= 0 Then r.Cells("col_cst_lng_t_lst").Value = fnc.f_dgv_cbx(r.Cells("col_cst_lng_t_lst"), r.Cells("col_cst_id_lng_t").Value)
             '
         Next
         '
@@ -214,6 +214,7 @@ Public Class frm_orders_cst
             bnds_ord_frm.Filter = "[id_ord] = '" & CInt(gstr_pass_1) & "'"
             bnds_dtl.Filter = "[id_ord] = '" & CInt(gstr_pass_1) & "'"
             bnds_dtl_cst.Filter = "[id_ord] = '" & CInt(gstr_pass_1) & "'"
+            dgv_detail_DataBindingComplete(Nothing, Nothing) : dgv_detail_costs_DataBindingComplete(Nothing, Nothing) ' Mono (a host fault): its grids raise no DataBindingComplete for a list refiltered
             lbl_subtitle.Text = txt_1.Text
             ' Pads the id to four digits, so "7" is shown as "0007".
             lbl_id.Text = h_lbl_id.Text.PadLeft(4, "0"c)

@@ -1227,6 +1227,30 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 142: Orders › List › an order's card showed its lines' and costs' services, languages and suppliers blank (another order) or as ids (the order shown).
+    <Fact>
+    Public Sub The_card_of_an_order_from_the_list_shows_the_names_of_its_lines_and_costs()
+        Dim frm As frm_orders = f_open(2)
+        m_bnd.ds.tbl_supp.Rows(0)("supp_compl") = "Ltd" : m_records.sub_supp_updt() ' (its listing name: none with no complement)
+        sub_add_ord("Website") : sub_add_ord("Brochure")
+        Dim lst_seen As New List(Of String)
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       For Each dgvr As DataGridViewRow In f.dgv_list.Rows ' another order, then the one shown
+                                           sub_on_shown("frm_orders_cst", Sub(c As frm_orders_cst)
+                                                                              lst_seen.Add(String.Join(" ", {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"}.Select(Function(str_c) c.dgv_detail.Rows(0).Cells(str_c).FormattedValue)) & " / " &
+                                                                                           String.Join(" ", {"col_cst_supp_lst", "col_cst_cat_lst", "col_cst_lng_s_lst", "col_cst_lng_t_lst"}.Select(Function(str_c) c.dgv_detail_costs.Rows(0).Cells(str_c).FormattedValue)))
+                                                                              c.Close()
+                                                                          End Sub)
+                                           f.dgv_list.CurrentCell = dgvr.Cells("dgv_list_col_2")
+                                           f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                       Next
+                                       f.Close()
+                                   End Sub)
+        frm.bt_liste.PerformClick() : Application.DoEvents()
+        Assert.Equal(Enumerable.Repeat("TRANSLATION ENGLISH ENGLISH / PRINTCO Ltd TRANSLATION ENGLISH ENGLISH", 2), lst_seen)
+        frm.Close()
+    End Sub
+
     ' Issue 99: Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
     ' a conversion validated with nothing else changed stored the currency at rate 1.
     <Fact>
