@@ -34,12 +34,22 @@ Module m_functions
     Friend Sub sub_open_modal(ByVal a_form As Form)
 
         Dim lform_modal As New Form
+        ' A list or a card filters binding sources the record screens share (lines, costs, addresses, the orders listing):
+        ' the screen behind is put back on its record once the last of them is closed.
+        Dim lfrm_screen As frm_01_frm = TryCast(frm_01_mdi.ActiveMdiChild, frm_01_frm)
+        Dim lstr_id As String = ""
+        If lfrm_screen IsNot Nothing AndAlso (a_form.Name Like "lst_*" OrElse a_form.Name Like "*_cst") Then lstr_id = lfrm_screen.Controls.Find("h_lbl_id", True).FirstOrDefault()?.Text
         lform_modal = a_form
         lform_modal.Opacity = 0
         lform_modal.ShowDialog()
         ' Dispose runs after ShowDialog returns, so the passed instance cannot be shown again.
         ' Each call needs a fresh form.
         lform_modal.Dispose()
+        If IsNumeric(lstr_id) AndAlso frm_01_mdi.ActiveMdiChild Is lfrm_screen AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal) Then
+            lfrm_screen.lst_year_SelectedValueChanged(Nothing, Nothing)
+            lfrm_screen.lst_listing.SelectedValue = CInt(lstr_id)
+            lfrm_screen.lst_listing_SelectedIndexChanged(Nothing, Nothing)
+        End If
         ' Mono (a host fault): it ignores the Close of a screen while a dialog is shown (sub_open_frm of the language switch, of
         ' the clearing of the database), and the screen stays open behind the one opened; it is closed once the dialog is gone.
         For Each lfrm_child As Form In frm_01_mdi.MdiChildren

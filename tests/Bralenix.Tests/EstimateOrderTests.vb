@@ -1227,6 +1227,25 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Issue 143: Application › Lists › Orders and an order's card closed over the estimates screen left it on the order's number and lines.
+    <Fact>
+    Public Sub After_a_list_of_another_kind_and_its_card_the_estimates_screen_shows_its_estimate()
+        f_open(2)
+        sub_add_ord("Website")
+        Bralenix.My.MyProject.Forms.frm_orders.bt_cmd_1.PerformClick() : Application.DoEvents()
+        Dim frm As frm_estimates = Bralenix.My.MyProject.Forms.frm_estimates
+        f_add_est("Manual")
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       sub_on_shown("frm_orders_cst", Sub(c As frm_orders_cst) c.Close())
+                                       f.dgv_list.CurrentCell = f.dgv_list.Rows(0).Cells("dgv_list_col_2")
+                                       f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                       f.Close()
+                                   End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_ord.PerformClick() : Application.DoEvents()
+        Assert.Equal({CStr(frm.lst_listing.SelectedValue), "", "2"}, {frm.h_lbl_id.Text, frm.txt_order_nb.Text, CStr(frm.dgv_detail.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))})
+        frm.Close()
+    End Sub
+
     ' Issue 99: Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
     ' a conversion validated with nothing else changed stored the currency at rate 1.
     <Fact>
