@@ -4,12 +4,6 @@
 ''' </summary>
 Public Class frm_customers_cst
 
-    Private Sub frm_customers_cst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The card filtered the customer sources the Customers screen shares: that screen, open behind
-        ' the list, goes back to the customer its listing holds.
-        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_customers Then frm_customers.lst_listing_SelectedIndexChanged(Nothing, Nothing)
-    End Sub
-
     '**********************************************************************************************************************************
     'SUB GENERAL
 

@@ -1,12 +1,6 @@
 Public Class frm_estimates_cst
 
 #Region " - 3.FORM "
-    Private Sub frm_estimates_cst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The card filtered the estimate, detail and order sources the estimates screen shares:
-        ' that screen, open behind the list, goes back to the estimate its listing holds.
-        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_estimates Then frm_estimates.lst_listing_SelectedIndexChanged(Nothing, Nothing)
-    End Sub
-
 #Region " - LOAD "
     Friend Overrides Sub frm_01_mod_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         MyBase.frm_01_mod_Load(sender, e)

@@ -8,9 +8,6 @@ Public Class frm_invoices_cst
 #Region " Forms / Load & Shown "
 
     Private Sub frm_invoices_cst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ' The card filtered the invoice, line, order, account and profile sources the invoices screen
-        ' shares: that screen, open behind the list, goes back to the invoice its listing holds.
-        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_invoices Then frm_invoices.lst_listing_SelectedIndexChanged(Nothing, Nothing)
         Me.Dispose()
     End Sub
 

@@ -1,13 +1,11 @@
 ''' <summary>
-''' Read-only view of one order with its lines, costs, contacts and addresses. On close it puts
-''' frm_orders back on the order its listing holds and asks it to recalculate.
+''' Read-only view of one order with its lines, costs, contacts and addresses. On close it asks
+''' frm_orders to recalculate.
 ''' </summary>
 Public Class frm_orders_cst
     'private---------------------------------------------------------------------------------
     Private Sub frm_orders_cst_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The card filtered the order, line and cost sources the orders screen shares: that screen,
-        ' open behind the list, goes back to the order its listing holds.
-        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_orders Then frm_orders.lst_listing_SelectedIndexChanged(Nothing, Nothing)
+        '
         frm_orders.sub_calcul()
         '
     End Sub

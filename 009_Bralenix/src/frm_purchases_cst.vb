@@ -4,9 +4,6 @@ Public Class frm_purchases_cst
     ''' The form is disposed on close, so it cannot be shown again after closing.
     ''' </summary>
     Private Sub frm_purchases_cst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The card filtered the purchase, line, profile and mail sources the purchases screen shares:
-        ' that screen, open behind the list, goes back to the purchase its listing holds.
-        If TypeOf frm_01_mdi.ActiveMdiChild Is frm_purchases Then frm_purchases.lst_listing_SelectedIndexChanged(Nothing, Nothing)
         ' -----------------------------------------------------------------------------------------
         ' On libère la mémoire de la form !
         ' -----------------------------------------------------------------------------------------
