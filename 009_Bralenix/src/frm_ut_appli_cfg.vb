@@ -96,10 +96,10 @@ Public Class frm_ut_appli_cfg
         MyBase.bt_validate_Click(sender, e)
         Try
             ' An empty entry is stored as 0. Any other entry stores its id through CInt.
-            If lst_corpnb.Text = "" Then
+            If lst_corpnb.Text = "" And lst_vatnb.Text = "" Then
                 My.Settings.st_appli_leg = 0
             End If
-            If lst_corpnb.Text <> "" Then
+            If lst_corpnb.Text <> "" Or lst_vatnb.Text <> "" Then
                 My.Settings.st_appli_leg = CInt(lst_corpnb.SelectedValue)
             End If
             If lst_vat.Text = "" Then

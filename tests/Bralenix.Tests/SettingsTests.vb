@@ -185,11 +185,11 @@ Public Class SettingsTests
     End Sub
 
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
-    ' modified, in the Administration Center are offered in Settings, and the profile chosen there
-    ' is kept as the documents' default.
+    ' modified, in the Administration Center are offered in Settings, and the VAT no. and profile chosen
+    ' there are kept as the documents' defaults (issue 148: a VAT no. with no company ID was stored as 0).
     <Fact>
     Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
-        Dim int_prs As Integer = St.st_prs, lst_offered As New List(Of String)
+        Dim int_prs As Integer = St.st_prs, int_leg As Integer = St.st_appli_leg, lst_offered As New List(Of String)
         Mdi()
         Try
             OnShown("frm_tbl_leg", Sub(f) AddRow(f, "CZ12345678"))
@@ -209,6 +209,7 @@ Public Class SettingsTests
                                             Dim frm = DirectCast(f, frm_ut_appli_cfg)
                                             frm.bt_modify_Click(Nothing, Nothing)
                                             lst_offered.AddRange({frm.lst_vatnb, frm.lst_acount}.SelectMany(Function(l) l.Items.Cast(Of Object).Select(Function(o) l.GetItemText(o))))
+                                            frm.lst_vatnb.SelectedIndex = frm.lst_vatnb.FindStringExact("CZ12345678")
                                             frm.lst_profil.SelectedIndex = frm.lst_profil.FindStringExact("Office")
                                             frm.bt_validate_Click(Nothing, Nothing)
                                         End Sub)
@@ -223,10 +224,11 @@ Public Class SettingsTests
             Assert.Contains("CZ12345678", lst_offered) : Assert.Contains("MAIN", lst_offered)
             Assert.Equal({1, 1}, {m_bnd.ds.tbl_appli_leg(0).id_appli_leg, m_bnd.ds.tbl_acc(0).id_acc})
             St.Reload()
+            Assert.Equal(1, St.st_appli_leg)
             Dim row_prs = m_bnd.adpt_prs.GetData().FindByid_prs(St.st_prs)
             Assert.Equal({"Office", "Prague"}, {row_prs.prs_profil, row_prs.prs_place})
         Finally
-            St.st_prs = int_prs : St.Save()
+            St.st_prs = int_prs : St.st_appli_leg = int_leg : St.Save()
         End Try
     End Sub
 
