@@ -338,16 +338,9 @@ Public Class frm_invoices_add
             'SHOW RECORD ADDED
             msg.sub_msg_311(Trim(txt_1.Text), gstr_appli)
             'UPDATE ORDERS VALUES
-            adpt_ord.Update(ds.tbl_ord)
+            sub_ord_updt()
             'RESET FORM
-            adpt_ord.Fill(ds.tbl_ord)                'ADAPTER
-            'FORM
-            adpt_ord_frm.Fill(ds_list.tbl_ord_frm)
-            adpt_inv_frm.Fill(ds_list.tbl_inv_frm)
-            adpt_ord_listing.Fill(ds_list.tbl_ord_listing)
-            adpt_ord_inv.Fill(ds_list.tbl_ord_inv)
-            adpt_dtl_rpt.Fill(ds_list.tbl_dtl_rpt)
-            adpt_dtl_rpt_inv.Fill(ds_list.tbl_dtl_rpt_inv)
+            adpt_inv_frm.Fill(ds_list.tbl_inv_frm)   'ADAPTER
             sub_visibility(True)
             txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box, and the number typed now exists
         Catch ex As Exception

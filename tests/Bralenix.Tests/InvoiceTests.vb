@@ -141,6 +141,23 @@ Public Class InvoiceTests
         Assert.Equal({"O-100", "", "0"}, {Fm.frm_orders.txt_1.Text, Fm.frm_orders.txt_invoice_nb.Text, Fm.frm_orders.h_lbl_id_inv.Text})
     End Sub
 
+    ' Invoicing › Global (issue 147): Lists › Orders counts its orders as invoiced (its Invoiced view left them out).
+    <Fact>
+    Public Sub After_a_global_invoice_the_orders_list_counts_its_orders_invoiced()
+        sub_data()
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_global", 1)
+        Dim str_seen As String = ""
+        OnShown("lst_orders", Sub(f)
+                                  Dim lst As lst_orders = f
+                                  lst.rb_list_4.PerformClick()
+                                  str_seen = lst.lbl_counter.Text & " " & lst.lbl_total_txt.Text
+                                  lst.Close()
+                              End Sub)
+        Fm.frm_01_mdi.AppMenu_ord.PerformClick()
+        Assert.Equal("2 150.00", str_seen)
+    End Sub
+
     <Fact>
     Public Sub A_global_invoice_is_browsed_and_modified_with_totals_at_its_vat_rate()
         sub_data()
