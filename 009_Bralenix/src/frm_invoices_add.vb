@@ -283,14 +283,7 @@ Public Class frm_invoices_add
             'RESET FORM
             Dim int_count As Integer = h_dgv_ord.Rows.Count
             Select Case int_count
-                Case 0 : adpt_ord.Update(ds.tbl_ord) : adpt_ord.Fill(ds.tbl_ord)
-                    'ADAPTER
-                    adpt_ord_frm.Fill(ds_list.tbl_ord_frm)
-                    adpt_inv_frm.Fill(ds_list.tbl_inv_frm)
-                    adpt_ord_listing.Fill(ds_list.tbl_ord_listing)
-                    adpt_ord_inv.Fill(ds_list.tbl_ord_inv)
-                    adpt_dtl_rpt.Fill(ds_list.tbl_dtl_rpt)
-                    adpt_dtl_rpt_inv.Fill(ds_list.tbl_dtl_rpt_inv)
+                Case 0 : adpt_inv_frm.Fill(ds_list.tbl_inv_frm)   'ADAPTER
                     'FORM
                     sub_visibility(True)
                     txt_1.CausesValidation = False : Me.Close() ' Mono (a host fault): its Close validates every box, and the number typed now exists
