@@ -240,6 +240,7 @@ Public Class DesignTheme
         a_bt.Font = New Font(str_font_type, 7, FontStyle.Regular)
     End Sub
     Public Sub sub_dsgn_bt_dlt(ByRef a_bt As Button, ByRef a_tooltip As ToolTip, ByVal a_lng As String)
+        lng.sub_txt_init(a_lng)
         With a_bt
             .BackColor = Color.Transparent
             .BackgroundImage = My.Resources.delete
