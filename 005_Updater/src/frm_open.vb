@@ -2,8 +2,8 @@ Public Class frm_open
 
     Private Sub frm_open_Load(sender As Object, e As EventArgs) Handles Me.Load
         gstr_lng = "EN"
-        gstr_lng = My.Application.CommandLineArgs.Item(0)
-        gstr_path = My.Application.CommandLineArgs.Item(1)
+        If My.Application.CommandLineArgs.Count > 0 Then gstr_lng = My.Application.CommandLineArgs.Item(0)
+        If My.Application.CommandLineArgs.Count > 1 Then gstr_path = My.Application.CommandLineArgs.Item(1)
         sub_lng_init(gstr_lng)
         sub_txt_open()
     End Sub
