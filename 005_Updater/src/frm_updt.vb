@@ -6,7 +6,9 @@ Imports System.Net
 Public Class frm_updt
 
     Private Sub frm_updt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        My.Computer.FileSystem.DeleteFile(gstr_path + "\update.zip")
+        If My.Computer.FileSystem.FileExists(gstr_path + "\update.zip") Then
+            My.Computer.FileSystem.DeleteFile(gstr_path + "\update.zip")
+        End If
         Process.Start(Path.Combine(gstr_path, "Bralenix.exe"))
     End Sub
 
@@ -40,15 +42,24 @@ Public Class frm_updt
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         Dim wb As New WebClient()
         AddHandler wb.DownloadProgressChanged, AddressOf downloadFile_ProgressChanged
+        AddHandler wb.DownloadFileCompleted, AddressOf downloadFile_Completed
         wb.DownloadFileAsync(New Uri(srcPath), destPath)
     End Sub
 
     Private Sub downloadFile_ProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
-        pbar.Maximum = CInt(e.TotalBytesToReceive())
-        pbar.Value = CInt(e.BytesReceived)
+        If e.TotalBytesToReceive() > 0 Then
+            pbar.Maximum = CInt(e.TotalBytesToReceive())
+            pbar.Value = CInt(e.BytesReceived)
+        End If
 
         Application.DoEvents()
-        If e.ProgressPercentage = 100 Then
+    End Sub
+
+    Private Sub downloadFile_Completed(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            bt_ok.Visible = True
+        Else
             sub_unzipp()
         End If
     End Sub
@@ -68,6 +79,7 @@ Public Class frm_updt
             bt_ok.Visible = True
         Catch ex As Exception
             MsgBox(Err.Description)
+            bt_ok.Visible = True
         End Try
     End Sub
 
