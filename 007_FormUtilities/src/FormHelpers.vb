@@ -714,7 +714,7 @@ Public Class FormHelpers
     ''' </summary>
     Public Function f_del_rows(ByVal a_tbl As DataTable, ByVal a_row As String, ByVal a_id As Integer)
         Try
-            For Each dr As DataRow In a_tbl.Rows
+            For Each dr As DataRow In a_tbl.Select()
                 If dr(a_row) = a_id Then
                     dr.Delete()
                 End If
