@@ -241,7 +241,7 @@ Public Class lnghlp
         str_hlp_db_5 = _
             "Effectuer une sauvegarde automatique de la base de données" & vbLf & _
             "à chaque fermeture de l'application." & vbLf & _
-            "Le fichier Bralenix-backup.sdf sera enregistré dans le répertoire choisi." & vbLf & _
+            "Le fichier BralenixDB-Backup.sdf sera enregistré dans le répertoire choisi." & vbLf & _
             "Le bouton Emplacement permet de choisir le répertoire de destination." & vbLf & _
             "Le boutont Cloud permet de choisir, éventuellement, une sauvegarde en Cloud."
 
@@ -522,10 +522,10 @@ Public Class lnghlp
             "Upon completion, this information appears in the invoice footer, together with the other mandatory data." & vbLf & _
             vbLf
 
-        ' The first two pieces have no space at their joins. Whatever character ends one piece and
+        ' The first piece ends with a space at its join. Whatever character ends one piece and
         ' starts the next is exactly what appears in the shown text.
         str_hlp_appli_name = _
-            "You can customize the application by naming it as required." & _
+            "You can customize the application by naming it as required. " & _
             "This name will subsequently appear in the headers of windows, reports, etc.," & _
             " replacing the existing 'Bralenix' name of the application displayed by default." & vbLf & vbLf
 
@@ -540,11 +540,11 @@ Public Class lnghlp
             "If you wish to change the currency for the particular print of the document ONLY, click in the respective window on Change -> Currency " & vbLf & _
             "to open the window in which you can convert the document to be printed (e.g. an invoice) to the required currency using the specified exchange rate." & vbLf & vbLf
 
-        ' Each piece here ends with a full stop and the next begins without a space. As with the
+        ' Each piece here ends with a full stop and a space before the next begins. As with the
         ' other texts, the joined result is only the pieces side by side.
         str_hlp_appli_open_pw = _
-            "Protection of the application by means of a password." & _
-            "Upon turning the application on, a window appears prompting you to enter the password." & _
+            "Protection of the application by means of a password. " & _
+            "Upon turning the application on, a window appears prompting you to enter the password. " & _
             "The default password is 0000." & vbLf & _
             "To change it, just click the Change button." & vbLf & vbLf
 
@@ -561,8 +561,8 @@ Public Class lnghlp
 
         str_hlp_appli_sgn = _
             "GIF, JPEG, JPG, BMP or PNG formats. Recommended size: 180 x 80." & vbLf & _
-            "You can scan your signature and save it in your computer in one of the formats listed." & _
-            "Click the Change button to navigate to the respective folder and select the file." & _
+            "You can scan your signature and save it in your computer in one of the formats listed. " & _
+            "Click the Change button to navigate to the respective folder and select the file. " & _
             "The application will copy it to its IMG folder and rename it to signature.*." & vbLf & _
             "Your signature will then appear automatically on the documents printed, such as invoices, estimates, orders, etc." & vbLf & _
             "If you do not want to use your scanned signature, leave the respective box in this window unchecked." & vbLf & vbLf
