@@ -118,6 +118,7 @@ Public Class frm_01_frm
             ' system highlight.
             e.Graphics.FillRectangle(bg_selection_brush, e.Bounds)
         End If
+        bg_selection_brush.Dispose()
 
         ' propriété texte bouton 
         Using fr_selection_brush As Brush = New SolidBrush(e.ForeColor)
@@ -150,6 +151,7 @@ Public Class frm_01_frm
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(bg_selection_brush, e.Bounds)
         End If
+        bg_selection_brush.Dispose()
 
         ' propriété texte bouton 
         Using fr_selection_brush As Brush = New SolidBrush(e.ForeColor)
