@@ -182,6 +182,7 @@ Public Class frm_01_mdi
 
         ' Dispatch is by the Name of the active MDI child. Any child not listed below does
         ' nothing.
+        If ActiveMdiChild Is Nothing Then Exit Sub
         str_name = ActiveMdiChild.Name
 
         Select Case str_name
@@ -216,6 +217,7 @@ Public Class frm_01_mdi
         Dim str_name As String
 
         ' The same Name dispatch as Print, but this clicks each form's bt_view instead.
+        If ActiveMdiChild Is Nothing Then Exit Sub
         str_name = ActiveMdiChild.Name
 
         Select Case str_name
@@ -266,6 +268,7 @@ Public Class frm_01_mdi
 
             Case Else
                 Call msg.sub_msg_000("jrmfnc / f_db_save", str_msg, gstr_appli)
+                Me.Cursor = Cursors.Default
 
                 Exit Sub
         End Select
@@ -314,6 +317,7 @@ Public Class frm_01_mdi
 
             Case Else
                 Call msg.sub_msg_000("jrmfnc / f_db_restore", str_msg, gstr_appli)
+                Me.Cursor = Cursors.Default
 
                 Exit Sub
         End Select
