@@ -105,7 +105,7 @@ Public Class frm_cur
         ' reset the rate to 1 and return focus.
         If IsNumeric(txt_rate.Text) Then
             If CDbl(txt_rate.Text) > 0 Then
-                If lbl_txt_cur_dft.Text = lst_cur.Text Then
+                If lbl_txt_cur_dft.Text = lst_cur.Text AndAlso CDbl(txt_rate.Text) <> 1 Then
                     msg.sub_msg_338(gstr_appli)
                     txt_rate.Text = "1"
                     txt_rate.Text = CDbl(txt_rate.Text).ToString("N5")
@@ -159,7 +159,7 @@ Public Class frm_cur
         Catch ex As Exception
             msg.sub_msg_000("frm_cur / bt_ok - calcul", Err.Description, gstr_appli)
             ' On failure, Cancel reloads the starting values.
-            Me.bt_cancel.PerformClick()
+            bt_cancel_Click(Me.bt_cancel, EventArgs.Empty)
         End Try
     End Sub
 
