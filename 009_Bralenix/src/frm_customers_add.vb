@@ -118,8 +118,7 @@ Public Class frm_customers_add
             h_lbl_id.Text = str_id_cust
         End If
         ' The customers listing stays hidden while the record is saved. Every exit path below
-        ' shows it again: the error result does so directly, and the exception path goes through
-        ' cancel.
+        ' shows it again: the error result and the exception path do so directly.
         frm_customers.lst_listing.Visible = False
 
         Try
@@ -177,6 +176,7 @@ Public Class frm_customers_add
         Catch ex As Exception
             ' Any exception during the save shows the error text and then takes the cancel path.
             m_varsys.msg.sub_msg_000("frm_customers_add / bt_validate", Err.Description, m_varsys.gstr_appli)
+            frm_customers.lst_listing.Visible = True
             Me.bt_cancel.PerformClick()
         End Try
     End Sub
