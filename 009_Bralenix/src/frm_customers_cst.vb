@@ -37,6 +37,7 @@ Public Class frm_customers_cst
             ' see a stale error.
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
 
         End If
 
