@@ -31,7 +31,7 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub dgv_mobil_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_mobil.DefaultValuesNeeded
         ' Default Data Grid Flag
-        If m_bnd.ds.tbl_mobil.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_mobil.Compute("Max(id_mobil)", Nothing)) Then
             e.Row.Cells("dgv_mobil_col_id").Value = 1
         Else
             Dim row_result As Integer = CInt(m_bnd.ds.tbl_mobil.Compute("Max(id_mobil)", Nothing))
