@@ -20,9 +20,10 @@ Public Class frm_estimates_cst
         If m_varsys.gstr_error = "error" Then
             ' The flag is cleared before closing so the next form opened does not see it.
             m_varsys.gstr_error = ""
-            ' Close does not leave this sub, so the report, filter and total steps below still
-            ' run.
+            ' Close does not leave this sub, so it is left here before the report, filter and
+            ' total steps below.
             Me.Close()
+            Exit Sub
         End If
 
         ' report
@@ -234,7 +235,7 @@ Public Class frm_estimates_cst
                 n_index = Me.dgv_detail.Columns("col_total").Index
                 str_sum = m_varsys.fnc.f_dgv_sum_column(Me.dgv_detail, n_index)
 
-                If IsNumeric(CDbl(str_sum)) = True Then
+                If IsNumeric(str_sum) = True Then
                     Me.lbl_detail_total.Text = FormatNumber(str_sum, 2)
 
                 Else
