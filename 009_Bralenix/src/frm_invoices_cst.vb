@@ -23,6 +23,7 @@ Public Class frm_invoices_cst
         If m_varsys.gstr_error = "error" Then
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         rpv.RefreshReport()
