@@ -221,7 +221,7 @@ Public Class frm_invoices_mdf
                     str_rslt = "AAA"
                 End If
 
-                If Int32.TryParse(str_rslt, int_rslt) = False Then
+                If Int32.TryParse(str_rslt, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, int_rslt) = False Then
                     msg.sub_msg_014(gstr_appli)
                     txt_1.Focus()
                     txt_1.Text = str_inv_nb
@@ -290,7 +290,7 @@ Public Class frm_invoices_mdf
         End If
 
         If Trim(txt_paid.Text) = String.Empty Then
-
+            bt_cur.Visible = True
         Else
             Dim return_value As String
             return_value = fnc.f_date_check(txt_paid)
@@ -363,12 +363,11 @@ Public Class frm_invoices_mdf
         '######################################################################## CHK_FADDR
         '############################################################  Variables d'ajout de listview
         Dim bol_chk_addr As Boolean = True
-        ' Case bol_chk_addr is simply True. Unchecking clears both delivery ids; checking copies
+        ' Case bol_chk_addr is simply True. Unchecking clears the saved delivery id; checking copies
         ' the current delivery id.
         Select Case chk_faddr.Checked
             Case False
                 h_lbl_id_faddr.Text = "0"
-                h_id_faddr.Text = "0"
                 Exit Select
 
             Case bol_chk_addr
@@ -520,7 +519,7 @@ Public Class frm_invoices_mdf
 
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
         ' Handling DataError replaces the grid's default error dialog.
-        MsgBox("DataError : " & Err.Description)
+        MsgBox("DataError : " & If(e.Exception IsNot Nothing, e.Exception.Message, ""))
     End Sub
 #End Region
 
