@@ -21,8 +21,8 @@ Partial Public Class frm_orders
 #Region "Declaration de constantes, variables et objets"
 
         ' Constantes & Variables
-        Dim int_id As Integer = CInt(h_lbl_id.Text)
-        Dim int_id_est As Integer = CInt(h_lbl_id_est.Text)
+        Dim int_id As Integer
+        Dim int_id_est As Integer
 
         Dim int_mr_est As Integer
         Dim int_mr_prch As Integer
@@ -187,6 +187,7 @@ Partial Public Class frm_orders
             m_varsys.msg.sub_msg_000("frm_orders / bt_delete - estimate", Err.Description, m_varsys.gstr_appli)
 
             ' Exit
+            sub_cancel()
             Exit Sub
         End Try
 
