@@ -37,6 +37,7 @@ Partial Public Class frm_orders_add
         If m_varsys.gstr_error = "error" Then
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         Call sub_dft_values()
         Me.lst_customers.Select()
