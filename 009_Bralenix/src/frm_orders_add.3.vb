@@ -46,7 +46,8 @@ Partial Public Class frm_orders_add
                 str_seq = "AAA"
             End If
             Dim int_seq As Integer
-            If Int32.TryParse(str_seq, int_seq) = False Then
+            If Int32.TryParse(str_seq, System.Globalization.NumberStyles.None, _
+                              System.Globalization.CultureInfo.InvariantCulture, int_seq) = False Then
                 m_varsys.msg.sub_msg_014(m_varsys.gstr_appli)
                 Me.txt_1.Focus()
                 Me.txt_1.Text = str_ord_nb
@@ -203,7 +204,7 @@ Partial Public Class frm_orders_add
         frm_orders.lst_year.Visible = False
 
         ' The orders list and year list are hidden while saving. They are shown again when
-        ' f_ord_add returns "error" and after the orders form has been refreshed.
+        ' f_ord_add returns "error", when saving fails, and after the orders form has been refreshed.
         Try
             ' save records
             ' -----------------------------------
@@ -289,6 +290,8 @@ Partial Public Class frm_orders_add
             ' success steps below do not run.
             m_varsys.msg.sub_msg_000("frm_orders_add / bt_validate", Err.Description, _
                                      m_varsys.gstr_appli)
+            frm_orders.lst_year.Visible = True
+            frm_orders.lst_listing.Visible = True
             Me.bt_cancel.PerformClick()
             Exit Sub
         End Try
