@@ -316,7 +316,7 @@ Partial Public Class frm_orders_add
             If dgv_detail.Rows.Count > 0 Then
                 Dim DG_total As Integer = dgv_detail.Columns("col_total").Index
                 Dim Res_total As String = CType(m_varsys.fnc.f_dgv_sum_column(dgv_detail, DG_total), String)
-                If IsNumeric(CDbl(Res_total)) Then
+                If IsNumeric(Res_total) Then
                     lbl_detail_total.Text = FormatNumber(Res_total, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", Res_total, m_varsys.gstr_appli)
@@ -329,7 +329,7 @@ Partial Public Class frm_orders_add
             If dgv_detail_costs.Rows.Count > 0 Then
                 Dim DG_total As Integer = dgv_detail_costs.Columns("col_cst_total").Index
                 Dim Res_total As String = CType(m_varsys.fnc.f_dgv_sum_column(dgv_detail_costs, DG_total), String)
-                If IsNumeric(CDbl(Res_total)) Then
+                If IsNumeric(Res_total) Then
                     lbl_detail_costs_total.Text = FormatNumber(Res_total, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", Res_total, m_varsys.gstr_appli)
