@@ -32,6 +32,7 @@ Public Class frm_orders_cst
             ' Cleared so that a later form does not pick up this error.
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         '
         rpv.RefreshReport()
@@ -238,7 +239,7 @@ Public Class frm_orders_cst
             If dgv_detail.Rows.Count > 0 Then
                 idx = dgv_detail.Columns("col_total").Index
                 str_number = fnc.f_dgv_sum_column(dgv_detail, idx)
-                If IsNumeric(CDbl(str_number)) Then
+                If IsNumeric(str_number) Then
                     lbl_detail_total.Text = FormatNumber(str_number, 2)
                 Else
                     msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_number, gstr_appli)
@@ -252,7 +253,7 @@ Public Class frm_orders_cst
             If dgv_detail_costs.Rows.Count > 0 Then
                 idx = dgv_detail_costs.Columns("col_cst_total").Index
                 str_number = fnc.f_dgv_sum_column(dgv_detail_costs, idx)
-                If IsNumeric(CDbl(str_number)) Then
+                If IsNumeric(str_number) Then
                     lbl_detail_costs_total.Text = FormatNumber(str_number, 2)
                 Else
                     msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_number, gstr_appli)
