@@ -93,6 +93,7 @@ Partial Public Class frm_orders_mdf
                 ' cancel the form mod (close the mod form) 
                 ' because some variables (i.e. str_ord_nb) are not defined
                 Me.Close()
+                Exit Sub
             End If
 
             ' define the occassion or regular customer
