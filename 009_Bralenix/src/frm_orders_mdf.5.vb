@@ -18,7 +18,7 @@ Partial Public Class frm_orders_mdf
                 int_col_total = dgv_detail.Columns.Item("col_total").Index
                 str_detail_total = CStr(m_varsys.fnc.f_dgv_sum_column(dgv_detail, int_col_total))
 
-                If IsNumeric(CDbl(str_detail_total)) Then
+                If IsNumeric(str_detail_total) Then
                     lbl_detail_total.Text = FormatNumber(str_detail_total, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_detail_total, m_varsys.gstr_appli)
@@ -38,7 +38,7 @@ Partial Public Class frm_orders_mdf
                 int_col_cst_total = dgv_detail_costs.Columns.Item("col_cst_total").Index
                 str_detail_costs_total = CStr(m_varsys.fnc.f_dgv_sum_column(dgv_detail_costs, int_col_cst_total))
 
-                If IsNumeric(CDbl(str_detail_costs_total)) Then
+                If IsNumeric(str_detail_costs_total) Then
                     lbl_detail_costs_total.Text = FormatNumber(str_detail_costs_total, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_detail_costs_total, m_varsys.gstr_appli)
