@@ -46,6 +46,7 @@ Public Class frm_purchases_add
             ' see this failure.
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         '--------------------------------------------------------------------------------------------------------------
         Call sub_dft_values()
