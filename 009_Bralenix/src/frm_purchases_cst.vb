@@ -42,6 +42,7 @@ Public Class frm_purchases_cst
             ' well.
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         ' -----------------------------------------------------------------------------------------
@@ -132,6 +133,7 @@ Public Class frm_purchases_cst
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(b_tbp, e.Bounds)
         End If
+        b_tbp.Dispose()
 
         ' -----------------------------------------------------------------------------------------
         ' On choisie la couleur du fond de liste
