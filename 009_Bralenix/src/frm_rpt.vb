@@ -32,9 +32,10 @@ Public Class frm_rpt
                 Case "est"
                     If m_rpts.f_check_rdlc("rpt_est.rdlc") = "no" Then
                         ' Moving the window far off-screen hides it while it closes. Close does
-                        ' not leave Load, so the rest of this case still runs.
+                        ' not leave Load, so the Try is left explicitly.
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_est As String
                     Dim str_id_prs_est As String
@@ -56,6 +57,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_ord.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_ord As String
                     Dim str_id_cust_ord As String
@@ -81,6 +83,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_prch.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_prch As String
                     Dim str_id_prch_supp As String
@@ -109,6 +112,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_inv.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_inv As String
                     Dim str_id_inv_cust As String
@@ -144,6 +148,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_cust.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_addr_cust As String
                     Dim str_id_leg_cust As String
@@ -169,6 +174,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_supp.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     Dim str_id_addr_supp As String
                     Dim str_id_leg_supp As String
@@ -195,6 +201,7 @@ Public Class frm_rpt
                     If m_rpts.f_check_rdlc("rpt_vat.rdlc") = "no" Then
                         Me.Left = -20000
                         Me.Close()
+                        Exit Try
                     End If
                     ' The VAT summary does not check the active child. It takes gstr_pass_3 and
                     ' the year shown in frm_ut_vat.
@@ -234,8 +241,8 @@ Public Class frm_rpt
         ' A smaller screen cannot shrink the window below 683 x 692.
         Me.MinimumSize = New System.Drawing.Size(683, 692)
         Me.WindowState = FormWindowState.Normal
-        ' The viewer's minimum size equals the form's outer size after the lines above, so the
+        ' The viewer's minimum size equals the form's client area after the lines above, so the
         ' viewer does not get smaller than the window's starting size.
-        rpv.MinimumSize = New System.Drawing.Size(Me.Width, Me.Height)
+        rpv.MinimumSize = New System.Drawing.Size(Me.ClientSize.Width, Me.ClientSize.Height)
     End Sub
 End Class
