@@ -247,11 +247,13 @@ Public Class frm_start_open
                 Dim version_web As String = ""
                 Dim url As String = wb.str_link_updt & "/vrs_web.txt"
 
-                Dim retour As New WebClient
-                Dim mefich As New StreamReader(retour.OpenRead(url))
-                version_web = mefich.ReadLine
-                gstr_version_web = version_web
-                mefich.Close()
+                Using retour As New WebClient
+                    Using mefich As New StreamReader(retour.OpenRead(url))
+                        version_web = mefich.ReadLine
+                        gstr_version_web = version_web
+                        mefich.Close()
+                    End Using
+                End Using
             Catch ex As Exception
                 gstr_version_web = gstr_version
             End Try
