@@ -104,18 +104,21 @@ Partial Public Class frm_stats
             Case "tbp_01"
                 ' A missing report definition ends the click without printing.
                 If f_check_rdlc("rpt_sts_rslt.rdlc") = "no" Then
+                    Me.Cursor = Cursors.Default
                     Return
                 Else
                     Call sub_rpt_sts_rslt(rpv)
                 End If
             Case "tbp_02"
                 If f_check_rdlc("rpt_sts_grph.rdlc") = "no" Then
+                    Me.Cursor = Cursors.Default
                     Return
                 Else
                     Call sub_rpt_sts_grph(rpv)
                 End If
             Case "tbp_03"
                 If f_check_rdlc("rpt_sts_cust.rdlc") = "no" Then
+                    Me.Cursor = Cursors.Default
                     Return
                 Else
                     Call sub_rpt_sts_cust(rpv)
@@ -127,17 +130,20 @@ Partial Public Class frm_stats
                 If rb_lng_s.Checked = True Then
                     path_rpts = gstr_path_rpts & "\rpt_sts_lng.rdlc"
                     If f_check_rdlc("rpt_sts_lng.rdlc") = "no" Then
+                        Me.Cursor = Cursors.Default
                         Return
                     End If
                 Else
                     path_rpts = gstr_path_rpts & "\rpt_sts_lng_t.rdlc"
                     If f_check_rdlc("rpt_sts_lng_t.rdlc") = "no" Then
+                        Me.Cursor = Cursors.Default
                         Return
                     End If
                 End If
                 Call sub_rpt_sts_lng(rpv, path_rpts)
             Case "tbp_05"
                 If f_check_rdlc("rpt_sts_cat.rdlc") = "no" Then
+                    Me.Cursor = Cursors.Default
                     Return
                 Else
                     Call sub_rpt_sts_cat(rpv)
