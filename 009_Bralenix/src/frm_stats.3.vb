@@ -164,13 +164,15 @@ Partial Class frm_stats
         ' paired rows stay side by side. With 3 lines per notch and row 10 on top, one notch up
         ' shows row 7 and one notch down shows row 13.
         Dim currentFirstIndex As Integer = dgv_ord_m.FirstDisplayedScrollingRowIndex
+        Dim hme As HandledMouseEventArgs = TryCast(e, HandledMouseEventArgs)
+        If hme IsNot Nothing Then hme.Handled = True
         Dim scrollLines As Integer = SystemInformation.MouseWheelScrollLines
         Select Case e.Delta
             ' 120 is one wheel notch. Only a delta of exactly one notch either way moves the
             ' paired grid.
             Case 120
                 dgv_ord_m.FirstDisplayedScrollingRowIndex = Math.Max(0, currentFirstIndex - scrollLines)
-                dgv_ord_m_1.FirstDisplayedScrollingRowIndex = Math.Max(0, currentFirstIndex - scrollLines)
+                dgv_ord_m_1.FirstDisplayedScrollingRowIndex = Math.Min(dgv_ord_m_1.Rows.Count - 1, Math.Max(0, currentFirstIndex - scrollLines))
             Case -120
                 ' Each grid is clamped to its own row count, so both stay in range even when one
                 ' holds fewer rows.
@@ -182,10 +184,12 @@ Partial Class frm_stats
         ' This mirrors the dgv_ord_m handler with the roles swapped, so wheeling over either grid
         ' moves both.
         Dim currentFirstIndex As Integer = dgv_ord_m_1.FirstDisplayedScrollingRowIndex
+        Dim hme As HandledMouseEventArgs = TryCast(e, HandledMouseEventArgs)
+        If hme IsNot Nothing Then hme.Handled = True
         Dim scrollLines As Integer = SystemInformation.MouseWheelScrollLines
         Select Case e.Delta
             Case 120
-                dgv_ord_m.FirstDisplayedScrollingRowIndex = Math.Max(0, currentFirstIndex - scrollLines)
+                dgv_ord_m.FirstDisplayedScrollingRowIndex = Math.Min(dgv_ord_m.Rows.Count - 1, Math.Max(0, currentFirstIndex - scrollLines))
                 dgv_ord_m_1.FirstDisplayedScrollingRowIndex = Math.Max(0, currentFirstIndex - scrollLines)
             Case -120
                 dgv_ord_m.FirstDisplayedScrollingRowIndex = Math.Min(dgv_ord_m.Rows.Count - 1, currentFirstIndex + scrollLines)
