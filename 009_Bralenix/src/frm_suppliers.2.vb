@@ -75,8 +75,8 @@ Partial Public Class frm_suppliers
             Exit Sub
         End If
 
-        ' The listing stays hidden while rows are removed. It is made visible again only after a
-        ' remaining record has been selected.
+        ' The listing stays hidden while rows are removed. It is made visible again after a
+        ' remaining record has been selected, or when the delete sequence fails.
         lst_listing.Visible = False
 
         ' delete rows reflexion ----
@@ -199,10 +199,11 @@ Partial Public Class frm_suppliers
 
         Catch ex As Exception
             ' After an exception, any child deletes not yet reached are skipped. The handler then
-            ' leaves without refreshing the listing, and lst_listing stays hidden.
+            ' makes lst_listing visible again and leaves without refreshing the listing.
             msg.sub_msg_000("frm_suppliers / bt_delete",
                             Err.Description,
                             gstr_appli)
+            lst_listing.Visible = True
             Exit Sub
         End Try
 
