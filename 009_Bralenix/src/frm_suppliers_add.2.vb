@@ -39,6 +39,7 @@ Partial Public Class frm_suppliers_add
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         ' --
         sub_dft_values()
