@@ -37,6 +37,7 @@ Partial Public Class frm_suppliers_cst
             ' next form that checks it.
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         'report
         rpv.RefreshReport()
