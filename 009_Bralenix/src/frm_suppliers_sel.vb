@@ -65,6 +65,7 @@ Public Class frm_suppliers_sel
 
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
 
         End If
 
@@ -303,6 +304,7 @@ Public Class frm_suppliers_sel
 
         ' The hidden id column is passed through gstr_pass_1 to frm_suppliers_cst, which opens
         ' modally.
+        If dgv_services.CurrentRow Is Nothing Then Exit Sub
         m_varsys.gstr_pass_1 = dgv_services.CurrentRow.Cells("dgv_services_col_id").Value.ToString
         m_functions.sub_open_modal(frm_suppliers_cst)
         ' The card filtered the shared sources to its supplier: the main screen shows its own again.
