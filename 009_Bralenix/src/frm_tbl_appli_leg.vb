@@ -51,10 +51,10 @@ Public Class frm_tbl_appli_leg
         ' Arrow keys and the wheel move the binding position only while the grid is enabled.
         If dgv_list.Enabled = True Then
             If e.KeyCode = Keys.Up Then
-                m_bnd.bnds_cat.MovePrevious()
+                m_bnd.bnds_appli_leg.MovePrevious()
             End If
             If e.KeyCode = Keys.Down Then
-                m_bnd.bnds_cat.MoveNext()
+                m_bnd.bnds_appli_leg.MoveNext()
             End If
         End If
     End Sub
@@ -63,9 +63,9 @@ Public Class frm_tbl_appli_leg
 
         If dgv_list.Enabled = True Then
             If e.Delta > 0 Then
-                m_bnd.bnds_cat.MovePrevious()
+                m_bnd.bnds_appli_leg.MovePrevious()
             Else
-                m_bnd.bnds_cat.MoveNext()
+                m_bnd.bnds_appli_leg.MoveNext()
             End If
         End If
     End Sub
@@ -126,7 +126,8 @@ Public Class frm_tbl_appli_leg
             m_varsys.msg.sub_msg_012(m_varsys.gstr_appli)
         Else
             Try
-                str_id = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString()
+                For Each dgv_row In dgv_list.SelectedRows
+                str_id = dgv_row.Cells("dgv_list_col_id").Value.ToString()
 
 
                 ' Counts the invoices, estimates and purchases that point to this entry. Any
@@ -147,6 +148,7 @@ Public Class frm_tbl_appli_leg
                     sub_bt("open")
                     Exit Sub
                 End If
+                Next
 
             Catch ex As Exception
                 m_varsys.msg.sub_msg_000("frm_tbl_appli_leg / bt_delete - checks", Err.Description, m_varsys.gstr_appli)
@@ -201,7 +203,8 @@ Public Class frm_tbl_appli_leg
             m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg)
             m_bnd.adpt_appli_leg.Fill(m_bnd.ds.tbl_appli_leg)
 
-            For Each dgv_row In dgv_list.Rows
+            For int_i As Integer = dgv_list.Rows.Count - 1 To 0 Step -1
+                dgv_row = dgv_list.Rows(int_i)
                 If dgv_row.Cells("dgv_list_col_1").Value = String.Empty And dgv_row.Cells("dgv_list_col_2").Value = String.Empty Then
                     ' The new-entry placeholder row is not a data row and cannot be removed, so it
                     ' is skipped.
