@@ -151,8 +151,9 @@ Public Class frm_tbl_lng
             Dim int_est_nb, int_inv_nb, int_ord_cst_nb, int_ord_nb, int_prch_nb As Integer
 
             Try
-                ' The usage check reads the id of the current row.
-                str_id = Me.dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
+                ' The usage check reads the id of each selected row.
+                For Each sel_row As DataGridViewRow In Me.dgv_list.SelectedRows
+                str_id = sel_row.Cells("dgv_list_col_id").Value.ToString
 
                 ' A language can appear as source (id_lng_s) or target (id_lng_t) on a detail
                 ' line, and a nonzero id_est marks the line as part of an estimate. For id 3 the
@@ -177,6 +178,7 @@ Public Class frm_tbl_lng
                     Me.dgv_list.ClearSelection()
                     Exit Sub
                 End If
+                Next
 
             Catch ex As Exception
                 Call msg.sub_msg_000("frm_tbl_lng / bt_delete - checks", Err.Description, gstr_appli)
