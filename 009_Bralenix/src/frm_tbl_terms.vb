@@ -495,7 +495,7 @@ Public Class frm_tbl_terms
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
 
         ' --- Id_terms = Id_terms_max + 1
-        If ds.tbl_terms.Rows.Count = 0 Then
+        If ds.tbl_terms.Select().Length = 0 Then
 
             ' --- First id
             e.Row.Cells("dgv_list_col_id").Value = 1
