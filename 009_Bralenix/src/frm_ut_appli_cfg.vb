@@ -5,8 +5,7 @@ Imports Bralenix.m_varsys
 ''' </summary>
 Public Class frm_ut_appli_cfg
     ''' <summary>
-    ''' Settings read at load. Cancel puts the lists back to these, and they are not updated after a
-    ''' save.
+    ''' Settings read at load and refreshed after each save. Cancel puts the lists back to these.
     ''' </summary>
     Dim i_corpnb, i_vat, i_vat_ex, i_term, i_profil, i_acc As Integer
 
@@ -133,6 +132,12 @@ Public Class frm_ut_appli_cfg
                 My.Settings.st_acc = CInt(lst_acount.SelectedValue)
             End If
             My.Settings.Save()
+            i_corpnb = My.Settings.st_appli_leg
+            i_vat = My.Settings.st_vat
+            i_vat_ex = My.Settings.st_vat_ex
+            i_term = My.Settings.st_term
+            i_profil = My.Settings.st_prs
+            i_acc = My.Settings.st_acc
             sub_bt(False)
         Catch ex As Exception
             msg.sub_msg_000("frm_ut_appli_cfg / bt_validate", Err.Description, gstr_appli)
