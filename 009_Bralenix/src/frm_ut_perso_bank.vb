@@ -329,7 +329,8 @@ Public Class frm_ut_perso_bank
             m_bnd.adpt_acc.Fill(m_bnd.ds.tbl_acc)
 
             ' clear the datagridview from empty rows better than donig it by hand
-            For Each dgv_row As DataGridViewRow In dgv_list.Rows
+            For i As Integer = dgv_list.Rows.Count - 1 To 0 Step -1
+                Dim dgv_row As DataGridViewRow = dgv_list.Rows(i)
                 If dgv_row.Cells("dgv_list_col_1").Value = String.Empty _
                     And dgv_row.Cells("dgv_list_col_2").Value = String.Empty _
                     And dgv_row.Cells("dgv_list_col_3").Value = String.Empty _
@@ -416,7 +417,7 @@ Public Class frm_ut_perso_bank
                 End If
 
                 ' select the rows in inv table with the current bank account id
-                m_bnd.bnds_inv.Filter = "[inv_vat] = '" & str_id & "'"
+                m_bnd.bnds_inv.Filter = "[id_acc] = '" & str_id & "'"
 
                 ' number of row selected
                 x = m_bnd.bnds_inv.Count
