@@ -223,6 +223,7 @@ Public Class lst_customers
     Private Sub dgv_list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list.DoubleClick
 
         '===== variable for source form identification
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
 
         '===== usgn_und
