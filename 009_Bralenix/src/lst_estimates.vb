@@ -211,6 +211,7 @@ Public Class lst_estimates
 
     Private Sub dgv_list_DoubleClick(sender As Object, e As System.EventArgs) Handles dgv_list.DoubleClick
         ' The id column is hidden but still holds the key passed to frm_estimates_cst.
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
         sub_open_modal(frm_estimates_cst)
         dgv_list.ClearSelection()
