@@ -345,6 +345,7 @@ Public Class lst_invoices
 
     Private Sub dgv_list_DoubleClick(sender As Object, e As EventArgs) Handles dgv_list.DoubleClick
 
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         m_varsys.gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
         m_functions.sub_open_modal(frm_invoices_cst)
 
