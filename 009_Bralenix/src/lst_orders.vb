@@ -348,6 +348,7 @@ Public Class lst_orders
     End Sub
 
     Private Sub dgv_list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list.DoubleClick
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         m_varsys.gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
 
         m_functions.sub_open_modal(frm_orders_cst)
@@ -406,6 +407,9 @@ Public Class lst_orders
                 End If
 
             Case "dgv_list_2_col_2"
+                ' While the date is still being typed the cell stays in edit mode; the value is
+                ' checked once the edit ends and the cell is no longer dirty.
+                If dgv_list_2.IsCurrentCellDirty Then Exit Sub
                 dgv_list_2.EndEdit()
 
                 ' Any parseable date ticks the box and is rewritten as a short date. Anything else
