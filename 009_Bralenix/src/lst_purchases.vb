@@ -334,6 +334,7 @@ Public Class lst_purchases
 
     Private Sub dgv_list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list.DoubleClick
         ' The row id is handed over through gstr_pass_1. FormClosed clears it again.
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
         sub_open_modal(frm_purchases_cst)
         dgv_list.ClearSelection()
