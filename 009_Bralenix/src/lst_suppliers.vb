@@ -27,6 +27,7 @@ Public Class lst_suppliers
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         ' AFFICHAGE RAPPORT
