@@ -2021,7 +2021,7 @@ Module m_colors
             ' designer left on it.
             .txt_customer.ForeColor = .txt_1.ForeColor
             .txt_contact.ForeColor = .txt_1.ForeColor
-            .txt_totalht.ForeColor = m_varsys.dsgn.clr_txt_totalttc
+            .txt_totalht.ForeColor = m_varsys.dsgn.clr_txt_totalht
             .txt_order_nb.ForeColor = m_varsys.dsgn.clr_txt_ref
             .lbl_detail_total.ForeColor = m_varsys.dsgn.clr_txt_total
 
@@ -2449,12 +2449,12 @@ Module m_colors
 
             If TypeOf ctrl Is TextBox Then
                 ctrl.ForeColor = m_varsys.dsgn.clr_txt_fr
-                ctrl.BackColor = frm_ut_perso.BackColor
+                ctrl.BackColor = frm_ut_perso_add.BackColor
             End If
 
             If TypeOf ctrl Is ComboBox Then
                 ctrl.ForeColor = m_varsys.dsgn.clr_txt_fr
-                ctrl.BackColor = frm_ut_perso.BackColor
+                ctrl.BackColor = frm_ut_perso_add.BackColor
             End If
 
         Next
