@@ -291,7 +291,7 @@ Partial Module m_design
             dsgn.sub_dsgn_bt_info(.bt_prch)
 
             .bt_prch.Parent = .tbp_02
-            .bt_prch.Location = New Point(.lbl_costs_main.Left, .lbl_costs_main.Top + .dgv_detail_costs.Height + 15)
+            .bt_prch.Location = New Point(.lbl_costs_main.Left, .lbl_costs_main.Top + .lbl_costs_main.Height + .dgv_detail_costs.Height)
 
             int_w = .dgv_detail.Width
 
