@@ -272,7 +272,7 @@ Partial Module m_design
             .dgv_detail_costs.Parent = .tbp_02
             .dgv_detail_costs.Location = New Point(.lbl_costs_main.Left, .lbl_costs_main.Top + .lbl_costs_main.Height)
             .dgv_detail_costs.Width = .lbl_costs_main.Width
-            .dgv_detail_costs.Height = .tbp_02.Height - .dgv_detail_costs.Top + 10
+            .dgv_detail_costs.Height = .tbp_02.Height - .dgv_detail_costs.Top - 30
             .lbl_detail_costs_total.Parent = .tbp_02
             .lbl_detail_costs_total.Location = New Point(.dgv_detail_costs.Left + .dgv_detail_costs.Width - .lbl_detail_costs_total.Width, .dgv_detail_costs.Top + .dgv_detail_costs.Height + 5)
 
