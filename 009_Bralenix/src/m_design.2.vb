@@ -214,7 +214,7 @@ Partial Module m_design
             .pnl_legal.Width = .lbl_legal.Width - 50
             .pnl_legal.Height = 180
             .lbl_siret.Location = New Point(0, 0)
-            .lbl_siret.Width = .pnl_legal.Width * 0.25
+            .lbl_siret.Width = .pnl_legal.Width * 0.2
             .lbl_vat.Location = New Point(0, 25)
             .lbl_vat.Width = .lbl_siret.Width
             .lbl_urssaf.Location = New Point(0, 50)
