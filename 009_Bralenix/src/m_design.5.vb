@@ -150,7 +150,7 @@ Partial Module m_design
             ' Months 1 to 12 at one step each. The 0.5 start leaves half a slot before January.
             ' Labels show as two digits, e.g. 01.
             .chart_m.ChartAreas(0).AxisX.Minimum = 0.5
-            .chart_m.ChartAreas(0).AxisX.Maximum = 12
+            .chart_m.ChartAreas(0).AxisX.Maximum = 12.5
             .chart_m.ChartAreas(0).AxisX.Interval = 1
             .chart_m.ChartAreas(0).AxisX.LabelStyle.Format = "00"
 
