@@ -205,7 +205,7 @@ Partial Module m_design
             .lbl_legal_note.Width = .lbl_siret.Width
 
             .txt_siret.Location = New Point(.lbl_siret.Width + 10, .lbl_siret.Top)
-            .txt_siret.Width = .pnl_legal.Width * 0.8 - 10
+            .txt_siret.Width = .pnl_legal.Width * 0.75 - 10
             .txt_vat.Location = New Point(.txt_siret.Left, .lbl_vat.Top)
             .txt_vat.Width = .txt_siret.Width
             .txt_urssaf.Location = New Point(.txt_siret.Left, .lbl_urssaf.Top)
