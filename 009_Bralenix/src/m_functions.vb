@@ -15,8 +15,8 @@ Module m_functions
             ' ParentForm refers to frm_01_mdi only once MdiParent is set on the line above.
             lfrm_open.ParentForm.Text = gstr_appli
             lfrm_open.Text = ""
-            ' Needs an active child. With none, this throws and the catch opens frm_start.
-            frm_01_mdi.ActiveMdiChild.Close()
+            ' Closes the active child, if there is one.
+            If frm_01_mdi.ActiveMdiChild IsNot Nothing Then frm_01_mdi.ActiveMdiChild.Close()
             ' Mono (a host fault): a minimized MDI child is parked off screen and stays there once its Shown
             ' maximizes it, so it opens in its normal state here.
             If Type.GetType("Mono.Runtime") Is Nothing Then lfrm_open.WindowState = FormWindowState.Minimized
@@ -91,17 +91,19 @@ Module m_functions
 
                 Try
 
-                    ' Every phone row opens its own row whatever its id_cust. A 0 in id_fax,
+                    ' Every phone row of a customer opens its own row. A 0 in id_fax,
                     ' id_mobil or id_mail marks a free slot, and the loops below search for
                     ' exactly that 0.
                     For Each lrow_p As ds_frm.tbl_phoneRow In ds.tbl_phone.Rows
-                        Dim lrow_n As ds_lst.tbl_pmfe_custRow = ds_list.tbl_pmfe_cust.Newtbl_pmfe_custRow
-                        lrow_n.id_cust = lrow_p.id_cust
-                        lrow_n.id_phone = lrow_p.id_phone
-                        lrow_n.id_fax = 0
-                        lrow_n.id_mobil = 0
-                        lrow_n.id_mail = 0
-                        ds_list.tbl_pmfe_cust.Rows.Add(lrow_n)
+                        If lrow_p.id_cust > 0 Then
+                            Dim lrow_n As ds_lst.tbl_pmfe_custRow = ds_list.tbl_pmfe_cust.Newtbl_pmfe_custRow
+                            lrow_n.id_cust = lrow_p.id_cust
+                            lrow_n.id_phone = lrow_p.id_phone
+                            lrow_n.id_fax = 0
+                            lrow_n.id_mobil = 0
+                            lrow_n.id_mail = 0
+                            ds_list.tbl_pmfe_cust.Rows.Add(lrow_n)
+                        End If
                     Next
 
                     For Each lrow_f As ds_frm.tbl_faxRow In ds.tbl_fax.Rows
@@ -194,13 +196,15 @@ Module m_functions
                 Try
 
                     For Each lrow_p As ds_frm.tbl_phoneRow In ds.tbl_phone.Rows
-                        Dim lrow_n As ds_lst.tbl_pmfe_suppRow = ds_list.tbl_pmfe_supp.Newtbl_pmfe_suppRow
-                        lrow_n.id_supp = lrow_p.id_supp
-                        lrow_n.id_phone = lrow_p.id_phone
-                        lrow_n.id_fax = 0
-                        lrow_n.id_mobil = 0
-                        lrow_n.id_mail = 0
-                        ds_list.tbl_pmfe_supp.Rows.Add(lrow_n)
+                        If lrow_p.id_supp > 0 Then
+                            Dim lrow_n As ds_lst.tbl_pmfe_suppRow = ds_list.tbl_pmfe_supp.Newtbl_pmfe_suppRow
+                            lrow_n.id_supp = lrow_p.id_supp
+                            lrow_n.id_phone = lrow_p.id_phone
+                            lrow_n.id_fax = 0
+                            lrow_n.id_mobil = 0
+                            lrow_n.id_mail = 0
+                            ds_list.tbl_pmfe_supp.Rows.Add(lrow_n)
+                        End If
                     Next
 
                     For Each lrow_f As ds_frm.tbl_faxRow In ds.tbl_fax.Rows
@@ -431,7 +435,7 @@ Module m_functions
             msg.sub_msg_000("m_functions / sub_db_clear - delete",
                                Err.Description,
                                gstr_appli)
-            conn_sql.Close()
+            If conn_sql IsNot Nothing Then conn_sql.Close()
             conn_sql = Nothing
         End Try
 
