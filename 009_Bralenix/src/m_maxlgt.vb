@@ -398,7 +398,7 @@ Module m_maxlgt
     End Sub
 
     Friend Sub sub_maxlgt_supp_mdf()
-        With frm_suppliers_add
+        With frm_suppliers_mdf
             .txt_rdate.MaxLength = 20
             .txt_1.MaxLength = 50
             .txt_2.MaxLength = 50
