@@ -79,4 +79,25 @@ Public Class UpdaterTests
         frm.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub A_download_that_fails_shows_its_error_and_then_OK_to_close_the_updater()
+        ' the update missing where the link points (as a server answering 404)
+        Updater.m_variables.gstr_path = str_app
+        Updater.m_variables.gstr_link = New Uri(Path.Combine(str_app, "web") & "/").AbsoluteUri
+        Updater.m_variables.sub_lng_init("EN")
+
+        AnswerDialogs()
+        Dim frm As Form = Updater.My.MyProject.Forms.frm_updt
+        frm.Show()
+        Dim t_end As Date = Now.AddSeconds(20)
+        Do Until frm.Controls("bt_ok").Visible Or Now > t_end
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(frm.Controls("bt_ok").Visible)
+        Assert.Equal(1, Shown.Count)
+        Assert.Equal("01/01/2020", File.ReadAllText(Path.Combine(str_app, "vrs.txt")))
+        frm.Dispose()
+    End Sub
+
 End Class
