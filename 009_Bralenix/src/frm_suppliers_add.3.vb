@@ -132,6 +132,7 @@ Partial Public Class frm_suppliers_add
             '/ Affichage du message d'erreur
             '/ ---------------------------------------------------------------
             msg.sub_msg_000("frm_suppliers_add / bt_validate", Err.Description, gstr_appli)
+            frm_suppliers.lst_listing.Visible() = True
             '/ ---------------------------------------------------------------
 
             '/ annulation de l'insertion du nouvel enregistrement
