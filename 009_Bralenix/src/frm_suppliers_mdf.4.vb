@@ -182,6 +182,7 @@ Partial Public Class frm_suppliers_mdf
 
         Catch ex As Exception
             msg.sub_msg_000("frm_suppliers_mdf / bt_validate", Err.Description, gstr_appli)
+            frm_suppliers.lst_listing.Visible = True
             ' Any failure while saving, sorting or setting labels is reported with
             ' Err.Description, and sub_cancel runs instead of Me.Close.
             sub_cancel()
