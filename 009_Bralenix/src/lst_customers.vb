@@ -43,7 +43,7 @@ Public Class lst_customers
         '= clr: reinitialize error variable after any use
         '=====================================================================
         '===== if errors, close
-        If gstr_error = "error" Then gstr_error = "" : Me.Close()
+        If gstr_error = "error" Then gstr_error = "" : Me.Close() : Exit Sub
 
         '===== report viewer
         rpv.RefreshReport()      'nothing in the first place
