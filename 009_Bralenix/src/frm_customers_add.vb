@@ -37,6 +37,7 @@ Public Class frm_customers_add
         If m_varsys.gstr_error = "error" Then
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         sub_dft_values()
