@@ -50,6 +50,7 @@ Partial Public Class frm_customers_mdf
         If m_varsys.gstr_error = "error" Then
             m_varsys.gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         '------------------------------------------------------------------------------------------------------------------
