@@ -26,10 +26,11 @@ Partial Public Class frm_suppliers_mdf
         sub_start()
         bnds_cont.Sort = "id_cont" ' Mono (a host fault): as in the add form, a contact ended by Return, sorted in by name before the others, moved the rows under the grid's current cell and the click put back (a click edited another contact); sorted by name again once saved
         ' sub_start flags failure through gstr_error; it is cleared before closing so the next
-        ' form does not see it. Close does not leave this method, so the steps below still run.
+        ' form does not see it.
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
         sub_flt(gstr_pass_1)
         ' Only "y" or "n" set the direct-supplier box; any other value leaves it as designed.
