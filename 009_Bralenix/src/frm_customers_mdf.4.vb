@@ -46,7 +46,7 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub dgv_phone_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_phone.DefaultValuesNeeded
         ' Default Data Grid Flag
-        If m_bnd.ds.tbl_phone.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_phone.Compute("Max(id_phone)", Nothing)) Then
             e.Row.Cells("dgv_phone_col_id").Value = 1
         Else
             Dim row_result As Integer = CInt(m_bnd.ds.tbl_phone.Compute("Max(id_phone)", Nothing))
@@ -60,7 +60,7 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub dgv_contacts_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_contacts.DefaultValuesNeeded
         ' Default Data Grid Flag
-        If m_bnd.ds.tbl_cont.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_cont.Compute("Max(id_cont)", Nothing)) Then
             e.Row.Cells("dgv_contacts_col_id").Value = 1
         Else
             Dim row_result As Integer = CInt(m_bnd.ds.tbl_cont.Compute("Max(id_cont)", Nothing))
@@ -74,7 +74,7 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub dgv_leg_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_leg.DefaultValuesNeeded
         ' Default Data Grid Flag
-        If m_bnd.ds.tbl_leg.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_leg.Compute("Max(id_leg)", Nothing)) Then
             e.Row.Cells("leg_id_leg").Value = 1
         Else
             Dim row_result As Integer = CInt(m_bnd.ds.tbl_leg.Compute("Max(id_leg)", Nothing))
@@ -88,7 +88,7 @@ Partial Public Class frm_customers_mdf
     ''' </summary>
     Private Sub dgv_bnk_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_bnk.DefaultValuesNeeded
         ' Default Data Grid Flag
-        If m_bnd.ds.tbl_bnk.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_bnk.Compute("Max(id_bnk)", Nothing)) Then
             e.Row.Cells("bnk_id").Value = 1
         Else
             Dim row_result As Integer = CInt(m_bnd.ds.tbl_bnk.Compute("Max(id_bnk)", Nothing))
