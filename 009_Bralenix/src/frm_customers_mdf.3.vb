@@ -596,7 +596,7 @@ Partial Public Class frm_customers_mdf
         Dim int_newid As Integer
 
         ' On an empty table the first id is 1.
-        If ds.tbl_addr.Rows.Count = 0 Then
+        If IsDBNull(ds.tbl_addr.Compute("Max(id_addr)", Nothing)) Then
             e.Row.Cells("addr_id").Value = 1
         Else
             ' The new id is one above the highest id in the whole dataset table, not just this
@@ -612,7 +612,7 @@ Partial Public Class frm_customers_mdf
 
         Dim int_newid As Integer
 
-        If ds.tbl_faddr.Rows.Count = 0 Then
+        If IsDBNull(ds.tbl_faddr.Compute("Max(id_faddr)", Nothing)) Then
             e.Row.Cells("faddr_id").Value = 1
         Else
             int_newid = ds.tbl_faddr.Compute("Max(id_faddr)", Nothing)
@@ -626,7 +626,7 @@ Partial Public Class frm_customers_mdf
 
         Dim int_newid As Integer
 
-        If ds.tbl_fax.Rows.Count = 0 Then
+        If IsDBNull(ds.tbl_fax.Compute("Max(id_fax)", Nothing)) Then
             e.Row.Cells("dgv_fax_col_id").Value = 1
         Else
             int_newid = ds.tbl_fax.Compute("Max(id_fax)", Nothing)
@@ -640,7 +640,7 @@ Partial Public Class frm_customers_mdf
 
         Dim int_newid As Integer
 
-        If ds.tbl_mail.Rows.Count = 0 Then
+        If IsDBNull(ds.tbl_mail.Compute("Max(id_mail)", Nothing)) Then
             e.Row.Cells("dgv_mail_col_id").Value = 1
         Else
             int_newid = ds.tbl_mail.Compute("Max(id_mail)", Nothing)
