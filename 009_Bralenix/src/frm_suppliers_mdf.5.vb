@@ -16,7 +16,7 @@ Partial Public Class frm_suppliers_mdf
     Private Sub dgv_addr_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_addr.DefaultValuesNeeded
         ' Compute("Max(...)") on an empty table gives DBNull, and CInt would throw on that, so an
         ' empty table starts at 1.
-        If m_bnd.ds.tbl_addr.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_addr.Compute("Max(id_addr)", Nothing)) Then
             e.Row.Cells("addr_id").Value = 1
         Else
             ' Max runs over the whole table, not the filtered view, so the number is past every id
@@ -30,7 +30,7 @@ Partial Public Class frm_suppliers_mdf
     Private Sub dgv_fax_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_fax.DefaultValuesNeeded
         ' The same rule as for addresses: 1 when the table is empty, otherwise the table maximum
         ' plus one.
-        If m_bnd.ds.tbl_fax.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_fax.Compute("Max(id_fax)", Nothing)) Then
             e.Row.Cells("dgv_fax_col_id").Value = 1
         Else
             Dim max_id_fax As Integer = CInt(m_bnd.ds.tbl_fax.Compute("Max(id_fax)", Nothing))
@@ -40,7 +40,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_mail_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_mail.DefaultValuesNeeded
-        If m_bnd.ds.tbl_mail.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_mail.Compute("Max(id_mail)", Nothing)) Then
             e.Row.Cells("dgv_mail_col_id").Value = 1
         Else
             Dim max_id_mail As Integer = CInt(m_bnd.ds.tbl_mail.Compute("Max(id_mail)", Nothing))
@@ -50,7 +50,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_mobil_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_mobil.DefaultValuesNeeded
-        If m_bnd.ds.tbl_mobil.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_mobil.Compute("Max(id_mobil)", Nothing)) Then
             e.Row.Cells("dgv_mobil_col_id").Value = 1
         Else
             Dim max_id_mobil As Integer = CInt(m_bnd.ds.tbl_mobil.Compute("Max(id_mobil)", Nothing))
@@ -60,7 +60,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_phone_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_phone.DefaultValuesNeeded
-        If m_bnd.ds.tbl_phone.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_phone.Compute("Max(id_phone)", Nothing)) Then
             e.Row.Cells("dgv_phone_col_id").Value = 1
         Else
             Dim max_id_phone As Integer = CInt(m_bnd.ds.tbl_phone.Compute("Max(id_phone)", Nothing))
@@ -70,7 +70,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_contacts_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_contacts.DefaultValuesNeeded
-        If m_bnd.ds.tbl_cont.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_cont.Compute("Max(id_cont)", Nothing)) Then
             e.Row.Cells("dgv_contacts_col_id").Value = 1
         Else
             Dim max_id_cont As Integer = CInt(m_bnd.ds.tbl_cont.Compute("Max(id_cont)", Nothing))
@@ -80,7 +80,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_leg_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_leg.DefaultValuesNeeded
-        If m_bnd.ds.tbl_leg.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_leg.Compute("Max(id_leg)", Nothing)) Then
             e.Row.Cells("leg_id_leg").Value = 1
         Else
             Dim max_id_leg As Integer = CInt(m_bnd.ds.tbl_leg.Compute("Max(id_leg)", Nothing))
@@ -90,7 +90,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_bnk_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_bnk.DefaultValuesNeeded
-        If m_bnd.ds.tbl_bnk.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_bnk.Compute("Max(id_bnk)", Nothing)) Then
             e.Row.Cells("bnk_id").Value = 1
         Else
             Dim max_id_bnk As Integer = CInt(m_bnd.ds.tbl_bnk.Compute("Max(id_bnk)", Nothing))
@@ -100,7 +100,7 @@ Partial Public Class frm_suppliers_mdf
     End Sub
 
     Private Sub dgv_services_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgv_services.DefaultValuesNeeded
-        If m_bnd.ds.tbl_srv.Rows.Count = 0 Then
+        If IsDBNull(m_bnd.ds.tbl_srv.Compute("Max(id_srv)", Nothing)) Then
             e.Row.Cells("dgv_services_col_id").Value = 1
         Else
             Dim max_id_srv As Integer = CInt(m_bnd.ds.tbl_srv.Compute("Max(id_srv)", Nothing))
