@@ -387,6 +387,14 @@ Public Class CustomerSupplierTests
         lst.dgv_list.CurrentCell = lst.dgv_list.Rows(0).Cells("dgv_list_col_1")
         GetType(lst_customers).GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
         Assert.Equal("0001 Acme", str_card)
+
+        ' Occasional lists none: a double click on the empty list opens nothing (it threw, no row being current).
+        lst.rb_list_3.PerformClick() : Application.DoEvents()
+        str_card = Nothing
+        AddHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+        GetType(lst_customers).GetMethod("dgv_list_DoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lst, {Nothing, Nothing})
+        RemoveHandler Bralenix.My.MyProject.Forms.frm_customers_cst.Shown, h
+        Assert.Null(str_card)
         lst.Close() : frm_c.Close()
     End Sub
 
