@@ -164,7 +164,7 @@ Partial Public Class frm_orders_mdf
                 vstr_year = "AAA"
             End If
 
-            If Integer.TryParse(vstr_year, vint_nb) = False Then
+            If Integer.TryParse(vstr_year, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, vint_nb) = False Then
                 m_varsys.msg.sub_msg_014(m_varsys.gstr_appli)
                 txt_1.Focus()
                 txt_1.Text = str_ord_nb
