@@ -610,6 +610,8 @@ Partial Public Class frm_orders_mdf
             m_varsys.msg.sub_msg_000("frm_orders_mdf / bt_validate", _
             Err.Description, m_varsys.gstr_appli)
             ' On any error during the save, the edit is cancelled and the form stays open.
+            frm_orders.lst_listing.Visible = True
+            frm_orders.lst_year.Visible = True
             bt_cancel.PerformClick()
             Exit Sub
         End Try
