@@ -534,7 +534,7 @@ Public Class frm_estimates
                 _dgv_sum = m_varsys.fnc.f_dgv_sum_column(dgv_detail, _row_index)
                 ' f_dgv_sum_column returns its result as a string; anything else is shown as an
                 ' error message and the total is set to 0.
-                If IsNumeric(CDbl(_dgv_sum)) Then
+                If IsNumeric(_dgv_sum) Then
                     lbl_detail_total.Text = FormatNumber(_dgv_sum, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", _dgv_sum, m_varsys.gstr_appli)
