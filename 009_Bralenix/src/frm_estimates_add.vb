@@ -520,7 +520,7 @@ Public Class frm_estimates_add
                 ' Line totals are summed into both total fields. For example, 180 and 45.5 give
                 ' 225.50 in the current number format. Any exception cancels the whole form.
                 Dim str_ttc As String = fnc.f_dgv_sum_column(dgv_detail, int_ttc)
-                If IsNumeric(CDbl(str_ttc)) Then
+                If IsNumeric(str_ttc) Then
                     lbl_detail_total.Text = FormatNumber(str_ttc, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_ttc, gstr_appli)
