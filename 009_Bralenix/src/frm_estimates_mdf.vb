@@ -83,9 +83,7 @@ Public Class frm_estimates_mdf
             If dgv_detail.Rows.Count > 0 Then
                 Dim int_col_total As Integer = dgv_detail.Columns("col_total").Index
                 Dim str_sum_total As String = fnc.f_dgv_sum_column(dgv_detail, int_col_total)
-                ' A non-numeric sum makes CDbl throw, which goes to the Catch and resets
-                ' txt_totalht to 0.00.
-                If IsNumeric(CDbl(str_sum_total)) = True Then
+                If IsNumeric(str_sum_total) = True Then
                     lbl_detail_total.Text = FormatNumber(str_sum_total, 2)
                 Else
                     msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_sum_total, gstr_appli) : lbl_detail_total.Text = FormatNumber("0", 2) : Exit Sub
