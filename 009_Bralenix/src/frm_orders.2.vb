@@ -609,7 +609,7 @@ Partial Public Class frm_orders
                 str_sum = m_varsys.fnc.f_dgv_sum_column(dgv_detail, int_col)
 
                 ' See result
-                If IsNumeric(CDbl(str_sum)) = True Then
+                If IsNumeric(str_sum) = True Then
                     lbl_detail_total.Text = FormatNumber(str_sum, 2)
                 Else
                     ' Advise
@@ -631,7 +631,7 @@ Partial Public Class frm_orders
                 str_sum_costs = m_varsys.fnc.f_dgv_sum_column(dgv_detail_costs, int_col)
 
                 ' See result
-                If IsNumeric(CDbl(str_sum_costs)) = True Then
+                If IsNumeric(str_sum_costs) = True Then
                     lbl_detail_costs_total.Text = FormatNumber(str_sum_costs, 2)
                 Else
                     ' Advise
