@@ -29,7 +29,7 @@ Public Class frm_estimates_add
 
         m_bnd.bnds_dtl.Filter = "[id_est] = '-1'" ' Mono (a host fault): the grid binds to no lines, as frm_orders_add's; bound to the lines shown (none: an older year's estimate with no line), then refiltered onto this year's first estimate's and the new one's, it kept a current row no longer its own: a line's Service picked ended the program, or the line typed was stored with no estimate
         sub_start()
-        If gstr_error = "error" Then gstr_error = "" : Me.Close()
+        If gstr_error = "error" Then gstr_error = "" : Me.Close() : Exit Sub
         str_est_flt = m_bnd.bnds_est.Filter.ToString
 
         sub_dft_values()
