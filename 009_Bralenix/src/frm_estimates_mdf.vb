@@ -142,7 +142,7 @@ Public Class frm_estimates_mdf
         sub_dsgn_estimates_mdf()
         sub_start()
         ' The global flag is cleared before closing so it does not carry over to the next form.
-        If gstr_error = "error" Then gstr_error = "" : Me.Close()
+        If gstr_error = "error" Then gstr_error = "" : Me.Close() : Exit Sub
 
         ' gstr_pass_1 carries the estimate id. str_est_nb and str_id_est are taken after
         ' filtering, so they hold the estimate as loaded and are the values every later restore
