@@ -337,6 +337,21 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Add: a number with a space among its last three characters is refused as one not ending in three digits.
+    <Fact>
+    Public Sub An_order_number_with_a_space_among_its_last_three_characters_is_refused()
+        Dim frm As frm_orders = f_open(2)
+        Dim lst_rslt As New List(Of String)
+        sub_add_ord("Website", Sub(add)
+                                   Dim str_nb As String = add.txt_1.Text
+                                   TestSupport.AnswerDialogs()
+                                   add.txt_1.Text = str_nb.Substring(0, str_nb.Length - 3) & " 12" : add.txt_1_Validated(Nothing, Nothing)
+                                   lst_rslt.AddRange({CStr(add.txt_1.Text = str_nb), String.Join("|", TestSupport.Shown)})
+                               End Sub)
+        Assert.Equal({"True", "The last 3 characters must be numbers."}, lst_rslt)
+        frm.Close()
+    End Sub
+
     <Fact>
     Public Sub A_service_picked_by_keyboard_on_an_order_line_is_stored_as_its_id()
         Dim frm As frm_orders = f_open(2)
