@@ -352,6 +352,27 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Lists › Orders: a double-click on the list filtered to no order (none delivered) opens nothing.
+    <Fact>
+    Public Sub A_double_click_on_the_orders_list_filtered_empty_opens_nothing()
+        Dim frm As frm_orders = f_open(2)
+        sub_add_ord("Website")
+        Dim str_rslt As String = ""
+        sub_on_shown("lst_orders", Sub(f As lst_orders)
+                                       f.rb_list_2.PerformClick()
+                                       Try
+                                           f.GetType().GetMethod("dgv_list_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.dgv_list, EventArgs.Empty})
+                                           str_rslt = f.dgv_list.Rows.Count & " " & Application.OpenForms.Cast(Of Form).Any(Function(x) x.Name = "frm_orders_cst")
+                                       Catch ex As TargetInvocationException
+                                           str_rslt = ex.InnerException.GetType().Name
+                                       End Try
+                                       f.Close()
+                                   End Sub)
+        Bralenix.My.MyProject.Forms.frm_01_mdi.AppMenu_ord.PerformClick()
+        Assert.Equal("0 False", str_rslt)
+        frm.Close()
+    End Sub
+
     <Fact>
     Public Sub A_service_picked_by_keyboard_on_an_order_line_is_stored_as_its_id()
         Dim frm As frm_orders = f_open(2)
