@@ -323,6 +323,7 @@ Public Class frm_purchases_mdf
 
         ' An empty paid date falls back to "d" when the done date still holds a date.
         If Trim(txt_paid.Text) = String.Empty Then
+            bt_cur.Visible = True
             If IsDate(txt_done_date.Text) Then
                 h_lbl_flt.Text = "d"
             Else
@@ -374,6 +375,7 @@ Public Class frm_purchases_mdf
             e.Graphics.FillRectangle(blsh_surf, e.Bounds)
 
         End If
+        blsh_surf.Dispose()
 
         Using blsh_text As New SolidBrush(dsgn.clr_mail)
 
@@ -489,7 +491,7 @@ Public Class frm_purchases_mdf
     End Sub
 
     Private Sub dgv_detail_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgv_detail.DataError
-        MsgBox("DataError : " & Err.Description)
+        MsgBox("DataError : " & If(e.Exception IsNot Nothing, e.Exception.Message, ""))
     End Sub
 
 #End Region
