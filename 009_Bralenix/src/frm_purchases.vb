@@ -297,6 +297,7 @@ Public Class frm_purchases
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(clr_brush1, e.Bounds)
         End If
+        clr_brush1.Dispose()
         ' change font color
 
         Using clr_brush2 As New SolidBrush(m_varsys.dsgn.clr_mail)
