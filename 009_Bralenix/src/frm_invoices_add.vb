@@ -77,7 +77,7 @@ Public Class frm_invoices_add
             If str3.Contains("-") OrElse str3.Contains("+") _
             OrElse str3.Contains("/") OrElse str3.Contains("*") Then : str3 = "AAA" : End If    'SIGN CONTROLS
             Dim intlast3 As Integer
-            If Integer.TryParse(str3, intlast3) = False Then        'MUST BE INT
+            If Integer.TryParse(str3, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, intlast3) = False Then        'MUST BE INT
                 msg.sub_msg_014(gstr_appli)
                 txt_1.Focus() : txt_1.Text = str_inv_nb : Exit Sub
             End If
