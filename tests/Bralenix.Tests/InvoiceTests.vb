@@ -571,4 +571,34 @@ Public Class InvoiceTests
         Assert.Equal(str_other, String.Join("|", m_bnd.adpt_inv.GetData().FindByid_inv(2).ItemArray))
     End Sub
 
+    ' Invoices › Modify of an invoice with a delivery address: unticked then ticked again, it is saved with that address.
+    <Fact>
+    Public Sub A_delivery_address_unticked_then_ticked_again_in_Modify_stays_on_the_invoice()
+        sub_data()
+        Dim row_faddr = m_bnd.ds.tbl_faddr.NewRow()
+        row_faddr("id_cust") = m_bnd.ds.tbl_cust.Rows(0)("id_cust") : row_faddr("id_supp") = 0 : row_faddr("faddr_1") = "9 Dock Rd" : row_faddr("faddr_city") = "Port"
+        m_bnd.ds.tbl_faddr.Rows.Add(row_faddr)
+        m_records.sub_cust_updt()
+        Dim int_faddr As Integer = m_bnd.ds.tbl_faddr.Rows(0)("id_faddr")
+        TestSupport.AnswerDialogs()
+        sub_invoicing("bt_separate", 1, , 1)
+        Dim tbl_inv = m_bnd.adpt_inv.GetData()
+        tbl_inv(0).id_faddr = int_faddr
+        m_bnd.adpt_inv.Update(tbl_inv)
+        m_records.sub_inv_updt()
+        Fm.frm_start.bt_cmd_4.PerformClick()
+        Application.DoEvents()
+        OnShown("frm_invoices_mdf", Sub(f)
+                                        Dim mdf As frm_invoices_mdf = f
+                                        Dim click = mdf.GetType().GetMethod("chk_faddr_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                        For Each bol_checked In {False, True}
+                                            mdf.chk_faddr.Checked = bol_checked
+                                            click.Invoke(mdf, {Nothing, Nothing})
+                                        Next
+                                        mdf.bt_validate.PerformClick()
+                                    End Sub)
+        Fm.frm_invoices.bt_modify.PerformClick()
+        Assert.Equal(int_faddr, m_bnd.adpt_inv.GetData()(0).id_faddr)
+    End Sub
+
 End Class
