@@ -201,6 +201,24 @@ Public Class PurchaseTests
         Assert.Equal({"rpt_prch.rdlc", "rpt_prch.rdlc"}, lst_views)
     End Sub
 
+    ' The purchases list filtered to Delivered with none delivered yet: a double-click on its empty grid opens nothing.
+    <Fact>
+    Public Sub A_double_click_on_the_purchases_list_left_with_no_row_opens_nothing()
+        Dim frm = f_data()
+        sub_add(frm)
+        Dim int_rows As Integer = -1, err As Exception = Nothing
+        OnShown(prj.lst_purchases, Sub(f)
+                                     Dim lst As lst_purchases = f
+                                     lst.rb_list_2_Click(Nothing, Nothing) : int_rows = lst.dgv_list.Rows.Count
+                                     Try : sub_raise(lst, "dgv_list_DoubleClick") : Catch ex As Exception : err = ex : End Try
+                                     lst.bt_close_Click(Nothing, Nothing)
+                                 End Sub)
+        TestSupport.AnswerDialogs()
+        frm.bt_liste_Click(Nothing, Nothing)
+        Assert.Equal(0, int_rows)
+        Assert.Null(err)
+    End Sub
+
     <Fact>
     Public Sub Two_purchases_added_one_after_another_are_stored_as_typed_then_delivered_and_settled_in_bulk()
         Dim frm = f_data()
