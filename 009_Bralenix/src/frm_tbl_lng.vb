@@ -418,7 +418,7 @@ Public Class frm_tbl_lng
         '-------------------------------------------------------------------------------------------------------------------------------------------------------------
         Dim int_next As Integer
 
-        If ds.tbl_lng.Rows.Count = 0 Then
+        If ds.tbl_lng.Select().Length = 0 Then
             ' An empty table starts ids at 1.
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
