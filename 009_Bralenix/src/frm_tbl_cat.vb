@@ -643,7 +643,7 @@ Public Class frm_tbl_cat
         '----------------------------------------
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
 
-        If ds.tbl_cat.Rows.Count = 0 Then
+        If ds.tbl_cat.Select().Length = 0 Then
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
             int_num_cat = ds.tbl_cat.Compute("Max(id_cat)", Nothing)
