@@ -302,7 +302,7 @@ Public Class frm_tbl_cur
     Friend Overrides Sub dgv_list_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
         ' id
-        If ds.tbl_cur.Rows.Count = 0 Then
+        If ds.tbl_cur.Select().Length = 0 Then
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
             Dim max_id As Integer
