@@ -273,7 +273,7 @@ Public Class frm_tbl_acc
 
         ' New row ids are the highest id_acc plus one, so with ids 1, 2 and 5 the new row gets 6.
         ' An empty table starts at 1, because Max over no rows gives no number to add to.
-        If m_bnd.ds.tbl_acc.Rows.Count = 0 Then
+        If m_bnd.ds.tbl_acc.Select().Length = 0 Then
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
             Dim result, record_id As Integer
