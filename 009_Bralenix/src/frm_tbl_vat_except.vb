@@ -303,7 +303,7 @@ Public Class frm_tbl_vat_except
     Friend Overrides Sub dgv_list_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
         'S'il n'y a pas d'enregistrements, le champs id doit prendre la valeur 1
-        If m_bnd.ds.tbl_vat_except.Rows.Count = 0 Then
+        If m_bnd.ds.tbl_vat_except.Select().Length = 0 Then
             ' The first id is 1 when the table is empty. The check counts DataTable rows, not grid
             ' rows.
             e.Row.Cells("dgv_list_col_id").Value = 1
