@@ -304,7 +304,7 @@ Public Class frm_tbl_vat_rate
     '============================================================================================================
     Friend Overrides Sub dgv_list_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
-        If (m_bnd.ds.tbl_vat.Rows.Count = 0) Then
+        If (m_bnd.ds.tbl_vat.Select().Length = 0) Then
             ' An empty table starts numbering at 1.
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
