@@ -394,7 +394,7 @@ Public Class frm_tbl_leg
         MyBase.dgv_list_DefaultValuesNeeded(sender, e)
 
         '▪ incrémenter id
-        If ds.tbl_appli_leg.Rows.Count = 0 Then
+        If ds.tbl_appli_leg.Select().Length = 0 Then
             e.Row.Cells("dgv_list_col_id").Value = 1
         Else
             Dim int_id As Integer
