@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.IO
 Public Class frm_ut_appli
     ''' <summary>
-    ''' Holds the st_pwd_yes value as it was when the form was shown, because cbx_open_pw_Click
+    ''' Holds the st_pwd_yes value as it was when the form was shown or last saved, because cbx_open_pw_Click
     ''' writes the setting at once and cancel must put it back.
     ''' </summary>
     Dim cbx_pwd As String
@@ -192,6 +192,7 @@ Public Class frm_ut_appli
                 My.Settings.st_sign = "No"
             End If
             My.Settings.Save()
+            cbx_pwd = My.Settings.st_pwd_yes
             lbl_counter.Text = lng.str_counter & My.Settings.st_counter
             sub_bt(0)
         Catch ex As Exception
