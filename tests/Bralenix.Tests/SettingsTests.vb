@@ -564,6 +564,40 @@ Public Class SettingsTests
         Assert.Equal({"1 ROW 1", "3 ROW 3", "4 ROW 4"}, ds.Tables(str_tbl).Select("", ds.Tables(str_tbl).Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(int_col)))
     End Sub
 
+    ' Jobs 54, 57, 67, 68: both rows deleted, then Add with no Validate between: the row typed is stored with id 1 (the new
+    ' row's id was read off the rows deleted, Max over none: "Error", and the Add that Cancel gave again ended the program).
+    <Theory>
+    <InlineData("frm_tbl_terms", "tbl_terms", 1)>
+    <InlineData("frm_tbl_vat_except", "tbl_vat_except", 1)>
+    <InlineData("frm_tbl_leg", "tbl_appli_leg", 2)>
+    <InlineData("frm_tbl_acc", "tbl_acc", 1)>
+    Public Sub Row_added_after_every_row_was_deleted_is_stored(str_frm As String, str_tbl As String, int_col As Integer)
+        For i = 1 To 2
+            m_bnd.ds.tbl_terms.Rows.Add(i, "ROW " & i) : m_bnd.ds.tbl_vat_except.Rows.Add(i, "ROW " & i)
+            m_bnd.ds.tbl_appli_leg.Rows.Add(i, Nothing, "ROW " & i) : m_bnd.ds.tbl_acc.Rows.Add(i, "ROW " & i)
+        Next
+        m_bnd.adpt_terms.Update(m_bnd.ds.tbl_terms) : m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
+        m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg) : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown(str_frm, Sub(f)
+                             Dim frm = DirectCast(f, frm_01_cfg), dgv = frm.dgv_list
+                             frm.bt_modify_Click(Nothing, Nothing)
+                             For i = 1 To 2
+                                 dgv.CurrentCell = dgv.Rows(0).Cells(dgv.CurrentCell.ColumnIndex) : dgv.Rows(0).Selected = True : Application.DoEvents()
+                                 Click(frm.bt_delete)
+                             Next
+                             AddRow(frm, "NEW")
+                             lst_msg.AddRange(TestSupport.Shown)
+                         End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(CallByName(Fm, str_frm, CallType.Get))
+        Dim ds As New ds_frm
+        m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
+        Assert.Equal({"1 NEW"}, ds.Tables(str_tbl).Select().Select(Function(r) r(0) & " " & r(int_col)))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
+    End Sub
+
     ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
     ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
     ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five); with nothing
