@@ -184,6 +184,31 @@ Public Class SettingsTests
         Assert.Equal({"1 EUR", "2 USD", "3 AUD"}, tbl.Select("", "id_cur").Select(Function(r) r("id_cur") & " " & r("cur")))
     End Sub
 
+    ' Job 65: Settings, an account chosen and Validate, then Modify and Cancel: the list shows the account saved (it went back
+    ' to the one read as the screen opened).
+    <Fact>
+    Public Sub Settings_cancelled_after_a_save_show_what_was_saved()
+        Dim int_acc As Integer = St.st_acc, str_shown As String = Nothing
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        St.st_acc = 0
+        Mdi()
+        Try
+            OnShown("frm_ut_appli_cfg", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_appli_cfg)
+                                            frm.bt_modify_Click(Nothing, Nothing)
+                                            frm.lst_acount.SelectedIndex = frm.lst_acount.FindStringExact("MAIN")
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                            frm.bt_modify_Click(Nothing, Nothing) : frm.bt_cancel_Click(Nothing, Nothing)
+                                            str_shown = frm.lst_acount.Text
+                                        End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_appli_cfg)
+            Assert.Equal("MAIN", str_shown)
+        Finally
+            St.st_acc = int_acc : St.Save()
+        End Try
+    End Sub
+
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
     ' modified, in the Administration Center are offered in Settings, and the VAT no. and profile chosen
     ' there are kept as the documents' defaults (issue 148: a VAT no. with no company ID was stored as 0).
