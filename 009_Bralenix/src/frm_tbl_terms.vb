@@ -181,8 +181,9 @@ Public Class frm_tbl_terms
 
         Try
 
-            ' --- Current row
-            str_tms = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
+            ' --- Each selected row
+            For Each row In dgv_list.SelectedRows
+            str_tms = row.Cells("dgv_list_col_id").Value.ToString
 
             ' --- Find the number of records which have the same value in other tables
             ' Only invoices whose id_terms equals the selected id are counted, on their table (filtered here, the
@@ -193,6 +194,7 @@ Public Class frm_tbl_terms
                 dgv_list.ClearSelection()
                 Exit Sub
             End If
+            Next
 
         Catch ex As Exception
             msg.sub_msg_000("frm_tbl_terms / bt_delete - checks", Err.Description, gstr_appli)
