@@ -280,7 +280,8 @@ Public Class frm_tbl_cat
             '--------------------------------------------------------------------------------
             Try
                 ' Variable de type string contenant la valeur de la clé primaire, nécessaire pour le filtre de recherche dans la table de détails associée.
-                str_num_cat = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
+                For Each dgr_a As DataGridViewRow In dgv_list.SelectedRows
+                str_num_cat = dgr_a.Cells("dgv_list_col_id").Value.ToString
 
                 ' Filtre de la table des produits commandés pour le numéro de commande=str_num_prj§
                 ' Recherche et calcul du nombre de lignes correspondant aux critères de filtrage.§
@@ -309,6 +310,7 @@ Public Class frm_tbl_cat
                     dgv_list.ClearSelection()
                     Exit Sub
                 End If
+                Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_tbl_cat / bt_delete - checks", Err.Description, gstr_appli)
                 ' When the check fails, nothing is deleted and the grid returns to read-only mode.
