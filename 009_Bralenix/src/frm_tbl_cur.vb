@@ -125,7 +125,8 @@ Public Class frm_tbl_cur
         Try
             ' Single quotes are doubled so the code can sit inside the quoted RowFilter literal;
             ' for example, A'B becomes A''B and matches the stored value A'B.
-            str_cur = dgv_list.CurrentRow.Cells("dgv_list_col_1").FormattedValue.ToString.Replace("'", "''")
+            For Each x As DataGridViewRow In dgv_list.SelectedRows
+            str_cur = x.Cells("dgv_list_col_1").FormattedValue.ToString.Replace("'", "''")
             int_nb_est = ds.tbl_est.Select("[est_cur] = " & "'" & str_cur & "'").Length ' each count on its table: filtered here, the sources the screens share kept the filter (a screen showed another record)
             int_nb_prch = ds.tbl_prch.Select("[prch_cur] = " & "'" & str_cur & "'").Length
             int_nb_inv = ds.tbl_inv.Select("[inv_cur_issued] = " & "'" & str_cur & "'").Length
@@ -137,6 +138,7 @@ Public Class frm_tbl_cur
                 dgv_list.ClearSelection()
                 Exit Sub
             End If
+            Next
         Catch ex As Exception
             msg.sub_msg_000("frm_tbl_cur / bt_delete - checks", Err.Description, gstr_appli)
             ' A failed check leaves the form in cancel mode, with the grid read-only.
