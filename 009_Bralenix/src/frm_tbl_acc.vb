@@ -121,8 +121,9 @@ Public Class frm_tbl_acc
             Dim int_inv_nb As Integer
 
             Try
-                ' Only the current row's id is checked against invoices.
-                str_id_acc_line = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
+                ' Each selected row's id is checked against invoices.
+                For Each row As DataGridViewRow In dgv_list.SelectedRows
+                str_id_acc_line = row.Cells("dgv_list_col_id").Value.ToString
                 ' The number of invoices that use this account, counted on their table (filtered
                 ' here, the invoices screen's source kept the filter).
                 int_inv_nb = m_bnd.ds.tbl_inv.Select("[id_acc] = '" & str_id_acc_line & "'").Length
@@ -134,6 +135,7 @@ Public Class frm_tbl_acc
                     dgv_list.ClearSelection()
                     Exit Sub
                 End If
+                Next
 
             Catch ex As Exception
                 m_varsys.msg.sub_msg_000("frm_tbl_acc / bt_delete - checks", Err.Description, m_varsys.gstr_appli)
