@@ -141,7 +141,8 @@ Public Class frm_tbl_vat_rate
             Dim var_value As String 'value from dgv
             Dim int_filter As Integer 'number of records in inv
             Try
-                var_value = dgv_list.CurrentRow.Cells("dgv_list_col_1").FormattedValue.ToString
+                For Each r As DataGridViewRow In dgv_list.SelectedRows
+                var_value = r.Cells("dgv_list_col_1").FormattedValue.ToString
                 ' The filter compares the displayed text of the rate, read back as a number in the
                 ' data set's Locale, the culture of the display (sub_lng_change keeps them together).
                 ' Doubling single quotes keeps the filter expression valid if the text holds a
@@ -157,6 +158,7 @@ Public Class frm_tbl_vat_rate
                     dgv_list.ClearSelection()
                     Exit Sub
                 End If
+                Next
             Catch ex As Exception
                 m_varsys.msg.sub_msg_000("frm_tbl_vat_rate / bt_delete - checks", Err.Description, m_varsys.gstr_appli)
                 str_bt = "cancel"
