@@ -174,9 +174,10 @@ Public Class frm_tbl_leg
             Dim str_id As String
             '▪▪▪
             Try
+                For Each row As DataGridViewRow In dgv_list.SelectedRows
                 With dgv_list
-                    ' Only the current row's id is checked against quotes, purchases and invoices.
-                    str_id = .CurrentRow.Cells("dgv_list_col_id").Value.ToString
+                    ' Each selected row's id is checked against quotes, purchases and invoices.
+                    str_id = row.Cells("dgv_list_col_id").Value.ToString
                     '
                     int_est = ds.tbl_est.Select("[id_appli_leg] = '" & str_id & "'").Length ' each count on its table: filtered here, the sources the screens share kept the filter (a screen showed another record)
                     int_prch = ds.tbl_prch.Select("[id_appli_leg] = '" & str_id & "'").Length
@@ -190,6 +191,7 @@ Public Class frm_tbl_leg
                     dgv_list.ClearSelection()
                     Exit Sub
                 End If
+                Next
             Catch ex As Exception
                 msg.sub_msg_000("frm_tbl_leg / bt_delete - checks", _
                                 Err.Description, _
