@@ -80,6 +80,35 @@ Public Class StatsTests
     End Sub
 
     <Fact>
+    Public Sub A_wheel_notch_up_over_the_months_moves_the_year_before_no_further_than_its_last_month()
+        TestSupport.OpenData()
+        Dim int_y As Integer = Year(Today)
+        ' Twelve months this year, two the year before.
+        For Each ord In Enumerable.Range(1, 12).Select(Function(m) {int_y, m}).Concat({({int_y - 1, 3}), ({int_y - 1, 4})})
+            Dim row_ord = m_bnd.ds.tbl_ord.NewRow()
+            row_ord("ord_date") = DateSerial(ord(0), ord(1), 10).ToShortDateString()
+            row_ord("ord_year") = CStr(ord(0))
+            row_ord("ord_total") = 100 : row_ord("ord_costs") = 40
+            m_bnd.ds.tbl_ord.Rows.Add(row_ord)
+        Next
+        m_records.sub_ord_updt()
+        m_records.sub_sts_updt()
+
+        TestSupport.AnswerDialogs()
+        Dim frm As frm_stats = Bralenix.My.MyProject.Forms.frm_stats
+        frm.Show()
+        Application.DoEvents()
+        ' A small screen shows a few months only; the list is scrolled down to September.
+        frm.dgv_ord_m.Height = frm.dgv_ord_m.ColumnHeadersHeight + 4 * frm.dgv_ord_m.Rows(0).Height
+        Application.DoEvents()
+        frm.dgv_ord_m.FirstDisplayedScrollingRowIndex = 8
+        GetType(frm_stats).GetMethod("dgv_ord_m_MouseWheel", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(frm, {frm.dgv_ord_m, New MouseEventArgs(MouseButtons.None, 0, 0, 0, 120)})
+        Assert.Equal({8 - SystemInformation.MouseWheelScrollLines, 1}, {frm.dgv_ord_m.FirstDisplayedScrollingRowIndex, frm.dgv_ord_m_1.FirstDisplayedScrollingRowIndex})
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub Printing_a_tab_whose_report_file_is_missing_says_so_and_prints_nothing()
         TestSupport.OpenData()
         gstr_path_rpts = IO.Path.GetTempPath() ' a folder without report files
