@@ -39,6 +39,7 @@ Public Class frm_cur
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         fnc.sub_cntm_cfg("close", _

@@ -47,9 +47,9 @@ Public Class frm_invoices_mdf
 
         If gstr_error = "error" Then
             gstr_error = ""
-            ' Close does not leave this method, so the steps below still run. gstr_error is reset
-            ' first so the flag is not left set for the next form.
+            ' gstr_error is reset first so the flag is not left set for the next form.
             Me.Close()
+            Exit Sub
         End If
 
         '####################################################################################  lecture des data requis dans les form parent

@@ -67,6 +67,7 @@ Public Class frm_purchases_mdf
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         '' Previous values loading

@@ -40,6 +40,7 @@ Public Class lst_estimates
         If gstr_error = "error" Then
             gstr_error = ""
             Me.Close()
+            Exit Sub
         End If
 
         rpv.RefreshReport()
