@@ -409,6 +409,7 @@ Public Class lst_invoices
                 End If
 
             Case "dgv_list_2_col_2"
+                If dgv_list_2.IsCurrentCellDirty Then Exit Sub
                 dgv_list_2.EndEdit()
                 ' A valid date is rewritten in short date form and ticks the box; anything else
                 ' clears both the date and the tick, a text that is no date with a message.

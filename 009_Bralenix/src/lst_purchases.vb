@@ -387,6 +387,7 @@ Public Class lst_purchases
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = ""
                 End If
             Case "dgv_list_2_col_2"
+                If dgv_list_2.IsCurrentCellDirty Then Exit Sub
                 dgv_list_2.EndEdit()
                 ' Typed text that parses as a date is normalised to the short date form and ticks
                 ' the row. Anything else clears both the date and the tick, so the tick and the
@@ -441,6 +442,7 @@ Public Class lst_purchases
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value = ""
                 End If
             Case "dgv_list_3_col_2"
+                If dgv_list_3.IsCurrentCellDirty Then Exit Sub
                 dgv_list_3.EndEdit()
                 If IsDate(dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value) = True Then
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_1").Value = True
