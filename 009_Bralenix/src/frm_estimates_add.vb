@@ -158,7 +158,7 @@ Public Class frm_estimates_add
                 str_key_last_3.Contains("/") OrElse str_key_last_3.Contains("*") Then _
                 str_key_last_3 = "AAA"
             Dim int_code As Integer
-            If Not Int32.TryParse(str_key_last_3, int_code) Then
+            If Not Int32.TryParse(str_key_last_3, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, int_code) Then
                 msg.sub_msg_014(gstr_appli)
                 txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
             End If

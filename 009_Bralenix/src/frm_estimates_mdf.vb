@@ -280,7 +280,7 @@ Public Class frm_estimates_mdf
             ' Int32.TryParse accepts a sign, as in "-12", so a sign, slash or star among the last
             ' three characters is forced to fail.
             If str_est_nb_lgt.Contains("-") = True OrElse str_est_nb_lgt.Contains("+") = True OrElse str_est_nb_lgt.Contains("/") = True OrElse str_est_nb_lgt.Contains("*") = True Then str_est_nb_lgt = "AAA"
-            If Int32.TryParse(str_est_nb_lgt, int_est_nb) = False Then msg.sub_msg_014(gstr_appli) : txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
+            If Int32.TryParse(str_est_nb_lgt, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, int_est_nb) = False Then msg.sub_msg_014(gstr_appli) : txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
 
             'si la valeur est la même que lors de l'initialisation alors on ne fait rien'
             If Trim(txt_1.Text) = str_est_nb Then txt_date.Focus() : Exit Sub
