@@ -29,7 +29,7 @@ Public Class frm_estimates_add
 
         m_bnd.bnds_dtl.Filter = "[id_est] = '-1'" ' Mono (a host fault): the grid binds to no lines, as frm_orders_add's; bound to the lines shown (none: an older year's estimate with no line), then refiltered onto this year's first estimate's and the new one's, it kept a current row no longer its own: a line's Service picked ended the program, or the line typed was stored with no estimate
         sub_start()
-        If gstr_error = "error" Then gstr_error = "" : Me.Close()
+        If gstr_error = "error" Then gstr_error = "" : Me.Close() : Exit Sub
         str_est_flt = m_bnd.bnds_est.Filter.ToString
 
         sub_dft_values()
@@ -158,7 +158,7 @@ Public Class frm_estimates_add
                 str_key_last_3.Contains("/") OrElse str_key_last_3.Contains("*") Then _
                 str_key_last_3 = "AAA"
             Dim int_code As Integer
-            If Not Int32.TryParse(str_key_last_3, int_code) Then
+            If Not Int32.TryParse(str_key_last_3, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, int_code) Then
                 msg.sub_msg_014(gstr_appli)
                 txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
             End If
@@ -520,7 +520,7 @@ Public Class frm_estimates_add
                 ' Line totals are summed into both total fields. For example, 180 and 45.5 give
                 ' 225.50 in the current number format. Any exception cancels the whole form.
                 Dim str_ttc As String = fnc.f_dgv_sum_column(dgv_detail, int_ttc)
-                If IsNumeric(CDbl(str_ttc)) Then
+                If IsNumeric(str_ttc) Then
                     lbl_detail_total.Text = FormatNumber(str_ttc, 2)
                 Else
                     m_varsys.msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_ttc, gstr_appli)

@@ -83,9 +83,7 @@ Public Class frm_estimates_mdf
             If dgv_detail.Rows.Count > 0 Then
                 Dim int_col_total As Integer = dgv_detail.Columns("col_total").Index
                 Dim str_sum_total As String = fnc.f_dgv_sum_column(dgv_detail, int_col_total)
-                ' A non-numeric sum makes CDbl throw, which goes to the Catch and resets
-                ' txt_totalht to 0.00.
-                If IsNumeric(CDbl(str_sum_total)) = True Then
+                If IsNumeric(str_sum_total) = True Then
                     lbl_detail_total.Text = FormatNumber(str_sum_total, 2)
                 Else
                     msg.sub_msg_000("jrmfnc / f_dgv_sum_column", str_sum_total, gstr_appli) : lbl_detail_total.Text = FormatNumber("0", 2) : Exit Sub
@@ -144,7 +142,7 @@ Public Class frm_estimates_mdf
         sub_dsgn_estimates_mdf()
         sub_start()
         ' The global flag is cleared before closing so it does not carry over to the next form.
-        If gstr_error = "error" Then gstr_error = "" : Me.Close()
+        If gstr_error = "error" Then gstr_error = "" : Me.Close() : Exit Sub
 
         ' gstr_pass_1 carries the estimate id. str_est_nb and str_id_est are taken after
         ' filtering, so they hold the estimate as loaded and are the values every later restore
@@ -282,7 +280,7 @@ Public Class frm_estimates_mdf
             ' Int32.TryParse accepts a sign, as in "-12", so a sign, slash or star among the last
             ' three characters is forced to fail.
             If str_est_nb_lgt.Contains("-") = True OrElse str_est_nb_lgt.Contains("+") = True OrElse str_est_nb_lgt.Contains("/") = True OrElse str_est_nb_lgt.Contains("*") = True Then str_est_nb_lgt = "AAA"
-            If Int32.TryParse(str_est_nb_lgt, int_est_nb) = False Then msg.sub_msg_014(gstr_appli) : txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
+            If Int32.TryParse(str_est_nb_lgt, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, int_est_nb) = False Then msg.sub_msg_014(gstr_appli) : txt_1.Focus() : txt_1.Text = str_est_nb : Exit Sub
 
             'si la valeur est la même que lors de l'initialisation alors on ne fait rien'
             If Trim(txt_1.Text) = str_est_nb Then txt_date.Focus() : Exit Sub

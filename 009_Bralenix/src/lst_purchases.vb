@@ -334,6 +334,7 @@ Public Class lst_purchases
 
     Private Sub dgv_list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_list.DoubleClick
         ' The row id is handed over through gstr_pass_1. FormClosed clears it again.
+        If dgv_list.CurrentRow Is Nothing Then Exit Sub
         gstr_pass_1 = dgv_list.CurrentRow.Cells("dgv_list_col_id").Value.ToString
         sub_open_modal(frm_purchases_cst)
         dgv_list.ClearSelection()
@@ -386,6 +387,7 @@ Public Class lst_purchases
                     dgv_list_2.CurrentRow.Cells("dgv_list_2_col_2").Value = ""
                 End If
             Case "dgv_list_2_col_2"
+                If dgv_list_2.IsCurrentCellDirty Then Exit Sub
                 dgv_list_2.EndEdit()
                 ' Typed text that parses as a date is normalised to the short date form and ticks
                 ' the row. Anything else clears both the date and the tick, so the tick and the
@@ -440,6 +442,7 @@ Public Class lst_purchases
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value = ""
                 End If
             Case "dgv_list_3_col_2"
+                If dgv_list_3.IsCurrentCellDirty Then Exit Sub
                 dgv_list_3.EndEdit()
                 If IsDate(dgv_list_3.CurrentRow.Cells("dgv_list_3_col_2").Value) = True Then
                     dgv_list_3.CurrentRow.Cells("dgv_list_3_col_1").Value = True

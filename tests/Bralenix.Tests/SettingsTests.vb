@@ -184,6 +184,31 @@ Public Class SettingsTests
         Assert.Equal({"1 EUR", "2 USD", "3 AUD"}, tbl.Select("", "id_cur").Select(Function(r) r("id_cur") & " " & r("cur")))
     End Sub
 
+    ' Job 65: Settings, an account chosen and Validate, then Modify and Cancel: the list shows the account saved (it went back
+    ' to the one read as the screen opened).
+    <Fact>
+    Public Sub Settings_cancelled_after_a_save_show_what_was_saved()
+        Dim int_acc As Integer = St.st_acc, str_shown As String = Nothing
+        m_bnd.ds.tbl_acc.Rows.Add(1, "MAIN") : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        St.st_acc = 0
+        Mdi()
+        Try
+            OnShown("frm_ut_appli_cfg", Sub(f)
+                                            Dim frm = DirectCast(f, frm_ut_appli_cfg)
+                                            frm.bt_modify_Click(Nothing, Nothing)
+                                            frm.lst_acount.SelectedIndex = frm.lst_acount.FindStringExact("MAIN")
+                                            frm.bt_validate_Click(Nothing, Nothing)
+                                            frm.bt_modify_Click(Nothing, Nothing) : frm.bt_cancel_Click(Nothing, Nothing)
+                                            str_shown = frm.lst_acount.Text
+                                        End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_appli_cfg)
+            Assert.Equal("MAIN", str_shown)
+        Finally
+            St.st_acc = int_acc : St.Save()
+        End Try
+    End Sub
+
     ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
     ' modified, in the Administration Center are offered in Settings, and the VAT no. and profile chosen
     ' there are kept as the documents' defaults (issue 148: a VAT no. with no company ID was stored as 0).
@@ -562,6 +587,40 @@ Public Class SettingsTests
         Dim ds As New ds_frm
         m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
         Assert.Equal({"1 ROW 1", "3 ROW 3", "4 ROW 4"}, ds.Tables(str_tbl).Select("", ds.Tables(str_tbl).Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(int_col)))
+    End Sub
+
+    ' Jobs 54, 57, 67, 68: both rows deleted, then Add with no Validate between: the row typed is stored with id 1 (the new
+    ' row's id was read off the rows deleted, Max over none: "Error", and the Add that Cancel gave again ended the program).
+    <Theory>
+    <InlineData("frm_tbl_terms", "tbl_terms", 1)>
+    <InlineData("frm_tbl_vat_except", "tbl_vat_except", 1)>
+    <InlineData("frm_tbl_leg", "tbl_appli_leg", 2)>
+    <InlineData("frm_tbl_acc", "tbl_acc", 1)>
+    Public Sub Row_added_after_every_row_was_deleted_is_stored(str_frm As String, str_tbl As String, int_col As Integer)
+        For i = 1 To 2
+            m_bnd.ds.tbl_terms.Rows.Add(i, "ROW " & i) : m_bnd.ds.tbl_vat_except.Rows.Add(i, "ROW " & i)
+            m_bnd.ds.tbl_appli_leg.Rows.Add(i, Nothing, "ROW " & i) : m_bnd.ds.tbl_acc.Rows.Add(i, "ROW " & i)
+        Next
+        m_bnd.adpt_terms.Update(m_bnd.ds.tbl_terms) : m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except)
+        m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg) : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        Dim lst_msg As New List(Of String)
+        OnShown(str_frm, Sub(f)
+                             Dim frm = DirectCast(f, frm_01_cfg), dgv = frm.dgv_list
+                             frm.bt_modify_Click(Nothing, Nothing)
+                             For i = 1 To 2
+                                 dgv.CurrentCell = dgv.Rows(0).Cells(dgv.CurrentCell.ColumnIndex) : dgv.Rows(0).Selected = True : Application.DoEvents()
+                                 Click(frm.bt_delete)
+                             Next
+                             AddRow(frm, "NEW")
+                             lst_msg.AddRange(TestSupport.Shown)
+                         End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(CallByName(Fm, str_frm, CallType.Get))
+        Dim ds As New ds_frm
+        m_bnd.adpt_terms.Fill(ds.tbl_terms) : m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
+        Assert.Equal({"1 NEW"}, ds.Tables(str_tbl).Select().Select(Function(r) r(0) & " " & r(int_col)))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
     ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
