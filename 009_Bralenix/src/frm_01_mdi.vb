@@ -329,8 +329,8 @@ Public Class frm_01_mdi
 
         Dim int_msg As Integer = msg.f_msg_210(gstr_appli)
 
-        ' 7 equals MsgBoxResult.No. Any other return goes on to clearing.
-        If int_msg = 7 Then
+        ' No cancels. Any other answer goes on to clearing.
+        If int_msg = vbNo Then
             Exit Sub
         End If
         Call msg.sub_msg_031(gstr_appli)

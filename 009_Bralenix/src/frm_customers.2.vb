@@ -244,9 +244,8 @@ Partial Public Class frm_customers
         Else
 
             Dim int_answer As Integer = CInt(msg.f_msg_210(gstr_appli))
-            ' 7 is the No result of the confirmation dialog, which cancels before any row is
-            ' touched.
-            If int_answer = 7 Then Exit Sub
+            ' No cancels before any row is touched.
+            If int_answer = vbNo Then Exit Sub
 
             ' The listing stays hidden while rows are removed. It is shown again only when
             ' customers remain.

@@ -39,9 +39,9 @@ Partial Public Class frm_customers_mdf
 
         int_reponse = msg.f_msg_210(gstr_appli)
 
-        ' 7 is the No answer. The ticks are cleared so no row stays marked for a deletion the user
+        ' On No the ticks are cleared so no row stays marked for a deletion the user
         ' refused.
-        If int_reponse = 7 Then
+        If int_reponse = vbNo Then
 
             For Each dgvr_row In dgv_contacts.Rows
 
@@ -99,7 +99,7 @@ Partial Public Class frm_customers_mdf
 
         int_reponse = msg.f_msg_210(gstr_appli)
 
-        If int_reponse = 7 Then
+        If int_reponse = vbNo Then
 
             For Each dgvr_row In dgv_leg.Rows
 
@@ -156,7 +156,7 @@ Partial Public Class frm_customers_mdf
 
         int_reponse = msg.f_msg_210(gstr_appli)
 
-        If int_reponse = 7 Then
+        If int_reponse = vbNo Then
 
             For Each dgvr_row In dgv_bnk.Rows
 

@@ -168,11 +168,11 @@ Public Class frm_estimates_add
             m_bnd.bnds_est_lst.Filter = ""
             Dim str_tmp As String = Trim(txt_1.Text)
             Dim int_tmp_find As Integer = m_bnd.bnds_est_lst.Find("est_nb", str_tmp)
-            ' A number that already exists is allowed if the user accepts. The value 7 is the No
-            ' answer (MsgBoxResult.No), which restores the proposed number instead.
+            ' A number that already exists is allowed if the user accepts. No restores the proposed
+            ' number instead.
             If Not int_tmp_find = -1 Then
                 Dim msg_fq As Integer = msg.f_msg_016(gstr_appli)
-                If msg_fq = 7 Then txt_1.Text = str_est_nb : txt_date.Focus() : Exit Sub
+                If msg_fq = vbNo Then txt_1.Text = str_est_nb : txt_date.Focus() : Exit Sub
                 txt_date.Focus() : Exit Sub
             End If
         Catch ex As Exception

@@ -361,8 +361,8 @@ Public Class frm_estimates_mdf
         'si la valeur retournée est 7 alors on decoche toutes les lignes'
         'si la valeur retournée n'est pas 7 alors on continue
         Dim int_msg_203 As Integer = msg.f_msg_210(gstr_appli)
-        ' 7 is the No answer. All boxes are then unchecked and nothing is removed.
-        If int_msg_203 = 7 Then
+        ' On No, all boxes are unchecked and nothing is removed.
+        If int_msg_203 = vbNo Then
             'sortir toutes les coches est marquees des cases
             For Each r As DataGridViewRow In Me.dgv_detail.Rows
                 r.Cells("col_est_sel").Value = 0

@@ -293,8 +293,7 @@ Public Class frm_invoices
         End If
 
         Dim int_a As Integer = msg.f_msg_210(gstr_appli)
-        ' 7 is the Windows message box No result.
-        If int_a = 7 Then Exit Sub
+        If int_a = vbNo Then Exit Sub
 
         lst_listing.Visible = False 'Avoids combobox refresh control null on ds after record delete
         Try

@@ -91,9 +91,8 @@ Public Class frm_invoices_add
             id_inv = bnds_inv_lst.Find("inv_nb", inv_nb)
             If id_inv <> -1 Then
                 Dim my_ans As Integer = msg.f_msg_016(gstr_appli)   'ALREADY EXISTS
-                ' 7 is the value of MsgBoxResult.No and DialogResult.No; on it the proposed number
-                ' comes back, any other answer keeps the duplicate number.
-                If my_ans = 7 Then : txt_1.Text = str_inv_nb 'CANCEL
+                ' On No the proposed number comes back; any other answer keeps the duplicate number.
+                If my_ans = vbNo Then : txt_1.Text = str_inv_nb 'CANCEL
                     txt_date.Focus()
                 Else : txt_date.Focus()
                 End If

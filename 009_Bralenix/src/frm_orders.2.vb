@@ -83,8 +83,8 @@ Partial Public Class frm_orders
 
         ' Delete?
         int_msg = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)
-        ' Any answer other than 7 goes on with the delete.
-        If int_msg = 7 Then
+        ' Any answer other than No goes on with the delete.
+        If int_msg = vbNo Then
             Exit Sub
         End If
 

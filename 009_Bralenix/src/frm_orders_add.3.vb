@@ -63,10 +63,10 @@ Partial Public Class frm_orders_add
             ' the current view. Find returns -1 when the number is not used yet.
             lng_indx = m_bnd.bnds_ord_lst.Find("ord_nb", str_sender)
             If Not lng_indx = -1 Then
-                ' A duplicate number is only a warning. A reply of 7 puts the previous number
+                ' A duplicate number is only a warning. A reply of No puts the previous number
                 ' back, and any other reply keeps the duplicate. Both paths move on to the date.
                 Dim f As Integer = m_varsys.msg.f_msg_016(m_varsys.gstr_appli)
-                If f = 7 Then
+                If f = vbNo Then
                     Me.txt_1.Text = str_ord_nb
                     Me.txt_date.Focus()
                 Else

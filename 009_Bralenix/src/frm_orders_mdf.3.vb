@@ -184,9 +184,9 @@ Partial Public Class frm_orders_mdf
 
             If vint_id <> -1 Then
                 vint_lstrw = m_varsys.msg.f_msg_016(m_varsys.gstr_appli)
-                ' 7 is the No result of a Windows message box: on No the old number is put back,
+                ' On No the old number is put back,
                 ' on any other answer the duplicate number is kept.
-                If vint_lstrw = 7 Then
+                If vint_lstrw = vbNo Then
                     ' number allready exists : putting the old one in the txt_box
                     txt_1.Text = str_ord_nb
                     txt_date.Focus()
@@ -391,7 +391,7 @@ Partial Public Class frm_orders_mdf
         vint_rw = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)
         ' On No, every check mark is cleared and nothing is deleted; any other answer removes the
         ' checked lines and recalculates.
-        If vint_rw = 7 Then
+        If vint_rw = vbNo Then
             For Each vrows_dtl In dgv_detail.Rows
                 vrows_dtl.Cells("col_sel").Value = 0
             Next
@@ -450,8 +450,8 @@ Partial Public Class frm_orders_mdf
 
         ' asks for confirmation to delete all lines
         vint_rw = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)
-        ' 7 is the No result: check marks are cleared and no cost line is removed.
-        If vint_rw = 7 Then
+        ' On No, check marks are cleared and no cost line is removed.
+        If vint_rw = vbNo Then
             For Each vrows_dtl_cst In dgv_detail_costs.Rows
                 vrows_dtl_cst.Cells("col_cst_sel").Value = 0
             Next

@@ -609,9 +609,8 @@ Public Class frm_purchases
 
         Dim int_answer As Integer
         int_answer = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)
-        ' 7 is the standard "No" answer of a Windows message box. Any other answer goes on with
-        ' the deletion.
-        If int_answer = 7 Then
+        ' No cancels. Any other answer goes on with the deletion.
+        If int_answer = vbNo Then
             Exit Sub
         End If
 

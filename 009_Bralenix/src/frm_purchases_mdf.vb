@@ -229,9 +229,9 @@ Public Class frm_purchases_mdf
             Dim i As Integer : Dim str_pass As String : Dim int_rslt As Integer : str_pass = Trim(txt_1.Text) : i = bnds_prch_lst.Find("prch_nb", str_pass)
             If i <> -1 Then
                 int_rslt = msg.f_msg_016(gstr_appli)
-                ' 7 is the message box No result. No restores the old number, and any other answer
+                ' No restores the old number, and any other answer
                 ' keeps the duplicate.
-                If int_rslt = 7 Then
+                If int_rslt = vbNo Then
                     txt_1.Text = str_prch_nb
                     txt_date.Focus()
                 Else

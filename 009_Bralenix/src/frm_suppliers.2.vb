@@ -69,9 +69,9 @@ Partial Public Class frm_suppliers
 
         Dim n_conf As Integer
         n_conf = msg.f_msg_210(gstr_appli)
-        ' A return value of 7 cancels the delete. Any other answer goes on to remove the supplier
+        ' No cancels the delete. Any other answer goes on to remove the supplier
         ' and all its linked rows.
-        If n_conf = 7 Then
+        If n_conf = vbNo Then
             Exit Sub
         End If
 

@@ -127,9 +127,9 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        ' 7 is the No answer of a message box: nothing is deleted and every box in the grid is
+        ' On No nothing is deleted and every box in the grid is
         ' cleared, not only the checked ones.
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_addr.Rows
@@ -160,7 +160,7 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_fax.Rows
@@ -190,7 +190,7 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_mail.Rows
@@ -220,7 +220,7 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_mobil.Rows
@@ -250,7 +250,7 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_phone.Rows
@@ -280,7 +280,7 @@ Partial Public Class frm_suppliers_mdf
             Exit Sub
         End If
         Dim int_msgbox As Integer = msg.f_msg_210(gstr_appli)
-        If int_msgbox = 7 Then
+        If int_msgbox = vbNo Then
             'reverse the valeur from the checkbox 
             Dim row_col_sel As DataGridViewRow
             For Each row_col_sel In dgv_contacts.Rows

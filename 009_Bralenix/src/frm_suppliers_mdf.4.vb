@@ -20,8 +20,8 @@ Partial Public Class frm_suppliers_mdf
             Else
                 Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
 
-                ' Only a return of 7 cancels. Every other value goes on to delete.
-                If int_valid = 7 Then
+                ' Only No cancels. Every other answer goes on to delete.
+                If int_valid = vbNo Then
                     ' On cancel, every check mark is cleared so no row stays marked for a later
                     ' click.
                     For Each dgr As DataGridViewRow In dgv_leg.Rows
@@ -58,7 +58,7 @@ Partial Public Class frm_suppliers_mdf
             Else
                 Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
 
-                If int_valid = 7 Then
+                If int_valid = vbNo Then
                     For Each dgr As DataGridViewRow In dgv_bnk.Rows
                         dgr.Cells("col_bnk_sel").Value = 0
                     Next
@@ -95,7 +95,7 @@ Partial Public Class frm_suppliers_mdf
             Else
                 Dim int_valid As Integer = msg.f_msg_210(gstr_appli)
 
-                If int_valid = 7 Then
+                If int_valid = vbNo Then
                     For Each dgr As DataGridViewRow In dgv_services.Rows
                         dgr.Cells("col_services_sel").Value = 0
                     Next

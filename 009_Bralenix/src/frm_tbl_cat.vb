@@ -606,9 +606,9 @@ Public Class frm_tbl_cat
                         If Not (bt_cancel.Focused Or ActiveControl Is bt_cancel) Then
                             i = msg.f_msg_220(gstr_appli)
 
-                            ' Only a return of 7 keeps the user in the cell. Any other answer
+                            ' Only No keeps the user in the cell. Any other answer
                             ' accepts an empty second column when the first one is filled.
-                            If i = 7 Then
+                            If i = vbNo Then
                                 e.Cancel = f_refuse()
                             End If
                         End If

@@ -151,9 +151,9 @@ Public Class frm_ut_perso
                 If int_org > 0 Or int_exp > 0 Or int_est > 0 Then
                     ' The arguments are passed in the order invoices, purchases, estimates.
                     int_msg = msg.f_msg_222(CType(int_est, String), CType(int_exp, String), CType(int_org, String), gstr_appli)
-                    ' 7 is MsgBoxResult.No. Answering No leaves the form in the "open" state with
+                    ' Answering No leaves the form in the "open" state with
                     ' nothing made editable.
-                    If int_msg = 7 Then Exit Sub
+                    If int_msg = vbNo Then Exit Sub
                 End If
 
             End If
@@ -204,8 +204,8 @@ Public Class frm_ut_perso
             ' user msg
             '----------------------------------------------------------------------------------------------------
             int_msg = msg.f_msg_210(gstr_appli)
-            ' 7 is MsgBoxResult.No, so the row is kept.
-            If int_msg = 7 Then Exit Sub
+            ' No keeps the row.
+            If int_msg = vbNo Then Exit Sub
 
             '----------------------------------------------------------------------------------------------------
             ' data update
