@@ -670,11 +670,11 @@ Public Class MessageCatalog
         ByVal a_type As String, _
         ByVal a_ex As String, _
         ByVal a_appli As String)
-        ' Style 16 is MsgBoxStyle.Critical: a stop icon with OK only. The body reads "Error:",
+        ' The body reads "Error:",
         ' then a_type, then a blank line, then a_ex. a_appli becomes the caption, as it does in
         ' every routine below. For example, a_type "IOException" with a_ex "File is locked." shows
         ' those two lines under "Error:".
-        MsgBox(str_error & Chr(10) & a_type & Chr(10) & Chr(10) & a_ex, 16, a_appli)
+        MsgBox(str_error & Chr(10) & a_type & Chr(10) & Chr(10) & a_ex, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -682,9 +682,9 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_001( _
         ByVal a_appli As String)
-        ' Style 48 is MsgBoxStyle.Exclamation. MsgBox is modal, so the caller resumes only after
+        ' MsgBox is modal, so the caller resumes only after
         ' the user closes the box.
-        MsgBox(NoInternetConnection, 48, a_appli)
+        MsgBox(NoInternetConnection, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -692,7 +692,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_010( _
             ByVal a_appli As String)
-        MsgBox(InvalidFormat, 48, a_appli)
+        MsgBox(InvalidFormat, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -700,7 +700,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_011( _
         ByVal a_appli As String)
-        MsgBox(MandatoryData, 48, a_appli)
+        MsgBox(MandatoryData, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -708,7 +708,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_012( _
         ByVal a_appli As String)
-        MsgBox(NoRecordSelected, 48, a_appli)
+        MsgBox(NoRecordSelected, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -719,7 +719,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' a_nb is appended unchanged as text. An empty a_nb leaves the label ending in ": " with
         ' nothing after it.
-        MsgBox(MinimumCharactersLabel & a_nb, 16, a_appli)
+        MsgBox(MinimumCharactersLabel & a_nb, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -727,7 +727,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_014( _
         ByVal a_appli As String)
-        MsgBox(LastThreeCharsNumeric, 16, a_appli)
+        MsgBox(LastThreeCharsNumeric, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -735,7 +735,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_015( _
         ByVal a_appli As String)
-        MsgBox(EnterNumericValue, 16, a_appli)
+        MsgBox(EnterNumericValue, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -762,9 +762,8 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_017( _
         ByVal a_appli As String)
-        ' Style 64 is MsgBoxStyle.Information. The same text shown with 16 or 48 elsewhere differs
-        ' only in icon and sound.
-        MsgBox(ValueMustBePositive, 64, a_appli)
+        ' The same text shown as Critical or Exclamation elsewhere differs only in icon and sound.
+        MsgBox(ValueMustBePositive, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -772,7 +771,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_030( _
         ByVal a_appli As String)
-        MsgBox(IncorrectPassword, 16, a_appli)
+        MsgBox(IncorrectPassword, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -780,9 +779,8 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_031( _
         ByVal a_appli As String)
-        ' Style 32 is MsgBoxStyle.Question, but the box has only an OK button, so no answer comes
-        ' back.
-        MsgBox(EnterApplicationPassword, 32, a_appli)
+        ' The box has only an OK button, so no answer comes back.
+        MsgBox(EnterApplicationPassword, MsgBoxStyle.Question, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -790,7 +788,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_040( _
         ByVal a_appli As String)
-        MsgBox(ReportFileNotFound, 16, a_appli)
+        MsgBox(ReportFileNotFound, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -798,7 +796,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_050( _
         ByVal a_appli As String)
-        MsgBox(NoMailApplication, 16, a_appli)
+        MsgBox(NoMailApplication, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -806,7 +804,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_051( _
         ByVal a_appli As String)
-        MsgBox(InvalidEmailFormat, 16, a_appli)
+        MsgBox(InvalidEmailFormat, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -814,7 +812,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_060( _
         ByVal a_appli As String)
-        MsgBox(NoHelpFile, 64, a_appli)
+        MsgBox(NoHelpFile, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -822,7 +820,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_061( _
         ByVal a_appli As String)
-        MsgBox(HelpFileLanguageMissing, 64, a_appli)
+        MsgBox(HelpFileLanguageMissing, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -830,7 +828,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_062( _
         ByVal a_appli As String)
-        MsgBox(HelpFileCannotOpen, 64, a_appli)
+        MsgBox(HelpFileCannotOpen, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -838,7 +836,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_070( _
         ByVal a_appli As String)
-        MsgBox(ApplicationAlreadyRegistered, 64, a_appli)
+        MsgBox(ApplicationAlreadyRegistered, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -846,7 +844,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_071( _
         ByVal a_appli As String)
-        MsgBox(LicenseAlreadyRegistered, 64, a_appli)
+        MsgBox(LicenseAlreadyRegistered, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -887,7 +885,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_101( _
         ByVal a_appli As String)
-        MsgBox(BackupSucceeded, 64, a_appli)
+        MsgBox(BackupSucceeded, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -895,7 +893,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_102( _
         ByVal a_appli As String)
-        MsgBox(RestoreSucceeded, 64, a_appli)
+        MsgBox(RestoreSucceeded, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -903,7 +901,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_103( _
         ByVal a_appli As String)
-        MsgBox(DatabaseCleared, 64, a_appli)
+        MsgBox(DatabaseCleared, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -911,7 +909,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_104( _
         ByVal a_appli As String)
-        MsgBox(NoFolderSelected, 64, a_appli)
+        MsgBox(NoFolderSelected, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -921,7 +919,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' This reuses NoFolderSelected and adds BackupLocationInfo after a blank line. Editing
         ' NoFolderSelected therefore changes both message 104 and message 105.
-        MsgBox(NoFolderSelected & Chr(10) & Chr(10) & BackupLocationInfo, 64, a_appli)
+        MsgBox(NoFolderSelected & Chr(10) & Chr(10) & BackupLocationInfo, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -973,7 +971,7 @@ Public Class MessageCatalog
         MsgBox( _
             str_warning & Chr(10) & Chr(10) & _
             UpdateImpactNewRecordsWarning, _
-            64, a_appli)
+            MsgBoxStyle.Information, a_appli)
     End Sub
     '____________________________________
     '
@@ -986,7 +984,7 @@ Public Class MessageCatalog
         MsgBox( _
             str_warning & Chr(10) & Chr(10) & _
             UpdateImpactAllRecordsWarning, _
-            64, a_appli)
+            MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1025,7 +1023,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' str_attention and a blank line come before the configuration steps. The steps carry
         ' their own line breaks.
-        MsgBox(str_attention & Chr(10) & Chr(10) & AppNotConfigured, 16, a_appli)
+        MsgBox(str_attention & Chr(10) & Chr(10) & AppNotConfigured, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1033,7 +1031,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_300( _
         ByVal a_appli As String)
-        MsgBox(NoRecordsToDisplay, 64, a_appli)
+        MsgBox(NoRecordsToDisplay, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1041,7 +1039,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_301( _
         ByVal a_appli As String)
-        MsgBox(NoFilesAvailable, 64, a_appli)
+        MsgBox(NoFilesAvailable, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1049,7 +1047,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_310( _
         ByVal a_appli As String)
-        MsgBox(RecordAddedSuccessfully, 64, a_appli)
+        MsgBox(RecordAddedSuccessfully, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1058,7 +1056,7 @@ Public Class MessageCatalog
     Public Sub sub_msg_311( _
         ByVal a_nb As String, _
         ByVal a_appli As String)
-        MsgBox(RecordAddedUnderNumber & a_nb, 64, a_appli)
+        MsgBox(RecordAddedUnderNumber & a_nb, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1066,7 +1064,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_312( _
             ByVal a_appli As String)
-        MsgBox(AllPurchaseOrdersIssued, 64, a_appli)
+        MsgBox(AllPurchaseOrdersIssued, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1075,7 +1073,7 @@ Public Class MessageCatalog
     Public Sub sub_msg_313( _
             ByVal a_appli As String)
         ' str_attention and a blank line form the heading, shown with the stop icon and OK only.
-        MsgBox(str_attention & Chr(10) & Chr(10) & CustomersDiffer, 16, a_appli)
+        MsgBox(str_attention & Chr(10) & Chr(10) & CustomersDiffer, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1083,7 +1081,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_314( _
             ByVal a_appli As String)
-        MsgBox(str_attention & Chr(10) & Chr(10) & AddressesDiffer, 16, a_appli)
+        MsgBox(str_attention & Chr(10) & Chr(10) & AddressesDiffer, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1107,7 +1105,7 @@ Public Class MessageCatalog
             str_prch & a_prch & Chr(10) & _
             str_inv & a_inv & Chr(10) & Chr(10) & _
             str_delete, _
-            16, a_appli)
+            MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1157,7 +1155,7 @@ Public Class MessageCatalog
             str_prch & a_prch & Chr(10) & _
             str_inv & a_inv & Chr(10) & Chr(10) & _
             str_continue, _
-            48, a_appli)
+            MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1168,7 +1166,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' This differs from sub_msg_333 only in the heading. Both append a_nb to
         ' OrderAlreadyInvoiced.
-        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & OrderAlreadyInvoiced & a_nb, 16, a_appli)
+        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & OrderAlreadyInvoiced & a_nb, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1178,7 +1176,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' The exclamation icon is used here, while the other delete refusals use the stop icon.
         ' str_delete follows after a blank line.
-        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & ItemUsedInIssuedPurchaseOrder & Chr(10) & Chr(10) & str_delete, 48, a_appli)
+        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & ItemUsedInIssuedPurchaseOrder & Chr(10) & Chr(10) & str_delete, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1186,7 +1184,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_325( _
         ByVal a_appli As String)
-        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & RecordAlreadyPaid, 16, a_appli)
+        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & RecordAlreadyPaid, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1194,7 +1192,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_326( _
         ByVal a_appli As String)
-        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & CurrencyIsDefault, 16, a_appli)
+        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & CurrencyIsDefault, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1202,7 +1200,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_327( _
         ByVal a_appli As String)
-        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & ItemUsedInOtherRecords, 16, a_appli)
+        MsgBox(DeletingImpossible & Chr(10) & Chr(10) & ItemUsedInOtherRecords, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1212,7 +1210,7 @@ Public Class MessageCatalog
         ByVal a_appli As String)
         ' This reuses NoRecordsToDisplay under the modification heading, so changing that text
         ' also changes message 300.
-        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & NoRecordsToDisplay, 64, a_appli)
+        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & NoRecordsToDisplay, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1223,7 +1221,7 @@ Public Class MessageCatalog
             ByVal a_appli As String)
         ' a_nb is appended to EstimateConvertedToOrder, which ends in an order-number label in
         ' every language.
-        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & EstimateConvertedToOrder & a_nb, 16, a_appli)
+        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & EstimateConvertedToOrder & a_nb, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1231,7 +1229,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_332( _
             ByVal a_appli As String)
-        MsgBox(str_attention & Chr(10) & Chr(10) & RecordMarkedDelivered, 48, a_appli)
+        MsgBox(str_attention & Chr(10) & Chr(10) & RecordMarkedDelivered, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1241,7 +1239,7 @@ Public Class MessageCatalog
             ByVal a_nb As String, _
             ByVal a_appli As String)
         ' The invoice number in a_nb is appended to OrderAlreadyInvoiced, as in sub_msg_323.
-        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & OrderAlreadyInvoiced & a_nb, 16, a_appli)
+        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & OrderAlreadyInvoiced & a_nb, MsgBoxStyle.Critical, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1251,7 +1249,7 @@ Public Class MessageCatalog
             ByVal a_appli As String)
         ' str_attention and a blank line form the heading, and RecordDeliveredOrPaid brings its
         ' own second line.
-        MsgBox(str_attention & Chr(10) & Chr(10) & RecordDeliveredOrPaid, 48, a_appli)
+        MsgBox(str_attention & Chr(10) & Chr(10) & RecordDeliveredOrPaid, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1259,7 +1257,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_335( _
             ByVal a_appli As String)
-        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & ItemUsedInOtherRecords, 48, a_appli)
+        MsgBox(ModificationImpossible & Chr(10) & Chr(10) & ItemUsedInOtherRecords, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1267,7 +1265,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_336( _
             ByVal a_appli As String)
-        MsgBox(AtLeastOneDefaultRecord, 48, a_appli)
+        MsgBox(AtLeastOneDefaultRecord, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1275,7 +1273,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_337( _
             ByVal a_appli As String)
-        MsgBox(CannotMarkPaidWithoutDelivery, 48, a_appli)
+        MsgBox(CannotMarkPaidWithoutDelivery, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1283,7 +1281,7 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_338( _
             ByVal a_appli As String)
-        MsgBox(CurrencyOriginalNewWarning, 48, a_appli)
+        MsgBox(CurrencyOriginalNewWarning, MsgBoxStyle.Exclamation, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1293,7 +1291,7 @@ Public Class MessageCatalog
             ByVal a_appli As String)
         ' PurchaseOrderExistsWarning already starts with its own heading word and blank line, so
         ' nothing is put in front of it here.
-        MsgBox(PurchaseOrderExistsWarning, 64, a_appli)
+        MsgBox(PurchaseOrderExistsWarning, MsgBoxStyle.Information, a_appli)
     End Sub
     '___________________________________________________________
     '
@@ -1301,6 +1299,6 @@ Public Class MessageCatalog
     '___________________________________________________________
     Public Sub sub_msg_400( _
             ByVal a_appli As String)
-        MsgBox(LatestVersionMessage, 64, a_appli)
+        MsgBox(LatestVersionMessage, MsgBoxStyle.Information, a_appli)
     End Sub
 End Class
