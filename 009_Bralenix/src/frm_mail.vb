@@ -1,5 +1,5 @@
 
-Imports Bralenix.m_varsys, Bralenix.m_varsys.var_control
+Imports Bralenix.m_varsys
 
 Partial Public Class frm_mail
 

@@ -1,5 +1,4 @@
 Imports System.Data.SqlServerCe
-Imports System.Deployment.Application
 Imports System.IO
 Imports Microsoft.VisualBasic.FileIO
 Imports Microsoft.Reporting.WinForms
