@@ -497,8 +497,8 @@ Public Class frm_01_mdi
     Private Sub HlpMenu_web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HlpMenu_web.Click
 
         ' The site is opened only when the connection check passes.
-        Dim x As Boolean = wb.f_check_connexion
-        If x = False Then
+        Dim bln_connexion As Boolean = wb.f_check_connexion
+        If bln_connexion = False Then
             Call msg.sub_msg_001(gstr_appli)
             Exit Sub
         End If

@@ -243,7 +243,7 @@ Partial Public Class frm_customers
 
         Else
 
-            Dim int_answer As Integer = CInt(msg.f_msg_210(gstr_appli))
+            Dim int_answer As Integer = msg.f_msg_210(gstr_appli)
             ' No cancels before any row is touched.
             If int_answer = vbNo Then Exit Sub
 

@@ -291,8 +291,8 @@ Public Class frm_estimates_mdf
             ' afterwards. A match asks for confirmation, and No restores the old number.
             Dim int_trg_est_nb_trm As Integer = bnds_est_lst.Find("est_nb", str_est_nb_trm)
             If int_trg_est_nb_trm <> -1 Then
-                Dim int_msg_140 As Integer = msg.f_msg_016(gstr_appli)
-                If int_msg_140 = vbNo Then txt_1.Text = str_est_nb : txt_1.DataBindings("Text").WriteValue() : txt_date.Focus() : Exit Sub ' into the row too, where its binding had put the number refused (the box, left, is not validated again: the date box validated put it back, and it was stored)
+                Dim int_msg As Integer = msg.f_msg_016(gstr_appli)
+                If int_msg = vbNo Then txt_1.Text = str_est_nb : txt_1.DataBindings("Text").WriteValue() : txt_date.Focus() : Exit Sub ' into the row too, where its binding had put the number refused (the box, left, is not validated again: the date box validated put it back, and it was stored)
                 txt_date.Focus()
             End If
         Catch ex As Exception : msg.sub_msg_000("frm_estimates_mdf / txt_1_validated", Err.Description, gstr_appli) : txt_1.Text = str_est_nb : End Try
@@ -302,13 +302,13 @@ Public Class frm_estimates_mdf
 
         If Trim(txt_date.Text) = String.Empty Then Exit Sub
 
-        Dim str_msg_130 As String = fnc.f_date_check(txt_date)
-        Select Case str_msg_130
+        Dim str_msg As String = fnc.f_date_check(txt_date)
+        Select Case str_msg
             ' "ok" takes the year from the date. "exit" shows a message and falls back to the
             ' current year. Any other result is error text from f_date_check.
             Case "ok" : h_est_year.Text = CStr(Year(txt_date.Text))
             Case "exit" : msg.sub_msg_010(gstr_appli) : h_est_year.Text = CStr(Year(Now)) : Exit Sub
-            Case Else : msg.sub_msg_000("jrmfnc / sub_date_check", str_msg_130, gstr_appli) : Exit Sub
+            Case Else : msg.sub_msg_000("jrmfnc / sub_date_check", str_msg, gstr_appli) : Exit Sub
         End Select
     End Sub
 
@@ -360,9 +360,9 @@ Public Class frm_estimates_mdf
         'la fonction ci-dessous demande une confirmation de la part de l'utilisateur'
         'si la valeur retournée est 7 alors on decoche toutes les lignes'
         'si la valeur retournée n'est pas 7 alors on continue
-        Dim int_msg_203 As Integer = msg.f_msg_210(gstr_appli)
+        Dim int_msg As Integer = msg.f_msg_210(gstr_appli)
         ' On No, all boxes are unchecked and nothing is removed.
-        If int_msg_203 = vbNo Then
+        If int_msg = vbNo Then
             'sortir toutes les coches est marquees des cases
             For Each r As DataGridViewRow In Me.dgv_detail.Rows
                 r.Cells("col_est_sel").Value = 0

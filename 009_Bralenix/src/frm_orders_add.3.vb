@@ -65,8 +65,8 @@ Partial Public Class frm_orders_add
             If Not lng_indx = -1 Then
                 ' A duplicate number is only a warning. A reply of No puts the previous number
                 ' back, and any other reply keeps the duplicate. Both paths move on to the date.
-                Dim f As Integer = m_varsys.msg.f_msg_016(m_varsys.gstr_appli)
-                If f = vbNo Then
+                Dim int_msg As Integer = m_varsys.msg.f_msg_016(m_varsys.gstr_appli)
+                If int_msg = vbNo Then
                     Me.txt_1.Text = str_ord_nb
                     Me.txt_date.Focus()
                 Else

@@ -150,9 +150,9 @@ Partial Public Class frm_suppliers
 
     Private Sub lbl_link_web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_link_web.Click
         '---VERY USEFUL TO CALL A WEB SITE!---
-        Dim f As Boolean = m_varsys.wb.f_check_connexion()
+        Dim bln_connexion As Boolean = m_varsys.wb.f_check_connexion()
         ' Without a connection, message 001 is shown and no process is started.
-        If f = False Then  ' no connexion available'
+        If bln_connexion = False Then  ' no connexion available'
             m_varsys.msg.sub_msg_001(m_varsys.gstr_appli)
         Else
             Dim path As String = Me.lbl_link_web.Text
