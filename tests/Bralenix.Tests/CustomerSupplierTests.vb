@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' Customers and suppliers (jobs 37-49): the program's own forms, opened as the start screen opens
+' Customers and suppliers: the program's own forms, opened as the start screen opens
 ' them, on records entered through the add forms. Grid rows go in as rows of the grids' tables
 ' (Mono's DataGridView cancels its own new row on a bound, filtered grid: a host fault).
 <Collection("database")>
@@ -144,7 +144,7 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
-    ' Issue 127: Occasional with none, an estimate stored › Delete ended the program (filter on id_cust '' sub_flt leaves).
+    ' Occasional with none, an estimate stored › Delete ended the program (filter on id_cust '' sub_flt leaves).
     <Fact>
     Public Sub Delete_on_an_Occasional_view_with_none_asks_and_deletes_nothing_with_an_estimate_stored()
         TestSupport.OpenData()
@@ -161,7 +161,7 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
-    ' Issue 133: the refusal gave "- invoices: 0" for a customer with an order and its invoice.
+    ' The refusal gave "- invoices: 0" for a customer with an order and its invoice.
     <Fact>
     Public Sub Delete_of_a_customer_with_an_order_and_its_invoice_is_refused_with_both_counted()
         TestSupport.OpenData()
@@ -260,7 +260,7 @@ Public Class CustomerSupplierTests
         frm_s.Close()
     End Sub
 
-    ' Customers › Modify: Occasional then Regular, and both ticks, clicked each way, are stored (issue 121).
+    ' Customers › Modify: Occasional then Regular, and both ticks, clicked each way, are stored.
     <Fact>
     Public Sub Modify_stores_Occasional_or_Regular_and_the_ticks_clicked()
         TestSupport.OpenData()
@@ -283,7 +283,7 @@ Public Class CustomerSupplierTests
     End Sub
 
     ' Suppliers › Modify opens with the legal form stored and stores a new one and the CA tick clicked; the screen then
-    ' shows a supplier unticked right after a ticked one unticked (issue 121).
+    ' shows a supplier unticked right after a ticked one unticked.
     <Fact>
     Public Sub Modify_stores_the_legal_form_and_the_CA_tick_and_the_screen_shows_each_suppliers_own_tick()
         TestSupport.OpenData()
@@ -1001,7 +1001,7 @@ Public Class CustomerSupplierTests
     End Sub
 
     ' Customers › Add › a first click on the empty address grid's City › "Lyon" Tab "69001" › Validate: stored as city and country
-    ' (issue 106: Mono's click put the caret in Address, and the text went into the address lines).
+    ' (Mono's click put the caret in Address, and the text went into the address lines).
     <Fact>
     Public Sub Add_a_first_click_on_the_empty_address_grids_city_edits_the_city()
         TypeAndValidate(True, 0, "dgv_addr", "addr_city", Sub(dgv, cel)
@@ -1337,7 +1337,7 @@ Public Class CustomerSupplierTests
     End Sub
 
     ' Customers › Add › a phone typed on with Tab, a click on its note, a word added, Tab, a second phone typed on with Tab › Validate: both are
-    ' stored (issue 111: Tab from the stored row's last cell left no current cell, and the second phone went nowhere).
+    ' stored (Tab from the stored row's last cell left no current cell, and the second phone went nowhere).
     <Fact>
     Public Sub Add_a_phone_typed_after_Tab_from_a_stored_rows_last_cell_is_stored()
         TypeAndValidate(True, 1, "dgv_phone", "dgv_phone_col_1", Sub(dgv, cel)
@@ -1350,8 +1350,8 @@ Public Class CustomerSupplierTests
         AssertTwoPhonesStored()
     End Sub
 
-    ' Customers › Modify › a first click on the new row's note, "n9", Shift+Tab, "0991" Tab Tab › Validate: stored as phone and note (issue 111:
-    ' the row was ended at Shift+Tab, the grid rebuilt went onto its tick, and the phone typed was lost).
+    ' Customers › Modify › a first click on the new row's note, "n9", Shift+Tab, "0991" Tab Tab › Validate: stored as phone and note
+    ' (the row was ended at Shift+Tab, the grid rebuilt went onto its tick, and the phone typed was lost).
     <Fact>
     Public Sub Modify_a_phone_typed_after_Shift_Tab_from_the_new_rows_note_is_stored()
         TypeAndValidate(False, 1, "dgv_phone", "dgv_phone_col_2", Sub(dgv, cel)

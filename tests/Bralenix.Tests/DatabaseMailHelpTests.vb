@@ -6,7 +6,7 @@ Imports Bralenix
 Imports Xunit
 
 ' The Database menu (backup, restore, clear), exit, moving between modules, mail, help and the vendor
-' links (jobs 3, 4, 71-74, 77-82) through the main window's menus and forms as the program joins them.
+' links through the main window's menus and forms as the program joins them.
 ' Folder and file dialogs and frm_pwd are answered here; what the program hands to Process.Start is
 ' caught by a recording script, so no viewer, browser or mail program of the host starts.
 <Collection("database")>

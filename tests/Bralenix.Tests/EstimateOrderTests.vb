@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 Imports Bralenix
 
-' Estimates and orders (jobs 5-19) through the program's own forms and modules. Grid lines go in
+' Estimates and orders through the program's own forms and modules. Grid lines go in
 ' as rows of the grid's table, then the grid's own end-of-edit handler totals them (Mono's
 ' DataGridView cancels its own new row on a bound, filtered grid: a host fault).
 <Collection("database")>
@@ -198,7 +198,7 @@ Public Class EstimateOrderTests
         Assert.Equal({int_id, row_ord("id_ord")}, {row_ord("id_est"), m_bnd.adpt_est.GetData().FindByid_est(int_id).id_ord})
         Assert.Equal(2, m_bnd.adpt_dtl.GetData().Select("id_ord = " & row_ord("id_ord")).Length)
         Assert.Equal(row_ord("ord_nb"), frm.txt_order_nb.Text)
-        Dim row_dtl = frm.dgv_detail.Rows(0) ' its lines with their names (issue 89: the grid refilled raised no DataBindingComplete)
+        Dim row_dtl = frm.dgv_detail.Rows(0) ' its lines with their names (the grid refilled raised no DataBindingComplete)
         Assert.Equal({"TRANSLATION", "ENGLISH", "ENGLISH"}, {"col_cat_lst", "col_lng_s_lst", "col_lng_t_lst"}.Select(Function(c) CStr(row_dtl.Cells(c).Value)))
         ' Converting it again is refused with the program's message.
         TestSupport.AnswerDialogs()
@@ -634,7 +634,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 102 check: Orders › Modify, by keyboard: "abc" as the new row's quantity, then Tab, then a number (it went nowhere: the line stored 10 × 0).
+    ' Orders › Modify, by keyboard: "abc" as the new row's quantity, then Tab, then a number (it went nowhere: the line stored 10 × 0).
     <Fact>
     Public Sub A_quantity_typed_wrong_on_the_new_row_in_orders_modify_gives_one_message_and_the_number_after_is_stored_on_that_line()
         Dim frm As frm_orders = f_open(2)
@@ -655,7 +655,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 102: Estimates › Modify, by keyboard: "abc" as the new row's quantity, then Tab (the message again and again, and the next number went into the first line).
+    ' Estimates › Modify, by keyboard: "abc" as the new row's quantity, then Tab (the message again and again, and the next number went into the first line).
     <Fact>
     Public Sub A_quantity_typed_wrong_on_the_new_row_in_estimates_modify_gives_one_message_and_the_number_after_is_stored_on_that_line()
         Dim frm As frm_estimates = f_open(1)
@@ -930,7 +930,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 68: the estimates' year list with no order yet, Estimates › Add's Detail with no customer, an emptied order date.
+    ' The estimates' year list with no order yet, Estimates › Add's Detail with no customer, an emptied order date.
     Private Shared Sub sub_leave(frm As Form, str_box As String)
         frm.GetType().GetMethod(str_box & "_Leave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {Nothing, EventArgs.Empty})
     End Sub
@@ -990,7 +990,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 75: Estimates › Add and Modify, a click on an earlier line after Tab from a new line; the screen after Add or Modify › Validate;
+    ' Estimates › Add and Modify, a click on an earlier line after Tab from a new line; the screen after Add or Modify › Validate;
     ' Modify of a converted estimate.
 
     ' A line typed by keys, Tab from its quantity (onto the new row), then a click on the first line's quantity: no all-0 line is stored
@@ -1077,7 +1077,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 75: Modify › Validate of a middle estimate of the listing shows its total formatted (the modify form's Close wrote it back unformatted).
+    ' Modify › Validate of a middle estimate of the listing shows its total formatted (the modify form's Close wrote it back unformatted).
     <Fact>
     Public Sub After_modify_of_a_middle_estimate_the_screen_shows_its_total_formatted()
         Dim frm As frm_estimates = f_open(1)
@@ -1089,7 +1089,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 82: Modify of an estimate for a customer not registered (Mono left the customers' list on its first entry, which was stored).
+    ' Modify of an estimate for a customer not registered (Mono left the customers' list on its first entry, which was stored).
     <Fact>
     Public Sub Modify_of_an_estimate_for_a_customer_not_registered_keeps_that_customer()
         Dim frm As frm_estimates = f_open(1)
@@ -1105,7 +1105,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 82: Modify, the number of another estimate typed and refused with No: the estimate's row kept it (the date box validated by
+    ' Modify, the number of another estimate typed and refused with No: the estimate's row kept it (the date box validated by
     ' the click on Validate put it back into the number box, and it was stored).
     <Fact>
     Public Sub A_number_refused_with_No_in_modify_is_not_stored()
@@ -1123,7 +1123,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 83: a click on the blank part of an empty grid (below its new row), as the mouse gives it: the grid's current cell once the posted moves are done.
+    ' A click on the blank part of an empty grid (below its new row), as the mouse gives it: the grid's current cell once the posted moves are done.
     Private Shared Function f_click_blank(dgv As DataGridView) As String
         Dim mea As New MouseEventArgs(MouseButtons.Left, 1, dgv.Width \ 2, dgv.Height - 5, 0)
         For Each str_on In {"OnMouseDown", "OnMouseUp"}
@@ -1133,7 +1133,7 @@ Public Class EstimateOrderTests
         Return dgv.CurrentCell?.OwningColumn.Name
     End Function
 
-    ' Issue 83: Orders › Add and Modify, Estimates › Add and Modify: a key in an empty grid entered with no current cell (Tab) is left to the grid, and a click on its
+    ' Orders › Add and Modify, Estimates › Add and Modify: a key in an empty grid entered with no current cell (Tab) is left to the grid, and a click on its
     ' blank part gives it its first cell of the new row, as Windows does (the key ended the program in the form's KeyPress, NullReferenceException).
     <Theory>
     <InlineData("frm_orders_add", "col_cst_supp_lst")>
@@ -1158,7 +1158,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 97: Orders › Add, a rate typed as no number on the line being typed, then Tab: no message (Mono's IsCurrentCellDirty is never set), the line
+    ' Orders › Add, a rate typed as no number on the line being typed, then Tab: no message (Mono's IsCurrentCellDirty is never set), the line
     ' ended all the same with a blank row. The message, then the number typed on the rate is stored.
     <Fact>
     Public Sub A_rate_typed_wrong_on_the_line_being_typed_in_orders_add_gives_the_message_and_the_rate_typed_after_is_stored()
@@ -1184,7 +1184,7 @@ Public Class EstimateOrderTests
         Bralenix.My.MyProject.Forms.frm_orders.Close()
     End Sub
 
-    ' Issue 97: Estimates opened again after another estimate on another profile was chosen: the Profile box (and Print) kept that estimate's profile.
+    ' Estimates opened again after another estimate on another profile was chosen: the Profile box (and Print) kept that estimate's profile.
     <Fact>
     Public Sub Estimates_opened_again_show_the_profile_of_the_listed_estimate()
         Dim frm As frm_estimates = f_open(1)
@@ -1199,7 +1199,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 82: Orders, the year picked again: the page stayed on the year's first order, the listing and title on another, total unformatted.
+    ' Orders, the year picked again: the page stayed on the year's first order, the listing and title on another, total unformatted.
     <Fact>
     Public Sub The_year_picked_again_on_orders_shows_the_order_of_the_listing_with_its_total_formatted()
         Dim frm As frm_orders = f_open(2)
@@ -1209,8 +1209,8 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 90: Orders › Delete of the order an estimate made (Detail shown): each line given back to the estimate left Mono's filtered grid at once and the next
-    ' was skipped (it kept the deleted order's id, or nothing was deleted); issue 89: the order shown after it, its lines without names.
+    ' Orders › Delete of the order an estimate made (Detail shown): each line given back to the estimate left Mono's filtered grid at once and the next
+    ' was skipped (it kept the deleted order's id, or nothing was deleted); the order shown after it, its lines without names.
     <Fact>
     Public Sub Delete_of_an_order_made_from_an_estimate_gives_every_line_back_and_the_order_shown_after_has_its_names()
         Dim frm As frm_orders = f_open(2)
@@ -1230,7 +1230,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 90: Orders opened again after another screen, a year then this year picked: the closed screen's year list, still bound to the
+    ' Orders opened again after another screen, a year then this year picked: the closed screen's year list, still bound to the
     ' shared year source, put the page back on the year's first order (listing and title on another, Print and Modify on it, total unformatted).
     <Fact>
     Public Sub The_years_picked_on_orders_opened_again_show_the_order_of_the_listing()
@@ -1247,7 +1247,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 139: Orders › List › another order's card closed: the screen kept the card's order under its listing's (Modify and Delete on it).
+    ' Orders › List › another order's card closed: the screen kept the card's order under its listing's (Modify and Delete on it).
     <Fact>
     Public Sub After_a_card_from_the_list_the_orders_screen_shows_the_order_selected()
         Dim frm As frm_orders = f_open(2)
@@ -1263,7 +1263,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 142: Orders › List › an order's card showed its lines' and costs' services, languages and suppliers blank (another order) or as ids (the order shown).
+    ' Orders › List › an order's card showed its lines' and costs' services, languages and suppliers blank (another order) or as ids (the order shown).
     <Fact>
     Public Sub The_card_of_an_order_from_the_list_shows_the_names_of_its_lines_and_costs()
         Dim frm As frm_orders = f_open(2)
@@ -1287,7 +1287,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 143: Application › Lists › Orders and an order's card closed over the estimates screen left it on the order's number and lines.
+    ' Application › Lists › Orders and an order's card closed over the estimates screen left it on the order's number and lines.
     <Fact>
     Public Sub After_a_list_of_another_kind_and_its_card_the_estimates_screen_shows_its_estimate()
         f_open(2)
@@ -1306,7 +1306,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 99: Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
+    ' Modify of an estimate converted to USD showed EUR with a converted total 0.00, and Validate stored EUR at the USD rate;
     ' a conversion validated with nothing else changed stored the currency at rate 1.
     <Fact>
     Public Sub An_estimate_converted_in_modify_keeps_its_currency_and_rate_when_modified_again()
@@ -1336,7 +1336,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 113: Orders › Modify, the new row's quantity typed, then its rate clicked and typed: the rate is stored (the line's end, posted, rebuilt the grid
+    ' Orders › Modify, the new row's quantity typed, then its rate clicked and typed: the rate is stored (the line's end, posted, rebuilt the grid
     ' onto the line's tick: the rate typed went nowhere, 0 × 5 stored).
     <Fact>
     Public Sub The_rate_clicked_after_the_new_rows_quantity_in_modify_takes_the_rate_typed()
@@ -1356,7 +1356,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 113: Estimates › Modify, a stored line's quantity typed, then Tab: the caret goes onto the next line's first cell (it stayed in Amount, the next Tab in
+    ' Estimates › Modify, a stored line's quantity typed, then Tab: the caret goes onto the next line's first cell (it stayed in Amount, the next Tab in
     ' the line's id, which the digits typed there changed: SendKeys moves no caret under Mono).
     <Fact>
     Public Sub Tab_from_a_stored_lines_quantity_in_estimates_modify_goes_onto_the_next_lines_service()
@@ -1378,7 +1378,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 113: Estimates › Add, the empty grid's quantity clicked first, "abc" Tab (the message), then "3": taken (the line, dropped untyped, left no current cell).
+    ' Estimates › Add, the empty grid's quantity clicked first, "abc" Tab (the message), then "3": taken (the line, dropped untyped, left no current cell).
     <Fact>
     Public Sub A_quantity_typed_wrong_as_the_first_entry_in_estimates_add_takes_the_number_typed_next()
         Dim frm As frm_estimates = f_open(1)
@@ -1395,7 +1395,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 117: Estimates › Add, a line typed by keys, Tab from its quantity (the caret on a line of the new row), then Shift+Tab as the keyboard gives it (the
+    ' Estimates › Add, a line typed by keys, Tab from its quantity (the caret on a line of the new row), then Shift+Tab as the keyboard gives it (the
     ' form's ProcessCmdKey, then the grid's): the caret is on the line's quantity, the line stored (Mono's move off the new row's line ended it inside itself
     ' and rebuilt the grid there: the program ended, OnCellLeave).
     <Fact>
@@ -1412,7 +1412,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 124: Tables › Categories, the Delete of a category in use refused while the estimates screen is open: the screen keeps its
+    ' Tables › Categories, the Delete of a category in use refused while the estimates screen is open: the screen keeps its
     ' estimate's lines (the check left their shared source filtered on that category's invoice lines: none shown, and Add lost the line typed).
     <Fact>
     Public Sub A_refused_delete_of_a_category_in_use_leaves_the_estimates_screen_its_lines()
@@ -1429,7 +1429,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 124: Estimates on last year's estimate, which has no line, then Add with a line typed: the new estimate is stored with its line
+    ' Estimates on last year's estimate, which has no line, then Add with a line typed: the new estimate is stored with its line
     ' (numbering it moved the screen onto this year's estimate, whose line Mono's grid, bound by then, took in and dropped: the line went
     ' onto a row no longer the grid's, stored with no estimate, or its Service picked ended the program).
     <Fact>
@@ -1447,7 +1447,7 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
-    ' Issue 117: Estimates › Add, the first line's rate typed (in edit), then Up: the line is kept and the caret stays on its rate, as there is no line
+    ' Estimates › Add, the first line's rate typed (in edit), then Up: the line is kept and the caret stays on its rate, as there is no line
     ' above (it was on no cell: the next Tab went onto the source language and the quantity typed was lost).
     <Fact>
     Public Sub Up_on_the_first_line_typed_in_estimates_add_keeps_the_caret_on_its_cell()

@@ -51,7 +51,7 @@ Public Class FormsTests
         End Try
     End Sub
 
-    ' Issue 107: Suppliers, then Customers with no customer: the supplier's address shows not there, nor on Suppliers once
+    ' Suppliers, then Customers with no customer: the supplier's address shows not there, nor on Suppliers once
     ' its last supplier is deleted. Each screen closes the one before, as the screens' bar does.
     <Fact>
     Public Sub Customers_with_no_customer_and_suppliers_after_the_last_deleted_show_no_address()
@@ -68,7 +68,7 @@ Public Class FormsTests
         frms.frm_customers.Close() : frms.frm_suppliers.Show() : Application.DoEvents()
         TestSupport.AnswerDialogs(DialogResult.Yes)
         frms.frm_suppliers.bt_delete.PerformClick() : Application.DoEvents()
-        Assert.Equal({"", "", "False"}, {frms.frm_suppliers.txt_addr_1.Text, frms.frm_suppliers.lbl_link_web.Text, frms.frm_suppliers.cbx_direct.Checked.ToString()}) ' (issue 116: its site and tick stayed)
+        Assert.Equal({"", "", "False"}, {frms.frm_suppliers.txt_addr_1.Text, frms.frm_suppliers.lbl_link_web.Text, frms.frm_suppliers.cbx_direct.Checked.ToString()}) ' (its site and tick stayed)
         frms.frm_suppliers.Close()
     End Sub
 
@@ -86,7 +86,7 @@ Public Class FormsTests
         Return frm
     End Function
 
-    ' Issue 112: Delete of the only customer listed under Occasional, the other one Regular, ended the program.
+    ' Delete of the only customer listed under Occasional, the other one Regular, ended the program.
     <Fact>
     Public Sub Customers_delete_of_the_last_occasional_leaves_that_view_empty()
         Dim frm = ShowOccasional({1, "y", "ALPHA"}, {2, "n", "EPSILON"})
@@ -98,7 +98,7 @@ Public Class FormsTests
         frm.Close()
     End Sub
 
-    ' Issue 116: ALPHA, Regular, alone › Occasional: its site and tick stayed (Mono: boxes bound to the customer filtered empty keep
+    ' ALPHA, Regular, alone › Occasional: its site and tick stayed (Mono: boxes bound to the customer filtered empty keep
     ' its text, h_lbl_id its id), and Delete › Yes deleted it (then an error left the listing hidden).
     <Fact>
     Public Sub Customers_an_Occasional_view_with_none_shows_and_deletes_no_customer()
@@ -110,7 +110,7 @@ Public Class FormsTests
         frm.Close()
     End Sub
 
-    ' Issue 116: Customers left on that view, then opened again: its Load selected item 0 of the shared listing, still filtered to none.
+    ' Customers left on that view, then opened again: its Load selected item 0 of the shared listing, still filtered to none.
     <Fact>
     Public Sub Customers_opened_again_after_an_Occasional_view_with_none_shows_the_regular_one()
         ShowOccasional({1, "y", "ALPHA"}).Close()

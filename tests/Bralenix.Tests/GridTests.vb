@@ -58,7 +58,7 @@ Public Class GridTests
         frm.Close() : frm_s.Close()
     End Sub
 
-    ' Issue 89: Estimates › Add, a line typed by keys and ended by Tab from its quantity (the grid then on a line of its new row), then Up as the
+    ' Estimates › Add, a line typed by keys and ended by Tab from its quantity (the grid then on a line of its new row), then Up as the
     ' keyboard gives it (the form's KeyDown, KeyPreview, then the grid's): the grid is on the line above, its new row no line (Mono's move ended the
     ' line of the new row inside itself and rebuilt the grid there: the program ended, OnCellLeave).
     <Fact>
@@ -83,7 +83,7 @@ Public Class GridTests
         frm.bt_cancel.PerformClick() : Application.DoEvents() : frm_e.Close() : Application.DoEvents()
     End Sub
 
-    ' Issue 106: Due dates in the French interface (columns FR, EN), Add, a first click on the empty grid's EN, "net30" Tab "zz": net30 in EN, zz in the
+    ' Due dates in the French interface (columns FR, EN), Add, a first click on the empty grid's EN, "net30" Tab "zz": net30 in EN, zz in the
     ' next row's FR (Windows' Tab), no message (Mono's click put the caret in FR; mended, the row's end after Tab checked FR again: "Mandatory data!").
     <Fact>
     Public Sub Due_dates_in_French_a_first_click_on_the_empty_grids_EN_edits_EN()
@@ -101,7 +101,7 @@ Public Class GridTests
         frm.Close() : gstr_lng = "EN"
     End Sub
 
-    ' Issue 110: Languages › Modify › Add, the new row's cell left empty by Return, then "SPANISH" Return: one "Mandatory data!", SPANISH in the new row (Mono's
+    ' Languages › Modify › Add, the new row's cell left empty by Return, then "SPANISH" Return: one "Mandatory data!", SPANISH in the new row (Mono's
     ' end of the cell refused stored its record blank and rebuilt the grid inside the check: the message three times, and SPANISH written over ENGLISH).
     <Fact>
     Public Sub Languages_a_new_row_left_empty_by_Return_gives_one_message_and_takes_the_text_typed_next()
@@ -117,7 +117,7 @@ Public Class GridTests
         frm.Close()
     End Sub
 
-    ' Issue 110: in French, Languages › Modify › Add with a row stored without its French (ITALIAN, typed in English): the grid on its new row's FR, no message
+    ' In French, Languages › Modify › Add with a row stored without its French (ITALIAN, typed in English): the grid on its new row's FR, no message
     ' (Mono moved over that row first and checked it: "Mandatory data!" four times, then Add's error, whose Cancel ran Add again: list position, the program ended).
     <Fact>
     Public Sub Languages_in_French_Add_with_a_row_lacking_French_goes_onto_the_new_row()
@@ -130,7 +130,7 @@ Public Class GridTests
         frm.Close() : gstr_lng = "EN"
     End Sub
 
-    ' Issue 110: in French, Data required by law › Modify › Add › Cancel with two rows stored: back on the new row's first column, no message (Add's cancel of
+    ' In French, Data required by law › Modify › Add › Cancel with two rows stored: back on the new row's first column, no message (Add's cancel of
     ' the new row Mono had not added left the grid on its second column, in edit; Add's move onto the first crashed in Mono's grid: "Erreur", then the program ended).
     <Fact>
     Public Sub Legal_data_in_French_Add_then_Cancel_goes_back_onto_the_new_row()

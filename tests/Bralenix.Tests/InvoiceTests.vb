@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' Invoicing and invoices (jobs 29-36, 58): from the start screen, on orders saved and delivered
+' Invoicing and invoices: from the start screen, on orders saved and delivered
 ' as the order screens save them (m_bnd tables, m_records.sub_ord_updt).
 <Collection("database")>
 Public Class InvoiceTests
@@ -71,7 +71,7 @@ Public Class InvoiceTests
             row_dtl("id_cat") = m_bnd.ds.tbl_cat.Rows(0)("id_cat") : row_dtl("id_lng_s") = m_bnd.ds.tbl_lng.Rows(0)("id_lng") : row_dtl("id_lng_t") = m_bnd.ds.tbl_lng.Rows(0)("id_lng")
             row_dtl("id_ord") = row_ord("id_ord") : row_dtl("dtl_qty") = 1 : row_dtl("dtl_rate") = row_ord("ord_total") : row_dtl("dtl_total") = row_ord("ord_total")
             m_bnd.ds.tbl_dtl.Rows.Add(row_dtl)
-            ' Delivered (job 16): a done date and the flag "d".
+            ' Delivered: a done date and the flag "d".
             row_ord("ord_done_date") = Today.ToShortDateString : row_ord("ord_flt") = "d"
         Next
         m_records.sub_ord_updt()
@@ -115,7 +115,7 @@ Public Class InvoiceTests
         Assert.Empty(m_bnd.ds_list.tbl_ord_inv)
     End Sub
 
-    ' Orders › Modify of an invoiced order (issue 122): its one message, and the form closes (Mono's Close validated the
+    ' Orders › Modify of an invoiced order: its one message, and the form closes (Mono's Close validated the
     ' number box, still its designer text, and a second message said its last 3 characters must be numbers).
     <Fact>
     Public Sub Modify_of_an_invoiced_order_gives_its_one_message()
@@ -128,7 +128,7 @@ Public Class InvoiceTests
         Assert.Equal({"MODIFICATION IS IMPOSSIBLE!" & vbLf & vbLf & "The order has already been invoiced under No. " & Fm.frm_orders.txt_invoice_nb.Text}, TestSupport.Shown)
     End Sub
 
-    ' Invoices › Delete (issue 144): the Orders screen shows its order with no invoice (it still showed the invoice's number).
+    ' Invoices › Delete: the Orders screen shows its order with no invoice (it still showed the invoice's number).
     <Fact>
     Public Sub After_Invoices_Delete_the_orders_screen_shows_its_order_with_no_invoice()
         sub_data({100D})
@@ -141,7 +141,7 @@ Public Class InvoiceTests
         Assert.Equal({"O-100", "", "0"}, {Fm.frm_orders.txt_1.Text, Fm.frm_orders.txt_invoice_nb.Text, Fm.frm_orders.h_lbl_id_inv.Text})
     End Sub
 
-    ' Invoicing › Global (issue 147): Lists › Orders counts its orders as invoiced (its Invoiced view left them out).
+    ' Invoicing › Global: Lists › Orders counts its orders as invoiced (its Invoiced view left them out).
     <Fact>
     Public Sub After_a_global_invoice_the_orders_list_counts_its_orders_invoiced()
         sub_data()
@@ -456,7 +456,7 @@ Public Class InvoiceTests
         Assert.Equal({1, 2}, m_bnd.adpt_inv.GetData().Select(Function(r) r.id_acc).ToArray())
     End Sub
 
-    ' Job 68: the bank accounts editor opened over the invoices screen, Modify, a row added (first by name) and
+    ' The bank accounts editor opened over the invoices screen, Modify, a row added (first by name) and
     ' Validate, then closed: the invoice's Modify keeps its own account and stores it.
     <Fact>
     Public Sub The_bank_accounts_editor_used_and_closed_leaves_Modify_on_the_invoice_s_own_account()
@@ -534,7 +534,7 @@ Public Class InvoiceTests
         Assert.Equal(str_date, m_bnd.adpt_inv.GetData().FindByid_inv(2).inv_date)
     End Sub
 
-    ' Job 29: a number typed over the proposal, for one order (Separate) then for the other (Global).
+    ' A number typed over the proposal, for one order (Separate) then for the other (Global).
     <Fact>
     Public Sub A_number_typed_over_the_proposal_goes_to_the_invoice_its_orders_and_the_message()
         sub_data()
@@ -546,7 +546,7 @@ Public Class InvoiceTests
         Assert.Equal({"INV-A-050", "INV-B-060"}, m_bnd.adpt_ord.GetData().Select(Function(r) r.ord_inv_bn).ToArray())
     End Sub
 
-    ' Job 31: Modify of an invoice of a past year, picked on the invoices screen, leaves the other one of that year as it was.
+    ' Modify of an invoice of a past year, picked on the invoices screen, leaves the other one of that year as it was.
     <Fact>
     Public Sub Modify_of_an_invoice_of_a_past_year_leaves_the_other_invoices_of_that_year()
         sub_data({100D, 50D, 30D})

@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' The library objects as m_varsys creates them, doing their work for the program (issue 3).
+' The library objects as m_varsys creates them, doing their work for the program.
 <Collection("database")>
 Public Class LibraryJoinTests
 

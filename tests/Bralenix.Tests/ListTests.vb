@@ -306,7 +306,7 @@ Public Class ListTests
         mdi.Close()
     End Sub
 
-    ' Lists › Purchases, Lists › Orders (issue 122): the box's first supplier or customer picked first, Mono's box already on it
+    ' Lists › Purchases, Lists › Orders: the box's first supplier or customer picked first, Mono's box already on it
     ' behind the empty text raised no TextChanged, and every row stayed listed.
     <Fact>
     Public Sub The_purchases_and_orders_lists_filter_on_the_first_supplier_or_customer_picked_first()
@@ -333,7 +333,7 @@ Public Class ListTests
         mdi.Close()
     End Sub
 
-    ' Orders on last year, then Add (issue 118): the new order's numbering moved the screen onto this year's first order,
+    ' Orders on last year, then Add: the new order's numbering moved the screen onto this year's first order,
     ' whose lines Mono's grids of the new order, bound by then, took in: its totals were shown, and Validate crashed now and then.
     <Fact>
     Public Sub Orders_add_opened_on_last_year_shows_no_other_orders_totals()

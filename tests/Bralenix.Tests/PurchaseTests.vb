@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 Imports Bralenix
 
-' Purchases (jobs 20-28): from the start screen and the menus, on an order with supplier cost lines
+' Purchases: from the start screen and the menus, on an order with supplier cost lines
 ' saved as the order screens save it (m_bnd tables, m_records.sub_ord_updt).
 <Collection("database")>
 Public Class PurchaseTests

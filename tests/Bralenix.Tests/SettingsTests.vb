@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' Tables and the Administration Center (jobs 2, 52-57, 59-70): the editors and dialogs opened as
+' Tables and the Administration Center: the editors and dialogs opened as
 ' the program opens them (sub_open_modal), over the main window with its start screen.
 ' Settings changed here are given back their earlier values at the end of each test.
 <Collection("database")>
@@ -44,7 +44,7 @@ Public Class SettingsTests
         If err IsNot Nothing Then Throw err
     End Sub
 
-    ' Job 52 (as 53-57): Modify renames a category and Validate saves it; Delete with no row
+    ' Modify renames a category and Validate saves it; Delete with no row
     ' chosen gives the program's message.
     <Fact>
     Public Sub Category_renamed_is_saved_and_delete_without_a_row_is_refused()
@@ -97,7 +97,7 @@ Public Class SettingsTests
         frm.bt_validate_Click(Nothing, Nothing)
     End Sub
 
-    ' Job 52 (as 53-57): a category typed into the new row is saved; after that save and refill
+    ' A category typed into the new row is saved; after that save and refill
     ' a second one is added the same way; one chosen and deleted is gone once validated.
     <Fact>
     Public Sub Categories_added_one_after_another_and_one_deleted_are_saved()
@@ -121,7 +121,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Job 52: Validate with the new category's name typed and rubbed out (a key typed: one wholly untyped is dropped) gives one
+    ' Validate with the new category's name typed and rubbed out (a key typed: one wholly untyped is dropped) gives one
     ' message and keeps the row being typed; the name typed into it then is saved, and no other row changes.
     <Fact>
     Public Sub Category_left_empty_gives_one_message_and_takes_the_name_typed_after()
@@ -145,7 +145,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_011")}, lst_msg)
     End Sub
 
-    ' Job 52: Validate drops a category whose name was left empty; the other categories keep theirs.
+    ' Validate drops a category whose name was left empty; the other categories keep theirs.
     <Fact>
     Public Sub Category_with_an_empty_name_is_dropped_on_validate()
         Dim row_cat = m_bnd.ds.tbl_cat.NewRow() : row_cat("id_cat") = 2 : row_cat("cat_en") = ""
@@ -163,7 +163,7 @@ Public Class SettingsTests
         Assert.Equal({"TRANSLATION/TRADUCTION"}, tbl.Select().Select(Function(r) r("cat_en") & "/" & r("cat_fr")))
     End Sub
 
-    ' Job 55: a currency renamed so that it sorts elsewhere, the user then choosing another row,
+    ' A currency renamed so that it sorts elsewhere, the user then choosing another row,
     ' changes only its own row.
     <Fact>
     Public Sub Currency_renamed_to_sort_elsewhere_changes_only_its_own_row()
@@ -184,7 +184,7 @@ Public Class SettingsTests
         Assert.Equal({"1 EUR", "2 USD", "3 AUD"}, tbl.Select("", "id_cur").Select(Function(r) r("id_cur") & " " & r("cur")))
     End Sub
 
-    ' Job 65: Settings, an account chosen and Validate, then Modify and Cancel: the list shows the account saved (it went back
+    ' Settings, an account chosen and Validate, then Modify and Cancel: the list shows the account saved (it went back
     ' to the one read as the screen opened).
     <Fact>
     Public Sub Settings_cancelled_after_a_save_show_what_was_saved()
@@ -209,9 +209,9 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Jobs 59 and 65-68: legal data, a bank account (numbered from 1) and a profile added, then
+    ' Legal data, a bank account (numbered from 1) and a profile added, then
     ' modified, in the Administration Center are offered in Settings, and the VAT no. and profile chosen
-    ' there are kept as the documents' defaults (issue 148: a VAT no. with no company ID was stored as 0).
+    ' there are kept as the documents' defaults (a VAT no. with no company ID was stored as 0).
     <Fact>
     Public Sub Company_data_entered_in_the_admin_center_become_the_document_defaults()
         Dim int_prs As Integer = St.st_prs, int_leg As Integer = St.st_appli_leg, lst_offered As New List(Of String)
@@ -257,7 +257,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Job 60: ticking the copy on exit with no folder set asks for one; the folder chosen switches
+    ' Ticking the copy on exit with no folder set asks for one; the folder chosen switches
     ' that copy on, and the box is ticked again at the next opening.
     <Fact>
     Public Sub Backup_folder_chosen_on_ticking_switches_the_copy_on_exit_on()
@@ -281,8 +281,8 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Jobs 62 and 63: in Application settings a new name, the start password, a logo, a counter reset
-    ' and French are saved, and the main window and its menus show them; a currency picked with French is kept (issue 131: stored empty).
+    ' In Application settings a new name, the start password, a logo, a counter reset
+    ' and French are saved, and the main window and its menus show them; a currency picked with French is kept (it was stored empty).
     <Fact>
     Public Sub Application_settings_and_french_are_saved_and_shown()
         Dim str_lng As String = St.st_lng, str_pwd As String = St.st_pwd_yes, str_logo As String = St.st_logo
@@ -316,7 +316,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Jobs 64 and 2: a password of 3 characters is refused; one of 4 is saved; at the start a
+    ' A password of 3 characters is refused; one of 4 is saved; at the start a
     ' wrong entry gives the program's message and the new one opens.
     <Fact>
     Public Sub Password_of_four_characters_is_saved_and_a_wrong_one_is_refused_at_start()
@@ -353,7 +353,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Job 70: a font and a background colour chosen in Presentation are saved and read back
+    ' A font and a background colour chosen in Presentation are saved and read back
     ' after a restart (settings reloaded from the file).
     <Fact>
     Public Sub Presentation_font_and_colour_are_kept_after_a_restart()
@@ -376,7 +376,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' Jobs 52-57: in one Modify, Add, a row typed and ended with Return, Add again and a second row:
+    ' In one Modify, Add, a row typed and ended with Return, Add again and a second row:
     ' Validate stores both, and the row typed first keeps its text.
     <Fact>
     Public Sub Two_categories_added_in_one_Modify_are_both_saved()
@@ -399,7 +399,7 @@ Public Class SettingsTests
         Assert.Equal({"TRANSLATION", "PROOFREADING", "INTERPRETING"}, tbl.Select("", "id_cat").Select(Function(r) CStr(r("cat_en"))))
     End Sub
 
-    ' Job 56: a VAT rate typed as "abc" gives one message and changes no rate; the 7 typed after it
+    ' A VAT rate typed as "abc" gives one message and changes no rate; the 7 typed after it
     ' (ended by Validate, or by Return) is stored as the one new rate.
     <Theory>
     <InlineData(False)>
@@ -427,7 +427,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_015")}, lst_msg)
     End Sub
 
-    ' Jobs 67 and 68: a VAT number cleared in legal data (opened for the second time) and a bank
+    ' A VAT number cleared in legal data (opened for the second time) and a bank
     ' account row left empty (twice) are dropped on Validate, with no other message; the other rows
     ' stay as they were.
     <Fact>
@@ -470,7 +470,7 @@ Public Class SettingsTests
         Assert.Equal(Enumerable.Repeat(msg_text("sub_msg_222"), 3), lst_msg)
     End Sub
 
-    ' Job 73: with the start password on, the database erased from another screen, its password
+    ' With the start password on, the database erased from another screen, its password
     ' given, ends on the start screen with no error.
     <Fact>
     Public Sub Database_erased_with_the_start_password_on_ends_on_the_start_screen()
@@ -516,7 +516,7 @@ Public Class SettingsTests
         bt.PerformClick() : Application.DoEvents()
     End Sub
 
-    ' Job 54 (as 55-57, 62, 67): Add › Cancel in the bank accounts leaves the editor in add mode with the
+    ' Add › Cancel in the bank accounts leaves the editor in add mode with the
     ' stored rows; the account added after it is saved.
     <Fact>
     Public Sub Bank_account_added_after_Add_Cancel_is_saved()
@@ -535,7 +535,7 @@ Public Class SettingsTests
         Assert.Equal({"MAIN", "SECOND"}, tbl.Select("", "id_acc").Select(Function(r) CStr(r("acc_name"))))
     End Sub
 
-    ' Job 72: with the start password on, the database restored from another screen, its password
+    ' With the start password on, the database restored from another screen, its password
     ' given, brings the start screen back filling the main window.
     <Fact>
     Public Sub Database_restored_with_the_start_password_on_brings_the_start_screen_back_maximized()
@@ -561,7 +561,7 @@ Public Class SettingsTests
         Return TestSupport.Shown.FirstOrDefault()
     End Function
 
-    ' Jobs 54, 57, 67, 68: the middle row of four deleted in payment terms, VAT exemptions, legal data or
+    ' The middle row of four deleted in payment terms, VAT exemptions, legal data or
     ' bank accounts; Validate stores the other three as they were (the row below took its place).
     <Theory>
     <InlineData("frm_tbl_terms", "tbl_terms", 1)>
@@ -589,7 +589,7 @@ Public Class SettingsTests
         Assert.Equal({"1 ROW 1", "3 ROW 3", "4 ROW 4"}, ds.Tables(str_tbl).Select("", ds.Tables(str_tbl).Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(int_col)))
     End Sub
 
-    ' Jobs 54, 57, 67, 68: both rows deleted, then Add with no Validate between: the row typed is stored with id 1 (the new
+    ' Both rows deleted, then Add with no Validate between: the row typed is stored with id 1 (the new
     ' row's id was read off the rows deleted, Max over none: "Error", and the Add that Cancel gave again ended the program).
     <Theory>
     <InlineData("frm_tbl_terms", "tbl_terms", 1)>
@@ -623,7 +623,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Jobs 52-57, 67, 68: in each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
+    ' In each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
     ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
     ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five); with nothing
     ' typed, the change alone (a "Mandatory data!" came back on each row the grid's rebuild moved over, and the rows showed blank;
@@ -671,7 +671,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Job 56: beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
+    ' Beside the rates 0 and 20, Add and "abc" refused as the grid is left for Validate, then 7: no crash,
     ' the one rate 7 added; "abc" and Cancel instead (twice): no crash, no message, the 7 typed after it the one rate added;
     ' and a rate typed, Tab, Add and a second rate: both added.
     <Theory>
@@ -708,8 +708,8 @@ Public Class SettingsTests
         Assert.Equal(str_vat, String.Join(" ", tbl.Select("", "id_vat").Select(Function(r) CDec(r("vat")).ToString("0"))))
     End Sub
 
-    ' Jobs 52-57 (issue 79): in one Add, a category typed and ended by Return, then a second typed: both stored (the second replaced the first).
-    ' Issue 86: the second ended by Return too, then Validate: no message but Modify's (the untyped record of the new row the Return went onto
+    ' In one Add, a category typed and ended by Return, then a second typed: both stored (the second replaced the first).
+    ' The second ended by Return too, then Validate: no message but Modify's (the untyped record of the new row the Return went onto
     ' was checked as the grid was left: "Mandatory data!").
     <Fact>
     Public Sub Two_categories_typed_in_one_Add_the_first_ended_by_Return_are_both_stored()
@@ -735,7 +735,7 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
-    ' Job 56 (issue 79): Add, a VAT rate 0 typed (a key), then a click on the first row: the 0 is stored (it was dropped as untyped).
+    ' Add, a VAT rate 0 typed (a key), then a click on the first row: the 0 is stored (it was dropped as untyped).
     <Fact>
     Public Sub Vat_rate_0_typed_then_a_click_on_the_first_row_is_stored()
         Mdi()
@@ -760,7 +760,7 @@ Public Class SettingsTests
         Assert.Equal({"1 0", "2 0"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
     End Sub
 
-    ' Issue 128: started in English, switched to French (Application › Validate): the VAT rate 20 of an invoice refuses its
+    ' Started in English, switched to French (Application › Validate): the VAT rate 20 of an invoice refuses its
     ' Delete with its count, and Validate keeps it (the rate's text, now "20,00", was read in the English of the start: no match).
     <Fact>
     Public Sub Vat_rate_in_use_refuses_its_Delete_after_a_switch_to_French()
@@ -794,7 +794,7 @@ Public Class SettingsTests
         Assert.Equal({"1 0", "2 20"}, tbl.Select("", "id_vat").Select(Function(r) r("id_vat") & " " & CDec(r("vat")).ToString("0")))
     End Sub
 
-    ' Jobs 52-57, 67, 68 (issue 86): the invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
+    ' The invoices screen opened (maximized) shows no close box in the menu bar, as the screens have none
     ' (Mono drew one: its X closed the last screen, and each editor's Validate then failed on no screen open).
     <Fact>
     Public Sub The_invoices_screen_shows_no_close_box_in_the_menu_bar()
@@ -804,7 +804,7 @@ Public Class SettingsTests
         Assert.DoesNotContain(Fm.frm_01_mdi.MenuStrip.Items.Cast(Of ToolStripItem), Function(i) i.Available AndAlso i.GetType().DeclaringType?.Name = "MdiControlStrip")
     End Sub
 
-    ' Jobs 66, 31 (issue 86): an invoice on the profile Main; the profiles editor (opened on the other profile) used and closed: the
+    ' An invoice on the profile Main; the profiles editor (opened on the other profile) used and closed: the
     ' invoice's Modify shows Main and Validate keeps it (the editor left the shared profile list on Lyon office, which Modify stored).
     <Fact>
     Public Sub After_the_profiles_editor_an_invoice_s_Modify_keeps_its_own_profile()
@@ -848,7 +848,7 @@ Public Class SettingsTests
         Assert.Equal({"ES-Lyon", "ES-Lyon", "Lyon office"}, {Fm.frm_estimates.lst_listing.Text, Fm.frm_estimates.txt_1.Text, Fm.frm_estimates.lst_profil.Text})
     End Sub
 
-    ' Issues 132, 136 (jobs 12, 50, 63): Orders open on an order, switched to French (Application › Validate): once the dialog is
+    ' Orders open on an order, switched to French (Application › Validate): once the dialog is
     ' closed the start screen is the only screen left, and Orders opened again is a new one, in French (Mono kept the old one, in
     ' English: its Close was ignored under the dialog, then refused on its total "0.00", unread in French).
     <Fact>

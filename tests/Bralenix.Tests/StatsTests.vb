@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' Statistics by year (job 50): frm_stats, opened as the start screen opens it, on orders saved
+' Statistics by year: frm_stats, opened as the start screen opens it, on orders saved
 ' through the program's own tables and m_records.
 <Collection("database")>
 Public Class StatsTests

@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Bralenix
 
-' The VAT declaration (job 61): frm_ut_vat, opened as the Administration Center opens it, on
+' The VAT declaration: frm_ut_vat, opened as the Administration Center opens it, on
 ' invoices saved through the program's own tables and m_records.
 <Collection("database")>
 Public Class VatTests
