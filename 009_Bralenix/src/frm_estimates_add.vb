@@ -209,7 +209,7 @@ Public Class frm_estimates_add
         MyBase.tbp_02_Enter(sender, e)
         ' Tabs 2 and 3 cannot be entered until a customer type is chosen and a customer is given.
         ' Otherwise focus goes back to tab 0 and the empty field.
-        If Not rb_registred.Checked And Not rb_notregistered.Checked Then Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectTab(0))) : Exit Sub ' Mono (a host fault): sent back inside its own page change, the tab control held the Estimate tab under the page shown, and no click went back to it (as frm_orders_add.3.vb tbp_02_Enter)
+        If Not rb_registred.Checked And Not rb_notregistered.Checked Then Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectTab(0))) : Exit Sub ' Mono (a host fault): sent back inside its own page change, the tab control held the Estimate tab under the page shown, and no click went back to it (as frm_orders_add.fields_validate_grids.vb tbp_02_Enter)
         If rb_registred.Checked And Me.lst_customers.Text = "" Then Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectTab(0))) : Me.BeginInvoke(New MethodInvoker(AddressOf Me.lst_customers.Select)) : Exit Sub
         If rb_notregistered.Checked And txt_customer.Text = "" Then Me.BeginInvoke(New MethodInvoker(Sub() tbc_1.SelectTab(0))) : Me.BeginInvoke(New MethodInvoker(AddressOf txt_customer.Select)) : Exit Sub
         ' TAB is sent only when the tab change was not undone, to move focus into the page.
