@@ -241,7 +241,7 @@ Partial Public Class frm_customers
 
 
         'filtrage pour affichage
-        If lst_listing.SelectedIndex >= 0 And Not IsNothing(Me.lst_listing.SelectedIndex) Then
+        If lst_listing.SelectedIndex >= 0 Then
 
             'filtrage
             sub_flt(h_lbl_id.Text)

@@ -251,7 +251,6 @@ Public Class frm_start_open
                     Using mefich As New StreamReader(retour.OpenRead(url))
                         version_web = mefich.ReadLine
                         gstr_version_web = version_web
-                        mefich.Close()
                     End Using
                 End Using
             Catch ex As Exception

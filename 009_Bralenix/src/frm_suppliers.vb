@@ -132,7 +132,7 @@ Partial Public Class frm_suppliers
 
     Friend Overrides Sub lst_listing_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         MyBase.lst_listing_SelectedIndexChanged(sender, e)
-        If Me.lst_listing.SelectedIndex >= 0 AndAlso IsNothing(Me.lst_listing.SelectedIndex) = False Then
+        If Me.lst_listing.SelectedIndex >= 0 Then
             ' The filter reads h_lbl_id, so that label must already hold the key of the selected
             ' supplier.
             Me.sub_flt(Me.h_lbl_id.Text)
