@@ -3,8 +3,8 @@ Namespace My
     Partial Class MyApplication
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
-            'install
-            My.Settings.Upgrade()
+            'install: Upgrade copies the previous version's saved settings over the current ones, so only once per version
+            If My.Settings.st_upgrade Then My.Settings.Upgrade() : My.Settings.st_upgrade = False
             ' Mono writes a setting never assigned in this run as an empty value on Save (a host fault):
             ' each setting is assigned to itself once, before any Save, so its default survives.
             For Each p As System.Configuration.SettingsProperty In My.Settings.Properties : My.Settings(p.Name) = My.Settings(p.Name) : Next
