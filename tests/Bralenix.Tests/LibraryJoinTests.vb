@@ -12,8 +12,9 @@ Public Class LibraryJoinTests
         m_lng.sub_txt_start() : m_lng.sub_txt_mdi()
         Assert.Equal({"&Devis", "Application "}, {frm.bt_cmd_1.Text, mdi.AppMenu.Text})
         lng.sub_txt_init("EN")
-        m_lng.sub_txt_start()
+        m_lng.sub_txt_start() : m_lng.sub_txt_mdi()
         Assert.Equal({"&Estimates", "&Invoices", "Exit"}, {frm.bt_cmd_1.Text, frm.bt_cmd_4.Text, frm.cntm_start_exit.Text})
+        Assert.Equal({"Lists", "Print", "Preview"}, {mdi.AppMenu_lists.Text, mdi.AppMenu_print.Text, mdi.AppMenu_preview.Text})
     End Sub
 
     <Fact>
