@@ -13,7 +13,7 @@ Public Class FormsTests
         TestSupport.FreshData()
         gstr_pass_1 = Nothing ' as in a new process (other tests leave it set)
         With Bralenix.My.MySettings.Default ' English and the registration of a fresh install (other tests change it)
-            ' saved, as Startup's Upgrade reloads them; Mono saves settings never assigned as empty values
+            ' saved, as Startup's Upgrade (while st_upgrade is set) reloads them; Mono saves settings never assigned as empty values
             For Each p As Configuration.SettingsProperty In .Properties : .Item(p.Name) = .Item(p.Name) : Next
             .st_lng = "EN" : .st_rgst_cust = "" : .st_rgst_lcnc = "" : .st_rgst_payed = 0 : .st_appli_status = "notregistered" : .Save()
         End With
