@@ -42,7 +42,8 @@ Module m_records
 
     Friend Function f_cust_mdf()
         Try
-            Dim tbl As ds_frm.tbl_custDataTable = m_bnd.adpt_cust.GetData
+            ' The row of m_bnd.ds itself, which sub_cust_updt saves (a GetData copy was never saved).
+            Dim tbl As ds_frm.tbl_custDataTable = m_bnd.ds.tbl_cust
             ' FindByid_cust returns Nothing when no row has this id, so the assignments below
             ' throw and the function returns "error". A non-numeric hidden id fails the same way
             ' in CInt.
@@ -60,6 +61,7 @@ Module m_records
                 row.cust_web = .txt_link_web.Text
                 row.cust_note = .txt_note.Text
             End With
+            m_bnd.bnds_cust.EndEdit() ' the edit the form's boxes opened on this row, which Update would skip
             Return "ok"
         Catch ex As Exception
             msg.sub_msg_000("m_records / sub_cust_mdf", Err.Description, gstr_appli)

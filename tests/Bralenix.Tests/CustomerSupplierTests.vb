@@ -144,6 +144,22 @@ Public Class CustomerSupplierTests
         frm_c.Close()
     End Sub
 
+    ' f_cust_mdf then sub_cust_updt, as f_cust_add then sub_cust_updt, stores what the modify form shows.
+    <Fact>
+    Public Sub A_customer_modified_by_f_cust_mdf_is_stored_by_sub_cust_updt()
+        TestSupport.OpenData()
+        Dim frm_c = AddCustomer("Acme", "", Nothing)
+        Dim int_id As Integer = CInt(frm_c.h_lbl_id.Text)
+        gstr_pass_1 = frm_c.h_lbl_id.Text
+        Dim frm_m As frm_customers_mdf = Bralenix.My.MyProject.Forms.frm_customers_mdf
+        frm_m.Show() : Application.DoEvents()
+        frm_m.txt_2.Text = "Lille"
+        Assert.Equal("ok", m_records.f_cust_mdf())
+        m_records.sub_cust_updt()
+        Assert.Equal("Lille", m_bnd.adpt_cust.GetData().FindByid_cust(int_id).cust_compl)
+        frm_m.Close() : frm_c.Close()
+    End Sub
+
     ' Occasional with none, an estimate stored › Delete ended the program (filter on id_cust '' sub_flt leaves).
     <Fact>
     Public Sub Delete_on_an_Occasional_view_with_none_asks_and_deletes_nothing_with_an_estimate_stored()
