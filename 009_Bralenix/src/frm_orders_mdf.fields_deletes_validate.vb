@@ -376,16 +376,20 @@ Partial Public Class frm_orders_mdf
             Exit Sub
         End If
 
-        ' checks for dependencies
+        ' checks for dependencies, on each ticked line
         ' there are dependencies
-        vstr_id_est = dgv_detail.CurrentRow.Cells("col_id_est").Value.ToString
-        m_bnd.bnds_est.Filter = "[id_est] = '" & vstr_id_est & "'"
-        vint_nb = m_bnd.bnds_est.Count
+        For Each vrows_dtl In dgv_detail.Rows
+            If vrows_dtl.Cells("col_sel").Value = True Then
+                vstr_id_est = vrows_dtl.Cells("col_id_est").Value.ToString
+                m_bnd.bnds_est.Filter = "[id_est] = '" & vstr_id_est & "'"
+                vint_nb = m_bnd.bnds_est.Count
 
-        If vint_nb > 0 Then
-            m_varsys.msg.sub_msg_320(CStr(vint_nb), "0", "0", "0", m_varsys.gstr_appli)
-            Exit Sub
-        End If
+                If vint_nb > 0 Then
+                    m_varsys.msg.sub_msg_320(CStr(vint_nb), "0", "0", "0", m_varsys.gstr_appli)
+                    Exit Sub
+                End If
+            End If
+        Next
 
         ' asks for confirmation to delete all lines
         vint_rw = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)
@@ -442,11 +446,13 @@ Partial Public Class frm_orders_mdf
             Exit Sub
         End If
 
-        ' checks for dependencies
-        If dgv_detail_costs.CurrentRow.Cells("col_cst_id_prch").Value > 0 Then
-            m_varsys.msg.sub_msg_324(m_varsys.gstr_appli)
-            Exit Sub
-        End If
+        ' checks for dependencies, on each ticked line
+        For Each vrows_dtl_cst In dgv_detail_costs.Rows
+            If vrows_dtl_cst.Cells("col_cst_sel").Value = True AndAlso vrows_dtl_cst.Cells("col_cst_id_prch").Value > 0 Then
+                m_varsys.msg.sub_msg_324(m_varsys.gstr_appli)
+                Exit Sub
+            End If
+        Next
 
         ' asks for confirmation to delete all lines
         vint_rw = m_varsys.msg.f_msg_210(m_varsys.gstr_appli)

@@ -745,6 +745,37 @@ Public Class EstimateOrderTests
         frm.Close()
     End Sub
 
+    ' Orders › Modify, Delete with the focus on a line not ticked: only the focused line was checked, so a line of the estimate ticked
+    ' was deleted, and a cost line ticked was refused because the focused one is a purchase's.
+    <Fact>
+    Public Sub Delete_in_modify_checks_the_ticked_lines_and_not_the_focused_one()
+        Dim frm_est As frm_estimates = f_open(1)
+        f_add_est("Manual")
+        TestSupport.AnswerDialogs()
+        frm_est.bt_option.PerformClick() : Application.DoEvents() ' the order, with the estimate's lines
+        CType(frm_est.Controls.Find("bt_cmd_2", True)(0), Button).PerformClick() : Application.DoEvents()
+        Dim int_id = CInt(m_bnd.adpt_ord.GetData().Rows(0)("id_ord")), lst_shown As New List(Of String)
+        sub_on_shown("frm_orders_mdf", Sub(mdf As frm_orders_mdf)
+                                           mdf.tbc_1.SelectedTab = mdf.tbp_02 : Application.DoEvents()
+                                           sub_line(mdf, mdf.dgv_detail, m_bnd.ds.tbl_dtl, "id_ord", int_id, 0.1D, 1000) ' a line of its own, which takes the focus
+                                           mdf.dgv_detail.Rows(0).Cells("col_sel").Value = True ' a line of the estimate ticked
+                                           TestSupport.AnswerDialogs(DialogResult.Yes)
+                                           mdf.bt_dlt.PerformClick() : Application.DoEvents()
+                                           lst_shown.AddRange(TestSupport.Shown)
+                                           For Each dec_rate In {0.04D, 0.02D} : sub_line(mdf, mdf.dgv_detail_costs, m_bnd.ds.tbl_dtl_cst, "id_ord", int_id, dec_rate, 1000) : Next
+                                           CType(mdf.dgv_detail_costs.CurrentRow.DataBoundItem, DataRowView)("id_prch") = 1 ' the focused cost line, a purchase's
+                                           mdf.dgv_detail_costs.Rows.Cast(Of DataGridViewRow).First(Function(r) r IsNot mdf.dgv_detail_costs.CurrentRow).Cells("col_cst_sel").Value = True
+                                           TestSupport.AnswerDialogs(DialogResult.Yes)
+                                           mdf.bt_dlt_cst.PerformClick() : Application.DoEvents()
+                                           sub_validate(mdf)
+                                       End Sub)
+        Bralenix.My.MyProject.Forms.frm_orders.bt_modify.PerformClick() : Application.DoEvents()
+        Assert.Contains("DELETING IS IMPOSSIBLE", Assert.Single(lst_shown))
+        Assert.Equal(3, m_bnd.adpt_dtl.GetData().Select("id_ord = " & int_id).Length)
+        Assert.Equal(20D, m_bnd.adpt_ord.GetData().FindByid_ord(int_id).ord_costs)
+        Bralenix.My.MyProject.Forms.frm_orders.Close()
+    End Sub
+
     ' Cust. info of an estimate for a customer not registered (id 0) after the card of a registered one: its source filtered
     ' empty, Mono's boxes kept that customer's name, id and date.
     <Fact>
