@@ -505,9 +505,8 @@ Partial Public Class frm_orders_mdf
 
     Private Sub sub_cancel()
         Try
-            ' Each binding source drops its pending edit before its table is refilled. Fill does
-            ' not empty the table first, and where the table has a primary key, matching rows are
-            ' overwritten with the database values.
+            ' Each binding source drops its pending edit before its table is refilled. Fill empties
+            ' the table first (ClearBeforeFill), so lines added and not saved go with it.
             m_bnd.bnds_ord.CancelEdit()
             m_bnd.adpt_ord.Fill(m_bnd.ds.tbl_ord)
             m_bnd.bnds_dtl.CancelEdit()
