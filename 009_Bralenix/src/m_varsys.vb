@@ -54,4 +54,13 @@ Module m_varsys
     Public gstr_pub_text As String = ""
     Public gstr_pub_link As String = ""
 
+    ''' <summary>
+    ''' The form in which st_pwd keeps a password: the SHA-256 of its text, in hex (64 characters), never the text.
+    ''' A stored value of 8 characters or fewer is a password in clear (the default "0000", or one saved by an
+    ''' earlier version), which a typed password is compared with as it is.
+    ''' </summary>
+    Friend Function f_pwd_hash(ByVal str_pwd As String) As String
+        Return BitConverter.ToString(System.Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(str_pwd))).Replace("-", "")
+    End Function
+
 End Module

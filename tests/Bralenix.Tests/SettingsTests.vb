@@ -316,8 +316,8 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' A password of 3 characters is refused; one of 4 is saved; at the start a
-    ' wrong entry gives the program's message and the new one opens.
+    ' A password of 3 characters is refused; one of 4 is saved, as its hash, not in clear; at the start a
+    ' wrong entry gives the program's message and the new one opens, and the next change takes it as the old one.
     <Fact>
     Public Sub Password_of_four_characters_is_saved_and_a_wrong_one_is_refused_at_start()
         Dim str_pwd As String = St.st_pwd
@@ -335,18 +335,24 @@ Public Class SettingsTests
                                   End Sub)
             TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_pwd)
-            Assert.Equal("abcd", St.st_pwd)
+            St.Reload()
+            Assert.Equal(f_pwd_hash("abcd"), St.st_pwd)
             Assert.Single(lst_msg)
             OnShown("frm_pwd", Sub(f)
                                    Dim frm = DirectCast(f, frm_pwd)
                                    TestSupport.AnswerDialogs()
                                    frm.txt_pwd.Text = "0000"
                                    frm.bt_ok.PerformClick()
-                                   lst_msg.Clear() : lst_msg.AddRange(TestSupport.Shown)
                                    frm.txt_pwd.Text = "abcd"
                                    frm.bt_ok.PerformClick()
                                End Sub)
             m_functions.sub_open_modal(Fm.frm_pwd)
+            OnShown("frm_ut_pwd", Sub(f)
+                                      DirectCast(f, frm_ut_pwd).txt_pwd.Text = "abcd"
+                                      DirectCast(f, frm_ut_pwd).bt_ok.PerformClick()
+                                  End Sub)
+            m_functions.sub_open_modal(Fm.frm_ut_pwd)
+            lst_msg.Clear() : lst_msg.AddRange(TestSupport.Shown)
             Assert.Equal({msg_text("sub_msg_030")}, lst_msg)
         Finally
             St.st_pwd = str_pwd : St.Save()
