@@ -55,12 +55,22 @@ Module m_varsys
     Public gstr_pub_link As String = ""
 
     ''' <summary>
-    ''' The form in which st_pwd keeps a password: the SHA-256 of its text, in hex (64 characters), never the text.
-    ''' A stored value of 8 characters or fewer is a password in clear (the default "0000", or one saved by an
-    ''' earlier version), which a typed password is compared with as it is.
+    ''' The form in which st_pwd keeps a password, never its text: a salt of 16 bytes and the PBKDF2 key of the
+    ''' text with it, in hex (96 characters). Given a stored value, its salt is taken, so that the result equals
+    ''' it when the password is the same; else a new salt is drawn. A stored value of 8 characters or fewer is a
+    ''' password in clear (the default "0000", or one saved by an earlier version), which a typed password is
+    ''' compared with as it is.
     ''' </summary>
-    Friend Function f_pwd_hash(ByVal str_pwd As String) As String
-        Return BitConverter.ToString(System.Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(str_pwd))).Replace("-", "")
+    Friend Function f_pwd_hash(ByVal str_pwd As String, Optional ByVal str_stored As String = "") As String
+        Dim bytes_salt(15) As Byte
+        If str_stored.Length > 32 Then
+            For i As Integer = 0 To 15 : bytes_salt(i) = Convert.ToByte(str_stored.Substring(i * 2, 2), 16) : Next
+        Else
+            System.Security.Cryptography.RandomNumberGenerator.Create().GetBytes(bytes_salt)
+        End If
+        Using kdf As New System.Security.Cryptography.Rfc2898DeriveBytes(str_pwd, bytes_salt, 10000)
+            Return BitConverter.ToString(bytes_salt).Replace("-", "") & BitConverter.ToString(kdf.GetBytes(32)).Replace("-", "")
+        End Using
     End Function
 
 End Module

@@ -336,7 +336,7 @@ Public Class SettingsTests
             TestSupport.AnswerDialogs()
             m_functions.sub_open_modal(Fm.frm_ut_pwd)
             St.Reload()
-            Assert.Equal(f_pwd_hash("abcd"), St.st_pwd)
+            Assert.Equal(f_pwd_hash("abcd", St.st_pwd), St.st_pwd)
             Assert.Single(lst_msg)
             OnShown("frm_pwd", Sub(f)
                                    Dim frm = DirectCast(f, frm_pwd)
