@@ -200,10 +200,10 @@ Public Class frm_tbl_acc
             ' After saving, rows whose four text columns are all empty are removed. The
             ' placeholder row for new entries is skipped.
             For Each row As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
-                If row.Cells("dgv_list_col_1").Value = String.Empty _
-                    And row.Cells("dgv_list_col_2").Value = String.Empty _
-                    And row.Cells("dgv_list_col_3").Value = String.Empty _
-                    And row.Cells("dgv_list_col_4").Value = String.Empty Then
+                If Convert.ToString(row.Cells("dgv_list_col_1").Value) = String.Empty _
+                    And Convert.ToString(row.Cells("dgv_list_col_2").Value) = String.Empty _
+                    And Convert.ToString(row.Cells("dgv_list_col_3").Value) = String.Empty _
+                    And Convert.ToString(row.Cells("dgv_list_col_4").Value) = String.Empty Then
                     If row.IsNewRow = False Then
                         row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                     End If

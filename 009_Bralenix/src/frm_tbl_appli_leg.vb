@@ -205,7 +205,7 @@ Public Class frm_tbl_appli_leg
 
             For int_i As Integer = dgv_list.Rows.Count - 1 To 0 Step -1
                 dgv_row = dgv_list.Rows(int_i)
-                If dgv_row.Cells("dgv_list_col_1").Value = String.Empty And dgv_row.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(dgv_row.Cells("dgv_list_col_1").Value) = String.Empty And Convert.ToString(dgv_row.Cells("dgv_list_col_2").Value) = String.Empty Then
                     ' The new-entry placeholder row is not a data row and cannot be removed, so it
                     ' is skipped.
                     If dgv_row.IsNewRow = False Then
@@ -269,10 +269,10 @@ Public Class frm_tbl_appli_leg
                 ' Only filled fields of an entry in use are locked. An empty field stays editable
                 ' so it can still be completed.
                 If int_inv > 0 Or int_est > 0 Or int_prch > 0 Then
-                    If Not dgv_row.Cells("dgv_list_col_1").Value = "" Then
+                    If Not Convert.ToString(dgv_row.Cells("dgv_list_col_1").Value) = "" Then
                         dgv_row.Cells("dgv_list_col_1").ReadOnly = True
                     End If
-                    If Not dgv_row.Cells("dgv_list_col_2").Value = "" Then
+                    If Not Convert.ToString(dgv_row.Cells("dgv_list_col_2").Value) = "" Then
                         dgv_row.Cells("dgv_list_col_2").ReadOnly = True
                     End If
                 End If

@@ -411,8 +411,8 @@ Public Class frm_tbl_cat
             adpt_cat.Fill(ds.tbl_cat)
 
             For Each dgr_a As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
-                If dgr_a.Cells("dgv_list_col_1").Value = String.Empty And _
-                                   dgr_a.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(dgr_a.Cells("dgv_list_col_1").Value) = String.Empty And _
+                                   Convert.ToString(dgr_a.Cells("dgv_list_col_2").Value) = String.Empty Then
                     If Not dgr_a.IsNewRow Then dgr_a.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 End If
             Next

@@ -278,8 +278,8 @@ Public Class frm_tbl_leg
 
             '▪ checks avant update dgv
             For Each row As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
-                If row.Cells("dgv_list_col_1").Value = String.Empty And _
-                   row.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(row.Cells("dgv_list_col_1").Value) = String.Empty And _
+                   Convert.ToString(row.Cells("dgv_list_col_2").Value) = String.Empty Then
                     ' The grid's new-row placeholder is skipped because an uncommitted new row
                     ' cannot be removed.
                     If Not row.IsNewRow Then

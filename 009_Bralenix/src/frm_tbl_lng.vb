@@ -257,7 +257,7 @@ Public Class frm_tbl_lng
             ' Rows with both names empty are dropped; the new-row placeholder is skipped because
             ' the grid cannot remove it.
             For Each row As DataGridViewRow In Me.dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
-                If row.Cells("dgv_list_col_1").Value = String.Empty And row.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(row.Cells("dgv_list_col_1").Value) = String.Empty And Convert.ToString(row.Cells("dgv_list_col_2").Value) = String.Empty Then
                     If row.IsNewRow = False Then
                         row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                     End If

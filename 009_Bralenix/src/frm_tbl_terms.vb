@@ -291,8 +291,8 @@ Public Class frm_tbl_terms
             For Each row In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
 
                 ' --- If datagridview row is empty
-                If row.Cells("dgv_list_col_1").Value = String.Empty And
-                   row.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(row.Cells("dgv_list_col_1").Value) = String.Empty And
+                   Convert.ToString(row.Cells("dgv_list_col_2").Value) = String.Empty Then
 
                     ' --- If real row : remove it
                     If Not row.IsNewRow Then row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table

@@ -186,8 +186,8 @@ Public Class frm_tbl_vat_except
             ' Rows where both text columns are empty are dropped from the grid. The placeholder
             ' for the new row is kept.
             For Each dgv_row As DataGridViewRow In dgv_list.Rows.Cast(Of DataGridViewRow).ToList() ' Mono (a host fault): its row list throws once a row is deleted during the loop
-                If dgv_row.Cells("dgv_list_col_1").Value = String.Empty And _
-                dgv_row.Cells("dgv_list_col_2").Value = String.Empty Then
+                If Convert.ToString(dgv_row.Cells("dgv_list_col_1").Value) = String.Empty And _
+                Convert.ToString(dgv_row.Cells("dgv_list_col_2").Value) = String.Empty Then
                     If Not dgv_row.IsNewRow Then dgv_row.DataBoundItem.Delete() ' Mono (a host fault): its grid's Rows.Remove leaves the bound row in the table
                 End If
             Next

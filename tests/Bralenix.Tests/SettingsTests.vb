@@ -629,6 +629,42 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
     End Sub
 
+    ' Modify, Validate with a row whose text is NULL in the database (the French of a category, language, payment term or VAT
+    ' exemption, the program in French; a legal entry's VAT number; a bank account's BIC) beside a blank row: the blank row is
+    ' dropped, the others kept, with no message but Modify's warning (the blank-row check compared the NULL with "": "Error").
+    <Theory>
+    <InlineData("frm_tbl_cat", "tbl_cat", "cat_fr")>
+    <InlineData("frm_tbl_lng", "tbl_lng", "lng_fr")>
+    <InlineData("frm_tbl_terms", "tbl_terms", "terms_fr")>
+    <InlineData("frm_tbl_vat_except", "tbl_vat_except", "vat_except_fr")>
+    <InlineData("frm_tbl_leg", "tbl_appli_leg", "appli_leg_vatnb")>
+    <InlineData("frm_tbl_acc", "tbl_acc", "acc_bic")>
+    Public Sub Row_with_a_null_text_is_kept_and_a_blank_row_dropped_on_Validate(str_frm As String, str_tbl As String, str_col As String)
+        Dim tbl As DataTable = m_bnd.ds.Tables(str_tbl)
+        For i = 7 To 9 ' a row filled (the first one Modify enters), one with a NULL text, a blank one
+            Dim row = tbl.NewRow() : row(0) = i : tbl.Rows.Add(row)
+            If i < 9 Then row(1) = "ROW " & i : row(str_col) = If(i = 7, CObj(row(1)), DBNull.Value)
+        Next
+        m_bnd.adpt_cat.Update(m_bnd.ds.tbl_cat) : m_bnd.adpt_lng.Update(m_bnd.ds.tbl_lng) : m_bnd.adpt_terms.Update(m_bnd.ds.tbl_terms)
+        m_bnd.adpt_vat_except.Update(m_bnd.ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Update(m_bnd.ds.tbl_appli_leg) : m_bnd.adpt_acc.Update(m_bnd.ds.tbl_acc)
+        Mdi()
+        gstr_lng = "FR" ' the editors show the French column first (OpenData puts English back)
+        Dim lst_msg As New List(Of String)
+        OnShown(str_frm, Sub(f)
+                             Dim frm = DirectCast(f, frm_01_cfg)
+                             frm.bt_modify_Click(Nothing, Nothing) : frm.bt_validate_Click(Nothing, Nothing)
+                             lst_msg.AddRange(TestSupport.Shown)
+                         End Sub)
+        TestSupport.AnswerDialogs()
+        m_functions.sub_open_modal(CallByName(Fm, str_frm, CallType.Get))
+        Dim ds As New ds_frm
+        m_bnd.adpt_cat.Fill(ds.tbl_cat) : m_bnd.adpt_lng.Fill(ds.tbl_lng) : m_bnd.adpt_terms.Fill(ds.tbl_terms)
+        m_bnd.adpt_vat_except.Fill(ds.tbl_vat_except) : m_bnd.adpt_appli_leg.Fill(ds.tbl_appli_leg) : m_bnd.adpt_acc.Fill(ds.tbl_acc)
+        tbl = ds.Tables(str_tbl)
+        Assert.Equal({"7 ROW 7", "8 ROW 8"}, tbl.Select(tbl.Columns(0).ColumnName & " >= 7", tbl.Columns(0).ColumnName).Select(Function(r) r(0) & " " & r(1)))
+        Assert.Equal({msg_text("sub_msg_222")}, lst_msg)
+    End Sub
+
     ' In each of the eight editors, Modify, Add, a row typed into the new row, then a click on the first row
     ' (the grid's MouseDown: the form's handler, then the grid's own move) and a change typed there, Validate: both are stored,
     ' with no message but Modify's warning (the click ended the program, after a false "Mandatory data!" in five); with nothing
