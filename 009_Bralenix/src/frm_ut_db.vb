@@ -60,14 +60,15 @@ Public Class frm_ut_db
             My.Settings.Save()
             msg.sub_msg_105(gstr_appli)
         Else
-            ' "Yes" is saved only when the folder exists. Otherwise the user is sent to the folder
-            ' picker instead.
+            ' "Yes" is saved here when the folder exists. Otherwise the user is sent to the folder
+            ' picker, which saves it with the folder chosen; a cancelled picker leaves the box unticked.
             If Not IO.Directory.Exists(My.Settings.st_db_auto) Then
                 msg.sub_msg_104(gstr_appli)
                 ' sub_cbx disables this button while the box is unchecked, and PerformClick does
                 ' nothing on a disabled button, so it is enabled first.
                 bt_db_folder_save.Enabled = True
                 bt_db_folder_save.PerformClick()
+                cbx_db_activated_pc.Checked = (My.Settings.st_db_bkp_pc = "Yes")
             Else
                 My.Settings.st_db_bkp_pc = "Yes"
                 My.Settings.Save()
@@ -88,6 +89,7 @@ Public Class frm_ut_db
                 msg.sub_msg_104(gstr_appli)
                 bt_db_cloud.Enabled = True
                 bt_db_cloud.PerformClick()
+                cbx_db_activated_cloud.Checked = (My.Settings.st_db_bkp_cloud = "Yes")
             Else
                 My.Settings.st_db_bkp_cloud = "Yes"
                 My.Settings.Save()

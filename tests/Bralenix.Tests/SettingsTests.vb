@@ -66,14 +66,14 @@ Public Class SettingsTests
         Assert.Equal({msg_text("sub_msg_012")}, TestSupport.Shown)
     End Sub
 
-    ' The program's folder or file dialogs are answered OK (a file dialog with str_file).
-    Private Sub OnFileDialog(str_file As String)
+    ' The program's folder or file dialogs are answered OK (a file dialog with str_file; a folder dialog with res).
+    Private Sub OnFileDialog(str_file As String, Optional res As DialogResult = DialogResult.OK)
         Const bf = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Dim t As New Timer With {.Interval = 100} : TestSupport.Waits.Add(t)
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    Dim fld = f.GetType().GetField("owner", bf), dlg As Object = If(fld Is Nothing, Nothing, fld.GetValue(f))
-                                   If TypeOf dlg Is FolderBrowserDialog Then f.DialogResult = DialogResult.OK
+                                   If TypeOf dlg Is FolderBrowserDialog Then f.DialogResult = res
                                    If TypeOf dlg Is OpenFileDialog AndAlso f.Visible Then
                                        DirectCast(GetType(FileDialog).GetField("fileNameComboBox", bf).GetValue(dlg), ComboBox).Text = str_file
                                        DirectCast(GetType(FileDialog).GetField("openSaveButton", bf).GetValue(dlg), Button).PerformClick()
@@ -278,6 +278,35 @@ Public Class SettingsTests
             Assert.True(bln_ticked)
         Finally
             St.st_db_auto = str_auto : St.st_db_bkp_pc = str_pc : St.Save() : gstr_db_path = str_db
+        End Try
+    End Sub
+
+    ' Ticking the cloud copy with no folder set: the picker cancelled leaves the box unticked (the copy
+    ' stays off); a folder chosen switches the copy on, and the box is ticked at the next opening.
+    <Fact>
+    Public Sub Cloud_backup_ticked_is_on_with_a_folder_chosen_and_unticked_with_the_picker_cancelled()
+        Dim str_cloud As String = St.st_db_cloud, str_on As String = St.st_db_bkp_cloud
+        Dim bln_ticked() As Boolean = {True, False}
+        Try
+            St.st_db_cloud = "" : St.st_db_bkp_cloud = "No"
+            OnFileDialog("", DialogResult.Cancel)
+            OnShown("frm_ut_db", Sub(f)
+                                     Tick(DirectCast(f, frm_ut_db).cbx_db_activated_cloud)
+                                     bln_ticked(0) = DirectCast(f, frm_ut_db).cbx_db_activated_cloud.Checked
+                                 End Sub)
+            TestSupport.AnswerDialogs()
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal("No", St.st_db_bkp_cloud)
+            TestSupport.StopWaits()
+            OnFileDialog("")
+            OnShown("frm_ut_db", Sub(f) Tick(DirectCast(f, frm_ut_db).cbx_db_activated_cloud))
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            OnShown("frm_ut_db", Sub(f) bln_ticked(1) = DirectCast(f, frm_ut_db).cbx_db_activated_cloud.Checked)
+            m_functions.sub_open_modal(Fm.frm_ut_db)
+            Assert.Equal({False, True}, bln_ticked)
+            Assert.Equal("Yes", St.st_db_bkp_cloud)
+        Finally
+            St.st_db_cloud = str_cloud : St.st_db_bkp_cloud = str_on : St.Save()
         End Try
     End Sub
 
