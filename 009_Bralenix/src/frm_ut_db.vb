@@ -201,8 +201,10 @@ Public Class frm_ut_db
         msg.sub_msg_031(gstr_appli)
 
         gstr_pass_1 = "db_clear"
-        ' The reset below runs once this modal form returns, with no check of its result here.
+        ' The reset below runs once this modal form returns with the database cleared. A third wrong
+        ' password closes the program instead (Application.Exit disposes this form): nothing is reset.
         sub_open_modal(frm_pwd)
+        If Me.IsDisposed Then Exit Sub
 
         My.Settings.st_currency = "EUR"
         My.Settings.st_counter = 0

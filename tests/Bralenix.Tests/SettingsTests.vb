@@ -310,6 +310,27 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ' Erase DB refused by three wrong passwords closes the program and clears nothing: the
+    ' settings the erase resets (here the profile and the currency) are kept.
+    <Fact>
+    Public Sub Erase_refused_by_three_wrong_passwords_keeps_the_settings()
+        Dim int_prs As Integer = St.st_prs, str_cur As String = St.st_currency
+        Try
+            St.st_prs = 1 : St.st_currency = "CZK"
+            OnShown("frm_pwd", Sub(f)
+                                   Dim frm = DirectCast(f, frm_pwd)
+                                   For i = 1 To 3 : frm.txt_pwd.Text = "x" & frm.h_lbl_pwd.Text : frm.bt_ok.PerformClick() : Next
+                               End Sub)
+            TestSupport.AnswerDialogs(DialogResult.Yes)
+            Fm.frm_ut_db.Show() ' not modal: under Mono a modal loop left waiting after Application.Exit never ends (host fault)
+            Fm.frm_ut_db.bt_db_empty.PerformClick()
+            Application.DoEvents() ' takes the quit message Application.Exit posts, so later dialogs still wait
+            Assert.Equal({"1", "CZK"}, {CStr(St.st_prs), St.st_currency})
+        Finally
+            St.st_prs = int_prs : St.st_currency = str_cur : St.Save()
+        End Try
+    End Sub
+
     ' In Application settings a new name, the start password, a logo, a counter reset
     ' and French are saved, and the main window and its menus show them; a currency picked with French is kept (it was stored empty).
     <Fact>
