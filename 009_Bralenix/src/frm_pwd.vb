@@ -51,7 +51,7 @@ Public Class frm_pwd
         ' entry leaves 2, then 1 (warning flashes), then 0 (exit).
         int_c -= 1
         With Me
-            Select Case If(.h_lbl_pwd.Text.Length > 8, f_pwd_hash(.txt_pwd.Text, .h_lbl_pwd.Text), .txt_pwd.Text)
+            Select Case f_pwd_hash(.txt_pwd.Text, .h_lbl_pwd.Text)
 
                 ' The hidden label holds the stored password, "0000" when none is set: its salted hash
                 ' (f_pwd_hash), or, 8 characters or fewer, one kept in clear (the default, or one saved

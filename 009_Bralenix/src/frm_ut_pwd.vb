@@ -26,7 +26,7 @@ Public Class frm_ut_pwd
     'Handles Click on bt_ok
     Private Sub bt_ok_Click(sender As Object, e As EventArgs) Handles bt_ok.Click
 
-        If If(h_txt_pwd.Text.Length > 8, f_pwd_hash(txt_pwd.Text, h_txt_pwd.Text), txt_pwd.Text) <> h_txt_pwd.Text Then
+        If f_pwd_hash(txt_pwd.Text, h_txt_pwd.Text) <> h_txt_pwd.Text Then
             msg.sub_msg_030(gstr_appli)
             txt_pwd.Clear()
             txt_pwd.Select()

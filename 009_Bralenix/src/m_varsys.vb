@@ -58,12 +58,13 @@ Module m_varsys
     ''' The form in which st_pwd keeps a password, never its text: a salt of 16 bytes and the PBKDF2 key of the
     ''' text with it, in hex (96 characters). Given a stored value, its salt is taken, so that the result equals
     ''' it when the password is the same; else a new salt is drawn. A stored value of 8 characters or fewer is a
-    ''' password in clear (the default "0000", or one saved by an earlier version), which a typed password is
-    ''' compared with as it is.
+    ''' password in clear (the default "0000", or one saved by an earlier version): the typed text is returned as
+    ''' it is, to be compared with it.
     ''' </summary>
-    Friend Function f_pwd_hash(ByVal str_pwd As String, Optional ByVal str_stored As String = "") As String
+    Friend Function f_pwd_hash(ByVal str_pwd As String, Optional ByVal str_stored As String = Nothing) As String
+        If str_stored IsNot Nothing AndAlso str_stored.Length <= 8 Then Return str_pwd
         Dim bytes_salt(15) As Byte
-        If str_stored.Length > 32 Then
+        If Len(str_stored) > 32 Then
             For i As Integer = 0 To 15 : bytes_salt(i) = Convert.ToByte(str_stored.Substring(i * 2, 2), 16) : Next
         Else
             System.Security.Cryptography.RandomNumberGenerator.Create().GetBytes(bytes_salt)
